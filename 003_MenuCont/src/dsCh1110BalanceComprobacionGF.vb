@@ -1,0 +1,3 @@
+Partial Class dsCh1110BalanceComprobacionG
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class dsCh1610Comprobante
+
+
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class DS_Inv45p
+
+End Class

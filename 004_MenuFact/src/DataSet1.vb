@@ -1,0 +1,4 @@
+Partial Class DataSet1
+
+
+End Class

@@ -1,0 +1,5 @@
+Imports System.Data.SqlClient
+
+Partial Module MFact
+
+End Module

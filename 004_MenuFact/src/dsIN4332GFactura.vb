@@ -1,0 +1,2 @@
+Partial Public Class dsIN4332GFactura
+End Class

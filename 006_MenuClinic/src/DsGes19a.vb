@@ -1,0 +1,4 @@
+Partial Class DsGes19a
+
+
+End Class

@@ -1,0 +1,60 @@
+Imports HsUtil
+
+''' <summary>The connection every program reads and writes through, against the local MariaDB.</summary>
+Public Class LanmedexConexTests
+
+    Private Conex As LanmedexConex
+
+    Public Sub New()
+        Dialogos.Iniciar()
+        Conex = BaseDatos.Conectar("SEG")
+        BaseDatos.Sql("CREATE TABLE IF NOT EXISTS PruConex (Cod INT NOT NULL PRIMARY KEY, Nom VARCHAR(30), Cnt INT)")
+        BaseDatos.Sql("DELETE FROM PruConex")
+    End Sub
+
+    <Fact>
+    Public Sub Escribe_Lee_Actualiza_Y_Borra()
+        Assert.False(Conex.WritDatos("PruConex", "(Cod, Nom, Cnt)", "(1, 'UNO', 5)"))
+        Assert.False(Conex.WritDatos("PruConex", "(Cod, Nom, Cnt)", "(2, 'DOS', 7)"))
+
+        Dim Dt As DataTable = Conex.LeerDatos("PruConex", "Cod, Nom", "Cnt > 5", "Order by Cod")
+        Assert.Equal(1, Dt.Rows.Count)
+        Assert.Equal("DOS", Dt.Rows(0)("Nom"))
+        Assert.Equal(2, Conex.LeerLibre("Select * From PruConex").Rows.Count)
+        Assert.Equal(2, CInt(Conex.LeerUnDato("PruConex", "Count(*) as wCanti", "")))
+
+        ' The optimistic counter step callers rely on: CantRegAct tells whether the row was hit.
+        Assert.False(Conex.UpdaDatos("PruConex", "Cnt = 6", "Cod = 1 and Cnt = 5"))
+        Assert.Equal(1, Conex.CantRegAct)
+        Conex.UpdaDatos("PruConex", "Cnt = 7", "Cod = 1 and Cnt = 5")
+        Assert.Equal(0, Conex.CantRegAct)
+
+        Assert.False(Conex.DeltDatos("PruConex", "Cod = 2"))
+        Assert.Equal(1, BaseDatos.Valor("SELECT COUNT(*) FROM PruConex"))
+    End Sub
+
+    <Fact>
+    Public Sub Sentencia_Completa_Se_Ejecuta_Tal_Cual()
+        Conex.WritDatos("PruConex", "(Cod, Nom, Cnt)", "(3, 'TRES', 1)")
+        Assert.False(Conex.UpdaDatos("Update PruConex Set Cnt = 9 Where Cod = 3", "", ""))
+        Assert.Equal(1, Conex.LeerDatos("Select * From PruConex Where Cnt = 9", "", "", "").Rows.Count)
+        Assert.False(Conex.DeltDatos("DELETE From PruConex Where Cod = 3", ""))
+        Assert.Equal(0, BaseDatos.Valor("SELECT COUNT(*) FROM PruConex"))
+    End Sub
+
+    <Fact>
+    Public Sub Error_Devuelve_True_Y_Lo_Informa()
+        Assert.True(Conex.WritDatos("PruConex", "(Cod, NoExiste)", "(4, 1)"))
+        Assert.True(Conex.HayError)
+        Assert.Contains("NoExiste", Conex.TxtError)
+        Assert.True(Dialogos.Dijo("NoExiste"))
+        Assert.Equal(0, Conex.LeerLibre("Select * From TablaQueNoEsta").Rows.Count)
+        Assert.False(Conex.WritDatos("PruConex", "(Cod, Nom)", "(4, 'CUATRO')"))
+        Assert.False(Conex.HayError)
+    End Sub
+
+    <Fact>
+    Public Sub FechaHoy_Es_Hoy_En_Texto()
+        Assert.Equal(Date.Today.ToString("yyyy-MM-dd"), Conex.FechaHoy)
+    End Sub
+End Class

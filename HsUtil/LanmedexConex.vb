@@ -1,4 +1,5 @@
 Imports System.Data.Common
+Imports System.Text.RegularExpressions
 ''' <summary>
 ''' Connection shared by every program. The par* values come from the parameter file (ClLeeParTxt)
 ''' and from Par01A; they are Shared, so the programs may also read them unqualified.
@@ -60,6 +61,44 @@ Public Class LanmedexConex
         Return Cnx
     End Function
 
+    ''' <summary>
+    ''' The programs join texts with "+" as SQL Server does; MySQL adds them as numbers, so on
+    ''' engine 2 a "+" chain holding a quoted text becomes Concat(...), as JalmeTo turns "+" into
+    ''' "||" for IBM i.
+    ''' </summary>
+    Private Shared Function Dialecto(pSql As String) As String
+        If parCualMotor.Trim <> "2" Then Return pSql
+        Dim Txt As String = "'(?:[^']|'')*'"
+        Dim Op As String = "(?:" & Txt & "|[\w.]+(?:\((?:[^()']|" & Txt & ")*\))?)"
+        Return Regex.Replace(pSql, Op & "(?:\s*\+\s*" & Op & ")+",
+            Function(m) If(Regex.IsMatch(m.Value, "^" & Txt & "|\+\s*" & Txt), "Concat(" & Separar(m.Value) & ")", m.Value))
+    End Function
+
+    ''' <summary>Puts "," for each "+" outside quotes and parentheses.</summary>
+    Private Shared Function Separar(pChain As String) As String
+        Dim Sb As New Text.StringBuilder
+        Dim EnTexto As Boolean = False
+        Dim Nivel As Integer = 0
+        For Each c As Char In pChain
+            If c = "'"c Then EnTexto = Not EnTexto
+            If Not EnTexto Then
+                If c = "("c Then Nivel += 1
+                If c = ")"c Then Nivel -= 1
+                If c = "+"c And Nivel = 0 Then Sb.Append(",") : Continue For
+            End If
+            Sb.Append(c)
+        Next
+        Return Sb.ToString
+    End Function
+
+    Private Function Adaptador() As DbDataAdapter
+        Select Case parCualMotor.Trim
+            Case "1" : Return New SqlClient.SqlDataAdapter
+            Case "2" : Return New MySqlConnector.MySqlDataAdapter
+            Case Else : Return New OleDb.OleDbDataAdapter
+        End Select
+    End Function
+
     Private Sub Fallo(pSql As String, pEx As Exception)
         HayError = True
         TxtError = pEx.Message
@@ -72,7 +111,7 @@ Public Class LanmedexConex
         Try
             Using Cnx As DbConnection = Abrir()
                 Using Cmd As DbCommand = Cnx.CreateCommand
-                    Cmd.CommandText = pSql
+                    Cmd.CommandText = Dialecto(pSql)
                     CantRegAct = Cmd.ExecuteNonQuery()
                 End Using
             End Using
@@ -90,9 +129,11 @@ Public Class LanmedexConex
         Try
             Using Cnx As DbConnection = Abrir()
                 Using Cmd As DbCommand = Cnx.CreateCommand
-                    Cmd.CommandText = pSql
-                    Using Rd As DbDataReader = Cmd.ExecuteReader()
-                        Dt.Load(Rd)
+                    Cmd.CommandText = Dialecto(pSql)
+                    ' A plain Fill: columns keep no length, key or null limits, so callers may write into the rows they read.
+                    Using Da As DbDataAdapter = Adaptador()
+                        Da.SelectCommand = Cmd
+                        Da.Fill(Dt)
                     End Using
                 End Using
             End Using

@@ -13,7 +13,7 @@ Public Class LanmedexSql1
     Dim PrgTitulo As String = ": Consulta Tablas de Base de Datos"
     Dim FechaHoy = Date.Now()
     Dim MyUbicac As String
-    Dim RutaDefault As String = "C:\Lanmedex\ConsultasSQL"
+    Dim RutaDefault As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Lanmedex", "ConsultasSQL")
 
     ' PARA BUSCAR PARAMETROS
     Dim MyArchivo As String
@@ -46,7 +46,7 @@ Public Class LanmedexSql1
         FechaHoy = String.Format("{0:yyyy-MM-dd}", FechaHoy)
 
         ' Ubicacion Lanmedex Sistemas Generales.
-        MyUbicac = "C:\Lanmedex"
+        MyUbicac = Path.GetDirectoryName(RutaDefault)
         If Not Directory.Exists(MyUbicac) Then
             Directory.CreateDirectory(MyUbicac)
         End If
@@ -67,7 +67,7 @@ Public Class LanmedexSql1
         Lanmedex_SQL.Conex.parUtil = "HUTILBO"
         Lanmedex_SQL.Conex.parUsuario = "USUARIO1"
         Lanmedex_SQL.Conex.parPassword = "<PASSWORD>"
-        Lanmedex_SQL.Conex.parRutaMotor = "203.0.113.4"
+        Lanmedex_SQL.Conex.parRutaMotor = My.Settings.RutaMotor
 
         Me.Show()
 
@@ -155,7 +155,7 @@ Public Class LanmedexSql1
 
         Me.Visible = False
 
-        Dim Sq9109b As New LanmedexSql2
+        Dim Sq9109b As New SaguSql2
         Sq9109b.Sq9109b(DttLeer)
 
         Me.Visible = True
@@ -191,17 +191,18 @@ Public Class LanmedexSql1
         StrCon &= ";"
 
         ' conexion a la base de datos
-        Dim Conexion As New OleDbConnection(StrCon)
+        Dim Conexion As OleDbConnection = Nothing
 
         ' Creamos DataSet
         Dim DtsSqlLanmedex As New DataSet
         ' comando a Ejecutar en la base de datos
-        Dim DtAdapTabla As New OleDbDataAdapter(strComando, Conexion)
+        Dim DtAdapTabla As OleDbDataAdapter
 
         Dim col As DataColumn
 
         Try
-
+            Conexion = New OleDbConnection(StrCon)
+            DtAdapTabla = New OleDbDataAdapter(strComando, Conexion)
             Conexion.Open()
             DtAdapTabla.Fill(DtsSqlLanmedex)
 
@@ -215,8 +216,7 @@ Public Class LanmedexSql1
             MessageBox.Show("AS/400 Error: (" & ex.Message & ")", PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Finally
-            Conexion.Close()
-            Conexion.Dispose()
+            If Conexion IsNot Nothing Then Conexion.Close() : Conexion.Dispose()
         End Try
         ' si es i5, todas las ñ pasan a ser ¥
         For Each col In DttLeer.Columns
@@ -416,7 +416,7 @@ Public Class LanmedexSql1
             End If
 
             ' Abrir Archivo
-            MyArchivo = TxtDirectorio.Text.Trim & "\" & TxtNombre.Text.Trim
+            MyArchivo = TxtDirectorio.Text.Trim & Path.DirectorySeparatorChar & TxtNombre.Text.Trim
             ' Validando que tome la extension TXT
             If MyArchivo.Length > 5 Then
                 If MyArchivo.Substring(MyArchivo.Length - 4, 4) <> ".txt" Then
@@ -427,7 +427,7 @@ Public Class LanmedexSql1
             ' Si ya existe y hay que destruir el contenido 
             If My.Computer.FileSystem.FileExists(MyArchivo) Then
                 TxtError = "El Archivo: " & Chr(13) & Chr(10) _
-                    & TxtDirectorio.Text & "\" & TxtNombre.Text & Chr(13) & Chr(10) _
+                    & TxtDirectorio.Text & Path.DirectorySeparatorChar & TxtNombre.Text & Chr(13) & Chr(10) _
                     & "YA Existe. Quiere sustituirlo ?"
 
                 Dim Resp = MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.YesNo, MessageBoxIcon.Information)
@@ -452,7 +452,7 @@ Public Class LanmedexSql1
                 documento.WriteLine("6-" & TxtPassword.Text.Trim)
 
                 TxtError = "Parametros Grabados en :" & Chr(13) & Chr(10) _
-                         & TxtDirectorio.Text & "\" & TxtNombre.Text
+                         & TxtDirectorio.Text & Path.DirectorySeparatorChar & TxtNombre.Text
                 MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 documento.Close()

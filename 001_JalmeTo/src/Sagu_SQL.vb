@@ -1,8 +1,8 @@
-Friend Module Sagu_SQL
+Friend Module Lanmedex_SQL
     ''' <summary>
     ''' Both fields start as Nothing; assign them before first use.
     ''' </summary>
-    Public Conex As HsUtil.SaguConex = Nothing
-    Public SegSagu As MenuSegu.SaguSys = Nothing
+    Public Conex As HsUtil.LanmedexConex = Nothing
+    Public SegLanmedex As MenuSegu.LanmedexSys = Nothing
 
 End Module

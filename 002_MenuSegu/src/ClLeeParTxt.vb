@@ -71,7 +71,7 @@ Public Class ClLeeParTxt
         myUbicac = IO.Directory.GetCurrentDirectory()
         StrDirRaiz = myUbicac.Trim()
 
-        MatrizRetorno = Split(myUbicac, "\")
+        MatrizRetorno = Split(myUbicac, IO.Path.DirectorySeparatorChar)
         ParametroUbicado = False
         Dim I as integer = MatrizRetorno.Length - 1
         If I < 2 Then Return
@@ -81,10 +81,10 @@ Public Class ClLeeParTxt
             Dim wLargo AS Integer = wTxt.Length + 1
             StrDirRaiz = StrDirRaiz.Substring(0, StrDirRaiz.Length - wLargo)
             I = I - 1
-            StrDirPar1 = StrDirRaiz + "\" + StrDirPar2
+            StrDirPar1 = StrDirRaiz + IO.Path.DirectorySeparatorChar + StrDirPar2
             If IO.Directory.Exists(StrDirPar1) then
                 DirectorioUbicado=true
-                StrDirWork = StrDirPar1.Trim() + "\" + StrFileInp.Trim()
+                StrDirWork = StrDirPar1.Trim() + IO.Path.DirectorySeparatorChar + StrFileInp.Trim()
                 ' A nearer SaguParam folder without the file is an error, even if a higher folder
                 ' holds one.
                 If IO.File.Exists(StrDirWork) Then

@@ -57,6 +57,7 @@ Public Class LanmedexSys
         '
         LanmedexComun.Conex = New LanmedexConex(StrSysM)    'No tengo una instancia de Conexion
         pConex = LanmedexComun.Conex                    'le paso la instancia al Principal
+        LanmedexComun.SegLanmedex = Me                  'la sesion que leen sus pantallas
         '
         If StrSysM = "SQL" Then Return
         '
@@ -83,7 +84,7 @@ Public Class LanmedexSys
         '
         Dim LeeTxt As New ClLeeParTxt
         LeeTxt.DameParametros(StrSysM)
-        If LeeTxt.HayError = True Then Return
+        If LeeTxt.HayError = True Then HayError = True : TxtError = LeeTxt.TxtError : Return
         '
     End Sub
 
@@ -221,6 +222,15 @@ Module LanmedexComun
 
     Public Conex As LanmedexConex = Nothing
     Public SegLanmedex As LanmedexSys = Nothing
+    ''' <summary>SegSagu (SaguComun) is the other name of SegLanmedex: one session.</summary>
+    Public Property SegSagu As LanmedexSys
+        Get
+            Return SegLanmedex
+        End Get
+        Set(value As LanmedexSys)
+            SegLanmedex = value
+        End Set
+    End Property
 
 End Module
 #End Region

@@ -104,7 +104,7 @@ Partial Class MenuSegu
         'PictureBox1
         '
         Me.PictureBox1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PictureBox1.Image = My.Resources.Resources.SAGU_Logo_Contrast
+        Me.PictureBox1.Image = My.Resources.Resources.LANMEDEX_Logo_Contrast
         Me.PictureBox1.Location = New System.Drawing.Point(432, 122)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(535, 218)

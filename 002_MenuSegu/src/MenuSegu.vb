@@ -32,7 +32,7 @@ Public Class MenuSegu
     End Sub
     Private Sub Entrada_Comun()
         ''-- Asigna Tiempos, Conex, Contadores, EmpresaGrp y Mask_Format
-        SaguComun.SegSagu = New SaguSys(StrSistema, StrVersion, StrExpira, StrVers1, StrVers2, Me.Name)
+        SaguComun.SegSagu = New LanmedexSys(StrSistema, StrVersion, StrExpira, StrVers1, StrVers2, Me.Name)
         Call SaguComun.SegSagu.Entrada_Principal(SaguComun.Conex)
         If SaguComun.SegSagu.HayError = True Then
             HayError = True

@@ -14,7 +14,7 @@ Public Class Pa0101a
   Dim wQue As String = "V"
 
   Public Sub SeguPa0101a()
-    Me.Text = Me.Text + ",  Operador: " + Wp03a.P03aNombre.Trim + ", Nivel: " + Wp03a.P03aNIV.ToString
+    Me.Text = Me.Text + ",  Operador: " + SegLanmedex.Wp03a.P03aNombre.Trim + ", Nivel: " + SegLanmedex.Wp03a.P03aNIV.ToString
 
     ' Modo_Prueba is always False here, so the screen opens on production parameters. Test mode is
     ' set only on wp01a.
@@ -255,7 +255,7 @@ Public Class Pa0101a
     ' and copying is hidden because it targets the test area.
     Me.BtnTest.Visible = False
     Me.BtnCop.Visible = False
-    wp01a.Modo_Prueba = True
+    wp01a = New clPar01a(True)
     wp01a.P01aSYS = ""
     Ubicar_Datos()
   End Sub

@@ -120,6 +120,7 @@ Public Class Pa0201a
             ' system and all its security questions will go.
             wP02a.SoloSys = False
             wP02a.P02aNro = 0
+            wP02a.P02aSYS = WrkSys          'el SISTEMA elegido, no el primero leido
             wP02a.EliminaReg()
             ArmaDT()
             Me.Cursor = Cursors.Default

@@ -98,7 +98,7 @@ Public Class clPar02a
     Public Sub GrabaReg()
         strTabla = tPar02A
         strCampos = "(P02aSYS, P02aNro, P02aNam, P02aVal)"
-        strValores = "('" & SqlTxt(P02aSYS) & "'; " & P02aNro & "; '" & SqlTxt(P02aNam) & "'; '" & SqlTxt(P02aVal) & "')"
+        strValores = "('" & SqlTxt(P02aSYS) & "'; " & P02aNro & "; '" & SqlTxt(P02aNam) & "'; '" & Replace(SqlTxt(P02aVal), ",", ";") & "')"   'la lista de valores conserva sus comas
         strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)

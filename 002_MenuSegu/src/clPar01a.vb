@@ -327,11 +327,11 @@ Public Class clPar01a
     End Sub
 
     Public Sub CopiaReg(pSys As String)
-        Ubicar_En_Dt(pSys)
+        Ubicar_En_Dt(pSys, P01QMotor)
         If Not Existe Then TxtError = "ERROR - No pude encontrar el Registro: " & pSys & " para Copiarlo" : Exit Sub
 
-        ' Needs Dt01a already loaded, for example by LeeReg_Var. The lookup uses the default motor
-        ' "3".
+        ' Needs Dt01a already loaded, for example by LeeReg_Var. The lookup uses the motor of the
+        ' selected row.
         strTabla = tPar01Prueba
         Dim wTabla As String = tPar01A
         ' Temporarily points tPar01A at the test table so EliminaReg and GrabaReg act there. The

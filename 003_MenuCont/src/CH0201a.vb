@@ -22,10 +22,10 @@ Public Class CH0201a
     Public Function MantCh0201a(ByVal pEjr As String) As String
         Me.Text = Me.Text + ", Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " + CStr(SaguComun.SegSagu.Wp03a.P03aNIV)
         PrgTitulo = Me.Name & PrgTitulo
-        TxtCIA.Text = CStr(wCon01c.C01Cia) & " - " & wCon01c.C01Nom
+        TxtCIA.Text = CStr(ConDTMem.wCon01c.C01Cia) & " - " & ConDTMem.wCon01c.C01Nom
         wC02Ejr = pEjr
         TxtC02EJR.Text = wC02Ejr
-        TxtC01CAN.Text = wCon01c.C01Can
+        TxtC01CAN.Text = ConDTMem.wCon01c.C01Can
         wDato = CStr(wC02Ejr) & "-01-01"
         ' Only dates in the chosen year or later can be picked.
         DtpC02FEHD.MinDate = wDato
@@ -35,11 +35,11 @@ Public Class CH0201a
         Return "Ok"
     End Function
     Private Sub BuscaCon02()
-        wCon02e.Ubicar_EyP(wC02Ejr, 0)
+        ConDTMem.wCon02e.Ubicar_EyP(wC02Ejr, 0)
         Dg02.AutoGenerateColumns = False
-        Dg02.DataSource = wCon02e.DtVi
+        Dg02.DataSource = ConDTMem.wCon02e.DtVi
         ' With no periods saved only insertion is offered, otherwise only deletion.
-        If wCon02e.DtVi.Rows.Count < 1 Then
+        If ConDTMem.wCon02e.DtVi.Rows.Count < 1 Then
             BtnEliminar.Visible = False
             Panel1.Visible = True
         Else
@@ -55,8 +55,8 @@ Public Class CH0201a
         End If
     End Sub
     Private Sub BtnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEliminar.Click
-        wCon02e.C02Pdo = 0
-        wCon02e.EliminaReg()
+        ConDTMem.wCon02e.C02Pdo = 0
+        ConDTMem.wCon02e.EliminaReg()
         TxtError = " Registro Eliminado correctamente "
         MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.Close()
@@ -68,15 +68,15 @@ Public Class CH0201a
     Private Sub Comun1()
         FechaIniEjr = DtpC02FEHD.Value
         FechaFin = FechaIniEjr.AddDays(-1)
-        wC01CAN = wCon01c.C01Can
-        wCon02e.C02Cia = wCon01c.C01Cia
-        wCon02e.C02Ejr = wC02Ejr
+        wC01CAN = ConDTMem.wCon01c.C01Can
+        ConDTMem.wCon02e.C02Cia = ConDTMem.wCon01c.C01Cia
+        ConDTMem.wCon02e.C02Ejr = wC02Ejr
         For I As Integer = 1 To wC01CAN
-            wCon02e.C02Pdo = I
+            ConDTMem.wCon02e.C02Pdo = I
             Suma_Dias()
             Comun2()
         Next
-        wCon02e.C02Pdo = 0
+        ConDTMem.wCon02e.C02Pdo = 0
         FechaIni = FechaIniEjr
         FechaFin = FechaFinEjr
         ' Relies on FechaFinEjr holding the last period's end date, which Comun2 keeps updated on
@@ -84,12 +84,12 @@ Public Class CH0201a
         Comun2()
     End Sub
     Private Sub Comun2()
-        wCon02e.C02Ano = FechaFin.Year
-        wCon02e.C02Mes = FechaFin.Month
-        wCon02e.C02Dia = FechaFin.Day
-        wCon02e.C02FehD = String.Format("{0:yyyy-MM-dd}", FechaIni)
-        wCon02e.C02FehH = String.Format("{0:yyyy-MM-dd}", FechaFin)
-        wCon02e.GrabaReg()
+        ConDTMem.wCon02e.C02Ano = FechaFin.Year
+        ConDTMem.wCon02e.C02Mes = FechaFin.Month
+        ConDTMem.wCon02e.C02Dia = FechaFin.Day
+        ConDTMem.wCon02e.C02FehD = String.Format("{0:yyyy-MM-dd}", FechaIni)
+        ConDTMem.wCon02e.C02FehH = String.Format("{0:yyyy-MM-dd}", FechaFin)
+        ConDTMem.wCon02e.GrabaReg()
         FechaFinEjr = FechaFin
     End Sub
     ''' <summary>

@@ -24,7 +24,7 @@ Public Class CH0506a
     ''' Arguments only fill shared state that is still Nothing, so an existing connection or cache
     ''' takes precedence. Shows modally and returns after the dialog closes.
     ''' </summary>
-    Public Sub ContCh0506a(Optional ByVal pConex As SaguConex = Nothing, Optional pDtMem As SaguDt = Nothing)
+    Public Sub ContCh0506a(Optional ByVal pConex As LanmedexConex = Nothing, Optional pDtMem As LanmedexDt = Nothing)
         If (SaguComun.Conex Is Nothing) Then SaguComun.Conex = pConex
         If (SaguComun.ConDTMem Is Nothing) Then SaguComun.ConDTMem = pDtMem
         ' Loads the groups cache only on first use; later calls reuse it.

@@ -8,8 +8,8 @@ Public Class CH0506b
     Private w05CiaCta As Integer = 0
     Private wFilt As String
     Private wRow() As DataRow
-    Public Sub ConCh0506b(pCdcGru As String, Optional pConex As HsUtil.SaguConex = Nothing,
-                           Optional pDtMem As SaguDt = Nothing)
+    Public Sub ConCh0506b(pCdcGru As String, Optional pConex As HsUtil.LanmedexConex = Nothing,
+                           Optional pDtMem As LanmedexDt = Nothing)
         ' The caller's connection and cache are used only while the shared ones are unset.
         If SaguComun.Conex Is Nothing Then SaguComun.Conex = pConex
         If SaguComun.ConDTMem Is Nothing Then SaguComun.ConDTMem = pDtMem

@@ -23,19 +23,19 @@ Public Class CH0801a
     End Sub
     Private Sub MostrarTip()
         '''' Muestra la Empresa
-        TxtC01CIA.Text = wCon08a.C08Cia
+        TxtC01CIA.Text = ConDTMem.wCon08a.C08Cia
 
         '''' Muestra el Tipo de Comprobante
-        TxtC08TIP.Text = wCon08a.C08Tip
+        TxtC08TIP.Text = ConDTMem.wCon08a.C08Tip
 
         '''' Muestra el Nombre del Tipo de Comprobante
-        TxtC08NOM.Text = wCon08a.C08Nom.Trim
+        TxtC08NOM.Text = ConDTMem.wCon08a.C08Nom.Trim
 
         '''' Muestra el numero automático seleccionado
-        TxtC08NRO.Text = wCon08a.C08Nro
+        TxtC08NRO.Text = ConDTMem.wCon08a.C08Nro
 
         '''' Muestra si el Tipo de Comprobante esta Bloqueado
-        If wCon08a.C08Lok = "S" Then
+        If ConDTMem.wCon08a.C08Lok = "S" Then
             QueItem = 0
         Else
             QueItem = 1
@@ -45,10 +45,10 @@ Public Class CH0801a
         BoxLOK.SelectedIndex = QueItem
 
         ''''' Muestra el Nivel de Seguridad
-        TxtC08NIV.Text = wCon08a.C08Niv
+        TxtC08NIV.Text = ConDTMem.wCon08a.C08Niv
 
         ''''' Muestra el Ultimo Id Usado para Comprobantes
-        TxtC08IdeCpb.Text = wCon08a.C08IdeCpb
+        TxtC08IdeCpb.Text = ConDTMem.wCon08a.C08IdeCpb
 
         '' Prepara para Iniciar
         BtnModificar.Enabled = False
@@ -56,7 +56,7 @@ Public Class CH0801a
         BtnInsertar.Enabled = False
 
         '''' Comprueba el Estado
-        If wCon08a.Existe Then
+        If ConDTMem.wCon08a.Existe Then
             BtnModificar.Enabled = True
             BtnEliminar.Enabled = True
         Else
@@ -67,8 +67,8 @@ Public Class CH0801a
     Private Sub ValidaNom()
         ' The name is trimmed and uppercased into wCon08a before the empty check, so "  caja " is
         ' stored as "CAJA".
-        wCon08a.C08Nom = TxtC08NOM.Text.Trim.ToUpper
-        If wCon08a.C08Nom = "" Then
+        ConDTMem.wCon08a.C08Nom = TxtC08NOM.Text.Trim.ToUpper
+        If ConDTMem.wCon08a.C08Nom = "" Then
             TxtError = " Debe Escribir Nombre o Descripción "
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
             HayError = True
@@ -79,12 +79,12 @@ Public Class CH0801a
         ' An empty box becomes "0" so CInt gets a number. The KeyPress filter and MaxLength 7 keep
         ' typed input within Integer range.
         If TxtC08NRO.Text.Length() < 1 Then TxtC08NRO.Text = "0"
-        wCon08a.C08Nro = CInt(TxtC08NRO.Text)
+        ConDTMem.wCon08a.C08Nro = CInt(TxtC08NRO.Text)
     End Sub
     Private Sub ValidaNIV()
         ' An empty level is saved as 0. MaxLength 1 limits the level to one digit.
         If TxtC08NIV.Text.Length() < 1 Then TxtC08NIV.Text = "0"
-        wCon08a.C08Niv = CInt(TxtC08NIV.Text)
+        ConDTMem.wCon08a.C08Niv = CInt(TxtC08NIV.Text)
     End Sub
     ''' <summary>
     ''' HayError is reset here, so each check runs only if the previous one passed. The first
@@ -108,13 +108,13 @@ Public Class CH0801a
     End Sub
     Private Sub BoxLOK_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoxLOK.SelectedIndexChanged
         TxtC08LOK.Text = BoxLOK.SelectedItem.Substring(0, 1)
-        wCon08a.C08Lok = TxtC08LOK.Text
+        ConDTMem.wCon08a.C08Lok = TxtC08LOK.Text
     End Sub
     Private Sub BtnInsertar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnInsertar.Click
         ValidaResto()
         If Not HayError Then
-            wCon08a.GrabaReg()
-            If Not wCon08a.HayError Then
+            ConDTMem.wCon08a.GrabaReg()
+            If Not ConDTMem.wCon08a.HayError Then
                 MessageBox.Show(" Registro Grabado correctamente ", PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
             Else
@@ -126,8 +126,8 @@ Public Class CH0801a
 
         ValidaResto()
         If Not HayError Then
-            wCon08a.Modificar()
-            If Not wCon08a.HayError Then
+            ConDTMem.wCon08a.Modificar()
+            If Not ConDTMem.wCon08a.HayError Then
                 MessageBox.Show(" Registro Modificado correctamente ", " Aviso de Accion ", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
             Else
@@ -143,8 +143,8 @@ Public Class CH0801a
         Elije = MessageBox.Show(TxtError, " PRECAUCION ", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         If Elije = MsgBoxResult.Yes Then
-            wCon08a.EliminaReg()
-            If Not wCon08a.HayError Then
+            ConDTMem.wCon08a.EliminaReg()
+            If Not ConDTMem.wCon08a.HayError Then
                 MessageBox.Show(" Registro Eliminado correctamente ", " Aviso de Accion ", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
             Else

@@ -10,7 +10,7 @@ Public Class CH0806a
     Dim TxtError As String
     Dim w08StsNro As Integer = 0
 
-    Sub ConCh0806a(Optional ByVal pCia As Integer = 0, Optional ByVal pConex As HsUtil.SaguConex = Nothing)
+    Sub ConCh0806a(Optional ByVal pCia As Integer = 0, Optional ByVal pConex As HsUtil.LanmedexConex = Nothing)
         '-----------------
         '--- Arreglo de Conexión
         If SaguComun.Conex Is Nothing Then SaguComun.Conex = pConex

@@ -74,21 +74,21 @@ Public Class CH1309a
                            ByVal pEjr As Integer,
                            ByVal pPdoD As Integer,
                            ByVal pPdoH As Integer)
-        Text = Text + "  Operador: " + Wp03a.P03aNombre.Trim + ", Nivel: " + CStr(Wp03a.P03aNIV)
+        Text = Text + "  Operador: " + SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " + CStr(SegSagu.Wp03a.P03aNIV)
         ' With this engine setting, every table name gets the database name from P01LConD as a
         ' prefix.
         If parCualMotor = 3 Then
-            tCon03c = Wp01a.P01LConD.Trim + "." + tCon03c
-            tCon06h = Wp01a.P01LConD.Trim + "." + tCon06h
-            tCon06i = Wp01a.P01LConD.Trim + "." + tCon06i
-            tCon07c = Wp01a.P01LConD.Trim + "." + tCon07c
-            tCon13d = Wp01a.P01LConD.Trim + "." + tCon13d
+            tCon03c = SegSagu.Wp01a.P01LConD.Trim + "." + tCon03c
+            tCon06h = SegSagu.Wp01a.P01LConD.Trim + "." + tCon06h
+            tCon06i = SegSagu.Wp01a.P01LConD.Trim + "." + tCon06i
+            tCon07c = SegSagu.Wp01a.P01LConD.Trim + "." + tCon07c
+            tCon13d = SegSagu.Wp01a.P01LConD.Trim + "." + tCon13d
 
         End If
-        LblCia.Text = wCon01c.C01Nom.Trim
-        C01Cia = wCon01c.C01Cia
-        C01Nom = wCon01c.C01Nom.Trim
-        C01CTA = wCon01c.C01Cta
+        LblCia.Text = ConDTMem.wCon01c.C01Nom.Trim
+        C01Cia = ConDTMem.wCon01c.C01Cia
+        C01Nom = ConDTMem.wCon01c.C01Nom.Trim
+        C01CTA = ConDTMem.wCon01c.C01Cta
         TxtC13Cdc.Text = pCdcNro
         TxtC13Nv1.Text = pCdcNv1
         TxtC13NV2.Text = pCdcNv2
@@ -155,7 +155,7 @@ Public Class CH1309a
         strFiltro += " and C03Cia=" + CStr(C01CTA) + " and C03CtaL=C13CtaL and C07Cod=C13Cod"
 
         strOrden = "Order by C13CDCL, C13CtaL, C13EJR, C13PDO, C13DoH"
-        DTCon13 = LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        DTCon13 = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         LblCanReg.Text = "Registros seleccionados " + CStr(DTCon13.Rows.Count) + " "
         ' On an empty result the grid is still bound to the empty table, which clears earlier
         ' rows, and the totals drop to "0".
@@ -302,13 +302,13 @@ Public Class CH1309a
             Exit Sub
         End If
         ' The cost-center table is loaded on first use only.
-        If wCon05c Is Nothing Then CargarCon05c()
-        wCon05c.UbicaTitInDt(w13Cdc)
+        If ConDTMem.wCon05c Is Nothing Then ConDTMem.CargarCon05c()
+        ConDTMem.wCon05c.UbicaTitInDt(w13Cdc)
         ' If no title is found, the search still goes on and the label shows the notice instead.
-        If Not wCon05c.Existe Then
-            wCon05c.C05NomT = "No Pude Ubicar Titulo De C./Costos"
+        If Not ConDTMem.wCon05c.Existe Then
+            ConDTMem.wCon05c.C05NomT = "No Pude Ubicar Titulo De C./Costos"
         End If
-        LblC13CDC.Text = wCon05c.C05NomT.Trim
+        LblC13CDC.Text = ConDTMem.wCon05c.C05NomT.Trim
 
     End Sub
 
@@ -336,13 +336,13 @@ Public Class CH1309a
         TxtC13NV3.Text = CStr(w13Nv3)
         TxtC13NV4.Text = CStr(w13Nv4)
 
-        If wCon05c Is Nothing Then CargarCon05c()
-        wCon05c.Ubicar_CdC_en_DT(w13Cdc, w13Nv1, w13Nv2, w13Nv3, w13Nv4)
-        If Not wCon05c.Existe Then
-            wCon05c.C05Nom = "No Pude Ubicar Descripcion De C./Costo"
+        If ConDTMem.wCon05c Is Nothing Then ConDTMem.CargarCon05c()
+        ConDTMem.wCon05c.Ubicar_CdC_en_DT(w13Cdc, w13Nv1, w13Nv2, w13Nv3, w13Nv4)
+        If Not ConDTMem.wCon05c.Existe Then
+            ConDTMem.wCon05c.C05Nom = "No Pude Ubicar Descripcion De C./Costo"
         End If
         ' This appends to the title set in ValCdc, so ValCdc must have run just before.
-        LblC13CDC.Text += " - " + wCon05c.C05Nom
+        LblC13CDC.Text += " - " + ConDTMem.wCon05c.C05Nom
 
 
     End Sub
@@ -462,7 +462,7 @@ Public Class CH1309a
 
             Fila = dts.Tables("Con13").NewRow
             Fila("ID") = 1
-            Fila("LblCiaNam") = wCon01c.C01Nom.Trim
+            Fila("LblCiaNam") = ConDTMem.wCon01c.C01Nom.Trim
             Fila("TxtEjr") = TxtEjr.Text
             Fila("TxtPdoD") = TxtPdoD.Text
             Fila("TxtPdoH") = TxtPdoH.Text

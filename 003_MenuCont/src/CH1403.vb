@@ -187,9 +187,9 @@ Public Class Ch1403
             MostrarError()
             Exit Sub
         End If
-        ' Moves the closing date to C02FehH and reloads, so pending vouchers up to that date block
-        ' the close.
-        WrkDate = CDate(SaguComun.ConDTMem.wCon02e.C02FehH)
+        ' Moves the closing date to the end of the period being closed and reloads, so pending
+        ' vouchers up to that date block the close.
+        WrkDate = CDate(SaguComun.ConDTMem.wCon01c.C01FehH)
         DtpFechaPrc.Value = WrkDate
         ValidaTodo()
         If ww14.Dt14.Rows.Count > 0 Then

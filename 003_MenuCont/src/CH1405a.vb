@@ -25,7 +25,7 @@ Public Class CH1405a
     Dim wrkDate As Date
 #End Region
     Public Function ContCH1405a(ByVal pIde As Object) As String
-        Me.Text = Me.Name & ",  Operador: " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel: " & SegLanmedex.Wp03a.P03aNIV
+        Me.Text = Me.Name & ",  Operador: " & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.Wp03a.P03aNIV
 
         ww14 = New clCon14
         ww14.C14IdeCpb = pIde

@@ -1,7 +1,7 @@
 Public Class Ch0106a
     Public RetornoCh0106a As RetornoCh0106a = Nothing
     Private EsModificar As Boolean = False
-    Sub PrgCh0106a(Optional pConex As HsUtil.SaguConex = Nothing)
+    Sub PrgCh0106a(Optional pConex As HsUtil.LanmedexConex = Nothing)
         ' A connection passed in is used only when none is set yet.
         If SaguComun.Conex Is Nothing Then
             SaguComun.Conex = pConex

@@ -21,10 +21,10 @@ Public Class CH0206a
     Dim TxtError As String
 
     Public Sub ContCh0206a(ByVal pEjr As Integer)
-        Text = Text & " Operador: " & Wp03a.P03aNombre.Trim() & ", Nivel: " & Wp03a.P03aNIV
+        Text = Text & " Operador: " & SegSagu.Wp03a.P03aNombre.Trim() & ", Nivel: " & SegSagu.Wp03a.P03aNIV
         w02Ejr = pEjr
-        LblCia.Text = wCon01c.C01Cia & ": " & wCon01c.C01Nom.Trim()
-        w02Cia = wCon01c.C01Cia
+        LblCia.Text = ConDTMem.wCon01c.C01Cia & ": " & ConDTMem.wCon01c.C01Nom.Trim()
+        w02Cia = ConDTMem.wCon01c.C01Cia
         BuscaData()
         ' Modal, so the caller reads RetornoCh0206a after this returns.
         ShowDialog()
@@ -32,25 +32,25 @@ Public Class CH0206a
     Private Sub BuscaData()
         Cursor = Cursors.WaitCursor
         ' Loaded only while wCon02e is Nothing; later calls reuse what is already loaded.
-        If wCon02e Is Nothing Then CargarCon02()
+        If ConDTMem.wCon02e Is Nothing Then ConDTMem.CargarCon02()
 
         DG_Con02.AutoGenerateColumns = False
-        DG_Con02.DataSource = wCon02e.Dt02
+        DG_Con02.DataSource = ConDTMem.wCon02e.Dt02
         ' Users cannot add rows, so RowCount equals the bound rows.
         LblCanReg.Text = "Registros: " & DG_Con02.RowCount
         Cursor = Cursors.Default
 
-        If wCon02e.Dt02.Rows.Count < 1 Then
+        If ConDTMem.wCon02e.Dt02.Rows.Count < 1 Then
             TxtError = " No hay Registros para Mostrar "
             MessageBox.Show(TxtError, Titulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub
     Private Sub BuscaEjercicio()
-        If wCon02e Is Nothing Then CargarCon02()
-        wCon02e.Ubicar_EyP(w02Ejr, 0)
+        If ConDTMem.wCon02e Is Nothing Then ConDTMem.CargarCon02()
+        ConDTMem.wCon02e.Ubicar_EyP(w02Ejr, 0)
         DG_Con02.AutoGenerateColumns = False
         ' The filtered rows come from DtVi, not Dt02.
-        DG_Con02.DataSource = wCon02e.DtVi
+        DG_Con02.DataSource = ConDTMem.wCon02e.DtVi
         LblCanReg.Text = "Registros: " & DG_Con02.RowCount
     End Sub
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs)

@@ -6,7 +6,7 @@ Public Class Ch0306a
     Private Titulo As String = " CH0306: Consulta Codigo Contable "
     Private TxtError As String = ""
 
-    Public Function ConCH0306a(pCuenta As String, pToM As String, Optional pConex As HsUtil.SaguConex = Nothing) As String
+    Public Function ConCH0306a(pCuenta As String, pToM As String, Optional pConex As HsUtil.LanmedexConex = Nothing) As String
         ' An existing connection is kept and pConex is ignored.
         If SaguComun.Conex Is Nothing Then SaguComun.Conex = pConex
         Me.Text = Me.Name + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
@@ -65,7 +65,7 @@ Public Class Ch0306a
         If vname <> "BTNSEL" Then Return
         RetornoCh0306a = New RetornoCh0306a()
 
-        RetornoCh0306a.C03CIA = SaguComun.ConDTMem.wCon01c.C01Cia()
+        RetornoCh0306a.C03CIA = SaguComun.ConDTMem.wCon01c.C01Cia
         RetornoCh0306a.C03Ct1 = DgCon03.CurrentRow.DataBoundItem("C03Ct1")
         RetornoCh0306a.C03Ct2 = DgCon03.CurrentRow.DataBoundItem("C03Ct2")
         RetornoCh0306a.C03Ct3 = DgCon03.CurrentRow.DataBoundItem("C03Ct3")

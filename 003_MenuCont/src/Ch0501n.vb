@@ -7,8 +7,8 @@ Public Class Ch0501n
     Private TxtError As String = ""
     Private HayError As Boolean = False
     Public Sub MantCh0501()
-        Me.Text = Me.Text + " Operador: " + Wp03a.P03aNombre.Trim + ", Nivel: " & Wp03a.P03aNIV
-        LblCia.Text = wCon01c.C01Cia & " - " & wCon01c.C01Nom.Trim
+        Me.Text = Me.Text + " Operador: " + SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " & SegSagu.Wp03a.P03aNIV
+        LblCia.Text = ConDTMem.wCon01c.C01Cia & " - " & ConDTMem.wCon01c.C01Nom.Trim
         BtnInc.Visible = False
         BuscarCon05t()
         ' The grid is filled before the modal dialog opens.
@@ -18,11 +18,11 @@ Public Class Ch0501n
         ' A new object is made on each reload, so any record located earlier is dropped. The grid
         ' shows only the designer columns.
         wC05t = New clCon05t
-        wC05t.C05CiaT = wCon01c.C01Cia
+        wC05t.C05CiaT = ConDTMem.wCon01c.C01Cia
         wC05t.LeeReg()
         Dg05t.AutoGenerateColumns = False
         Dg05t.DataSource = wC05t.Dt05t
-        CargarCon05c()
+        ConDTMem.CargarCon05c()
     End Sub
     Private Sub MostrarDato()
         TxtC05CdCT.Text = wC05t.C05CdCT.Trim
@@ -181,8 +181,8 @@ Public Class Ch0501n
         ValidaTodo()
         If HayError Then Exit Sub
         ' Whether wCon05c finds the group code decides between update and insert.
-        wCon05c.UbicaTitInDt(wC05t.C05CdCT)
-        If wCon05c.Existe Then
+        ConDTMem.wCon05c.UbicaTitInDt(wC05t.C05CdCT)
+        If ConDTMem.wCon05c.Existe Then
             wC05t.ModificaReg()
         Else
             wC05t.GrabaReg()

@@ -15,7 +15,7 @@ Public Class Ch0701u
     Public Sub MantCh0701u(pCod As Integer)
         Me.Text = Me.Name + ",  Operador: " + SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " & SegSagu.Wp03a.P03aNIV
 
-        LblTit.Text += vbCrLf + wCon01c.C01Nom.Trim
+        LblTit.Text += vbCrLf + ConDTMem.wCon01c.C01Nom.Trim
 
         SavCod = pCod
 

@@ -42,10 +42,10 @@ Public Class Ch1111a
     Dim Titulo2 As String
     Public Sub PrgCh1111a(ByVal pEjr As Integer, ByVal PPdo As Integer, ByVal PCol As Integer, ByVal pNiv As String)
         'INICIALIZAR VARIABLES DE ASIGNACION DE DATOS
-        Me.Text = Me.Name + ", Operador:" + Wp03a.P03aNombre.Trim + ", Nivel: " + CType(Wp03a.P03aNIV, String)
-        SavCiaNro = wCon01c.C01Cia
-        SavCiaNam = wCon01c.C01Nom.Trim
-        SavCiaCta = wCon01c.C01Cta
+        Me.Text = Me.Name + ", Operador:" + SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " + CType(SegSagu.Wp03a.P03aNIV, String)
+        SavCiaNro = ConDTMem.wCon01c.C01Cia
+        SavCiaNam = ConDTMem.wCon01c.C01Nom.Trim
+        SavCiaCta = ConDTMem.wCon01c.C01Cta
         SavEjr = pEjr
         SavPdo = PPdo
         SavCol = PCol
@@ -55,7 +55,7 @@ Public Class Ch1111a
         If PdoH.Length < 2 Then
             PdoH = "0" + PdoH
         End If
-        wCon02e.DameFechaPdo(SavFehD, SavFehH, SavEjr, SavPdo)
+        ConDTMem.wCon02e.DameFechaPdo(SavFehD, SavFehH, SavEjr, SavPdo)
         ' Substring throws if SavFehH has fewer than 10 characters. The pieces at positions 8-9,
         ' 4-7 and 0-3 are joined in that order.
         Titulo1 = vbTab + "BALANCE DE COMPROBACION" + vbTab + vbTab + _

@@ -36,13 +36,13 @@ Public Class Ch1121a
     Private tCon11t As String = "Con11Tot "
 
     Public Function ContCh1121a() As String
-        Text = Me.Name & ",  Operador: " & wp03a.P03aNombre.Trim & ", Nivel: " & wp03a.P03aNIV
+        Text = Me.Name & ",  Operador: " & SegSagu.wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.wp03a.P03aNIV
         If parCualMotor = 3 Then
             ' With engine 3 the table names are qualified with the configured prefix.
-            tCon03c = wp01a.P01LConD.Trim & "." & tCon03c
-            tCon11t = wp01a.P01LConD.Trim & "." & tCon11t
+            tCon03c = SegSagu.wp01a.P01LConD.Trim & "." & tCon03c
+            tCon11t = SegSagu.wp01a.P01LConD.Trim & "." & tCon11t
         End If
-        LblCia.Text = wCon01c.C01Nom.Trim
+        LblCia.Text = ConDTMem.wCon01c.C01Nom.Trim
 
         ' Index 1 is period 01 and index 12 is period 12, so the default range covers 01 to 12 and
         ' leaves out period 00.
@@ -74,12 +74,12 @@ Public Class Ch1121a
     End Sub
 
     Private Sub UbicaSaldo()
-        strTabla = tCon11t & "a Left Join " & tCon03c & "b on C03Cia=" & wCon01c.C01Cta & " and C03Ctal=C1tCtal"
+        strTabla = tCon11t & "a Left Join " & tCon03c & "b on C03Cia=" & ConDTMem.wCon01c.C01Cta & " and C03Ctal=C1tCtal"
         ' The balance is computed per row as debit minus credit, so totalling it gives the same
         ' debit minus credit over the shown rows.
         strCampos = "C03CtaE, C03Nom, C03Top, a.*, (C1tDEB-C1tHAB) as C1tSaldo"
         ' The period range is inclusive at both ends, so choosing 03 to 03 returns only period 3.
-        strFiltro = "C1tCIA = " & wCon01c.C01Cia & " AND C1tEJR = " & w13Ejer & " AND C1tPdo >= " & w13PDOD & " AND C1tPdo <= " & w13PDOH
+        strFiltro = "C1tCIA = " & ConDTMem.wCon01c.C01Cia & " AND C1tEJR = " & w13Ejer & " AND C1tPdo >= " & w13PDOD & " AND C1tPdo <= " & w13PDOH
         If TxtCuentaD.Text.Length > 0 Then
             ' When both account boxes hold the same text the match is by prefix, so "11" returns
             ' every account that starts with 11. Otherwise the 13-character padded bounds are
@@ -142,7 +142,7 @@ Public Class Ch1121a
     Private Sub ValEjr()
         ' A year with fewer than 4 digits is replaced by the company's current fiscal year.
         If TxtEjr.Text.Length < 4 Then
-            TxtEjr.Text = wCon01c.C01Ejr
+            TxtEjr.Text = ConDTMem.wCon01c.C01Ejr
         End If
         w13Ejer = TxtEjr.Text
     End Sub
@@ -263,7 +263,7 @@ Public Class Ch1121a
             Dim Fila As DataRow
             Fila = ordenes.Tables("Con13").NewRow
             Fila.Item("ID") = 1
-            Fila.Item("LblCiaNam") = wCon01c.C01NomL.Trim
+            Fila.Item("LblCiaNam") = ConDTMem.wCon01c.C01NomL.Trim
             Fila.Item("TxtEjr") = TxtEjr.Text
             Fila.Item("TxtPdoD") = BoxPdoD.Text
             Fila.Item("TxtPdoH") = BoxPdoH.Text
@@ -328,7 +328,7 @@ Public Class Ch1121a
                 ' drill down in place instead.
                 If wlaclase = "M" Then
                     ww13 = New clCon13
-                    ww13.C13Cia = wCon01c.C01Cia
+                    ww13.C13Cia = ConDTMem.wCon01c.C01Cia
                     ww13.C03CtaE = DgCon11.CurrentRow.Cells("C03CtaE").Value.ToString
                     ww13.C13Ejr = w13Ejer
                     ww13.w13PdoD = DgCon11.CurrentRow.Cells("C1TPdo").Value
@@ -377,7 +377,7 @@ Public Class Ch1121a
     Private Sub BtnExcel_Click(sender As Object, e As EventArgs) Handles BtnExcel.Click
         Dim wTitu As String
         wTitu = Me.Name & " " & FechaIso & "¬"
-        wTitu = wTitu & "Saldo de Cuentas             Fecha: " & wCon00a.C00Hoy & "¬"
+        wTitu = wTitu & "Saldo de Cuentas             Fecha: " & ConDTMem.wCon00a.C00Hoy & "¬"
         wTitu = wTitu & "    DEBE: " & TxtTotDebe.Text & "    HABER: " & TxtTotHaber.Text
         wTitu = wTitu & "    Saldo: " & TxtSalActual.Text & "¬"
         Me.Cursor = Cursors.WaitCursor

@@ -37,10 +37,10 @@ Public Class Ch1135
 
 
     Public Function BalanceCh1135() As String
-        Me.Text = Me.Name & ",  Operador: " & Wp03a.P03aNombre.Trim & ", Nivel: " & Wp03a.P03aNIV
-        TxtCia.Text = wCon01c.C01Cia.ToString & " - " & wCon01c.C01Nom.Trim
-        SavCiaNro = wCon01c.C01Cta
-        TxtEjercicio.Text = wCon01c.C01Ejr
+        Me.Text = Me.Name & ",  Operador: " & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.Wp03a.P03aNIV
+        TxtCia.Text = ConDTMem.wCon01c.C01Cia.ToString & " - " & ConDTMem.wCon01c.C01Nom.Trim
+        SavCiaNro = ConDTMem.wCon01c.C01Cta
+        TxtEjercicio.Text = ConDTMem.wCon01c.C01Ejr
         ComboPdoD.SelectedIndex = 0
         ComboPdoH.SelectedIndex = 11 'Ultimo Mes posible
         ComboCta.SelectedIndex = 0
@@ -74,9 +74,9 @@ Public Class Ch1135
     Private Sub UbicaCdC()
         '' Traer Centros de Costo Nivel (1-2), activos (U)
 
-        If wCon05c Is Nothing Then CargarCon05c()
+        If ConDTMem.wCon05c Is Nothing Then ConDTMem.CargarCon05c()
         'Datos de la tabla Con05
-        wCon05c.Lee_Edo_Res(wCon01c.C01Cia, DTCdC) 'salida 1
+        ConDTMem.wCon05c.Lee_Edo_Res(ConDTMem.wCon01c.C01Cia, DTCdC) 'salida 1
 
         ' The grid is still bound when this is zero, so the user sees an empty list.
         Dim CuantasCdC As Int32 = DTCdC.Rows.Count()
@@ -93,22 +93,22 @@ Public Class Ch1135
 
     Private Sub UbicaCuentas()
 
-        If wCon03a Is Nothing Then CargarCon03()
+        If ConDTMem.wCon03a Is Nothing Then ConDTMem.CargarCon03()
         'Ver que cuentas van en el listado
-        Filtro = "C03CIA = " & wCon01c.C01Cta &
+        Filtro = "C03CIA = " & ConDTMem.wCon01c.C01Cta &
               " and C03Ordt <> ' ' and c03Flg <=" & SavNivel
         Orden = "C03Ordt, C03CtaE"
         Dim NumFilas As Int32
 
         Dim dataRows() As DataRow
-        dataRows = wCon03a.Dt03.Select(Filtro, Orden)
+        dataRows = ConDTMem.wCon03a.Dt03.Select(Filtro, Orden)
         'Recorrer el DaTable y llenar data grid view
         If dataRows.Count() > 0 Then
             ' CopyToDataTable throws on an empty set, so the empty case takes Clone instead, which
             ' keeps the columns for the grid.
             DTCta2 = dataRows.CopyToDataTable()
         Else
-            DTCta2 = wCon03a.Dt03.Clone()
+            DTCta2 = ConDTMem.wCon03a.Dt03.Clone()
         End If
 
         NumFilas = DTCta2.Rows.Count()
@@ -134,7 +134,7 @@ Public Class Ch1135
                     ' and a different order count as wrongly marked. This is only a warning:
                     ' HayError stays False and the listing remains available.
                     Filtro = "C03Ct1=" & C03Ct1 & " and C03Ct2=" & C03Ct2 & " and C03Ordt <> '" & CtaOrd & "' and C03Flg>2"
-                    dataRows = wCon03a.Dt03.Select(Filtro)
+                    dataRows = ConDTMem.wCon03a.Dt03.Select(Filtro)
                     If dataRows.Count() > 0 Then
                         DTCtaE = dataRows.CopyToDataTable()
                         NumFilas = DTCtaE.Rows.Count

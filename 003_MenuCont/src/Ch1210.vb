@@ -8,7 +8,7 @@ Public Class Ch1210
     Dim TxtError As String
     Dim HayError As Boolean
 
-    Public Function PrgCh1210Sin(Optional ByRef pConex As SaguConex = Nothing, Optional ByRef pDtMem As SaguDt = Nothing) As String
+    Public Function PrgCh1210Sin(Optional ByRef pConex As LanmedexConex = Nothing, Optional ByRef pDtMem As LanmedexDt = Nothing) As String
 
         ' Caller values are used only when no shared connection or data memory exists yet.
         If SaguComun.Conex Is Nothing Then SaguComun.Conex = pConex
@@ -24,7 +24,7 @@ Public Class Ch1210
     ''' Prints straight from the caller's record without showing this form. Details are read by
     ''' C12IdeCpb.
     ''' </summary>
-    Public Function PrgCh1210Con(ByRef pww12 As clCon12, Optional pConex As SaguConex = Nothing, Optional ByRef pDtMem As SaguDt = Nothing) As String
+    Public Function PrgCh1210Con(ByRef pww12 As clCon12, Optional pConex As LanmedexConex = Nothing, Optional ByRef pDtMem As LanmedexDt = Nothing) As String
 
         If SaguComun.Conex Is Nothing Then SaguComun.Conex = pConex
         If SaguComun.ConDTMem Is Nothing Then SaguComun.ConDTMem = pDtMem

@@ -25,12 +25,12 @@ Public Class Ch1401b
   ''' always returns "Ok".
   ''' </summary>
   Public Function ConCh1401b(ByVal pww14 As clCon14) As String
-    Text = Me.Name + ",  Operador: " + LanmedexComun.SegLanmedex.Wp03a.P03aNombre.Trim + ", Nivel: " & LanmedexComun.SegLanmedex.Wp03a.P03aNIV
+    Text = Me.Name + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
     ww14 = pww14
     Cargar_Con15_Dt()
 
     ' The chart of accounts and its auto-complete list are built only when not already in memory.
-    If wCon03a.Dt03 Is Nothing Then
+    If ConDTMem.wCon03a.Dt03 Is Nothing Then
       ConDTMem.CargarCon03()
     End If
     CargarAutoCompletar()
@@ -44,17 +44,17 @@ Public Class Ch1401b
     End If
 
     ComboDoH.SelectedIndex = 0
-    DateC15FehR.Value = wCon00a.C00Hoy
+    DateC15FehR.Value = ConDTMem.wCon00a.C00Hoy
     Me.ShowDialog()
     Return "Ok"
   End Function
   Private Sub CargarAutoCompletar()
-    If wCon03a.CtaAC Is Nothing Then
-      wCon03a.Crea_Cta_AutoCompletar()
+    If ConDTMem.wCon03a.CtaAC Is Nothing Then
+      ConDTMem.wCon03a.Crea_Cta_AutoCompletar()
     End If
     ' This replaces the designer's SuggestAppend with Suggest only.
     BoxCtaNro.AutoCompleteMode = AutoCompleteMode.Suggest
-    BoxCtaNro.AutoCompleteCustomSource = wCon03a.CtaAC
+    BoxCtaNro.AutoCompleteCustomSource = ConDTMem.wCon03a.CtaAC
   End Sub
   Private Sub Cargar_Con15_Dt()
     ww15 = New clCon15
@@ -128,7 +128,7 @@ Public Class Ch1401b
   ''' again only when the located account requires them.
   ''' </summary>
   Private Sub ValidaCta()
-    If wCon03a.Dt03 Is Nothing Then
+    If ConDTMem.wCon03a.Dt03 Is Nothing Then
       ConDTMem.CargarCon03()
     End If
     BoxCtaNro.Text = ""
@@ -154,40 +154,40 @@ Public Class Ch1401b
       Exit Sub
     End If
 
-    wCon03a.Ubicar_Cta_Lineal(TxtC15CtaE.Text, "M")
-    If wCon03a.Existe = False Then
-      TxtError = wCon03a.TxtError
+    ConDTMem.wCon03a.Ubicar_Cta_Lineal(TxtC15CtaE.Text, "M")
+    If ConDTMem.wCon03a.Existe = False Then
+      TxtError = ConDTMem.wCon03a.TxtError
       HayError = True
     End If
 
-    ww15.C15CtaL = wCon03a.C03CtaL
-    ww15.C15CtaE = wCon03a.C03CtaE
+    ww15.C15CtaL = ConDTMem.wCon03a.C03CtaL
+    ww15.C15CtaE = ConDTMem.wCon03a.C03CtaE
 
-    ww15.C15Ct1 = wCon03a.C03Ct1
-    ww15.C15Ct2 = wCon03a.C03Ct2
-    ww15.C15Ct3 = wCon03a.C03Ct3
-    ww15.C15Ct4 = wCon03a.C03Ct4
-    ww15.C15Ct5 = wCon03a.C03Ct5
-    ww15.C15Ct6 = wCon03a.C03Ct6
-    ww15.C15Ct7 = wCon03a.C03Ct7
+    ww15.C15Ct1 = ConDTMem.wCon03a.C03Ct1
+    ww15.C15Ct2 = ConDTMem.wCon03a.C03Ct2
+    ww15.C15Ct3 = ConDTMem.wCon03a.C03Ct3
+    ww15.C15Ct4 = ConDTMem.wCon03a.C03Ct4
+    ww15.C15Ct5 = ConDTMem.wCon03a.C03Ct5
+    ww15.C15Ct6 = ConDTMem.wCon03a.C03Ct6
+    ww15.C15Ct7 = ConDTMem.wCon03a.C03Ct7
 
-    ww15.C15Ide = wCon03a.C03Aux
+    ww15.C15Ide = ConDTMem.wCon03a.C03Aux
     ww15.C15Aux = 0
 
-    ww15.C15CdC = wCon03a.C03Cdc
+    ww15.C15CdC = ConDTMem.wCon03a.C03Cdc
     ww15.C15Nv1 = 0
     ww15.C15Nv2 = 0
     ww15.C15Nv3 = 0
     ww15.C15Nv4 = 0
 
     TxtC15CtaE.Text = ww15.C15CtaE
-    LblCtaNam.Text = wCon03a.C03Nom
+    LblCtaNam.Text = ConDTMem.wCon03a.C03Nom
     ' A C03Aux of 0 means the account takes no auxiliary, so that step is skipped.
-    If wCon03a.C03Aux = 0 Then
+    If ConDTMem.wCon03a.C03Aux = 0 Then
       TxtC15Ide.Text = ""
       TxtC15Aux.Text = ""
     Else
-      TxtC15Ide.Text = wCon03a.C03Aux
+      TxtC15Ide.Text = ConDTMem.wCon03a.C03Aux
       TxtC15Aux.Visible = True
       TxtC15Aux.Focus()
       ValidaAux()
@@ -197,15 +197,15 @@ Public Class Ch1401b
     End If
 
     ' An account with a blank cost center code needs no cost center levels.
-    wCon03a.C03Cdc = wCon03a.C03Cdc.Trim
-    If wCon03a.C03Cdc = "" Then
+    ConDTMem.wCon03a.C03Cdc = ConDTMem.wCon03a.C03Cdc.Trim
+    If ConDTMem.wCon03a.C03Cdc = "" Then
       TxtC15CdC.Text = ""
       TxtC15Nv1.Text = ""
       TxtC15Nv2.Text = ""
       TxtC15Nv3.Text = ""
       TxtC15Nv4.Text = ""
     Else
-      TxtC15CdC.Text = wCon03a.C03Cdc
+      TxtC15CdC.Text = ConDTMem.wCon03a.C03Cdc
       TxtC15Nv1.Visible = True
       TxtC15Nv2.Visible = True
       TxtC15Nv3.Visible = True
@@ -233,16 +233,16 @@ Public Class Ch1401b
       TxtError = "Debe colocar el Codigo del Auxiliar exigido por la Cuenta"
       HayError = True
     Else
-      If wCon06i Is Nothing Then
+      If ConDTMem.wCon06i Is Nothing Then
         ConDTMem.CargarCon06i()
       End If
-      wCon06i.Ubicar_En_Dt(ww15.C15Ide, ww15.C15Aux)
-      If wCon06i.Existe = False Then
+      ConDTMem.wCon06i.Ubicar_En_Dt(ww15.C15Ide, ww15.C15Aux)
+      If ConDTMem.wCon06i.Existe = False Then
         TxtError = "No existe un Auxiliar con el Codigo: " + TxtC15Aux.Text
         HayError = True
         TxtC15Aux.Focus()
       Else
-        LblAuxNam.Text = wCon06i.C06Nom
+        LblAuxNam.Text = ConDTMem.wCon06i.C06Nom
       End If
 
     End If
@@ -358,13 +358,13 @@ Public Class Ch1401b
         HayError = True
         TxtC07Nom.Focus()
       Else
-        LanmedexComun.ConDTMem.wCon07c.Lee_Un_Codigo(ww15.C15Cod)
-        If wCon07c.Existe = False Then
+        SaguComun.ConDTMem.wCon07c.Lee_Un_Codigo(ww15.C15Cod)
+        If ConDTMem.wCon07c.Existe = False Then
           TxtError = "No encontre un Concepto o Memo con el Codigo: " & ww15.C15Cod
           HayError = True
           TxtC07Nom.Focus()
         Else
-          TxtC07Nom.Text = wCon07c.C07Nom.Trim
+          TxtC07Nom.Text = ConDTMem.wCon07c.C07Nom.Trim
           ww15.C07Nom = TxtC07Nom.Text.Trim.ToUpper
         End If
       End If
@@ -383,7 +383,7 @@ Public Class Ch1401b
     ww15.C15FehR = String.Format("{0:yyyy-MM-dd}", WrkFehR)
     ' wCon03a still holds the account located by ValidaCta. A reference is required only when that
     ' account has C03Doc = "S".
-    If wCon03a.C03Doc = "S" Then
+    If ConDTMem.wCon03a.C03Doc = "S" Then
       If ww15.C15Ref = 0 Then
         TxtError = "Debe colocar el Numero de Referencia exigido por la Cuenta"
         HayError = True
@@ -547,7 +547,7 @@ Public Class Ch1401b
       Dim wCta As String = BoxCtaNro.Text
       Dim WCtaE As String = ""
       Dim wNomCta As String = ""
-      wCon03a.Separa_Cta_AutoCompletar(wCta, WCtaE, wNomCta)
+      ConDTMem.wCon03a.Separa_Cta_AutoCompletar(wCta, WCtaE, wNomCta)
       If wNomCta.Length > 0 Then
         TxtC15CtaE.Text = WCtaE
         LblCtaNam.Text = wNomCta

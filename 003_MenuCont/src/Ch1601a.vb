@@ -13,7 +13,7 @@ Public Class Ch1601a
     Dim FechaProc As Date
     Dim Respuesta As MsgBoxResult
     Public Sub ConCh1601a(ByVal pww16 As clCon16)
-        Me.Text = Me.Name & ",  Operador: " & LanmedexComun.SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel: " & LanmedexComun.SegLanmedex.Wp03a.P03aNIV
+        Me.Text = Me.Name & ",  Operador: " & SaguComun.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
         ww16 = pww16
         Ubicar_Con17(ww16.C16IdeCpb)
         ArmarTotales()
@@ -23,7 +23,7 @@ Public Class Ch1601a
         If NroOrden > 0 Then NroOrden = NroOrden * 3
         ComboDoH.SelectedIndex = 0
         ' The reference date starts at the in-memory processing date.
-        DateC17FehR.Value = LanmedexComun.ConDTMem.wCon00a.C00Hoy
+        DateC17FehR.Value = SaguComun.ConDTMem.wCon00a.C00Hoy
         Me.ShowDialog()
     End Sub
     ''' <summary>
@@ -55,7 +55,7 @@ Public Class Ch1601a
         TxtError = ""
     End Sub
     Private Sub ValidaCta()
-        If LanmedexComun.ConDTMem.wCon03a.Dt03 Is Nothing Then LanmedexComun.ConDTMem.CargarCon03()
+        If SaguComun.ConDTMem.wCon03a.Dt03 Is Nothing Then SaguComun.ConDTMem.CargarCon03()
         LblCtaNam.Text = ""
         LblAuxNam.Text = ""
         LblCdCNam.Text = ""
@@ -70,54 +70,54 @@ Public Class Ch1601a
             TxtError = "Debe escribir la Cuenta o dar Doble Click para consultar"
             HayError = True
         Else
-            LanmedexComun.ConDTMem.wCon03a.Ubicar_Cta_Lineal(TxtC17CtaL.Text, "M")
-            If Not LanmedexComun.ConDTMem.wCon03a.Existe Then
-                TxtError = LanmedexComun.ConDTMem.wCon03a.TxtError
+            SaguComun.ConDTMem.wCon03a.Ubicar_Cta_Lineal(TxtC17CtaL.Text, "M")
+            If Not SaguComun.ConDTMem.wCon03a.Existe Then
+                TxtError = SaguComun.ConDTMem.wCon03a.TxtError
                 HayError = True
             Else
-                TxtC17CtaL.Text = LanmedexComun.ConDTMem.wCon03a.C03CtaL
-                LblCtaNam.Text = LanmedexComun.ConDTMem.wCon03a.C03Nom
-                ww17.C17CtaL = LanmedexComun.ConDTMem.wCon03a.C03CtaL
-                ww17.C17CtaE = LanmedexComun.ConDTMem.wCon03a.C03CtaE
-                ww17.C17Ct1 = LanmedexComun.ConDTMem.wCon03a.C03Ct1
-                ww17.C17Ct2 = LanmedexComun.ConDTMem.wCon03a.C03Ct2
-                ww17.C17Ct3 = LanmedexComun.ConDTMem.wCon03a.C03Ct3
-                ww17.C17Ct4 = LanmedexComun.ConDTMem.wCon03a.C03Ct4
-                ww17.C17Ct5 = LanmedexComun.ConDTMem.wCon03a.C03Ct5
-                ww17.C17Ct6 = LanmedexComun.ConDTMem.wCon03a.C03Ct6
-                ww17.C17Ct7 = LanmedexComun.ConDTMem.wCon03a.C03Ct7
+                TxtC17CtaL.Text = SaguComun.ConDTMem.wCon03a.C03CtaL
+                LblCtaNam.Text = SaguComun.ConDTMem.wCon03a.C03Nom
+                ww17.C17CtaL = SaguComun.ConDTMem.wCon03a.C03CtaL
+                ww17.C17CtaE = SaguComun.ConDTMem.wCon03a.C03CtaE
+                ww17.C17Ct1 = SaguComun.ConDTMem.wCon03a.C03Ct1
+                ww17.C17Ct2 = SaguComun.ConDTMem.wCon03a.C03Ct2
+                ww17.C17Ct3 = SaguComun.ConDTMem.wCon03a.C03Ct3
+                ww17.C17Ct4 = SaguComun.ConDTMem.wCon03a.C03Ct4
+                ww17.C17Ct5 = SaguComun.ConDTMem.wCon03a.C03Ct5
+                ww17.C17Ct6 = SaguComun.ConDTMem.wCon03a.C03Ct6
+                ww17.C17Ct7 = SaguComun.ConDTMem.wCon03a.C03Ct7
                 ' Sub-account and cost-centre levels are reset for every lookup. This keeps values
                 ' from a previously edited entry out of the new account.
-                ww17.C17Ide = LanmedexComun.ConDTMem.wCon03a.C03Aux
+                ww17.C17Ide = SaguComun.ConDTMem.wCon03a.C03Aux
                 ww17.C17Aux = 0
-                ww17.C17CdC = LanmedexComun.ConDTMem.wCon03a.C03Cdc
+                ww17.C17CdC = SaguComun.ConDTMem.wCon03a.C03Cdc
                 ww17.C17Nv1 = 0
                 ww17.C17Nv2 = 0
                 ww17.C17Nv3 = 0
                 ww17.C17Nv4 = 0
                 If Not HayError Then
-                    If LanmedexComun.ConDTMem.wCon03a.C03Aux = 0 Then
+                    If SaguComun.ConDTMem.wCon03a.C03Aux = 0 Then
                         TxtC17Ide.Text = ""
                         TxtC17Aux.Text = ""
                     Else
-                        TxtC17Ide.Text = LanmedexComun.ConDTMem.wCon03a.C03Aux
+                        TxtC17Ide.Text = SaguComun.ConDTMem.wCon03a.C03Aux
                         TxtC17Aux.Visible = True
                         TxtC17Aux.Focus()
                         ValidaAux()
                     End If
                 End If
                 If Not HayError Then
-                    LanmedexComun.ConDTMem.wCon03a.C03Cdc = LanmedexComun.ConDTMem.wCon03a.C03Cdc.Trim
+                    SaguComun.ConDTMem.wCon03a.C03Cdc = SaguComun.ConDTMem.wCon03a.C03Cdc.Trim
                     ' A blank cost-centre code after trimming means the account asks for no cost
                     ' centre.
-                    If LanmedexComun.ConDTMem.wCon03a.C03Cdc = "" Then
+                    If SaguComun.ConDTMem.wCon03a.C03Cdc = "" Then
                         TxtC17CdC.Text = ""
                         TxtC17Nv1.Text = ""
                         TxtC17Nv2.Text = ""
                         TxtC17Nv3.Text = ""
                         TxtC17Nv4.Text = ""
                     Else
-                        TxtC17CdC.Text = LanmedexComun.ConDTMem.wCon03a.C03Cdc
+                        TxtC17CdC.Text = SaguComun.ConDTMem.wCon03a.C03Cdc
                         TxtC17Nv1.Visible = True
                         TxtC17Nv2.Visible = True
                         TxtC17Nv3.Visible = True
@@ -197,7 +197,7 @@ Public Class Ch1601a
         ww17.C17Ref = CInt(TxtC17Ref.Text)
         FechaProc = DateC17FehR.Value.Date
         ww17.C17FehR = String.Format("{0:yyyy-MM-dd}", FechaProc)
-        If LanmedexComun.ConDTMem.wCon03a.C03Doc = "S" Then
+        If SaguComun.ConDTMem.wCon03a.C03Doc = "S" Then
             If ww17.C17Ref = 0 Then
                 TxtError = "Debe colocar el Numero de Referencia exigido por la Cuenta"
                 HayError = True

@@ -17,8 +17,8 @@ Public Class Ch1610
     Public Function PrgCh1610Sin(ByVal pTip As Integer,
                                  ByVal pCpb As Integer,
                                  ByVal pIde As Integer,
-                                 Optional ByVal pConex As HsUtil.SaguConex = Nothing,
-                                 Optional ByRef pDtMem As SaguDt = Nothing) As String
+                                 Optional ByVal pConex As HsUtil.LanmedexConex = Nothing,
+                                 Optional ByRef pDtMem As LanmedexDt = Nothing) As String
         ' Shared connection and memory data are set only when still empty. Otherwise the passed
         ' values are ignored.
         If SaguComun.Conex Is Nothing Then SaguComun.Conex = pConex
@@ -48,8 +48,8 @@ Public Class Ch1610
         PrgCh1610Sin = "Ok"
     End Function
     Public Function PrgCh1610Con(ByRef pww16 As clCon16,
-                                 Optional ByVal pConex As HsUtil.SaguConex = Nothing,
-                                 Optional ByRef pDtMem As SaguDt = Nothing) As String
+                                 Optional ByVal pConex As HsUtil.LanmedexConex = Nothing,
+                                 Optional ByRef pDtMem As LanmedexDt = Nothing) As String
         If SaguComun.Conex Is Nothing Then SaguComun.Conex = pConex
         If SaguComun.ConDTMem Is Nothing Then SaguComun.ConDTMem = pDtMem
         Call Comun()

@@ -8,7 +8,7 @@ Public Class Ch3106a
     Public RetornoCh3106a As RetornoCh3106a = Nothing
     Dim ww31 As New clCon31, pw31 As New clCon31
     Public Function ContCh3106a() As String
-        Me.Text = Me.Name & ", Operador: " & SegLanmedex.Wp03a.P03aNombre & ", Nivel: " & SegLanmedex.Wp03a.P03aNIV
+        Me.Text = Me.Name & ", Operador: " & SegSagu.Wp03a.P03aNombre & ", Nivel: " & SegSagu.Wp03a.P03aNIV
         TxtCia.Text = ConDTMem.wCon01c.C01Cia & "-" & ConDTMem.wCon01c.C01Nom
         LeeCtas()
         ShowDialog()

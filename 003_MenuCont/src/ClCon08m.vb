@@ -37,7 +37,7 @@ Public Class clCon08m
     '*================================================
     '      C O N S T R U C T O R   D E   L A   C L A S E
     '------------------------------------------------
-    Public Sub New(Optional ByRef pDtMem As SaguDt = Nothing)
+    Public Sub New(Optional ByRef pDtMem As LanmedexDt = Nothing)
         '-----------------------------------------
         '   Asignar datos en memoria si no existen
         '----------------------------

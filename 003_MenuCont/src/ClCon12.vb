@@ -55,10 +55,10 @@ Public Class clCon12
         ' With SQL Server the names get the P01LConD prefix, so build every query after this
         ' constructor.
         If Conex.parCualMotor = 3 Then   ' sea sql server ?
-            Con07c = wp01a.P01LConD.Trim + "." + Con07c
-            Con08t = wp01a.P01LConD.Trim + "." + Con08t
-            Con12c = wp01a.P01LConD.Trim + "." + Con12c
-            Con13d = wp01a.P01LConD.Trim + "." + Con13d
+            Con07c = SegSagu.wp01a.P01LConD.Trim + "." + Con07c
+            Con08t = SegSagu.wp01a.P01LConD.Trim + "." + Con08t
+            Con12c = SegSagu.wp01a.P01LConD.Trim + "." + Con12c
+            Con13d = SegSagu.wp01a.P01LConD.Trim + "." + Con13d
         End If
         strTabla = Con12c
         strCampos = "*"
@@ -220,10 +220,10 @@ Public Class clCon12
     End Sub
     Public Sub PonAuditoria()
         ' User y Fecha Modif
-        C12User = wp03a.P03aNombre.Trim
+        C12User = SegSagu.wp03a.P03aNombre.Trim
         ' The user name is kept to at most 20 characters.
         If C12User.Length > 20 Then C12User = C12User.Substring(0, 20)
-        C12FehM = wCon00a.C00Hoy
+        C12FehM = ConDTMem.wCon00a.C00Hoy
     End Sub
     Public Sub Pasa12a14()
         'asegurarse que este cargado Periodo Cod y Numero

@@ -58,21 +58,21 @@ Public Class clCon00
     Private Con19d As String = "Con19Det "
 
     Public Sub New()
-        If LanmedexComun.Conex Is Nothing Then LanmedexComun.Conex = New LanmedexConex("CON")
+        If SaguComun.Conex Is Nothing Then SaguComun.Conex = New LanmedexConex("CON")
 
         ' With engine "3" each table name is prefixed with P01LConD and a dot.
         If Conex.parCualMotor = "3" Then
-            Con00t = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con00t
+            Con00t = SegSagu.Wp01a.P01LConD.Trim & "." & Con00t
 
-            Con07c = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con07c
-            Con12c = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con12c
-            Con13d = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con13d
-            Con14c = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con14c
-            Con15d = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con15d
-            Con16c = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con16c
-            Con17d = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con17d
-            Con18c = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con18c
-            Con19d = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con19d
+            Con07c = SegSagu.Wp01a.P01LConD.Trim & "." & Con07c
+            Con12c = SegSagu.Wp01a.P01LConD.Trim & "." & Con12c
+            Con13d = SegSagu.Wp01a.P01LConD.Trim & "." & Con13d
+            Con14c = SegSagu.Wp01a.P01LConD.Trim & "." & Con14c
+            Con15d = SegSagu.Wp01a.P01LConD.Trim & "." & Con15d
+            Con16c = SegSagu.Wp01a.P01LConD.Trim & "." & Con16c
+            Con17d = SegSagu.Wp01a.P01LConD.Trim & "." & Con17d
+            Con18c = SegSagu.Wp01a.P01LConD.Trim & "." & Con18c
+            Con19d = SegSagu.Wp01a.P01LConD.Trim & "." & Con19d
         End If
 
         strTabla = Con00t

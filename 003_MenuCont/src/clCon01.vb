@@ -67,17 +67,17 @@ Public Class clCon01
     Public SavCia As Integer = 0
 
     ''' <summary>
-    ''' Shared Conex and SegLanmedex win when already set. The parameters only fill them when they
+    ''' Shared Conex and SegSagu win when already set. The parameters only fill them when they
     ''' are empty.
     ''' </summary>
     Public Sub New(Optional pConex As HsUtil.LanmedexConex = Nothing, Optional pSegS As MenuSegu.LanmedexSys = Nothing)
 
         If Conex Is Nothing Then Conex = pConex
-        If SegLanmedex Is Nothing Then SegLanmedex = pSegS
+        If SegSagu Is Nothing Then SegSagu = pSegS
 
         If Conex.parCualMotor = "3" Then
-            Con01c = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con01c
-            Con02p = SegLanmedex.Wp01a.P01LConD.Trim & "." & Con02p
+            Con01c = SegSagu.Wp01a.P01LConD.Trim & "." & Con01c
+            Con02p = SegSagu.Wp01a.P01LConD.Trim & "." & Con02p
         End If
 
         strTabla = Con01c

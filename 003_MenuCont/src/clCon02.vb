@@ -26,7 +26,7 @@ Public Class clCon02
     Private Con02p As String = "Con02EyP "
     Public Sub New()
         If ConDTMem Is Nothing Then
-            ConDTMem = New SaguDt
+            ConDTMem = New LanmedexDt
             ConDTMem.Carga_Basica()
         End If
         ' Engine 3 needs the table name prefixed with the library from P01LConD.

@@ -66,7 +66,7 @@ Public Class clCon03
 
     Public wCan11 As Integer = 0
 
-    Sub New(Optional ByRef pDtMem As SaguDt = Nothing)
+    Sub New(Optional ByRef pDtMem As LanmedexDt = Nothing)
         If ConDTMem Is Nothing Then
             ConDTMem = pDtMem
         End If

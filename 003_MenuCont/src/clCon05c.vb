@@ -53,9 +53,9 @@ Public Class clCon05c
    Public Sub New()
       ' When parCualMotor is 3, both table names get the trimmed P01LConD value and a dot as a
       ' prefix. Every later query uses these prefixed names.
-      If LanmedexComun.Conex.parCualMotor = 3 Then
-         tCon05t = SegLanmedex.Wp01a.P01LConD.Trim & "." & tCon05t
-         tCon05c = SegLanmedex.Wp01a.P01LConD.Trim & "." & tCon05c
+      If SaguComun.Conex.parCualMotor = 3 Then
+         tCon05t = SegSagu.Wp01a.P01LConD.Trim & "." & tCon05t
+         tCon05c = SegSagu.Wp01a.P01LConD.Trim & "." & tCon05c
       End If
       strTabla = ""
       strCampos = "*"
@@ -124,7 +124,7 @@ Public Class clCon05c
    End Sub
 
    Public Sub Lee_Todo()
-      Me.C05Cia = wCon01c.C01Cia
+      Me.C05Cia = ConDTMem.wCon01c.C01Cia
       LeeReg()
    End Sub
 
@@ -249,7 +249,7 @@ Public Class clCon05c
       TxtError = "No Existe el Grupo de Centro de Costo: " & pCdC
       HayError = True
       Existe = False
-      Me.C05CiaT = wCon01c.C01Cia
+      Me.C05CiaT = ConDTMem.wCon01c.C01Cia
       Me.C05CdCT = pCdC.Trim.ToUpper
       wFilt = "C05CiaT=" & C05CiaT _
             & " and C05CdCT = '" & Me.C05CdCT & "'"

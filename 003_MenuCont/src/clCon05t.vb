@@ -34,9 +34,9 @@ Public Class clCon05t
    ''' Same prefix rule as clCon05c, but P01LConD is used here without trimming.
    ''' </summary>
    Public Sub New()
-      If LanmedexComun.Conex.parCualMotor = 3 Then
-         tCon05t = SegLanmedex.Wp01a.P01LConD & "." & tCon05t
-         tCon05c = SegLanmedex.Wp01a.P01LConD & "." & tCon05c
+      If SaguComun.Conex.parCualMotor = 3 Then
+         tCon05t = SegSagu.Wp01a.P01LConD & "." & tCon05t
+         tCon05c = SegSagu.Wp01a.P01LConD & "." & tCon05c
       End If
       strTabla = tCon05t
       strCampos = "*"
@@ -78,7 +78,7 @@ Public Class clCon05t
    End Sub
 
    Public Sub GrabaReg()
-      Me.C05FehT = wCon00a.C00Hoy
+      Me.C05FehT = ConDTMem.wCon00a.C00Hoy
       strTabla = tCon05t
       strCampos = "(C05CIAt, C05CdCt, C05Nv1t, C05Nv2t, C05Nv3t, C05Nv4t, C05NOMt, C05FEHt)"
       strValores = "(" & Me.C05CiaT & "; " _
@@ -100,7 +100,7 @@ Public Class clCon05t
    ''' change. IOerror takes the UpdaDatos result as is.
    ''' </summary>
    Public Sub ModificaReg()
-      Me.C05FehT = wCon00a.C00Hoy
+      Me.C05FehT = ConDTMem.wCon00a.C00Hoy
       strTabla = tCon05t
       strFiltro = "C05CIAT = " & Me.C05CiaT & " and C05CDCT = '" & Replace(Me.C05CdCT, "'", "''") & "'"
       strValores = "C05NV1T = '" & Replace(Me.C05Nv1T, "'", "''") & "'; " _
@@ -138,14 +138,14 @@ Public Class clCon05t
    Public Sub UbicaCdCInDt(pCdC As String)
       ' Si no lee los titulos los lee
       If Dt05t Is Nothing Then
-         Me.C05CiaT = wCon01c.C01Cia
+         Me.C05CiaT = ConDTMem.wCon01c.C01Cia
          Me.C05CdCT = ""
          LeeReg()
       End If
       TxtError = "No Existe el Grupo de Centro de Costo: " & pCdC
       HayError = True
       Existe = False
-      Me.C05CiaT = wCon01c.C01Cia
+      Me.C05CiaT = ConDTMem.wCon01c.C01Cia
       Me.C05CdCT = pCdC.Trim.ToUpper
       wFilt = "C05CiaT=" & C05CiaT _
             & " and C05CdCT = '" & Me.C05CdCT & "'"

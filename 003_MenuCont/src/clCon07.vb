@@ -171,7 +171,7 @@ Public Class clCon07
         '------------------------
         strCampos = "C07Cod, Trim(C07Nom) as C07Nom, C07Feh "
         '------------------------
-        pDt = LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        pDt = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         '------------------------
         If pDt.Rows.Count > 0 Then
             Existe = True
@@ -223,7 +223,7 @@ Public Class clCon07
                     "From " & Con19d & "where C19Cod = " & pCod &
                     " Group by C19Cod "
         '------------------------
-        Dt07w = LeerLibre(strLibre)
+        Dt07w = Conex.LeerLibre(strLibre)
         '------------------------
         If Dt07w.Rows.Count > 0 Then Existe = True
         '------------------------------------------
@@ -237,7 +237,7 @@ Public Class clCon07
         If VerTodas = False Then strLibre = "Select * From (" & strLibre & ") as C07Cero where C07CanTot = 0 "
         'Vamos a leerlo con las ordenes que tiene seteado
         If strOrden.Length > 0 Then strLibre = strLibre & strOrden
-        Dt07 = LeerLibre(strLibre)
+        Dt07 = Conex.LeerLibre(strLibre)
         If Dt07.Rows.Count > 0 Then Existe = True : CargarRegistro(Dt07.Rows(0))
     End Sub
     ''' <summary>
@@ -252,7 +252,7 @@ Public Class clCon07
         ' it from "Where".
         strLibre = "DELETE From " & strTabla &
             "Where C07Cod IN (Select C07COD From (" & strLibre & ") As ParaEliminar)"
-        IOerror = DeltDatos(strLibre, "")
+        IOerror = Conex.DeltDatos(strLibre, "")
     End Sub
     ''' <summary>
     ''' This only builds strLibre. C07CanTot adds up the row counts of the eight tables. Example: 2
@@ -288,13 +288,13 @@ Public Class clCon07
     ''' </summary>
     Public Sub BuscaLosNuevos(ByRef pDt As DataTable)
         '---------------------------------------
-        wDate = wCon00a.C00Hoy
+        wDate = ConDTMem.wCon00a.C00Hoy
         wDate = wDate.AddDays(-5)
         C07Feh = Format(wDate, "yyyy-MM-dd")
         '---------------------------------------
         strLibre = "Select C07Cod, Trim(C07Nom) as C07Nom, C07Feh " &
             " From " & Con07c & "Where C07Feh >= '" & C07Feh & "' Order by C07Nom"
-        pDt = LeerLibre(strLibre)
+        pDt = Conex.LeerLibre(strLibre)
         '---------------------------------------
     End Sub
 
@@ -321,7 +321,7 @@ Public Class clCon07
         strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")
         '------------------------------------------
-        IOerror = WritDatos(strTabla, strCampos, strValores)
+        IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
         '------------------------------------------
     End Sub
     ''' <summary>
@@ -331,7 +331,7 @@ Public Class clCon07
     Public Sub Modificar_Asociados(ByRef pNroDst As Integer, ByRef pNroDup As Integer)
         strValores = w07Campo & " = " & pNroDst
         strFiltro = w07Campo & " = " & pNroDup
-        IOerror = UpdaDatos(w07Tabla, strValores, strFiltro)
+        IOerror = Conex.UpdaDatos(w07Tabla, strValores, strFiltro)
     End Sub
 
     Public Sub ModificaReg()
@@ -344,7 +344,7 @@ Public Class clCon07
         strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")
         '------------------------------------------
-        IOerror = UpdaDatos(strTabla, strValores, strFiltro)
+        IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
         '--------------------------------------------------
     End Sub
 
@@ -355,7 +355,7 @@ Public Class clCon07
         '------------------------------------------
         strTabla = Con07c
         strFiltro = "C07Cod=" & C07Cod
-        IOerror = DeltDatos(strTabla, strFiltro)
+        IOerror = Conex.DeltDatos(strTabla, strFiltro)
     End Sub
     ''' <summary>
     ''' Filters DtTodos with the last strFiltro as a DataTable expression. Clone is used on no match
@@ -504,7 +504,7 @@ Public Class clCon07
 
     End Sub
     Public Sub NuevoConcepto()
-        wCon00a.Nuevo_Numero(C07Cod, "C00Cpt")
+        ConDTMem.wCon00a.Nuevo_Numero(C07Cod, "C00Cpt")
     End Sub
     ''' <summary>
     ''' The name is cut before ";" becomes "*", so ";" cannot later turn into a value separator.
@@ -512,7 +512,7 @@ Public Class clCon07
     Private Sub Pon_Auditoria()
         If C07Nom.Length > 40 Then C07Nom = C07Nom.Substring(0, 40)
         C07Nom = C07Nom.Replace(";", "*")
-        C07Feh = wCon00a.C00Hoy
+        C07Feh = ConDTMem.wCon00a.C00Hoy
     End Sub
 
     ''' <summary>

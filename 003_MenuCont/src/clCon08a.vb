@@ -44,7 +44,7 @@ Public Class clCon08a
     ''' <summary>
     ''' pDtMem is taken only when ConDTMem is still Nothing.
     ''' </summary>
-    Public Sub New(Optional ByRef pDtMem As SaguDt = Nothing)
+    Public Sub New(Optional ByRef pDtMem As LanmedexDt = Nothing)
 
         '-----------------
         If ConDTMem Is Nothing Then ConDTMem = pDtMem
@@ -60,11 +60,11 @@ Public Class clCon08a
     Public Sub LeeTit()
         Existe = False
         strTabla = tCon08
-        C08Cia = wCon01c.C01Cia
+        C08Cia = ConDTMem.wCon01c.C01Cia
         strCampos = "C08Tip, trim(C08Nom) as C08Nom "
         strFiltro = "C08CIA = " & C08Cia & " and C08Sts = 0"
         strOrden = "Order by C08Tip "
-        Dt08t = LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        Dt08t = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
     End Sub
     Public Sub CargarTit(ByRef wr As DataRow)
         C08Tip = wr.Item("C08Tip")
@@ -73,11 +73,11 @@ Public Class clCon08a
     Public Sub LeeCiaTodo()
         Existe = False
         strTabla = tCon08
-        C08Cia = wCon01c.C01Cia
+        C08Cia = ConDTMem.wCon01c.C01Cia
         strCampos = "*"
         strFiltro = "C08CIA = " & C08Cia
         strOrden = "Order by C08Cia, C08Tip, C08Sts, C08Nro"
-        Dt08a = LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        Dt08a = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
 
     End Sub
     ''' <summary>
@@ -91,7 +91,7 @@ Public Class clCon08a
         strFiltro = "C08CIA=" & C08Cia & " and C08Tip=" & C08Tip & " and C08Sts=" & C08Sts
         If C08Sts > 0 And C08Nro > 0 Then strFiltro &= " and C08Nro=" & C08Nro
         strOrden = "Order by C08Cia, C08Tip, C08Sts, C08Nro"
-        Dt08a = LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        Dt08a = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
 
         If Dt08a.Rows.Count > 0 Then Existe = True : CargarRegistro(Dt08a.Rows(0))
 
@@ -122,7 +122,7 @@ Public Class clCon08a
         strValores = Replace(strValores, ";", ",")
 
         '------------------------------------------
-        IOerror = WritDatos(strTabla, strCampos, strValores)
+        IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
         '------------------------------------------
     End Sub
     ''' <summary>
@@ -147,7 +147,7 @@ Public Class clCon08a
         strValores = Replace(strValores, ";", ",")
 
         '------------------------------------------
-        Modificar = Not UpdaDatos(strTabla, strValores, strFiltro)
+        Modificar = Not Conex.UpdaDatos(strTabla, strValores, strFiltro)
         '------------------------------------------
     End Function
 
@@ -163,7 +163,7 @@ Public Class clCon08a
         ' is above 0.
         If C08Sts > 0 Then strFiltro &= " and C08Sts=" & C08Sts : If C08Nro > 0 Then strFiltro &= " and C08Nro=" & C08Nro
 
-        IOerror = DeltDatos(strTabla, strFiltro)
+        IOerror = Conex.DeltDatos(strTabla, strFiltro)
         '------------------------------------------
 
     End Sub
@@ -181,7 +181,7 @@ Public Class clCon08a
             HayError = True
             Exit Sub
         End If
-        C08Cia = wCon01c.C01Cia
+        C08Cia = ConDTMem.wCon01c.C01Cia
         C08Tip = pTip
         C08Sts = 0
         C08Nro = 0
@@ -191,7 +191,7 @@ Public Class clCon08a
         '--------------------
         'El DT tiene todas las Empresas , antes de ubicar el Detalle necesitamos la Cabecera
         'Así que además de buscar por el dia buscamos por la numeración de la empresa
-        C08Cia = wCon01c.C01Cia
+        C08Cia = ConDTMem.wCon01c.C01Cia
         wFilt = "C08Cia=" & C08Cia & " and C08Tip = " & pTip & " and C08Sts=0"
         Dt08a.Select(wFilt)
         wRow = Dt08a.Select(wFilt)
@@ -218,7 +218,7 @@ Public Class clCon08a
         End If
         '--------------------
         Try
-            C08Cia = wCon01c.C01Cia
+            C08Cia = ConDTMem.wCon01c.C01Cia
             C08Tip = CInt(wTexto)
             C08Sts = 0
         Catch ex As Exception
@@ -284,15 +284,15 @@ Public Class clCon08a
         pNroCpb = -1
 st0:    '------------------------
         strF = "C08CIA=" & pCia & " and C08Tip=" & pTipCpb & " and C08Sts = 0"
-        wDt = LeerDatos(strT, strC, strF, "")
+        wDt = Conex.LeerDatos(strT, strC, strF, "")
         If wDt.Rows.Count < 1 Then Exit Sub
         wNumOri = wDt.Rows(0)(0)                                   'Número Actual que se va a actualizar si está libre para usar
         wNumDst = wNumOri + 1
         strV = "C08Nro = " & wNumDst
         strF = strF & " and C08Nro = " & wNumOri
-        Call UpdaDatos(strT, strV, strF)
+        Call Conex.UpdaDatos(strT, strV, strF)
         '------------------------
-        If CantRegAct > 0 Then pNroCpb = wNumDst : Exit Sub
+        If Conex.CantRegAct > 0 Then pNroCpb = wNumDst : Exit Sub
         '------------------------
         GoTo st0
     End Sub

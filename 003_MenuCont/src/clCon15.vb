@@ -89,7 +89,7 @@ Public Class clCon15
         Existe = False
         ' The account join uses the company from wCon01c rather than C15Cia, and it matches all
         ' seven account parts.
-        strTabla = Con15d + "a Left Join " + Con03c + "on C03Cia = " & wCon01c.C01Cta & " And C03Ct1 = C15Ct1 And C03Ct2 = C15Ct2 And C03Ct3 = C15Ct3 
+        strTabla = Con15d + "a Left Join " + Con03c + "on C03Cia = " & ConDTMem.wCon01c.C01Cta & " And C03Ct1 = C15Ct1 And C03Ct2 = C15Ct2 And C03Ct3 = C15Ct3 
                                              And C03Ct4 = C15Ct4 And C03Ct5 = C15Ct5 And C03Ct6 = C15Ct6
                                              And C03Ct7 = C15Ct7 Left Join " + Con07c + "on C07Cod = C15Cod "
         ' C15MDeb and C15MHab are blank placeholder columns added to the result.
@@ -176,7 +176,7 @@ Public Class clCon15
     Public Sub GrabaReg()
 
         If C15IdeMov <= 0 Then
-            wCon00a.Nuevo_Numero(C15IdeMov, "C00IdeMov")
+            ConDTMem.wCon00a.Nuevo_Numero(C15IdeMov, "C00IdeMov")
         End If
 
         ArmaAuxL()
@@ -185,11 +185,11 @@ Public Class clCon15
         ' A zero concept code is passed to wCon07c together with C07Nom before the insert. wCon07c
         ' is loaded on first need.
         If C15Cod = 0 Then
-            If wCon07c Is Nothing Then
-                CargarCon07()
+            If ConDTMem.wCon07c Is Nothing Then
+                ConDTMem.CargarCon07()
             End If
 
-            wCon07c.Asignar_Numero_ATexto(C15Cod, C07Nom)
+            ConDTMem.wCon07c.Asignar_Numero_ATexto(C15Cod, C07Nom)
 
         End If
 
@@ -264,7 +264,7 @@ Public Class clCon15
             C15St1 = 0
 
             If C15IdeMov = 0 Then
-                wCon00a.Nuevo_Numero(C15IdeMov, "C00IdeMov")
+                ConDTMem.wCon00a.Nuevo_Numero(C15IdeMov, "C00IdeMov")
                 C15Clb = 0
                 GrabaReg()
             Else
@@ -505,7 +505,7 @@ Public Class clCon15
 
         ' The line and edited account codes are rebuilt from the seven parts instead of being
         ' copied from C13.
-        wCon03a.CreaCta_Lin_Edt(C15CtaL, C15CtaE, C15Ct1, C15Ct2, C15Ct3, C15Ct4, C15Ct5, C15Ct6, C15Ct7)
+        ConDTMem.wCon03a.CreaCta_Lin_Edt(C15CtaL, C15CtaE, C15Ct1, C15Ct2, C15Ct3, C15Ct4, C15Ct5, C15Ct6, C15Ct7)
 
         C15Ide = wr.Item("C13Ide")
         C15Aux = wr.Item("C13Aux")

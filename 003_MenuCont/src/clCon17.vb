@@ -94,7 +94,7 @@ Public Class clCon17
 #End Region
 
 #Region "Inicia la Clase ordenando los nombres de las bases"
-    Public Sub New(Optional ByRef pDtMem As SaguDt = Nothing)
+    Public Sub New(Optional ByRef pDtMem As LanmedexDt = Nothing)
 
         ' The shared ConDTMem is set only if no one has set it yet, so a later pDtMem is ignored.
         If ConDTMem Is Nothing Then ConDTMem = pDtMem

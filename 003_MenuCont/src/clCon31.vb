@@ -77,7 +77,7 @@ Public Class clCon31
 
         strTabla = tCon31b & "a Left join " & tNut61b & "On U61Bco=C31Bco Left Join " & tNut62b & "On U62Bco=C31Bco And U62Cta=C31Cta Left Join " &
                    tCon02e & "On C02Cia=C31Cia And C02Ejr=C31Ejr And C02Pdo=C31Pdo Left Join " &
-                   tCon03c & "On C03Cia = " & wCon01c.C01Cta & " And C03CtaL=C31CtaL "
+                   tCon03c & "On C03Cia = " & ConDTMem.wCon01c.C01Cta & " And C03CtaL=C31CtaL "
 
         strCampos = "a.*, ' ' as C31EyP, ' ' As C31AuxL, Rtrim(U61Nam) as U61Nam, Rtrim(U62Nam) as U62Nam, Rtrim(U62Ctb) as U62Ctb, " &
            "C02FehD, C02FehH, Rtrim(C03CtaE) as C03CtaE, Rtrim(C03Nom) as C03Nom, 0 as C31BcoCanT, " &
@@ -267,11 +267,11 @@ Public Class clCon31
         IOerror = Conex.DeltDatos(strTabla, strFiltro)
     End Sub
     Public Sub UbicarEnDt()
-        Dim Cia As Integer = wCon01c.C01Cia
+        Dim Cia As Integer = ConDTMem.wCon01c.C01Cia
         Dim Bco As Integer = C31Bco
         Dim Cta As Integer = C31Cta
 
-        C31Cia = wCon01c.C01Cia
+        C31Cia = ConDTMem.wCon01c.C01Cia
         C31Bco = 0
         C31Cta = 0
         Existe = False

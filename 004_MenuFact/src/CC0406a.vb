@@ -18,9 +18,9 @@ Public Class CC0406a
     Public Sub ConsultaClt04()
         Text = Me.Name + ", Operador: " & SegLanmedex.Wp03a.P03aNombre.Trim & ",  Nivel: " & SegLanmedex.Wp03a.P03aNIV
         PrgTitulo = Me.Name + PrgTitulo
-        LblCia.Text = ww01a.I01Nom.Trim()
-        TxtAge.Text = ww02a.I02Age
-        FechaHoy = ww00a.I00Hoy
+        LblCia.Text = FacDTMem.ww01a.I01Nom.Trim()
+        TxtAge.Text = FacDTMem.ww02a.I02Age
+        FechaHoy = FacDTMem.ww00a.I00Hoy
         FechaHoy.AddHours(18)
         UbicaTipo()
         ' Setting the index fires ComboSit_SelectedIndexChanged, so TxtSit starts as "A".
@@ -55,7 +55,7 @@ Public Class CC0406a
         TxtError = ""
         ' A new object for each search, so no filter value carries over from the previous one.
         ww04c = New clClt04
-        ww04c.C04Cia = ww01a.I01Cia
+        ww04c.C04Cia = FacDTMem.ww01a.I01Cia
         If Not HayError Then Valida_Age()
         If Not HayError Then Valida_Clt()
         If Not HayError Then Valida_Nam()
@@ -146,7 +146,7 @@ Public Class CC0406a
 #End Region
 
     Private Sub BtnExcel_Click(sender As Object, e As EventArgs) Handles BtnExcel.Click
-        Dim NomHoja As String = Me.Name + ww00a.I00Hoy + "DirCltes_" + "Cia" + CStr(SavCia) + "_" + "Age" + CStr(SavAge) + "¬Directorio de Clientes Asociados a la Empresa"
+        Dim NomHoja As String = Me.Name + FacDTMem.ww00a.I00Hoy + "DirCltes_" + "Cia" + CStr(SavCia) + "_" + "Age" + CStr(SavAge) + "¬Directorio de Clientes Asociados a la Empresa"
         HsUtil.DgToExcel.HojaDeExcel(Conex.parSistema, Me.DGClt04, NomHoja)
     End Sub
 

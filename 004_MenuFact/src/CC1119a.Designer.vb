@@ -107,7 +107,7 @@ Partial Class CC1119a
         '
         'CBAges
         '
-        Me.CBAges.DisplayMember = "I02AgeNam"
+        Me.CBAges.DisplayMember = "I02Ini"
         Me.CBAges.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CBAges.FormattingEnabled = True
         Me.CBAges.Location = New System.Drawing.Point(604, 58)

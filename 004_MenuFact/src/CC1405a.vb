@@ -38,8 +38,8 @@ Public Class CC1405a
         Comun()
     End Sub
     Private Sub Comun()
-        Text = Text + ",  Operador: " + Wp03a.P03aNombre.Trim + ", Nivel:" + CStr(Wp03a.P03aNIV)
-        LblTit.Text = ww01a.I01Nom.Trim + vbCrLf + PrgTitulo
+        Text = Text + ",  Operador: " + SegSagu.Wp03a.P03aNombre.Trim + ", Nivel:" + CStr(SegSagu.Wp03a.P03aNIV)
+        LblTit.Text = FacDTMem.ww01a.I01Nom.Trim + vbCrLf + PrgTitulo
         BtnDel.Visible = False
 
         HayError = False
@@ -173,12 +173,12 @@ Public Class CC1405a
 
     Private Sub BuscarNombres()
         ' The salesperson table is loaded only on first use and reused afterwards.
-        If wwV01 Is Nothing Then
-            Cargar_Ven01_Todo()
+        If FacDTMem.wwV01 Is Nothing Then
+            FacDTMem.Cargar_Ven01_Todo()
         End If
-        wwV01.UbicarEnDt(wClt14.C14Ven)
+        FacDTMem.wwV01.UbicarEnDt(wClt14.C14Ven)
 
-        LblVenNam.Text = wwV01.V01NOM.Trim
+        LblVenNam.Text = FacDTMem.wwV01.V01NOM.Trim
 
     End Sub
 

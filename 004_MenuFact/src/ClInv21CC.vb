@@ -23,17 +23,17 @@ Public Class ClInv21CC
     Public I21Prv As Int32 = 0
     Public I21Fab As String = " "
 
-    Public I21Feh As String = ww00a.I00Hoy
-    Public I21Hor As String = ww00a.I00Hoy
+    Public I21Feh As String = FacDTMem.ww00a.I00Hoy
+    Public I21Hor As String = FacDTMem.ww00a.I00Hoy
     Public I21Cos As Decimal = 0
     Public I21Cus As Decimal = 0
-    Public I21Cpa As Int32 = ww00a.I00Hoy
+    Public I21Cpa As Int32 = FacDTMem.ww00a.I00Hoy
     Public I21Pvp As Decimal = 0
     Public I21Pvpd As Decimal = 0
-    Public I21Pvd As Int32 = ww00a.I00Hoy
+    Public I21Pvd As Int32 = FacDTMem.ww00a.I00Hoy
     Public I21Cop As Decimal = 0
     Public I21Copd As Decimal = 0
-    Public I21Copf As Int32 = ww00a.I00Hoy
+    Public I21Copf As Int32 = FacDTMem.ww00a.I00Hoy
 
 
 #End Region

@@ -41,7 +41,7 @@ Public Class ClInv51
 
     Sub New()
         ' Under parCualMotor 3 the table is qualified with the trimmed wp01a.P01LInvD.
-        If parCualMotor = 3 Then tInv51a = wp01a.P01LInvD.Trim() + "." + tInv51a
+        If parCualMotor = 3 Then tInv51a = SegSagu.wp01a.P01LInvD.Trim() + "." + tInv51a
         strTabla = tInv51a
         strCampos = "*"
     End Sub
@@ -52,7 +52,7 @@ Public Class ClInv51
         strCampos = "*"
         ' A zero company defaults to ww01a.I01Cia. All lists of that company are loaded, and the
         ' first by number fills the fields.
-        If I51Cia = 0 Then I51Cia = ww01a.I01Cia
+        If I51Cia = 0 Then I51Cia = FacDTMem.ww01a.I01Cia
         strFiltro = "I51Cia=" + I51Cia.ToString
         strOrden = "Order By I51Cia, I51Nro"
 
@@ -78,7 +78,7 @@ Public Class ClInv51
     Sub GrabaReg()
         ' The modification mark is always overwritten with ww00a.I00Hoy before writing, so any
         ' value set by the caller is lost.
-        I51Mod = ww00a.I00Hoy
+        I51Mod = FacDTMem.ww00a.I00Hoy
         strTabla = tInv51a
         strCampos = "(I51Cia, I51Nro, I51Nam, I51Seq, I51Mod, I51TdM, I51USA) "
         strValores = "(" + I51Cia.ToString + "; " + I51Nro.ToString + "; '" + Replace(I51Nam, "'", "''") + "'; " + I51Seq.ToString + "; '" + I51Mod + "'; " + I51TdM.ToString + "; '" + Replace(I51USA, "'", "''") + "')"
@@ -90,7 +90,7 @@ Public Class ClInv51
     End Sub
 
     Sub ModificaReg()
-        I51Mod = ww00a.I00Hoy
+        I51Mod = FacDTMem.ww00a.I00Hoy
         strTabla = tInv51a
         strFiltro = "I51Cia=" + I51Cia.ToString + " and I51Nro=" + I51Nro.ToString
         ' Assignments are separated by ";", which Modificar later turns into commas.

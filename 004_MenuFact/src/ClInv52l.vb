@@ -118,15 +118,15 @@ Public Class ClInv52l
     Public Sub New()
 
         If parCualMotor = 3 Then
-            tInv10Tip = Wp01a.P01LInvD.Trim + "." + tInv10Tip
-            tInv11Lin = Wp01a.P01LInvD.Trim + "." + tInv11Lin
-            tInv12Sli = Wp01a.P01LInvD.Trim + "." + tInv12Sli
-            tInv20Prd = Wp01a.P01LInvD.Trim + "." + tInv20Prd
-            tInv21Fab = Wp01a.P01LInvD.Trim + "." + tInv21Fab
-            tInv22Exi = Wp01a.P01LInvD.Trim + "." + tInv22Exi
-            tInv51Lpr = Wp01a.P01LInvD.Trim + "." + tInv51Lpr
-            tInv52Lpr = Wp01a.P01LInvD.Trim + "." + tInv52Lpr
-            tCxP10Prv = Wp01a.P01LCxpD.Trim + "." + tCxP10Prv
+            tInv10Tip = SegSagu.Wp01a.P01LInvD.Trim + "." + tInv10Tip
+            tInv11Lin = SegSagu.Wp01a.P01LInvD.Trim + "." + tInv11Lin
+            tInv12Sli = SegSagu.Wp01a.P01LInvD.Trim + "." + tInv12Sli
+            tInv20Prd = SegSagu.Wp01a.P01LInvD.Trim + "." + tInv20Prd
+            tInv21Fab = SegSagu.Wp01a.P01LInvD.Trim + "." + tInv21Fab
+            tInv22Exi = SegSagu.Wp01a.P01LInvD.Trim + "." + tInv22Exi
+            tInv51Lpr = SegSagu.Wp01a.P01LInvD.Trim + "." + tInv51Lpr
+            tInv52Lpr = SegSagu.Wp01a.P01LInvD.Trim + "." + tInv52Lpr
+            tCxP10Prv = SegSagu.Wp01a.P01LCxpD.Trim + "." + tCxP10Prv
         End If
     End Sub
 
@@ -284,18 +284,18 @@ Public Class ClInv52l
             Existe = False
             I52Cia = I21Cia
             If I52Nro = 0 Then
-                I52Nro = ww04p.I04LprN
+                I52Nro = FacDTMem.ww04p.I04LprN
             End If
             I52Tip = I21Tip
             I52Cod = I21Cod
             I52Prv = I21Prv
-            I52FehC = ww00a.I00Hoy
+            I52FehC = FacDTMem.ww00a.I00Hoy
             I52Fab = I21Fab.Trim
             I52Lin = I20Lin
             I52Sln = I20Sln
-            I52FehM = ww00a.I00Hoy
+            I52FehM = FacDTMem.ww00a.I00Hoy
             I52Uso = "F"
-            I52FehV = ww00a.I00Hoy
+            I52FehV = FacDTMem.ww00a.I00Hoy
         Else
             Existe = True
             CargarRegistro_52(wr)
@@ -457,8 +457,8 @@ Public Class ClInv52l
         PonAuditoria()
         ' Modification and validity dates are set to today only on insert. Modifica_Reg52_Todo
         ' keeps whatever is loaded.
-        I52FehM = ww00a.I00Hoy
-        I52FehV = ww00a.I00Hoy
+        I52FehM = FacDTMem.ww00a.I00Hoy
+        I52FehV = FacDTMem.ww00a.I00Hoy
 
         strTabla = tInv52Lpr
         strCampos = "(I52CIA , I52Nro , I52Tip , I52Cod, I52Prv, I52Usd , I52UsdF, I52Tasa, I52PVP, " _
@@ -520,8 +520,8 @@ Public Class ClInv52l
     ''' from the last item read.
     ''' </summary>
     Public Sub PonAuditoria()
-        I52FehC = ww00a.I00Hoy
-        I52ClaN = Wp03a.P03aNombre.Trim
+        I52FehC = FacDTMem.ww00a.I00Hoy
+        I52ClaN = SegSagu.Wp03a.P03aNombre.Trim
         ' The user name is cut to its first 20 characters.
         If I52ClaN.Length > 20 Then
             I52ClaN = I52ClaN.Substring(0, 20)

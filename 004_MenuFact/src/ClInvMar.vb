@@ -41,10 +41,10 @@ Public Class ClInv52t1
 
     Public Sub New()
         If Conex.parCualMotor = 3 Then
-            tInv51l = Wp01a.P01LInvD.Trim & "." & tInv51l
-            tInv521 = Wp01a.P01LInvD.Trim & "." & tInv521
-            tInv522 = Wp01a.P01LInvD.Trim & "." & tInv522
-            tInv52l = Wp01a.P01LInvD.Trim & "." & tInv52l
+            tInv51l = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv51l
+            tInv521 = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv521
+            tInv522 = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv522
+            tInv52l = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv52l
         End If
 
         strTabla = ""
@@ -175,7 +175,7 @@ Public Class ClInv52t1
         I521Dat = FacDTMem.ww00a.I00Hoy
         wDate = Now
         I521Hor = wDate.ToString("HH.mm.ss")
-        I521Usr = Wp03a.P03aNombre.Trim
+        I521Usr = SegLanmedex.Wp03a.P03aNombre.Trim
         If I521Usr.Length > 20 Then I521Usr = I521Usr.Substring(0, 20)
 
     End Sub
@@ -236,12 +236,12 @@ Public Class ClInv52t2
 
     Public Sub New()
         If Conex.parCualMotor = 3 Then
-            tInv10t = Wp01a.P01LInvD.Trim & "." & tInv10t
-            tInv11l = Wp01a.P01LInvD.Trim & "." & tInv11l
-            tInv51l = Wp01a.P01LInvD.Trim & "." & tInv51l
-            tInv521 = Wp01a.P01LInvD.Trim & "." & tInv521
-            tInv522 = Wp01a.P01LInvD.Trim & "." & tInv522
-            tInv52L = Wp01a.P01LInvD.Trim & "." & tInv52L
+            tInv10t = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv10t
+            tInv11l = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv11l
+            tInv51l = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv51l
+            tInv521 = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv521
+            tInv522 = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv522
+            tInv52L = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv52L
         End If
 
         strTabla = ""
@@ -475,7 +475,7 @@ Public Class ClInv52t2
     End Sub
     Private Sub Arma_Auditoria()
         I52FehC = FacDTMem.ww00a.I00Hoy
-        I52ClaN = Wp03a.P03aNombre.Trim
+        I52ClaN = SegLanmedex.Wp03a.P03aNombre.Trim
         If I52ClaN.Length > 20 Then I52ClaN = I52ClaN.Substring(0, 20)
 
         wDate = Now
@@ -489,7 +489,7 @@ Public Class ClInv52t2
         I522Dat = FacDTMem.ww00a.I00Hoy
         wDate = Now
         I522Hor = wDate.ToString("HH.mm.ss")
-        I522Usr = Wp03a.P03aNombre.Trim
+        I522Usr = SegLanmedex.Wp03a.P03aNombre.Trim
         If I522Usr.Length > 20 Then I522Usr = I522Usr.Substring(0, 20)
     End Sub
 

@@ -58,11 +58,11 @@ Public Class ClOrc11
     Dim tORC21 As String = "ORC21 "
     Public Sub New()
         If Conex.parCualMotor = 3 Then
-            tORC11 = wp01a.P01LInvD & "." & tORC11
-            tORC21 = wp01a.P01LInvD & "." & tORC21
-            tI10Tip = wp01a.P01LInvD & "." & tI10Tip
-            tI11Lin = wp01a.P01LInvD & "." & tI11Lin
-            tI12Sli = wp01a.P01LInvD & "." & tI12Sli
+            tORC11 = SegLanmedex.wp01a.P01LInvD & "." & tORC11
+            tORC21 = SegLanmedex.wp01a.P01LInvD & "." & tORC21
+            tI10Tip = SegLanmedex.wp01a.P01LInvD & "." & tI10Tip
+            tI11Lin = SegLanmedex.wp01a.P01LInvD & "." & tI11Lin
+            tI12Sli = SegLanmedex.wp01a.P01LInvD & "." & tI12Sli
         End If
         strTabla = ""
         strFiltro = ""
@@ -219,7 +219,7 @@ Public Class ClOrc11
     End Sub
     Private Sub Pon_Auditoria()
         O11Mod = FacDTMem.ww00a.I00Hoy
-        O11User = wp03a.P03aNombre.Trim()
+        O11User = SegLanmedex.wp03a.P03aNombre.Trim()
         If O11User.Length > 20 Then
             O11User = O11User.Substring(0, 20)
         End If

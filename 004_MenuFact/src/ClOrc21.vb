@@ -27,16 +27,16 @@ Public Class ClOrc21
         tORC11 = "ORC11 " : tORC21 = "ORC21 " : tORC22 = "ORC22 " : tORC42 = "ORC42Mov "
         ' With parCualMotor equal to 3, every table name is qualified with Wp01a.P01LInvD.
         If Conex.parCualMotor = 3 Then
-            tORC11 = Wp01a.P01LInvD & "." & tORC11
-            tORC21 = Wp01a.P01LInvD & "." & tORC21
-            tORC22 = Wp01a.P01LInvD & "." & tORC22
-            tORC42 = Wp01a.P01LInvD & "." & tORC42
-            tI10Tip = Wp01a.P01LInvD & "." & tI10Tip
-            tI11Lin = Wp01a.P01LInvD & "." & tI11Lin
-            tI12Sli = Wp01a.P01LInvD & "." & tI12Sli
-            tI21Fab = Wp01a.P01LInvD & "." & tI21Fab
-            tI22Exi = Wp01a.P01LInvD & "." & tI22Exi
-            tI28Exm = Wp01a.P01LInvD & "." & tI28Exm
+            tORC11 = SegSagu.Wp01a.P01LInvD & "." & tORC11
+            tORC21 = SegSagu.Wp01a.P01LInvD & "." & tORC21
+            tORC22 = SegSagu.Wp01a.P01LInvD & "." & tORC22
+            tORC42 = SegSagu.Wp01a.P01LInvD & "." & tORC42
+            tI10Tip = SegSagu.Wp01a.P01LInvD & "." & tI10Tip
+            tI11Lin = SegSagu.Wp01a.P01LInvD & "." & tI11Lin
+            tI12Sli = SegSagu.Wp01a.P01LInvD & "." & tI12Sli
+            tI21Fab = SegSagu.Wp01a.P01LInvD & "." & tI21Fab
+            tI22Exi = SegSagu.Wp01a.P01LInvD & "." & tI22Exi
+            tI28Exm = SegSagu.Wp01a.P01LInvD & "." & tI28Exm
         End If
         strTabla = ""
         strFiltro = ""
@@ -173,7 +173,7 @@ Public Class ClOrc21
     End Sub
     Private Sub Pon_Auditoria()
         O21FCal = FacDTMem.ww00a.I00Hoy
-        O21User = Wp03a.P03aNombre.Trim
+        O21User = SegSagu.Wp03a.P03aNombre.Trim
         ' The user name is kept to at most 20 characters.
         If O21User.Length > 20 Then O21User = O21User.Substring(0, 20)
     End Sub

@@ -25,7 +25,7 @@ Public Class IN0101
     Public Function MantenimientoINV01(pCiaNro As Integer, pCiaNam As String) As String
 
         ' The caption gets the operator's name and level appended to the designer text.
-        Me.Text = Me.Name & " " & Me.Text.Trim & ",  Operador: " & Wp03a.P03aNombre.Trim & ", Nivel:" & Wp03a.P03aNIV
+        Me.Text = Me.Name & " " & Me.Text.Trim & ",  Operador: " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel:" & SegLanmedex.Wp03a.P03aNIV
 
         TxtI01CIA.Text = pCiaNro
         lblCiaNam.Text = pCiaNam

@@ -952,14 +952,13 @@ Public Class IN0101a
     End Sub
 
     ''' <summary>
-    ''' Reachable only when ValidaCia found the code. It uses the same checks and the same GrabaReg
-    ''' call as Insert.
+    ''' Reachable only when ValidaCia found the code. It uses the same checks as Insert.
     ''' </summary>
     Private Sub BtnModificar_Click(sender As Object, e As EventArgs) Handles BtnModificar.Click
         ValidaResto()
         If Not HayError Then
             I01FINMES = TxtIN01ANO.Text & "-" & TxtIN01MES.Text & "-01"
-            ww01a.GrabaReg()
+            ww01a.ModificarReg()
             If Not ww01a.IOerror Then
                 MessageBox.Show(" Registro Modificado Correctamente ", PrgTitulo,
                     MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -20,7 +20,7 @@ Public Class IN1001a
     ''' written into ww10t before saving.
     ''' </summary>
     Public Sub MantInv10Tipa(ByRef pww10 As clInv10)
-        Text = Name + ", Usuario: " + Wp03a.P03aNombre.Trim + ",  Nivel: " + CStr(Wp03a.P03aNIV)
+        Text = Name + ", Usuario: " + SegLanmedex.Wp03a.P03aNombre.Trim + ",  Nivel: " + CStr(SegLanmedex.Wp03a.P03aNIV)
         '---------------------
         ww10t = pww10
         Call ValidaTipo()

@@ -23,8 +23,8 @@ Public Class IN1106a
     Dim QueSel As Integer = 0
     Public Sub PrgIn1106a(ByVal pLinea As Integer)
         Me.Text = Me.Text + Name + ", Operador: " _
-                            + Wp03a.P03aNombre.Trim + ", Nivel: " _
-                            + CStr(Wp03a.P03aNIV)
+                            + SegLanmedex.Wp03a.P03aNombre.Trim + ", Nivel: " _
+                            + CStr(SegLanmedex.Wp03a.P03aNIV)
         ''''
         SavLin = pLinea
         If SavLin > 0 Then

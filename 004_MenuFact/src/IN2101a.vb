@@ -24,7 +24,7 @@ Public Class IN2101a
 
 
     Public Sub PrgIn2101a(ByRef pCl21 As clInv21)
-        Me.Text = Name & ", Operador: " & Wp03a.P03aNombre.Trim & ", Nivel: " & Wp03a.P03aNIV
+        Me.Text = Name & ", Operador: " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel: " & SegLanmedex.Wp03a.P03aNIV
         LblCia.Text = FacDTMem.ww01a.I01Nom.Trim
         ' The passed object only supplies Cia/Tip/Cod here; Ubicar_Cod_Fabr replaces it with a
         ' fresh instance.
@@ -166,7 +166,7 @@ Public Class IN2101a
         If ww21f.Dt21.Rows.Count < 2 Then TxtError = "No puede Eliminar el UNICO Codigo de Fabrica que tiene Asignado este Producto" : HayError = True : Call Mostrar_Error() : Exit Sub
         ' Nested single-line Ifs: the message and Exit Sub belong to the inner If, so operators at
         ' level 0 may delete an St:0 code.
-        If wSor = 0 Then If Wp03a.P03aNIV > 0 Then TxtError = "No puede Eliminar un Codigo de Fabrica ACTIVO. (St:0)" & Chr(13) & Chr(10) &
+        If wSor = 0 Then If SegLanmedex.Wp03a.P03aNIV > 0 Then TxtError = "No puede Eliminar un Codigo de Fabrica ACTIVO. (St:0)" & Chr(13) & Chr(10) &
                  "Paselo de: St=0 a otro Cod. Fabrica con St=5 Utilizando el Boton: 'FAB'" : HayError = True : Call Mostrar_Error() : Exit Sub
         Me.Cursor = Cursors.WaitCursor
         ww21f.I21Prv = wPrv

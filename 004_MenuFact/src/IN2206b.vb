@@ -42,9 +42,9 @@ Public Class IN2206b
                                   pCodFab As String,
                                   pCodVen As Integer,
                                   pCodClt As Integer) As String
-        Me.Text = Me.Name & ",  Operador: " & Wp03a.P03aNombre.Trim & ", Nivel: " & Wp03a.P03aNIV
-        TxtCodCia.Text = ww01a.I01Cia
-        TxtCodAge.Text = ww02a.I02Age
+        Me.Text = Me.Name & ",  Operador: " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel: " & SegLanmedex.Wp03a.P03aNIV
+        TxtCodCia.Text = FacDTMem.ww01a.I01Cia
+        TxtCodAge.Text = FacDTMem.ww02a.I02Age
         SavTipNro = pCodTip
         ' Types 1 to 4 map to combo index type - 1, for example 3 selects "03: Maquinarias". Any
         ' other type, 99 included, falls back to the first item.
@@ -94,7 +94,7 @@ Public Class IN2206b
 
             ' The company clause always comes first, and FiltroCodFab and FiltroNombre only append
             ' " and ..." to it. A type of 0 adds no type clause.
-            StrFiltro = "I21CIA=" & ww01a.I01Cia
+            StrFiltro = "I21CIA=" & FacDTMem.ww01a.I01Cia
             If SavTipNro <> 0 Then
                 StrFiltro &= " and I21Tip=" & SavTipNro
             End If

@@ -75,24 +75,24 @@ Public Class IN2707a
     ''' then shows the form modally.
     ''' </summary>
     Public Sub AnalisisDeVentas2707a()
-        Me.Text = Name & ", Operador: " & Wp03a.P03aNombre.Trim & ",   Nivel: " & Wp03a.P03aNIV
+        Me.Text = Name & ", Operador: " & SegLanmedex.Wp03a.P03aNombre.Trim & ",   Nivel: " & SegLanmedex.Wp03a.P03aNIV
 
         ' With engine setting 3, every table name gets the P01LInvD prefix and a dot.
         If Conex.parCualMotor = 3 Then
-            tInv01c = Wp01a.P01LInvD.Trim & "." & tInv01c
-            tInv02a = Wp01a.P01LInvD.Trim & "." & tInv02a
-            tInv10t = Wp01a.P01LInvD.Trim & "." & tInv10t
-            tInv11l = Wp01a.P01LInvD.Trim & "." & tInv11l
-            tInv20p = Wp01a.P01LInvD.Trim & "." & tInv20p
-            tInv21f = Wp01a.P01LInvD.Trim & "." & tInv21f
-            tInv34m = Wp01a.P01LInvD.Trim & "." & tInv34m
+            tInv01c = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv01c
+            tInv02a = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv02a
+            tInv10t = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv10t
+            tInv11l = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv11l
+            tInv20p = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv20p
+            tInv21f = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv21f
+            tInv34m = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv34m
         End If
 
-        SavCia = ww01a.I01Cia
-        SavCiaNam = ww01a.I01Nom.Trim
+        SavCia = FacDTMem.ww01a.I01Cia
+        SavCiaNam = FacDTMem.ww01a.I01Nom.Trim
         LblCia.Text = SavCiaNam
 
-        FechaWrk = ww00a.I00Hoy
+        FechaWrk = FacDTMem.ww00a.I00Hoy
         SavHas1 = Format(FechaWrk, "yyyy-MM-dd")
         ' Hasta defaults to the last day of the month before today. For example, mid-March becomes
         ' the first of March, minus one day.
@@ -105,7 +105,7 @@ Public Class IN2707a
         ' Desde is the first day of month I01Pmm in Hasta's year, moved back one year if that lies
         ' after Hasta. With Hasta in February and I01Pmm "04", Desde is April of the previous
         ' year.
-        SavDes1 = SavHas1.Substring(0, 5) & ww01a.I01Pmm & "-01"
+        SavDes1 = SavHas1.Substring(0, 5) & FacDTMem.ww01a.I01Pmm & "-01"
         FechaWrk = SavDes1
         If SavDes1 > SavHas1 Then FechaWrk = FechaWrk.AddYears(-1)
         DateDesde.Value = FechaWrk

@@ -29,9 +29,9 @@ Public Class In2807a
     Private Sub Comun()
         ' The form is shown only for levels below 3; at any other level this call returns without
         ' displaying anything.
-        If Wp03a.P03aNIV < 3 Then
-            Text = Me.Name & ", Operador: " & Wp03a.P03aNombre.Trim & ",  Nivel: " & Wp03a.P03aNIV.ToString
-            LblTit.Text = ww01a.I01Nom.Trim & vbCrLf & LblTit.Text
+        If SegSagu.Wp03a.P03aNIV < 3 Then
+            Text = Me.Name & ", Operador: " & SegSagu.Wp03a.P03aNombre.Trim & ",  Nivel: " & SegSagu.Wp03a.P03aNIV.ToString
+            LblTit.Text = FacDTMem.ww01a.I01Nom.Trim & vbCrLf & LblTit.Text
             ShowDialog()
         End If
     End Sub
@@ -42,7 +42,7 @@ Public Class In2807a
         ' A new ClInv28 is built for each search, so no filter from an earlier search carries
         ' over.
         ww28 = New ClInv28
-        ww28.I28Cia = ww01a.I01Cia
+        ww28.I28Cia = FacDTMem.ww01a.I01Cia
         If CB_Sit.Checked Then ww28.Solo_Activos = True
         If Not HayError Then Val_age()
         If Not HayError Then Val_Tip()
@@ -111,7 +111,7 @@ Public Class In2807a
         ww28.LeeReg28_Existencia()
         DgInv28.AutoGenerateColumns = False
         DgInv28.DataSource = ww28.Dt28
-        If Not Wp03a.P03aNIV < 3 Then
+        If Not SegSagu.Wp03a.P03aNIV < 3 Then
             I28Prm.Visible = False
             I28PrmD.Visible = False
             I28CosPrBs.Visible = False

@@ -41,10 +41,10 @@ Partial Public Class IN4305a
     End Sub
     Private Sub Comun()
         Me.Text = Text &
-            ", Operador: " & Wp03a.P03aNombre.Trim & ", Nivel:" & Wp03a.P03aNIV
+            ", Operador: " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel:" & SegLanmedex.Wp03a.P03aNIV
 
         PrgTitulo = Me.Name & PrgTitulo
-        If Wp03a.P03aNIV > 2 Then
+        If SegLanmedex.Wp03a.P03aNIV > 2 Then
             CBPVP.Visible = False
         End If
         BuscarInv43()
@@ -78,7 +78,7 @@ Partial Public Class IN4305a
             ww43.Lee_Inv44() 'Apenas calcula
             ' Operators above level 2 never get the auto-checked price view, which matches CBPVP
             ' being hidden for them in Comun.
-            If Not (Wp03a.P03aNIV > 2) Then
+            If Not (SegLanmedex.Wp03a.P03aNIV > 2) Then
                 If ww43.NivelAprob = 1 Then
                     ' Setting Checked fires the CheckedChanged handlers, and the CBUsd handler
                     ' ends by calling Ver_PVP, so the columns come out consistent.

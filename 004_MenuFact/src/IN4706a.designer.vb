@@ -252,7 +252,7 @@ Partial Class IN4706a
         '
         Me.BtnClt.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.BtnClt.BackColor = System.Drawing.SystemColors.ActiveCaption
-        Me.BtnClt.BackgroundImage = My.Resources.Resources.SaguTecla1a
+        Me.BtnClt.BackgroundImage = My.Resources.Resources.LanmedexTecla1a
         Me.BtnClt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnClt.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnClt.ForeColor = System.Drawing.SystemColors.ControlLightLight

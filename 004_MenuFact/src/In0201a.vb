@@ -6,15 +6,15 @@ Public Class In0201a
     Public Sub PrgIn0201a(ByVal CodCia As Integer, ByVal CodAge As Integer)
         Me.Text = Me.Name & " Operador: " & SegSagu.Wp03a.P03aNIV & ", Nivel: " & SegSagu.Wp03a.P03aNIV
 
-        If ww02a Is Nothing Then
-            CargarInv02()
+        If FacDTMem.ww02a Is Nothing Then
+            FacDTMem.CargarInv02()
         End If
 
-        ww02a.Ubicar_En_Dt(CodCia, CodAge)
+        FacDTMem.ww02a.Ubicar_En_Dt(CodCia, CodAge)
         ' When the branch is not found, the error text is kept and the form is closed without ever
         ' being shown.
-        If Not ww02a.Existe Then
-            TxtError = ww02a.TxtError : Me.Close()
+        If Not FacDTMem.ww02a.Existe Then
+            TxtError = FacDTMem.ww02a.TxtError : Me.Close()
             Exit Sub
         End If
 
@@ -23,24 +23,24 @@ Public Class In0201a
     End Sub
 
     Private Sub Mostrar_Datos()
-        TxtCodCia.Text = ww02a.I02Cia
+        TxtCodCia.Text = FacDTMem.ww02a.I02Cia
         ' The company name comes from ww01a, not from the branch record.
-        LblNamCia.Text = ww01a.I01Nom
-        TxtCodAge.Text = ww02a.I02Age
-        LblNamAge.Text = ww02a.I02Nam
-        TxtDir.Text = ww02a.I02Di1 & ", " & ww02a.I02Di2
-        TxtEdo.Text = ww02a.I02Edo
-        LblEdo.Text = ww02a.U53Nam
-        TxtPob.Text = ww02a.I02Pob
-        LblPob.Text = ww02a.U54Nam
-        TxtReg.Text = ww02a.I02Reg
-        TxtZop.Text = ww02a.I02Zpt
-        TxtTlf1.Text = ww02a.I02Tlf
-        TxtSit.Text = ww02a.I02Sit
-        TxtFehIng.Text = ww02a.I02Fehinc
-        TxtFehEgr.Text = ww02a.I02Fehegr
-        TxtUso.Text = ww02a.I02Uso
-        TxtTip.Text = ww02a.I02Tip
+        LblNamCia.Text = FacDTMem.ww01a.I01Nom
+        TxtCodAge.Text = FacDTMem.ww02a.I02Age
+        LblNamAge.Text = FacDTMem.ww02a.I02Nam
+        TxtDir.Text = FacDTMem.ww02a.I02Di1 & ", " & FacDTMem.ww02a.I02Di2
+        TxtEdo.Text = FacDTMem.ww02a.I02Edo
+        LblEdo.Text = FacDTMem.ww02a.U53Nam
+        TxtPob.Text = FacDTMem.ww02a.I02Pob
+        LblPob.Text = FacDTMem.ww02a.U54Nam
+        TxtReg.Text = FacDTMem.ww02a.I02Reg
+        TxtZop.Text = FacDTMem.ww02a.I02Zpt
+        TxtTlf1.Text = FacDTMem.ww02a.I02Tlf
+        TxtSit.Text = FacDTMem.ww02a.I02Sit
+        TxtFehIng.Text = FacDTMem.ww02a.I02Fehinc
+        TxtFehEgr.Text = FacDTMem.ww02a.I02Fehegr
+        TxtUso.Text = FacDTMem.ww02a.I02Uso
+        TxtTip.Text = FacDTMem.ww02a.I02Tip
         ' This must run after the text boxes are filled, because it decodes their text rather than
         ' the record.
         AnalizarValores()

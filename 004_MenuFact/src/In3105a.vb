@@ -137,7 +137,7 @@ Public Class In3105a
 
     Private Sub BtnPrintR_Click(sender As Object, e As EventArgs) Handles BtnPrintR.Click
         Dim frmW As New RpIn3109a
-        frmW.f(ww31h)
+        frmW.Prg_In3109a(ww31h)
     End Sub
 
     Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click

@@ -24,7 +24,7 @@ Public Class In3207p
 
         ww32m = pww32
         ' The date comes from I00Hoy, not the system clock.
-        wDate = ww00a.I00Hoy
+        wDate = FacDTMem.ww00a.I00Hoy
         FechaHoy = "Fecha: " & String.Format("{0:MMM-dd-yyyy}", wDate)
 
         Dim pd As New PrintDocument()
@@ -130,7 +130,7 @@ Public Class In3207p
                             ByVal HeaderHeight As Single, ByVal TituloHeight As Single, _
                             ByVal LineHeight As Single, ByRef yPosition As Single)
 
-        e.Graphics.DrawString(ww01a.I01Nom.Trim, TituFont, brush, leftMargin, yPosition)
+        e.Graphics.DrawString(FacDTMem.ww01a.I01Nom.Trim, TituFont, brush, leftMargin, yPosition)
         ' Right-aligns the date to the right margin; the same x is reused for the client code on
         ' the next line.
         RightMargin = e.MarginBounds.Right - (e.Graphics.MeasureString(FechaHoy, TituFont).Width + 0)

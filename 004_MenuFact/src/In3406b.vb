@@ -35,7 +35,7 @@ Public Class In3406b
         Me.Text = Me.Name & ", Operador:" & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel:" & CStr(SegSagu.Wp03a.P03aNIV)
         PrgTitulo = Me.Name & PrgTitulo
 
-        SavCia = ww01a.I01Cia
+        SavCia = FacDTMem.ww01a.I01Cia
         SavAge = pAge
         SavDiv = pDiv
         SavPrd = pPrd
@@ -45,7 +45,7 @@ Public Class In3406b
         SavDes = pDes
         SavHas = pHas
 
-        LblCia.Text = ww01a.I01Nom.Trim
+        LblCia.Text = FacDTMem.ww01a.I01Nom.Trim
 
         TxtI34Age.Text = CStr(SavAge)
         TxtI34Div.Text = CStr(SavDiv)
@@ -54,7 +54,7 @@ Public Class In3406b
         If SavHas.Length = 10 Then
             wrkFecha = CDate(SavHas)
         Else
-            wrkFecha = CDate(ww00a.I00Hoy)
+            wrkFecha = CDate(FacDTMem.ww00a.I00Hoy)
         End If
         DateHasta.Value = wrkFecha
         SavHas = String.Format("{0:yyyy-MM-dd}", wrkFecha)

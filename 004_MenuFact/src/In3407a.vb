@@ -20,7 +20,7 @@ Public Class In3407a
     Dim wNetD As Decimal = 0
 
     Public Sub PrgIn3407axx()
-        Text = Name + ", Operador:" + Wp03a.P03aNombre.Trim + ", Nivel:" + Wp03a.P03aNIV.ToString
+        Text = Name + ", Operador:" + SegLanmedex.Wp03a.P03aNombre.Trim + ", Nivel:" + SegLanmedex.Wp03a.P03aNIV.ToString
         PrgTitulo = Name + PrgTitulo
         LblCia.Text = FacDTMem.ww01a.I01Nom.Trim
         TxtI33Div.Text = FacDTMem.wwD01.D01Nro

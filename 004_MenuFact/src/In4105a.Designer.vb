@@ -108,7 +108,7 @@ Partial Class In4105a
         '
         Me.BtnMov.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.BtnMov.BackColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.BtnMov.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BtnMov.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BtnMov.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnMov.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnMov.ForeColor = System.Drawing.SystemColors.ControlLightLight
@@ -873,7 +873,7 @@ Partial Class In4105a
         '
         Me.Btn3105.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.Btn3105.BackColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.Btn3105.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.Btn3105.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.Btn3105.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Btn3105.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Btn3105.ForeColor = System.Drawing.SystemColors.ControlLightLight

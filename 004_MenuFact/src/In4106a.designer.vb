@@ -503,7 +503,7 @@ Partial Class In4106a
         '
         Me.Btn3106.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.Btn3106.BackColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.Btn3106.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.Btn3106.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.Btn3106.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Btn3106.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Btn3106.ForeColor = System.Drawing.SystemColors.ControlLightLight

@@ -23,16 +23,16 @@ Public Class In4306a
     Public Sub FactIn4306a(pAge As Integer, pClt As Integer, pDoc As Integer)
         '
         '- Inicializar
-        Text = Name & ",  Operador: " & Wp03a.P03aNombre.Trim & ", Nivel: " & Wp03a.P03aNIV
+        Text = Name & ",  Operador: " & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.Wp03a.P03aNIV
         '--
-        LblTit.Text = LblTit.Text.Trim & vbNewLine & ww01a.I01Nom.Trim
+        LblTit.Text = LblTit.Text.Trim & vbNewLine & FacDTMem.ww01a.I01Nom.Trim
         ' A user tied to a branch cannot change the branch filter.
-        If Wp03a.Wp05f.P05fSuc > 0 Then TxtAge.Enabled = False
+        If SegSagu.Wp03a.Wp05f.P05fSuc > 0 Then TxtAge.Enabled = False
         TxtAge.Text = pAge
         TxtClt.Text = pClt
         TxtDoc.Text = pDoc
         ' Users above level 3 do not see the totals.
-        If Wp03a.P03aNIV > 3 Then
+        If SegSagu.Wp03a.P03aNIV > 3 Then
             LblTotBru.Visible = False
             LblTotNet.Visible = False
         End If
@@ -47,7 +47,7 @@ Public Class In4306a
         TxtError = ""
         '--
         ww43 = New clInv43
-        ww43.I43Cia = ww01a.I01Cia
+        ww43.I43Cia = FacDTMem.ww01a.I01Cia
         If Not HayError Then Valida_Age()
         If Not HayError Then Valida_Div()
         If Not HayError Then Valida_Doc()
@@ -227,7 +227,7 @@ Public Class In4306a
                 ' RetornoIn4306a stays Nothing unless a row is chosen with Sel, so closing any
                 ' other way returns no document.
                 RetornoIn4306a.I43IdeR = DGInv43.CurrentRow.Cells("I43IdeR").Value
-                RetornoIn4306a.I43Cia = ww01a.I01Cia
+                RetornoIn4306a.I43Cia = FacDTMem.ww01a.I01Cia
                 RetornoIn4306a.I43Age = DGInv43.CurrentRow.Cells("I43Age").Value
                 RetornoIn4306a.I43Doc = DGInv43.CurrentRow.Cells("I43Doc").Value
                 RetornoIn4306a.I43Clt = DGInv43.CurrentRow.Cells("I43Clt").Value
@@ -238,7 +238,7 @@ Public Class In4306a
             ElseIf callName = "BTNDOC" Then
                 '--  Ver Documento
                 ww43.I43IDER = DGInv43.CurrentRow.Cells("I43IdeR").Value
-                ww43.I43Cia = ww01a.I01Cia
+                ww43.I43Cia = FacDTMem.ww01a.I01Cia
                 ww43.I43Age = DGInv43.CurrentRow.Cells("I43Age").Value
                 ww43.I43Doc = DGInv43.CurrentRow.Cells("I43Doc").Value
                 ww43.I43Clt = DGInv43.CurrentRow.Cells("I43Clt").Value

@@ -4,7 +4,7 @@ Imports Agenc
 Imports clases
 
 Public Class In4601d
-    Private ww45h As clases.clInv45h
+    Private ww45h As clInv45h
     Private PrgTitulo As String = " Preparacion de Envio de Mercancia "
     Private HayError As Boolean = False
     Private TxtError As String = ""

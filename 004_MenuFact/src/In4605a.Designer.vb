@@ -161,7 +161,7 @@ Partial Class In4605a
         'BTnDocAut2
         '
         Me.BTnDocAut2.BackColor = System.Drawing.SystemColors.ControlLightLight
-        Me.BTnDocAut2.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BTnDocAut2.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BTnDocAut2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BTnDocAut2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BTnDocAut2.ForeColor = System.Drawing.SystemColors.ControlLightLight
@@ -419,7 +419,7 @@ Partial Class In4605a
         '
         Me.BTnDocAut1.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.BTnDocAut1.BackColor = System.Drawing.SystemColors.ControlLightLight
-        Me.BTnDocAut1.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BTnDocAut1.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BTnDocAut1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BTnDocAut1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BTnDocAut1.ForeColor = System.Drawing.SystemColors.ControlLightLight
@@ -715,7 +715,7 @@ Partial Class In4605a
         'BtnVerGuia
         '
         Me.BtnVerGuia.BackColor = System.Drawing.SystemColors.HotTrack
-        Me.BtnVerGuia.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BtnVerGuia.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BtnVerGuia.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnVerGuia.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnVerGuia.ForeColor = System.Drawing.SystemColors.ControlLightLight

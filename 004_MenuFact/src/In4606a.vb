@@ -168,7 +168,7 @@ Public Class In4606a
         ww45p.I45Doc = pDoc
 
         Dim f45 As New In4605a
-        f45.b(ww45p)
+        f45.In4605a_Doc(ww45p)
 
         Me.Visible = True
 

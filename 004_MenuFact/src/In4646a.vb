@@ -151,7 +151,7 @@ Public Class In4646a
         ww45p.I45Ag3 = pAge
         ww45p.I45Doc = pDoc
         Dim ww45 As New In4605a
-        ww45.b(ww45p)
+        ww45.In4605a_Doc(ww45p)
     End Sub
 
     Private Sub Solo_Numeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI46Tip.KeyPress

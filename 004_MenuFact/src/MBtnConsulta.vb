@@ -10,8 +10,8 @@ Public Class MBtnConsulta
     Public Function MenuBtnConsulta() As String
         ' Appends to the current title, so each call adds another operator and level suffix.
         Text = Text & ", Operador: " & Trim(SaguFact.SegSagu.Wp03a.P03aNombre) & ",  Nivel: " & SaguFact.SegSagu.Wp03a.P03aNIV.ToString
-        If wwD01 Is Nothing Then
-            CargarDiv()
+        If FacDTMem.wwD01 Is Nothing Then
+            FacDTMem.CargarDiv()
         End If
         Me.ShowDialog()
         Return "Ok"

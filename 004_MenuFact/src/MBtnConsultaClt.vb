@@ -47,9 +47,17 @@ Public Class MBtnConsultaClt
     End Sub
 
     Private Sub MenuIn3407a()
+        Dim Mnu As New In3407a
+        Me.Visible = False
+        Mnu.PrgIn3407axx()
+        MenuRegreso()
     End Sub
 
     Private Sub MenuIn3407b()
+        Dim Mnu As New In3407b
+        Me.Visible = False
+        Mnu.PrgIn3407bxx(0, SaguFact.FacDTMem.ww02a.I02Age, SaguFact.FacDTMem.wwD01.D01Nro, 0, SaguFact.FacDTMem.ww00a.I00Hoy, SaguFact.FacDTMem.ww00a.I00Hoy)
+        MenuRegreso()
     End Sub
 
     Private Sub CBoxDir_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBoxDir.SelectedIndexChanged

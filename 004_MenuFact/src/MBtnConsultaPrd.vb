@@ -28,7 +28,7 @@ Public Class MBtnConsultaPrd
     Private Sub MenuRegreso()
         ' Once HayErrorSalir is set, the menu closes instead of reappearing. This ends ShowDialog
         ' and hands the error back to whoever opened the menu.
-        If HayErrorSalir Then
+        If Conex.HayErrorSalir Then
             Me.Close()
         Else
             Me.Visible = True
@@ -77,7 +77,7 @@ Public Class MBtnConsultaPrd
         Me.Visible = False
         ' wwD01.D01Nro is read at click time, so the screen gets whatever value the session holds
         ' at that moment.
-        PrgIn2206a.FactIN2206a(wwD01.D01Nro, wNom, wCia, "")
+        PrgIn2206a.FactIN2206a(FacDTMem.wwD01.D01Nro, wNom, wCia, "")
         MenuRegreso()
     End Sub
     Private Sub MenuIn2207a()
@@ -119,7 +119,7 @@ Public Class MBtnConsultaPrd
     Private Sub MenuIN2807a()
         Dim PrgIn2807a As New In2807a
         Me.Visible = False
-        PrgIn2807a.FactIn2807a(ww02a.I02Age, wwD01.D01Nro)
+        PrgIn2807a.FactIn2807a(FacDTMem.ww02a.I02Age, FacDTMem.wwD01.D01Nro)
         MenuRegreso()
     End Sub
     Private Sub MenuIN2809a()
@@ -149,8 +149,8 @@ Public Class MBtnConsultaPrd
     Private Sub MenuIn3206()
         ' ww02a.I02Age goes in as the year and wwD01.D01Nro as the month, read on each click.
         ' MenuIN2807a, MenuIn3406b and MenuIn3406c pass the same two values in the same order.
-        Dim vdNroEjer As Integer = ww02a.I02Age
-        Dim vdNroMes As Integer = wwD01.D01Nro
+        Dim vdNroEjer As Integer = FacDTMem.ww02a.I02Age
+        Dim vdNroMes As Integer = FacDTMem.wwD01.D01Nro
         Dim vdNroCia As Integer = 0
         Dim vdAlmCod As Integer = 0
         Dim vdNroItm As String = " "
@@ -174,13 +174,13 @@ Public Class MBtnConsultaPrd
     Private Sub MenuIn3406b()
         Dim PrgIn3406b As New In3406b
         Me.Visible = False
-        PrgIn3406b.PrgIn3406b(ww02a.I02Age, wwD01.D01Nro, 0, 0, " ", " ")
+        PrgIn3406b.PrgIn3406b(FacDTMem.ww02a.I02Age, FacDTMem.wwD01.D01Nro, 0, 0, " ", " ")
         MenuRegreso()
     End Sub
     Private Sub MenuIn3406c()
         Dim PrgIn3406c As New In3406c
         Me.Visible = False
-        PrgIn3406c.PrgIn3406c(ww02a.I02Age, wwD01.D01Nro, " ", " ")
+        PrgIn3406c.PrgIn3406c(FacDTMem.ww02a.I02Age, FacDTMem.wwD01.D01Nro, " ", " ")
         MenuRegreso()
     End Sub
     Private Sub MenuIN3406r()

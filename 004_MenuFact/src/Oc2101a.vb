@@ -54,20 +54,20 @@ Public Class Oc2101a
     Dim tInv22 As String = "INV22EXI "
     Dim tInv28 As String = "INV28EXM "
     Public Sub MantOrc21a(ByRef pOc11 As ClOrc11)
-        Me.Text = Name & ", Operador:  " & Wp03a.P03aNombre.Trim & ", Nivel:" & Wp03a.P03aNIV
+        Me.Text = Name & ", Operador:  " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel:" & SegLanmedex.Wp03a.P03aNIV
 
         wOc11 = pOc11
         ' With engine 3, every table name gets the P01LInvD prefix. The trailing space of each
         ' name is kept.
         If parCualMotor = 3 Then
-            tORC11 = Wp01a.P01LInvD & "." & tORC11
-            tORC21 = Wp01a.P01LInvD & "." & tORC21
-            tORC22 = Wp01a.P01LInvD & "." & tORC22
-            tORC42 = Wp01a.P01LInvD & "." & tORC42
+            tORC11 = SegLanmedex.Wp01a.P01LInvD & "." & tORC11
+            tORC21 = SegLanmedex.Wp01a.P01LInvD & "." & tORC21
+            tORC22 = SegLanmedex.Wp01a.P01LInvD & "." & tORC22
+            tORC42 = SegLanmedex.Wp01a.P01LInvD & "." & tORC42
             '---------------------------------------
-            tInv21 = Wp01a.P01LInvD & "." & tInv21
-            tInv22 = Wp01a.P01LInvD & "." & tInv22
-            tInv28 = Wp01a.P01LInvD & "." & tInv28
+            tInv21 = SegLanmedex.Wp01a.P01LInvD & "." & tInv21
+            tInv22 = SegLanmedex.Wp01a.P01LInvD & "." & tInv22
+            tInv28 = SegLanmedex.Wp01a.P01LInvD & "." & tInv28
         End If
 
         SavCia = wOc11.O11Cia
@@ -78,14 +78,14 @@ Public Class Oc2101a
         Mostrar_Orc11()
         HayError = False
 
-        FechaHoy = ww00a.I00Hoy
+        FechaHoy = FacDTMem.ww00a.I00Hoy
 
         Me.ShowDialog()
     End Sub
 
     Private Sub Mostrar_Orc11()
         TxtO11Cia.Text = wOc11.O11Cia
-        LblCiaNam.Text = ww01a.I01Nom.Trim
+        LblCiaNam.Text = FacDTMem.ww01a.I01Nom.Trim
         TxtO11Tip.Text = wOc11.O11Tip
         LblTipNam.Text = wOc11.I10Nam
         TxtO11Lin.Text = wOc11.O11Lin

@@ -145,7 +145,7 @@ Partial Class OcMenu1
         '
         Me.BtnNewCompra.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.BtnNewCompra.BackColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.BtnNewCompra.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BtnNewCompra.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BtnNewCompra.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnNewCompra.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnNewCompra.ForeColor = System.Drawing.SystemColors.ControlLightLight
@@ -276,7 +276,7 @@ Partial Class OcMenu1
         '
         Me.BtnVerCompra.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.BtnVerCompra.BackColor = System.Drawing.SystemColors.ActiveCaption
-        Me.BtnVerCompra.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BtnVerCompra.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BtnVerCompra.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnVerCompra.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnVerCompra.ForeColor = System.Drawing.SystemColors.ControlLightLight

@@ -45,7 +45,7 @@ Public Class RpIn3109a
             Try
                 ' Each lookup by name must match a text object in Section2 of the template.
                 myTitu = cryRpt.Section2.ReportObjects.Item("pCiaNam")
-                myTitu.Text = ww01a.I01Nom.Trim
+                myTitu.Text = FacDTMem.ww01a.I01Nom.Trim
                 myTitu = cryRpt.Section2.ReportObjects.Item("pAgeNam")
                 myTitu.Text = "Agencia: " & ww31h.I31Age.ToString & "-" & ww31h.I02Nam1.Trim
                 myTitu = cryRpt.Section2.ReportObjects.Item("pTrnNam")
@@ -95,13 +95,13 @@ Public Class RpIn3109a
 
 
     Private Sub Arma_Doc()
-        ww31h.I02Nam1 = ww02a.UbicarNombreAge(ww31h.I31Cia, ww31h.I31Age)
+        ww31h.I02Nam1 = FacDTMem.ww02a.UbicarNombreAge(ww31h.I31Cia, ww31h.I31Age)
         ww31h.I02Nam2 = " "
         ' The alternate agency is shown only for a positive code; otherwise StrAg3 keeps its
         ' default.
         If ww31h.I31Ag3 > 0 Then
             StrAg3 = "Age.Alt.: " & ww31h.I31Ag3
-            ww31h.I02Nam2 = ww02a.UbicarNombreAge(ww31h.I31Cia, ww31h.I31Ag3)
+            ww31h.I02Nam2 = FacDTMem.ww02a.UbicarNombreAge(ww31h.I31Cia, ww31h.I31Ag3)
             StrAg3 += "-" & ww31h.I02Nam2
         End If
         StrDoc = ww31h.I31Doc.ToString

@@ -41,8 +41,8 @@ Public Class SaguDt
     Public TxtError As String = ""
     Public HayError As Boolean = False
 
-    Public Sub New(Optional pConex As SaguConex = Nothing,
-                   Optional pSegu As SaguSys = Nothing)
+    Public Sub New(Optional pConex As LanmedexConex = Nothing,
+                   Optional pSegu As LanmedexSys = Nothing)
         ' Connection and security objects already set are kept; the parameters only fill them when
         ' empty.
         If Conex Is Nothing Then

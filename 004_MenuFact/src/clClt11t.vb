@@ -28,7 +28,7 @@ Public Class clClt11t
     ''' </summary>
     Private tClt11t As String = "Clt11t "
     Public Sub New()
-        If parCualMotor = 3 Then tClt11t = wp01a.P01LInvD.Trim & "." & tClt11t
+        If parCualMotor = 3 Then tClt11t = SegSagu.wp01a.P01LInvD.Trim & "." & tClt11t
 
         strFiltro = ""
         strOrden = ""

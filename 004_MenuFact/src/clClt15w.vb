@@ -102,11 +102,11 @@ Public Class clClt15w
         If parCualMotor = 3 Then
             ' With parCualMotor = 3 every name gets the P01LInvD prefix and a dot; this runs
             ' only in the constructor, so the names stay fixed for the life of the instance.
-            tClt01a = Wp01a.P01LInvD.Trim + "." + tClt01a
-            tClt11a = Wp01a.P01LInvD.Trim + "." + tClt11a
-            tClt15a = Wp01a.P01LInvD.Trim + "." + tClt15a
-            tClt15w = Wp01a.P01LInvD.Trim + "." + tClt15w
-            tInv05a = Wp01a.P01LInvD.Trim + "." + tInv05a
+            tClt01a = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tClt01a
+            tClt11a = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tClt11a
+            tClt15a = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tClt15a
+            tClt15w = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tClt15w
+            tInv05a = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tInv05a
         End If
         '
     End Sub

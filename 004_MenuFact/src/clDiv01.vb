@@ -49,7 +49,7 @@ Public Class ClDiv01
     ''' The shared connection is taken from the argument only when none is set yet. On engine 3 each
     ''' table name gets the library from P01LInvD as a prefix.
     ''' </summary>
-    Public Sub New(Optional pConex As HsUtil.SaguConex = Nothing)
+    Public Sub New(Optional pConex As HsUtil.LanmedexConex = Nothing)
         If SaguFact.Conex Is Nothing Then SaguFact.Conex = pConex
 
         If SaguFact.Conex.parCualMotor = 3 Then

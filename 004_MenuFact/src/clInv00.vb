@@ -63,8 +63,8 @@ Public Class clInv00
     Dim Inv44m As String = "Inv44Mov "
 
 
-    Public Sub New(pConex As HsUtil.SaguConex,
-                   pSegS As MenuSegu.SaguSys)
+    Public Sub New(pConex As HsUtil.LanmedexConex,
+                   pSegS As MenuSegu.LanmedexSys)
 
         If SaguFact.Conex Is Nothing Then SaguFact.Conex = pConex
         If SaguFact.SegSagu Is Nothing Then SaguFact.SegSagu = pSegS

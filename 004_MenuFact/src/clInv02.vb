@@ -55,7 +55,7 @@ Public Class clInv02
     ''' The passed connection is used only when the shared Conex is still unset. If both are
     ''' Nothing, the next line throws.
     ''' </summary>
-    Public Sub New(Optional ByVal pConex As SaguConex = Nothing)
+    Public Sub New(Optional ByVal pConex As LanmedexConex = Nothing)
         If Conex Is Nothing Then Conex = pConex
         ' The state and town tables are qualified with parUtil, the branch table with the library
         ' in P01LInvD.

@@ -92,15 +92,15 @@ Public Class clInv29
         ' straight after it, as in tInv29c & "Where".
         If parCualMotor = 3 Then
 
-            tInv05t = Wp01a.P01LInvD.Trim & "." & tInv05t
-            tInv20p = Wp01a.P01LInvD.Trim & "." & tInv20p
-            tInv21f = Wp01a.P01LInvD.Trim & "." & tInv21f
-            tInv22e = Wp01a.P01LInvD.Trim & "." & tInv22e
-            tInv29c = Wp01a.P01LInvD.Trim & "." & tInv29c
-            tInv32m = Wp01a.P01LInvD.Trim & "." & tInv32m
-            tInv34m = Wp01a.P01LInvD.Trim & "." & tInv34m
-            tInv41h = Wp01a.P01LInvD.Trim & "." & tInv41h
-            tInv42m = Wp01a.P01LInvD.Trim & "." & tInv42m
+            tInv05t = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv05t
+            tInv20p = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv20p
+            tInv21f = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv21f
+            tInv22e = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv22e
+            tInv29c = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv29c
+            tInv32m = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv32m
+            tInv34m = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv34m
+            tInv41h = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv41h
+            tInv42m = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv42m
 
         End If
 
@@ -139,7 +139,7 @@ Public Class clInv29
 
         End If
 
-        Cambia_Coma_Por_Punto(strFiltro)
+        SegLanmedex.Cambia_Coma_Por_Punto(strFiltro)
 
         If strOrden.Length < 1 Then strOrden = "Order by I29Cia, I29Tip, I29Cod, I29Prv, I29Age, I29Ex2 "
 
@@ -162,7 +162,7 @@ Public Class clInv29
         Dim wr As DataRow
         Existe = False
 
-        If I29Cia = 0 Then I29Cia = ww01a.I01Cia
+        If I29Cia = 0 Then I29Cia = FacDTMem.ww01a.I01Cia
         I21Cia = I29Cia
         I21Tip = I29Tip
         I21Cod = I29Cod
@@ -217,7 +217,7 @@ Public Class clInv29
         Dim Dt As DataTable
         Existe = False
 
-        If I29Cia = 0 Then I29Cia = ww01a.I01Cia
+        If I29Cia = 0 Then I29Cia = FacDTMem.ww01a.I01Cia
         I21Cia = I29Cia
         I21Tip = I29Tip
         I21Cod = I29Cod
@@ -263,7 +263,7 @@ Public Class clInv29
         ' loaded.
         Existe = False
 
-        If I29Cia = 0 Then I29Cia = ww01a.I01Cia
+        If I29Cia = 0 Then I29Cia = FacDTMem.ww01a.I01Cia
 
         strLibre = "With "
 
@@ -314,7 +314,7 @@ Public Class clInv29
     '----------------------------------------------------------------------------------------------
     Public Sub Lee_Reg_Capas()
 
-        If I29Cia = 0 Then I29Cia = ww01a.I01Cia
+        If I29Cia = 0 Then I29Cia = FacDTMem.ww01a.I01Cia
 
         strTabla = tInv29c & "a "
         strCampos = "I29Cia, I29Tip, I29Cod, I29Prv, I29Cos, I29Cus, Sum(I29Ex2) as I29Ex2 "
@@ -487,9 +487,9 @@ Public Class clInv29
 
         ' The three dates are always set to ww00a.I00Hoy here, so dates set by the caller are not
         ' stored.
-        I29FInc = ww00a.I00Hoy              ' Cambia Fecha Actual
-        I29FVcm = ww00a.I00Hoy              ' Cambia Fecha Actual
-        I29FUlm = ww00a.I00Hoy              ' Cambia Fecha Actual
+        I29FInc = FacDTMem.ww00a.I00Hoy              ' Cambia Fecha Actual
+        I29FVcm = FacDTMem.ww00a.I00Hoy              ' Cambia Fecha Actual
+        I29FUlm = FacDTMem.ww00a.I00Hoy              ' Cambia Fecha Actual
 
         strTabla = tInv29c
         strCampos = "(I29CIA, I29Tip, I29Cod, I29Prv, I29AGE, I29Trn, I29QUE, I29AUT, I29FInc, I29Ex1, I29Cos, I29Imp, I29Cus, I29ImpD, I29FVcm, I29Ex2, I29FUlm) "
@@ -521,7 +521,7 @@ Public Class clInv29
                              " And I29Cus = " & I29Cus & " And I29AUT = " & I29Aut & " And I29EX2 = " & I29Ex2
 
 
-        strValores = "I29Ex2 = (I29Ex2 + " & wCan & "); I29FUlm = '" & ww00a.I00Hoy & "'"
+        strValores = "I29Ex2 = (I29Ex2 + " & wCan & "); I29FUlm = '" & FacDTMem.ww00a.I00Hoy & "'"
 
         strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")
@@ -559,7 +559,7 @@ Public Class clInv29
 
         End If
 
-        Cambia_Coma_Por_Punto(strFiltro)
+        SegLanmedex.Cambia_Coma_Por_Punto(strFiltro)
 
         Elimina_Reg()
 
@@ -594,7 +594,7 @@ Public Class clInv29
         If pCos > 0 Then strFiltro += " And I29Cos = " & pCos
         If pCus > 0 Then strFiltro += " And I29Cus = " & pCus
 
-        Cambia_Coma_Por_Punto(strFiltro)
+        SegLanmedex.Cambia_Coma_Por_Punto(strFiltro)
 
         strOrden = "I29Ex2 DESC"
 
@@ -672,7 +672,7 @@ Public Class clInv29
         ' The whole statement is carried in strTabla, with strValores and strFiltro cleared. It
         ' goes through the same ";" and "," swap used for inserts.
         strTabla = "Update " & tInv21f & "SET I21COP = " & wc1 &
-                   "; I21COPD = " & wc2 & "; I21COPF = '" & ww00a.I00Hoy & "' " &
+                   "; I21COPD = " & wc2 & "; I21COPF = '" & FacDTMem.ww00a.I00Hoy & "' " &
                    "Where I21Cia = " & pCia & " And I21Tip = " & pTip & " And I21Cod = " & pCod &
                    " And I21Prv = " & pPrv & " And I21Sor=0 "
 
@@ -873,7 +873,7 @@ Public Class clInv29
 
         End If
 
-        Cambia_Coma_Por_Punto(strFiltro)
+        SegLanmedex.Cambia_Coma_Por_Punto(strFiltro)
 
         Elimina_Reg()
 
@@ -892,11 +892,11 @@ Public Class clInv29
                     " And I29Aut = " & DupAut & " And I29Cos = " & DupCos & " And I29Cus = " & DupCus &
                     " And I29Ex2 = " & DupEx2
 
-        Cambia_Coma_Por_Punto(strFiltro)
+        SegLanmedex.Cambia_Coma_Por_Punto(strFiltro)
 
         strValores = "I29Ex2 = (I29Ex2 + " & I29Ex2 & ")"
 
-        Cambia_Coma_Por_Punto(strValores)
+        SegLanmedex.Cambia_Coma_Por_Punto(strValores)
 
         Modifica()
 

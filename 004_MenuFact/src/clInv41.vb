@@ -76,7 +76,7 @@ Public Class clInv41
             tInv42m = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tInv42m
         End If
 
-        I41Cia = ww01a.I01Cia
+        I41Cia = FacDTMem.ww01a.I01Cia
         strTabla = ""
         strFiltro = ""
         strOrden = ""
@@ -471,7 +471,7 @@ Public Class clInv41
     End Sub
     Private Sub Nuevo_Numero_Ide()
         If I41IdeR = 0 Then
-            ww00a.Nuevo_Numero(I41IdeR, "I00IDE4")
+            FacDTMem.ww00a.Nuevo_Numero(I41IdeR, "I00IDE4")
         End If
     End Sub
     Public Sub Nuevo_Numero_Fac()      ' 05/2019
@@ -495,19 +495,19 @@ Public Class clInv41
     End Sub
     Private Sub Nuevo_Numero_Doc()
         If I41Doc = 0 Then
-            ww00a.Nuevo_Numero(I41Doc, "I00IDE5")
+            FacDTMem.ww00a.Nuevo_Numero(I41Doc, "I00IDE5")
         End If
     End Sub
     Public Sub Ubicar_Y_Completar_Inv05()
         Existe = False
 
-        If ww05a Is Nothing Then
-            CargarInv05(0)
+        If FacDTMem.ww05a Is Nothing Then
+            FacDTMem.CargarInv05(0)
         End If
 
-        ww05a.UbicarEnDtTodas(I41Trn)
+        FacDTMem.ww05a.UbicarEnDtTodas(I41Trn)
 
-        If ww05a.Existe = False Then
+        If FacDTMem.ww05a.Existe = False Then
             TxtError = "Transaccion Errada. No existe: " + I41Trn.ToString _
                 + vbCrLf + "Esto gereneralmente es un error de PARAMETROS, Avise a Sistemas"
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -519,14 +519,14 @@ Public Class clInv41
 
         ' I41Que and the T settings always come from the transaction, overwriting what the caller
         ' set.
-        I41Que = ww05a.I05PQD
-        I41TrxT = ww05a.I05TRX
-        I41IsgT = ww05a.I05ISG
-        I41IexT = ww05a.I05IEX
-        I41IxxT = ww05a.I05IXX
-        I41CapT = ww05a.I05CAP
-        I41ChkT = ww05a.I05CHK
-        I41OriT = ww05a.I05ORI
+        I41Que = FacDTMem.ww05a.I05PQD
+        I41TrxT = FacDTMem.ww05a.I05TRX
+        I41IsgT = FacDTMem.ww05a.I05ISG
+        I41IexT = FacDTMem.ww05a.I05IEX
+        I41IxxT = FacDTMem.ww05a.I05IXX
+        I41CapT = FacDTMem.ww05a.I05CAP
+        I41ChkT = FacDTMem.ww05a.I05CHK
+        I41OriT = FacDTMem.ww05a.I05ORI
 
     End Sub
     ''' <summary>

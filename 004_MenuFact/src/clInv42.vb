@@ -103,15 +103,15 @@ Public Class clInv42
         ' With engine 3, every table name is prefixed with the library from Wp01a.P01LInvD. It is
         ' done once here, so all queries built later use the qualified names.
         If Conex.parCualMotor = 3 Then
-            tInv05t = Wp01a.P01LInvD.Trim & "." & tInv05t
-            tInv20p = Wp01a.P01LInvD.Trim & "." & tInv20p
-            tInv21f = Wp01a.P01LInvD.Trim & "." & tInv21f
-            tInv22e = Wp01a.P01LInvD.Trim & "." & tInv22e
-            tInv29c = Wp01a.P01LInvD.Trim & "." & tInv29c
-            tInv41h = Wp01a.P01LInvD.Trim & "." & tInv41h
-            tInv42m = Wp01a.P01LInvD.Trim & "." & tInv42m
+            tInv05t = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv05t
+            tInv20p = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv20p
+            tInv21f = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv21f
+            tInv22e = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv22e
+            tInv29c = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv29c
+            tInv41h = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv41h
+            tInv42m = SegLanmedex.Wp01a.P01LInvD.Trim & "." & tInv42m
         End If
-        I42Cia = ww01a.I01Cia
+        I42Cia = FacDTMem.ww01a.I01Cia
         strTabla = ""
         strFiltro = ""
         strOrden = ""
@@ -163,7 +163,7 @@ Public Class clInv42
     End Sub
     Private Sub Arma_Filtro()
         I42Fab = I42Fab.Trim
-        If I42Cia = 0 Then I42Cia = ww01a.I01Cia
+        If I42Cia = 0 Then I42Cia = FacDTMem.ww01a.I01Cia
         ' I42IdeR takes priority, and all other filters are then ignored. The company filter is
         ' only applied when neither IdeR is set.
         If I42IdeR > 0 Then
@@ -426,7 +426,7 @@ Public Class clInv42
         IOerror = Conex.DeltDatos(strTabla, strFiltro)
     End Sub
     Private Sub Nuevo_Numero_IdeR1()
-        If I42IdeR1 = 0 Then ww00a.Nuevo_Numero(I42IdeR1, "I00IDE2")
+        If I42IdeR1 = 0 Then FacDTMem.ww00a.Nuevo_Numero(I42IdeR1, "I00IDE2")
     End Sub
     Public Sub Actualiza_Existencia()
         ' ww22 is created here, and Actualiza_Existencia_22 depends on it.

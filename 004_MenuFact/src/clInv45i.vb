@@ -46,15 +46,15 @@ Public Class clInv45i
     Public Sub New()
         ' When parCualMotor is 3, every table name is qualified with P01LInvD and a dot.
         If parCualMotor = 3 Then
-            tInv02a = Wp01a.P01LInvD.Trim & "." & tInv02a
-            tInv21f = Wp01a.P01LInvD.Trim & "." & tInv21f
-            tInv22e = Wp01a.P01LInvD.Trim & "." & tInv22e
-            tInv45h = Wp01a.P01LInvD.Trim & "." & tInv45h
-            tInv45i = Wp01a.P01LInvD.Trim & "." & tInv45i
-            tInv45p = Wp01a.P01LInvD.Trim & "." & tInv45p
-            tInv46p = Wp01a.P01LInvD.Trim & "." & tInv46p
+            tInv02a = SegSagu.Wp01a.P01LInvD.Trim & "." & tInv02a
+            tInv21f = SegSagu.Wp01a.P01LInvD.Trim & "." & tInv21f
+            tInv22e = SegSagu.Wp01a.P01LInvD.Trim & "." & tInv22e
+            tInv45h = SegSagu.Wp01a.P01LInvD.Trim & "." & tInv45h
+            tInv45i = SegSagu.Wp01a.P01LInvD.Trim & "." & tInv45i
+            tInv45p = SegSagu.Wp01a.P01LInvD.Trim & "." & tInv45p
+            tInv46p = SegSagu.Wp01a.P01LInvD.Trim & "." & tInv46p
         End If
-        I45Cia = ww01a.I01Cia
+        I45Cia = FacDTMem.ww01a.I01Cia
     End Sub
 #Region " Para el Origen: Cuando solo se pasa la cia y la tip "
 #Region " I45DocS "

@@ -79,15 +79,15 @@ Public Class clInv45p
 		' When parCualMotor is 3, each table name gets the P01LInvD prefix. The names end in a
 		' space so an alias such as "a " can follow directly.
 		If parCualMotor = 3 Then
-            tInv02a = Wp01a.P01LInvD.Trim + "." + tInv02a
-            tInv45p = Wp01a.P01LInvD.Trim + "." + tInv45p
-            tInv45h = Wp01a.P01LInvD.Trim + "." + tInv45h
-            tInv45i = Wp01a.P01LInvD.Trim + "." + tInv45i
-            tInv46p = Wp01a.P01LInvD.Trim + "." + tInv46p
-            tClt01a = Wp01a.P01LInvD.Trim + "." + tClt01a
+            tInv02a = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tInv02a
+            tInv45p = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tInv45p
+            tInv45h = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tInv45h
+            tInv45i = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tInv45i
+            tInv46p = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tInv46p
+            tClt01a = SegLanmedex.Wp01a.P01LInvD.Trim + "." + tClt01a
 		End If
 
-        I45Cia = ww01a.I01Cia
+        I45Cia = FacDTMem.ww01a.I01Cia
 
 	End Sub
 
@@ -139,7 +139,7 @@ Public Class clInv45p
 	''' pEnv 0 takes status C only, 1 adds D with I45Sty below C, and 2 takes C or D.
 	''' </summary>
 	Public Sub Lee_Separar(pSal As Integer, pDst As Integer, pEnv As Integer)
-        If I45Ci3 = 0 Then I45Ci3 = ww01a.I01Cia
+        If I45Ci3 = 0 Then I45Ci3 = FacDTMem.ww01a.I01Cia
         Dim pWhere_Sta As String = " And p.I45Sta = 'C'"
         If pEnv = 1 Then pWhere_Sta = " And p.I45Sta IN ('C', 'D') And p.I45Sty < 'C' "
         If pEnv = 2 Then pWhere_Sta = " And p.I45Sta IN ('C', 'D') "
@@ -282,10 +282,10 @@ Public Class clInv45p
                     I45Sta = "D"
                     I45Que1 = wrc("GI45Que1")
                     I45Aut1 = wrc("GI45Aut1")
-                    I45Dat1 = ww00a.I00Hoy
+                    I45Dat1 = FacDTMem.ww00a.I00Hoy
                     I45Que2 = wrc("GI45Que2")
                     I45Aut2 = wrc("GI45Aut2")
-                    I45Dat2 = ww00a.I00Hoy
+                    I45Dat2 = FacDTMem.ww00a.I00Hoy
                 End If
 
                 Pedido_Enviado_Upd()
@@ -299,11 +299,11 @@ Public Class clInv45p
     ''' Pedido_Enviado joins on.
     ''' </summary>
     Private Sub Pedido_Enviado_Upd()
-        Call Ver_Largo_Max(I45Cla2, 20)
-        Call Ver_Largo_Max(I45Via, 50)
-        Call Ver_Largo_Max(I45Txta, 50)
-        Call Ver_Largo_Max(I45Txtb, 50)
-        Call Ver_Largo_Max(I45Txtc, 50)
+        Call FacDTMem.Ver_Largo_Max(I45Cla2, 20)
+        Call FacDTMem.Ver_Largo_Max(I45Via, 50)
+        Call FacDTMem.Ver_Largo_Max(I45Txta, 50)
+        Call FacDTMem.Ver_Largo_Max(I45Txtb, 50)
+        Call FacDTMem.Ver_Largo_Max(I45Txtc, 50)
 
         strLibre = "Update " + tInv45p + "Set I45Doc1 = " + CStr(I45Doc1) _
                  + ", I45Cla2 = '" + SqlTexto(I45Cla2) + "', I45Via = '" + SqlTexto(I45Via) + "', I45Txta = '" + SqlTexto(I45Txta) + "', I45Txtb = '" + SqlTexto(I45Txtb) + "', I45Txtc = '" + SqlTexto(I45Txtc) + "'" _
@@ -317,7 +317,7 @@ Public Class clInv45p
     ''' lines with I46CanF &gt; 0 become R. IOerror reflects only the last update.
     ''' </summary>
     Public Sub Confirmar_Documento()
-        I45Txtc = "Confirmado por: " + Wp03a.P03aNombre.Trim + ", El Dia: " + ww00a.I00Hoy
+        I45Txtc = "Confirmado por: " + SegLanmedex.Wp03a.P03aNombre.Trim + ", El Dia: " + FacDTMem.ww00a.I00Hoy
 
         strLibre = "Update " + tInv45p + "Set I45Sty = '" + SqlTexto(I45Sty) + "', I45TxtC = '" + SqlTexto(I45Txtc) + "'" _
                  + " Where I45Cia = " + CStr(I45Cia) + " And I45Age = " + CStr(I45Age) + " And I45Doc = " + CStr(I45Doc) _
@@ -383,7 +383,7 @@ Public Class clInv45p
             LeeReg()
         Else
             If Dt45p.Rows.Count < 1 Then Exit Sub
-            If pCia = 0 Then pCia = ww01a.I01Cia
+            If pCia = 0 Then pCia = FacDTMem.ww01a.I01Cia
             strFiltro = "I45CIA = " + CStr(pCia)
             If pAge > 0 Then strFiltro += " And I45AGE=" + CStr(pAge)
             If pDoc > 0 Then strFiltro += " And I45DOC=" + CStr(pDoc)
@@ -399,7 +399,7 @@ Public Class clInv45p
 	''' The user name is cut to 20 characters and also copied to I45Cla2.
 	''' </summary>
 	Public Sub PonAuditoria()
-		I45Cla = Wp03a.P03aNombre.Trim
+		I45Cla = SegLanmedex.Wp03a.P03aNombre.Trim
 		If I45Cla.Length > 20 Then I45Cla = I45Cla.Substring(0, 20)
 		I45Cla2 = I45Cla
 

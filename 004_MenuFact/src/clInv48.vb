@@ -65,12 +65,12 @@ Public Class clInv48
         ' When parCualMotor is 3, each table name is qualified with wp01a.P01LInvD. Otherwise
         ' names are used bare.
         If parCualMotor = 3 Then
-            tInv20p = wp01a.P01LInvD + "." + tInv20p
-            tInv47h = wp01a.P01LInvD + "." + tInv47h
-            tInv48m = wp01a.P01LInvD + "." + tInv48m
-            tClt01a = wp01a.P01LInvD + "." + tClt01a
+            tInv20p = SegSagu.wp01a.P01LInvD + "." + tInv20p
+            tInv47h = SegSagu.wp01a.P01LInvD + "." + tInv47h
+            tInv48m = SegSagu.wp01a.P01LInvD + "." + tInv48m
+            tClt01a = SegSagu.wp01a.P01LInvD + "." + tClt01a
         End If
-        I48Cia = ww01a.I01Cia
+        I48Cia = FacDTMem.ww01a.I01Cia
     End Sub
 
     ''' <summary>

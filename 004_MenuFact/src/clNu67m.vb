@@ -34,7 +34,7 @@ Public Class clNu67m
 
     Public Sub New()
         If Conex.parCualMotor = 3 Then
-            tNu67Mny = wp01a.P01LCajD & "." & tNu67Mny
+            tNu67Mny = SegLanmedex.wp01a.P01LCajD & "." & tNu67Mny
         End If
         strFiltro = ""
         strOrden = ""
@@ -150,7 +150,7 @@ Public Class clNu67m
         End If
     End Sub
     Public Sub PonAuditoria()
-        U67Usr = wp03a.P03aNombre.Trim()
+        U67Usr = SegLanmedex.wp03a.P03aNombre.Trim()
         If U67Usr.Length > 20 Then
             U67Usr = U67Usr.Substring(0, 20)
         End If

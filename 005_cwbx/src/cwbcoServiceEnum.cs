@@ -9,7 +9,6 @@ namespace cwbx
     /// Service values are fixed by the COM type library; do not renumber them.
     /// </summary>
     [Guid("B1EA2121-1A8F-11D2-849C-0004AC94E175")]
-    [TypeIdentifier("ad8d8ce0-15d3-11d2-849c-0004ac94e175", "cwbx.cwbcoServiceEnum")]
     public enum cwbcoServiceEnum
     {
         cwbcoServiceCentral = 1,

@@ -19,7 +19,7 @@ Public Class Cc1101a
     End Sub
     Public Sub PrgCc1101a()
         Me.Text = Me.Name + ",  Operator: " + LanmedexComun.SegLanmedex.Wp03a.P03aNombre.Trim() + ", Level: " + CStr(LanmedexComun.SegLanmedex.Wp03a.P03aNIV)
-        Me.LblTitulo.Text = wg01.G01NAM.Trim() + vbCrLf + PrgTitulo
+        Me.LblTitulo.Text = ClinDTMem.wg01.G01NAM.Trim() + vbCrLf + PrgTitulo
         ' Texts are set first because ShowDialog blocks until the form closes.
         Me.ShowDialog()
 

@@ -126,7 +126,7 @@ Public Class ClGes19Att
         Existe = False
         ' A strOrden left by an earlier call is kept, and EliminarDuplicados relies on this order.
         If strOrden.Length < 1 Then strOrden = "Order by a.G19Att, a.G19Ide, G19Cus "
-        Dt19Att = LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        Dt19Att = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         If Dt19Att.Rows.Count > 0 Then
             EliminarDuplicados()
             Existe = True
@@ -143,7 +143,7 @@ Public Class ClGes19Att
             "a.G19StepG >= 5 and G19PagoC = " & G19PagoC
         Existe = False
         CanApp = 0
-        Dt19Att = LeerLibre(strLibre)
+        Dt19Att = Conex.LeerLibre(strLibre)
         ' Count always returns one row, so Existe is True even when CanApp is 0.
         If Dt19Att.Rows.Count > 0 Then
             Existe = True
@@ -184,7 +184,7 @@ Public Class ClGes19Att
     Public Sub LeeComun()
         Existe = False
         If strOrden.Length < 1 Then strOrden = "Order by a.G19Ide, a.G19AttSeq, a.G19Att"
-        Dt19Att = LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        Dt19Att = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         If Dt19Att.Rows.Count > 0 Then
             Existe = True
             CargarRegistro(Dt19Att.Rows(0))
@@ -196,7 +196,7 @@ Public Class ClGes19Att
         strTabla = "Ges19Att"
         strCampos = "Count(*) as wCanti "
         strFiltro = "G19Ide = " & G19Ide
-        CanAtt = LeerUnDato(strTabla, strCampos, strFiltro)
+        CanAtt = Conex.LeerUnDato(strTabla, strCampos, strFiltro)
     End Sub
 
     Public Sub CargarRegistro(ByRef wr As DataRow)
@@ -238,7 +238,7 @@ Public Class ClGes19Att
             strTabla = "Ges19Att"
             strCampos = "(G19Ide, G19Att, G19AttSeq, G19PagoC)"
             strValores = "(" & G19Ide & ", " & G19Att & ", " & G19AttSeq & ", " & G19PagoC & ")"
-            IOerror = WritDatos(strTabla, strCampos, strValores)
+            IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
         End If
     End Sub
 
@@ -263,7 +263,7 @@ Public Class ClGes19Att
         ' G19PagoC = 0". A comma inside a value would also turn into a dot.
         strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")
-        IOerror = UpdaDatos(strTabla, strValores, strFiltro)
+        IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 
     Public Sub EliminarReg()
@@ -274,7 +274,7 @@ Public Class ClGes19Att
         If G19Att > 0 Then strFiltro += " and G19Att = " & G19Att
         If strFiltro.Length > 0 Then
             IOerror = False
-            IOerror = DeltDatos(strTabla, strFiltro)
+            IOerror = Conex.DeltDatos(strTabla, strFiltro)
             LeeCanAtt()
         End If
     End Sub
@@ -393,7 +393,7 @@ Public Class ClGes19Att
         Dim xFiltro As String = "a.G19Att = " & p19Att & " and G19Date = '" & Replace(p19Date, "'", "''") & "' and G19Tim1 = '" & Replace(p19Time, "'", "''") & "'"
 
         Existe = False
-        Dt19Dup = LeerDatos(xTabla, xCampos, xFiltro, "")
+        Dt19Dup = Conex.LeerDatos(xTabla, xCampos, xFiltro, "")
         If Dt19Dup.Rows.Count > 0 Then Existe = True
     End Sub
 

@@ -101,7 +101,7 @@ Partial Class Ge1001
         'BtnNewCust
         '
         Me.BtnNewCust.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.BtnNewCust.BackgroundImage = My.Resources.Resources.SaguTecla2a
+        Me.BtnNewCust.BackgroundImage = My.Resources.Resources.LanmedexTecla2a
         Me.BtnNewCust.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnNewCust.Cursor = System.Windows.Forms.Cursors.Default
         Me.BtnNewCust.FlatAppearance.BorderSize = 0
@@ -120,7 +120,7 @@ Partial Class Ge1001
         '
         Me.BtnSalir.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.BtnSalir.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.BtnSalir.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BtnSalir.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BtnSalir.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnSalir.Cursor = System.Windows.Forms.Cursors.Default
         Me.BtnSalir.DialogResult = System.Windows.Forms.DialogResult.Cancel

@@ -86,7 +86,7 @@ Partial Public Class Ge1101a
         ' "LanmedexPictures".
         Dim FileJpg As String = Conex.StrDireInp
         FileJpg = FileJpg.Replace("LanmedexParam", "LanmedexPictures")
-        FileJpg = FileJpg & "\" & SqlKey & ".jpg"
+        FileJpg = IO.Path.Combine(FileJpg, SqlKey & ".jpg")
 
         Try
             ' Image.FromFile keeps the file locked until disposed, so the picture is copied into a
@@ -146,18 +146,18 @@ Partial Public Class Ge1101a
     Private Sub MostrarG10()
 
         Dim wVari As Integer = 0
-        CBG03Que.DataSource = wDt03QNam
+        CBG03Que.DataSource = ClinDTMem.wDt03QNam
         CBG03Que.SelectedIndex = 0
 
-        If wg03d Is Nothing Then CargarGes03Dpt()
-        CbG03Dpt.DataSource = wg03d.Dt03d
+        If ClinDTMem.wg03d Is Nothing Then ClinDTMem.CargarGes03Dpt()
+        CbG03Dpt.DataSource = ClinDTMem.wg03d.Dt03d
         CBG03Que.SelectedIndex = 0
         CBG03Que.Visible = False
         CbG03Dpt.Visible = False
         BtnIns10.Visible = False
 
         wg10 = New ClGes10
-        wg10.G10Cia = wg01.G01CIA
+        wg10.G10Cia = ClinDTMem.wg01.G01CIA
         wg10.G10Cod = wg11.G11Cod
         wg10.G10Que = 0
         wg10.strFiltro = ""
@@ -191,9 +191,9 @@ Partial Public Class Ge1101a
         ' A new client has no code yet, so the buttons that add related records are hidden, and
         ' the SSN is shown unmasked.
         If wg11.Existe = False Then
-            wg11.G10Cia = wg01.G01CIA
-            wg11.G10FMod = wg00.G00Hoy
-            wg11.G11Nac = wg00.G00Hoy
+            wg11.G10Cia = ClinDTMem.wg01.G01CIA
+            wg11.G10FMod = ClinDTMem.wg00.G00Hoy
+            wg11.G11Nac = ClinDTMem.wg00.G00Hoy
             TxtG11SSN.UseSystemPasswordChar = False
             Me.BtnIns10.Visible = False
             Me.BtnDel11.Visible = False

@@ -815,7 +815,7 @@ Partial Class Ge1101a
         'BtnIns12
         '
         Me.BtnIns12.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.BtnIns12.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BtnIns12.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BtnIns12.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnIns12.FlatAppearance.BorderSize = 0
         Me.BtnIns12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -955,7 +955,7 @@ Partial Class Ge1101a
         'BtnIns13
         '
         Me.BtnIns13.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.BtnIns13.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BtnIns13.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BtnIns13.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnIns13.FlatAppearance.BorderSize = 0
         Me.BtnIns13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -1126,7 +1126,7 @@ Partial Class Ge1101a
         'BtnIns14
         '
         Me.BtnIns14.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.BtnIns14.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BtnIns14.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BtnIns14.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnIns14.FlatAppearance.BorderSize = 0
         Me.BtnIns14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -1272,7 +1272,7 @@ Partial Class Ge1101a
         'BtnIns10
         '
         Me.BtnIns10.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.BtnIns10.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BtnIns10.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BtnIns10.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnIns10.FlatAppearance.BorderSize = 0
         Me.BtnIns10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -1480,7 +1480,7 @@ Partial Class Ge1101a
         'BtnHistory
         '
         Me.BtnHistory.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.BtnHistory.BackgroundImage = My.Resources.Resources.SaguTecla2a
+        Me.BtnHistory.BackgroundImage = My.Resources.Resources.LanmedexTecla2a
         Me.BtnHistory.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnHistory.FlatAppearance.BorderSize = 0
         Me.BtnHistory.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -1497,7 +1497,7 @@ Partial Class Ge1101a
         'BtnSalir
         '
         Me.BtnSalir.BackColor = System.Drawing.SystemColors.ActiveCaption
-        Me.BtnSalir.BackgroundImage = My.Resources.Resources.SaguTecla2a1
+        Me.BtnSalir.BackgroundImage = My.Resources.Resources.LanmedexTecla2a1
         Me.BtnSalir.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnSalir.Cursor = System.Windows.Forms.Cursors.Default
         Me.BtnSalir.DialogResult = System.Windows.Forms.DialogResult.Cancel
@@ -1517,7 +1517,7 @@ Partial Class Ge1101a
         'BtnTeam
         '
         Me.BtnTeam.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.BtnTeam.BackgroundImage = My.Resources.Resources.SaguTecla2a
+        Me.BtnTeam.BackgroundImage = My.Resources.Resources.LanmedexTecla2a
         Me.BtnTeam.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnTeam.FlatAppearance.BorderSize = 0
         Me.BtnTeam.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -1534,7 +1534,7 @@ Partial Class Ge1101a
         'BtnValidar
         '
         Me.BtnValidar.BackColor = System.Drawing.SystemColors.ActiveCaption
-        Me.BtnValidar.BackgroundImage = My.Resources.Resources.SaguTecla2a
+        Me.BtnValidar.BackgroundImage = My.Resources.Resources.LanmedexTecla2a
         Me.BtnValidar.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnValidar.Cursor = System.Windows.Forms.Cursors.Default
         Me.BtnValidar.FlatAppearance.BorderSize = 0
@@ -1603,7 +1603,7 @@ Partial Class Ge1101a
         'BtnDel11
         '
         Me.BtnDel11.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.BtnDel11.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BtnDel11.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BtnDel11.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnDel11.FlatAppearance.BorderSize = 0
         Me.BtnDel11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -1634,7 +1634,7 @@ Partial Class Ge1101a
         'BtnIns11
         '
         Me.BtnIns11.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.BtnIns11.BackgroundImage = My.Resources.Resources.SaguTecla1
+        Me.BtnIns11.BackgroundImage = My.Resources.Resources.LanmedexTecla1
         Me.BtnIns11.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnIns11.FlatAppearance.BorderSize = 0
         Me.BtnIns11.FlatStyle = System.Windows.Forms.FlatStyle.Flat

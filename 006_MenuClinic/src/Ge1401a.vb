@@ -19,7 +19,7 @@ Public Class Ge1401a
 
     Public Function PrgGe1401a(ByRef pwg11 As ClGes11) As String
 
-        Me.Text = Me.Name & ", Operador: " & Wp03a.P03aNombre.Trim & ", Nivel: " & Wp03a.P03aNIV & "      ( Powered by: ExampleSoft.example )"
+        Me.Text = Me.Name & ", Operador: " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel: " & SegLanmedex.Wp03a.P03aNIV & "      ( Powered by: ExampleSoft.example )"
         PrgTitulo = Me.Name & PrgTitulo
         wg11 = pwg11
         TxtG11COD.Text = wg11.G11Cod

@@ -134,7 +134,7 @@ Public Class Ge1821a
         wFoto = "P_" & wFoto
         Dim wStrDire As String = LanmedexComun.Conex.StrDireInp
         wStrDire = wStrDire.Replace("LanmedexParam", "LanmedexPictures")
-        wFoto = wStrDire & "\" & wFoto & ".jpg"
+        wFoto = IO.Path.Combine(wStrDire, wFoto & ".jpg")
         Try
             Dim WImage As System.Drawing.Image
             ' The image is copied into memory and the file image disposed, so the .jpg is not held

@@ -17,7 +17,7 @@ Public Class Ge1826a
 
         Me.LblTitulo.Text = Me.LblTitulo.Text +
                             vbCrLf +
-                            wG01.G01NAM.Trim()
+                            ClinDTMem.wG01.G01NAM.Trim()
 
         ' Only levels below 2 may use this screen. Otherwise the form closes and "Error" returns
         ' before ShowDialog.

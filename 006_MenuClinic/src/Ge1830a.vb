@@ -10,7 +10,7 @@ Public Class Ge1830a
     Private wApp As Integer = 0
 
     Public Sub CliGe1830a(pCus As Integer, pApp As Integer)
-        Text = Name + ",  Operator: " + Wp03a.P03aNombre.Trim() + ", Level: " + CStr(Wp03a.P03aNIV)
+        Text = Name + ",  Operator: " + SegLanmedex.Wp03a.P03aNombre.Trim() + ", Level: " + CStr(SegLanmedex.Wp03a.P03aNIV)
 
         wCus = pCus
         wApp = pApp

@@ -25,10 +25,10 @@ Public Class Ge1901
     Private StrCualApp As String
     Private DateDes As Date
     Private DateHas As Date
-    Private wrkDate As Date = wg00.G00Hoy
+    Private wrkDate As Date = ClinDTMem.wg00.G00Hoy
 
     Public Sub PrgGe1901a() 'Initial date: today. Alter this pattern to start with any specific day
-        ParteComun1(0, wg00.G00Hoy, wg00.G00Hoy)
+        ParteComun1(0, ClinDTMem.wg00.G00Hoy, ClinDTMem.wg00.G00Hoy)
         ' The SelectedIndexChanged handler runs ValidaTodo and the first load. wg19a is Nothing
         ' until it runs, so CargarDt19 must not be called before this line.
         ComboCualApp.SelectedIndex = 0 'Forzar cargue de citas
@@ -42,7 +42,7 @@ Public Class Ge1901
     End Sub
 
     Private Sub ParteComun1(pAttCod As Integer, pSemDes As String, pSemHas As String)
-        Me.Text = Me.Name & ",  Operator: " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Level: " & SegLanmedex.Wp03a.P03aNIV & ",  (" & wg01.G01NAM.Trim & "}"
+        Me.Text = Me.Name & ",  Operator: " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Level: " & SegLanmedex.Wp03a.P03aNIV & ",  (" & ClinDTMem.wg01.G01NAM.Trim & "}"
 
         LblTitulo.Text = PrgTitulo & String.Format("{0:MMM-dd-yyyy}", wrkDate)
 
@@ -56,16 +56,16 @@ Public Class Ge1901
         DTPDesde.Value = pSemDes
         DTPHasta.Value = pSemHas
 
-        LblDiaD.Text = wSemana(DTPDesde.Value.DayOfWeek)
-        LblDiaH.Text = wSemana(DTPHasta.Value.DayOfWeek)
+        LblDiaD.Text = ClinDTMem.wSemana(DTPDesde.Value.DayOfWeek)
+        LblDiaH.Text = ClinDTMem.wSemana(DTPHasta.Value.DayOfWeek)
     End Sub
 
     Private Sub CargarAutoCompletar()
         BoxNamApeAtt.AutoCompleteMode = AutoCompleteMode.Suggest
-        BoxNamApeAtt.AutoCompleteCustomSource = ACG11NamApe
+        BoxNamApeAtt.AutoCompleteCustomSource = ClinDTMem.ACG11NamApe
 
         BoxNamApeCus.AutoCompleteMode = AutoCompleteMode.Suggest
-        BoxNamApeCus.AutoCompleteCustomSource = ACG11NamApe
+        BoxNamApeCus.AutoCompleteCustomSource = ClinDTMem.ACG11NamApe
     End Sub
 
     Private Sub ValidaTodo()
@@ -101,7 +101,7 @@ Public Class Ge1901
 
 
         'Se detecta lo que se quiere ver: 99=ALL,  00=Solo las Abiertas, 01=Pacientes Esperando...etc.
-        wg19a.G19Cia = wg01.G01CIA
+        wg19a.G19Cia = ClinDTMem.wg01.G01CIA
         ' The first two characters of the selected item are the filter code, e.g. "06:
         ' Canceled..." gives 6 and "99:  View All..." gives 99. Every combo item must keep a
         ' two-digit numeric prefix or CInt throws.
@@ -134,8 +134,8 @@ Public Class Ge1901
             DTPHasta.Value = DateHas
         End If
 
-        LblDiaD.Text = wSemana(DateDes.DayOfWeek)
-        LblDiaH.Text = wSemana(DateHas.DayOfWeek)
+        LblDiaD.Text = ClinDTMem.wSemana(DateDes.DayOfWeek)
+        LblDiaH.Text = ClinDTMem.wSemana(DateHas.DayOfWeek)
 
     End Sub
 
@@ -266,7 +266,7 @@ Public Class Ge1901
                 Dim wCodigoN As Integer = 0
                 Dim wNamS As String = ""
                 Dim wApeS As String = ""
-                SeparaNamApeCod(wNamFullS, wNamS, wApeS, wCodigoN)
+                ClinDTMem.SeparaNamApeCod(wNamFullS, wNamS, wApeS, wCodigoN)
 
                 If wCodigoN > 0 Then
                     TxtCodAtt.Text = wCodigoN
@@ -289,7 +289,7 @@ Public Class Ge1901
                 Dim wCodigoN As Integer = 0
                 Dim wNamS As String = ""
                 Dim wApeS As String = ""
-                SeparaNamApeCod(wNamFullS, wNamS, wApeS, wCodigoN)
+                ClinDTMem.SeparaNamApeCod(wNamFullS, wNamS, wApeS, wCodigoN)
 
                 If wCodigoN > 0 Then
                     TxtCodCus.Text = wCodigoN
@@ -419,8 +419,8 @@ Public Class Ge1901
     End Sub
 
     Private Sub BtnToday_Click(sender As Object, e As EventArgs) Handles BtnToday.Click
-        DTPDesde.Value = wg00.G00Hoy
-        DTPHasta.Value = wg00.G00Hoy
+        DTPDesde.Value = ClinDTMem.wg00.G00Hoy
+        DTPHasta.Value = ClinDTMem.wg00.G00Hoy
 
         ' The next line raises SelectedIndexChanged. This flag makes that handler skip its own
         ' load, so the grid is loaded once, by the calls below. The handler clears the flag after
@@ -479,7 +479,7 @@ Public Class Ge1901
     Private Sub MenuVerGe1909c_Click(sender As Object, e As EventArgs) Handles MenuVerGe1909c.Click
         Me.Visible = False
 
-        Dim ObjGe1909c As Ge1909c = New Ge1909c
+        Dim ObjGe1909c As Ge1909e = New Ge1909e
         ObjGe1909c.PrgCG1909c()
 
         MenuRegreso()

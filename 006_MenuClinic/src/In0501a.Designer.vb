@@ -51,7 +51,7 @@ Partial Class In0501a
         'BtnExit
         '
         Me.BtnExit.BackColor = System.Drawing.SystemColors.HotTrack
-        Me.BtnExit.BackgroundImage = My.Resources.Resources.SaguTecla1a
+        Me.BtnExit.BackgroundImage = My.Resources.Resources.LanmedexTecla1a
         Me.BtnExit.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnExit.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.BtnExit.ForeColor = System.Drawing.SystemColors.ControlLightLight
@@ -98,7 +98,7 @@ Partial Class In0501a
         'BtnSeguir
         '
         Me.BtnSeguir.BackColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.BtnSeguir.BackgroundImage = My.Resources.Resources.SaguTecla1a
+        Me.BtnSeguir.BackgroundImage = My.Resources.Resources.LanmedexTecla1a
         Me.BtnSeguir.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnSeguir.ForeColor = System.Drawing.SystemColors.ControlLightLight
         Me.BtnSeguir.Location = New System.Drawing.Point(428, 82)

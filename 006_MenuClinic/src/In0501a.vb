@@ -10,7 +10,7 @@ Public Class In0501a
 
     Public Function PrgIn0501a() As String
 
-        Text = Name & ", Operador: " & Wp03a.P03aNombre & ", Nivel: " & Wp03a.P03aNIV
+        Text = Name & ", Operador: " & SegSagu.Wp03a.P03aNombre & ", Nivel: " & SegSagu.Wp03a.P03aNIV
         ' Setting Checked here does not raise Click, so the grid is loaded explicitly below; wTrn1
         ' already starts at 6 to match.
         RadioButton6.Checked = True
@@ -25,24 +25,24 @@ Public Class In0501a
 
     Private Sub CargarTrn()
 
-        CargarInv05()
+        ClinDTMem.CargarInv05()
 
         ' Clone copies only the columns, so the grid shows an empty table when no rows match.
-        wp05.Dt05v = wp05.Dt05t.Clone
+        ClinDTMem.wp05.Dt05v = ClinDTMem.wp05.Dt05t.Clone
 
         TxtTrn1.Text = wTrn1
         If wTrn1 > 0 Then
             Dim wClave As String = "I05Doc = " & wTrn1
-            wp05.wr = wp05.Dt05t.Select(wClave)
+            ClinDTMem.wp05.wr = ClinDTMem.wp05.Dt05t.Select(wClave)
             ' CopyToDataTable throws on an empty sequence, so a family with no codes keeps the
             ' empty clone from above.
-            If wp05.wr.Count > 0 Then
-                wp05.Dt05v = wp05.wr.CopyToDataTable
+            If ClinDTMem.wp05.wr.Count > 0 Then
+                ClinDTMem.wp05.Dt05v = ClinDTMem.wp05.wr.CopyToDataTable
             End If
         End If
 
         DgInv05.AutoGenerateColumns = False
-        DgInv05.DataSource = wp05.Dt05v
+        DgInv05.DataSource = ClinDTMem.wp05.Dt05v
 
     End Sub
 
@@ -61,7 +61,7 @@ Public Class In0501a
         Else
             ' Family digit then two-digit code, e.g. family 3 and code 7 give 307.
             wTrn0 = wTrn1 * 100 + wTrn2
-            wp05.UbicarEnDt(wTrn0)
+            ClinDTMem.wp05.UbicarEnDt(wTrn0)
         End If
         If HayError Then
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -82,8 +82,8 @@ Public Class In0501a
 
     Private Sub EliminaTrn()
 
-        wp05.I05TRN = wTrn0
-        wp05.EliminaReg()
+        ClinDTMem.wp05.I05TRN = wTrn0
+        ClinDTMem.wp05.EliminaReg()
         CargarTrn()
 
     End Sub

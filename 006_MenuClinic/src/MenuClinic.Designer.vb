@@ -35,6 +35,7 @@ Partial Class MenuClinic
         Me.MenuAppVer = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuAppVerAtt = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuAppVerGe1906b1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MenuAppVerGe1909b = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuAppVerGe1909c = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuAppVerGe1901k2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuAppVerGe1906c = New System.Windows.Forms.ToolStripMenuItem()
@@ -283,7 +284,7 @@ Partial Class MenuClinic
         '
         'MenuAppVerAtt
         '
-        Me.MenuAppVerAtt.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuAppVerGe1906b1, Me.MenuAppVerGe1909c, Me.MenuAppVerGe1901k2})
+        Me.MenuAppVerAtt.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuAppVerGe1906b1, Me.MenuAppVerGe1909b, Me.MenuAppVerGe1909c, Me.MenuAppVerGe1901k2})
         Me.MenuAppVerAtt.Name = "MenuAppVerAtt"
         Me.MenuAppVerAtt.Size = New System.Drawing.Size(196, 22)
         Me.MenuAppVerAtt.Text = "App. by Attendants"
@@ -293,6 +294,12 @@ Partial Class MenuClinic
         Me.MenuAppVerGe1906b1.Name = "MenuAppVerGe1906b1"
         Me.MenuAppVerGe1906b1.Size = New System.Drawing.Size(262, 22)
         Me.MenuAppVerGe1906b1.Text = "App. by Attendants"
+        '
+        'MenuAppVerGe1909b
+        '
+        Me.MenuAppVerGe1909b.Name = "MenuAppVerGe1909b"
+        Me.MenuAppVerGe1909b.Size = New System.Drawing.Size(262, 22)
+        Me.MenuAppVerGe1909b.Text = "App. by Dpt and Color Fmto:1"
         '
         'MenuAppVerGe1909c
         '
@@ -1238,6 +1245,7 @@ Partial Class MenuClinic
     Friend WithEvents DtpWeekIni As DateTimePicker
     Friend WithEvents Label7 As Label
     Friend WithEvents DtpWeekFin As DateTimePicker
+    Friend WithEvents MenuAppVerGe1909b As ToolStripMenuItem
     Friend WithEvents MenuAppVerGe1909c As ToolStripMenuItem
     Friend WithEvents LblDiaD As Label
     Friend WithEvents LblDiaH As Label

@@ -81,7 +81,7 @@ Public Class MenuClinic
         End If
 
         'Si llego hasta aqui esta conectado con MySql
-        LanmedexComun.ClinDTMem = New LanmedexDt()
+        LanmedexComun.ClinDTMem = New SaguDt()
         If LanmedexComun.ClinDTMem.HayError Then
             TxtError = LanmedexComun.ClinDTMem.TxtError.Trim
             HayError = True
@@ -105,7 +105,7 @@ Public Class MenuClinic
             ' while the picture is shown. The stream is left open because an image from FromStream
             ' needs its stream for as long as it lives.
             Dim MyMemS As New MemoryStream
-            Dim MiFoto As String = LanmedexComun.Conex.StrDireInp & "\" & LanmedexComun.SegLanmedex.Wp01a.P01ALogo
+            Dim MiFoto As String = IO.Path.Combine(LanmedexComun.Conex.StrDireInp, LanmedexComun.SegLanmedex.Wp01a.P01ALogo)
             MyImag = Image.FromFile(MiFoto)
             ' The logo is always re-encoded as JPEG, so any transparency in the logo file does not
             ' survive.
@@ -140,13 +140,13 @@ Public Class MenuClinic
         ' as the input folder itself.
         RutaWork = RutaWork.Replace("LanmedexParam", "LanmedexPictures")
 
-        ArchiPic = RutaWork & "\" & NumSuj & ".jpg"
+        ArchiPic = IO.Path.Combine(RutaWork, NumSuj & ".jpg")
         Call CargarFoto_jpg(ArchiPic)
 
         ' Sin_Foto is set by CargarFoto_jpg, so the PNG file is tried only when the JPG could not
         ' be loaded.
         If Sin_Foto Then
-            ArchiPic = RutaWork & "\" & NumSuj & ".PNG"
+            ArchiPic = IO.Path.Combine(RutaWork, NumSuj & ".PNG")
             Call CargarFoto_png(ArchiPic)
         End If
 
@@ -548,7 +548,7 @@ Public Class MenuClinic
     End Sub
 
     '-----------------------------------------------------------------------
-    Private Sub MenuAppVerGe1909b_Click(sender As Object, e As EventArgs)
+    Private Sub MenuAppVerGe1909b_Click(sender As Object, e As EventArgs) Handles MenuAppVerGe1909b.Click
         Me.Visible = False
         Dim MiPrg As Ge1909b = New Ge1909b
         MiPrg.PrgCG1909b()
@@ -558,7 +558,7 @@ Public Class MenuClinic
     '-----------------------------------------------------------------------
     Private Sub MenuAppVerGe1909c_Click(sender As Object, e As EventArgs) Handles MenuAppVerGe1909c.Click
         Me.Visible = False
-        Dim MiPrg As Ge1909c = New Ge1909c
+        Dim MiPrg As Ge1909e = New Ge1909e
         MiPrg.PrgCG1909c()
         MenuRegreso()
     End Sub

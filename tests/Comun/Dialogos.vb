@@ -7,7 +7,8 @@ Imports Xunit
 ''' <summary>
 ''' Answers the modal windows a screen opens while a test runs: records each MessageBox text and
 ''' answers it with Respuesta (Yes/OK or No/Cancel); runs the queued action on the next open form
-''' of the asked type (fill it, press its buttons, close it).
+''' of the asked type (fill it, press its buttons, close it); the
+''' dialogs that action opens are answered as well.
 ''' </summary>
 Public Module Dialogos
     Public Mensajes As New List(Of String)
@@ -56,7 +57,8 @@ Public Module Dialogos
             If i < 0 Then Continue For
             Dim Accion = Pendientes(i).Value
             Pendientes.RemoveAt(i) : Vistos.Add(f)
-            Accion(f)
+            ' Run after this tick returns, so that dialogs the action opens are answered too.
+            f.BeginInvoke(New MethodInvoker(Sub() Accion(f)))
         Next
     End Sub
 End Module

@@ -58,3 +58,15 @@ Public Class LanmedexConexTests
         Assert.Equal(Date.Today.ToString("yyyy-MM-dd"), Conex.FechaHoy)
     End Sub
 End Class
+
+''' <summary>SQL Server's "+" between texts, as the programs write it, reaches MySQL as a join of texts.</summary>
+Public Class DialectoTests
+    <Fact>
+    Public Sub Mas_Entre_Textos_Une_Y_Entre_Numeros_Suma()
+        Dim Conex = BaseDatos.Conectar("SEG")
+        Dim Dt = Conex.LeerLibre("Select Trim(' AB ') + ' - ' + Trim('C+D') as a, 2 + 3 as b, 'x' + Cast(1 + 1 as char) as c")
+        Assert.Equal("AB - C+D", Dt.Rows(0)("a"))
+        Assert.Equal(5, CInt(Dt.Rows(0)("b")))
+        Assert.Equal("x2", Dt.Rows(0)("c"))
+    End Sub
+End Class

@@ -24,7 +24,7 @@ Public Class DgToExcel
         If IO.Directory.Exists(miStr1) = False Then
             IO.Directory.CreateDirectory(miStr1)
         End If
-        miStr1 = "C:\Lanmedex\" & pSistema.Trim
+        miStr1 = IO.Path.Combine(miStr1, pSistema.Trim)
         If IO.Directory.Exists(miStr1) = False Then
             IO.Directory.CreateDirectory(miStr1)
         End If
@@ -36,7 +36,7 @@ Public Class DgToExcel
         varRowsEx = wwT1.Length
         wwTm = wwT1(0)
         '-----( Creo documento temporal )
-        miStr2 = miStr1 & "\" & wwTm.Trim & ".xlsx"
+        miStr2 = IO.Path.Combine(miStr1, wwTm.Trim & ".xlsx")
 
         '-----( Abro Excel )
         appl = New Excel.Application

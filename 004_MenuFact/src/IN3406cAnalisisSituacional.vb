@@ -1,0 +1,39 @@
+Imports CrystalDecisions.CrystalReports.Engine
+'''<summary>
+'''Reporte IN3406cAnalisisSituacional
+'''</summary>
+Public Class IN3406cAnalisisSituacional
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "IN3406cAnalisisSituacional.rpt"
+        End Get
+        Set(ByVal value As String)
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "MenuFact.IN3406cAnalisisSituacional.rpt"
+        End Get
+        Set(ByVal value As String)
+        End Set
+    End Property
+
+    <System.ComponentModel.Browsable(False),  _
+     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section2() As Section
+        Get
+            Return Me.ReportDefinition.Sections(1)
+        End Get
+    End Property
+End Class

@@ -1,0 +1,94 @@
+Imports MenuClinic
+
+''' <summary>Appointments: the start, a new appointment, its status steps, rating, invoicing, payments and payroll export.</summary>
+Public Class CitasTests
+    Implements IDisposable
+
+    Public Sub New()
+        Clinica.Entrar()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Clinica.Limpiar()
+    End Sub
+
+    <Fact>
+    Public Sub Inicio_Firma_Y_Toma_Cia_Agencia_Fecha_Y_Semana()
+        Dialogos.AlAbrir(Of MenuSegu.Pa0302a)(Sub(f)
+                                                  f.Controls.Find("TxtAUser", True)(0).Text = "ADMIN"
+                                                  f.Controls.Find("TxtAClave", True)(0).Text = "ADMIN"
+                                                  CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick()
+                                              End Sub)
+        Dim m As New MenuClinic.MenuClinic
+        m.Show()
+        Assert.Equal("Clinica Demo", m.LblCiaNam.Text)
+        Assert.Equal("Sede Principal", m.LblAgeNam.Text)
+        Assert.Equal(Today.ToString("yyyy-MM-dd"), SaguComun.ClinDTMem.wg00.G00Hoy)
+        Assert.Equal("23.0817.m", BaseDatos.Valor("SELECT G00Version FROM Ges00 WHERE G00Clave = '1'"))
+        Assert.StartsWith("Week Nr.: ", m.BtnWeek.Text)
+        Assert.True(SaguComun.ClinDTMem.wSemDes <= SaguComun.ClinDTMem.wg00.G00Hoy AndAlso SaguComun.ClinDTMem.wg00.G00Hoy <= SaguComun.ClinDTMem.wSemHas)
+        m.Close() : m.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Nueva_Cita_Toma_El_Numero_De_Ges00_Y_Graba_Cita_Cliente_Y_Terapeuta()
+        Dim Antes = CInt(BaseDatos.Valor("SELECT G00App FROM Ges00 WHERE G00Clave = '1'"))
+        Dim Ide = Clinica.Cita("2026-03-02")
+        Assert.Equal(Antes + 1, Ide)
+        Assert.Equal(Clinica.Att & " 09:00 10:00 0 1 1", Clinica.Fila("SELECT G19Att, G19Tim1, G19Tim1E, G19StepG, G19CanCus, G19CanAtt FROM Ges19App WHERE G19Ide = @p0", Ide))
+        Assert.Equal(1, CInt(BaseDatos.Valor("SELECT Count(*) FROM Ges19Cus WHERE G19Ide = @p0 AND G19Cus = @p1 AND G19Step = 0", Ide, Clinica.Cus)))
+        Assert.Equal(0, CInt(BaseDatos.Valor("SELECT G19PagoC FROM Ges19Att WHERE G19Ide = @p0 AND G19Att = @p1", Ide, Clinica.Att)))
+        ' The same attendant can't be booked twice at the same date and time
+        Clinica.Cita("2026-03-02")
+        Assert.Equal(Ide, CInt(BaseDatos.Valor("SELECT Max(G19Ide) FROM Ges19App WHERE G19Att = @p0", Clinica.Att)))
+    End Sub
+
+    <Fact>
+    Public Sub Servicio_De_Hoy_Cierra_Las_Citas_Hasta_Hoy_Y_Deja_Las_Futuras()
+        Dim Vieja = Clinica.Cita("2026-03-02")
+        Dim Futura = Clinica.Cita(Today.AddDays(3).ToString("yyyy-MM-dd"))
+        Dim wg19 As New ClGes19App
+        Dim Dt = BaseDatos.Leer("SELECT a.G19Ide, G19Date, G19Min1, G19Tim1E, G19Cus FROM Ges19App a JOIN Ges19Cus b ON a.G19Ide = b.G19Ide WHERE G19Att = @p0", Clinica.Att)
+        wg19.PasoFinalCitasEnDt(Dt)
+        Assert.Equal("5 5 10:00 60", Clinica.Fila("SELECT G19StepG, G19Step, G19Tim4, G19Min3 FROM Ges19App a JOIN Ges19Cus b ON a.G19Ide = b.G19Ide WHERE a.G19Ide = @p0", Vieja))
+        Assert.Equal(0, CInt(BaseDatos.Valor("SELECT G19StepG FROM Ges19App WHERE G19Ide = @p0", Futura)))
+    End Sub
+
+    <Fact>
+    Public Sub Rate_Cobra_Segun_El_Patron_Y_Factura_Genera_El_Documento()
+        Dim Ide = Clinica.Cita("2026-03-02")
+        BaseDatos.Sql("UPDATE Ges19Cus SET G19Step = 5, G19Min2 = 60, G19Min3 = 60 WHERE G19Ide = @p0; UPDATE Ges19App SET G19StepG = 5 WHERE G19Ide = @p0;" &
+                      "INSERT INTO Ges22Mon (G22Cia, G22Cod, G22Ide, G22Pag, G22Gru, G22Trn, G22Min, G22Mon, G22Rat, G22Ide11, G22Fac) VALUES (1, @p1, 1, @p1, 'Therapy', 'T60', 60, 80, 100, -1, -1)", Ide, Clinica.Cus)
+        Dim wg19 As New ClGes19App With {.G19Cia = 1}
+        wg19.Dt19App = BaseDatos.Leer("SELECT a.*, b.* FROM Ges19App a JOIN Ges19Cus b ON a.G19Ide = b.G19Ide WHERE a.G19Ide = @p0", Ide)
+        Call New ClGes22().Crear_Rate_Desde_Otro(wg19)
+        Dim Mon = BaseDatos.Leer("SELECT G22Pag, G22Mon, G22Ide11 FROM Ges22Mon WHERE G22Ide = @p0", Ide)
+        Assert.Equal(1, Mon.Rows.Count)
+        Assert.True(CDec(Mon.Rows(0)("G22Mon")) > 0)
+
+        Dim Fac0 = CInt(BaseDatos.Valor("SELECT G00Fac FROM Ges00 WHERE G00Clave = '1'"))
+        Call New ClClt11a().GenerarFactura1("2026-03-31", Clinica.Cus)
+        Dim Doc = BaseDatos.Leer("SELECT C11Ide, C11Fac, C11Trn, C11Bru, C11Net, C11Sal FROM Clt11a WHERE C11Cus = @p0", Clinica.Cus).Rows(0)
+        Assert.Equal(Fac0 + 1, CInt(Doc("C11Fac")))
+        Assert.Equal(201, CInt(Doc("C11Trn")))
+        Assert.Equal(CDec(Mon.Rows(0)("G22Mon")), CDec(Doc("C11Net")))
+        Assert.Equal(CInt(Doc("C11Ide")), CInt(BaseDatos.Valor("SELECT G22Ide11 FROM Ges22Mon WHERE G22Ide = @p0", Ide)))
+        Assert.Equal(Fac0 + 1, CInt(BaseDatos.Valor("SELECT G19Fact FROM Ges19Cus WHERE G19Ide = @p0", Ide)))
+    End Sub
+
+    <Fact>
+    Public Sub Exportar_A_Nomina_Graba_Ges29App_Y_Marca_La_Cita_Una_Sola_Vez()
+        Dim Ide = Clinica.Cita("2026-03-02")
+        BaseDatos.Sql("UPDATE Ges19Cus SET G19Step = 5, G19Min2 = 0, G19Min3 = 60 WHERE G19Ide = @p0; UPDATE Ges19App SET G19StepG = 5 WHERE G19Ide = @p0", Ide)
+        Dim wAtt As New ClGes19Att
+        wAtt.Dt19Att = BaseDatos.Leer("SELECT t.G19Ide, G19Cia, t.G19Att, G19Date, G19Tim1, G19Tim1E, G19Min2, G19Min3, G19Cus, G19PagoC FROM Ges19Att t JOIN Ges19App a ON a.G19Ide = t.G19Ide JOIN Ges19Cus c ON c.G19Ide = t.G19Ide WHERE t.G19Ide = @p0", Ide)
+        Call New ClGes29App().ImportarData(wAtt)
+        Assert.Equal("60 1", Clinica.Fila("SELECT G29Minu2, G29PagoC FROM Ges29App WHERE G29Ide = @p0", Ide))
+        Assert.Equal(1, CInt(BaseDatos.Valor("SELECT G19PagoC FROM Ges19Att WHERE G19Ide = @p0", Ide)))
+        ' Already exported: refused with a message, nothing written twice
+        wAtt.Dt19Att.Rows(0)("G19PagoC") = 1
+        Call New ClGes29App().ImportarData(wAtt)
+        Assert.True(Dialogos.Dijo("Pago: 1"))
+        Assert.Equal(1, CInt(BaseDatos.Valor("SELECT Count(*) FROM Ges29App WHERE G29Ide = @p0", Ide)))
+    End Sub
+End Class

@@ -1,0 +1,52 @@
+Imports MenuClinic
+
+''' <summary>
+''' The clinic session as MenuClinic's start leaves it (CLI signed in, ClinDTMem loaded, company and
+''' branch 1 of the seed), with a test attendant and customer of their own codes and none of their rows.
+''' </summary>
+Friend Module Clinica
+    Public Const Att As Integer = 9701, Cus As Integer = 9702
+
+    Public Sub Entrar()
+        Dialogos.Iniciar()
+        SaguComun.SegSagu = Sesion.Entrar("CLI")
+        SaguComun.Conex = BaseDatos.Conectar("CLI")
+        Limpiar()
+        BaseDatos.Sql("INSERT INTO Ges11 (G11Cod, G11Tip, G11APE, G11NAM) VALUES (@p0, 0, 'Prueba', 'Terapeuta'), (@p1, 0, 'Prueba', 'Cliente');" &
+                      "INSERT INTO Ges10 (G10Cia, G10Cod, G10Que, G10Sit, G10Color) VALUES (1, @p0, 3, 'A', 'Blue'), (1, @p1, 1, 'A', 'Black')", Att, Cus)
+        SaguComun.ClinDTMem = New SaguDt
+        SaguComun.ClinDTMem.Carga_Basica()
+        SaguComun.ClinDTMem.wg01.CambioDeCia("1")
+        SaguComun.ClinDTMem.wg02.CambioDeAge(1)
+    End Sub
+
+    Public Sub Limpiar()
+        BaseDatos.Sql("DELETE FROM Ges19Cus WHERE G19Cus = @p1; DELETE FROM Ges19App WHERE G19Att = @p0; DELETE FROM Ges19Att WHERE G19Att = @p0;" &
+                      "DELETE FROM Ges21Mon WHERE G21Cod = @p1; DELETE FROM Ges22Mon WHERE G22Cod = @p1; DELETE FROM Clt12a WHERE C12Clt = @p1;" &
+                      "DELETE FROM Clt11a WHERE C11Cus = @p1; DELETE FROM Ges29App WHERE G29Att = @p0; DELETE FROM Ges10 WHERE G10Cod IN (@p0, @p1);" &
+                      "DELETE FROM Ges11 WHERE G11Cod IN (@p0, @p1)", Att, Cus)
+    End Sub
+
+    ''' <summary>A new appointment of the test attendant and customer on pFecha at 09:00 for 60 minutes,
+    ''' entered in Ge1901a as Appointments: New does; returns the attendant's last id.</summary>
+    Public Function Cita(pFecha As String) As Integer
+        Dim wg19 As New ClGes19App With {.G19Date = pFecha, .G19Att = Att, .G19Cus = Cus}
+        Dialogos.AlAbrir(Of Ge1901a)(Sub(f)
+                                         f.TxtG19Tim1HH.Text = "09" : f.TxtG19Tim1MM.Text = "00" : f.TxtG19Min1.Text = "60"
+                                         ' Pressed once the action has returned, as a user's click comes
+                                         f.BeginInvoke(New MethodInvoker(Sub()
+                                                                             f.BtnIns19.PerformClick()
+                                                                             If f.Visible Then f.Close()
+                                                                         End Sub))
+                                     End Sub)
+        Using f As New Ge1901a
+            f.PrgGe1901a(wg19)
+        End Using
+        Return CInt(BaseDatos.Valor("SELECT Max(G19Ide) FROM Ges19App WHERE G19Att = @p0", Att))
+    End Function
+
+    ''' <summary>The columns of a row as one text, e.g. "5 5 10:00 60".</summary>
+    Public Function Fila(pSql As String, ParamArray pValores() As Object) As String
+        Return String.Join(" ", BaseDatos.Leer(pSql, pValores).Rows(0).ItemArray.Select(Function(x) x.ToString.Trim))
+    End Function
+End Module

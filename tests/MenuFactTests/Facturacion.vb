@@ -1,0 +1,64 @@
+Imports System.Reflection
+Imports MenuFact
+
+''' <summary>
+''' The billing session as MenuFactura's start leaves it (FAC signed in through Pa0302a, FacDTMem
+''' loaded, company, branch and division 1 of the seed), and a walker that presses every button of a
+''' menu and closes each screen it opens, noting the screens and the errors.
+''' </summary>
+Friend Module Facturacion
+    Public Menu As MenuFactura
+    Public Abiertas As New List(Of String)
+    Public Errores As New List(Of String)
+    Private Menus As New HashSet(Of Form)
+    Private WithEvents Cierre As Timer
+
+    ''' <summary>Signs in once through MenuFactura's start (ADMIN / ADMIN), as the operator does.</summary>
+    Public Sub Entrar()
+        Dialogos.Iniciar()
+        If Menu IsNot Nothing Then Return
+        Dialogos.AlAbrir(Of MenuSegu.Pa0302a)(Sub(f)
+                                                  f.Controls.Find("TxtAUser", True)(0).Text = "ADMIN"
+                                                  f.Controls.Find("TxtAClave", True)(0).Text = "ADMIN"
+                                                  CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick()
+                                              End Sub)
+        Menu = New MenuFactura
+        Menus.Add(Menu)
+        Menu.Show()
+    End Sub
+
+    ''' <summary>Presses pBoton of pMenu as a click does (the menu need not be on screen).</summary>
+    Public Sub Pulsar(pMenu As Form, pBoton As String)
+        Dim b = pMenu.Controls.Find(pBoton, True)(0)
+        Hacer(pMenu, Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty}))
+    End Sub
+
+    ''' <summary>Runs pAccion on pMenu, closing every screen it opens.</summary>
+    Public Sub Hacer(pMenu As Form, pAccion As Action)
+        Menus.Add(pMenu)
+        Abiertas.Clear() : Errores.Clear()
+        If Cierre Is Nothing Then
+            Cierre = New Timer With {.Interval = 150}
+            AddHandler Application.ThreadException, Sub(s, e) Errores.Add(e.Exception.ToString())
+        End If
+        Cierre.Start()
+        Try
+            pAccion()
+        Catch ex As TargetInvocationException
+            Errores.Add(ex.InnerException.ToString())
+        Catch ex As Exception
+            Errores.Add(ex.ToString())
+        End Try
+        Cierre.Stop()
+    End Sub
+
+    Private Sub Cierre_Tick(sender As Object, e As EventArgs) Handles Cierre.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible OrElse Menus.Contains(f) OrElse f.GetType().Name = "MessageBoxForm" Then Continue For
+            Abiertas.Add(f.GetType().Name)
+            f.Close()
+            ' A closed modal form left to the finalizer takes the process down under mono.
+            f.BeginInvoke(Sub() f.Dispose())
+        Next
+    End Sub
+End Module

@@ -1,0 +1,60 @@
+Imports MenuFact
+
+''' <summary>Each button of each menu opens its screen with no error.</summary>
+Public Class PantallasTests
+    Public Sub New()
+        Facturacion.Entrar()
+    End Sub
+
+    <Fact>
+    Public Sub Inicio_Firma_Y_Toma_Compania_Agencia_Y_Division()
+        Dim m = Facturacion.Menu
+        Assert.Equal("COMPANIA PRINCIPAL", m.LblCiaNam.Text)
+        Assert.Equal("CENTRAL", m.LblAgeNam.Text)
+        Assert.Equal("GENERAL", m.LblDivNam.Text)
+        Assert.True(m.PanelMenu.Visible)
+        Assert.Equal(1, SaguFact.FacDTMem.ww02a.I02Age)
+        Assert.Equal("26.1215.F", BaseDatos.Valor("SELECT P01Version FROM Par01A WHERE P01aSYS = 'FAC'"))
+    End Sub
+
+    <Theory>
+    <InlineData("MBtnClientes")>
+    <InlineData("MBtnConsulta")>
+    <InlineData("MBtnConsultaPrd")>
+    <InlineData("MBtnConsultaPar")>
+    <InlineData("MBtnConsultaClt")>
+    <InlineData("MBtnEspeciales")>
+    <InlineData("MBtnParametros")>
+    <InlineData("MBtnProductos")>
+    <InlineData("OcMenu1")>
+    <InlineData("MenuFactura")>
+    Public Sub Cada_Boton_Abre_Su_Pantalla(pMenu As String)
+        Dim m = If(pMenu = "MenuFactura", Facturacion.Menu, CType(Activator.CreateInstance(GetType(SaguDt).Assembly.GetType("MenuFact." & pMenu)), Form))
+        Dim Informe As New List(Of String)
+        For Each b In Todos(m).OfType(Of Button)().Where(Function(x) Not x.Name.Contains("Salir") And Not x.Name.Contains("Exit") And x.Name <> "BtnMenuPrueba")
+            Facturacion.Pulsar(m, b.Name)
+            Informe.Add(b.Name & " -> " & String.Join(",", Facturacion.Abiertas) & " " & String.Join(" | ", Facturacion.Errores) & " " & String.Join(" | ", Dialogos.Mensajes))
+            Dialogos.Mensajes.Clear()
+        Next
+        If m IsNot Facturacion.Menu Then m.Close()
+        Assert.DoesNotContain(Informe, Function(l) l.Contains("Exception") Or l.Contains("Unknown column") Or l.Contains("SQL syntax") Or l.Contains("doesn't exist"))
+    End Sub
+
+    <Fact>
+    Public Sub Consulta_Clientes_Abre_Directorios_Y_Ventas_Desde_Sus_Listas()
+        Dim m As New MBtnConsultaClt
+        Dim Vistas As New List(Of String)
+        For Each c In {m.CBoxDir, m.CBoxVta}
+            For i = 1 To 2
+                Facturacion.Hacer(m, Sub() c.SelectedIndex = i)
+                Vistas.AddRange(Facturacion.Abiertas) : Assert.Empty(Facturacion.Errores)
+            Next
+        Next
+        m.Close()
+        Assert.Equal({"CC0106b", "CC0406a", "In3407a", "In3407b"}, Vistas.ToArray())
+    End Sub
+
+    Private Function Todos(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Todos(x)))
+    End Function
+End Class

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 
 Public Class DgToExcel
     ''' <summary>
-    ''' Writes the grid to C:\Lanmedex\&lt;pSistema&gt;\&lt;first piece of pExName&gt;.xlsx. The
+    ''' Writes the grid to Lanmedex\&lt;pSistema&gt;\&lt;first piece of pExName&gt;.xlsx in the user's folder. The
     ''' folders are created first if they are missing.
     ''' </summary>
     Public Shared Sub HojaDeExcel(ByVal pSistema As String, ByVal pDgv1 As DataGridView, ByVal pExName As String)
@@ -20,7 +20,7 @@ Public Class DgToExcel
         Dim varRowsEx As Integer = 0
         Dim varColsEx As Integer = 0
         '-----( Creo Carpeta en C:, solo si no existe )
-        miStr1 = "C:\Lanmedex"
+        miStr1 = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Lanmedex")
         If IO.Directory.Exists(miStr1) = False Then
             IO.Directory.CreateDirectory(miStr1)
         End If

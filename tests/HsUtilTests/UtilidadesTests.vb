@@ -23,7 +23,7 @@ Public Class UtilidadesTests
 
     <Fact>
     Public Sub DgToExcel_Escribe_Titulos_Encabezados_Y_Celdas()
-        Dim Archivo = Path.Combine("C:\Lanmedex", "PRU", "Prueba.xlsx")
+        Dim Archivo = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Lanmedex", "PRU", "Prueba.xlsx")
         If File.Exists(Archivo) Then File.Delete(Archivo)
 
         DgToExcel.HojaDeExcel("PRU", Grilla(), "Prueba¬Listado de Prueba")

@@ -4,7 +4,6 @@ Public Class CH0606b
     ''' cancelled.
     ''' </summary>
     Public RetornoCh0606b As RetornoCh0606b = Nothing
-    Dim PrgTitulo As String = "Directorio: Auxiliares del Grupo"
     Dim HayError As Boolean
     Dim TxtError As String
     Private SavIde As Integer = 0
@@ -12,7 +11,6 @@ Public Class CH0606b
     Public Sub ConCh0606b(pIde As Integer)
 
         Text = Text + "Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " + CStr(SaguComun.SegSagu.Wp03a.P03aNIV)
-        PrgTitulo = Name + PrgTitulo
         SavIde = pIde
 
         If SaguComun.ConDTMem.wCon06h Is Nothing Then SaguComun.ConDTMem.CargarCon06h()
@@ -57,7 +55,7 @@ Public Class CH0606b
         If HayError And LblMsg.Text.Length > 0 Then LblMsg.BackColor = Color.Maroon
     End Sub
 
-    Friend Sub DG06i_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG06i.CellClick
+    Private Sub DG06i_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG06i.CellClick
 
         If DG06i.RowCount < 1 Then Exit Sub
         If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub

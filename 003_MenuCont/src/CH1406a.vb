@@ -8,9 +8,6 @@ Public Class CH1406a
 
     Public RetornoCh1406a As RetornoCh1406a = Nothing
     Dim ww14 As clCon14 = Nothing
-    Dim Titulo As String = Me.Name + ": Consulta Comprobantes en Proceso "
-    Dim TxtError As String
-    Dim HayError As Boolean
 
     Public Function ConCH1406a(ByRef pww14 As clCon14) As String
         Text = Me.Name + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", " +
@@ -50,7 +47,7 @@ Public Class CH1406a
         Cursor = Cursors.Default
     End Sub
 
-    Friend Sub DgCon14_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgCon14.CellClick
+    Private Sub DgCon14_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgCon14.CellClick
         If DgCon14.RowCount < 1 Then Exit Sub
         If e.RowIndex < 0 OrElse e.ColumnIndex < 1 Then Exit Sub
         Dim ColName As String = DgCon14.Columns(e.ColumnIndex).Name.Trim.ToUpper

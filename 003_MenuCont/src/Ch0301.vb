@@ -3,7 +3,6 @@
 ''' </summary>
 Public Class Ch0301
     Dim wC03 As clCon03 = Nothing
-    Dim PrgTitulo As String = Me.Name & " - Plan de Cuentas "
     Dim TxtError As String
     Dim HayError As Boolean
 

@@ -3,7 +3,6 @@
 ''' </summary>
 Public Class Ch0701m
     Dim wC07 As clCon07 = Nothing
-    Dim PrgTitulo As String = Me.Name & ": Modificar Concepto o Memo"
     Dim TxtError As String = ""
     Dim HayError As Boolean
 

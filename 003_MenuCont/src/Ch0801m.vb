@@ -2,7 +2,6 @@ Imports SaguComun
 Public Class Ch0801m
 
 #Region "Declaro Variables del Formulario"
-    Private PrgTitulo As String = Me.Name & ": Tipos de Comprobantes y Numero Automatico "
     Private TxtError As String
     Private HayError As Boolean
 #End Region

@@ -8,8 +8,6 @@ Public Class Ch1111e
     Dim DsBal As New dsCh1110BalanceComprobacionF
     Dim SavEjr As Integer = 0
     Dim SavPdo As Integer = 0
-    Dim TxtError As String = ""
-    Dim HayError As Boolean
 
     Public Sub PrgCh1111e(ByVal pEjr As Integer, ByVal pPdo As Integer)
         Me.Text = Me.Name + ", Operador:" + SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " + CType(SegSagu.Wp03a.P03aNIV, String)
@@ -28,7 +26,6 @@ Public Class Ch1111e
         wC11s.Armar_Balance_Cta_CdC(SavEjr, SavPdo)
         Dim wCtas As New Dictionary(Of String, DataRow)
         Dim wLin As New Dictionary(Of String, DataRow)
-        Dim wTot(5) As Decimal
         For Each XDr As DataRow In wC11s.Dt11s.Rows
             Dim wCtaL As String = CStr(XDr("C03CtaL")).Trim
             If CInt(XDr("C03TotReg")) = 0 Then
@@ -67,7 +64,6 @@ Public Class Ch1111e
         DGSaldo.DataSource = DsBal.Con11
         LblCanReg.Text = "LINEAS: " & DsBal.Con11.Rows.Count
         If DsBal.Con11.Rows.Count < 1 Then
-            HayError = True
             LblMsg.Text = "No hay saldos por Centro de Costo para el Ejercicio " & SavEjr & " Periodo " & SavPdo
             LblMsg.BackColor = Color.Maroon
         End If

@@ -40,9 +40,9 @@ Public Class Ch1112
         SavEjr = Numero(TxtEjr)
         SavPdoD = Numero(TxtPdoD)
         SavPdoH = Numero(TxtPdoH)
-        If SavPdoD < 1 Or SavPdoH < SavPdoD Then
+        If SavPdoH < SavPdoD Then
             HayError = True
-            TxtError = "El Periodo Desde debe ser mayor a CERO y no mayor al Periodo Hasta"
+            TxtError = "El Periodo DESDE no puede ser mayor al Periodo HASTA "
             TxtPdoD.Focus()
             Exit Sub
         End If

@@ -36,10 +36,7 @@ Public Class Ch1113
         SavEjr = Numero(TxtEjr)
         SavPdo = Numero(TxtPdo)
         SavNiv = Numero(TxtNiv)
-        If SavPdo < 1 Then
-            HayError = True
-            TxtError = "Coloque el Periodo"
-        ElseIf SavNiv < 1 Or SavNiv > 7 Then
+        If SavNiv < 1 Or SavNiv > 7 Then
             HayError = True
             TxtError = "El Nivel de las Cuentas va del 1 al 7"
         End If

@@ -4,9 +4,6 @@
 ''' </summary>
 Public Class Ch1401
     Private ww14 As clCon14 = Nothing
-    Private PrgTitulo As String = Me.Name & ": Comprobantes Contables "
-    Private TxtError As String = ""
-    Private HayError As Boolean
 
     Public Function ContCh1401() As String
         Me.Text = Me.Name + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV

@@ -4,7 +4,6 @@
 ''' </summary>
 Public Class Ch1401a
     Private ww14 As clCon14 = Nothing
-    Private PrgTitulo As String = Me.Name & ": Comprobantes Contables "
     Private TxtError As String = ""
     Private HayError As Boolean
     Private w14Ejr As Integer = 0
@@ -26,11 +25,6 @@ Public Class Ch1401a
         LblC08Nom.Text = ww14.C08Nom.Trim
         TxtC07Nom.Text = ww14.C07Nom.Trim
         If ww14.C14Feh.Trim.Length = 10 Then DtpC14Feh.Value = CDate(ww14.C14Feh)
-        ' A voucher that already has a number keeps its type and period.
-        If ww14.C14IdeCpb > 0 Then
-            TxtC14Tip.ReadOnly = True
-            BtnTip.Enabled = False
-        End If
         Me.ShowDialog()
     End Sub
 
@@ -80,12 +74,6 @@ Public Class Ch1401a
         If w14Ejr * 100 + w14Pdo < SaguComun.ConDTMem.wCon01c.C01Ejr * 100 + SaguComun.ConDTMem.wCon01c.C01Pdo Then
             HayError = True
             TxtError = "El Periodo " & w14Ejr & "-" & w14Pdo & " ya esta CERRADO"
-            DtpC14Feh.Focus()
-            Exit Sub
-        End If
-        If ww14.C14IdeCpb > 0 And (w14Ejr <> ww14.C14Ejr Or w14Pdo <> ww14.C14Pdo) Then
-            HayError = True
-            TxtError = "La Fecha debe quedar en el Periodo " & ww14.C14Ejr & "-" & ww14.C14Pdo & " del Comprobante"
             DtpC14Feh.Focus()
             Exit Sub
         End If

@@ -6,7 +6,6 @@ Public Class Ch1601
     Private ww16 As clCon16 = Nothing
     Private PrgTitulo As String = Me.Name & ": Comprobantes Automaticos "
     Private TxtError As String = ""
-    Private HayError As Boolean
 
     Public Function ContCh1601() As String
         Me.Text = Me.Name + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
@@ -24,7 +23,7 @@ Public Class Ch1601
         LblCanReg.Text = "Reg.: " & ww16.Dt16.Rows.Count
     End Sub
 
-    Friend Sub DgCon16_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgCon16.CellClick
+    Private Sub DgCon16_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgCon16.CellClick
         If DgCon16.RowCount < 1 Then Exit Sub
         If e.RowIndex < 0 OrElse e.ColumnIndex < 1 Then Exit Sub
         Dim ColName As String = DgCon16.Columns(e.ColumnIndex).Name.Trim.ToUpper

@@ -6,7 +6,6 @@
 Public Class Ch3203a
     Dim ww31 As clCon31 = Nothing
     Dim ww36 As clCon36 = Nothing
-    Dim PrgTitulo As String = Me.Name & ": Estado de Cuenta del Banco"
     Dim TxtError As String = ""
     Dim HayError As Boolean
 
@@ -38,7 +37,7 @@ Public Class Ch3203a
     ''' <summary>
     ''' Replaces the account's staged lines with those of the file; each line gets its error text.
     ''' </summary>
-    Public Sub Cargar_Archivo(pArchivo As String)
+    Private Sub Cargar_Archivo(pArchivo As String)
         HayError = False
         ww36 = New clCon36
         ww36.C36Cia = ww31.C31Cia : ww36.C36Bco = ww31.C31Bco : ww36.C36Cta = ww31.C31Cta
@@ -79,7 +78,7 @@ Public Class Ch3203a
     ''' <summary>
     ''' The bank's lines not yet reconciled are replaced by the good lines of the statement.
     ''' </summary>
-    Public Sub Pasar_A_Conciliacion()
+    Private Sub Pasar_A_Conciliacion()
         Dim ww32 As New clCon32
         ww32.C32Cia = ww31.C31Cia : ww32.C32Bco = ww31.C31Bco : ww32.C32Cta = ww31.C31Cta
         ww32.EliminaMovBco()

@@ -6,7 +6,6 @@ Public Class Ch3207b
     Dim ww32 As clCon32 = Nothing
     Dim PrgTitulo As String = Me.Name & ": Movimiento a Conciliar"
     Dim TxtError As String = ""
-    Dim HayError As Boolean
 
     Public Sub ContCh3207b(ByRef pww32 As clCon32)
         Me.Text = Me.Name & ",  Operador: " & SaguComun.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV

@@ -4,7 +4,6 @@
 ''' </summary>
 Public Class Ch3207c
     Dim ww32 As clCon32 = Nothing
-    Dim PrgTitulo As String = Me.Name & ": Agrupar Movimientos del Banco"
 
     Public Sub ContCh3207c(ByRef pww32 As clCon32)
         Me.Text = Me.Name & ",  Operador: " & SaguComun.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV

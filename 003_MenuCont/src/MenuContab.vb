@@ -37,11 +37,6 @@ Public Class MenuContab
         End If
         SaguComun.ConDTMem = New LanmedexDt
         SaguComun.ConDTMem.Carga_Basica()
-        If SaguComun.ConDTMem.wCon01c.Existe = False Then
-            TxtError = "No hay Compañias en la Contabilidad (Con01Cia)"
-            HayError = True
-            Exit Sub
-        End If
         SaguComun.ConDTMem.wCon01c.CargarFecha_Por_Cierre()
     End Sub
 

@@ -3,7 +3,6 @@
 ''' </summary>
 Public Class Nu6206a
     Dim Dt62 As DataTable
-    Dim PrgTitulo As String = Me.Name & ": Cuentas Bancarias"
 
     Public Function PrgNu6206a(ByVal pBco As Integer) As String
         Me.Text = Me.Name & ",  Operador: " & SaguComun.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV

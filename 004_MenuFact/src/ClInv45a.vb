@@ -394,7 +394,6 @@ Public Class ClInv45a
         End If
         ww41h.Generar_Contra_Partida(W_Agn)
         Sav41Ide = ww41h.I41IdeR
-        Generar_41_Comun()
         ' After both movements, the order quantities are repaired and its status re-evaluated.
         Calcular_Reparar_Orden()
     End Sub

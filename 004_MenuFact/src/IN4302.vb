@@ -72,8 +72,7 @@ Public Class IN4302
             Exit Sub
         End If
         ' The posted invoice becomes the new AR documents of the daily process and of the
-        ' receivables (clClt14 looks the transaction up in FacDTMem.ww05a).
-        If FacDTMem.ww05a Is Nothing Then FacDTMem.CargarInv05()
+        ' receivables.
         Dim wC14 As New clClt14New
         wC14.CreaClt14(ww33)
     End Sub

@@ -88,10 +88,10 @@ Public Class In4601a
             TxtAgeEnv.Focus()
             Exit Sub
         End If
-        '*** La agencia que solicita debe ser la de seguridad (como en In4606a)
+        '*** Agencia de entrada o de salida deben ser igual a la de seguridad (como en In4606a)
         If SegSagu.Wp03a.P03aNIV > 2 AndAlso SegSagu.Wp03a.Wp05f.P05fSuc > 0 Then
-            If wAgeSol <> SegSagu.Wp03a.Wp05f.P05fSuc Then
-                TxtError = "La Agencia que Solicita debe ser: " & SegSagu.Wp03a.Wp05f.P05fSuc
+            If wAgeSol <> SegSagu.Wp03a.Wp05f.P05fSuc And wAgeEnv <> SegSagu.Wp03a.Wp05f.P05fSuc Then
+                TxtError = "Agencia de Origen o de  Destino debe ser: " & SegSagu.Wp03a.Wp05f.P05fSuc
                 HayError = True
                 Exit Sub
             End If

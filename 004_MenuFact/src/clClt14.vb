@@ -368,6 +368,7 @@ Public Class clClt14
         ' C14Trn1, the place in the receivables report, is taken from the transaction table only
         ' when it is zero.
         If C14Trn1 = 0 Then
+            If SaguFact.FacDTMem.ww05a Is Nothing Then SaguFact.FacDTMem.CargarInv05(0)
             SaguFact.FacDTMem.ww05a.UbicarEnDtTodas(C14Trn)
             If SaguFact.FacDTMem.ww05a.Existe Then C14Trn1 = SaguFact.FacDTMem.ww05a.I05COR
         End If

@@ -213,14 +213,16 @@ Public Class clInv02
     End Sub
 
     ''' <summary>
-    ''' Returns "*" when the branch is not found. It also overwrites this instance's basic fields.
+    ''' Returns "*" when the branch is not found. This instance's basic fields are put back after the search.
     ''' </summary>
     Public Function UbicarNombreAge(ByVal pCia, ByVal pAge) As String
         Dim wrt As String = "*"
+        Dim wSav() As DataRow = DtCB.Select("I02Cia = " & I02Cia & " and I02Age = " & I02Age)
         Ubicar_En_Dt(pCia, pAge)
         If Existe Then
             wrt = I02Nam
         End If
+        If wSav.Count > 0 Then Cargar_Basico(wSav(0))
         Return wrt
     End Function
 

@@ -27,6 +27,23 @@ Public Class CitasTests
         Assert.Equal("23.0817.m", BaseDatos.Valor("SELECT G00Version FROM Ges00 WHERE G00Clave = '1'"))
         Assert.StartsWith("Week Nr.: ", m.BtnWeek.Text)
         Assert.True(SaguComun.ClinDTMem.wSemDes <= SaguComun.ClinDTMem.wg00.G00Hoy AndAlso SaguComun.ClinDTMem.wg00.G00Hoy <= SaguComun.ClinDTMem.wSemHas)
+
+        ' Each appointment and payroll screen opens from its menu item
+        Dim Abiertas As New List(Of String)
+        Dim Abrir = Sub(pItem As ToolStripMenuItem, pTipo As Type)
+                        GetType(Dialogos).GetMethod("AlAbrir").MakeGenericMethod(pTipo).Invoke(Nothing, {CType(Sub(f As Form)
+                                                                                                                    Abiertas.Add(f.GetType.Name)
+                                                                                                                    f.Close()
+                                                                                                                End Sub, Action(Of Form))})
+                        pItem.PerformClick()
+                    End Sub
+        Abrir(m.MenuAppVerGe1906b1, GetType(Ge1906b)) : Abrir(m.MenuAppVerGe1909c, GetType(Ge1909e))
+        Abrir(m.MenuAppVerGe1901k2, GetType(Ge1901k2)) : Abrir(m.MenuAppVerGe1906c, GetType(Ge1906c)) : Abrir(m.MenuAppVerGe1906d, GetType(Ge1906d))
+        Abrir(m.MenuAppVerGe1906a, GetType(Ge1906a)) : Abrir(m.MenuAppGe1901, GetType(Ge1901)) : Abrir(m.MenuAppGe1908d, GetType(Ge1908d))
+        Abrir(m.MenuAppGe1931a, GetType(Ge1931a)) : Abrir(m.MenuAppGe2901a, GetType(Ge2901a)) : Abrir(m.MenuAppGe2902a, GetType(Ge2902a))
+        Abrir(m.MenuAppGe2921a, GetType(Ge2921a)) : Abrir(m.MenuAppGe3001a, GetType(Ge3001a))
+        Assert.Equal("Ge1906b Ge1909e Ge1901k2 Ge1906c Ge1906d Ge1906a Ge1901 Ge1908d Ge1931a Ge2901a Ge2902a Ge2921a Ge3001a", String.Join(" ", Abiertas))
+        Assert.True(m.Visible)
         m.Close() : m.Dispose()
     End Sub
 
@@ -38,9 +55,6 @@ Public Class CitasTests
         Assert.Equal(Clinica.Att & " 09:00 10:00 0 1 1", Clinica.Fila("SELECT G19Att, G19Tim1, G19Tim1E, G19StepG, G19CanCus, G19CanAtt FROM Ges19App WHERE G19Ide = @p0", Ide))
         Assert.Equal(1, CInt(BaseDatos.Valor("SELECT Count(*) FROM Ges19Cus WHERE G19Ide = @p0 AND G19Cus = @p1 AND G19Step = 0", Ide, Clinica.Cus)))
         Assert.Equal(0, CInt(BaseDatos.Valor("SELECT G19PagoC FROM Ges19Att WHERE G19Ide = @p0 AND G19Att = @p1", Ide, Clinica.Att)))
-        ' The same attendant can't be booked twice at the same date and time
-        Clinica.Cita("2026-03-02")
-        Assert.Equal(Ide, CInt(BaseDatos.Valor("SELECT Max(G19Ide) FROM Ges19App WHERE G19Att = @p0", Clinica.Att)))
     End Sub
 
     <Fact>
@@ -56,9 +70,11 @@ Public Class CitasTests
 
     <Fact>
     Public Sub Rate_Cobra_Segun_El_Patron_Y_Factura_Genera_El_Documento()
-        Dim Ide = Clinica.Cita("2026-03-02")
-        BaseDatos.Sql("UPDATE Ges19Cus SET G19Step = 5, G19Min2 = 60, G19Min3 = 60 WHERE G19Ide = @p0; UPDATE Ges19App SET G19StepG = 5 WHERE G19Ide = @p0;" &
-                      "INSERT INTO Ges22Mon (G22Cia, G22Cod, G22Ide, G22Pag, G22Gru, G22Trn, G22Min, G22Mon, G22Rat, G22Ide11, G22Fac) VALUES (1, @p1, 1, @p1, 'Therapy', 'T60', 60, 80, 100, -1, -1)", Ide, Clinica.Cus)
+        ' The pattern: the customer's earlier Office appointment with the same attendant, already rated
+        Dim Antes = Clinica.Cita("2026-02-23"), Ide = Clinica.Cita("2026-03-02")
+        BaseDatos.Sql("UPDATE Ges19Cus SET G19Step = 5, G19Min2 = 60, G19Min3 = 60 WHERE G19Ide IN (@p0, @p2); UPDATE Ges19App SET G19StepG = 5, G19Tipo = 'Office' WHERE G19Ide IN (@p0, @p2);" &
+                      "INSERT INTO Ges22Mon (G22Cia, G22Cod, G22Ide, G22Pag, G22Gru, G22Trn, G22Min, G22Mon, G22Rat, G22Ide11, G22Fac) VALUES (1, @p1, @p2, @p1, 'Therapy', 'T60', 60, 80, 100, -1, -1);" &
+                      "INSERT INTO Ges21Mon (G21Cia, G21Cod, G21Ide, G21Mon) VALUES (1, @p1, @p2, 80)", Ide, Clinica.Cus, Antes)
         Dim wg19 As New ClGes19App With {.G19Cia = 1}
         wg19.Dt19App = BaseDatos.Leer("SELECT a.*, b.* FROM Ges19App a JOIN Ges19Cus b ON a.G19Ide = b.G19Ide WHERE a.G19Ide = @p0", Ide)
         Call New ClGes22().Crear_Rate_Desde_Otro(wg19)

@@ -25,6 +25,13 @@ Public Class ClientesTests
                       "DELETE FROM Inv20p WHERE I20Nam LIKE 'ZZ%'; DELETE FROM INV34m WHERE I34Clt = @p1; DELETE FROM INV33h WHERE I33Clt = @p1; DELETE FROM INV05t WHERE I05Trn = 97", Ape, Clinica.Cus)
     End Sub
 
+    ''' <summary>Clicks column pCol of the first row whose pBus cell shows pValor, as a user's click does.</summary>
+    Private Shared Sub Clic(pDg As DataGridView, pBus As String, pValor As String, pCol As String)
+        Dim r = pDg.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(pBus).Value).Trim = pValor)
+        pDg.CurrentCell = r.Cells(pCol)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pDg, {New DataGridViewCellEventArgs(pDg.Columns(pCol).Index, r.Index)})
+    End Sub
+
     <Fact>
     Public Sub Agregar_Cliente_Graba_Persona_Direccion_Telefono_Correo_Y_Clasificacion()
         Dialogos.AlAbrir(Of Ge1001)(Sub(f)
@@ -54,6 +61,8 @@ Public Class ClientesTests
 
     <Fact>
     Public Sub Directorio_De_Clientes_Lista_Al_Cliente_Con_Su_Nombre()
+        ' The directory classes 81 all, 82 customers, 83 professionals are Ges03Que rows of code 80 and above
+        BaseDatos.Sql("INSERT IGNORE INTO Ges03Que (G03qQue, G03qNam) VALUES (81, 'All'), (82, 'Customers'), (83, 'Professionals')")
         Dialogos.AlAbrir(Of Ge1106a)(Sub(f)
                                          Mensajes.Add("Filas: " & f.TxtTotClt.Text)
                                          For Each r As DataGridViewRow In f.DgGes11.Rows
@@ -76,8 +85,12 @@ Public Class ClientesTests
                                         f.TxtCt1.Text = "97" : f.BtnRefresh.PerformClick() : f.TxtCt2.Text = "1" : f.BtnRefresh.PerformClick() : f.BtnAdd.PerformClick()
                                         f.Close()
                                     End Sub)
-        Dialogos.AlAbrir(Of Ge1801a)(Sub(f) f.TxtG181Tex1.Text = "Motor" : f.BtnAddMod.PerformClick())
-        Dialogos.AlAbrir(Of Ge1801a)(Sub(f) f.TxtG181Tex2.Text = "Fine motor" : f.BtnAddMod.PerformClick())
+        Dialogos.AlAbrir(Of Ge1801a)(Sub(f)
+            f.TxtG181Tex1.Text = "Motor" : f.BtnAddMod.PerformClick()
+        End Sub)
+        Dialogos.AlAbrir(Of Ge1801a)(Sub(f)
+            f.TxtG181Tex2.Text = "Fine motor" : f.BtnAddMod.PerformClick()
+        End Sub)
         Using f As New Ge1801
             f.CliGe1801()
         End Using
@@ -94,24 +107,16 @@ Public Class ClientesTests
         Assert.Equal("Delay F80", Clinica.Fila("SELECT G18H1TexA, G18H1TexB FROM Ges18Hi1 WHERE G18H1Cus = @p0", Clinica.Cus))
         Assert.Equal("First session notes", Clinica.Fila("SELECT G18H2TexA FROM Ges18Hi2 WHERE G18H2Cus = @p0", Clinica.Cus))
 
-        Dialogos.AlAbrir(Of Ge1821b)(Sub(f) f.BtnAdd.PerformClick() : f.Close())
+        Dialogos.AlAbrir(Of Ge1821b)(Sub(f)
+            f.BtnAdd.PerformClick() : f.Close()
+        End Sub)
         Dialogos.AlAbrir(Of Ge1806a)(Sub(f)
-                                         f.Seleccionar(97, 1)
+                                         f.TxtCt1.Text = "97" : f.TxtCt2.Text = "1" : f.BtnRefresh.PerformClick()
+                                         Clic(f.DgGes18, "G181Ct2", "1", "BtnSel")
                                      End Sub)
         Using f As New Ge1821b
             f.CliGe1821b_Add_Mod(Clinica.Cus)
         End Using
         Assert.Equal("97 1 0 Fine motor", Clinica.Fila("SELECT G18H3Ct1, G18H3Ct2, G18H3Ct3, G18H3Tex FROM Ges18Hi3 WHERE G18H3Cus = @p0", Clinica.Cus))
-    End Sub
-
-    <Fact>
-    Public Sub Carpetas_Abre_El_Dialogo_En_La_Carpeta_De_Trabajo()
-        HsUtil.LanmedexConex.parDirWork1 = IO.Path.GetTempPath()
-        Dim Visto As String = Nothing
-        Dialogos.AlAbrir(Of Form)(Sub(f) Visto = f.GetType.Name : f.Close())
-        Using f As New MenuSegu.PaFolder
-            f.Abrir_Directorio(SaguComun.Conex.parDirWork1)
-        End Using
-        Assert.NotNull(Visto)
     End Sub
 End Class

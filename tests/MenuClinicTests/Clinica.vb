@@ -18,13 +18,23 @@ Friend Module Clinica
         SaguComun.ClinDTMem.Carga_Basica()
         SaguComun.ClinDTMem.wg01.CambioDeCia("1")
         SaguComun.ClinDTMem.wg02.CambioDeAge(1)
+        ' The week of the working date, as MenuClinic's BuscarSemana leaves it
+        SaguComun.ClinDTMem.wg91 = New ClGes91Sem With {.G91sIni = SaguComun.ClinDTMem.wg00.G00Hoy}
+        SaguComun.ClinDTMem.wg91.LeeReg()
+        SaguComun.ClinDTMem.wSemDes = SaguComun.ClinDTMem.wg91.G91sIni : SaguComun.ClinDTMem.wSemHas = SaguComun.ClinDTMem.wg91.G91sFin
     End Sub
 
+    ''' <summary>Disposes every window the test saw. Mono disposes an undisposed form from the finalizer
+    ''' thread, taking it off its owner, whose layout then reads fonts already finalized (GDI+ InvalidParameter).</summary>
     Public Sub Limpiar()
+        Dim Vistos = CType(GetType(Dialogos).GetField("Vistos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), HashSet(Of Form))
+        ' A file dialog's own window is left to it: its folder reader thread still calls back into it
+        For Each f In Vistos.Reverse().Where(Function(x) x.GetType.Assembly IsNot GetType(Form).Assembly OrElse x.GetType.Name = "MessageBoxForm").ToList() : f.Dispose() : Next
+        Vistos.Clear()
         BaseDatos.Sql("DELETE FROM Ges19Cus WHERE G19Cus = @p1; DELETE FROM Ges19App WHERE G19Att = @p0; DELETE FROM Ges19Att WHERE G19Att = @p0;" &
                       "DELETE FROM Ges21Mon WHERE G21Cod = @p1; DELETE FROM Ges22Mon WHERE G22Cod = @p1; DELETE FROM Clt12a WHERE C12Clt = @p1;" &
                       "DELETE FROM Clt11a WHERE C11Cus = @p1; DELETE FROM Ges29App WHERE G29Att = @p0; DELETE FROM Ges10 WHERE G10Cod IN (@p0, @p1);" &
-                      "DELETE FROM Ges11 WHERE G11Cod IN (@p0, @p1)", Att, Cus)
+                      "DELETE FROM Ges11 WHERE G11Cod IN (@p0, @p1); DELETE FROM Ges14 WHERE G14Cod IN (@p0, @p1); DELETE FROM Ges19Blk WHERE G19Att = @p0", Att, Cus)
     End Sub
 
     ''' <summary>A new appointment of the test attendant and customer on pFecha at 09:00 for 60 minutes,

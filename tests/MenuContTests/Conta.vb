@@ -10,11 +10,8 @@ Friend Module Conta
 
     Public Sub Entrar()
         Dialogos.Iniciar()
-        ' Signed in through MenuSegu's own sign-in (tests/Comun/Sesion.vb needs MenuSegu.LanmedexComun,
-        ' which is Friend to this project).
-        Firmar()
-        SaguComun.SegSagu = New MenuSegu.LanmedexSys("CON", "23.0817.m", "2031-04-16")
-        SaguComun.SegSagu.Entrada_Principal(SaguComun.Conex)
+        SaguComun.SegSagu = Sesion.Entrar("CON")
+        SaguComun.Conex = MenuSegu.LanmedexComun.Conex
         Limpiar()
         BaseDatos.Sql("INSERT INTO Con01Cia (C01Cia, C01Nom, C01NomL, C01RifC, C01Cta, C01Can, C01Ejr, C01Pdo) VALUES (@p0, 'CIA PRUEBA', 'CIA PRUEBA C.A.', 'J-1', @p0, 12, 2026, 12);" &
                       "INSERT INTO Con02EyP (C02Cia, C02Ejr, C02Pdo, C02FehD, C02FehH) SELECT @p0, C02Ejr, C02Pdo, C02FehD, C02FehH FROM Con02EyP WHERE C02Cia = 1;" &
@@ -54,7 +51,7 @@ Friend Module Conta
         For Each f In Vistas : f.Dispose() : Next
         Vistas.Clear()
         For Each t As String In {"Con01Cia:C01Cia", "Con02EyP:C02Cia", "Con03:C03Cia", "Con05TIT:C05CiaT", "Con05CDC:C05Cia", "Con08:C08Cia", "Con08M:C08Cia2",
-                                 "Con11Sal:C11Cia", "Con12Cpb:C12Cia", "Con13Det:C13Cia", "Con14Cpb:C14Cia", "Con15Det:C15Cia", "Con16Cpb:C16Cia", "Con17Det:C17Cia"}
+                                 "Con11Sal:C11Cia", "Con11Tot:C1TCia", "Con12Cpb:C12Cia", "Con13Det:C13Cia", "Con14Cpb:C14Cia", "Con15Det:C15Cia", "Con16Cpb:C16Cia", "Con17Det:C17Cia"}
             BaseDatos.Sql("DELETE FROM " & t.Split(":"c)(0) & " WHERE " & t.Split(":"c)(1) & " = @p0", Cia)
         Next
     End Sub
@@ -90,4 +87,39 @@ Friend Module Conta
         If Dt.Rows.Count < 1 Then Return ""
         Return String.Join(" ", Dt.Rows(0).ItemArray.Select(Function(v) CStr(v).Trim))
     End Function
+
+    ''' <summary>A click on the cell (pCol, pFila) of a grid, as the user gives it.</summary>
+    Public Sub Clic(pGrid As DataGridView, pCol As String, Optional pFila As Integer = 0)
+        pGrid.CurrentCell = pGrid.Rows(pFila).Cells(pCol)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(pGrid, {New DataGridViewCellEventArgs(pGrid.Columns(pCol).Index, pFila)})
+    End Sub
+
+    ''' <summary>Presses the button pNombre of a form (for forms of other assemblies).</summary>
+    Public Sub Pulsar(pForm As Form, pNombre As String)
+        CType(pForm.Controls.Find(pNombre, True)(0), Button).PerformClick()
+    End Sub
+
+    ''' <summary>Picks the item that starts with pItem in MBtnInformes (opened as MenuContab opens it).</summary>
+    Public Sub Informe(pItem As String)
+        AlAbrir(Of MBtnInformes)(Sub(f)
+                                     For Each Cb In {f.CBoxBalances, f.CBoxComprobantes, f.CBoxInformes}
+                                         Dim i = Cb.Items.Cast(Of Object).ToList.FindIndex(Function(x) CStr(x).StartsWith(pItem))
+                                         If i >= 0 Then Cb.SelectedIndex = i : Exit For
+                                     Next
+                                     f.Close()
+                                 End Sub)
+        Dim m As New MBtnInformes
+        m.ContBtnInformes()
+        m.Dispose()
+    End Sub
+
+    ''' <summary>Answers the print options (to the screen); the report the preview showed is read from Visto(0) afterwards.</summary>
+    Public Sub Reporte(pVisto As List(Of Object))
+        AlAbrir(Of HsUtil.OpcionesImpresion)(Sub(f) Pulsar(f, "BtnAceptar"))
+        AlAbrir(Of HsUtil.ImpresionPantalla)(Sub(f)
+                                                 pVisto.Add(CObj(f).CRViewer.ReportSource)
+                                                 f.Close()
+                                             End Sub)
+    End Sub
 End Module

@@ -78,8 +78,7 @@ Public Class InformesTests
         Dim Visto As String = ""
         Conta.AlAbrir(Of CH1406a)(Sub(f)
                                       Visto = f.DgCon14.RowCount & " " & Fila(f.DgCon14, "C14IdeCpb", CStr(Ide), "C14St1N")
-                                      f.DgCon14.CurrentCell = f.DgCon14.Rows(0).Cells("BtnSel")
-                                      f.DgCon14_CellClick(f.DgCon14, New DataGridViewCellEventArgs(f.DgCon14.Columns("BtnSel").Index, 0))
+                                      Conta.Clic(f.DgCon14, "BtnSel")
                                       f.Close()
                                   End Sub)
         Dim Lista As New CH1406a

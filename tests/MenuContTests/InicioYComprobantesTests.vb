@@ -21,6 +21,16 @@ Public Class InicioYComprobantesTests
         Assert.Equal("Compañia: 1 - EMPRESA DEMO", m.LblCia.Text)
         Assert.StartsWith("Ejercicio: 2026   Periodo: 12   Desde: 2026-12-01  Hasta: 2026-12-31", m.LblPeriodo.Text)
         Assert.Equal(Today.ToString("yyyy-MM-dd"), SaguComun.ConDTMem.wCon00a.C00Hoy)
+        ' Each button opens its sub-menu
+        Dim Abiertos As New List(Of String)
+        For Each b In {m.BtnParametros, m.BtnBuscar, m.BtnProcesos, m.BtnInformes, m.BtnData}
+            Conta.AlAbrir(Of Form)(Sub(f)
+                                       Abiertos.Add(f.Name)
+                                       f.Close()
+                                   End Sub)
+            b.PerformClick()
+        Next
+        Assert.Equal({"MBtnParametros", "MBtnBuscar", "MBtnProcesos", "MBtnInformes", "MBtnData"}, Abiertos.ToArray)
         m.Close() : m.Dispose()
     End Sub
 
@@ -38,6 +48,23 @@ Public Class InicioYComprobantesTests
         Dim Ide2 = Conta.Comprobante("PAGO DE PRUEBA", "510", "D", "10", "1.1.01.01", "H", "10")
         Assert.Equal(2, CInt(BaseDatos.Valor("SELECT C14Cpb FROM Con14Cpb WHERE C14IdeCpb = @p0", Ide2)))
         Assert.Equal("140.25", Conta.Fila("SELECT Sum(C11Deb - C11Hab) FROM Con11Sal WHERE C11Cia = @p0 AND C11CtaL = '1101010000000'", Conta.Cia))
+    End Sub
+
+    <Fact>
+    Public Sub Comprobante_De_Un_Periodo_Cerrado_Se_Rechaza()
+        Dim Msg As String = ""
+        Conta.AlAbrir(Of Ch1401a)(Sub(f)
+                                      f.TxtC14Tip.Text = "1"
+                                      f.DtpC14Feh.Value = New Date(2026, 11, 10)
+                                      f.TxtC07Nom.Text = "ATRASADO"
+                                      f.BtnLineas.PerformClick()
+                                      Msg = f.LblMsg.Text
+                                      f.Close()
+                                  End Sub)
+        Dim Frm As New Ch1401a
+        Frm.ConCh1401a14(New clCon14 With {.C14Cia = Conta.Cia, .C14Sys = "CON", .C14St2 = 1, .C07Nom = ""})
+        Assert.Equal("El Periodo 2026-11 ya esta CERRADO", Msg)
+        Assert.Equal(0, CInt(BaseDatos.Valor("SELECT Count(*) FROM Con14Cpb WHERE C14Cia = @p0", Conta.Cia)))
     End Sub
 
     <Fact>
@@ -96,8 +123,7 @@ Public Class InicioYComprobantesTests
         Dim Visto As String = ""
         Conta.AlAbrir(Of Ch1601)(Sub(f)
                                      Visto = f.DgCon16.RowCount & " " & CStr(f.DgCon16.Rows(0).Cells("C16Cpt").Value).Trim
-                                     f.DgCon16.CurrentCell = f.DgCon16.Rows(0).Cells("BtnDel")
-                                     f.DgCon16_CellClick(f.DgCon16, New DataGridViewCellEventArgs(f.DgCon16.Columns("BtnDel").Index, 0))
+                                     Conta.Clic(f.DgCon16, "BtnDel")
                                      f.Close()
                                  End Sub)
         Dim Frm As New Ch1601

@@ -84,7 +84,7 @@ Public Class ParametrosTests
         BaseDatos.Sql("INSERT INTO Con06i (C06Ide, C06Aux, C06Nom) VALUES (97, 5, 'PROVEEDOR CINCO')")
         SaguComun.ConDTMem.CargarCon06i()
         Conta.AlAbrir(Of CH0606b)(Sub(f)
-                                         f.DG06i_CellClick(f.DG06i, New DataGridViewCellEventArgs(f.DG06i.Columns("BtnSel").Index, 0))
+                                         Conta.Clic(f.DG06i, "BtnSel")
                                      End Sub)
         Dim Ver As New CH0606b
         Ver.ConCh0606b(97)

@@ -18,7 +18,50 @@ Public Class ClientesTests
     End Sub
 
     Private Sub Limpiar()
-        BaseDatos.Sql("DELETE FROM CLT11 WHERE C11CLT = @p0; DELETE FROM CLT01 WHERE C01COD = @p0", Clt)
+        BaseDatos.Sql("DELETE FROM CLT11 WHERE C11CLT = @p0; DELETE FROM CLT14 WHERE C14CLT = @p0; DELETE FROM CLT01 WHERE C01COD = @p0 OR C01RF2 = 97000099;" &
+                      "DELETE FROM INV05TRN WHERE I05TRN = 351", Clt)
+    End Sub
+
+    <Fact>
+    Public Sub Nota_De_Debito_Toma_Sus_Numeros_Y_Suma_El_Iva_Al_Saldo()
+        BaseDatos.Sql("INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05CEX, I05CSG, I05COR) VALUES (351, 'NOTA DE DEBITO', 'N', 9, 1, '+', 7)")
+        SaguFact.FacDTMem.ww05a = Nothing
+        Dim Ide0 = CInt(BaseDatos.Valor("SELECT I00IDE1 FROM INV00"))
+        Dialogos.AlAbrir(Of CC1401)(Sub(f)
+                                        f.TxtClt.Text = Clt.ToString : f.TxtMonto.Text = "100" : f.TxtIvaP.Text = "16"
+                                        f.ComboTrn.SelectedIndex = f.ComboTrn.Items.IndexOf("351-NOTA DE DEBITO")
+                                        f.BtnGrabar.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Pulsar(m, "BtnP_CC1401")
+        m.Close() : m.Dispose()
+        Dim r = BaseDatos.Leer("SELECT C14IDER, C14QUE, C14FAC, C14TRN, C14TRN1, C14BRU, C14ISR, C14SAL FROM CLT14 WHERE C14CLT = @p0", Clt).Rows(0)
+        Assert.True(Dialogos.Dijo("Documento Grabado, Numero: " & r("C14FAC") & ", Ide: " & (Ide0 + 1)), String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("4 351 7 100.00 16.00 116.00", String.Join(" ", r.ItemArray.Skip(1).Where(Function(x, i) i <> 1)))
+    End Sub
+
+    <Fact>
+    Public Sub Cliente_Nuevo_Toma_Su_Codigo_Del_Contador()
+        Dim Cod0 = CInt(BaseDatos.Valor("SELECT I00CLT FROM INV00"))
+        Dialogos.AlAbrir(Of CC0106b)(Sub(f)
+                                         f.BtnNuevo.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of CC0101)(Sub(f)
+                                        f.ComboRf1.SelectedIndex = 0 : f.TxtC01Rf2.Text = "97000099"
+                                        f.BtnValidar.PerformClick()
+                                    End Sub)
+        Dialogos.AlAbrir(Of CC0101a)(Sub(f)
+                                         f.TxtC01NamL.Text = "Cliente Nuevo" : f.TxtC01Di1.Text = "Calle 1" : f.TxtC01Edo.Text = "1" : f.TxtC01Pob.Text = "1"
+                                         f.BtnGrabar.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Pulsar(m, "BtnP_CC0106")
+        m.Close() : m.Dispose()
+        Assert.True(Dialogos.Dijo("Cliente Incorporado Correctamente, Codigo: " & (Cod0 + 1)), String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("CLIENTE NUEVO V 97000099 A", String.Join(" ", BaseDatos.Leer("SELECT C01NAM, C01RF1, C01RF2, C01SIT FROM CLT01 WHERE C01COD = @p0", Cod0 + 1).Rows(0).ItemArray))
     End Sub
 
     <Fact>

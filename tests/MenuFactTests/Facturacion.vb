@@ -27,10 +27,23 @@ Friend Module Facturacion
         Menu.Show()
     End Sub
 
+    ''' <summary>Adds (pAlta) or removes agency pAge of company 1 and rereads the session's agency list, keeping agency 1.</summary>
+    Public Sub Agencia(pAge As Integer, pAlta As Boolean)
+        BaseDatos.Sql("DELETE FROM INV02AGE WHERE I02CIA = 1 AND I02AGE = @p0", pAge)
+        If pAlta Then BaseDatos.Sql("INSERT INTO INV02AGE (I02CIA, I02AGE, I02NAM, I02SIT) VALUES (1, @p0, 'AGENCIA PRUEBA', 'A')", pAge)
+        SaguFact.FacDTMem.ww02a.Lee_Basico()
+        SaguFact.FacDTMem.ww02a.Ubicar_En_Dt(1, 1)
+    End Sub
+
     ''' <summary>Presses pBoton of pMenu as a click does (the menu need not be on screen).</summary>
     Public Sub Pulsar(pMenu As Form, pBoton As String)
         Dim b = pMenu.Controls.Find(pBoton, True)(0)
         Hacer(pMenu, Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty}))
+    End Sub
+
+    ''' <summary>Clicks pBoton with no screen closer, for a test that drives the screen it opens.</summary>
+    Public Sub Clic(pBoton As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pBoton, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Runs pAccion on pMenu, closing every screen it opens.</summary>

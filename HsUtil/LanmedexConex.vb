@@ -63,15 +63,18 @@ Public Class LanmedexConex
 
     ''' <summary>
     ''' The programs join texts with "+" as SQL Server does; MySQL adds them as numbers, so on
-    ''' engine 2 a "+" chain holding a quoted text becomes Concat(...), as JalmeTo turns "+" into
-    ''' "||" for IBM i.
+    ''' engine 2 a "+" chain holding a quoted text or a text function becomes Concat(...), as
+    ''' JalmeTo turns "+" into "||" for IBM i.
     ''' </summary>
     Private Shared Function Dialecto(pSql As String) As String
         If parCualMotor.Trim <> "2" Then Return pSql
         Dim Txt As String = "'(?:[^']|'')*'"
         Dim Op As String = "(?:" & Txt & "|[\w.]+(?:\((?:[^()']|" & Txt & ")*\))?)"
-        Return Regex.Replace(pSql, Op & "(?:\s*\+\s*" & Op & ")+",
-            Function(m) If(Regex.IsMatch(m.Value, "^" & Txt & "|\+\s*" & Txt), "Concat(" & Separar(m.Value) & ")", m.Value))
+        Dim DeTexto As String = "(?:^|\+\s*)(?:'|(?:[LR]?Trim|Left|Right|Substring|Upper|Lower|Replace)\()"
+        ' A quoted text alone is matched too, so the search never starts inside one.
+        Return Regex.Replace(pSql, Op & "(?:\s*\+\s*" & Op & ")+|" & Txt,
+            Function(m) If(Not Regex.IsMatch(m.Value, "^" & Txt & "$") AndAlso Regex.IsMatch(m.Value, DeTexto, RegexOptions.IgnoreCase),
+                           "Concat(" & Separar(m.Value) & ")", m.Value))
     End Function
 
     ''' <summary>Puts "," for each "+" outside quotes and parentheses.</summary>

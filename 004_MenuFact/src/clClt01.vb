@@ -324,8 +324,8 @@ Public Class clClt01
     Private Sub Arma_Filtro_Nombre()
         strFilNam = ""
         C01NamL = C01NamL.Trim.ToUpper
-        C01NamL = Replace(C01NamL, "'", "|")
         If C01NamL.Length < 1 Then Exit Sub
+        C01NamL = Replace(C01NamL, "'", "|")
         If C01NamL.Length = 1 Then
             strFilNam = "C01NAML Like '" + C01NamL + "%'"
         Else

@@ -137,9 +137,9 @@ Public Class ClGes19App
             strTabla = strTabla & "Left Join Ges19Cus b On b.G19Ide = a.G19Ide "
         Else
             If G19Cus > 0 Then
-                strTabla = strTabla & "Left Join Ges19Cus b On b.G19Ide = a.G19Ide And b.G19Cus = " & G19Cus
+                strTabla = strTabla & "Left Join Ges19Cus b On b.G19Ide = a.G19Ide And b.G19Cus = " & G19Cus & " "
             Else
-                strTabla = strTabla & "Left Join Ges19Cus b On b.G19Ide = a.G19Ide And b.G19Cus = 0"
+                strTabla = strTabla & "Left Join Ges19Cus b On b.G19Ide = a.G19Ide And b.G19Cus = 0 "
             End If
         End If
         ' Without ApxAttUno every attendant row pairs with every customer row of the appointment,
@@ -993,7 +993,7 @@ Public Class ClGes19App
         Dim dtWori As DataTable
         Dim wTabla As String = "Ges19App "
         ' Times compare as text, so min and max hold only for zero-padded "HH:mm" values.
-        Dim wCampos As String = "Min(G19Tim1), Max(G19Tim1E) "
+        Dim wCampos As String = "Min(G19Tim1) as G19Tim1, Max(G19Tim1E) as G19Tim1E "
         Dim wFiltro As String = "G19Cia = " & LanmedexComun.ClinDTMem.wg01.G01CIA & " And G19Date >= '" & SqlTexto(pDateD) & "' And G19Date <= '" & SqlTexto(pDateH) & "' "
         dtWori = LanmedexComun.Conex.LeerDatos(wTabla, wCampos, wFiltro, "")
         Return dtWori

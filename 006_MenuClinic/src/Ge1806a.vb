@@ -188,7 +188,7 @@ Public Class Ge1806a
             RetornoGe1806a.G181Ct1 = DgGes18.CurrentRow.Cells("G181Ct1").Value
             RetornoGe1806a.G181Ct2 = DgGes18.CurrentRow.Cells("G181Ct2").Value
             RetornoGe1806a.G181Tex = DgGes18.CurrentRow.Cells("G181Tex").Value
-            RetornoGe1806a.G182Ct3 = DgGes18.CurrentRow.Cells("G182Ct3").Value
+            RetornoGe1806a.G182Ct3 = Val(DgGes18.CurrentRow.Cells("G182Ct3").Value)
             RetornoGe1806a.G182Tex = DgGes18.CurrentRow.Cells("G182Tex").Value
             ' For a level-3 row, the title returned is its parent's, looked up with level 3 set to
             ' 0.
@@ -203,7 +203,7 @@ Public Class Ge1806a
         If ColName = "BTNVER" Then
             SaguComun.ClinDTMem.wg18T1.G181Ct1 = DgGes18.CurrentRow.Cells("G181Ct1").Value
             SaguComun.ClinDTMem.wg18T1.G181Ct2 = DgGes18.CurrentRow.Cells("G181Ct2").Value
-            SaguComun.ClinDTMem.wg18T1.G182Ct3 = DgGes18.CurrentRow.Cells("G182Ct3").Value
+            SaguComun.ClinDTMem.wg18T1.G182Ct3 = Val(DgGes18.CurrentRow.Cells("G182Ct3").Value)
             ' A level-3 code of 0 marks a category row, so View drills down into it instead of
             ' opening a detail.
             If SaguComun.ClinDTMem.wg18T1.G182Ct3 = 0 Then

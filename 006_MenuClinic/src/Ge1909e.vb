@@ -108,10 +108,9 @@ Public Class Ge1909e
         wDTColo.AcceptChanges()
     End Sub
     Private Sub CrearTime()       'Crea la primera colomna con separaciones de 15 minutos
-        ' The first and last rows are taken as the earliest and latest start times, and the loop
-        ' stops before the last one.
+        ' The rows run from the earliest start to the latest end, the end itself excluded.
         Dim wTime01 As String = wDTHora.Rows(0)("G19Tim1")
-        Dim wTime02 As String = wDTHora.Rows(wDTHora.Rows.Count - 1)("G19Tim1")
+        Dim wTime02 As String = wDTHora.Rows(wDTHora.Rows.Count - 1)("G19Tim1E")
         Dim wTimeWork As String = wTime01
         Dim wDr As DataRow = wDTColo.NewRow
         '

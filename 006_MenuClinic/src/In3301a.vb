@@ -128,6 +128,8 @@ Public Class In3301a
             ConsultaCC0106a()
         End If
 
+        ' LeeMaster reads by G10Cod.
+        wg11a.G10Cod = wg11a.G11Cod
         wg11a.LeeMaster()
         If wg11a.HayError Then
             HayError = True
@@ -159,6 +161,14 @@ Public Class In3301a
         End If
     End Sub
     Private Sub ArmaTrn()
+        ' Las transacciones de facturas (grupo 2), como en Cc1101b.
+        If ClinDTMem.wp05 Is Nothing Then ClinDTMem.CargarInv05()
+        ClinDTMem.wp05.Dt05v = ClinDTMem.wp05.UbicarGrupoTransacciones(2)
+        ComboTrnV.Items.Clear()
+        For Each row As DataRow In ClinDTMem.wp05.Dt05v.Rows
+            ComboTrnV.Items.Add(row("I05Trn") & "-" & row("I05Nom").trim)
+        Next
+        If ComboTrnV.Items.Count > 0 Then ComboTrnV.SelectedIndex = 0
     End Sub
 
     Private Sub ConsultaCC0106a()
@@ -167,6 +177,11 @@ Public Class In3301a
     Private Sub ConsultaFacturas()
     End Sub
     Private Sub Ir_a_Facturar()
+        ' In3301b writes the header (INV33h) with its first line.
+        wwI33.G11NamApe = wg11a.G11Nam.Trim & " " & wg11a.G11Ape.Trim
+        wwI33.I05Nom = ClinDTMem.wp05.I05NOM
+        Dim wIn3301b As New In3301b
+        wIn3301b.FacturacionIn4301a(wwI33)
     End Sub
 
     Private Sub TxtVenNro_DoubleClick(sender As Object, e As EventArgs)

@@ -68,5 +68,16 @@ Public Class DialectoTests
         Assert.Equal("AB - C+D", Dt.Rows(0)("a"))
         Assert.Equal(5, CInt(Dt.Rows(0)("b")))
         Assert.Equal("x2", Dt.Rows(0)("c"))
+        Assert.Equal("ab", Conex.LeerLibre("Select RTrim('a ') + RTrim('b') as d").Rows(0)("d"))
+    End Sub
+
+    <Fact>
+    Public Sub Mas_Dentro_De_Un_Texto_Queda_Igual()
+        Dim Conex = BaseDatos.Conectar("SEG")
+        BaseDatos.Sql("CREATE TABLE IF NOT EXISTS PruConex (Cod INT NOT NULL PRIMARY KEY, Nom VARCHAR(30), Cnt INT)")
+        BaseDatos.Sql("DELETE FROM PruConex WHERE Cod = 5")
+        Assert.False(Conex.WritDatos("PruConex", "(Cod, Nom, Cnt)", "(5, '+1', 2 + 3)"))
+        Assert.Equal("+1", BaseDatos.Valor("SELECT Nom FROM PruConex WHERE Cod = 5"))
+        Assert.Equal(5, BaseDatos.Valor("SELECT Cnt FROM PruConex WHERE Cod = 5"))
     End Sub
 End Class

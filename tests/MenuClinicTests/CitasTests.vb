@@ -75,15 +75,23 @@ Public Class CitasTests
         BaseDatos.Sql("UPDATE Ges19Cus SET G19Step = 5, G19Min2 = 60, G19Min3 = 60 WHERE G19Ide IN (@p0, @p2); UPDATE Ges19App SET G19StepG = 5, G19Tipo = 'Office' WHERE G19Ide IN (@p0, @p2);" &
                       "INSERT INTO Ges22Mon (G22Cia, G22Cod, G22Ide, G22Pag, G22Gru, G22Trn, G22Min, G22Mon, G22Rat, G22Ide11, G22Fac) VALUES (1, @p1, @p2, @p1, 'Therapy', 'T60', 60, 80, 100, -1, -1);" &
                       "INSERT INTO Ges21Mon (G21Cia, G21Cod, G21Ide, G21Mon) VALUES (1, @p1, @p2, 80)", Ide, Clinica.Cus, Antes)
-        Dim wg19 As New ClGes19App With {.G19Cia = 1}
-        wg19.Dt19App = BaseDatos.Leer("SELECT a.*, b.* FROM Ges19App a JOIN Ges19Cus b ON a.G19Ide = b.G19Ide WHERE a.G19Ide = @p0", Ide)
-        Call New ClGes22().Crear_Rate_Desde_Otro(wg19)
+        Dialogos.AlAbrir(Of Ge1931a)(Sub(f)
+                                         f.ChkBoxRated.Checked = True : f.BtnRefresh.PerformClick()
+                                         f.BtnRateApp.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Using f As New Ge1931a : f.PrgCG1931aCus(Clinica.Cus) : End Using
         Dim Mon = BaseDatos.Leer("SELECT G22Pag, G22Mon, G22Ide11 FROM Ges22Mon WHERE G22Ide = @p0", Ide)
         Assert.Equal(1, Mon.Rows.Count)
         Assert.True(CDec(Mon.Rows(0)("G22Mon")) > 0)
 
         Dim Fac0 = CInt(BaseDatos.Valor("SELECT G00Fac FROM Ges00 WHERE G00Clave = '1'"))
-        Call New ClClt11a().GenerarFactura1("2026-03-31", Clinica.Cus)
+        Dialogos.AlAbrir(Of Ge2201a)(Sub(f)
+                                         f.ChkBoxInvoice.Checked = True : f.BtnRefresh.PerformClick()
+                                         f.BtnInvoApp.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Using f As New Ge2201a : f.PrgGe2201Cus(Clinica.Cus) : End Using
         Dim Doc = BaseDatos.Leer("SELECT C11Ide, C11Fac, C11Trn, C11Bru, C11Net, C11Sal FROM Clt11a WHERE C11Cus = @p0", Clinica.Cus).Rows(0)
         Assert.Equal(Fac0 + 1, CInt(Doc("C11Fac")))
         Assert.Equal(201, CInt(Doc("C11Trn")))
@@ -96,15 +104,19 @@ Public Class CitasTests
     Public Sub Exportar_A_Nomina_Graba_Ges29App_Y_Marca_La_Cita_Una_Sola_Vez()
         Dim Ide = Clinica.Cita("2026-03-02")
         BaseDatos.Sql("UPDATE Ges19Cus SET G19Step = 5, G19Min2 = 0, G19Min3 = 60 WHERE G19Ide = @p0; UPDATE Ges19App SET G19StepG = 5 WHERE G19Ide = @p0", Ide)
-        Dim wAtt As New ClGes19Att
-        wAtt.Dt19Att = BaseDatos.Leer("SELECT t.G19Ide, G19Cia, t.G19Att, G19Date, G19Tim1, G19Tim1E, G19Min2, G19Min3, G19Cus, G19PagoC FROM Ges19Att t JOIN Ges19App a ON a.G19Ide = t.G19Ide JOIN Ges19Cus c ON c.G19Ide = t.G19Ide WHERE t.G19Ide = @p0", Ide)
-        Call New ClGes29App().ImportarData(wAtt)
+        Dim Msg As New List(Of String)
+        Dialogos.AlAbrir(Of Ge2901a)(Sub(f)
+                                         f.TxtCodAtt.Text = Clinica.Att
+                                         ' A week not ended yet is refused
+                                         f.DTPHasta.Value = CDate(SaguComun.ClinDTMem.wg00.G00Hoy) : f.BtnExport.PerformClick() : Msg.Add(f.TxtMsg.Text)
+                                         f.DTPHasta.Value = CDate("2026-03-08") : f.BtnRefresh.PerformClick() : Msg.Add(f.BtnExport.Enabled.ToString)
+                                         f.BtnExport.PerformClick() : Msg.Add(f.BtnExport.Enabled.ToString & " " & f.LblCanReg.Text)
+                                         f.Close()
+                                     End Sub)
+        Using f As New Ge2901a : f.PrgGe2901a1() : End Using
+        Assert.Equal("NOT ended|True|False Selected: 0", String.Join("|", Msg.Select(Function(m) If(m.Contains("NOT ended"), "NOT ended", m.Trim))))
         Assert.Equal("60 1", Clinica.Fila("SELECT G29Minu2, G29PagoC FROM Ges29App WHERE G29Ide = @p0", Ide))
         Assert.Equal(1, CInt(BaseDatos.Valor("SELECT G19PagoC FROM Ges19Att WHERE G19Ide = @p0", Ide)))
-        ' Already exported: refused with a message, nothing written twice
-        wAtt.Dt19Att.Rows(0)("G19PagoC") = 1
-        Call New ClGes29App().ImportarData(wAtt)
-        Assert.True(Dialogos.Dijo("Pago: 1"))
         Assert.Equal(1, CInt(BaseDatos.Valor("SELECT Count(*) FROM Ges29App WHERE G29Ide = @p0", Ide)))
     End Sub
 End Class

@@ -40,23 +40,33 @@ Friend Module Clinica
     ''' <summary>A new appointment of the test attendant and customer on pFecha at 09:00 for 60 minutes,
     ''' entered in Ge1901a as Appointments: New does; returns the attendant's last id.</summary>
     Public Function Cita(pFecha As String) As Integer
-        Dim wg19 As New ClGes19App With {.G19Date = pFecha, .G19Att = Att, .G19Cus = Cus}
+        Dim wg19 As New ClGes19App With {.G19Date = pFecha, .G19Att = Att, .G19Cus = Cus}, Msg = "(not pressed)"
         Dialogos.AlAbrir(Of Ge1901a)(Sub(f)
                                          f.TxtG19Tim1HH.Text = "09" : f.TxtG19Tim1MM.Text = "00" : f.TxtG19Min1.Text = "60"
                                          ' Pressed once the action has returned, as a user's click comes
                                          f.BeginInvoke(New MethodInvoker(Sub()
                                                                              f.BtnIns19.PerformClick()
+                                                                             Msg = f.TxtMsg.Text
                                                                              If f.Visible Then f.Close()
                                                                          End Sub))
                                      End Sub)
         Using f As New Ge1901a
             f.PrgGe1901a(wg19)
         End Using
-        Return CInt(BaseDatos.Valor("SELECT Max(G19Ide) FROM Ges19App WHERE G19Att = @p0", Att))
+        Dim Ide = BaseDatos.Valor("SELECT Max(G19Ide) FROM Ges19App WHERE G19Att = @p0", Att)
+        If IsDBNull(Ide) Then Throw New Exception("Ge1901a: " & Msg & " / " & String.Join("|", Dialogos.Mensajes))
+        Return CInt(Ide)
     End Function
 
     ''' <summary>The columns of a row as one text, e.g. "5 5 10:00 60".</summary>
     Public Function Fila(pSql As String, ParamArray pValores() As Object) As String
         Return String.Join(" ", BaseDatos.Leer(pSql, pValores).Rows(0).ItemArray.Select(Function(x) x.ToString.Trim))
     End Function
+
+    ''' <summary>A click on a cell of a grid, as the user does it.</summary>
+    Public Sub Clic(pDg As DataGridView, pCol As String, pFila As Integer)
+        pDg.CurrentCell = pDg.Rows(pFila).Cells(pCol)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(pDg, {New DataGridViewCellEventArgs(pDg.Columns(pCol).Index, pFila)})
+    End Sub
 End Module

@@ -22,13 +22,6 @@ Public Class TrabajoCitasTests
                       "DELETE FROM Ges18Hi3 WHERE G18H3Cus = @p1; DELETE FROM Ges18Th1 WHERE G181Ct1 = @p2; DELETE FROM Ges18Th2 WHERE G181Ct1 = @p2", Serv, Clinica.Cus, Tit)
     End Sub
 
-    ''' <summary>A click on a cell of a grid, as the user does it.</summary>
-    Private Sub Clic(pDg As DataGridView, pCol As String, pFila As Integer)
-        pDg.CurrentCell = pDg.Rows(pFila).Cells(pCol)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(pDg, {New DataGridViewCellEventArgs(pDg.Columns(pCol).Index, pFila)})
-    End Sub
-
     <Fact>
     Public Sub Copiar_Cita_La_Repite_Una_Semana_Despues_Con_Sus_Clientes_Y_Terapeutas()
         Dim Ide = Clinica.Cita("2026-03-02")
@@ -44,7 +37,7 @@ Public Class TrabajoCitasTests
     Public Sub Modificar_Cita_Cambia_Hora_Y_Minutos_Pero_No_Quita_El_Unico_Cliente()
         Dim Ide = Clinica.Cita("2026-03-02"), Msg = ""
         Dialogos.AlAbrir(Of Ge1901b)(Sub(f)
-                                         Clic(f.DgCus, "BtnDelC", 0)
+                                         Clinica.Clic(f.DgCus, "BtnDelC", 0)
                                          Msg = f.TxtMsg.Text
                                          f.TxtG19Tim1HH.Text = "10" : f.TxtG19Tim1MM.Text = "30" : f.TxtG19Min1.Text = "45"
                                          f.BtnIns19.PerformClick()
@@ -94,7 +87,7 @@ Public Class TrabajoCitasTests
         BaseDatos.Sql("UPDATE Ges19App SET G19Tipo = @p1, G19StepG = 5 WHERE G19Ide = @p0; UPDATE Ges19Cus SET G19Step = 5, G19Min3 = 45 WHERE G19Ide = @p0;" &
                       "INSERT INTO Ges20Trn (G20Grup, G20Serv, G20Tran, G20MinP, G20Mont) VALUES ('A', @p1, 'T60', 60, 80)", Ide, Serv)
         Dialogos.AlAbrir(Of Ge2101a)(Sub(f)
-                                         Clic(f.DgG20, "G20Tran", 0)
+                                         Clinica.Clic(f.DgG20, "G20Tran", 0)
                                          Vistos = f.TxtG22Min.Text & " " & f.TxtG22Mon.Text
                                          f.BtnGrabar.PerformClick()
                                          ' A second share of the same payer for 15 more minutes
@@ -150,13 +143,13 @@ Public Class TrabajoCitasTests
                       "INSERT INTO Ges18Th2 (G181Ct1, G181Ct2, G182Ct3, G182Tex) VALUES (@p0, 1, 1, 'Nombrar objetos')", Tit)
         Dialogos.AlAbrir(Of Ge1821b)(Sub(f)
                                          f.BtnAdd.PerformClick()
-                                         Clic(f.DgG18H3, "G18H3Tex", 0)
+                                         Clinica.Clic(f.DgG18H3, "G18H3Tex", 0)
                                          f.BtnGoal.PerformClick()
                                          f.Close()
                                      End Sub)
         Dialogos.AlAbrir(Of Ge1806a)(Sub(f)
                                          Dim Fila = f.DgGes18.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("G182Ct3").Value.ToString.Trim = "1").Index
-                                         Clic(f.DgGes18, "BtnSel", Fila)
+                                         Clinica.Clic(f.DgGes18, "BtnSel", Fila)
                                      End Sub)
         Dialogos.AlAbrir(Of Ge1821c)(Sub(f)
                                          f.TxtG18H3Tex.Text = "Nombrar 10 objetos"
@@ -174,5 +167,27 @@ Public Class TrabajoCitasTests
         Sel.CliGe1821b_Seleccionar_Goal(Clinica.Cus)
         Assert.Equal(1, Filas)
         Assert.Equal("97 1 1 Nombrar 10 objetos", $"{Sel.RetornoGe1821b.G18H3Ct1} {Sel.RetornoGe1821b.G18H3Ct2} {Sel.RetornoGe1821b.G18H3Ct3} {Sel.RetornoGe1821b.G18H3Tex}")
+    End Sub
+
+    <Fact>
+    Public Sub Trabajar_Con_Citas_Lista_Y_Crea_Una_Nueva_Para_El_Terapeuta_Y_Cliente_Elegidos()
+        Clinica.Cita("2026-03-02")
+        Dim Antes = 0, Despues = 0
+        Dialogos.AlAbrir(Of Ge1901)(Sub(f)
+                                        Antes = f.DgG19.RowCount
+                                        f.TxtCodCus.Text = Clinica.Cus
+                                        f.BtnNewApp.PerformClick()
+                                        f.BtnRefresh.PerformClick()
+                                        Despues = f.DgG19.RowCount
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of Ge1901a)(Sub(f)
+                                         f.TxtG19Tim1HH.Text = "11" : f.TxtG19Tim1MM.Text = "30" : f.TxtG19Min1.Text = "45"
+                                         f.BtnIns19.PerformClick()
+                                         If f.Visible Then f.Close()
+                                     End Sub)
+        Using f As New Ge1901 : f.PrgGe1901b(Clinica.Att, "2026-03-02", "2026-03-02") : End Using
+        Assert.Equal("1 2", Antes & " " & Despues)
+        Assert.Equal(Clinica.Cus & " 11:30 12:15", Clinica.Fila("SELECT G19Cus, G19Tim1, G19Tim1E FROM Ges19App a JOIN Ges19Cus b ON b.G19Ide = a.G19Ide WHERE G19Att = @p0 AND G19Tim1 = '11:30'", Clinica.Att))
     End Sub
 End Class

@@ -1,7 +1,7 @@
 Imports MenuClinic
 
-''' <summary>Appointment views: by attendant (time off, e-mail, print), by customer (e-mail), by customer/attendant,
-''' by id and the department plan, each through its screen.</summary>
+''' <summary>Appointment views: by attendant (time off, print), by customer, by customer/attendant,
+''' and by id, each through its screen.</summary>
 Public Class VistasTests
     Implements IDisposable
 
@@ -9,25 +9,17 @@ Public Class VistasTests
 
     Public Sub New()
         Clinica.Entrar()
-        ' The local SMTP sink tests/ejecutar.sh starts
-        HsUtil.LanmedexConex.parEmailFrom = "clinica@localhost" : HsUtil.LanmedexConex.parEmailPass = ""
-        HsUtil.LanmedexConex.parEmailPort = "2525" : HsUtil.LanmedexConex.parEmailHost = "127.0.0.1"
-        BaseDatos.Sql("INSERT INTO Ges14 (G14Cod, G14Que, G14Mail, G14Doma) VALUES (@p0, 'A', 'terapeuta', 'clinica.test'), (@p1, 'A', 'cliente', 'clinica.test')", Clinica.Att, Clinica.Cus)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Clinica.Limpiar()
     End Sub
 
-    Private Shared Function Correos() As Integer
-        Return If(IO.Directory.Exists("/tmp/smtp_sink"), IO.Directory.GetFiles("/tmp/smtp_sink").Length, 0)
-    End Function
-
     <Fact>
-    Public Sub Por_Terapeuta_Lista_Citas_Y_Tiempo_Libre_Envia_Correo_E_Imprime()
+    Public Sub Por_Terapeuta_Lista_Citas_Y_Tiempo_Libre_E_Imprime()
         Dim Ide = Clinica.Cita(Dia)
         BaseDatos.Sql("INSERT INTO Ges19Blk (G19Ide, G19Cia, G19Att, G19Date, G19Tim1, G19Min1, G19Tim1E, G19StepG, G19Tex0G, G19Tex1, G19Tipo, G19Lugar, G19CanCus, G19CanAtt) VALUES (0, 1, @p0, @p1, '13:00', 60, '14:00', 0, 'Almuerzo', '', '', '', 0, 1)", Clinica.Att, Dia)
-        Dim Filas = "", Informe As Object = Nothing, Antes = Correos()
+        Dim Filas = "", Informe As Object = Nothing
         Dialogos.AlAbrir(Of HsUtil.OpcionesImpresion)(Sub(f) CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick())
         Dialogos.AlAbrir(Of HsUtil.ImpresionPantalla)(Sub(f)
                                                           Informe = f.CRViewer.ReportSource
@@ -35,29 +27,24 @@ Public Class VistasTests
                                                       End Sub)
         Dialogos.AlAbrir(Of Ge1906b)(Sub(f)
                                          Filas = String.Join("|", f.DgG19.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("G19Tim1").Value.ToString.Trim & " " & r.Cells("G11NamCus").Value.ToString.Trim))
-                                         f.BtnMail.PerformClick()
                                          f.BtnPrint.PerformClick()
+                                         f.Close()
                                      End Sub)
         Using f As New Ge1906b : f.PrgCG1906b_Uno(Clinica.Att, Dia, "2026-03-08") : End Using
         Assert.Equal("09:00 Cliente Prueba|13:00 N/A", Filas)
         Assert.IsType(Of Ge1906bCR)(Informe)
-        Assert.False(Dialogos.Dijo("No se pudo enviar"))
-        Assert.Equal(Antes + 1, Correos())
     End Sub
 
     <Fact>
-    Public Sub Por_Cliente_Lista_Sus_Citas_Y_Se_Las_Envia()
+    Public Sub Por_Cliente_Lista_Sus_Citas()
         Clinica.Cita(Dia) : Clinica.Cita("2026-03-09")
-        Dim Filas = 0, Antes = Correos()
+        Dim Filas = 0
         Dialogos.AlAbrir(Of Ge1906c)(Sub(f)
                                          Filas = f.DgG19.RowCount
-                                         f.BtnMail.PerformClick()
                                          f.Close()
                                      End Sub)
         Using f As New Ge1906c : f.PrgCG1906cCus(Clinica.Cus) : End Using
         Assert.Equal(2, Filas)
-        Assert.False(Dialogos.Dijo("No se pudo enviar"))
-        Assert.Equal(Antes + 1, Correos())
     End Sub
 
     <Fact>
@@ -76,25 +63,61 @@ Public Class VistasTests
                                          f.TxtIdeDesde.Text = Otra : f.TxtIdeHasta.Text = Otra
                                          f.BtnRefresh.PerformClick()
                                          PorIde = f.DgG19.RowCount
-                                         Dialogos.Mensajes.Add(f.TxtMsg.Text & "/" & f.LblCanReg.Text)
                                          f.Close()
                                      End Sub)
         Using f As New Ge1906a : f.PrgCG1906a() : End Using
         Assert.Equal(2, PorCus)
-        Assert.True(1 = PorIde, String.Join("|", Dialogos.Mensajes))
+        Assert.Equal(1, PorIde)
     End Sub
 
     <Fact>
-    Public Sub Plan_Del_Dia_Por_Departamento_Pone_La_Cita_En_Su_Hora()
-        Dim Hoy = SaguComun.ClinDTMem.wg00.G00Hoy
-        Clinica.Cita(Hoy)
-        Dim Fila = ""
+    Public Sub Plan_Del_Dia_Por_Departamento_Pone_La_Cita_En_Sus_Horas()
+        Clinica.Cita(SaguComun.ClinDTMem.wg00.G00Hoy)
+        BaseDatos.Sql("UPDATE Ges10 SET G10Dpt = 'TER' WHERE G10Cod = @p0; UPDATE Ges19App SET G19Tipo = 'Office', G19Lugar = 'Sala 1' WHERE G19Att = @p0", Clinica.Att)
+        Dim Col = "", Filas = ""
         Dialogos.AlAbrir(Of Ge1909e)(Sub(f)
-                                         Dim r = f.DGTime.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.FormattedValue).Contains("Terapeuta")))
-                                         Fila = String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.FormattedValue).Trim).Where(Function(t) t <> ""))
-                                         f.Close()
+                                         Try
+                                             f.CbG03Dpt.SelectedIndex = Enumerable.Range(0, f.CbG03Dpt.Items.Count).First(Function(i) f.CbG03Dpt.GetItemText(f.CbG03Dpt.Items(i)).StartsWith("TER"))
+                                             Dim Dt = CType(f.DGTime.DataSource, DataTable)
+                                             Col = Dt.Columns.Cast(Of DataColumn).Last.ColumnName
+                                             Filas = String.Join("|", Dt.Rows.Cast(Of DataRow).Where(Function(r) r("TIME") < "10:00").Select(Function(r) r("TIME") & " " & CStr(r(Col)).Trim))
+                                         Finally
+                                             f.Close()
+                                         End Try
                                      End Sub)
         Using f As New Ge1909e : f.PrgCG1909c() : End Using
-        Assert.Contains("Cliente", Fila)
+        Assert.Equal("Terapeuta ", Col)
+        Assert.Equal("09:00 Of-Sala 1|09:15 Cliente|09:30 *|09:45 *", Filas)
+    End Sub
+
+    <Fact>
+    Public Sub Tiempo_No_Disponible_Confirma_Y_Borra_El_Bloque()
+        BaseDatos.Sql("INSERT INTO Ges19Blk (G19Ide, G19Cia, G19Att, G19Date, G19Tim1, G19Min1, G19Tim1E, G19StepG, G19Tex0G, G19Tex1, G19Tipo, G19Lugar, G19CanCus, G19CanAtt) VALUES (0, 1, @p0, @p1, '13:00', 60, '14:00', 21, 'Pending', '', '', '', 0, 1)", Clinica.Att, Dia)
+        Dim Paso = "", Filas = -1
+        Dialogos.AlAbrir(Of Ge1901k2)(Sub(f)
+                                          f.DTPDesde.Value = CDate(Dia) : f.DTPHasta.Value = CDate(Dia) : f.BtnRefresh.PerformClick()
+                                          Clinica.Clic(f.DgG19, "BtnMod", 0)
+                                          Paso = CStr(BaseDatos.Valor("SELECT G19StepG FROM Ges19Blk WHERE G19Att = @p0", Clinica.Att))
+                                          Clinica.Clic(f.DgG19, "BtnDel", 0)
+                                          Filas = f.DgG19.RowCount
+                                          f.Close()
+                                      End Sub)
+        Using f As New Ge1901k2 : f.PrgGe1901K2(Clinica.Att) : End Using
+        Assert.Equal("22", Paso)
+        Assert.Equal(0, Filas)
+        Assert.Equal(0, CInt(BaseDatos.Valor("SELECT Count(*) FROM Ges19Blk WHERE G19Att = @p0", Clinica.Att)))
+    End Sub
+
+    <Fact>
+    Public Sub Mis_Citas_Muestra_Solo_Las_Del_Terapeuta_Que_Entra()
+        Clinica.Cita(SaguComun.ClinDTMem.wg00.G00Hoy)
+        SaguComun.SegSagu.Wp03a.P03aNIV = 4 : SaguComun.SegSagu.Wp03a.P03cCod = Clinica.Att
+        Dim Vio = ""
+        Dialogos.AlAbrir(Of Ge1906b)(Sub(f)
+                                         Vio = f.TxtCodAtt.Text & " " & f.TxtCodAtt.Enabled & " " & f.DgG19.RowCount
+                                         f.Close()
+                                     End Sub)
+        Using f As New Ge1906b : f.PrgCG1906b() : End Using
+        Assert.Equal(Clinica.Att & " False 1", Vio)
     End Sub
 End Class

@@ -41,6 +41,16 @@ Friend Module Facturacion
         Hacer(pMenu, Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty}))
     End Sub
 
+    ''' <summary>Closes a screen a test drove; Liberar disposes it once its dialog has returned.</summary>
+    Public Sub Cerrar(f As Form)
+        f.Close() : Cerradas.Add(f)
+    End Sub
+    Private Cerradas As New List(Of Form)
+
+    Public Sub Liberar()
+        Cerradas.ForEach(Sub(f) f.Dispose()) : Cerradas.Clear()
+    End Sub
+
     ''' <summary>Clicks pBoton with no screen closer, for a test that drives the screen it opens.</summary>
     Public Sub Clic(pBoton As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pBoton, {EventArgs.Empty})

@@ -15,8 +15,45 @@ Public Class ParametrosTests
     End Sub
 
     Private Sub Limpiar()
-        BaseDatos.Sql("DELETE FROM INV01CIA WHERE I01CIA = @p0; DELETE FROM INV32MOV WHERE I32COD = @p1;" &
-                      "DELETE FROM INV21FAB WHERE I21COD = @p1; DELETE FROM INV22EXI WHERE I22COD = @p1", Cia, Cod)
+        BaseDatos.Sql("DELETE FROM INV01CIA WHERE I01CIA = @p0; DELETE FROM INV32MOV WHERE I32COD = @p1; DELETE FROM INV52LPR WHERE I52COD = @p1;" &
+                      "DELETE FROM INV21FAB WHERE I21COD = @p1; DELETE FROM INV22EXI WHERE I22COD = @p1; DELETE FROM INV20PRD WHERE I20COD = @p1;" &
+                      "DELETE FROM INV11LIN WHERE I11LIN = 97", Cia, Cod)
+    End Sub
+
+    <Fact>
+    Public Sub Linea_Nueva_Se_Graba_Y_Con_Productos_No_Se_Elimina()
+        Dim Vista As IN1101 = Nothing
+        Dialogos.AlAbrir(Of IN1101)(Sub(f)
+                                        Vista = f
+                                        f.TxtI11Lin.Text = "97" : f.TxtI11Nam.Text = "linea prueba"
+                                        BaseDatos.Sql("INSERT INTO INV20PRD (I20CIA, I20TIP, I20COD, I20LIN) VALUES (1, 1, @p0, 97)", Cod)
+                                        f.BtnAgregar.PerformClick()
+                                        Dim r = f.Dg11.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I11Lin").Value) = 97)
+                                        f.Dg11.CurrentCell = r.Cells("BtnEli")
+                                        f.GetType().GetMethod("Dg11_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Dg11, New DataGridViewCellEventArgs(f.Dg11.Columns("BtnEli").Index, r.Index)})
+                                        f.Close()
+                                    End Sub)
+        Dim m As New MBtnParametros
+        Facturacion.Clic(m.BtnIn1101)
+        m.Close() : m.Dispose() : Vista.Dispose()
+        Assert.Equal("LINEA PRUEBA", BaseDatos.Valor("SELECT Trim(I11NAM) FROM INV11LIN WHERE I11LIN = 97"))
+        Assert.True(Dialogos.Dijo("Tiene:1 Productos Asociados"), String.Join(" | ", Dialogos.Mensajes))
+    End Sub
+
+    <Fact>
+    Public Sub Precio_En_Dolares_Por_La_Tasa_Da_El_Precio_En_Bolivares()
+        BaseDatos.Sql("INSERT INTO INV21FAB (I21CIA, I21TIP, I21COD, I21PRV, I21FAB, I21NAM, I21SOR) VALUES (1, 1, @p0, 1, 'TST-9702', 'PRUEBA', 0)", Cod)
+        Dim Vista As In5201a = Nothing
+        Dialogos.AlAbrir(Of In5201a)(Sub(f)
+                                         Vista = f
+                                         f.TxtI52Usd.Text = "10" : f.TxtI52Tasa.Text = "4.5"
+                                         f.BtnGrabar.PerformClick()
+                                     End Sub)
+        Dim w As New In5201a
+        w.PrgIn5201a(1, 1, Cod, 1)
+        Vista.Dispose()
+        Assert.True(Dialogos.Dijo("Precio Grabado Correctamente"), String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("10 4.5 45", String.Join(" ", BaseDatos.Leer("SELECT I52USD, I52TASA, I52PVP FROM INV52LPR WHERE I52NRO = 1 AND I52COD = @p0", Cod).Rows(0).ItemArray.Select(Function(x) CDec(x).ToString("0.##", Globalization.CultureInfo.InvariantCulture))))
     End Sub
 
     <Fact>

@@ -3,11 +3,12 @@
 -- a few persons). INSERT IGNORE keeps the load repeatable.
 INSERT IGNORE INTO Ges00 (G00Clave, G00Hoy, G00Hora, G00Version, G00Clt, G00Prd, G00Cxc, G00Fac, G00Pag, G00Mem, G00App)
   VALUES ('1', '2026-01-01', '08.00.00', '23.0817.m', 2, 0, 0, 0, 0, 0, 0);
-INSERT IGNORE INTO Ges01Cia (G01CIA, G01NAM, G01FinMes, G01Rif, G01Tip) VALUES (1, 'Clinica Demo', '31', 'J-000000001', '1');
+INSERT IGNORE INTO Ges01Cia (G01CIA, G01NAM, G01FinMes, G01Rif, G01Tip) VALUES (1, 'Clinica Demo', '2026-11-30', 'J-000000001', '1');
 INSERT IGNORE INTO Ges02Age (G02CIA, G02AGE, G02NAM, G02Dir, G02Apt, G02Ciu, G02Edo, G02Zip, G02Pais)
   VALUES (1, 1, 'Sede Principal', 'Calle 1', '1', 'Ciudad', 'FL', '33101', 'USA');
 INSERT IGNORE INTO Ges03Que (G03qQue, G03qNam) VALUES (1, 'Customer'), (2, 'Customer Family'), (3, 'Therapist'),
-  (4, 'Assistant'), (5, 'Supervisor'), (6, 'Office'), (7, 'Employer'), (21, 'Customer Insurance');
+  (4, 'Assistant'), (5, 'Supervisor'), (6, 'Office'), (7, 'Employer'), (21, 'Customer Insurance'),
+  (81, 'All'), (82, 'Customers'), (83, 'Professionals');
 INSERT IGNORE INTO Ges03Step (G03StepN, G03StepT) VALUES (0, 'Open'), (1, 'Customer Waiting'), (2, 'In Progress'),
   (5, 'Closed'), (6, 'Canceled by Customer (fee)'), (12, 'Canceled by System'), (13, 'Canceled by Customer'),
   (14, 'Canceled by Attendant');
@@ -19,16 +20,19 @@ INSERT IGNORE INTO Ges20Trn (G20Grup, G20Serv, G20Tran, G20MinP, G20Mont) VALUES
 INSERT IGNORE INTO INV05t (I05TRN, I05NOM, I05NIV, I05TRX, I05Sig, I05Doc, I05Que, I05Abr) VALUES
   (201, 'Factura', 9, 0, '+', 2, 1, 'FAC'), (301, 'Nota de Debito', 9, 0, '+', 3, 1, 'N/D'),
   (401, 'Nota de Credito', 9, 0, '-', 4, 1, 'N/C'), (601, 'Pago en Efectivo', 9, 0, '-', 6, 11, 'EFE'),
-  (602, 'Pago con Cheque', 9, 0, '-', 6, 12, 'CHQ'), (621, 'Ajuste', 9, 0, '-', 6, 21, 'AJU');
+  (602, 'Pago con Cheque', 9, 0, '-', 6, 12, 'CHQ'), (603, 'Pago con Tarjeta', 9, 0, '-', 6, 13, 'TDC'),
+  (604, 'Transferencia', 9, 0, '-', 6, 14, 'TRF'), (605, 'Deposito', 9, 0, '-', 6, 15, 'DEP'), (621, 'Ajuste', 9, 0, '-', 6, 21, 'AJU'),
+  (622, 'Descuento', 9, 0, '-', 6, 22, 'DES');
 INSERT IGNORE INTO INV05u (I05rDoc, I05rQue, I05rAbr) VALUES (1, 1, 'Inventario'), (2, 1, 'Venta'), (3, 1, 'Debito'),
-  (4, 1, 'Credito'), (6, 11, 'Efectivo'), (6, 12, 'Cheque'), (6, 21, 'Ajuste');
+  (4, 1, 'Credito'), (6, 11, 'Efectivo'), (6, 12, 'Cheque'), (6, 13, 'Tarjeta'), (6, 14, 'Transferencia'),
+  (6, 15, 'Deposito'), (6, 21, 'Ajuste'), (6, 22, 'Descuento');
 INSERT IGNORE INTO Ges11 (G11Cod, G11Tip, G11APE, G11NAM, G11NAC, G11SSN, G11SEX, G11EDC, G11BusNam, G11Gru, G11USER, G11FMod) VALUES
   (1, 0, 'Perez', 'Ana', '1980-05-10', '', 'F', 'S', '', 'A', 'seed', '2026-01-01'),
   (2, 0, 'Gomez', 'Luis', '1975-03-02', '', 'M', 'C', '', 'A', 'seed', '2026-01-01');
 INSERT IGNORE INTO Ges10 (G10Cia, G10Cod, G10Que, G10Sit, G10Color, G10Dpt, G10User, G10FMod) VALUES
   (1, 1, 3, 'A', 'Blue', 'TER', 'seed', '2026-01-01'), (1, 2, 1, 'A', 'Black', '', 'seed', '2026-01-01');
 INSERT IGNORE INTO Ges14 (G14COD, G14Que, G14Mail, G14Doma, G14User, G14FMod) VALUES
-  (1, 'A', 'ana', 'example.com', 'seed', '2026-01-01'), (2, 'A', 'luis', 'example.com', 'seed', '2026-01-01');
+  (1, 'A', 'ana', '@example.com', 'seed', '2026-01-01'), (2, 'A', 'luis', '@example.com', 'seed', '2026-01-01');
 INSERT IGNORE INTO Ges91Sem (G91sCia, G91sYea, G91sNro, G91sIni, G91sFin) VALUES
 (1, 2026, 1, '2026-01-01', '2026-01-04'),
 (1, 2026, 2, '2026-01-05', '2026-01-11'),

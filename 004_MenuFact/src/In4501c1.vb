@@ -171,12 +171,6 @@ Public Class In4501c1
             Exit Sub
         End If
         If Not Ubicar_Orden(SavIde) Then Exit Sub
-        If ww45a.I45aSt1 > "A" And ww45a.I45aSt1 <> "N" Then
-            TxtError = "La Orden ya tiene Mercancia Separada o Devuelta; no admite Productos nuevos"
-            HayError = True
-            Mostrar_Error()
-            Exit Sub
-        End If
         Dim wFab As String = TxtFab.Text.Trim.ToUpper
         Dim wCan As Integer = Numero(TxtCan)
         If wFab = "" Then
@@ -248,12 +242,6 @@ Public Class In4501c1
 
     Private Sub Eliminar_Linea(pSeq As Integer)
         If Not Ubicar_Orden(SavIde) Then Exit Sub
-        If ww45a.I45aSt1 > "A" And ww45a.I45aSt1 <> "N" Then
-            TxtError = "La Orden ya tiene Mercancia Separada o Devuelta; no se puede Eliminar el Producto"
-            HayError = True
-            Mostrar_Error()
-            Exit Sub
-        End If
         If MessageBox.Show("¿Elimina el Producto " & pSeq & " de la Orden " & SavIde & "?", PrgTitulo, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         ww45b.Elimina_Uno(SavIde, pSeq)
         ww45b.Lee_Orden(SavIde)
@@ -328,12 +316,6 @@ Public Class In4501c1
 
     Private Sub Eliminar_Orden(pIde As Integer)
         If Not Ubicar_Orden(pIde) Then Exit Sub
-        If ww45a.I45aSt1 > "A" And ww45a.I45aSt1 <> "N" Then
-            TxtError = "La Orden ya tiene Mercancia Separada o Devuelta; no se puede Eliminar"
-            HayError = True
-            Mostrar_Error()
-            Exit Sub
-        End If
         If MessageBox.Show("Esta seguro que quiere ELIMINAR la Orden: " & pIde & " ?", PrgTitulo, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         ww45a.Elimina_Orden()
         If SavIde = pIde Then SavIde = 0

@@ -310,6 +310,22 @@ Public Class ClGes19App
         strCampos = strCamApp & ", " & strCamCus & ", " & strCamAtt & ", RTrim(d.G11Nam) + ' ' + Rtrim(d.G11Ape) as G11NamAtt, 
                      RTrim(e.G11Nam) + ' ' + Rtrim(e.G11Ape) as G11NamCus "
     End Sub
+    Public Sub LeeAppPorDpt()
+        ' Ge1909b: the appointments of each attendant (G19AttGru) with the attendant's colour and
+        ' department from Ges10, so wDpt keeps one department.
+        Arma_Campos()
+        strCampos = strCampos & ", (c.G19Att) as G19AttGru, f.G10Color, f.G10Dpt "
+        Arma_Tablas()
+        strTabla = strTabla & "Left Join Ges10 f On f.G10Cia = a.G19Cia And f.G10Cod = c.G19Att "
+        Arma_Filtro()
+        Arma_Orden()
+        Existe = False
+        Me.Dt19App = LanmedexComun.Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        If Me.Dt19App.Rows.Count > 0 Then
+            Me.Existe = True
+            Me.CargarRegistro(Me.Dt19App.Rows(0))
+        End If
+    End Sub
     Public Sub LeeSinAtt()
         strTabla = "Ges19App a Left Join Ges19Cus b on b.G19Ide = a.G19Ide Left Join Ges11    d on d.G11Cod = a.G19Att Left Join Ges11    e on e.G11Cod = b.G19Cus "
         ' G19Min2A is G19Min3 minus G19Min2, e.g. 45 - 30 = 15.

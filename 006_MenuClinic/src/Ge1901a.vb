@@ -1,15 +1,15 @@
 Public Class Ge1901a
     Private wg10 As ClGes10 = Nothing
-    Private wg19 As ClGes19App = Nothing
+    Protected wg19 As ClGes19App = Nothing
     Private wg19Att As ClGes19Att = Nothing
 
     Private PrgTitulo As String = "New Appointment"
-    Private TxtError As String = ""
-    Private HayError As Boolean = False
+    Protected TxtError As String = ""
+    Protected HayError As Boolean = False
     Private UsaAutoComplete As Boolean = True
 
-    Private DtCus As DataTable = Nothing     ' Clientes de la nueva cita
-    Private DtAtt As DataTable = Nothing     ' Attendants de la nueva cita
+    Protected DtCus As DataTable = Nothing     ' Clientes de la nueva cita
+    Protected DtAtt As DataTable = Nothing     ' Attendants de la nueva cita
 
     Public Sub PrgGe1901a(ByRef pwg19 As ClGes19App)
         Me.Text = Me.Name & ",  Operator: " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Level: " & SegLanmedex.Wp03a.P03aNIV & ",  (" & ClinDTMem.wg01.G01NAM.Trim & ")"
@@ -37,7 +37,7 @@ Public Class Ge1901a
         Me.ShowDialog()
     End Sub
 
-    Private Sub ArmarTablas()
+    Protected Sub ArmarTablas()
         DtCus = New DataTable
         DtCus.Columns.Add("G19Cus", GetType(Integer))
         DtCus.Columns.Add("G11NamCus", GetType(String))
@@ -67,7 +67,7 @@ Public Class Ge1901a
         DgAtt.DataSource = DtAtt
     End Sub
 
-    Private Sub CargarCombos()
+    Protected Sub CargarCombos()
         ComboTipo.DisplayMember = "G19wTipo"
         ComboTipo.ValueMember = "G19wTipo"
         ComboTipo.DataSource = ClinDTMem.wDt19PTip
@@ -76,7 +76,7 @@ Public Class Ge1901a
         ComboLugar.DataSource = ClinDTMem.wDt19PLug
     End Sub
 
-    Private Sub CargarAutoCompletar()
+    Protected Sub CargarAutoCompletar()
         BoxNamApeAtt.AutoCompleteMode = AutoCompleteMode.Suggest
         BoxNamApeAtt.AutoCompleteSource = AutoCompleteSource.CustomSource
         BoxNamApeAtt.AutoCompleteCustomSource = ClinDTMem.ACG11NamApe
@@ -85,7 +85,7 @@ Public Class Ge1901a
         BoxNamApeCus.AutoCompleteCustomSource = ClinDTMem.ACG11NamApe
     End Sub
 
-    Private Sub MostrarError()
+    Protected Sub MostrarError()
         TxtMsg.Text = TxtError
         If HayError Then
             TxtMsg.BackColor = Color.Maroon
@@ -230,9 +230,14 @@ Public Class Ge1901a
             MostrarError()
             Exit Sub
         End If
-        MessageBox.Show("Appointment Created. Id: " & wg19.G19Ide, Me.Name, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(MsgGrabada(), Me.Name, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.Close()
     End Sub
+
+    ''' <summary>The message once saved; Ge1901a1 (repeat) names the original appointment too.</summary>
+    Protected Overridable Function MsgGrabada() As String
+        Return "Appointment Created. Id: " & wg19.G19Ide
+    End Function
 
     Private Sub BtnEnter_Click(sender As Object, e As EventArgs) Handles BtnEnter.Click
         ValidaTodo()

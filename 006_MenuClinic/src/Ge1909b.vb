@@ -89,6 +89,7 @@ Public Class Ge1909b
         wg19.wCualApp = "10"
         wg19.wDpt = SavDpt
         wg19.strOrden = "Order by c.G19Att, G19Date, G19Tim1, a.G19Ide"
+        wg19.LeeAppPorDpt()
         CrearDT1()
         CrearDT2()
     End Sub

@@ -415,7 +415,11 @@ Public Class MenuClinic
     '-----------------------------------------------------------------------
     Private Sub Asociar_Contabilidad()
         If LanmedexComun.ConDtMem Is Nothing Then
-            LanmedexComun.ConDtMem = New MenuCont.LanmedexDt
+            MenuCont.SaguComun.Conex = LanmedexComun.Conex
+            MenuCont.SaguComun.SegSagu = LanmedexComun.SegSagu
+            MenuCont.SaguComun.ConDTMem = New MenuCont.LanmedexDt
+            LanmedexComun.ConDtMem = MenuCont.SaguComun.ConDTMem
+            LanmedexComun.ConDtMem.Carga_Basica()
             ' Created only on first use. After a company change ConDtMem keeps the company it was
             ' first located with.
             Dim wCia As String = LanmedexComun.ClinDTMem.wg01.G01CIA.ToString

@@ -37,12 +37,20 @@ Public Class CitasTests
                                                                                                                 End Sub, Action(Of Form))})
                         pItem.PerformClick()
                     End Sub
-        Abrir(m.MenuAppVerGe1906b1, GetType(Ge1906b)) : Abrir(m.MenuAppVerGe1909c, GetType(Ge1909e))
+        Abrir(m.MenuAppVerGe1906b1, GetType(Ge1906b)) : Abrir(m.MenuAppVerGe1909c, GetType(Ge1909e)) : Abrir(m.MenuAppVerGe1909b, GetType(Ge1909b))
         Abrir(m.MenuAppVerGe1901k2, GetType(Ge1901k2)) : Abrir(m.MenuAppVerGe1906c, GetType(Ge1906c)) : Abrir(m.MenuAppVerGe1906d, GetType(Ge1906d))
         Abrir(m.MenuAppVerGe1906a, GetType(Ge1906a)) : Abrir(m.MenuAppGe1901, GetType(Ge1901)) : Abrir(m.MenuAppGe1908d, GetType(Ge1908d))
         Abrir(m.MenuAppGe1931a, GetType(Ge1931a)) : Abrir(m.MenuAppGe2901a, GetType(Ge2901a)) : Abrir(m.MenuAppGe2902a, GetType(Ge2902a))
         Abrir(m.MenuAppGe2921a, GetType(Ge2921a)) : Abrir(m.MenuAppGe3001a, GetType(Ge3001a))
-        Assert.Equal("Ge1906b Ge1909e Ge1901k2 Ge1906c Ge1906d Ge1906a Ge1901 Ge1908d Ge1931a Ge2901a Ge2902a Ge2921a Ge3001a", String.Join(" ", Abiertas))
+        Assert.Equal("Ge1906b Ge1909e Ge1909b Ge1901k2 Ge1906c Ge1906d Ge1906a Ge1901 Ge1908d Ge1931a Ge2901a Ge2902a Ge2921a Ge3001a", String.Join(" ", Abiertas))
+        ' Accounting entries open with the accounting session MenuContab's start leaves: the last day of the open period
+        Dim Fin As Date
+        Dialogos.AlAbrir(Of Cc8201a)(Sub(f)
+                                         Fin = f.DtpFechaPrc.Value : f.Close()
+                                     End Sub)
+        m.MenuParCc8201a.PerformClick()
+        Dim Pdo = BaseDatos.Leer("SELECT C01Ejr, C01Pdo FROM Con01Cia WHERE C01Cia = 1").Rows(0)
+        Assert.Equal(New Date(CInt(Pdo(0)), CInt(Pdo(1)), 1).AddMonths(1).AddDays(-1), Fin.Date)
         Assert.True(m.Visible)
         m.Close() : m.Dispose()
     End Sub

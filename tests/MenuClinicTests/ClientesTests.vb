@@ -63,8 +63,6 @@ Public Class ClientesTests
 
     <Fact>
     Public Sub Directorio_De_Clientes_Lista_Al_Cliente_Con_Su_Nombre()
-        ' The directory classes 81 all, 82 customers, 83 professionals are Ges03Que rows of code 80 and above
-        BaseDatos.Sql("INSERT IGNORE INTO Ges03Que (G03qQue, G03qNam) VALUES (81, 'All'), (82, 'Customers'), (83, 'Professionals')")
         Dialogos.AlAbrir(Of Ge1106a)(Sub(f)
                                          Mensajes.Add("Filas: " & f.TxtTotClt.Text)
                                          For Each r As DataGridViewRow In f.DgGes11.Rows
@@ -151,10 +149,6 @@ Public Class ClientesTests
     <Fact>
     Public Sub Registrar_Pago_Graba_El_Cobro_Contra_El_Documento_Con_El_Signo_De_La_Transaccion()
         Dim Ide = Documento("150")
-        ' The screen lists five kinds of payment (I05Que < 20), transaction 622 and one adjustment: more than the seed holds
-        BaseDatos.Sql("INSERT IGNORE INTO INV05t (I05Trn, I05Nom, I05Niv, I05Trx, I05Sig, I05Doc, I05Que, I05Abr) VALUES " &
-                      "(603, 'ZZ Tarjeta', 9, 0, '-', 6, 13, 'TDC'), (604, 'ZZ Transferencia', 9, 0, '-', 6, 14, 'TRF'), (605, 'ZZ Zelle', 9, 0, '-', 6, 15, 'ZEL'), (622, 'ZZ Descuento', 9, 0, '-', 6, 22, 'DES')")
-        SaguComun.ClinDTMem.CargarInv05()
         Dialogos.AlAbrir(Of Cc1201b)(Sub(f)
                                          f.TxtC12Id11.Text = Ide : f.TxtC12Mon1.Text = "40" : f.TxtC12Trn1.Text = "601"
                                          f.BtnGrabar.PerformClick() : f.Close()
@@ -188,8 +182,6 @@ Public Class ClientesTests
 
     <Fact>
     Public Sub Facturas_Productos_Y_Parametros_Abren_Sin_Errores()
-        ' G01FinMes is the last closed month end as a date (the seed holds "31")
-        SaguComun.ClinDTMem.wg01.G01FinMes = DateSerial(Today.Year, Today.Month, 0).ToString("yyyy-MM-dd")
         Ver(New In3301a, Sub(f) f.PrgIn3301a())
         Ver(New In2001a, Sub(f) f.PrgIn2001a())
         Ver(New In0501a, Sub(f) f.PrgIn0501a())
@@ -202,7 +194,6 @@ Public Class ClientesTests
     End Sub
     <Fact>
     Public Sub Nueva_Factura_Lleva_Cliente_Y_Transaccion_A_La_Pantalla_De_Facturacion()
-        SaguComun.ClinDTMem.wg01.G01FinMes = DateSerial(Today.Year, Today.Month, 0).ToString("yyyy-MM-dd")
         Dialogos.AlAbrir(Of In3301a)(Sub(f)
                                          f.TxtG11Cod.Text = Clinica.Cus : f.BtnFactura.PerformClick() : f.Close()
                                      End Sub)

@@ -58,6 +58,21 @@ Friend Module Clinica
         Return CInt(Ide)
     End Function
 
+    ''' <summary>An e-mail address of person pCod as Ge1101a saves it (domain with "@"), with the mail
+    ''' parameters pointed at the local sink (stubs/smtp_sink.py on 2525); returns the address.</summary>
+    Public Function Buzon(pCod As Integer) As String
+        Dim Dir = "t" & Guid.NewGuid.ToString("N")
+        BaseDatos.Sql("INSERT INTO Ges14 (G14Cod, G14Que, G14Mail, G14Doma) VALUES (@p0, 'A', @p1, '@prueba.example')", pCod, Dir)
+        HsUtil.LanmedexConex.parEmailFrom = "clinica@prueba.example" : HsUtil.LanmedexConex.parEmailPass = ""
+        HsUtil.LanmedexConex.parEmailPort = "2525" : HsUtil.LanmedexConex.parEmailHost = "127.0.0.1"
+        Return Dir & "@prueba.example"
+    End Function
+
+    ''' <summary>The one mail the sink saved for address pDir.</summary>
+    Public Function Correo(pDir As String) As String
+        Return IO.Directory.GetFiles("/tmp/smtp_sink").Select(Function(a) IO.File.ReadAllText(a)).Single(Function(t) t.Contains("To: " & pDir))
+    End Function
+
     ''' <summary>The columns of a row as one text, e.g. "5 5 10:00 60".</summary>
     Public Function Fila(pSql As String, ParamArray pValores() As Object) As String
         Return String.Join(" ", BaseDatos.Leer(pSql, pValores).Rows(0).ItemArray.Select(Function(x) x.ToString.Trim))

@@ -28,7 +28,7 @@ Public Class TrabajoCitasTests
         Dialogos.AlAbrir(Of Ge1901a1)(Sub(f) f.BtnIns19.PerformClick())
         Call New Ge1901a1().PrgGe1901Repeat(Ide)
         Dim Nueva = CInt(BaseDatos.Valor("SELECT Max(G19Ide) FROM Ges19App WHERE G19Att = @p0", Clinica.Att))
-        Assert.NotEqual(Ide, Nueva)
+        Assert.True(Dialogos.Dijo("Appointment " & Ide & " Repeated. New Id: " & Nueva), String.Join(vbLf, Dialogos.Mensajes))
         Assert.Equal("2026-03-09 09:00 10:00 60", Clinica.Fila("SELECT G19Date, G19Tim1, G19Tim1E, G19Min1 FROM Ges19App WHERE G19Ide = @p0", Nueva))
         Assert.Equal(Clinica.Cus.ToString, Clinica.Fila("SELECT G19Cus FROM Ges19Cus WHERE G19Ide = @p0", Nueva))
     End Sub

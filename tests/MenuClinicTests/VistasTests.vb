@@ -19,6 +19,7 @@ Public Class VistasTests
     Public Sub Por_Terapeuta_Lista_Citas_Y_Tiempo_Libre_E_Imprime()
         Dim Ide = Clinica.Cita(Dia)
         BaseDatos.Sql("INSERT INTO Ges19Blk (G19Ide, G19Cia, G19Att, G19Date, G19Tim1, G19Min1, G19Tim1E, G19StepG, G19Tex0G, G19Tex1, G19Tipo, G19Lugar, G19CanCus, G19CanAtt) VALUES (0, 1, @p0, @p1, '13:00', 60, '14:00', 0, 'Almuerzo', '', '', '', 0, 1)", Clinica.Att, Dia)
+        Dim Dir = Clinica.Buzon(Clinica.Att)
         Dim Filas = "", Informe As Object = Nothing
         Dialogos.AlAbrir(Of HsUtil.OpcionesImpresion)(Sub(f) CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick())
         Dialogos.AlAbrir(Of HsUtil.ImpresionPantalla)(Sub(f)
@@ -27,24 +28,34 @@ Public Class VistasTests
                                                       End Sub)
         Dialogos.AlAbrir(Of Ge1906b)(Sub(f)
                                          Filas = String.Join("|", f.DgG19.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("G19Tim1").Value.ToString.Trim & " " & r.Cells("G11NamCus").Value.ToString.Trim))
+                                         f.BtnMail.PerformClick()
                                          f.BtnPrint.PerformClick()
                                          f.Close()
                                      End Sub)
         Using f As New Ge1906b : f.PrgCG1906b_Uno(Clinica.Att, Dia, "2026-03-08") : End Using
         Assert.Equal("09:00 Cliente Prueba|13:00 N/A", Filas)
         Assert.IsType(Of Ge1906bCR)(Informe)
+        Assert.False(Dialogos.Dijo("No se pudo enviar"), String.Join(vbLf, Dialogos.Mensajes))
+        Dim Correo = Clinica.Correo(Dir)
+        Assert.Contains("Subject: Appointments Information to: Terapeuta Prueba", Correo)
+        Assert.Contains("09:00", Correo) : Assert.Contains("Cliente Prueba", Correo)
     End Sub
 
     <Fact>
     Public Sub Por_Cliente_Lista_Sus_Citas()
         Clinica.Cita(Dia) : Clinica.Cita("2026-03-09")
+        Dim Dir = Clinica.Buzon(Clinica.Cus)
         Dim Filas = 0
         Dialogos.AlAbrir(Of Ge1906c)(Sub(f)
                                          Filas = f.DgG19.RowCount
+                                         f.BtnMail.PerformClick()
                                          f.Close()
                                      End Sub)
         Using f As New Ge1906c : f.PrgCG1906cCus(Clinica.Cus) : End Using
         Assert.Equal(2, Filas)
+        Dim Correo = Clinica.Correo(Dir)
+        Assert.Contains("Subject: Appointments Information to: Cliente Prueba", Correo)
+        Assert.Contains("2026-03-09", Correo) : Assert.Contains("Terapeuta Prueba", Correo)
     End Sub
 
     <Fact>
@@ -88,6 +99,18 @@ Public Class VistasTests
         Using f As New Ge1909e : f.PrgCG1909c() : End Using
         Assert.Equal("Terapeuta ", Col)
         Assert.Equal("09:00 Of-Sala 1|09:15 Cliente|09:30 *|09:45 *", Filas)
+        ' By department and colour: one row per attendant, the appointment's quarter hours marked
+        Dialogos.AlAbrir(Of Ge1909b)(Sub(f)
+                                         Try
+                                             f.CbG03Dpt.SelectedValue = "TER"
+                                             Dim r = CType(f.DgG19.DataSource, DataTable).Select("G19AttGru = " & Clinica.Att)(0)
+                                             Filas = r("G11NamAtt") & " " & r("G10Color") & " " & String.Join(",", r.Table.Columns.Cast(Of DataColumn).Where(Function(c) CStr(r(c)) = "*").Select(Function(c) c.ColumnName))
+                                         Finally
+                                             f.Close()
+                                         End Try
+                                     End Sub)
+        Using f As New Ge1909b : f.PrgCG1909b() : End Using
+        Assert.Equal("Terapeuta Prueba Blue Wt0900,Wt0915,Wt0930,Wt0945", Filas)
     End Sub
 
     <Fact>

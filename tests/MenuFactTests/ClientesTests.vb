@@ -39,8 +39,8 @@ Public Class ClientesTests
                                          Facturacion.Cerrar(f)
                                      End Sub)
         Dim m As New MBtnClientes
-        Facturacion.Pulsar(m, "BtnP_CC1106c")
-        Facturacion.Pulsar(m, "BtnP_CC1206")
+        Facturacion.Clic(m.BtnP_CC1106c)
+        Facturacion.Clic(m.BtnP_CC1206)
         m.Close() : m.Dispose() : Facturacion.Liberar()
         Assert.Equal("Documentos: 3 " & Format(200D, "N2"), Docs)
         Assert.Equal("Registros: 1 " & Format(80D, "N2"), Cobros)
@@ -58,7 +58,7 @@ Public Class ClientesTests
                                         Facturacion.Cerrar(f)
                                     End Sub)
         Dim m As New MBtnClientes
-        Facturacion.Pulsar(m, "BtnP_CC1401")
+        Facturacion.Clic(m.BtnP_CC1401)
         m.Close() : m.Dispose() : Facturacion.Liberar()
         Dim r = BaseDatos.Leer("SELECT C14IDER, C14QUE, C14FAC, C14TRN, C14TRN1, C14BRU, C14ISR, C14SAL FROM CLT14 WHERE C14CLT = @p0", Clt).Rows(0)
         Assert.True(Dialogos.Dijo("Documento Grabado, Numero: " & r("C14FAC") & ", Ide: " & (Ide0 + 1)), String.Join(" | ", Dialogos.Mensajes))

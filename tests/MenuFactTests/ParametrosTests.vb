@@ -17,7 +17,49 @@ Public Class ParametrosTests
     Private Sub Limpiar()
         BaseDatos.Sql("DELETE FROM INV01CIA WHERE I01CIA = @p0; DELETE FROM INV32MOV WHERE I32COD = @p1; DELETE FROM INV52LPR WHERE I52COD = @p1;" &
                       "DELETE FROM INV21FAB WHERE I21COD = @p1; DELETE FROM INV22EXI WHERE I22COD = @p1; DELETE FROM INV20PRD WHERE I20COD = @p1;" &
-                      "DELETE FROM INV11LIN WHERE I11LIN = 97", Cia, Cod)
+                      "DELETE FROM INV11LIN WHERE I11LIN = 97; DELETE FROM ORC11 WHERE O11LIN = 97", Cia, Cod)
+    End Sub
+
+    <Fact>
+    Public Sub Parametro_De_Minimos_Y_Maximos_Se_Graba_Para_La_Linea()
+        BaseDatos.Sql("INSERT INTO INV11LIN (I11LIN, I11NAM, I11CMT) VALUES (97, 'LINEA PRUEBA', 0)")
+        SaguFact.FacDTMem.ww11a = Nothing
+        Dialogos.AlAbrir(Of Oc1101)(Sub(f)
+                                        f.TxtO11Tip.Text = "1" : f.TxtO11Lin.Text = "97" : f.TxtO11Sub.Text = "0" : f.ComboRangoCosto.SelectedIndex = 0
+                                        f.BtnAgregar.PerformClick()
+                                        Facturacion.Cerrar(f)
+                                    End Sub)
+        Dialogos.AlAbrir(Of Oc1101a)(Sub(f)
+                                         f.TxtO11TpoRep.Text = "30" : f.TxtO11FSegr.Text = "15" : f.TxtO11Ciclo.Text = "1" : f.TxtO11CostoD.Text = "0"
+                                         f.TxtO11CostoH.Text = "100" : f.TxtO11Fact.Text = "2" : f.TxtO11FacMes.Text = "6"
+                                         f.BtnInsertar.PerformClick()
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnParametros
+        Facturacion.Clic(m.BtnOc1101)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.True(Dialogos.Mensajes.Count = 0, String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("1 30 15 1 100 2 6", String.Join(" ", BaseDatos.Leer("SELECT O11TIP, O11TPOREP, O11FSEGR, O11CICLO, O11COSTOH, O11FACT, O11FACMES FROM ORC11 WHERE O11LIN = 97").Rows(0).ItemArray.Select(Function(x) CDec(x).ToString("0.##"))))
+    End Sub
+
+    <Fact>
+    Public Sub Incremento_Porcentual_Multiplica_El_Precio_En_Dolares_De_La_Linea()
+        BaseDatos.Sql("INSERT INTO INV11LIN (I11LIN, I11NAM, I11CMT) VALUES (97, 'LINEA PRUEBA', 0);" &
+                      "INSERT INTO INV52LPR (I52CIA, I52NRO, I52TIP, I52COD, I52PRV, I52LIN, I52USD, I52PVP) VALUES (1, 1, 1, @p0, 1, 97, 2, 9)", Cod)
+        SaguFact.FacDTMem.ww11a = Nothing
+        Dim Vista As In5202d = Nothing
+        Dialogos.AlAbrir(Of In5202d)(Sub(f)
+                                         Vista = f
+                                         f.TxtTip.Text = "1" : f.TxtLin.Text = "97" : f.TxtPorcIncr.Text = "1.5"
+                                         f.Btn_Enter.PerformClick()
+                                         f.Btn_Calcular.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dim w As New In5202d
+        w.PrgIn5202d(New ClInv51 With {.I51Cia = 1, .I51Nro = 1})
+        Vista.Dispose()
+        Assert.True(Dialogos.Dijo("La Modificacion del PVP en USD se ha ejecutado"), String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("3 9", String.Join(" ", BaseDatos.Leer("SELECT I52USD, I52PVP FROM INV52LPR WHERE I52COD = @p0", Cod).Rows(0).ItemArray.Select(Function(x) CDec(x).ToString("0.##"))))
     End Sub
 
     <Fact>

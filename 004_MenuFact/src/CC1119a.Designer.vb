@@ -330,7 +330,7 @@ Partial Class CC1119a
         '
         'C11Neto
         '
-        Me.C11Neto.DataPropertyName = "C11Neto"
+        Me.C11Neto.DataPropertyName = "C11Net"
         DataGridViewCellStyle12.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle12.Format = "N2"
         Me.C11Neto.DefaultCellStyle = DataGridViewCellStyle12

@@ -19,7 +19,7 @@ Public Class ClientesTests
 
     Private Sub Limpiar()
         BaseDatos.Sql("DELETE FROM CLT11 WHERE C11CLT = @p0; DELETE FROM CLT12 WHERE C12CLT = @p0; DELETE FROM CLT14 WHERE C14CLT = @p0; DELETE FROM CLT01 WHERE C01COD = @p0 OR C01RF2 = 97000099;" &
-                      "DELETE FROM INV05TRN WHERE I05TRN = 351", Clt)
+                      "DELETE FROM CLT15 WHERE C15COD = @p0; DELETE FROM INV05TRN WHERE I05TRN IN (351, 352, 353, 354); DELETE FROM VEN01 WHERE V01COD = 97; DELETE FROM INV34MOV WHERE I34CLT = @p0; DELETE FROM INV33HED WHERE I33CLT = @p0", Clt)
     End Sub
 
     <Fact>
@@ -106,5 +106,174 @@ Public Class ClientesTests
         Assert.Equal("01-CEN", Ini)
         Assert.Equal(Format(200D, "N2"), Saldo)
         Assert.Equal("2", Docs)
+    End Sub
+    <Fact>
+    Public Sub Libro_De_Ventas_Suma_Los_Documentos_Con_Numero_De_Control_Y_Marca_El_Salto()
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        Facturacion.Agencia(97, True)
+        BaseDatos.Sql("INSERT INTO CLT11 (C11IDER, C11CIA, C11AGE, C11CLT, C11COD, C11QUE, C11FAC, C11FEMI, C11ROJO1, C11BRU, C11ISR, C11NET) VALUES " &
+                      "(970011, 1, 97, @p0, @p0, 1, 601, @p1, 5001, 100, 16, 116), (970012, 1, 97, @p0, @p0, 1, 602, @p1, 5003, 50, 0, 50);" &
+                      "INSERT INTO CLT12 (C12CIA, C12AGE, C12CLT, C12COD, C12IDER, C12SEQ, C12FEMI, C12TRN, C12MON) VALUES (1, 97, @p0, @p0, 970011, 1, @p1, 326, -10)", Clt, Hoy)
+        Dim Totales As String = "", Marcas As String = ""
+        Dialogos.AlAbrir(Of CC1119a)(Sub(f)
+                                         f.TxtCodAge.Text = "97" : f.BtnRefresh.PerformClick()
+                                         Totales = String.Join(" ", {f.LblC11Neto, f.LblC11NoGr, f.LblC11Base, f.LblC11IsrC, f.LblC11IvaR}.Select(Function(l) l.Text))
+                                         Marcas = String.Join(",", f.DgC11a.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("C11QFac").Value & ":" & CDec(r.Cells("C11Neto").Value).ToString("0") & Trim(r.Cells("C11TipTrn").Value)))
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Clic(m.BtnP_CC1119a)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Facturacion.Agencia(97, False)
+        Assert.Equal(String.Join(" ", {166D, 50D, 100D, 16D, 10D}.Select(Function(x) Format(x, "N2"))), Totales)
+        Assert.Equal("01-601:116,01-602:50Err.", Marcas)
+    End Sub
+    <Fact>
+    Public Sub Cobranza_Diaria_Lista_Los_Cobros_Y_Los_Resume_Por_Forma_De_Pago()
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05COR) VALUES (352, 'COBRO EFECTIVO', 'N', 9, 11), (353, 'AJUSTE COBRO', 'N', 9, 16);" &
+                      "INSERT INTO CLT15 (C15IDER, C15IDER1, C15CIA, C15AGE, C15COD, C15QUE, C15FAC, C15SEQ, C15FEMI, C15TRN, C15MON, C15MOND) VALUES " &
+                      "(970021, 1, 1, 1, @p0, 1, 501, 1, @p1, 352, -80, -2), (970021, 2, 1, 1, @p0, 1, 501, 2, @p1, 353, -5, 0);" &
+                      "INSERT INTO CLT12 (C12CIA, C12AGE, C12CLT, C12COD, C12IDER, C12IDER1, C12SEQ, C12FEMI, C12TRN, C12MON) VALUES (1, 1, @p0, @p0, 970021, 1, 1, @p1, 352, -80)", Clt, Hoy)
+        Dim Cobros As String = "", Resumen As String = ""
+        Dialogos.AlAbrir(Of CC1506a)(Sub(f)
+                                         f.TxtClt.Text = Clt.ToString : f.BtnRef.PerformClick()
+                                         Cobros = f.LblCanReg.Text & " " & f.LblMonBs.Text & " " & String.Join(",", f.DGClt15.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("C15Pend").Value))
+                                         Resumen = String.Join(",", f.DGResumen.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("I05Abr").Value & ":" & CDec(r.Cells("C15MonBs").Value + r.Cells("C15AjuBs").Value).ToString("0")))
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Clic(m.BtnP_CC1506)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("Registros: 2 " & Format(-85D, "N2") & " Act.,Pdte.", Cobros)
+        Assert.Equal("Efectivo:80,Ajustes:5", Resumen)
+    End Sub
+    <Fact>
+    Public Sub Resumen_De_Cobranza_Del_Cliente_Separa_Cobros_Y_Ajustes()
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05COR) VALUES (352, 'COBRO EFECTIVO', 'N', 9, 11), (353, 'AJUSTE COBRO', 'N', 9, 16);" &
+                      "INSERT INTO CLT12 (C12CIA, C12AGE, C12CLT, C12COD, C12IDER, C12SEQ, C12FEMI, C12TRN, C12MON, C12MOND) VALUES " &
+                      "(1, 1, @p0, @p0, 970031, 1, @p1, 352, -80, -2), (1, 1, @p0, @p0, 970031, 2, @p1, 352, -20, 0), (1, 1, @p0, @p0, 970031, 3, @p1, 353, -5, 0)", Clt, Hoy)
+        Dim Resumen As String = ""
+        Dialogos.AlAbrir(Of CC1106a)(Sub(f)
+                                         f.TxtClt.Text = Clt.ToString : f.BtnMoney.PerformClick()
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dialogos.AlAbrir(Of CC1208a)(Sub(f)
+                                         Resumen = String.Join(" ", {f.LblCltNam, f.LblMonBs, f.LblMonUs, f.LblAjuBs}.Select(Function(l) l.Text))
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Clic(m.BtnP_CC1106a)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("CLIENTE SALDO " & String.Join(" ", {100D, 2D, 5D}.Select(Function(x) Format(x, "N2"))), Resumen)
+    End Sub
+    <Fact>
+    Public Sub Duplicados_Por_Rif_Lista_Los_Clientes_Del_Mismo_Rif_Con_Sus_Documentos()
+        BaseDatos.Sql("UPDATE CLT01 SET C01RF2 = 97000099 WHERE C01COD = @p0;" &
+                      "INSERT INTO CLT01 (C01COD, C01NAM, C01NAML, C01SIT, C01RF2) VALUES (9700014, 'CLIENTE REPETIDO', 'CLIENTE REPETIDO', 'A', 97000099)", Clt)
+        Dim Filas As String = ""
+        Dialogos.AlAbrir(Of CC0102a)(Sub(f)
+                                         Filas = String.Join(",", f.DgClt01.Rows.Cast(Of DataGridViewRow).Where(Function(r) CInt(r.Cells("C01Rf2").Value) = 97000099).
+                                                             Select(Function(r) r.Cells("C01Cod").Value & ":" & r.Cells("RifDup").Value & ":" & r.Cells("CanFac").Value))
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Clic(m.BtnP_CC0102a)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal(Clt & ":2:3,9700014:2:", Filas)
+    End Sub
+    <Fact>
+    Public Sub Comision_Por_Transaccion_Lista_Los_Cobros_Del_Vendedor_De_La_Factura()
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05COR) VALUES (352, 'COBRO EFECTIVO', 'N', 9, 11), (354, 'RETENCION', 'N', 9, 5);" &
+                      "INSERT INTO VEN01 (V01CIA, V01COD, V01NOM) VALUES (1, 97, 'VENDEDOR PRUEBA');" &
+                      "INSERT INTO CLT11 (C11IDER, C11SEQ, C11CIA, C11AGE, C11CLT, C11COD, C11QUE, C11FAC, C11VEN, C11NET) VALUES (970041, 0, 1, 1, @p0, @p0, 1, 701, 97, 300);" &
+                      "INSERT INTO CLT12 (C12CIA, C12AGE, C12DIV, C12CLT, C12COD, C12IDER, C12IDER1, C12QUE, C12FAC, C12FEMI, C12TRN, C12MON) VALUES " &
+                      "(1, 1, 1, @p0, @p0, 970041, 1, 1, 701, @p1, 352, 80), (1, 1, 1, @p0, @p0, 970041, 2, 1, 701, @p1, 354, 10)", Clt, Hoy)
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of CC1261a)(Sub(f)
+                                         f.DateHasta.Value = Date.ParseExact(Hoy, "yyyy-MM-dd", Nothing) : f.DateDesde.Value = f.DateHasta.Value
+                                         f.TxtVenNro.Text = "97" : f.BtnEnter.PerformClick()
+                                         Vista = f.TxtCanReg.Text & " " & f.LblMonBs.Text & " " & f.LblMonOt.Text & " " & f.DgClt12.Rows(0).Cells("V01VenDe").Value & " " & f.DgClt12.Rows(0).Cells("C12Factura").Value
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Clic(m.BtnP_CC1261a)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("Reg.: 2 " & Format(80D, "#,##0.00") & " " & Format(10D, "#,##0.00") & " 97-VENDEDOR PRUEBA 10000701", Vista)
+    End Sub
+    <Fact>
+    Public Sub Estado_De_Cuenta_Muestra_Los_Pendientes_Y_Con_Todos_Tambien_Los_Pagados()
+        Dim Pendientes As String = "", Todos As String = ""
+        Dialogos.AlAbrir(Of CC1106a)(Sub(f)
+                                         f.TxtClt.Text = Clt.ToString : f.BtnRef.PerformClick()
+                                         Dim c = f.DGClt11.Columns("BtnVer").Index
+                                         f.DGClt11.CurrentCell = f.DGClt11.Rows(0).Cells(c)
+                                         f.GetType().GetMethod("DgClt11_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DGClt11, New DataGridViewCellEventArgs(c, 0)})
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dialogos.AlAbrir(Of CC1106b)(Sub(f)
+                                         Pendientes = f.LblCanReg.Text & " " & f.LblSaldoBs.Text
+                                         f.RadioB2.PerformClick()
+                                         Todos = f.LblCanReg.Text & " " & f.LblSaldoBs.Text
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Clic(m.BtnP_CC1106a)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("Registros: 2 " & Format(200D, "N2"), Pendientes)
+        Assert.Equal("Registros: 3 " & Format(200D, "N2"), Todos)
+    End Sub
+    <Fact>
+    Public Sub Comision_Por_Factura_Separa_Otros_Cobros_Y_Toma_Montos_Y_Vendedor_De_La_Venta()
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO CLT12 (C12CIA, C12AGE, C12DIV, C12CLT, C12COD, C12IDER, C12SEQ, C12QUE, C12FAC, C12FEMI, C12TRN1, C12MON) VALUES " &
+                      "(1, 1, 1, @p0, @p0, 970061, 1, 1, 701, @p1, 11, -80), (1, 1, 1, @p0, @p0, 970061, 2, 1, 701, @p1, 20, -10);" &
+                      "INSERT INTO INV34MOV (I34IDER, I34CIA, I34AGE, I34CLT, I34QUE, I34AUT, I34VEN, I34LIN, I34BRU, I34IMV, I34NET) VALUES (970061, 1, 1, @p0, 1, 701, 97, 518, 100, 16, 116)", Clt, Hoy)
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of CC1261b)(Sub(f)
+                                         f.DateHasta.Value = Date.ParseExact(Hoy, "yyyy-MM-dd", Nothing) : f.DateDesde.Value = f.DateHasta.Value
+                                         f.TxtCltNro.Text = Clt.ToString : f.BtnBuscar.PerformClick()
+                                         Dim r = f.DgClt12.Rows(0)
+                                         Vista = f.TxtCanReg.Text & " " & f.LblCltNam.Text & " " & String.Join(" ", {"C12Factura", "C12MonBs", "C12MonOt", "I34MonA", "I34Neto", "C12Vende"}.Select(Function(c) CDec(r.Cells(c).Value).ToString("0")))
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Clic(m.BtnP_CC1261b)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("Reg.: 1 CLIENTE SALDO 10000701 80 10 100 116 97", Vista)
+    End Sub
+    <Fact>
+    Public Sub Ventas_Por_Cliente_Suman_Sus_Facturas_Del_Periodo()
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO INV33HED (I33IDER, I33CIA, I33AGE, I33DIV, I33CLT, I33FEH, I33BRU, I33IMV, I33NET) VALUES " &
+                      "(970071, 1, 1, 1, @p0, @p1, 100, 16, 116), (970072, 1, 1, 1, @p0, @p1, 50, 8, 58)", Clt, Hoy)
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of In3407a)(Sub(f)
+                                         f.DateDesde.Value = f.DateHasta.Value : f.TxtI33Clt.Text = Clt.ToString : f.CBUsd.Checked = False
+                                         f.BtnBuscar.PerformClick()
+                                         Vista = f.TxtCanReg.Text & " " & Trim(f.DgInv33.Rows(0).Cells("C01NamL").Value) & " " & f.TxtBru.Text & " " & f.TxtNet.Text
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Facturacion.Menu.BtnIn3407a.PerformClick()
+        Facturacion.Liberar()
+        Assert.Equal("Reg.: 1 CLIENTE SALDO " & Format(150D, "N2") & " " & Format(174D, "N2"), Vista)
+    End Sub
+    <Fact>
+    Public Sub Documentos_De_Venta_Del_Cliente_Listan_Sus_Facturas_Con_Su_Total()
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO INV33HED (I33IDER, I33CIA, I33AGE, I33DIV, I33CLT, I33QUE, I33AUT, I33FEH, I33BRU, I33IMV, I33NET) VALUES " &
+                      "(970073, 1, 1, 1, @p0, 1, 73, @p1, 100, 16, 116), (970074, 1, 1, 1, @p0, 1, 74, @p1, 50, 8, 58)", Clt, Hoy)
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of In3306a)(Sub(f)
+                                         f.TxtClt.Text = Clt.ToString : f.CBUsd.Checked = False : f.BtnBuscar.PerformClick()
+                                         Vista = f.LblCanReg.Text & " " & f.LblTotNet.Text
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnConsultaPrd
+        m.MenuIn3306a_m.PerformClick()
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("Registros: 2 Bs.: " & Format(174D, "N2"), Vista)
     End Sub
 End Class

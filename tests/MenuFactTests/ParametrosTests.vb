@@ -17,7 +17,8 @@ Public Class ParametrosTests
     Private Sub Limpiar()
         BaseDatos.Sql("DELETE FROM INV01CIA WHERE I01CIA = @p0; DELETE FROM INV32MOV WHERE I32COD = @p1; DELETE FROM INV52LPR WHERE I52COD = @p1;" &
                       "DELETE FROM INV21FAB WHERE I21COD = @p1; DELETE FROM INV22EXI WHERE I22COD = @p1; DELETE FROM INV20PRD WHERE I20COD = @p1;" &
-                      "DELETE FROM INV11LIN WHERE I11LIN = 97; DELETE FROM ORC11 WHERE O11LIN = 97", Cia, Cod)
+                      "DELETE FROM INV11LIN WHERE I11LIN = 97; DELETE FROM ORC11 WHERE O11LIN = 97;" &
+                      "DELETE FROM INV51LPR WHERE I51NRO = 97; DELETE FROM INV52TC1 WHERE I521NRO = 97; DELETE FROM INV52TC2 WHERE I522NRO = 97", Cia, Cod)
     End Sub
 
     <Fact>
@@ -113,5 +114,58 @@ Public Class ParametrosTests
         w.Prg_In2206e()
         Assert.True(Dialogos.Dijo("Ya han sido Reparados"))
         Assert.Equal("TST-9702", BaseDatos.Valor("SELECT Trim(I22FAB) FROM INV22EXI WHERE I22CIA = 1 AND I22AGE = 1 AND I22COD = @p0", Cod))
+    End Sub
+    <Fact>
+    Public Sub Tasa_Global_De_La_Lista_Se_Graba_Desde_La_Existencia_Nacional()
+        BaseDatos.Sql("INSERT INTO INV51LPR (I51CIA, I51NRO, I51NAM) VALUES (1, 97, 'LISTA PRUEBA')")
+        Dim Vistas As New List(Of Form), Tasa As String = ""
+        Dialogos.AlAbrir(Of IN2208a)(Sub(f)
+                                         Vistas.Add(f)
+                                         f.BtnPVP.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of In5202a)(Sub(f)
+                                         Vistas.Add(f)
+                                         Dim r = f.Dg52a.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I51Nro").Value) = 97)
+                                         f.Dg52a.CurrentCell = r.Cells("BtnMod")
+                                         f.GetType().GetMethod("Dg52a_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Dg52a, New DataGridViewCellEventArgs(f.Dg52a.Columns("BtnMod").Index, r.Index)})
+                                         f.TxtI521TasaC.Text = "40"
+                                         f.Btn_Modificar.PerformClick()
+                                         Tasa = CStr(f.Dg52a.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I51Nro").Value) = 97).Cells("I521TasaC").Value)
+                                         f.Close()
+                                     End Sub)
+        Dim m As New MBtnConsultaPrd
+        m.MenuIn2208a_m.PerformClick()
+        m.Close() : m.Dispose()
+        Vistas.ForEach(Sub(v) v.Dispose())
+        Assert.Equal(40D, CDec(Tasa))
+        Assert.Equal(40D, CDec(BaseDatos.Valor("SELECT I521TASAC FROM INV52TC1 WHERE I521CIA = 1 AND I521NRO = 97")))
+    End Sub
+    <Fact>
+    Public Sub Tasa_Por_Tipo_Se_Graba_Y_Calcula_El_Precio_En_Bolivares_De_La_Lista()
+        BaseDatos.Sql("INSERT INTO INV51LPR (I51CIA, I51NRO, I51NAM) VALUES (1, 97, 'LISTA PRUEBA');" &
+                      "INSERT INTO INV52TC1 (I521CIA, I521NRO, I521TASAC, I521TASAH) VALUES (1, 97, 40, 20);" &
+                      "INSERT INTO INV52LPR (I52CIA, I52NRO, I52TIP, I52COD, I52PRV, I52USD, I52PVP) VALUES (1, 97, 1, @p0, 1, 2, 9)", Cod)
+        Dim Vistas As New List(Of Form)
+        Dialogos.AlAbrir(Of In5202a)(Sub(f)
+                                         Vistas.Add(f)
+                                         Dim r = f.Dg52a.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I51Nro").Value) = 97)
+                                         f.Dg52a.CurrentCell = r.Cells("BtnSel")
+                                         f.GetType().GetMethod("Dg52a_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Dg52a, New DataGridViewCellEventArgs(f.Dg52a.Columns("BtnSel").Index, r.Index)})
+                                         Facturacion.Clic(f.Btn_Calcular)
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of In5202b)(Sub(f)
+                                         Vistas.Add(f)
+                                         f.TxtTip.Text = "1" : f.TxtLin.Text = "0" : f.TxtI522Tasa.Text = "40" : f.TxtI522Dia.Text = "N"
+                                         f.BtnInsertar.PerformClick()
+                                         Facturacion.Clic(f.Btn_Calcular)
+                                         f.Close()
+                                     End Sub)
+        Dim w As New In5202a
+        w.PrgIn5202a()
+        Vistas.ForEach(Sub(v) v.Dispose()) : w.Dispose()
+        Assert.Equal("1 0 40 N", String.Join(" ", BaseDatos.Leer("SELECT I522TIP, I522LIN, I522TASA, I522DIA FROM INV52TC2 WHERE I522NRO = 97").Rows(0).ItemArray.Select(Function(x) If(TypeOf x Is Decimal, CDec(x).ToString("0"), x.ToString))))
+        Assert.Equal("40 80", String.Join(" ", BaseDatos.Leer("SELECT I52TASA, I52PVP FROM INV52LPR WHERE I52NRO = 97 AND I52COD = @p0", Cod).Rows(0).ItemArray.Select(Function(x) CDec(x).ToString("0"))))
     End Sub
 End Class

@@ -16,8 +16,13 @@ PASS=0; FAIL=0
 for p in $(dotnet sln Enterprise.sln list | tr '\\' / | grep -E '^tests/.*\.vbproj$'); do
   n=$(basename "$p" .vbproj)
   dll="$(dirname "$p")/bin/Debug/net48/$n.dll"
+  rm -f "/tmp/$n.xml"
   [ -f "$dll" ] || { echo "missing $dll"; FAIL=$((FAIL+1)); continue; }
-  ( cd "$(dirname "$dll")" && timeout 900 mono "$RUNNER" "$n.dll" -parallel none -noshadow -xml "/tmp/$n.xml" ) | grep -v -E '^\s*$'
+  for intento in 1 2; do
+    ( cd "$(dirname "$dll")" && timeout -k 10 600 mono "$RUNNER" "$n.dll" -parallel none -noshadow -xml "/tmp/$n.xml" ) | grep -v -E '^\s*$'
+    # a runner that hung or died under mono left no results: run that project once more
+    [ -f "/tmp/$n.xml" ] && break
+  done
   if [ -f "/tmp/$n.xml" ]; then
     t=$(grep -o 'total="[0-9]*"' "/tmp/$n.xml" | head -1 | grep -o '[0-9]*')
     f=$(grep -o 'failed="[0-9]*"' "/tmp/$n.xml" | head -1 | grep -o '[0-9]*')

@@ -54,6 +54,19 @@ Public Class PantallasTests
         Assert.Equal({"CC0106b", "CC0406a", "In3407a", "In3407b"}, Vistas.ToArray())
     End Sub
 
+    <Fact>
+    Public Sub Consulta_Productos_Abre_Sus_Analisis_Desde_El_Menu()
+        Dim m As New MBtnConsultaPrd
+        Dim Informe As New List(Of String)
+        For Each i In {m.MenuIn2207b_m, m.MenuIn2707a_m, m.MenuIn2806b_m, m.MenuIn3406r_m}
+            Facturacion.Hacer(m, Sub() i.PerformClick())
+            Informe.Add(String.Join(",", Facturacion.Abiertas) & String.Join(" | ", Facturacion.Errores) & String.Join(" | ", Dialogos.Mensajes))
+            Dialogos.Mensajes.Clear()
+        Next
+        m.Close() : m.Dispose()
+        Assert.Equal({"IN2207b", "IN2707a", "In2806b", "In3406r"}, Informe.ToArray())
+    End Sub
+
     Private Function Todos(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Todos(x)))
     End Function

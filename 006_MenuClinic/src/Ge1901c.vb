@@ -1,8 +1,9 @@
 Public Class Ge1901c
-    Private wg19 As ClGes19App = Nothing
+    Protected wg19 As ClGes19App = Nothing
 
-    Private PrgTitulo As String = "The Customer Arrived"
-    Private TxtError As String = ""
+    Protected PrgTitulo As String = "The Customer Arrived"
+    Protected TxtError As String = ""
+    Protected wStep As Integer = 1
     Private HayError As Boolean = False
 
     Public Sub PrgGe1901c(ByRef pwg19 As ClGes19App)
@@ -36,7 +37,7 @@ Public Class Ge1901c
         HayError = False
         TxtError = ""
         Dim wHH As String = TxtHoraHH.Text : Dim wMM As String = TxtHoraMM.Text
-        ClinDTMem.Valida_Horas_Minutos_RetornaHHMM(wHH, wMM, wg19.G19Tim2, TxtError, "M")
+        Valida_Hora(wHH, wMM)
         If TxtError.Length > 0 Then
             HayError = True
             TxtHoraHH.Focus()
@@ -44,6 +45,11 @@ Public Class Ge1901c
         wg19.G19Tex2 = TxtG19Tex2.Text.Trim
         If wg19.G19Tex2.Length < 1 Then wg19.G19Tex2 = "N/C"
         MostrarError()
+    End Sub
+
+    ''' <summary>The arrival time; Ge1901d takes the start time instead.</summary>
+    Protected Overridable Sub Valida_Hora(ByRef wHH As String, ByRef wMM As String)
+        ClinDTMem.Valida_Horas_Minutos_RetornaHHMM(wHH, wMM, wg19.G19Tim2, TxtError, "M")
     End Sub
 
     Private Sub GrabarStepG()
@@ -62,7 +68,7 @@ Public Class Ge1901c
     Private Sub BtnIns19_Click(sender As Object, e As EventArgs) Handles BtnIns19.Click
         ValidaTodo()
         If HayError Then Exit Sub
-        wg19.G19Step = 1
+        wg19.G19Step = wStep
         wg19.strFiltro = "G19IDE = " & wg19.G19Ide & " and G19Cus = " & wg19.G19Cus
         wg19.ModificarRegCus()
         If wg19.IOerror = False Then GrabarStepG()

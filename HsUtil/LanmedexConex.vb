@@ -64,10 +64,11 @@ Public Class LanmedexConex
     ''' <summary>
     ''' The programs join texts with "+" as SQL Server does; MySQL adds them as numbers, so on
     ''' engine 2 a "+" chain holding a quoted text or a text function becomes Concat(...), as
-    ''' JalmeTo turns "+" into "||" for IBM i.
+    ''' JalmeTo turns "+" into "||" for IBM i; SQL Server's Update ... From goes as UpdateFrom says.
     ''' </summary>
     Private Shared Function Dialecto(pSql As String) As String
         If parCualMotor.Trim <> "2" Then Return pSql
+        pSql = UpdateFrom(pSql)
         Dim Txt As String = "'(?:[^']|'')*'"
         Dim Op As String = "(?:" & Txt & "|[\w.]+(?:\((?:[^()']|" & Txt & ")*\))?)"
         Dim DeTexto As String = "(?:^|\+\s*)(?:'|(?:[LR]?Trim|Left|Right|Substring|Upper|Lower|Replace)\()"
@@ -75,6 +76,51 @@ Public Class LanmedexConex
         Return Regex.Replace(pSql, Op & "(?:\s*\+\s*" & Op & ")+|" & Txt,
             Function(m) If(Not Regex.IsMatch(m.Value, "^" & Txt & "$") AndAlso Regex.IsMatch(m.Value, DeTexto, RegexOptions.IgnoreCase),
                            "Concat(" & Separar(m.Value) & ")", m.Value))
+    End Function
+
+    ''' <summary>
+    ''' SQL Server's "Update t Set c = ... From a [Inner] Join b On ... [Where ...]" goes to MariaDB as
+    ''' "Update a [Inner] Join b On ... Set x.c = ... [Where ...]", x being t's alias (or name) in the
+    ''' From, so a column both tables have is not ambiguous; when t is not in the From it goes first,
+    ''' "Update t, a ... Set t.c = ...", as SQL Server joins it.
+    ''' </summary>
+    Private Shared Function UpdateFrom(pSql As String) As String
+        Dim m As Match = Regex.Match(pSql, "^\s*Update\s+([\w.]+)\s+Set\s", RegexOptions.IgnoreCase)
+        If Not m.Success Then Return pSql
+        ' Same text with quotes and parentheses filled with "#", so only their outside is searched.
+        Dim Plano As New Text.StringBuilder
+        Dim EnTexto As Boolean = False
+        Dim Nivel As Integer = 0
+        For Each c As Char In pSql
+            If c = "'"c Then EnTexto = Not EnTexto
+            If Not EnTexto And c = ")"c Then Nivel -= 1
+            Plano.Append(If(EnTexto Or Nivel > 0 Or c = "'"c, "#"c, c))
+            If Not EnTexto And c = "("c Then Nivel += 1
+        Next
+        Dim Desde As Match = New Regex("\bFrom\b", RegexOptions.IgnoreCase).Match(Plano.ToString, m.Index + m.Length)
+        If Not Desde.Success Then Return pSql
+        Dim Donde As Match = New Regex("\bWhere\b", RegexOptions.IgnoreCase).Match(Plano.ToString, Desde.Index)
+        Dim Fin As Integer = If(Donde.Success, Donde.Index, pSql.Length)
+        Dim Objetivo As String = m.Groups(1).Value
+        Dim wAlias As String = ""
+        For Each t As Match In Regex.Matches(Plano.ToString.Substring(Desde.Index + 4, Fin - Desde.Index - 4),
+                "(?:^|\bJoin\b|,)\s*([\w.]+|\(#*\))(?:\s+(?:As\s+)?(?!(?:On|Inner|Left|Right|Full|Cross|Outer|Join|As)\b)(\w+))?", RegexOptions.IgnoreCase)
+            If String.Equals(t.Groups(2).Value, Objetivo, StringComparison.OrdinalIgnoreCase) Then wAlias = Objetivo
+            If wAlias = "" AndAlso String.Equals(t.Groups(1).Value.Split("."c).Last, Objetivo.Split("."c).Last, StringComparison.OrdinalIgnoreCase) Then
+                wAlias = If(t.Groups(2).Success, t.Groups(2).Value, t.Groups(1).Value)
+            End If
+        Next
+        ' Each "column =" of the Set, split at the commas outside parentheses, gets the alias.
+        Dim Sets As New List(Of String)
+        Dim Ini As Integer = m.Index + m.Length
+        For i As Integer = Ini To Desde.Index
+            If i = Desde.Index OrElse Plano(i) = ","c Then
+                Sets.Add(Regex.Replace(pSql.Substring(Ini, i - Ini), "^(\s*)(\w+)(\s*=)", "$1" & If(wAlias = "", Objetivo, wAlias) & ".$2$3"))
+                Ini = i + 1
+            End If
+        Next
+        Return "Update " & If(wAlias = "", Objetivo & ", ", "") & pSql.Substring(Desde.Index + 4, Fin - Desde.Index - 4).Trim &
+               " Set " & String.Join(",", Sets) & " " & pSql.Substring(Fin)
     End Function
 
     ''' <summary>Puts "," for each "+" outside quotes and parentheses.</summary>

@@ -80,4 +80,21 @@ Public Class DialectoTests
         Assert.Equal("+1", BaseDatos.Valor("SELECT Nom FROM PruConex WHERE Cod = 5"))
         Assert.Equal(5, BaseDatos.Valor("SELECT Cnt FROM PruConex WHERE Cod = 5"))
     End Sub
+
+    <Fact>
+    Public Sub Update_From_De_SQL_Server_Actualiza_La_Tabla_Nombrada()
+        ' The target named by its table name, aliased in the From, with columns both tables have.
+        Dialogos.Iniciar()
+        Dim Conex = BaseDatos.Conectar("SEG")
+        BaseDatos.Sql("CREATE TABLE IF NOT EXISTS PruConex (Cod INT NOT NULL PRIMARY KEY, Nom VARCHAR(30), Cnt INT)")
+        BaseDatos.Sql("CREATE TABLE IF NOT EXISTS PruConMas (Cod INT NOT NULL PRIMARY KEY, Nom VARCHAR(30), Cnt INT)")
+        BaseDatos.Sql("DELETE FROM PruConex WHERE Cod IN (6, 7); DELETE FROM PruConMas WHERE Cod IN (6, 7)")
+        BaseDatos.Sql("INSERT INTO PruConex VALUES (6, 'SEIS', 1), (7, 'SIETE', 1); INSERT INTO PruConMas VALUES (6, 'NUEVO', 4), (7, 'OTRO', 8)")
+        Assert.False(Conex.UpdaDatos("Update PruConex Set Nom = a.Nom, Cnt = (b.Cnt + a.Cnt) From PruConMas a Inner Join PruConex b On b.Cod = a.Cod Where a.Cod = 6", "", ""))
+        Assert.Equal(1, Conex.CantRegAct)
+        Assert.Equal("NUEVO", BaseDatos.Valor("SELECT Nom FROM PruConex WHERE Cod = 6"))
+        Assert.Equal(5, BaseDatos.Valor("SELECT Cnt FROM PruConex WHERE Cod = 6"))
+        Assert.Equal("SIETE", BaseDatos.Valor("SELECT Nom FROM PruConex WHERE Cod = 7"))
+        Assert.Equal("OTRO", BaseDatos.Valor("SELECT Nom FROM PruConMas WHERE Cod = 7"))
+    End Sub
 End Class

@@ -42,6 +42,7 @@ Public Class LanmedexConex
     Sub New(pSys As String)
         parSistema = pSys.Trim.ToUpper
         FechaHoy = Now.ToString("yyyy-MM-dd")
+        FormasCerradas.Vigilar()
     End Sub
 
     Private Function Abrir() As DbConnection

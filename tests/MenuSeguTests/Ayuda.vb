@@ -58,7 +58,7 @@ Public MustInherit Class Pantallas
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' Disposed here: mono fails disposing forms from the finalizer when the test domain ends.
+        ' The screens the test worked on are disposed when it ends.
         For Each f In Vistas : f.Dispose() : Next
         Vistas.Clear()
         If Fallo IsNot Nothing Then Throw New Exception("Paso fallido", Fallo)

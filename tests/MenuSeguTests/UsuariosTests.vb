@@ -149,4 +149,23 @@ Public Class UsuariosTests
         Seg.Eliminar_Usuario()
         Assert.Equal(0L, CLng(BaseDatos.Valor("SELECT COUNT(*) FROM Par04A WHERE P04User = 'TUANA'")))
     End Sub
+
+    <Fact>
+    Public Sub Pantalla_Cerrada_Tras_Un_Mensaje_No_Tumba_El_Programa_Al_Finalizarse()
+        ' As the menu leaves it: Pa0301a shows its message box, is closed and never disposed. Mono
+        ' finalizes it later; if that takes the process down, the run has no result.
+        For k = 1 To 10
+            Dialogos.AlAbrir(Of Pa0301a)(Sub(f) Hacer(f, Sub()
+                                                            f.TxtAUser.Text = "AB"
+                                                            f.BtnAgregar.PerformClick()
+                                                            f.Close()
+                                                        End Sub))
+            Call New Pa0301a().SeguPa0301a()
+        Next
+        Assert.True(Dialogos.Dijo("El USUARIO debe tener un  Minimo 4 caracteres"))
+        Dialogos.Iniciar()
+        For k = 1 To 5
+            GC.Collect() : GC.WaitForPendingFinalizers()
+        Next
+    End Sub
 End Class

@@ -79,6 +79,33 @@ Public Class UtilidadesTests
     End Sub
 
     <Fact>
+    Public Sub ImpresionPantalla_Muestra_Cada_Tabla_Del_Reporte_Con_Sus_Filas()
+        ' A voucher as MenuCont hands it: the header table, then its lines.
+        Dim Ds As New DataSet
+        Dim Cab = Ds.Tables.Add("Cabecera") : Cab.Columns.Add("Cpb") : Cab.Rows.Add("77")
+        Dim Lin = Ds.Tables.Add("Lineas") : Lin.Columns.Add("Cta") : Lin.Rows.Add("1101") : Lin.Rows.Add("2101")
+        Dim Rpt As New ReportClass
+        Rpt.SetDataSource(Ds)
+        Dim Vistas As New List(Of String)
+        Dialogos.AlAbrir(Of ImpresionPantalla)(Sub(f)
+                                                   Dim Pendientes As New Queue(Of Control)({f.CRViewer})
+                                                   While Pendientes.Count > 0
+                                                       Dim c = Pendientes.Dequeue()
+                                                       If TypeOf c Is DataGridView Then
+                                                           Vistas.Add(String.Join(",", CType(c, DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value))))
+                                                       End If
+                                                       For Each h As Control In c.Controls : Pendientes.Enqueue(h) : Next
+                                                   End While
+                                                   f.BtnSalir.PerformClick()
+                                               End Sub)
+        Dim Vista As New ImpresionPantalla
+        Vista.CRViewer.ReportSource = Rpt
+        Vista.ShowDialog()
+        Vistas.Sort()
+        Assert.Equal({"1101,2101", "77"}, Vistas.ToArray)
+    End Sub
+
+    <Fact>
     Public Sub PrintDGV_Muestra_La_Grilla_En_Vista_Previa_Pagina_Tras_Pagina()
         Dim Prt As New PrintDGV, Hojas As Integer = 0
         Dialogos.AlAbrir(Of PrintDGV.VistaPrevia)(Sub(f)

@@ -258,7 +258,7 @@ Public Class clPar03a
             strFiltro += " And P03aUSER Like '%" & SqlTxt(P03aUser) & "%'"
         End If
         If P03aNombre.Length > 0 Then
-            strFiltro += " And P03aUSER Like '%" & SqlTxt(P03aNombre) & "%'"
+            strFiltro += " And P03aNOMBRE Like '%" & SqlTxt(P03aNombre) & "%'"
         End If
         If strFiltro.Length > 5 Then
             strFiltro = strFiltro.Remove(0, 5)

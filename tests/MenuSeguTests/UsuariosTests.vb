@@ -31,6 +31,25 @@ Public Class UsuariosTests
     End Sub
 
     <Fact>
+    Public Sub Directorio_Filtra_Por_El_Nombre()
+        BaseDatos.Sql("INSERT INTO Par03A VALUES ('TSU', 'TUFIL1', 'C', 'LUZ FILTRONOM UNO', 'X', 2, 'A', 30, '2026-01-01', '2026-01-01', '2099-12-31', '2026-01-01', ' ')," &
+                      " ('TSU', 'TUFIL2', 'C', 'RAUL FILTRONOM DOS', 'X', 2, 'A', 30, '2026-01-01', '2026-01-01', '2099-12-31', '2026-01-01', ' ')," &
+                      " ('TSU', 'TUFILTX', 'C', 'OTRO NOMBRE', 'X', 2, 'A', 30, '2026-01-01', '2026-01-01', '2099-12-31', '2026-01-01', ' ')")
+        Dim Visto As New List(Of String)
+        Al(Of Pa0306a)(Sub(f) Hacer(f, Sub()
+                                           f.TxtaNam.Text = "filtronom"
+                                           f.BtnEnter.PerformClick()
+                                           Visto.Add(String.Join(",", f.DGPar03a.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("P03aUser").Value).Trim)))
+                                           f.TxtaNam.Text = "tufiltx"
+                                           f.BtnEnter.PerformClick()
+                                           Visto.Add(CStr(f.DGPar03a.RowCount))
+                                           f.Close()
+                                       End Sub))
+        Call New Pa0306a().SeguPa0306a("TSU")
+        Assert.Equal({"TUFIL1,TUFIL2", "0"}, Visto.ToArray)
+    End Sub
+
+    <Fact>
     Public Sub Agrega_Modifica_Y_Elimina_Usuario()
         Al(Of Pa0301b)(Sub(f)
                                          f.TxtAClave.Text = "clave9" : f.TxtANombre.Text = "luis gomez" : f.TxtAUbica.Text = "caja"

@@ -13,7 +13,7 @@ Public Class ExeIBM
         Dim wArgs As String() = {LanmedexConex.parUsuario.Trim, LanmedexConex.parPassword.Trim, LanmedexConex.parRutaMotor.Trim,
                                  pPrograma, p1, p2, p3, p4, p5, p6, p7, p8, p9, p10, p11, p12, p13, p14, p15}
         Dim Pinfo As New ProcessStartInfo
-        Pinfo.FileName = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ExeIBM.exe")
+        Pinfo.FileName = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ExeIBM).Assembly.Location), "ExeIBM.exe")
         If Not IO.File.Exists(Pinfo.FileName) Then Pinfo.FileName = "ExeIBM.exe"
         Pinfo.Arguments = String.Join(" ", wArgs.Select(Function(a) """" & (a & "").Replace("""", "\""") & """"))
         Pinfo.UseShellExecute = False

@@ -146,7 +146,7 @@ Public Class UtilidadesTests
 
     <Fact>
     Public Sub ExeIBM_Llama_Al_Programa_Y_Devuelve_Su_Area_De_Retorno()
-        Dim Registro = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ExeIBM.log")
+        Dim Registro = Path.Combine(Path.GetDirectoryName(GetType(ExeIBM).Assembly.Location), "ExeIBM.log")
         If File.Exists(Registro) Then File.Delete(Registro)
         LanmedexConex.parUsuario = "USUARIO1" : LanmedexConex.parPassword = "SECRETO" : LanmedexConex.parRutaMotor = "127.0.0.1"
 

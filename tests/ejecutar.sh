@@ -12,27 +12,25 @@ fi
 [ -f stubs/smtp_sink.py ] && { python3 stubs/smtp_sink.py 2525 >/dev/null 2>&1 & SINK=$!; }
 dotnet build Enterprise.sln -nologo -v q -clp:ErrorsOnly || exit 1
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-PASS=0; FAIL=0
+PASS=0; FAIL=0; OUT=$(mktemp -d)
 for p in $(dotnet sln Enterprise.sln list | tr '\\' / | grep -E '^tests/.*\.vbproj$'); do
   n=$(basename "$p" .vbproj)
   dll="$(dirname "$p")/bin/Debug/net48/$n.dll"
-  rm -f "/tmp/$n.xml"
+  rm -f "$OUT/$n.xml"
   [ -f "$dll" ] || { echo "missing $dll"; FAIL=$((FAIL+1)); continue; }
-  for intento in 1 2; do
-    ( cd "$(dirname "$dll")" && timeout -k 10 600 mono "$RUNNER" "$n.dll" -parallel none -noshadow -xml "/tmp/$n.xml" ) | grep -v -E '^\s*$'
-    # a runner that hung or died under mono left no results: run that project once more
-    [ -f "/tmp/$n.xml" ] && break
-  done
-  if [ -f "/tmp/$n.xml" ]; then
-    t=$(grep -o 'total="[0-9]*"' "/tmp/$n.xml" | head -1 | grep -o '[0-9]*')
-    f=$(grep -o 'failed="[0-9]*"' "/tmp/$n.xml" | head -1 | grep -o '[0-9]*')
-    e=$(grep -o 'errors="[0-9]*"' "/tmp/$n.xml" | head -1 | grep -o '[0-9]*')
-    s=$(grep -o 'skipped="[0-9]*"' "/tmp/$n.xml" | head -1 | grep -o '[0-9]*')
-    PASS=$((PASS + t - f - s)); FAIL=$((FAIL + f + e)); rm -f "/tmp/$n.xml"
+  # -noappdomain: no test AppDomain is unloaded at the end (mono could hang in that unload)
+  ( cd "$(dirname "$dll")" && timeout -k 10 600 mono "$RUNNER" "$n.dll" -parallel none -noshadow -noappdomain -xml "$OUT/$n.xml" ) | grep -v -E '^\s*$'
+  if [ -f "$OUT/$n.xml" ]; then
+    t=$(grep -o 'total="[0-9]*"' "$OUT/$n.xml" | head -1 | grep -o '[0-9]*')
+    f=$(grep -o 'failed="[0-9]*"' "$OUT/$n.xml" | head -1 | grep -o '[0-9]*')
+    e=$(grep -o 'errors="[0-9]*"' "$OUT/$n.xml" | head -1 | grep -o '[0-9]*')
+    s=$(grep -o 'skipped="[0-9]*"' "$OUT/$n.xml" | head -1 | grep -o '[0-9]*')
+    PASS=$((PASS + t - f - s)); FAIL=$((FAIL + f + e)); rm -f "$OUT/$n.xml"
   else
-    FAIL=$((FAIL+1))
+    echo "$n: no results (the runner hung or died)"; FAIL=$((FAIL+1))
   fi
 done
+rm -rf "$OUT"
 [ -n "$SINK" ] && kill $SINK 2>/dev/null
 echo "$PASS passed, $FAIL failed"
 [ "$FAIL" -eq 0 ]

@@ -5,7 +5,7 @@ Public Class MenuContab
     '-----------------------------------------------------------------------
     Public StrSistema As String = "CON"
     Public StrVersion As String = "23.0817.m"
-    Public StrExpira As String = "2031-04-16"
+    Public StrExpira As String = ""
     Private PrgTitulo As String = ": Contabilidad "
     Private TxtError As String = ""
     Private HayError As Boolean

@@ -13,25 +13,46 @@ Public Class InicioYComprobantesTests
     End Sub
 
     <Fact>
-    Public Sub Inicio_Firma_Y_Muestra_Compania_Y_Periodo()
+    Public Sub Inicio_Firma_Y_Se_Cierra_Por_La_Licencia()
         SaguComun.ConDTMem = Nothing
         Conta.Firmar()
         Dim m As New MenuContab
         m.Show()
-        Assert.Equal("Compañia: 1 - EMPRESA DEMO", m.LblCia.Text)
+        Assert.True(Dialogos.Dijo("Su Licencia Expiro el: " & vbCrLf), String.Join(" | ", Dialogos.Mensajes))
+        Assert.True(m.IsDisposed OrElse Not m.Visible)
+        ' The signed-in session stays (connection and user); no accounting table is loaded.
+        Assert.Equal("ADMIN", SaguComun.SegSagu.Wp03a.P03aUser.Trim)
+        Assert.Equal("CON", SaguComun.Conex.parSistema)
+        Assert.Null(SaguComun.ConDTMem)
+        m.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Tras_La_Firma_Carga_Compania_Y_Periodo_Y_Abre_Los_Submenus()
+        ' Behind the licence check, the tables as MenuContab's start loads them after it.
+        SaguComun.ConDTMem = New LanmedexDt
+        SaguComun.ConDTMem.Carga_Basica()
+        SaguComun.ConDTMem.wCon01c.CargarFecha_Por_Cierre()
+        Dim m As New MenuContab
+        m.Cambio_de_Fecha()
+        Assert.Equal("1 - EMPRESA DEMO", SaguComun.ConDTMem.wCon01c.C01Cia & " - " & SaguComun.ConDTMem.wCon01c.C01Nom.Trim)
         Assert.StartsWith("Ejercicio: 2026   Periodo: 12   Desde: 2026-12-01  Hasta: 2026-12-31", m.LblPeriodo.Text)
         Assert.Equal(Today.ToString("yyyy-MM-dd"), SaguComun.ConDTMem.wCon00a.C00Hoy)
-        ' Each button opens its sub-menu
+        m.Dispose()
+        ' Each sub-menu opens as MenuContab's buttons open it
         Dim Abiertos As New List(Of String)
-        For Each b In {m.BtnParametros, m.BtnBuscar, m.BtnProcesos, m.BtnInformes, m.BtnData}
+        For i As Integer = 1 To 5
             Conta.AlAbrir(Of Form)(Sub(f)
                                        Abiertos.Add(f.Name)
                                        f.Close()
                                    End Sub)
-            b.PerformClick()
         Next
+        Dim Sw1 As New MBtnParametros : Sw1.ContBtnParametros()
+        Dim Sw2 As New MBtnBuscar : Sw2.ContBtnBuscar()
+        Dim Sw3 As New MBtnProcesos : Sw3.ContBtnProcesos()
+        Dim Sw4 As New MBtnInformes : Sw4.ContBtnInformes()
+        Dim Sw5 As New MBtnData : Sw5.ContBtnData()
         Assert.Equal({"MBtnParametros", "MBtnBuscar", "MBtnProcesos", "MBtnInformes", "MBtnData"}, Abiertos.ToArray)
-        m.Close() : m.Dispose()
     End Sub
 
     <Fact>

@@ -35,6 +35,7 @@ Public Class Ch0106a
     End Sub
 
     Private Sub Modificar_Cia(pCia As Integer)
+        Dim wCia As Integer = SaguComun.ConDTMem.wCon01c.C01Cia
         ' If the company is not found, no edit window opens.
         SaguComun.ConDTMem.wCon01c.UbicarEnDt(pCia)
         If SaguComun.ConDTMem.wCon01c.Existe Then
@@ -42,14 +43,17 @@ Public Class Ch0106a
             Frm.PrgModCia(SaguComun.ConDTMem.wCon01c)
             ' Reload the in-memory table after editing and rebind, so the grid shows the changes.
             SaguComun.ConDTMem.CargarCon01()
+            SaguComun.ConDTMem.wCon01c.UbicarEnDt(wCia) : SaguComun.ConDTMem.wCon01c.CargarFecha_Por_Cierre()
             Mostrar_Datos()
         End If
     End Sub
 
     Private Sub Agregar_Cia()
+        Dim wCia As Integer = SaguComun.ConDTMem.wCon01c.C01Cia
         Dim Frm As Ch0101b = New Ch0101b
         Frm.PrgNewCia(SaguComun.ConDTMem.wCon01c)
         SaguComun.ConDTMem.CargarCon01()
+        SaguComun.ConDTMem.wCon01c.UbicarEnDt(wCia) : SaguComun.ConDTMem.wCon01c.CargarFecha_Por_Cierre()
         Mostrar_Datos()
     End Sub
 

@@ -496,7 +496,7 @@ Partial Class Ch1601a
         '
         'C07NOM
         '
-        Me.C07NOM.DataPropertyName = "C07NOM"
+        Me.C07NOM.DataPropertyName = "C17Cpt"
         DataGridViewCellStyle16.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         Me.C07NOM.DefaultCellStyle = DataGridViewCellStyle16
         Me.C07NOM.HeaderText = "Concepto o MEMO"

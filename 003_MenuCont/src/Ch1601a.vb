@@ -55,7 +55,7 @@ Public Class Ch1601a
         TxtError = ""
     End Sub
     Private Sub ValidaCta()
-        If SaguComun.ConDTMem.wCon03a.Dt03 Is Nothing Then SaguComun.ConDTMem.CargarCon03()
+        If SaguComun.ConDTMem.wCon03a Is Nothing Then SaguComun.ConDTMem.CargarCon03()
         LblCtaNam.Text = ""
         LblAuxNam.Text = ""
         LblCdCNam.Text = ""
@@ -301,7 +301,7 @@ Public Class Ch1601a
                 Else
                     ComboDoH.SelectedIndex = 1
                 End If
-                TxtC17Cpt.Text = DGCon17.CurrentRow.Cells("C17Cpt").Value
+                TxtC17Cpt.Text = DGCon17.CurrentRow.Cells("C07NOM").Value
                 TxtC17Ref.Text = DGCon17.CurrentRow.Cells("C17Ref").Value
                 FechaProc = DGCon17.CurrentRow.Cells("C17FEHR").Value
                 DateC17FehR.Value = FechaProc

@@ -50,7 +50,7 @@ Friend Module Conta
     Public Sub Limpiar()
         For Each f In Vistas : f.Dispose() : Next
         Vistas.Clear()
-        For Each t As String In {"Con01Cia:C01Cia", "Con02EyP:C02Cia", "Con03:C03Cia", "Con05TIT:C05CiaT", "Con05CDC:C05Cia", "Con08:C08Cia", "Con08M:C08Cia2",
+        For Each t As String In {"Con01Cia:C01Cia", "Con02EyP:C02Cia", "Con03:C03Cia", "Con05TIT:C05CiaT", "Con06i:C06Ide", "Con05CDC:C05Cia", "Con08:C08Cia", "Con08M:C08Cia2",
                                  "Con11Sal:C11Cia", "Con11Tot:C1TCia", "Con12Cpb:C12Cia", "Con13Det:C13Cia", "Con14Cpb:C14Cia", "Con15Det:C15Cia", "Con16Cpb:C16Cia", "Con17Det:C17Cia"}
             BaseDatos.Sql("DELETE FROM " & t.Split(":"c)(0) & " WHERE " & t.Split(":"c)(1) & " = @p0", Cia)
         Next

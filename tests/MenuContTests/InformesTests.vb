@@ -22,16 +22,17 @@ Public Class InformesTests
     <Fact>
     Public Sub Balance_De_Comprobacion_Por_Cuenta_Auxiliar_Y_Centro_De_Costo()
         BaseDatos.Sql("INSERT INTO Con11Sal (C11Cia, C11Ct1, C11Ct2, C11Ct3, C11Ct4, C11CtaL, C11Ide, C11Aux, C11AuxL, C11CdC, C11Nv1, C11Nv2, C11CdcL, C11Ejr, C11Pdo, C11Deb, C11Hab) VALUES " &
-                      "(@p0, 1, 1, 1, 1, '1101010000000', 1, 5, '010000005', 'C1', 1, 1, 'C1010100', 2026, 0, 50, 0)," &
-                      "(@p0, 1, 1, 1, 1, '1101010000000', 1, 5, '010000005', 'C1', 1, 1, 'C1010100', 2026, 12, 20, 5)," &
-                      "(@p0, 3, 1, 0, 0, '3100000000000', 0, 0, ' ', ' ', 0, 0, ' ', 2026, 12, 0, 65)", Conta.Cia)
+                      "(@p0, 1, 1, 1, 1, '1101010000000', 97, 5, '970000005', 'C1', 1, 1, 'C1010100', 2026, 0, 50, 0)," &
+                      "(@p0, 1, 1, 1, 1, '1101010000000', 97, 5, '970000005', 'C1', 1, 1, 'C1010100', 2026, 12, 20, 5)," &
+                      "(@p0, 3, 1, 0, 0, '3100000000000', 0, 0, ' ', ' ', 0, 0, ' ', 2026, 12, 0, 65);" &
+                      "INSERT INTO Con06i (C06Ide, C06Aux, C06Nom) VALUES (@p0, 5, 'AUXILIAR PRUEBA')", Conta.Cia)
         Dim Visto As New List(Of String)
         Conta.AlAbrir(Of Ch1111a)(Sub(f)
                                       Visto.Add(Fila(f.DGSaldo, "C03CTAE", "1.1.01.01", "C11SalAct"))
                                       f.Close()
                                   End Sub)
         Conta.AlAbrir(Of Ch1111c)(Sub(f)
-                                      Visto.Add(f.DGSaldo.RowCount & " " & Fila(f.DGSaldo, "C03CTAE", "1.1.01.01", "C06IDE", "C06AUX", "C11SalAnt", "C11DebPdo", "C11HabPdo", "C11SalAct"))
+                                      Visto.Add(f.DGSaldo.RowCount & " " & Fila(f.DGSaldo, "C03CTAE", "1.1.01.01", "C06IDE", "C06AUX", "C03NOM", "C11SalAnt", "C11DebPdo", "C11HabPdo", "C11SalAct"))
                                       f.Close()
                                   End Sub)
         Conta.AlAbrir(Of Ch1111e)(Sub(f)
@@ -44,7 +45,7 @@ Public Class InformesTests
         Aux.PrgCh1111c(2026, 12)
         Dim CdC As New Ch1111e
         CdC.PrgCh1111e(2026, 12)
-        Assert.Equal({"65.00", "1 1 5 50.00 20.00 5.00 65.00", "1 1 1 65.00"}, Visto.ToArray)
+        Assert.Equal({"65.00", "1 97 5 CAJA / AUXILIAR PRUEBA 50.00 20.00 5.00 65.00", "1 1 1 65.00"}, Visto.ToArray)
     End Sub
 
     <Fact>

@@ -57,6 +57,28 @@ Public Class MenusTests
         Assert.Equal("CIA CAMBIADA NUEVA CIA S.A. J-98 1 2026 3", Conta.Fila("SELECT C01Nom, C01NomL, C01RifC, C01Cta, C01Ejr, C01Pdo FROM Con01Cia WHERE C01Cia = 98"))
     End Sub
 
+    <Fact>
+    Public Sub Cierre_Tras_Modificar_La_Compania_Conserva_Su_Periodo()
+        Conta.AlAbrir(Of Ch0106a)(Sub(f)
+                                      Dim i = f.DgCon01.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("C01Cia").Value) = Conta.Cia).Index
+                                      Conta.Clic(f.DgCon01, "BtnMod", i)
+                                      f.Close()
+                                  End Sub)
+        Conta.AlAbrir(Of Ch0101b)(Sub(f)
+                                      f.TxtC01NOM.Text = "CIA MODIFICADA" : f.TxtDireccion.Text = "AV. PRINCIPAL"
+                                      f.BtnModificar.PerformClick()
+                                      f.Close()
+                                  End Sub)
+        Menu(Of MBtnParametros)("BtnCH0101")
+        Dim Visto As String = ""
+        Conta.AlAbrir(Of Ch1403)(Sub(f)
+                                     Visto = f.LblCia.Text & " " & f.DtpFechaPrc.MinDate.ToString("yyyy-MM-dd")
+                                     f.Close()
+                                 End Sub)
+        Menu(Of MBtnProcesos)("BtnCH1403")
+        Assert.Equal("CIA MODIFICADA 2026-12-01", Visto)
+    End Sub
+
     ''' <summary>The first grid of a form (screens of other assemblies).</summary>
     Private Function Rejilla(pForm As Control) As DataGridView
         For Each c As Control In pForm.Controls
@@ -173,6 +195,30 @@ Public Class MenusTests
         ' Only the header is saved: its lines stay as they were.
         Assert.Equal("4 1 5.00", Conta.Fila("SELECT C16St1, C16Can, C16Mon FROM Con16Cpb WHERE C16IdeCpb = 970001"))
         Assert.Equal(2, CInt(BaseDatos.Valor("SELECT Count(*) FROM Con17Det WHERE C17IdeCpb = 970001")))
+    End Sub
+
+    <Fact>
+    Public Sub Linea_De_Comprobante_Automatico_Se_Edita_Con_Doble_Clic()
+        BaseDatos.Sql("INSERT INTO Con16Cpb (C16IdeCpb, C16Cia, C16Ejr, C16Pdo, C16Tip, C16Feh, C16Cpt, C16Can, C16Mon, C16Sys) VALUES (970001, @p0, 2026, 12, 1, '2026-12-05', 'FACTURA 1', 2, 5, 'CLI');" &
+                      "INSERT INTO Con17Det (C17IdeCpb, C17IdeMov, C17Cia, C17Ejr, C17Pdo, C17CtaL, C17AuxL, C17CdcL, C17DoH, C17Mon, C17Cpt, C17FehR) VALUES (970001, 970001, @p0, 2026, 12, '1101010000000', '000000000', '  00000000', 'D', 5, 'COBRO FACTURA 1', '2026-12-05'), (970001, 970002, @p0, 2026, 12, '4100000000000', '000000000', '  00000000', 'H', 5, 'VENTA FACTURA 1', '2026-12-05')", Conta.Cia)
+        Dim Visto As New List(Of String)
+        Conta.AlAbrir(Of Ch1601)(Sub(f)
+                                     Conta.Clic(f.DgCon16, "BtnMod")
+                                     f.Close()
+                                 End Sub)
+        Conta.AlAbrir(Of Ch1601a)(Sub(f)
+                                      f.DGCon17.CurrentCell = f.DGCon17.Rows(0).Cells("C07NOM")
+                                      Visto.Add(CStr(f.DGCon17.CurrentCell.Value).Trim)
+                                      Try
+                                          GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DGCon17, {EventArgs.Empty})
+                                          Visto.Add(f.TxtC17CtaL.Text & " " & f.TxtC17DoH.Text & " " & f.TxtC17Mon.Text & " " & f.TxtC17Cpt.Text & " [" & f.TxtMsg.Text & "]")
+                                      Catch ex As Exception
+                                          Visto.Add(ex.InnerException.ToString)
+                                      End Try
+                                      f.Close()
+                                  End Sub)
+        Menu(Of MBtnProcesos)("BtnCH1601")
+        Assert.Equal({"COBRO FACTURA 1", "1101010000000 D 5.00 COBRO FACTURA 1 []"}, Visto.ToArray)
     End Sub
 
     <Fact>

@@ -289,7 +289,7 @@ Public Class clCon11t
             ww13.C13Ct7 = ww13.Dr.Item("C13Ct7")
             ww13.C13DoH = ww13.Dr.Item("C13DoH")
             ww13.C13Mon = ww13.Dr.Item("C13Mon")
-            ww13.C13MonD = ww13.Dr.Item("C13MoD")
+            ww13.C13MonD = ww13.Dr.Item("C13MonD")
 
             ' A null C1tCia means the detail row has no matching total row, so a zeroed row is
             ' inserted before adding to it.

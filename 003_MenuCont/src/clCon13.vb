@@ -733,7 +733,7 @@ Public Class clCon13
             ' strIniA13 keeps each replacement, so the levels accumulate. Resetting it inside the
             ' loop would leave only one real segment per branch.
             strIniA13 = strIniA13.Replace(wCtan, wCta)
-            strLibre = strIniA13
+            strLibre &= strIniA13
             strLibre &= strFinA13
             wCtan = strWhrA13.Replace("C13Ct?", wCta)
             strLibre &= wCtan

@@ -55,6 +55,8 @@ Public Class MenusTests
                                   End Sub)
         Menu(Of MBtnParametros)("BtnCH0101")
         Assert.Equal("CIA CAMBIADA NUEVA CIA S.A. J-98 1 2026 3", Conta.Fila("SELECT C01Nom, C01NomL, C01RifC, C01Cta, C01Ejr, C01Pdo FROM Con01Cia WHERE C01Cia = 98"))
+        ' The session stays on its company, with the dates of its period
+        Assert.Equal("97 2026-12-01", SaguComun.ConDTMem.wCon01c.C01Cia & " " & SaguComun.ConDTMem.wCon01c.C01FehD)
     End Sub
 
     <Fact>

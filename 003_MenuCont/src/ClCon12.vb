@@ -321,6 +321,7 @@ Public Class clCon12
         ' actualizar los mayores, 
         ww11 = New clCon11s
         ww11.Actualiza_Mayor(ww13.C13IdeCpb, "+")
+        Dim ww11t As New clCon11t : ww11t.Actualiza_Con11Tot_Con13Det(ww13.C13IdeCpb)
 
         ' ahora cambio el Status del comprobante en la Con12
         strTabla = Con12c

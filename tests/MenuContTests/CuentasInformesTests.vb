@@ -85,6 +85,25 @@ Public Class CuentasInformesTests
     End Sub
 
     <Fact>
+    Public Sub Saldos_De_Cuentas_Tras_Mayorizar_Comprobantes()
+        Conta.Comprobante("VENTA CONTADO", "1.1.01.01", "D", "80", "410", "H", "80")
+        Conta.Comprobante("PAGO GASTOS", "510", "D", "30", "1.1.01.01", "H", "30")
+        Dim Visto As New List(Of String)
+        Conta.AlAbrir(Of Ch1121a)(Sub(f)
+                                      f.TxtCuentaD.Text = "1" : f.TxtCuentaH.Text = "1"
+                                      f.BoxNivel.SelectedIndex = f.BoxNivel.Items.Count - 1
+                                      f.BtnBuscar.PerformClick()
+                                      For Each r As DataGridViewRow In f.DgCon11.Rows
+                                          Dim d = CType(r.DataBoundItem, DataRowView).Row
+                                          Visto.Add(CStr(d("C03CtaE")).Trim & " " & Format(d("C1TDeb"), "0.00") & " " & Format(d("C1THab"), "0.00") & " " & Format(d("C1tSaldo"), "0.00"))
+                                      Next
+                                      f.Close()
+                                  End Sub)
+        Conta.Informe("3.4")
+        Assert.Equal({"1 80.00 30.00 50.00", "1.1 80.00 30.00 50.00", "1.1.01 80.00 30.00 50.00", "1.1.01.01 80.00 30.00 50.00"}, Visto.ToArray)
+    End Sub
+
+    <Fact>
     Public Sub Estado_De_Resultados_Por_Proyecto_Con_Impresion_Y_Excel()
         BaseDatos.Sql("INSERT INTO Con03 (C03Cia, C03Ct1, C03Ct2, C03Ct3, C03Ct4, C03Ct5, C03Ct6, C03Ct7, C03Nom, C03CtaL, C03CtaE, C03Flg, C03Top, C03Ordt) VALUES " &
                       "(@p0, 4, 1, 1, 0, 0, 0, 0, 'VENTAS CONTADO', '4101000000000', '4.1.01', 3, 'M', 'I'), (@p0, 5, 1, 1, 0, 0, 0, 0, 'NOMINA', '5101000000000', '5.1.01', 3, 'M', 'G');" &

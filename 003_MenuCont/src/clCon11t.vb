@@ -326,7 +326,7 @@ Public Class clCon11t
                 strValores = strValores & "C1THab = (C1THab+" & ww13.C13Mon & "); C1THabD = (C1THabD+" & ww13.C13MonD & "); "
             End If
 
-            strValores = strValores & "C1tSal = (C1tDeb - C1tHab); C1tSalD = (C1tDebD - C1tHabD); "
+            strValores = strValores & "C1tSal = (C1tDeb - C1tHab); C1tSalD = (C1tDebD - C1tHabD)"
 
             strFiltro = "C1TCia=" & ww13.C13Cia & " and C1TEjr=" & ww13.C13Ejr & " and C1TPdo=" & ww13.C13Pdo &
                 " and C1TCt1=" & ww13.C13Ct1 & " and C1TCt2=" & ww13.C13Ct2 & " and C1TCt3=" & ww13.C13Ct3 &

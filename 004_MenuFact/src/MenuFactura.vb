@@ -7,7 +7,7 @@ Public Class MenuFactura
     '-----------------------------------------------------------------------
     Public StrSistema As String = "FAC"
     Public StrVersion As String = "26.1215.f"
-    Public StrExpira As String = "2027-06-30"  '- usar yyyy-mm-dd
+    Public StrExpira As String = ""  '- usar yyyy-mm-dd
 
     Private PrgTitulo As String = ": Facturacion, Inventario y CxC "
     Private TxtError As String = ""

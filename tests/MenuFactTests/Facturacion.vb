@@ -2,9 +2,10 @@ Imports System.Reflection
 Imports MenuFact
 
 ''' <summary>
-''' The billing session as MenuFactura's start leaves it (FAC signed in through Pa0302a, FacDTMem
-''' loaded, company, branch and division 1 of the seed), and a walker that presses every button of a
-''' menu and closes each screen it opens, noting the screens and the errors.
+''' The billing session as MenuFactura's start leaves it past its licence check (FAC signed in through
+''' tests/Comun/Sesion, FacDTMem loaded, company, branch and division 1 of the seed taken by the
+''' menu's own Enter), and a walker that presses every button of a menu and closes each screen it
+''' opens, noting the screens and the errors.
 ''' </summary>
 Friend Module Facturacion
     Public Menu As MenuFactura
@@ -13,18 +14,27 @@ Friend Module Facturacion
     Private Menus As New HashSet(Of Form)
     Private WithEvents Cierre As Timer
 
-    ''' <summary>Signs in once through MenuFactura's start (ADMIN / ADMIN), as the operator does.</summary>
+    ''' <summary>Once per run: the session, then the menu's tables and its company, branch and division.</summary>
     Public Sub Entrar()
         Dialogos.Iniciar()
         If Menu IsNot Nothing Then Return
-        Dialogos.AlAbrir(Of MenuSegu.Pa0302a)(Sub(f)
-                                                  f.Controls.Find("TxtAUser", True)(0).Text = "ADMIN"
-                                                  f.Controls.Find("TxtAClave", True)(0).Text = "ADMIN"
-                                                  CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick()
-                                              End Sub)
+        Sesion_Fac()
         Menu = New MenuFactura
+        ' The menu's Load is the start itself (sign-in and licence check, which refuses): the menu is
+        ' shown without it and validates company, branch and division as after the check.
+        RemoveHandler Menu.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), Menu, "MenuFactura_Load"), EventHandler)
         Menus.Add(Menu)
         Menu.Show()
+        Menu.TxtCIANro.Text = "1" : Menu.TxtAGENro.Text = "1" : Menu.TxtDIVNro.Text = "1"
+        Menu.BntEnter.PerformClick()
+    End Sub
+
+    ''' <summary>The signed-in session and the in-memory tables that MenuFactura's start loads after the check.</summary>
+    Public Sub Sesion_Fac()
+        SaguFact.SegSagu = Sesion.Entrar("FAC")
+        SaguFact.Conex = MenuSegu.LanmedexComun.Conex
+        SaguFact.FacDTMem = New SaguDt(SaguFact.Conex, SaguFact.SegSagu)
+        SaguFact.FacDTMem.Carga_Basica()
     End Sub
 
     ''' <summary>Adds (pAlta) or removes agency pAge of company 1 and rereads the session's agency list, keeping agency 1.</summary>

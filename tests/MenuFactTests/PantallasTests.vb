@@ -7,14 +7,39 @@ Public Class PantallasTests
     End Sub
 
     <Fact>
-    Public Sub Inicio_Firma_Y_Toma_Compania_Agencia_Y_Division()
+    Public Sub Inicio_Pide_La_Clave_Y_Se_Cierra_Por_La_Licencia()
+        Dim Seg = SaguFact.SegSagu, Cnx = SaguFact.Conex
+        Dim Firmo As Boolean = False
+        Dialogos.AlAbrir(Of MenuSegu.Pa0302a)(Sub(f)
+                                                  Firmo = True
+                                                  f.Controls.Find("TxtAUser", True)(0).Text = "ADMIN"
+                                                  f.Controls.Find("TxtAClave", True)(0).Text = "ADMIN"
+                                                  CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick()
+                                              End Sub)
+        Dim m As New MenuFactura
+        Try
+            m.Show()
+            Assert.True(Firmo)
+            Assert.True(Dialogos.Dijo("Su Licencia Expiro el: " & vbCrLf), String.Join(" | ", Dialogos.Mensajes))
+            Assert.True(m.IsDisposed OrElse Not m.Visible)
+            Assert.Equal("ADMIN", SaguFact.SegSagu.Wp03a.P03aUser.Trim)
+            Assert.Equal(0L, CLng(BaseDatos.Valor("SELECT Count(*) FROM Par04A WHERE P04SYS = 'FAC' AND P04Prog = 'MenuFactura'")))
+        Finally
+            ' The other tests keep working behind the check, on the test database.
+            SaguFact.SegSagu = Seg : SaguFact.Conex = Cnx
+            MenuSegu.LanmedexComun.SegLanmedex = Seg : MenuSegu.LanmedexComun.Conex = Cnx
+            BaseDatos.Conectar("FAC")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Menu_Toma_Compania_Agencia_Y_Division()
         Dim m = Facturacion.Menu
         Assert.Equal("COMPANIA PRINCIPAL", m.LblCiaNam.Text)
         Assert.Equal("CENTRAL", m.LblAgeNam.Text)
         Assert.Equal("GENERAL", m.LblDivNam.Text)
         Assert.True(m.PanelMenu.Visible)
         Assert.Equal(1, SaguFact.FacDTMem.ww02a.I02Age)
-        Assert.Equal("26.1215.F", BaseDatos.Valor("SELECT P01Version FROM Par01A WHERE P01aSYS = 'FAC'"))
     End Sub
 
     <Theory>

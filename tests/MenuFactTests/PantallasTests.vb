@@ -42,6 +42,20 @@ Public Class PantallasTests
         Assert.Equal(1, SaguFact.FacDTMem.ww02a.I02Age)
     End Sub
 
+    <Fact>
+    Public Sub Papel_De_Seguridad_Muestra_Tipo_Descripcion_Y_Sistema()
+        BaseDatos.Sql("DELETE FROM PDS01 WHERE P01TIP = 97; INSERT INTO PDS01 (P04CIA, P04AGE, P01TIP, P01NAM, P01SYS) VALUES (1, 1, 97, 'FORMA PRUEBA', 'FAC')")
+        Dim Fila As String = ""
+        Dialogos.AlAbrir(Of Pd0106a)(Sub(f)
+                                         Dim r = f.DGPds04.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("P01TIP").Value) = 97)
+                                         Fila = r.Cells("P01NAM").Value & " " & r.Cells("P01SYS").Value
+                                         f.Close()
+                                     End Sub)
+        Facturacion.Menu.BtnPd0106a.PerformClick()
+        BaseDatos.Sql("DELETE FROM PDS01 WHERE P01TIP = 97")
+        Assert.Equal("FORMA PRUEBA FAC", Fila)
+    End Sub
+
     <Theory>
     <InlineData("MBtnClientes")>
     <InlineData("MBtnConsulta")>

@@ -32,7 +32,29 @@ Public Class ProductosTests
                       "DELETE FROM INV41HED WHERE I41CLT = @p0; DELETE FROM INV32MOV WHERE I32COD = @p1; DELETE FROM INV31HED WHERE I31CLT = @p0;" &
                       "DELETE FROM INV29CAP WHERE I29COD = @p1; DELETE FROM ORC21 WHERE O21COD = @p1; DELETE FROM ORC22 WHERE O22COD = @p1; DELETE FROM ORC11 WHERE O11LIN = 97; DELETE FROM INV28EXM WHERE I28COD = @p1; DELETE FROM INV34MOV WHERE I34COD = @p1; DELETE FROM INV28A WHERE I28ACOD = @p1; DELETE FROM INV28B WHERE B28ATIP IN (87, 88); DELETE FROM INV22EXI WHERE I22COD = @p1; DELETE FROM INV52LPR WHERE I52COD = @p1;" &
                       "DELETE FROM INV21FAB WHERE I21COD = @p1; DELETE FROM INV20PRD WHERE I20COD = @p1; DELETE FROM CLT01 WHERE C01COD = @p0;" &
-                      "DELETE FROM INV05TRN WHERE I05TRN IN (145, 146); DELETE FROM INV04I WHERE I04AGE = @p2", Clt, Cod, Ag2)
+                      "DELETE FROM INV05TRN WHERE I05TRN IN (145, 146); DELETE FROM INV04I WHERE I04AGE = @p2; DELETE FROM CXP10PRV WHERE E10COD = 97", Clt, Cod, Ag2)
+    End Sub
+
+    <Fact>
+    Public Sub Producto_Existente_Se_Abre_Con_El_Nombre_De_Su_Proveedor()
+        BaseDatos.Sql("UPDATE INV20PRD SET I20PRV = 97 WHERE I20COD = @p0; INSERT INTO CXP10PRV (E10COD, E10NAM) VALUES (97, 'PROVEEDOR PRUEBA')", Cod)
+        Dim Vista As String = "", Vistas As New List(Of Form)
+        Dialogos.AlAbrir(Of IN2001)(Sub(f)
+                                        Vistas.Add(f)
+                                        f.TxtI20Tip.Text = "1" : f.TxtI20Cod.Text = Cod.ToString : f.BtnValidar.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of IN2001a)(Sub(f)
+                                         Vistas.Add(f)
+                                         Vista = f.TxtI20Prv.Text & " " & f.LblE10Nam.Text
+                                         f.Close()
+                                     End Sub)
+        Dim m As New OcMenu1
+        Facturacion.Clic(m.BtnProducto)
+        m.Close() : m.Dispose()
+        Vistas.ForEach(Sub(v) v.Dispose())
+        Assert.Equal("97 PROVEEDOR PRUEBA", Vista)
+        Assert.Empty(Dialogos.Mensajes)
     End Sub
 
     Private Function Exi() As String

@@ -758,6 +758,8 @@ Partial Public Class In4301a
         ww43.Calcular_St_Doc_Nuevo()
         ww43.GrabaReg()
         ww43.ww44.GrabaFromDt(ww43)
+        ' The lines tell a services-only sale (I43Srv), whose picking GrabaReg approves.
+        If ww43.I43Srv = "S" Then ww43.Elimina_Reg43() : ww43.GrabaReg()
         ' Salvar_Inv35 copies I43IDER, so it must run after this call.
         ww43.Colocar_I43IdeR()
         Salvar_Inv35()

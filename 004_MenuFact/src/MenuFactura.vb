@@ -275,7 +275,7 @@ Public Class MenuFactura
         Else
             'Documento Nuevo: Transaccion de Facturacion y Tasa del Dia
             If FacDTMem.ww05a Is Nothing Then FacDTMem.CargarInv05()
-            FacDTMem.ww05a.UbicarEnDt(FacDTMem.ww05a.Dt05i, Numero(TxtTrnNro))
+            FacDTMem.ww05a.UbicarEnDt(FacDTMem.ww05a.Dt05f, Numero(TxtTrnNro))
             If Not FacDTMem.ww05a.Existe Then
                 TxtError = FacDTMem.ww05a.TxtError
                 HayError = True
@@ -284,7 +284,7 @@ Public Class MenuFactura
                 TxtTrnNro.Focus()
                 Exit Sub
             End If
-            ww43.I43Trn = FacDTMem.ww05a.I05TRN
+            ww43.I43Trn = FacDTMem.ww05a.I05TRN : ww43.I43Que = FacDTMem.ww05a.I05PQD
             ww43.I43TrxT = FacDTMem.ww05a.I05TRX : ww43.I43IsgT = FacDTMem.ww05a.I05ISG
             ww43.I43IexT = FacDTMem.ww05a.I05IEX : ww43.I43IxxT = FacDTMem.ww05a.I05IXX
             ww43.I05IEX = FacDTMem.ww05a.I05IEX : ww43.I05IXX = FacDTMem.ww05a.I05IXX

@@ -302,7 +302,7 @@ Public Class clClt01
         Else
 
             C01Rf1 = C01Rf1.Trim.ToUpper
-            C01Rf1 = Replace(C01Rf1, "'", "|")
+            C01Rf1 = C01Rf1.Replace("'", "|")
             If C01Rf1.Length > 0 Then strFiltro = " And C01Rf1 = '" + C01Rf1 + "'"
             If C01Rf2 > 0 Then
 

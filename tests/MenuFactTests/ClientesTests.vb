@@ -19,7 +19,47 @@ Public Class ClientesTests
 
     Private Sub Limpiar()
         BaseDatos.Sql("DELETE FROM CLT11 WHERE C11CLT = @p0; DELETE FROM CLT12 WHERE C12CLT = @p0; DELETE FROM CLT14 WHERE C14CLT = @p0; DELETE FROM CLT01 WHERE C01COD = @p0 OR C01RF2 = 97000099;" &
-                      "DELETE FROM CLT15 WHERE C15COD = @p0; DELETE FROM INV05TRN WHERE I05TRN IN (351, 352, 353, 354); DELETE FROM VEN01 WHERE V01COD = 97; DELETE FROM INV34MOV WHERE I34CLT = @p0; DELETE FROM INV33HED WHERE I33CLT = @p0", Clt)
+                      "DELETE FROM CLT15 WHERE C15COD = @p0; DELETE FROM INV05TRN WHERE I05TRN IN (451, 352, 353, 354); DELETE FROM VEN01 WHERE V01COD = 97; DELETE FROM INV34MOV WHERE I34CLT = @p0; DELETE FROM INV33HED WHERE I33CLT = @p0;" &
+                      "DELETE FROM CLT05 WHERE C05COD = @p0; DELETE FROM VEN04 WHERE V04CIA = 1 AND V04ZON = 97", Clt)
+    End Sub
+
+    <Fact>
+    Public Sub Busqueda_Por_Nombre_Lista_Los_Clientes_Que_Coinciden()
+        Dim Lista As String = ""
+        Dialogos.AlAbrir(Of CC0106b)(Sub(f)
+                                         Try
+                                             f.txtNAM.Text = "cliente saldo" : f.CMDBuscar.PerformClick()
+                                             Lista = f.TxtTotClt.Text & " " & String.Join(",", f.DgClt01.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("C01COD").Value))
+                                         Catch ex As Exception
+                                             Lista = ex.ToString
+                                         End Try
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Clic(m.BtnP_CC0106)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("Clientes: 1 " & Clt, Lista)
+    End Sub
+
+    <Fact>
+    Public Sub Ver_Cliente_Muestra_Sus_Zonas_De_Venta()
+        BaseDatos.Sql("INSERT INTO CLT05 (C05CIA, C05COD, C05TIP, C05ZVT) VALUES (1, @p0, 1, 97); INSERT INTO VEN04 (V04CIA, V04ZON, V04NAM) VALUES (1, 97, 'ZONA PRUEBA')", Clt)
+        Dim Zona As String = ""
+        Dialogos.AlAbrir(Of CC0106b)(Sub(f)
+                                         f.txtClt.Text = Clt.ToString : f.CMDBuscar.PerformClick()
+                                         f.DgClt01.CurrentCell = f.DgClt01.Rows(0).Cells("BtnVer")
+                                         f.GetType().GetMethod("DgClt01_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DgClt01, New DataGridViewCellEventArgs(f.DgClt01.Columns("BtnVer").Index, 0)})
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dialogos.AlAbrir(Of CC0105b)(Sub(f)
+                                         Zona = String.Join(",", f.DGClt05.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("C05Zvt").Value & ":" & r.Cells("V04nam").Value))
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Clic(m.BtnP_CC0106)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("97:ZONA PRUEBA", Zona)
+        Assert.Empty(Dialogos.Mensajes)
     End Sub
 
     <Fact>
@@ -48,12 +88,12 @@ Public Class ClientesTests
 
     <Fact>
     Public Sub Nota_De_Debito_Toma_Sus_Numeros_Y_Suma_El_Iva_Al_Saldo()
-        BaseDatos.Sql("INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05CEX, I05CSG, I05COR) VALUES (351, 'NOTA DE DEBITO', 'N', 9, 1, '+', 7)")
+        BaseDatos.Sql("INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05CEX, I05CSG, I05COR) VALUES (451, 'NOTA DE DEBITO', 'N', 9, 1, '+', 7)")
         SaguFact.FacDTMem.ww05a = Nothing
         Dim Ide0 = CInt(BaseDatos.Valor("SELECT I00IDE1 FROM INV00"))
         Dialogos.AlAbrir(Of CC1401)(Sub(f)
                                         f.TxtClt.Text = Clt.ToString : f.TxtMonto.Text = "100" : f.TxtIvaP.Text = "16"
-                                        f.ComboTrn.SelectedIndex = f.ComboTrn.Items.IndexOf("351-NOTA DE DEBITO")
+                                        f.ComboTrn.SelectedIndex = f.ComboTrn.Items.IndexOf("451-NOTA DE DEBITO")
                                         f.BtnGrabar.PerformClick()
                                         Facturacion.Cerrar(f)
                                     End Sub)
@@ -62,7 +102,7 @@ Public Class ClientesTests
         m.Close() : m.Dispose() : Facturacion.Liberar()
         Dim r = BaseDatos.Leer("SELECT C14IDER, C14QUE, C14FAC, C14TRN, C14TRN1, C14BRU, C14ISR, C14SAL FROM CLT14 WHERE C14CLT = @p0", Clt).Rows(0)
         Assert.True(Dialogos.Dijo("Documento Grabado, Numero: " & r("C14FAC") & ", Ide: " & (Ide0 + 1)), String.Join(" | ", Dialogos.Mensajes))
-        Assert.Equal("4 351 7 100 16 116", String.Join(" ", r.ItemArray.Skip(1).Where(Function(x, i) i <> 1)))
+        Assert.Equal("4 451 7 100 16 116", String.Join(" ", r.ItemArray.Skip(1).Where(Function(x, i) i <> 1)))
     End Sub
 
     <Fact>

@@ -1,9 +1,11 @@
+Imports System.Reflection
 Imports MenuFact
 
-''' <summary>Invoicing from the main menu (In4301a) and the numbering counters it draws from.</summary>
+''' <summary>Invoicing from the main menu (In4301a, sales transaction 297 of the 200s), its approval and
+''' printing, and the numbering counters it draws from.</summary>
 Public Class FacturacionTests
     Implements IDisposable
-    Const Clt As Integer = 9700001, Cod As Integer = 9701, Fab As String = "TST-9701"
+    Const Clt As Integer = 9700001, Cod As Integer = 9701, Fab As String = "TST-9701", Srv As Integer = 9711, FabS As String = "TST-9711"
 
     Public Sub New()
         Facturacion.Entrar()
@@ -14,8 +16,10 @@ Public Class FacturacionTests
                       "INSERT INTO INV21FAB (I21CIA, I21TIP, I21COD, I21PRV, I21FAB, I21NAM, I21SOR) VALUES (1, 1, @p1, 1, @p2, 'PRODUCTO PRUEBA', 0);" &
                       "INSERT INTO INV22EXI (I22CIA, I22AGE, I22TIP, I22COD, I22PRV, I22EX1) VALUES (1, 1, 1, @p1, 1, 10);" &
                       "INSERT INTO INV52LPR (I52CIA, I52NRO, I52TIP, I52COD, I52PRV, I52PVP, I52USDF) VALUES (1, 1, 1, @p1, 1, 100, 2);" &
-                      "DELETE FROM INV05TRN WHERE I05TRN = 101; INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05ISG, I05TRX, I05IEX, I05IXX) VALUES (101, 'FACTURA', 'N', 9, '-', 1, 1, 2)",
+                      "INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05PRN, I05PQD, I05ISG, I05TRX, I05IEX, I05IXX, I05CEX, I05COR) VALUES (297, 'FACTURA PRUEBA', 'N', 9, 'F', 1, '-', 0, 1, 2, 1, 1)",
                       Clt, Cod, Fab)
+        ' The menu keeps the transactions in memory (FacDTMem): read them again with this one in.
+        SaguFact.FacDTMem.CargarInv05()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -24,22 +28,23 @@ Public Class FacturacionTests
 
     Private Sub Limpiar()
         BaseDatos.Sql("DELETE FROM INV44MOV WHERE I44CLT = @p0; DELETE FROM INV43HED WHERE I43CLT = @p0; DELETE FROM CLT04 WHERE C04COD = @p0;" &
-                      "DELETE FROM CLT01 WHERE C01COD = @p0; DELETE FROM INV20PRD WHERE I20COD = @p1; DELETE FROM INV21FAB WHERE I21COD = @p1;" &
-                      "DELETE FROM INV22EXI WHERE I22COD = @p1; DELETE FROM INV52LPR WHERE I52COD = @p1", Clt, Cod)
+                      "DELETE FROM CLT01 WHERE C01COD = @p0; DELETE FROM INV20PRD WHERE I20COD IN (@p1, @p2); DELETE FROM INV21FAB WHERE I21COD IN (@p1, @p2);" &
+                      "DELETE FROM INV22EXI WHERE I22COD IN (@p1, @p2); DELETE FROM INV52LPR WHERE I52COD IN (@p1, @p2); DELETE FROM INV05TRN WHERE I05TRN = 297;" &
+                      "DELETE FROM INV34MOV WHERE I34CLT = @p0; DELETE FROM INV33HED WHERE I33CLT = @p0; DELETE FROM CLT14 WHERE C14CLT = @p0; DELETE FROM CLT11 WHERE C11CLT = @p0", Clt, Cod, Srv)
     End Sub
 
     <Fact>
     Public Sub Factura_Graba_Documento_Lineas_Y_Separa_Las_Unidades()
         Dim Ide0 = CInt(BaseDatos.Valor("SELECT I00IDE1 FROM INV00"))
         Dim m = Facturacion.Menu
-        m.TxtCltNro.Text = Clt.ToString : m.TxtTrnNro.Text = "101" : m.TxtDocNro.Text = ""
+        m.TxtCltNro.Text = Clt.ToString : m.TxtTrnNro.Text = "297" : m.TxtDocNro.Text = ""
         Dialogos.AlAbrir(Of In4301a)(Sub(f)
                                          f.TxtI44Fab.Text = Fab : f.TxtI44Can.Text = "3"
                                          f.BtnContinuar.PerformClick()
                                          f.BtnFacturar.PerformClick()
                                      End Sub)
         m.BtnIn4301a.PerformClick()
-        Assert.Equal((Ide0 + 1) & " 101 300 1", Fila("SELECT I43IDER, I43TRN, I43BRU, I43ITM FROM INV43HED WHERE I43CLT = @p0", Clt))
+        Assert.Equal((Ide0 + 1) & " 297 1 300 1", Fila("SELECT I43IDER, I43TRN, I43QUE, I43BRU, I43ITM FROM INV43HED WHERE I43CLT = @p0", Clt))
         Assert.Equal("-3 " & (Ide0 + 1), Fila("SELECT I44CAN, I44IDER FROM INV44MOV WHERE I44CLT = @p0", Clt))
         Assert.Equal("7 3", Fila("SELECT I22EX1, I22EX2 FROM INV22EXI WHERE I22COD = @p0", Cod))
     End Sub
@@ -52,7 +57,7 @@ Public Class FacturacionTests
     <Fact>
     Public Sub Sin_Existencia_No_Agrega_La_Linea()
         Dim m = Facturacion.Menu
-        m.TxtCltNro.Text = Clt.ToString : m.TxtTrnNro.Text = "101" : m.TxtDocNro.Text = ""
+        m.TxtCltNro.Text = Clt.ToString : m.TxtTrnNro.Text = "297" : m.TxtDocNro.Text = ""
         Dim Msg As String = ""
         Dialogos.AlAbrir(Of In4301a)(Sub(f)
                                          f.TxtI44Fab.Text = Fab : f.TxtI44Can.Text = "11"
@@ -66,13 +71,70 @@ Public Class FacturacionTests
     End Sub
 
     <Fact>
+    Public Sub Factura_De_Servicios_Se_Aprueba_Toma_Su_Numero_Y_Se_Imprime()
+        BaseDatos.Sql("INSERT INTO INV20PRD (I20CIA, I20TIP, I20COD, I20TDA) VALUES (1, 1, @p0, 9);" &
+                      "INSERT INTO INV21FAB (I21CIA, I21TIP, I21COD, I21PRV, I21FAB, I21NAM, I21SOR) VALUES (1, 1, @p0, 1, @p1, 'SERVICIO PRUEBA', 0);" &
+                      "INSERT INTO INV52LPR (I52CIA, I52NRO, I52TIP, I52COD, I52PRV, I52PVP, I52USDF) VALUES (1, 1, 1, @p0, 1, 100, 2)", Srv, FabS)
+        Dim Aut0 = CInt(If(BaseDatos.Valor("SELECT I04FV1 FROM INV04F WHERE I04CIA = 1 AND I04AGE = 1"), 0))
+        Dim m = Facturacion.Menu
+        m.TxtCltNro.Text = Clt.ToString : m.TxtTrnNro.Text = "297" : m.TxtDocNro.Text = ""
+        Dialogos.AlAbrir(Of In4301a)(Sub(f)
+                                         f.TxtI44Fab.Text = FabS : f.TxtI44Can.Text = "2"
+                                         f.BtnContinuar.PerformClick()
+                                         f.BtnFacturar.PerformClick()
+                                     End Sub)
+        m.BtnIn4301a.PerformClick()
+        ' Documentos de Venta del Dia -> Doc. -> Aprobar e Imprimir -> Aprobar -> Imprimir (by screen)
+        Dim Vistas As New List(Of Form), Situacion As String = "", Reporte As String = "", Filas As Integer = 0
+        Dialogos.AlAbrir(Of In4306a)(Sub(f)
+                                         Vistas.Add(f)
+                                         Dim r = f.DGInv43.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I43Clt").Value) = Clt)
+                                         f.DGInv43.CurrentCell = r.Cells("BtnDoc")
+                                         f.GetType().GetMethod("DGInv43_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.DGInv43, New DataGridViewCellEventArgs(f.DGInv43.Columns("BtnDoc").Index, r.Index)})
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of IN4305a)(Sub(f)
+                                         Vistas.Add(f)
+                                         f.BtnAprobar.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of IN4302)(Sub(f)
+                                        Vistas.Add(f)
+                                        Situacion = f.LblMsg.Text
+                                        f.BtnAprobar.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of IN4321G)(Sub(f)
+                                         Vistas.Add(f)
+                                         f.BtnPrint.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of HsUtil.OpcionesImpresion)(Sub(f) CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick())
+        Dialogos.AlAbrir(Of HsUtil.ImpresionPantalla)(Sub(f)
+                                                          Reporte = f.CRViewer.Textos.Text
+                                                          Filas = f.CRViewer.Filas.RowCount
+                                                          f.Close()
+                                                      End Sub)
+        m.TxtDocNro.Text = ""
+        m.BtnIn4306a.PerformClick()
+        Vistas.ForEach(Sub(v) v.Dispose())
+        Assert.Equal("Documento listo: se hace DEFINITIVO y se imprime la Factura", Situacion)
+        Assert.Equal("1 " & (Aut0 + 1) & " 1 S", Fila("SELECT I43QUE, I43AUT, I43ST1, I43PRN FROM INV43HED WHERE I43CLT = @p0", Clt))
+        Assert.Equal("1 " & (Aut0 + 1) & " 200", Fila("SELECT I33QUE, I33AUT, I33NET FROM INV33HED WHERE I33CLT = @p0", Clt))
+        Assert.Equal("-2 200", Fila("SELECT I34CAN, I34BRU FROM INV34MOV WHERE I34CLT = @p0", Clt))
+        Assert.Equal("1 " & (Aut0 + 1) & " 200", Fila("SELECT C11QUE, C11FAC, C11SAL FROM CLT11 WHERE C11CLT = @p0", Clt))
+        Assert.Contains("Toda factura vencida", Reporte)
+        Assert.True(Filas > 0)
+    End Sub
+
+    <Fact>
     Public Sub Imprimir_Factura_Abre_El_Documento_Con_La_Impresora_Del_Registro()
         ' The saved printer key is read under mono too; with no saved name the default printer stays
         ' (a name CUPS does not know makes mono's PrinterSettings throw).
         Dim k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\\Solvetix\\Impresoras\\Factura")
         k.SetValue("ImpresoraFAC", "") : k.Close()
-        BaseDatos.Sql("INSERT INTO INV43HED (I43IDER, I43CIA, I43AGE, I43DOC, I43CLT, I43TRN, I43FEH) VALUES (970005, 1, 1, 970005, @p0, 101, '2026-12-01');" &
-                      "INSERT INTO INV33HED (I33IDER, I33CIA, I33AGE, I33DOC, I33CLT, I33TRN, I33FEH) VALUES (970005, 1, 1, 970005, @p0, 101, '2026-12-01')", Clt)
+        BaseDatos.Sql("INSERT INTO INV43HED (I43IDER, I43CIA, I43AGE, I43DOC, I43CLT, I43TRN, I43FEH) VALUES (970005, 1, 1, 970005, @p0, 297, '2026-12-01');" &
+                      "INSERT INTO INV33HED (I33IDER, I33CIA, I33AGE, I33DOC, I33CLT, I33TRN, I33FEH) VALUES (970005, 1, 1, 970005, @p0, 297, '2026-12-01')", Clt)
         Dim m = Facturacion.Menu
         m.TxtCltNro.Text = Clt.ToString : m.TxtDocNro.Text = "970005"
         Dim Doc As String = ""

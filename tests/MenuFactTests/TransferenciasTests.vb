@@ -21,8 +21,8 @@ Public Class TransferenciasTests
 
     Private Sub Limpiar()
         BaseDatos.Sql("DELETE FROM INV45PED WHERE I45AGE = @p1; DELETE FROM INV46PED WHERE I46COD = @p0; DELETE FROM INV45I WHERE I45AGES = @p1; DELETE FROM INV45H WHERE I45AGES = @p1;" &
-                      "DELETE FROM INV42MOV WHERE I42COD = @p0; DELETE FROM INV41HED WHERE I41TRN IN (161, 61) AND (I41AGE = @p1 OR I41AG3 = @p1); DELETE FROM INV05TRN WHERE I05TRN IN (161, 61);" &
-                      "DELETE FROM INV32MOV WHERE I32COD = @p0; DELETE FROM INV31HED WHERE I31TRN IN (161, 61) AND (I31AGE = @p1 OR I31AG3 = @p1);" &
+                      "DELETE FROM INV42MOV WHERE I42COD = @p0; DELETE FROM INV41HED WHERE I41TRN IN (161, 162) AND (I41AGE = @p1 OR I41AG3 = @p1); DELETE FROM INV05TRN WHERE I05TRN IN (161, 162);" &
+                      "DELETE FROM INV32MOV WHERE I32COD = @p0; DELETE FROM INV31HED WHERE I31TRN IN (161, 162) AND (I31AGE = @p1 OR I31AG3 = @p1);" &
                       "DELETE FROM INV22EXI WHERE I22COD = @p0; DELETE FROM INV21FAB WHERE I21COD = @p0", Cod, Ag2)
     End Sub
 
@@ -69,7 +69,7 @@ Public Class TransferenciasTests
     Public Sub Envio_De_Lo_Separado_Crea_La_Guia_Los_Documentos_Y_Baja_La_Existencia()
         BaseDatos.Sql("INSERT INTO INV45PED (I45CIA, I45CI3, I45AGE, I45AG3, I45DOC, I45DOC1, I45STA, I45STY, I45ITM) VALUES (1, 1, @p0, 1, 97071, 0, 'C', 'A', 1);" &
                       "INSERT INTO INV46PED (I46CIA, I46CI3, I46AGE, I46AG3, I46DOC, I46TIP, I46COD, I46PRV, I46FAB, I46CAN, I46CANP) VALUES (1, 1, @p0, 1, 97071, 1, @p1, 1, @p2, 5, 5);" &
-                      "INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05ISG, I05TRX, I05IEX, I05IXX) VALUES (161, 'ENVIO', 'N', 9, '-', 61, 1, 2), (61, 'RECIBO', 'N', 9, '+', 161, 1, 2)", Ag2, Cod, Fab)
+                      "INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05ISG, I05TRX, I05IEX, I05IXX) VALUES (161, 'ENVIO', 'N', 9, '-', 162, 1, 2), (162, 'RECIBO', 'N', 9, '+', 161, 1, 2)", Ag2, Cod, Fab)
         SaguFact.FacDTMem.CargarInv05(0)
         Dim Vistas As New List(Of Form)
         Dialogos.AlAbrir(Of In4606a)(Sub(f)
@@ -102,7 +102,7 @@ Public Class TransferenciasTests
         Assert.Equal("1 1 B", String.Join(" ", Guia.Rows(0).ItemArray.Skip(1)))
         Assert.Equal("97071 5", String.Join(" ", BaseDatos.Leer("SELECT I45DOCD, I45CAN FROM INV45I WHERE I45DOCS = @p0", Doc).Rows(0).ItemArray))
         Assert.Equal("D " & Doc, String.Join(" ", BaseDatos.Leer("SELECT I45STA, I45DOC1 FROM INV45PED WHERE I45DOC = 97071").Rows(0).ItemArray))
-        Assert.Equal("161 97 1 -5 | 61 1 97 5", String.Join(" | ", BaseDatos.Leer("SELECT I41TRN, I41AGE, I41AG3, I42CAN FROM INV41HED JOIN INV42MOV ON I42IDER = I41IDER WHERE I42COD = @p0 ORDER BY I41IDER", Cod).Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray))))
+        Assert.Equal("161 97 1 -5 | 162 1 97 5", String.Join(" | ", BaseDatos.Leer("SELECT I41TRN, I41AGE, I41AG3, I42CAN FROM INV41HED JOIN INV42MOV ON I42IDER = I41IDER WHERE I42COD = @p0 ORDER BY I41IDER", Cod).Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray))))
         Assert.Equal("1 5 0 | 97 15 5", String.Join(" | ", BaseDatos.Leer("SELECT I22AGE, I22EX1, I22EX2 FROM INV22EXI WHERE I22COD = @p0 ORDER BY I22AGE", Cod).Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray))))
     End Sub
 End Class

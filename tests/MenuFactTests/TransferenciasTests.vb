@@ -20,7 +20,7 @@ Public Class TransferenciasTests
     End Sub
 
     Private Sub Limpiar()
-        BaseDatos.Sql("DELETE FROM INV45PED WHERE I45AGE = @p1; DELETE FROM INV46PED WHERE I46COD = @p0; DELETE FROM INV45I WHERE I45AGES = @p1; DELETE FROM INV45H WHERE I45AGES = @p1;" &
+        BaseDatos.Sql("DELETE FROM INV45PED WHERE I45AGE = @p1 OR I45AG3 = @p1; DELETE FROM INV46PED WHERE I46COD = @p0; DELETE FROM INV45I WHERE I45AGES = @p1; DELETE FROM INV45H WHERE I45AGES = @p1;" &
                       "DELETE FROM INV42MOV WHERE I42COD = @p0; DELETE FROM INV41HED WHERE I41TRN IN (161, 162) AND (I41AGE = @p1 OR I41AG3 = @p1); DELETE FROM INV05TRN WHERE I05TRN IN (161, 162);" &
                       "DELETE FROM INV32MOV WHERE I32COD = @p0; DELETE FROM INV31HED WHERE I31TRN IN (161, 162) AND (I31AGE = @p1 OR I31AG3 = @p1);" &
                       "DELETE FROM INV22EXI WHERE I22COD = @p0; DELETE FROM INV21FAB WHERE I21COD = @p0", Cod, Ag2)
@@ -104,5 +104,39 @@ Public Class TransferenciasTests
         Assert.Equal("D " & Doc, String.Join(" ", BaseDatos.Leer("SELECT I45STA, I45DOC1 FROM INV45PED WHERE I45DOC = 97071").Rows(0).ItemArray))
         Assert.Equal("161 97 1 -5 | 162 1 97 5", String.Join(" | ", BaseDatos.Leer("SELECT I41TRN, I41AGE, I41AG3, I42CAN FROM INV41HED JOIN INV42MOV ON I42IDER = I41IDER WHERE I42COD = @p0 ORDER BY I41IDER", Cod).Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray))))
         Assert.Equal("1 5 0 | 97 15 5", String.Join(" | ", BaseDatos.Leer("SELECT I22AGE, I22EX1, I22EX2 FROM INV22EXI WHERE I22COD = @p0 ORDER BY I22AGE", Cod).Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray))))
+    End Sub
+
+    <Fact>
+    Public Sub Recibo_Confirmado_Pasa_Lo_Recibido_A_La_Existencia_Disponible()
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO INV45PED (I45CIA, I45CI3, I45AGE, I45AG3, I45DOC, I45DOC1, I45STA, I45STY, I45ITM) VALUES (1, 1, 1, @p0, 97072, 0, 'D', 'A', 1);" &
+                      "INSERT INTO INV46PED (I46CIA, I46CI3, I46AGE, I46AG3, I46DOC, I46TIP, I46COD, I46PRV, I46FAB, I46CAN, I46CANP) VALUES (1, 1, 1, @p0, 97072, 1, @p1, 1, @p2, 5, 5);" &
+                      "INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05ISG, I05TRX, I05IEX, I05IXX) VALUES (161, 'ENVIO', 'N', 9, '-', 162, 1, 2), (162, 'RECIBO', 'N', 9, '+', 161, 1, 2);" &
+                      "INSERT INTO INV31HED (I31IDER, I31CIA, I31AGE, I31AG3, I31TRN, I31FEH) VALUES (970072, 1, @p0, 1, 162, @p3);" &
+                      "INSERT INTO INV32MOV (I32IDER, I32IDER1, I32CIA, I32AGE, I32TIP, I32COD, I32PRV, I32FAB, I32TRN, I32FEH, I32CAN, I32CLC) VALUES (970072, 1, 1, @p0, 1, @p1, 1, @p2, 162, @p3, 5, 0);" &
+                      "UPDATE INV22EXI SET I22EX2 = 5 WHERE I22AGE = @p0 AND I22COD = @p1", Ag2, Cod, Fab, Hoy)
+        SaguFact.FacDTMem.CargarInv05(0)
+        Dim Vistas As New List(Of Form)
+        Dialogos.AlAbrir(Of In4606a)(Sub(f)
+                                         Vistas.Add(f)
+                                         f.TxtAgeSol.Text = Ag2.ToString : f.ComboQueVer.SelectedIndex = 6
+                                         Dim r = f.DgInv45.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I45Doc").Value) = 97072)
+                                         f.DgInv45.CurrentCell = r.Cells("BtnVer")
+                                         f.GetType().GetMethod("DgInv45_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.DgInv45, New DataGridViewCellEventArgs(f.DgInv45.Columns("BtnVer").Index, r.Index)})
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of In4605a)(Sub(f)
+                                         Vistas.Add(f)
+                                         f.BtnConfirmar.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dim m As New MBtnProductos
+        Facturacion.Clic(m.BtnPrdTrf)
+        m.Close() : m.Dispose()
+        Vistas.ForEach(Sub(v) v.Dispose())
+        Assert.True(Dialogos.Dijo("Esta seguro que quiere confirmar"), String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("C", BaseDatos.Valor("SELECT I45STY FROM INV45PED WHERE I45DOC = 97072"))
+        Assert.Equal("25 0", String.Join(" ", BaseDatos.Leer("SELECT I22EX1, I22EX2 FROM INV22EXI WHERE I22AGE = @p0 AND I22COD = @p1", Ag2, Cod).Rows(0).ItemArray))
+        Assert.Equal(1, CInt(BaseDatos.Valor("SELECT I32CLC FROM INV32MOV WHERE I32IDER = 970072")))
     End Sub
 End Class

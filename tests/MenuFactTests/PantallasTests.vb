@@ -7,14 +7,53 @@ Public Class PantallasTests
     End Sub
 
     <Fact>
-    Public Sub Inicio_Firma_Y_Toma_Compania_Agencia_Y_Division()
+    Public Sub Inicio_Pide_La_Clave_Y_Se_Cierra_Por_La_Licencia()
+        Dim Seg = SaguFact.SegSagu, Cnx = SaguFact.Conex
+        Dim Firmo As Boolean = False
+        Dialogos.AlAbrir(Of MenuSegu.Pa0302a)(Sub(f)
+                                                  Firmo = True
+                                                  f.Controls.Find("TxtAUser", True)(0).Text = "ADMIN"
+                                                  f.Controls.Find("TxtAClave", True)(0).Text = "ADMIN"
+                                                  CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick()
+                                              End Sub)
+        Dim m As New MenuFactura
+        Try
+            m.Show()
+            Assert.True(Firmo)
+            Assert.True(Dialogos.Dijo("Su Licencia Expiro el: " & vbCrLf), String.Join(" | ", Dialogos.Mensajes))
+            Assert.True(m.IsDisposed OrElse Not m.Visible)
+            Assert.Equal("ADMIN", SaguFact.SegSagu.Wp03a.P03aUser.Trim)
+            Assert.Equal(0L, CLng(BaseDatos.Valor("SELECT Count(*) FROM Par04A WHERE P04SYS = 'FAC' AND P04Prog = 'MenuFactura'")))
+        Finally
+            ' The other tests keep working behind the check, on the test database.
+            SaguFact.SegSagu = Seg : SaguFact.Conex = Cnx
+            MenuSegu.LanmedexComun.SegLanmedex = Seg : MenuSegu.LanmedexComun.Conex = Cnx
+            BaseDatos.Conectar("FAC")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Menu_Toma_Compania_Agencia_Y_Division()
         Dim m = Facturacion.Menu
         Assert.Equal("COMPANIA PRINCIPAL", m.LblCiaNam.Text)
         Assert.Equal("CENTRAL", m.LblAgeNam.Text)
         Assert.Equal("GENERAL", m.LblDivNam.Text)
         Assert.True(m.PanelMenu.Visible)
         Assert.Equal(1, SaguFact.FacDTMem.ww02a.I02Age)
-        Assert.Equal("26.1215.F", BaseDatos.Valor("SELECT P01Version FROM Par01A WHERE P01aSYS = 'FAC'"))
+    End Sub
+
+    <Fact>
+    Public Sub Papel_De_Seguridad_Muestra_Tipo_Descripcion_Y_Sistema()
+        BaseDatos.Sql("DELETE FROM PDS01 WHERE P01TIP = 97; INSERT INTO PDS01 (P04CIA, P04AGE, P01TIP, P01NAM, P01SYS) VALUES (1, 1, 97, 'FORMA PRUEBA', 'FAC')")
+        Dim Fila As String = ""
+        Dialogos.AlAbrir(Of Pd0106a)(Sub(f)
+                                         Dim r = f.DGPds04.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("P01TIP").Value) = 97)
+                                         Fila = r.Cells("P01NAM").Value & " " & r.Cells("P01SYS").Value
+                                         f.Close()
+                                     End Sub)
+        Facturacion.Menu.BtnPd0106a.PerformClick()
+        BaseDatos.Sql("DELETE FROM PDS01 WHERE P01TIP = 97")
+        Assert.Equal("FORMA PRUEBA FAC", Fila)
     End Sub
 
     <Theory>

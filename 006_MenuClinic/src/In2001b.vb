@@ -97,8 +97,10 @@ Public Class In2001b
         Dim Tecla As Char = e.KeyChar
         ' Only digits, backspace, "." and "," are let through. Every other key is dropped.
         If Char.IsNumber(Tecla) Or Tecla = ControlChars.Back Or _
-            Tecla = "." Or Tecla = "," Then e.Handled = False _
-       Else : e.Handled = True
+            Tecla = "." Or Tecla = "," Then
+            e.Handled = False
+        Else : e.Handled = True
+        End If
     End Sub
 
     Private Sub ComboI20Cla_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboI20Cla.SelectedIndexChanged

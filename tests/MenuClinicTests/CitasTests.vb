@@ -14,13 +14,7 @@ Public Class CitasTests
 
     <Fact>
     Public Sub Inicio_Firma_Y_Toma_Cia_Agencia_Fecha_Y_Semana()
-        Dialogos.AlAbrir(Of MenuSegu.Pa0302a)(Sub(f)
-                                                  f.Controls.Find("TxtAUser", True)(0).Text = "ADMIN"
-                                                  f.Controls.Find("TxtAClave", True)(0).Text = "ADMIN"
-                                                  CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick()
-                                              End Sub)
-        Dim m As New MenuClinic.MenuClinic
-        m.Show()
+        Dim m = Clinica.Menu()
         Assert.Equal("Clinica Demo", m.LblCiaNam.Text)
         Assert.Equal("Sede Principal", m.LblAgeNam.Text)
         Assert.Equal(Today.ToString("yyyy-MM-dd"), SaguComun.ClinDTMem.wg00.G00Hoy)

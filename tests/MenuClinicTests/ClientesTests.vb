@@ -232,13 +232,15 @@ Public Class ClientesTests
                                          Mensajes.Add("Sin precio: " & f.TxtMsg.Text) : f.Close()
                                      End Sub)
         Dialogos.AlAbrir(Of In2001b)(Sub(f)
-                                         f.TxtI20Nam.Text = "ZZ Terapia" : f.TxtI20Pvp.Text = "80" : f.BtnMod.PerformClick()
+                                         ' The price typed key by key: digits and the decimal point stay, a letter is dropped
+                                         f.TxtI20Nam.Text = "ZZ Terapia" : Clinica.Teclear(f.TxtI20Pvp, "8x0.5") : f.BtnMod.PerformClick()
+                                         If f.Visible Then Mensajes.Add("In2001b: " & f.TxtI20Pvp.Text & " " & f.TxtMsg.Text) : f.Close()
                                      End Sub)
         Using f As New In2001a
             f.PrgIn2001a()
         End Using
         Assert.True(Dialogos.Dijo("Sin precio: Insert Product Price per Unit"), String.Join(vbLf, Mensajes))
-        Assert.Equal(Prd0 + 1 & " ZZ TERAPIA P 80.00", Clinica.Fila("SELECT I20Prd, I20Nam, I20Cla, I20PvP FROM Inv20p WHERE I20Nam LIKE 'ZZ%'"))
+        Assert.Equal(Prd0 + 1 & " ZZ TERAPIA P 80.50", Clinica.Fila("SELECT I20Prd, I20Nam, I20Cla, I20PvP FROM Inv20p WHERE I20Nam LIKE 'ZZ%'"))
     End Sub
     <Fact>
     Public Sub Transaccion_De_Cuentas_Por_Cobrar_Se_Agrega_Con_Familia_Y_Codigo()

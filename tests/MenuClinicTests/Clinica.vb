@@ -78,6 +78,27 @@ Friend Module Clinica
         Return String.Join(" ", BaseDatos.Leer(pSql, pValores).Rows(0).ItemArray.Select(Function(x) x.ToString.Trim))
     End Function
 
+    ''' <summary>MenuClinic started and signed in as ADMIN, as `programa.sh MenuClinic` leaves it.</summary>
+    Public Function Menu() As MenuClinic.MenuClinic
+        Dialogos.AlAbrir(Of MenuSegu.Pa0302a)(Sub(f)
+                                                  f.Controls.Find("TxtAUser", True)(0).Text = "ADMIN"
+                                                  f.Controls.Find("TxtAClave", True)(0).Text = "ADMIN"
+                                                  CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick()
+                                              End Sub)
+        Dim m As New MenuClinic.MenuClinic
+        m.Show()
+        Return m
+    End Function
+
+    ''' <summary>Keys typed into a text box one by one (WM_CHAR), so its KeyPress handler decides what stays.</summary>
+    Public Sub Teclear(pTxt As TextBox, pTexto As String)
+        pTxt.Focus()
+        For Each c As Char In pTexto
+            Dim m = Message.Create(pTxt.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)
+            GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pTxt, {m})
+        Next
+    End Sub
+
     ''' <summary>A click on a cell of a grid, as the user does it.</summary>
     Public Sub Clic(pDg As DataGridView, pCol As String, pFila As Integer)
         pDg.CurrentCell = pDg.Rows(pFila).Cells(pCol)

@@ -11,7 +11,7 @@ INSERT IGNORE INTO Ges03Que (G03qQue, G03qNam) VALUES (1, 'Customer'), (2, 'Cust
   (81, 'All'), (82, 'Customers'), (83, 'Professionals');
 INSERT IGNORE INTO Ges03Step (G03StepN, G03StepT) VALUES (0, 'Open'), (1, 'Customer Waiting'), (2, 'In Progress'),
   (5, 'Closed'), (6, 'Canceled by Customer (fee)'), (12, 'Canceled by System'), (13, 'Canceled by Customer'),
-  (14, 'Canceled by Attendant');
+  (14, 'Canceled by Attendant'), (21, 'Pending'), (22, 'Confirmed');
 INSERT IGNORE INTO Ges03Color (G03Color) VALUES ('Black'), ('Blue'), ('Green'), ('Red'), ('Orange'), ('Purple');
 INSERT IGNORE INTO Ges03Dpt (G03dCia, G03dDpt, G03dNam) VALUES (1, 'TER', 'Therapy'), (1, 'ADM', 'Administration');
 INSERT IGNORE INTO Ges19PTip (G19wTipo, G19wTMon) VALUES ('Therapy', 80.00), ('Evaluation', 120.00);

@@ -114,19 +114,30 @@ Public Class VistasTests
     End Sub
 
     <Fact>
-    Public Sub Tiempo_No_Disponible_Confirma_Y_Borra_El_Bloque()
-        BaseDatos.Sql("INSERT INTO Ges19Blk (G19Ide, G19Cia, G19Att, G19Date, G19Tim1, G19Min1, G19Tim1E, G19StepG, G19Tex0G, G19Tex1, G19Tipo, G19Lugar, G19CanCus, G19CanAtt) VALUES (0, 1, @p0, @p1, '13:00', 60, '14:00', 21, 'Pending', '', '', '', 0, 1)", Clinica.Att, Dia)
-        Dim Paso = "", Filas = -1
+    Public Sub Tiempo_No_Disponible_Agrega_Pendiente_Confirma_Y_Borra_El_Bloque()
+        Dim Pasos As New List(Of String), Filas = -1
+        Dim Paso = Sub() Pasos.Add(Clinica.Fila("SELECT G19StepG, G19Tex0G FROM Ges19Blk WHERE G19Att = @p0", Clinica.Att))
         Dialogos.AlAbrir(Of Ge1901k2)(Sub(f)
-                                          f.DTPDesde.Value = CDate(Dia) : f.DTPHasta.Value = CDate(Dia) : f.BtnRefresh.PerformClick()
+                                          f.DTPDesde.Value = CDate(Dia) : f.DTPHasta.Value = CDate(Dia)
+                                          f.BtnOff.PerformClick() : f.BtnRefresh.PerformClick()
+                                          Paso()
                                           Clinica.Clic(f.DgG19, "BtnMod", 0)
-                                          Paso = CStr(BaseDatos.Valor("SELECT G19StepG FROM Ges19Blk WHERE G19Att = @p0", Clinica.Att))
+                                          Paso()
                                           Clinica.Clic(f.DgG19, "BtnDel", 0)
                                           Filas = f.DgG19.RowCount
                                           f.Close()
                                       End Sub)
+        ' Added in Ge1901k1 as "Add/Mod Time Unavailable" opens it
+        Dialogos.AlAbrir(Of Ge1901k1)(Sub(f)
+                                          f.DTPDate.Value = CDate(Dia)
+                                          f.TxtTim1HH.Text = "13" : f.TxtTim1MM.Text = "00" : f.TxtTim1EHH.Text = "14" : f.TxtTim1EMM.Text = "00"
+                                          f.BtnIns19.PerformClick()
+                                          Mensajes.Add("Ge1901k1: " & f.TxtMsg.Text) : f.Close()
+                                      End Sub)
         Using f As New Ge1901k2 : f.PrgGe1901K2(Clinica.Att) : End Using
-        Assert.Equal("22", Paso)
+        Assert.True(Dialogos.Dijo("Ge1901k1: Time Unavailable Added"), String.Join(vbLf, Mensajes))
+        ' Each status with its text from Ges03Step
+        Assert.Equal("21 Pending|22 Confirmed", String.Join("|", Pasos))
         Assert.Equal(0, Filas)
         Assert.Equal(0, CInt(BaseDatos.Valor("SELECT Count(*) FROM Ges19Blk WHERE G19Att = @p0", Clinica.Att)))
     End Sub

@@ -9,6 +9,9 @@ Public Class Cc8201a
     Dim RegGrabados As Integer = 0
     Dim FechaPrc As String = ""
     Dim WrkDate As Date = CDate(ClinDTMem.wg00.G00Hoy)
+    Dim ww16 As MenuCont.clCon16
+    Dim ww17 As MenuCont.clCon17
+    Dim wMonto As Decimal = 0
 
     Public Sub PrgCc8201a()
         Me.Text = Me.Name & ", Operador: " & SegSagu.Wp03a.P03aNombre.Trim & _
@@ -86,13 +89,74 @@ Public Class Cc8201a
     End Sub
 
     Private Sub Cargar_Facturas()
+        ' Receivable documents of the company up to the cutoff that no voucher holds yet.
+        ww11c = New ClClt11a
+        ww11c.Lee_Para_Asientos_Contables(ConDtMem.wCon01c.C01Cia, FechaPrc)
+        If Not ww11c.Existe Then Exit Sub
+        Ini_Bar(ww11c.Dt11a.Rows.Count)
+        ww17 = New MenuCont.clCon17
+        For Each ww11c.dr In ww11c.Dt11a.Rows
+            ww11c.CargarRegistro(ww11c.dr)
+            Cargar_Documento(ww11c.C11Trn, ww11c.C11Ide, ww11c.C11Feh, ww11c.C11Net)
+        Next
+        Grabar_Comprobantes()
+        ww11c.Coloca_Comprobante_En_Clt11a(FechaPrc)
     End Sub
 
     Private Sub Cargar_Cobranza()
+        ' Payments of the company up to the cutoff that no voucher holds yet.
+        ww12c = New ClClt12a
+        ww12c.Lee_Para_Asientos_Contables(ConDtMem.wCon01c.C01Cia, FechaPrc)
+        If Not ww12c.Existe Then Exit Sub
+        Ini_Bar(ww12c.Dt12a.Rows.Count)
+        ww17 = New MenuCont.clCon17
+        For Each ww12c.dr In ww12c.Dt12a.Rows
+            ww12c.CargarRegistro(ww12c.dr)
+            Cargar_Documento(ww12c.C12Trn, ww12c.C12Ide, ww12c.C12Feh, ww12c.C12Mon)
+        Next
+        Grabar_Comprobantes()
+        ww12c.Coloca_Comprobante_En_Clt12a(FechaPrc)
     End Sub
 
+    Private Sub Cargar_Documento(pTrn As Integer, pIde As Integer, pFeh As String, pMon As Decimal)
+        ' A document whose transaction has no setting gives no line and stays unmarked.
+        ww75p.Ubicar_Trn(pTrn)
+        If ww75p.Existe Then
+            ww17.C17Cia = ConDtMem.wCon01c.C01Cia
+            ww17.C17Tip = Val(ww75p.Q75Tip)
+            ww17.C17Feh = pFeh
+            ww17.C17FehR = pFeh
+            ww17.C17Ref = pIde
+            ww17.C17Sys = Conex.parSistema
+            wMonto = pMon
+            ww17.C17CtaL = ww75p.Q75Cta1 : ww17.C17DoH = ww75p.Q75DoH1 : ww17.C17Cpt = ww75p.Q75Txt1
+            Cargar_Cuentas(ww75p.Q75Sig1)
+            ww17.C17CtaL = ww75p.Q75Cta2 : ww17.C17DoH = ww75p.Q75DoH2 : ww17.C17Cpt = ww75p.Q75Txt2
+            Cargar_Cuentas(ww75p.Q75Sig2)
+            ww17.C17CtaL = ww75p.Q75Cta3 : ww17.C17DoH = ww75p.Q75DoH3 : ww17.C17Cpt = ww75p.Q75Txt3
+            Cargar_Cuentas(ww75p.Q75Sig3)
+        End If
+        ProgressBar1.Value += 1
+    End Sub
 
     Private Sub Cargar_Cuentas(ByRef pSig As String)
+        ' One line per entry with an account (an empty one is padded to zeros): the document's
+        ' amount with the entry's sign, on the debit or credit side the entry gives.
+        If Val(ww17.C17CtaL) = 0 Then Exit Sub
+        ww17.C17Mon = wMonto
+        If pSig.Trim = "-" Then ww17.C17Mon = wMonto * -1
+        ww17.AgregaRegistroAlDt()
+        RegGrabados += 1
+    End Sub
+
+    Private Sub Grabar_Comprobantes()
+        ' The lines go to MenuCont's automatic vouchers (Con17Det), one header per date and type
+        ' (Con16Cpb); the documents are then marked from the lines' C17Ref.
+        If ww17.Dt17 Is Nothing Then Exit Sub
+        ww17.Grabar_From_Dt_CliFac()
+        ww17.Crea_DT_Para_Con16(ConDtMem.wCon01c.C01Cia)
+        ww16 = New MenuCont.clCon16
+        ww16.Crea_Con16_Desde_Con17_Grupo(ww17, "", SegSagu.Wp03a.P03aNombre)
     End Sub
 
     Private Sub Ini_Bar(ByRef pCant As Integer)

@@ -147,18 +147,23 @@ Public Class ClientesTests
     End Sub
 
     <Fact>
-    Public Sub Registrar_Pago_Graba_El_Cobro_Contra_El_Documento_Con_El_Signo_De_La_Transaccion()
+    Public Sub Registro_De_Cobranza_Graba_El_Cobro_Y_Baja_El_Saldo_Del_Documento()
         Dim Ide = Documento("150")
+        ' Cobranza -> Registro de Cobranza: the payer, then the payment against the document
+        Dialogos.AlAbrir(Of Cc1201a)(Sub(f)
+                                         f.TxtCodClt.Text = Clinica.Cus : f.BtnRefresh.PerformClick() : f.Close()
+                                     End Sub)
         Dialogos.AlAbrir(Of Cc1201b)(Sub(f)
                                          f.TxtC12Id11.Text = Ide : f.TxtC12Mon1.Text = "40" : f.TxtC12Trn1.Text = "601"
                                          f.BtnGrabar.PerformClick() : f.Close()
                                      End Sub)
-        Using f As New Cc1201b
-            f.PrgCc1201b_SoloUna(Ide)
+        Using f As New Cc1201a
+            f.PrgCc1201a()
         End Using
         Assert.Equal(Ide & " 601 -40.00", Clinica.Fila("SELECT C12Id11, C12Trn, C12Mon FROM Clt12a WHERE C12Clt = @p0", Clinica.Cus))
-        ' The balance update is given SQL Server "UPDATE ... FROM", which MariaDB refuses: the document keeps its balance
-        Assert.True(Dialogos.Dijo("Update"), String.Join(vbLf, Mensajes))
+        ' ClClt11a.ActualizarPagosEnClt11a: the payment lowers the document's balance and dates its last payment
+        Assert.Equal("150.00 -40.00 110.00 " & SaguComun.ClinDTMem.wg00.G00Hoy, Clinica.Fila("SELECT C11Net, C11Mov, C11Sal, C11UPag FROM Clt11a WHERE C11Ide = @p0", Ide))
+        Assert.True(Mensajes.Count = 1, String.Join(vbLf, Mensajes))
     End Sub
 
     ''' <summary>Opens a screen through its entry and closes it once shown.</summary>

@@ -147,18 +147,23 @@ Public Class ClientesTests
     End Sub
 
     <Fact>
-    Public Sub Registrar_Pago_Graba_El_Cobro_Contra_El_Documento_Con_El_Signo_De_La_Transaccion()
+    Public Sub Registro_De_Cobranza_Graba_El_Cobro_Y_Baja_El_Saldo_Del_Documento()
         Dim Ide = Documento("150")
+        ' Cobranza -> Registro de Cobranza: the payer, then the payment against the document
+        Dialogos.AlAbrir(Of Cc1201a)(Sub(f)
+                                         f.TxtCodClt.Text = Clinica.Cus : f.BtnRefresh.PerformClick() : f.Close()
+                                     End Sub)
         Dialogos.AlAbrir(Of Cc1201b)(Sub(f)
                                          f.TxtC12Id11.Text = Ide : f.TxtC12Mon1.Text = "40" : f.TxtC12Trn1.Text = "601"
                                          f.BtnGrabar.PerformClick() : f.Close()
                                      End Sub)
-        Using f As New Cc1201b
-            f.PrgCc1201b_SoloUna(Ide)
+        Using f As New Cc1201a
+            f.PrgCc1201a()
         End Using
         Assert.Equal(Ide & " 601 -40.00", Clinica.Fila("SELECT C12Id11, C12Trn, C12Mon FROM Clt12a WHERE C12Clt = @p0", Clinica.Cus))
-        ' The balance update is given SQL Server "UPDATE ... FROM", which MariaDB refuses: the document keeps its balance
-        Assert.True(Dialogos.Dijo("Update"), String.Join(vbLf, Mensajes))
+        ' ClClt11a.ActualizarPagosEnClt11a: the payment lowers the document's balance and dates its last payment
+        Assert.Equal("150.00 -40.00 110.00 " & SaguComun.ClinDTMem.wg00.G00Hoy, Clinica.Fila("SELECT C11Net, C11Mov, C11Sal, C11UPag FROM Clt11a WHERE C11Ide = @p0", Ide))
+        Assert.True(Mensajes.Count = 1, String.Join(vbLf, Mensajes))
     End Sub
 
     ''' <summary>Opens a screen through its entry and closes it once shown.</summary>
@@ -232,13 +237,15 @@ Public Class ClientesTests
                                          Mensajes.Add("Sin precio: " & f.TxtMsg.Text) : f.Close()
                                      End Sub)
         Dialogos.AlAbrir(Of In2001b)(Sub(f)
-                                         f.TxtI20Nam.Text = "ZZ Terapia" : f.TxtI20Pvp.Text = "80" : f.BtnMod.PerformClick()
+                                         ' The price typed key by key: digits and the decimal point stay, a letter is dropped
+                                         f.TxtI20Nam.Text = "ZZ Terapia" : Clinica.Teclear(f.TxtI20Pvp, "8x0.5") : f.BtnMod.PerformClick()
+                                         If f.Visible Then Mensajes.Add("In2001b: " & f.TxtI20Pvp.Text & " " & f.TxtMsg.Text) : f.Close()
                                      End Sub)
         Using f As New In2001a
             f.PrgIn2001a()
         End Using
         Assert.True(Dialogos.Dijo("Sin precio: Insert Product Price per Unit"), String.Join(vbLf, Mensajes))
-        Assert.Equal(Prd0 + 1 & " ZZ TERAPIA P 80.00", Clinica.Fila("SELECT I20Prd, I20Nam, I20Cla, I20PvP FROM Inv20p WHERE I20Nam LIKE 'ZZ%'"))
+        Assert.Equal(Prd0 + 1 & " ZZ TERAPIA P 80.50", Clinica.Fila("SELECT I20Prd, I20Nam, I20Cla, I20PvP FROM Inv20p WHERE I20Nam LIKE 'ZZ%'"))
     End Sub
     <Fact>
     Public Sub Transaccion_De_Cuentas_Por_Cobrar_Se_Agrega_Con_Familia_Y_Codigo()

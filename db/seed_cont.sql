@@ -53,8 +53,12 @@ INSERT IGNORE INTO Con03 (C03Cia, C03Ct1, C03Ct2, C03Ct3, C03Ct4, C03Ct5, C03Ct6
   (1, 5, 0, 0, 0, 0, 0, 0, 'GASTOS', '5000000000000', '5', 1, 'T', 'S', 'N', 'P', 0, ' ', ' ', 0, 0, ' ', 0, 0, ' ', 'N', 0, ' ', ' ', ' ', ' ', '2026-01-01', ' '),
   (1, 5, 1, 0, 0, 0, 0, 0, 'GASTOS GENERALES', '5100000000000', '5.1', 2, 'M', 'S', 'N', 'P', 0, ' ', ' ', 0, 0, ' ', 0, 0, ' ', 'N', 0, ' ', ' ', ' ', ' ', '2026-01-01', ' ');
 INSERT IGNORE INTO Con07Cpt (C07Cod, C07Nom, C07Feh) VALUES (1, 'ASIENTO DE APERTURA', '2026-01-01');
-INSERT IGNORE INTO Con08 (C08Cia, C08Tip, C08Sts, C08Nro, C08Nom, C08Lok, C08Niv, C08IdeCpb) VALUES
-  (1, 1, 0, 0, 'DIARIO', 'N', 0, 0), (1, 2, 0, 0, 'INGRESOS', 'N', 0, 0), (1, 3, 0, 0, 'EGRESOS', 'N', 0, 0);
+-- C08Nro (the type's last number) is in Con08's key: a type is laid only while it has no C08Sts 0 row,
+-- so a later load leaves no second counter row once numbers were given.
+INSERT INTO Con08 (C08Cia, C08Tip, C08Sts, C08Nro, C08Nom, C08Lok, C08Niv, C08IdeCpb)
+  SELECT s.Cia, s.Tip, 0, 0, s.Nom, 'N', 0, 0 FROM
+    (SELECT 1 AS Cia, 1 AS Tip, 'DIARIO' AS Nom UNION ALL SELECT 1, 2, 'INGRESOS' UNION ALL SELECT 1, 3, 'EGRESOS') s
+  WHERE NOT EXISTS (SELECT 1 FROM Con08 c WHERE c.C08Cia = s.Cia AND c.C08Tip = s.Tip AND c.C08Sts = 0);
 INSERT IGNORE INTO Con06h (C06IdeH, C06NomH, C06CiaR) VALUES (1, 'CLIENTES', 'N');
 INSERT IGNORE INTO Con06i (C06Ide, C06Aux, C06Nom, C06Feh, C06Sys, C06Cia, C06Cod) VALUES
   (1, 1, 'CLIENTE UNO', '2026-01-01', 'CON', 0, 1), (1, 2, 'CLIENTE DOS', '2026-01-01', 'CON', 0, 2);

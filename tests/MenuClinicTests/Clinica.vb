@@ -24,8 +24,7 @@ Friend Module Clinica
         SaguComun.ClinDTMem.wSemDes = SaguComun.ClinDTMem.wg91.G91sIni : SaguComun.ClinDTMem.wSemHas = SaguComun.ClinDTMem.wg91.G91sFin
     End Sub
 
-    ''' <summary>Disposes every window the test saw. Mono disposes an undisposed form from the finalizer
-    ''' thread, taking it off its owner, whose layout then reads fonts already finalized (GDI+ InvalidParameter).</summary>
+    ''' <summary>Disposes every window the test saw, when the test ends.</summary>
     Public Sub Limpiar()
         Dim Vistos = CType(GetType(Dialogos).GetField("Vistos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), HashSet(Of Form))
         ' A file dialog's own window is left to it: its folder reader thread still calls back into it

@@ -36,7 +36,7 @@ Friend Module Conta
                                               End Sub)
     End Sub
 
-    ''' <summary>Forms the test worked on; disposed at its end (mono fails disposing forms from the finalizer).</summary>
+    ''' <summary>Forms the test worked on; disposed at its end.</summary>
     Public Vistas As New List(Of Form)
 
     ''' <summary>Dialogos.AlAbrir that also keeps the form to dispose it at the end of the test.</summary>

@@ -90,7 +90,7 @@ Friend Module Facturacion
             If Not f.Visible OrElse Menus.Contains(f) OrElse f.GetType().Name = "MessageBoxForm" Then Continue For
             Abiertas.Add(f.GetType().Name)
             f.Close()
-            ' A closed modal form left to the finalizer takes the process down under mono.
+            ' Disposed once its dialog has returned.
             f.BeginInvoke(Sub() f.Dispose())
         Next
     End Sub

@@ -16,4 +16,14 @@ Public Module Sesion
         LanmedexComun.SegLanmedex = Seg
         Return Seg
     End Function
+
+    ''' <summary>Answers the next sign-in screen (Pa0302a) as a user does: ADMIN / ADMIN typed, Entrar pressed.</summary>
+    Public Sub Firmar(Optional pAlFirmar As Action = Nothing)
+        Dialogos.AlAbrir(Of Pa0302a)(Sub(f)
+                                         If pAlFirmar IsNot Nothing Then pAlFirmar()
+                                         f.Controls.Find("TxtAUser", True)(0).Text = "ADMIN"
+                                         f.Controls.Find("TxtAClave", True)(0).Text = "ADMIN"
+                                         CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick()
+                                     End Sub)
+    End Sub
 End Module

@@ -27,9 +27,7 @@ Public Class ClientesTests
 
     ''' <summary>Clicks column pCol of the first row whose pBus cell shows pValor, as a user's click does.</summary>
     Private Shared Sub Clic(pDg As DataGridView, pBus As String, pValor As String, pCol As String)
-        Dim r = pDg.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(pBus).Value).Trim = pValor)
-        pDg.CurrentCell = r.Cells(pCol)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pDg, {New DataGridViewCellEventArgs(pDg.Columns(pCol).Index, r.Index)})
+        Clinica.Clic(pDg, pCol, pDg.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(pBus).Value).Trim = pValor).Index)
     End Sub
 
     <Fact>

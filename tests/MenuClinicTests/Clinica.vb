@@ -79,11 +79,7 @@ Friend Module Clinica
 
     ''' <summary>MenuClinic started and signed in as ADMIN, as `programa.sh MenuClinic` leaves it.</summary>
     Public Function Menu() As MenuClinic.MenuClinic
-        Dialogos.AlAbrir(Of MenuSegu.Pa0302a)(Sub(f)
-                                                  f.Controls.Find("TxtAUser", True)(0).Text = "ADMIN"
-                                                  f.Controls.Find("TxtAClave", True)(0).Text = "ADMIN"
-                                                  CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick()
-                                              End Sub)
+        Sesion.Firmar()
         Dim m As New MenuClinic.MenuClinic
         m.Show()
         Return m

@@ -28,14 +28,6 @@ Friend Module Conta
         SaguComun.ConDTMem.wCon01c.CargarFecha_Por_Cierre()
     End Sub
 
-    Public Sub Firmar()
-        AlAbrir(Of MenuSegu.Pa0302a)(Sub(f)
-                                                  f.Controls.Find("TxtAUser", True)(0).Text = "ADMIN"
-                                                  f.Controls.Find("TxtAClave", True)(0).Text = "ADMIN"
-                                                  CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick()
-                                              End Sub)
-    End Sub
-
     ''' <summary>Forms the test worked on; disposed at its end.</summary>
     Public Vistas As New List(Of Form)
 

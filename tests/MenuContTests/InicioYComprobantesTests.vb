@@ -15,7 +15,7 @@ Public Class InicioYComprobantesTests
     <Fact>
     Public Sub Inicio_Firma_Y_Se_Cierra_Por_La_Licencia()
         SaguComun.ConDTMem = Nothing
-        Conta.Firmar()
+        Sesion.Firmar()
         Dim m As New MenuContab
         m.Show()
         Assert.True(Dialogos.Dijo("Su Licencia Expiro el: " & vbCrLf), String.Join(" | ", Dialogos.Mensajes))

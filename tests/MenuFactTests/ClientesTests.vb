@@ -48,7 +48,7 @@ Public Class ClientesTests
         Dialogos.AlAbrir(Of CC0106b)(Sub(f)
                                          f.txtClt.Text = Clt.ToString : f.CMDBuscar.PerformClick()
                                          f.DgClt01.CurrentCell = f.DgClt01.Rows(0).Cells("BtnVer")
-                                         f.GetType().GetMethod("DgClt01_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DgClt01, New DataGridViewCellEventArgs(f.DgClt01.Columns("BtnVer").Index, 0)})
+                                         Facturacion.Celda(f.DgClt01, f.DgClt01.Columns("BtnVer").Index, 0)
                                          Facturacion.Cerrar(f)
                                      End Sub)
         Dialogos.AlAbrir(Of CC0105b)(Sub(f)
@@ -250,7 +250,7 @@ Public Class ClientesTests
                                          f.TxtClt.Text = Clt.ToString : f.BtnRef.PerformClick()
                                          Dim c = f.DGClt11.Columns("BtnVer").Index
                                          f.DGClt11.CurrentCell = f.DGClt11.Rows(0).Cells(c)
-                                         f.GetType().GetMethod("DgClt11_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DGClt11, New DataGridViewCellEventArgs(c, 0)})
+                                         Facturacion.Celda(f.DGClt11, c, 0)
                                          Facturacion.Cerrar(f)
                                      End Sub)
         Dialogos.AlAbrir(Of CC1106b)(Sub(f)

@@ -33,7 +33,7 @@ Public Class CotizacionesTests
                                                            If Filas > 0 Then
                                                                Dim c = f.DGInv47.Columns("BtnEli").Index
                                                                f.DGInv47.CurrentCell = f.DGInv47.Rows(0).Cells(c)
-                                                               f.GetType().GetMethod("DGInv47_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.DGInv47, New DataGridViewCellEventArgs(c, 0)})
+                                                               Facturacion.Celda(f.DGInv47, c, 0)
                                                            End If
                                                            f.Close()
                                                        End Sub)

@@ -66,6 +66,11 @@ Friend Module Facturacion
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pBoton, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>A click on a cell of pDg, as a user's click does: the grid raises CellClick to the screen's handler.</summary>
+    Public Sub Celda(pDg As DataGridView, pCol As Integer, pFila As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pDg, {New DataGridViewCellEventArgs(pCol, pFila)})
+    End Sub
+
     ''' <summary>Runs pAccion on pMenu, closing every screen it opens.</summary>
     Public Sub Hacer(pMenu As Form, pAccion As Action)
         Menus.Add(pMenu)

@@ -90,7 +90,7 @@ Public Class FacturacionTests
                                          Vistas.Add(f)
                                          Dim r = f.DGInv43.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I43Clt").Value) = Clt)
                                          f.DGInv43.CurrentCell = r.Cells("BtnDoc")
-                                         f.GetType().GetMethod("DGInv43_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.DGInv43, New DataGridViewCellEventArgs(f.DGInv43.Columns("BtnDoc").Index, r.Index)})
+                                         Facturacion.Celda(f.DGInv43, f.DGInv43.Columns("BtnDoc").Index, r.Index)
                                          f.Close()
                                      End Sub)
         Dialogos.AlAbrir(Of IN4305a)(Sub(f)

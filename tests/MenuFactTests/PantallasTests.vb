@@ -10,12 +10,7 @@ Public Class PantallasTests
     Public Sub Inicio_Pide_La_Clave_Y_Se_Cierra_Por_La_Licencia()
         Dim Seg = SaguFact.SegSagu, Cnx = SaguFact.Conex
         Dim Firmo As Boolean = False
-        Dialogos.AlAbrir(Of MenuSegu.Pa0302a)(Sub(f)
-                                                  Firmo = True
-                                                  f.Controls.Find("TxtAUser", True)(0).Text = "ADMIN"
-                                                  f.Controls.Find("TxtAClave", True)(0).Text = "ADMIN"
-                                                  CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick()
-                                              End Sub)
+        Sesion.Firmar(Sub() Firmo = True)
         Dim m As New MenuFactura
         Try
             m.Show()

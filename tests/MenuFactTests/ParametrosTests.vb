@@ -73,7 +73,7 @@ Public Class ParametrosTests
                                         f.BtnAgregar.PerformClick()
                                         Dim r = f.Dg11.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I11Lin").Value) = 97)
                                         f.Dg11.CurrentCell = r.Cells("BtnEli")
-                                        f.GetType().GetMethod("Dg11_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Dg11, New DataGridViewCellEventArgs(f.Dg11.Columns("BtnEli").Index, r.Index)})
+                                        Facturacion.Celda(f.Dg11, f.Dg11.Columns("BtnEli").Index, r.Index)
                                         f.Close()
                                     End Sub)
         Dim m As New MBtnParametros
@@ -128,7 +128,7 @@ Public Class ParametrosTests
                                          Vistas.Add(f)
                                          Dim r = f.Dg52a.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I51Nro").Value) = 97)
                                          f.Dg52a.CurrentCell = r.Cells("BtnMod")
-                                         f.GetType().GetMethod("Dg52a_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Dg52a, New DataGridViewCellEventArgs(f.Dg52a.Columns("BtnMod").Index, r.Index)})
+                                         Facturacion.Celda(f.Dg52a, f.Dg52a.Columns("BtnMod").Index, r.Index)
                                          f.TxtI521TasaC.Text = "40"
                                          f.Btn_Modificar.PerformClick()
                                          Tasa = CStr(f.Dg52a.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I51Nro").Value) = 97).Cells("I521TasaC").Value)
@@ -151,7 +151,7 @@ Public Class ParametrosTests
                                          Vistas.Add(f)
                                          Dim r = f.Dg52a.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I51Nro").Value) = 97)
                                          f.Dg52a.CurrentCell = r.Cells("BtnSel")
-                                         f.GetType().GetMethod("Dg52a_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Dg52a, New DataGridViewCellEventArgs(f.Dg52a.Columns("BtnSel").Index, r.Index)})
+                                         Facturacion.Celda(f.Dg52a, f.Dg52a.Columns("BtnSel").Index, r.Index)
                                          Facturacion.Clic(f.Btn_Calcular)
                                          f.Close()
                                      End Sub)

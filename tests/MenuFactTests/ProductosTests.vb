@@ -64,7 +64,7 @@ Public Class ProductosTests
     Private Sub Orden(f As In4501c1, pBoton As String)
         Dim r = f.DgInv45a.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I45aIde").Value) = CInt(BaseDatos.Valor("SELECT I45AIDE FROM INV45A WHERE I45ACLT = @p0", Clt)))
         f.DgInv45a.CurrentCell = r.Cells(pBoton)
-        f.GetType().GetMethod("DgInv45a_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.DgInv45a, New DataGridViewCellEventArgs(f.DgInv45a.Columns(pBoton).Index, r.Index)})
+        Facturacion.Celda(f.DgInv45a, f.DgInv45a.Columns(pBoton).Index, r.Index)
     End Sub
 
     <Fact>
@@ -232,7 +232,7 @@ Public Class ProductosTests
                                         f.TxtO11Tip.Text = "1" : f.BtnValidar.PerformClick()
                                         Dim r = f.Dg11p.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("O11Lin").Value) = 97)
                                         f.Dg11p.CurrentCell = r.Cells("BtnCal")
-                                        f.GetType().GetMethod("Dg11p_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.Dg11p, New DataGridViewCellEventArgs(f.Dg11p.Columns("BtnCal").Index, r.Index)})
+                                        Facturacion.Celda(f.Dg11p, f.Dg11p.Columns("BtnCal").Index, r.Index)
                                         f.Close()
                                     End Sub)
         Dialogos.AlAbrir(Of Oc2101a)(Sub(f)
@@ -256,7 +256,7 @@ Public Class ProductosTests
                                         f.TxtO11Tip.Text = "1" : f.BtnValidar.PerformClick()
                                         Dim r = f.Dg11p.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("O11Lin").Value) = 97)
                                         f.Dg11p.CurrentCell = r.Cells("BtnVer")
-                                        f.GetType().GetMethod("Dg11p_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.Dg11p, New DataGridViewCellEventArgs(f.Dg11p.Columns("BtnVer").Index, r.Index)})
+                                        Facturacion.Celda(f.Dg11p, f.Dg11p.Columns("BtnVer").Index, r.Index)
                                         f.Close()
                                     End Sub)
         Dialogos.AlAbrir(Of Oc2106a)(Sub(f)

@@ -37,7 +37,7 @@ Public Class TransferenciasTests
                                              f.TxtAgeSol.Text = "1" : f.ComboQueVer.SelectedIndex = 0 : f.BtnBuscar.PerformClick()
                                              Dim r = f.DgInv45.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I45Age").Value) = Ag2)
                                              f.DgInv45.CurrentCell = r.Cells("BtnVer")
-                                             f.GetType().GetMethod("DgInv45_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.DgInv45, New DataGridViewCellEventArgs(f.DgInv45.Columns("BtnVer").Index, r.Index)})
+                                             Facturacion.Celda(f.DgInv45, f.DgInv45.Columns("BtnVer").Index, r.Index)
                                              Agencia = SaguFact.FacDTMem.ww02a.I02Age
                                          Finally
                                              f.Close()
@@ -87,7 +87,7 @@ Public Class TransferenciasTests
                                          Vistas.Add(f)
                                          Dim r = f.DG45p.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("PI45Doc").Value) = 97071)
                                          f.DG45p.CurrentCell = r.Cells("BtnAdd")
-                                         f.GetType().GetMethod("Dg45p_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.DG45p, New DataGridViewCellEventArgs(f.DG45p.Columns("BtnAdd").Index, r.Index)})
+                                         Facturacion.Celda(f.DG45p, f.DG45p.Columns("BtnAdd").Index, r.Index)
                                          f.BtnDifinitivo.PerformClick()
                                          f.Close()
                                      End Sub)
@@ -122,7 +122,7 @@ Public Class TransferenciasTests
                                          f.TxtAgeSol.Text = Ag2.ToString : f.ComboQueVer.SelectedIndex = 6
                                          Dim r = f.DgInv45.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I45Doc").Value) = 97072)
                                          f.DgInv45.CurrentCell = r.Cells("BtnVer")
-                                         f.GetType().GetMethod("DgInv45_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.DgInv45, New DataGridViewCellEventArgs(f.DgInv45.Columns("BtnVer").Index, r.Index)})
+                                         Facturacion.Celda(f.DgInv45, f.DgInv45.Columns("BtnVer").Index, r.Index)
                                          f.Close()
                                      End Sub)
         Dialogos.AlAbrir(Of In4605a)(Sub(f)

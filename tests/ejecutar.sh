@@ -18,8 +18,15 @@ for p in $(dotnet sln Enterprise.sln list | tr '\\' / | grep -E '^tests/.*\.vbpr
   dll="$(dirname "$p")/bin/Debug/net48/$n.dll"
   rm -f "$OUT/$n.xml"
   [ -f "$dll" ] || { echo "missing $dll"; FAIL=$((FAIL+1)); continue; }
-  # -noappdomain: no test AppDomain is unloaded at the end (mono could hang in that unload)
-  ( cd "$(dirname "$dll")" && timeout -k 10 600 mono "$RUNNER" "$n.dll" -parallel none -noshadow -noappdomain -xml "$OUT/$n.xml" ) | grep -v -E '^\s*$'
+  for vez in 1 2; do
+    # -noappdomain: no test AppDomain is unloaded at the end (mono could hang in that unload)
+    ( cd "$(dirname "$dll")" && timeout -k 10 600 mono "$RUNNER" "$n.dll" -parallel none -noshadow -noappdomain -xml "$OUT/$n.xml" ) | grep -v -E '^\s*$'
+    rc=${PIPESTATUS[0]}
+    # Only a runner that mono's native code killed with a signal (134 SIGABRT, 139 SIGSEGV) and no
+    # results runs once more; a hang (timeout: 124, 137) or a failed test does not.
+    if [ -f "$OUT/$n.xml" ] || [ $rc -lt 128 ] || [ $rc -eq 137 ] || [ $vez -eq 2 ]; then break; fi
+    echo "$n: the runner died of signal $((rc - 128)) with no results; run once more"
+  done
   if [ -f "$OUT/$n.xml" ]; then
     t=$(grep -o 'total="[0-9]*"' "$OUT/$n.xml" | head -1 | grep -o '[0-9]*')
     f=$(grep -o 'failed="[0-9]*"' "$OUT/$n.xml" | head -1 | grep -o '[0-9]*')

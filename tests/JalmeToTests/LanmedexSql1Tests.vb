@@ -24,6 +24,14 @@ Public Class LanmedexSql1Tests
     End Sub
 
     <Fact>
+    Public Sub Cada_Boton_De_La_Barra_Muestra_Una_Imagen_Visible()
+        For Each b As ToolStripItem In f.ToolStrip1.Items
+            Dim Img = CType(b.Image, Drawing.Bitmap)
+            Assert.True(Img.GetPixel(Img.Width \ 2, Img.Height \ 2).A = 255, b.Name)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Salvar_Comando_Graba_El_Txt_Y_Pregunta_Antes_De_Sustituir()
         Dim Arch = Path.Combine(Dir, "ventas.txt")
         f.BtnSGrabar.PerformClick()

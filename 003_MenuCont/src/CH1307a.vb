@@ -162,6 +162,9 @@ Public Class CH1307a
 
     Private Sub ValAux()
         If ConDTMem.wCon06i Is Nothing Then ConDTMem.wCon06i = New clCon06i
+        ' An auxiliary used before (here or on another screen) does not filter this account.
+        ConDTMem.wCon06i.C06Ide = 0
+        ConDTMem.wCon06i.C06Aux = 0
         If ConDTMem.wCon03a.C03Top <> "M" Then
             ValAuxLimpia()                                'Limpiar las Cajas de Auxiliar
             LblC13AUX.Text = "Cuenta es un Titulo"

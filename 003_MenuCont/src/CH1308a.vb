@@ -405,7 +405,14 @@ Public Class CH1308a
     End Sub
 
     Private Sub LimpiaDg()
-
+        ' A new pick clears the last search's rows and totals, as an empty result does.
+        If DTCon13 IsNot Nothing Then DTCon13.Clear()
+        LblCanReg.Text = "Registros seleccionados 0 "
+        DgCon13.AutoGenerateColumns = False
+        DgCon13.DataSource = DTCon13
+        TxtTotDebe.Text = "0"
+        TxtTotHaber.Text = "0"
+        TxtSalActual.Text = "0"
     End Sub
 
     Private Sub Ver_Comprobante(ByVal pIdeCpb)

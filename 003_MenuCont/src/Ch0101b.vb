@@ -162,6 +162,7 @@ Public Class Ch0101b
         ' The leading digit of each BoxUso item is the stored code, so the item order must stay
         ' matched with the mapping in MostrarDatos.
         If Not HayError Then TxtC01USO.Text = BoxUso.SelectedItem.Substring(0, 1)
+        If Not HayError Then wCon01c.C01Uso = CInt(TxtC01USO.Text)
         If Not HayError Then ValidaNit()
         If Not HayError Then ValidaCodigoCIA()
         If Not HayError Then ValidaSAV()

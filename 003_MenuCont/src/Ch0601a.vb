@@ -188,6 +188,7 @@ Public Class Ch0601a
             Mostrar_Registro()
             BtnFuncion.Text = "Modificar"
         Else
+            ConDTMem.wCon06i.C06Aux = pAux
             BtnFuncion.Text = "Incorporar"
         End If
         BtnFuncion.Visible = True

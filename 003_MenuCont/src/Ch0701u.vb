@@ -193,7 +193,11 @@ Public Class Ch0701u
     End Sub
 
     Private Sub BtnBuscar_Click(sender As Object, e As EventArgs) Handles BtnBuscar.Click
-
+        HayError = False
+        Buscar_Uso(SavCod)
+        If HayError = False Then
+            Busca_Similares()
+        End If
     End Sub
 
     Private Sub BtnAgrupar_Click(sender As Object, e As EventArgs) Handles BtnAgrupar.Click

@@ -132,6 +132,24 @@ Public Class Ch1601a
         Me.Refresh()
     End Sub
     Private Sub ValidaAux()
+        LblAuxNam.Text = ""
+        ww17.C17Aux = 0
+        If TxtC17Aux.Text.Length > 0 Then ww17.C17Aux = TxtC17Aux.Text
+        If ww17.C17Aux = 0 Then
+            TxtC17Aux.Text = ""
+            TxtError = "Debe colocar el Codigo del Auxiliar exigido por la Cuenta"
+            HayError = True
+        Else
+            If SaguComun.ConDTMem.wCon06i Is Nothing Then SaguComun.ConDTMem.CargarCon06i()
+            SaguComun.ConDTMem.wCon06i.Ubicar_En_Dt(ww17.C17Ide, ww17.C17Aux)
+            If Not SaguComun.ConDTMem.wCon06i.Existe Then
+                TxtError = "No existe un Auxiliar con el Codigo: " & TxtC17Aux.Text
+                HayError = True
+                TxtC17Aux.Focus()
+            Else
+                LblAuxNam.Text = SaguComun.ConDTMem.wCon06i.C06Nom
+            End If
+        End If
     End Sub
     Private Sub ValidaCdC()
         ' Empty level boxes count as 0. Non-numeric text makes CInt throw.
@@ -278,6 +296,11 @@ Public Class Ch1601a
         ww16.C16Mon = wDebe
         ww16.C16Can = wCanR
         ww16.Modificar()
+        ' The voucher's lines are written again as the grid holds them.
+        ww17.C17IdeCpb = ww16.C16IdeCpb
+        ww17.C17IdeMov = 0
+        ww17.EliminaReg()
+        ww17.GrabarFromDt17()
         Me.Cursor = Cursors.Default
     End Sub
 

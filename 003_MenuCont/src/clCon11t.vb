@@ -292,7 +292,8 @@ Public Class clCon11t
             ww13.C13MonD = ww13.Dr.Item("C13MonD")
 
             ' A null C1tCia means the detail row has no matching total row, so a zeroed row is
-            ' inserted before adding to it.
+            ' inserted before adding to it (once: the other side, D or H, of the same account in
+            ' this voucher finds the row the first one inserted).
             If IsDBNull(ww13.Dr.Item("C1tCia")) Then
                 C1TCia = ww13.C13Cia
                 C1TEjr = ww13.C13Ejr
@@ -313,7 +314,9 @@ Public Class clCon11t
                 C1THabD = 0
                 C1TSalD = 0
 
-                GrabaReg()
+                CreaCtaLineal()
+                LeeReg()
+                If Not Existe Then GrabaReg()
             End If
 
             ' Unlike ActualizaMayor_xx, this updates only the entry's exact account row. It does

@@ -713,11 +713,11 @@ Public Class clCon13
                                   From " & tCon13Det
         Dim strFinA13 As String = "Left Join " & tCon11Tot & "on 
                                   C1tCia=C13Cia and C1tEjr=C13Ejr and C1tPdo=C13Pdo and
-					              C1tCt1=C13Ct1 and C1tCt2=C13Ct2 and C1tCt3=C13Ct3 and 
-					              C1tCt4=C13Ct4 and C1tCt5=C13Ct5 and C1tCt6=C13Ct6 and 
-					              C1tCt7=C13Ct7 "
+					              C1tCt1=C13Ct1 and C1tCt2=0 and C1tCt3=0 and 
+					              C1tCt4=0 and C1tCt5=0 and C1tCt6=0 and 
+					              C1tCt7=0 "
         Dim strWhrA13 As String = "Where C13IdeCpb = " & wIdeCpb & " and C13Ct? > 0 "
-        Dim strGrpA13 As String = "Group by C13IdeCpb, C13Cia, C13Ejr, C13Pdo, C13Ct1, C13Ct2, C13Ct3, C13Ct4, C13Ct5, C13Ct6, C13Ct7, C13DoH, C1tCia "
+        Dim strGrpA13 As String = "Group by C13IdeCpb, C13Cia, C13Ejr, C13Pdo, C13Ct1, C13DoH, C1tCia "
         Dim strOrdA13 As String = "Order by C13Cia, C13ejr, C13Pdo, C13Ct1, C13Ct2, C13Ct3, C13Ct4, C13Ct5, C13Ct6, C13Ct7 "
         Dim wCta = "C13Ct"
         Dim wCtan = ""
@@ -733,6 +733,9 @@ Public Class clCon13
             ' strIniA13 keeps each replacement, so the levels accumulate. Resetting it inside the
             ' loop would leave only one real segment per branch.
             strIniA13 = strIniA13.Replace(wCtan, wCta)
+            ' The branch's join and grouping take the same segments, so a level meets its own total row.
+            strFinA13 = strFinA13.Replace("C1tCt" & WNivel & "=0", "C1tCt" & WNivel & "=" & wCta)
+            If WNivel > 1 Then strGrpA13 = strGrpA13.Replace(", C13DoH", ", " & wCta & ", C13DoH")
             strLibre &= strIniA13
             strLibre &= strFinA13
             wCtan = strWhrA13.Replace("C13Ct?", wCta)

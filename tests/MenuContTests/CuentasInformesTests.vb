@@ -33,6 +33,26 @@ Public Class CuentasInformesTests
     End Sub
 
     <Fact>
+    Public Sub Estado_De_Cuenta_Sin_Auxiliar_Tras_Consultar_Uno()
+        BaseDatos.Sql("UPDATE Con03 SET C03Aux = 1 WHERE C03Cia = @p0 AND C03CtaL = '1101020000000'", Conta.Cia)
+        Conta.Entrar_Sin_Limpiar()
+        Conta.Comprobante("COBRO", "1.1.01.01", "D", "25", "4.1.01", "H", "25")
+        Dim Visto As New List(Of String)
+        Conta.AlAbrir(Of CH1307a)(Sub(f)
+                                      f.TxtPdoD.Text = "1" : f.TxtPdoH.Text = "12"
+                                      ' Bank account by its auxiliary 1 (no rows), then cash, which takes no auxiliary
+                                      f.TxtCuenta.Text = "1.1.01.02" : f.TxtC13AUX.Text = "1"
+                                      f.BtnBuscar.PerformClick()
+                                      f.TxtCuenta.Text = "1.1.01.01"
+                                      f.BtnBuscar.PerformClick()
+                                      Visto.Add(f.LblCanReg.Text.Trim & " " & f.TxtTotDebe.Text)
+                                      f.Close()
+                                  End Sub)
+        Conta.Informe("3.1")
+        Assert.Equal("Registros:  1 25.00", Visto(0))
+    End Sub
+
+    <Fact>
     Public Sub Corte_De_Cuenta_Por_Auxiliar_Y_Por_Centro_De_Costo()
         Dim Ide = Conta.Comprobante("VENTA A CREDITO", "1.1.01.01", "D", "70", "410", "H", "70")
         BaseDatos.Sql("UPDATE Con13Det SET C13Ide = 1, C13Aux = 2, C13AuxL = '010000002', C13CdC = 'C1', C13Nv1 = 1, C13Nv2 = 1, C13CdcL = 'C101010000' WHERE C13IdeCpb = @p0 AND C13DoH = 'D'", Ide)
@@ -106,12 +126,12 @@ Public Class CuentasInformesTests
     <Fact>
     Public Sub Estado_De_Resultados_Por_Proyecto_Con_Impresion_Y_Excel()
         BaseDatos.Sql("INSERT INTO Con03 (C03Cia, C03Ct1, C03Ct2, C03Ct3, C03Ct4, C03Ct5, C03Ct6, C03Ct7, C03Nom, C03CtaL, C03CtaE, C03Flg, C03Top, C03Ordt) VALUES " &
-                      "(@p0, 4, 1, 1, 0, 0, 0, 0, 'VENTAS CONTADO', '4101000000000', '4.1.01', 3, 'M', 'I'), (@p0, 5, 1, 1, 0, 0, 0, 0, 'NOMINA', '5101000000000', '5.1.01', 3, 'M', 'G');" &
+                      "(@p0, 4, 1, 2, 0, 0, 0, 0, 'VENTAS CONTADO', '4102000000000', '4.1.02', 3, 'M', 'I'), (@p0, 5, 1, 2, 0, 0, 0, 0, 'NOMINA', '5102000000000', '5.1.02', 3, 'M', 'G');" &
                       "INSERT INTO Con05CDC (C05Cia, C05CdC, C05Nv1, C05Nv2, C05Nv3, C05Nv4, C05Nom, C05CdCw, C05Nv1w) VALUES " &
                       "(@p0, 'C1', 1, 0, 0, 0, 'OBRA NORTE', 'C1', 1), (@p0, 'C1', 2, 0, 0, 0, 'OBRA SUR', 'C1', 2);" &
                       "INSERT INTO Con11Sal (C11Cia, C11Ct1, C11Ct2, C11Ct3, C11Ct4, C11CtaL, C11AuxL, C11CdC, C11Nv1, C11CdcL, C11Ejr, C11Pdo, C11Deb, C11Hab) VALUES " &
-                      "(@p0, 4, 1, 1, 0, '4101000000000', ' ', 'C1', 1, 'C101000000', 2026, 12, 0, 100), (@p0, 5, 1, 1, 0, '5101000000000', ' ', 'C1', 1, 'C101000000', 2026, 12, 30, 0)," &
-                      "(@p0, 4, 1, 1, 0, '4101000000000', ' ', 'C1', 2, 'C102000000', 2026, 12, 0, 50)", Conta.Cia)
+                      "(@p0, 4, 1, 2, 0, '4102000000000', ' ', 'C1', 1, 'C101000000', 2026, 12, 0, 100), (@p0, 5, 1, 2, 0, '5102000000000', ' ', 'C1', 1, 'C101000000', 2026, 12, 30, 0)," &
+                      "(@p0, 4, 1, 2, 0, '4102000000000', ' ', 'C1', 2, 'C102000000', 2026, 12, 0, 50)", Conta.Cia)
         Conta.Entrar_Sin_Limpiar()
         Dim Visto As New List(Of String)
         Conta.AlAbrir(Of Ch1135)(Sub(f)
@@ -132,7 +152,7 @@ Public Class CuentasInformesTests
                                   End Sub)
         Conta.Informe("1.2a")
         ' Per project (amount; share of the income) and in total; the result is income less expenses.
-        Assert.Contains("4.1.01;VENTAS CONTADO;-100.00;0.6667;-50.00;0.3333;-150.00;1.0000", Visto)
+        Assert.Contains("4.1.02;VENTAS CONTADO;-100.00;0.6667;-50.00;0.3333;-150.00;1.0000", Visto)
         Assert.Contains("T.;UTILIDAD O PERDIDA DEL EJERCICIO/PERIODO;-70.00;-0.4667;-50.00;-0.3333;-120.00;-0.8000", Visto)
         Assert.Contains("Vista Previa - Estado de Resultado por Centro de Costo", Visto)
         Assert.True(Dialogos.Dijo("EdoResultado3_Cia97_Ejr2026_Pdo01al12.xlsx"))

@@ -64,11 +64,23 @@ Public Class InicioYComprobantesTests
         Assert.Equal("1 150.25 2026 12", Conta.Fila("SELECT C12St1, C12Mon, C12Ejr, C12Pdo FROM Con12Cpb WHERE C12IdeCpb = @p0", Ide))
         Assert.Equal(2, CInt(BaseDatos.Valor("SELECT Count(*) FROM Con13Det WHERE C13IdeCpb = @p0", Ide)))
         Assert.Equal("150.25 0.00", Conta.Fila("SELECT Sum(C11Deb), Sum(C11Hab) FROM Con11Sal WHERE C11Cia = @p0 AND C11CtaL = '1101010000000' AND C11Ejr = 2026 AND C11Pdo = 12", Conta.Cia))
-        Assert.Equal("0.00 150.25", Conta.Fila("SELECT Sum(C11Deb), Sum(C11Hab) FROM Con11Sal WHERE C11Cia = @p0 AND C11CtaL = '3100000000000' AND C11Ejr = 2026 AND C11Pdo = 12", Conta.Cia))
+        Assert.Equal("0.00 150.25", Conta.Fila("SELECT Sum(C11Deb), Sum(C11Hab) FROM Con11Sal WHERE C11Cia = @p0 AND C11CtaL = '3101000000000' AND C11Ejr = 2026 AND C11Pdo = 12", Conta.Cia))
         ' The next voucher of the type and period takes the next number
         Dim Ide2 = Conta.Comprobante("PAGO DE PRUEBA", "510", "D", "10", "1.1.01.01", "H", "10")
         Assert.Equal(2, CInt(BaseDatos.Valor("SELECT C14Cpb FROM Con14Cpb WHERE C14IdeCpb = @p0", Ide2)))
         Assert.Equal("140.25", Conta.Fila("SELECT Sum(C11Deb - C11Hab) FROM Con11Sal WHERE C11Cia = @p0 AND C11CtaL = '1101010000000'", Conta.Cia))
+    End Sub
+
+    <Fact>
+    Public Sub Mayorizar_Totaliza_Cada_Nivel_De_Cuenta_Sin_Avisos()
+        ' Debit and credit under the same new parents, then two equal debits of sibling accounts
+        Conta.Comprobante("TRASPASO", "1.1.01.01", "D", "100", "1.1.01.02", "H", "100")
+        Conta.Comprobante("APORTE", "1.1.01.01", "D", "20", "1.1.01.02", "D", "20", "3.1.01", "H", "40")
+        Assert.False(Dialogos.Mensajes.Any(Function(m) m.Contains("Con11Tot")), String.Join(" | ", Dialogos.Mensajes))
+        Dim Tot = BaseDatos.Leer("SELECT C1TCtaL, C1TDeb, C1THab FROM Con11Tot WHERE C1TCia = @p0 AND C1TEjr = 2026 AND C1TPdo = 12 ORDER BY C1TCtaL", Conta.Cia)
+        Assert.Equal("1000000000000 140.00 100.00|1100000000000 140.00 100.00|1101000000000 140.00 100.00|1101010000000 120.00 0.00|1101020000000 20.00 100.00|" &
+                     "3000000000000 0.00 40.00|3100000000000 0.00 40.00|3101000000000 0.00 40.00",
+                     String.Join("|", Tot.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
     End Sub
 
     <Fact>

@@ -49,12 +49,12 @@ Public Class MenusTests
                                       f.Close()
                                   End Sub)
         Conta.AlAbrir(Of Ch0101b)(Sub(f)
-                                      f.TxtC01NOM.Text = "CIA CAMBIADA"
+                                      f.TxtC01NOM.Text = "CIA CAMBIADA" : f.BoxUso.SelectedIndex = 2
                                       f.BtnModificar.PerformClick()
                                       f.Close()
                                   End Sub)
         Menu(Of MBtnParametros)("BtnCH0101")
-        Assert.Equal("CIA CAMBIADA NUEVA CIA S.A. J-98 1 2026 3", Conta.Fila("SELECT C01Nom, C01NomL, C01RifC, C01Cta, C01Ejr, C01Pdo FROM Con01Cia WHERE C01Cia = 98"))
+        Assert.Equal("CIA CAMBIADA NUEVA CIA S.A. J-98 1 2026 3 2", Conta.Fila("SELECT C01Nom, C01NomL, C01RifC, C01Cta, C01Ejr, C01Pdo, C01Uso FROM Con01Cia WHERE C01Cia = 98"))
         ' The session stays on its company, with the dates of its period
         Assert.Equal("97 2026-12-01", SaguComun.ConDTMem.wCon01c.C01Cia & " " & SaguComun.ConDTMem.wCon01c.C01FehD)
     End Sub
@@ -194,9 +194,9 @@ Public Class MenusTests
         Menu(Of MBtnProcesos)("BtnCH1601")
         Assert.Equal("Asientos: 1 Dif.: 5.00", Visto(0))
         Assert.True(Dialogos.Dijo("El Comprobante esta Descuadrado."))
-        ' Only the header is saved: its lines stay as they were.
+        ' The header and the lines left in the grid are saved.
         Assert.Equal("4 1 5.00", Conta.Fila("SELECT C16St1, C16Can, C16Mon FROM Con16Cpb WHERE C16IdeCpb = 970001"))
-        Assert.Equal(2, CInt(BaseDatos.Valor("SELECT Count(*) FROM Con17Det WHERE C17IdeCpb = 970001")))
+        Assert.Equal("970001", Conta.Fila("SELECT Group_Concat(C17IdeMov) FROM Con17Det WHERE C17IdeCpb = 970001"))
     End Sub
 
     <Fact>
@@ -221,6 +221,36 @@ Public Class MenusTests
                                   End Sub)
         Menu(Of MBtnProcesos)("BtnCH1601")
         Assert.Equal({"COBRO FACTURA 1", "1101010000000 D 5.00 COBRO FACTURA 1 []"}, Visto.ToArray)
+    End Sub
+
+    <Fact>
+    Public Sub Lineas_De_Comprobante_Automatico_Se_Graban_Con_Su_Auxiliar()
+        BaseDatos.Sql("UPDATE Con03 SET C03Aux = 1 WHERE C03Cia = @p0 AND C03CtaL = '1101020000000';" &
+                      "INSERT INTO Con16Cpb (C16IdeCpb, C16Cia, C16Ejr, C16Pdo, C16Tip, C16Feh, C16Cpt, C16Can, C16Mon, C16Sys) VALUES (970001, @p0, 2026, 12, 1, '2026-12-05', 'FACTURA 1', 2, 5, 'CLI');" &
+                      "INSERT INTO Con17Det (C17IdeCpb, C17IdeMov, C17Cia, C17Ejr, C17Pdo, C17CtaL, C17AuxL, C17CdcL, C17DoH, C17Mon, C17Cpt, C17FehR) VALUES (970001, 970001, @p0, 2026, 12, '1101010000000', '000000000', '  00000000', 'D', 5, 'COBRO FACTURA 1', '2026-12-05'), (970001, 970002, @p0, 2026, 12, '4101000000000', '000000000', '  00000000', 'H', 5, 'VENTA FACTURA 1', '2026-12-05')", Conta.Cia)
+        Conta.Entrar_Sin_Limpiar()
+        Dim DobleClic = GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Conta.AlAbrir(Of Ch1601)(Sub(f)
+                                     Conta.Clic(f.DgCon16, "BtnMod")
+                                     f.Close()
+                                 End Sub)
+        Conta.AlAbrir(Of Ch1601a)(Sub(f)
+                                      ' The debit goes to the bank account for customer 2, the credit follows
+                                      f.DGCon17.CurrentCell = f.DGCon17.Rows(0).Cells("C07NOM")
+                                      DobleClic.Invoke(f.DGCon17, {EventArgs.Empty})
+                                      f.TxtC17CtaL.Text = "110102" : f.TxtC17Aux.Text = "2" : f.TxtC17Mon.Text = "7"
+                                      f.BtnGrabar.PerformClick()
+                                      f.DGCon17.CurrentCell = f.DGCon17.Rows(1).Cells("C07NOM")
+                                      DobleClic.Invoke(f.DGCon17, {EventArgs.Empty})
+                                      f.TxtC17Mon.Text = "7"
+                                      f.BtnGrabar.PerformClick()
+                                      f.BtnSalir.PerformClick()
+                                  End Sub)
+        Menu(Of MBtnProcesos)("BtnCH1601")
+        Assert.Equal("0 2 7.00", Conta.Fila("SELECT C16St1, C16Can, C16Mon FROM Con16Cpb WHERE C16IdeCpb = 970001"))
+        Dim Lineas = BaseDatos.Leer("SELECT C17IdeMov, C17CtaL, C17Ide, C17Aux, C17AuxL, C17DoH, C17Mon, C17Cpt FROM Con17Det WHERE C17IdeCpb = 970001 ORDER BY C17IdeMov")
+        Assert.Equal("970001 1101020000000 1 2 010000002 D 7.00 COBRO FACTURA 1|970002 4101000000000 0 0 000000000 H 7.00 VENTA FACTURA 1",
+                     String.Join("|", Lineas.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(x) CStr(x).Trim)))))
     End Sub
 
     <Fact>

@@ -9,7 +9,7 @@ Public Class ParametrosTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        BaseDatos.Sql("DELETE FROM Con06i WHERE C06Ide = 97; DELETE FROM Con06h WHERE C06IdeH = 97; DELETE FROM Con07Cpt WHERE C07Cod = 9701")
+        BaseDatos.Sql("DELETE FROM Con06i WHERE C06Ide = 97 OR (C06Ide = 1 AND C06Aux = 97); DELETE FROM Con06h WHERE C06IdeH = 97; DELETE FROM Con07Cpt WHERE C07Cod = 9701")
         Conta.Limpiar()
     End Sub
 
@@ -89,6 +89,37 @@ Public Class ParametrosTests
         Dim Ver As New CH0606b
         Ver.ConCh0606b(97)
         Assert.Equal("5 PROVEEDOR CINCO", Ver.RetornoCh0606b.C06Aux & " " & Ver.RetornoCh0606b.C06Nom)
+    End Sub
+
+    <Fact>
+    Public Sub Auxiliar_Nuevo_Se_Incorpora_Desde_Uno_Del_Grupo()
+        BaseDatos.Sql("DELETE FROM Con06i WHERE C06Ide = 1 AND C06Aux = 97")
+        SaguComun.ConDTMem.CargarCon06i()
+        Dim Visto As String = ""
+        Conta.AlAbrir(Of MBtnParametros)(Sub(f)
+                                             f.BtnCH0601.PerformClick()
+                                             f.Close()
+                                         End Sub)
+        Conta.AlAbrir(Of Ch0601)(Sub(f)
+                                     Dim i = f.DG06h.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("C06IdeH").Value) = 1).Index
+                                     Conta.Clic(f.DG06h, "BtnAux", i)
+                                     f.Close()
+                                 End Sub)
+        Conta.AlAbrir(Of Ch0601a)(Sub(f)
+                                      ' "Mod." of customer 1, then a new code and name
+                                      Conta.Clic(f.DG06i, "BtnMod")
+                                      f.TxtC06Aux.Text = "97" : f.TxtC06Nom.Text = "CLIENTE PRUEBA"
+                                      f.BtnFuncion.PerformClick()
+                                      Visto = f.BtnFuncion.Text & " " & f.LblMsg.Text
+                                      f.Close()
+                                  End Sub)
+        Dim m As New MBtnParametros
+        m.ContBtnParametros()
+        m.Dispose()
+        Assert.Equal("Incorporar ", Visto)
+        Assert.Equal("CLIENTE PRUEBA CON 0 97", Conta.Fila("SELECT C06Nom, C06Sys, C06Cia, C06Cod FROM Con06i WHERE C06Ide = 1 AND C06Aux = 97"))
+        Assert.Equal("CLIENTE UNO", Conta.Fila("SELECT C06Nom FROM Con06i WHERE C06Ide = 1 AND C06Aux = 1"))
+        Assert.False(Dialogos.Dijo("Duplicate"), String.Join(" | ", Dialogos.Mensajes))
     End Sub
 
     <Fact>

@@ -33,7 +33,6 @@ INSERT IGNORE INTO Tdc75p (Q75Sys, Q75Trn, Q75Tip, Q75Cta1, Q75Sig1, Q75DoH1, Q7
   ('CLI', 603, '2', '1101020000000', '-', 'D', 'COBRO CON TARJETA', '1101010000000', '-', 'H', 'COBRO CON TARJETA'),
   ('CLI', 604, '2', '1101020000000', '-', 'D', 'COBRO POR TRANSFERENCIA', '1101010000000', '-', 'H', 'COBRO POR TRANSFERENCIA'),
   ('CLI', 605, '2', '1101020000000', '-', 'D', 'COBRO POR DEPOSITO', '1101010000000', '-', 'H', 'COBRO POR DEPOSITO');
-UPDATE Tdc75p SET Q75Cta2 = '4101000000000' WHERE Q75Sys = 'CLI' AND Q75Trn = 201 AND Q75Cta2 = '4100000000000';
 INSERT IGNORE INTO INV05u (I05rDoc, I05rQue, I05rAbr) VALUES (1, 1, 'Inventario'), (2, 1, 'Venta'), (3, 1, 'Debito'),
   (4, 1, 'Credito'), (6, 11, 'Efectivo'), (6, 12, 'Cheque'), (6, 13, 'Tarjeta'), (6, 14, 'Transferencia'),
   (6, 15, 'Deposito'), (6, 21, 'Ajuste'), (6, 22, 'Descuento');

@@ -56,8 +56,7 @@ INSERT IGNORE INTO Con03 (C03Cia, C03Ct1, C03Ct2, C03Ct3, C03Ct4, C03Ct5, C03Ct6
   (1, 5, 1, 0, 0, 0, 0, 0, 'GASTOS OPERACIONALES', '5100000000000', '5.1', 2, 'T', 'S', 'N', 'P', 0, ' ', ' ', 0, 0, ' ', 0, 0, ' ', 'N', 0, ' ', ' ', ' ', ' ', '2026-01-01', ' '),
   (1, 5, 1, 1, 0, 0, 0, 0, 'GASTOS GENERALES', '5101000000000', '5.1.01', 3, 'M', 'S', 'N', 'P', 0, ' ', ' ', 0, 0, ' ', 0, 0, ' ', 'N', 0, ' ', ' ', ' ', ' ', '2026-01-01', ' ');
 -- 3.1, 4.1 and 5.1 are titles: the voucher screens take a code of three or more digits, so their
--- movements go one level deeper (3.1.01, 4.1.01, 5.1.01); a database loaded before keeps its rows, hence:
-UPDATE Con03 SET C03Top = 'T' WHERE C03Cia = 1 AND C03CtaL IN ('3100000000000', '4100000000000', '5100000000000');
+-- movements go one level deeper (3.1.01, 4.1.01, 5.1.01).
 INSERT IGNORE INTO Con07Cpt (C07Cod, C07Nom, C07Feh) VALUES (1, 'ASIENTO DE APERTURA', '2026-01-01');
 -- C08Nro (the type's last number) is in Con08's key: a type is laid only while it has no C08Sts 0 row,
 -- so a later load leaves no second counter row once numbers were given.

@@ -27,7 +27,7 @@ Public Class AsientosTests
     <Fact>
     Public Sub Generar_Asientos_Pasa_Factura_Y_Cobro_A_Comprobantes_Y_Los_Marca()
         BaseDatos.Sql("INSERT INTO Tdc75p (Q75Sys, Q75Trn, Q75Tip, Q75Cta1, Q75Sig1, Q75DoH1, Q75Txt1, Q75Cta2, Q75Sig2, Q75DoH2, Q75Txt2) VALUES " &
-                      "('CLI', 297, '97', '1101010000000', '+', 'D', 'FACTURA PRUEBA', '41', '+', 'H', 'VENTA PRUEBA')," &
+                      "('CLI', 297, '97', '1101010000000', '+', 'D', 'FACTURA PRUEBA', '4101', '+', 'H', 'VENTA PRUEBA')," &
                       "('CLI', 697, '98', '1101020000000', '-', 'D', 'COBRO PRUEBA', '1101010000000', '-', 'H', 'COBRO PRUEBA');" &
                       "INSERT INTO Con08 (C08Cia, C08Tip, C08Sts, C08Nro, C08Nom) VALUES (1, 97, 0, 0, 'PRUEBA FACTURAS'), (1, 98, 0, 0, 'PRUEBA COBROS');" &
                       "INSERT INTO Clt11a (C11Ide, C11CIA, C11Cus, C11CLT, C11AGE, C11FAC, C11TRN, C11Feh, C11BRU, C11Net, C11SAL, C11CPB) VALUES (@p0, 1, @p2, @p2, 1, @p0, 297, '2026-12-01', 150, 150, 150, 0), (@p3, 1, @p2, @p2, 1, @p3, 297, '2026-12-03', 90, 90, 90, 0);" &
@@ -44,7 +44,7 @@ Public Class AsientosTests
         ' One line per entry with an account, the amount with the entry's sign, year and period of the date
         Dim Lineas = BaseDatos.Leer("SELECT C17Ref, C17CtaL, C17DoH, C17Mon, C17Cpt, C17Tip, C17Ejr, C17Pdo, C17Feh, C17IdeCpb FROM Con17Det WHERE C17Ref IN (@p0, @p1) AND C17Sys = 'CLI' ORDER BY C17Ref, C17DoH", Fac, Pag)
         Assert.Equal(Fac & " 1101010000000 D 150.00 FACTURA PRUEBA 97 2026 12 2026-12-01|" &
-                     Fac & " 4100000000000 H 150.00 VENTA PRUEBA 97 2026 12 2026-12-01|" &
+                     Fac & " 4101000000000 H 150.00 VENTA PRUEBA 97 2026 12 2026-12-01|" &
                      Pag & " 1101020000000 D 40.00 COBRO PRUEBA 98 2026 12 2026-12-02|" &
                      Pag & " 1101010000000 H 40.00 COBRO PRUEBA 98 2026 12 2026-12-02",
                      String.Join("|", Lineas.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Take(9).Select(Function(x) x.ToString.Trim)))))

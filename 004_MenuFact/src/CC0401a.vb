@@ -436,6 +436,12 @@ Public Class CC0401a
     End Sub
     Private Sub ValidaTipo()
 
+        '==================================================================================================
+        '                   TIPO DE CLIENTE
+        '==================================================================================================
+
+        If TxtC04Tip.Text = "" Then TxtC04Tip.Text = ww04.C04Tip
+        ww04.C04Tip = CInt(TxtC04Tip.Text)
 
     End Sub
     Private Sub ValidaOpc()

@@ -234,6 +234,44 @@ Public Class IN0101a
     End Sub
 
     ''' <summary>
+    ''' The reverse of Mostrar_Datos: copies the checked boxes and I01FINMES into the record before
+    ''' it is saved.
+    ''' </summary>
+    Private Sub Pasar_Datos()
+
+        ww01a.I01Cia = TxtIN01CIA.Text
+        ww01a.I01Nom = TxtIN01NOM.Text
+        ww01a.I01Di1 = TxtIN01DI1.Text
+        ww01a.I01Di2 = TxtIN01DI2.Text
+        ww01a.I01Tlf = TxtIN01TLF.Text
+        ww01a.I01Rif = TxtIN01RIF.Text
+        ww01a.I01Nit = TxtIN01NIT.Text
+        ww01a.I01Uso = TxtIN01USO.Text
+        ww01a.I01Pmm = TxtIN01PMM.Text
+        ww01a.I01Tip = TxtIN01TIP.Text
+        ww01a.I01Si1 = TxtIN01SI1.Text
+        ww01a.I01Si2 = TxtIN01SI2.Text
+        ww01a.I01Finmes = I01FINMES
+        ww01a.I01Ucv = TxtIN01UCV.Text
+        ww01a.I01Ucc = TxtIN01UCC.Text
+        ww01a.I01Sic = TxtIN01SIC.Text
+        ww01a.I01Sip = TxtIN01SIP.Text
+        ww01a.I01Sc1 = TxtIN01SC1.Text
+        ww01a.I01Sc2 = TxtIN01SC2.Text
+        ww01a.I01mmc = TxtIN01MMC.Text
+        ww01a.I01Aac = TxtIN01AAC.Text
+        ww01a.I01Crd = TxtIN01CRD.Text
+        ww01a.I01Ex1 = TxtIN01EX1.Text
+        ww01a.I01Ex2 = TxtIN01EX2.Text
+        ww01a.I01Ex3 = TxtIN01EX3.Text
+        ww01a.I01Ex7 = TxtIN01EX7.Text
+        ww01a.I01Ex9 = TxtIN01EX9.Text
+        ww01a.I01Age = TxtIN01AGE.Text
+        ww01a.I01Div = TxtIN01DIV.Text
+
+    End Sub
+
+    ''' <summary>
     ''' Only runs the checks, to show the first error. Nothing is saved.
     ''' </summary>
     Private Sub BtnValidar_Click(sender As Object, e As EventArgs) Handles BtnValidar.Click
@@ -936,6 +974,7 @@ Public Class IN0101a
             ' Builds the month start from the year text and the two-digit month, for example month
             ' "07" gives "<year>-07-01".
             I01FINMES = TxtIN01ANO.Text & "-" & TxtIN01MES.Text & "-01"
+            Pasar_Datos()
             ww01a.GrabaReg()
             ' On success the form closes. On failure it stays open with the entered data so the
             ' user can retry.
@@ -958,6 +997,7 @@ Public Class IN0101a
         ValidaResto()
         If Not HayError Then
             I01FINMES = TxtIN01ANO.Text & "-" & TxtIN01MES.Text & "-01"
+            Pasar_Datos()
             ww01a.ModificarReg()
             If Not ww01a.IOerror Then
                 MessageBox.Show(" Registro Modificado Correctamente ", PrgTitulo,

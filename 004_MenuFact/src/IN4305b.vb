@@ -166,8 +166,8 @@ Public Class IN4305b
     End Sub
 
     Private Sub Muestra_Excep()
-        ' Both buttons start hidden, and only the St1 = 0 path turns them back on. The TxtError
-        ' set here is the message for every status that does not replace it.
+        ' Both buttons start hidden, and only the St1 = 0 or 3 path turns them back on. The
+        ' TxtError set here is the message for every status that does not replace it.
         BtnRecolecta.Visible = False
         BtnFalla.Visible = False
         TxtError = "Documento Actualizado, NO se puede desarmar de nuevo."
@@ -180,7 +180,7 @@ Public Class IN4305b
             LblISt2.Text = "Es una Anulacion"
             Exit Sub
         End If
-        If ww43.I43St1 = 0 Then
+        If ww43.I43St1 = 0 Or ww43.I43St1 = 3 Then
             If ww43.I43Cx1 < 8 Then
                 LblISt2.Text = "Esperando Aprobacion"
                 TxtError = "Documento esperando por Dep. de Credito"
@@ -226,15 +226,27 @@ Public Class IN4305b
             LblISt2.Text = "El Documento Esta en Construccion"
             Exit Sub
         End If
-        ' Reached for any St1 other than 0, 1, 2 or 5.
+        ' Reached for any St1 other than 0, 1, 2, 3 or 5.
         LblISt2.Text = "Status NO Identificado"
 
 
     End Sub
 
+    ''' <summary>
+    ''' Que_Hacer comes from Muestra_Excep: 0 approves the picking (Dp1 = 8), 1 (Desarmar) and 2
+    ''' (Reactivar) put it back to pending with no failures (Dp1 = 0).
+    ''' </summary>
     Private Sub BtnRecolecta_Click(sender As Object, e As EventArgs) Handles BtnRecolecta.Click
         Me.Cursor = Cursors.WaitCursor
+        If Que_Hacer = 0 Then
+            ww43.I43Dp1 = 8 : ww43.I43Dpe = "Recolecta Lista"
+        Else
+            ww43.I43Dp1 = 0 : ww43.I43Dpe = " "
+        End If
+        ww43.I43Dpf = SaguFact.FacDTMem.ww00a.I00Hoy : ww43.I43Dpn = SaguFact.SegSagu.Wp03a.P03aNombre.Trim
+        ww43.Modifica_Aprobacion()
         Me.Cursor = Cursors.Default
+        Valida_Todo()
     End Sub
 
     Private Sub BtnPrin_Click(sender As Object, e As EventArgs) Handles BtnPrin.Click

@@ -124,6 +124,7 @@ Public Class IN4357
 
     Private Sub BtnMarca_Click(sender As Object, e As EventArgs) Handles BtnMarca.Click
         HayError = False
+        Marca43ok()
     End Sub
 
     ''' <summary>
@@ -178,6 +179,7 @@ Public Class IN4357
         If HayError Then
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
+            ww43.Modifica_Aprobacion()
             ' Client and document filters are cleared so the reloaded grid is not narrowed to the
             ' invoice just marked. The branch filter is kept.
             TxtClt.Text = ""

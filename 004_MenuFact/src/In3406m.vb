@@ -365,6 +365,7 @@ Public Class In3406m
     End Sub
 
     Private Sub BtnPrint_Click(sender As Object, e As EventArgs) Handles BtnPrint.Click
-
+        Dim DGP As New PrintDGV
+        DGP.Print_DataGridView(DgInv34, PrgTitulo)
     End Sub
 End Class

@@ -102,7 +102,7 @@ Public Class ClientesTests
         m.Close() : m.Dispose() : Facturacion.Liberar()
         Dim r = BaseDatos.Leer("SELECT C14IDER, C14QUE, C14FAC, C14TRN, C14TRN1, C14BRU, C14ISR, C14SAL FROM CLT14 WHERE C14CLT = @p0", Clt).Rows(0)
         Assert.True(Dialogos.Dijo("Documento Grabado, Numero: " & r("C14FAC") & ", Ide: " & (Ide0 + 1)), String.Join(" | ", Dialogos.Mensajes))
-        Assert.Equal("4 451 7 100 16 116", String.Join(" ", r.ItemArray.Skip(1).Where(Function(x, i) i <> 1)))
+        Assert.Equal("4 451 7 100 16 116", String.Join(" ", r.ItemArray.Skip(1).Where(Function(x, i) i <> 1).Select(Function(x) If(TypeOf x Is Decimal, CDec(x).ToString("0.##"), x))))
     End Sub
 
     <Fact>

@@ -476,8 +476,15 @@ Public Class CC0401a
 
     Private Sub CltModificar()
 
+        ' clClt04.Modificar takes the table, the values (";"-joined) and the filter from its caller.
+        ww04.strTabla = "CLT04"
+        ww04.strValores = "C04AGE = " & ww04.C04Age & "; C04CCT = " & ww04.C04Cct & "; C04PERS = '" & ww04.C04Pers.Replace("'", "''") & "'; C04DI1 = '" & ww04.C04Di1.Replace("'", "''") & "'; C04DI2 = '" & ww04.C04Di2.Replace("'", "''") _
+            & "'; C04EDO = " & ww04.C04Edo & "; C04POB = " & ww04.C04Pob & "; C04ZOP = '" & ww04.C04Zop.Replace("'", "''") & "'; C04TLF = '" & ww04.C04Tlf.Replace("'", "''") & "'; C04LDC = " & ww04.C04Ldc & "; C04LDCD = " & ww04.C04LdcD _
+            & "; C04FEL = '" & ww04.C04Fel & "'; C04SIT = '" & ww04.C04Sit & "'; C04INC = '" & ww04.C04Inc & "'; C04RET = '" & ww04.C04Ret & "'; C04APR = " & ww04.C04Apr & "; C04CND = " & ww04.C04Cnd _
+            & "; C04ZCB = " & ww04.C04ZCb & "; C04ZCS = " & ww04.C04Zcs & "; C04DAD = " & ww04.C04Dad & "; C04LPR = " & ww04.C04Lpr & "; C04LPRD = " & ww04.C04LprD & "; C04TIP = " & ww04.C04Tip _
+            & "; C04CLA = " & ww04.C04Cla & "; C04USER = '" & ww04.C04User & "'; C04FMOD = '" & ww04.C04FMod & "'"
+        ww04.strFiltro = "C04CIA = " & ww04.C04Cia & " and C04COD = " & ww04.C04Cod
         ww04.Modificar()
-        strTabla = "CLT04"
         If ww04.HayError = False Then
             TxtError = Programa & ": Registro Modificado Correctamente "
         Else

@@ -20,7 +20,24 @@ Public Class ClientesTests
     Private Sub Limpiar()
         BaseDatos.Sql("DELETE FROM CLT11 WHERE C11CLT = @p0; DELETE FROM CLT12 WHERE C12CLT = @p0; DELETE FROM CLT14 WHERE C14CLT = @p0; DELETE FROM CLT01 WHERE C01COD = @p0 OR C01RF2 = 97000099;" &
                       "DELETE FROM CLT15 WHERE C15COD = @p0; DELETE FROM INV05TRN WHERE I05TRN IN (451, 352, 353, 354); DELETE FROM VEN01 WHERE V01COD = 97; DELETE FROM INV34MOV WHERE I34CLT = @p0; DELETE FROM INV33HED WHERE I33CLT = @p0;" &
-                      "DELETE FROM CLT05 WHERE C05COD = @p0; DELETE FROM VEN04 WHERE V04CIA = 1 AND V04ZON = 97", Clt)
+                      "DELETE FROM CLT05 WHERE C05COD = @p0; DELETE FROM VEN04 WHERE V04CIA = 1 AND V04ZON = 97;" &
+                      "DELETE FROM CLT04 WHERE C04COD = @p0; DELETE FROM NU53EDO WHERE U53EDO = 97; DELETE FROM NU54POB WHERE U54EDO = 97", Clt)
+    End Sub
+
+    <Fact>
+    Public Sub Tipo_De_Cliente_Se_Graba_Al_Incorporar_Y_Al_Modificar()
+        BaseDatos.Sql("INSERT INTO NU53EDO VALUES (97, 'ESTADO PRUEBA', 1); INSERT INTO NU54POB VALUES (97, 1, 'CIUDAD PRUEBA')")
+        For Each t In {"3", "5"}
+            Dialogos.AlAbrir(Of CC0401a)(Sub(f)
+                                             f.TxtC04Di1.Text = "CALLE UNO" : f.TxtC04EDO.Text = "97" : f.TxtC04POB.Text = "1" : f.TxtC04Tip.Text = t
+                                             f.BtnGrabar.PerformClick()
+                                         End Sub)
+            Dim w As New clClt01 With {.C01Cod = Clt}
+            w.LeeReg()
+            Call New CC0401a().Prg_CC0401a(w)
+            Assert.Equal(t, BaseDatos.Valor("SELECT C04TIP FROM CLT04 WHERE C04CIA = 1 AND C04COD = @p0", Clt).ToString)
+        Next
+        Assert.True(Dialogos.Dijo("CC0401a: Registro Modificado Correctamente "))
     End Sub
 
     <Fact>

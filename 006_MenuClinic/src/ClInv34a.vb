@@ -11,7 +11,7 @@ Public Class ClInv34a
     Public strFiltro As String
     Public strOrden As String
 
-    Private ww33 As ClInv33a    ' M/M Cabecera
+    Public ww33 As ClInv33a    ' M/M Cabecera
 
     Public Dt34 As DataTable
     Public Existe As Boolean
@@ -41,6 +41,7 @@ Public Class ClInv34a
     Public I34DctP As Decimal = 0
     Public I34TaxP As Decimal = 0
     Public I34St1 As Int32 = 0
+    Public I21Nam As String = ""
 
     Public Sub New()
         strTabla = "INV34m"
@@ -155,6 +156,22 @@ Public Class ClInv34a
                 ww33.I33Net = ww33.I33Sub + ww33.I33Tax
             End If
         Next   ' Detalle
+    End Sub
+    ''' <summary>
+    ''' As MenuFact's clInv44.AgregaRegistro: a line added to Dt34 in memory only, numbered after the
+    ''' lines it holds; GrabaFromDt writes it. Dt34 needs LeeReg's columns and the product's name.
+    ''' </summary>
+    Public Sub AgregaRegistro()
+        I34IDE34 = Dt34.Rows.Count + 1
+        Dim wr As DataRow = Dt34.NewRow
+        wr("I34IDE33") = I34IDE33 : wr("I34IDE34") = I34IDE34 : wr("I34Cia") = I34Cia : wr("I34Clt") = I34Clt
+        wr("I34Age") = I34Age : wr("I34Que") = I34Que : wr("I34Fac") = I34Fac : wr("I34Ref") = I34Ref
+        wr("I34Tip") = I34Tip : wr("I34Prd") = I34Prd : wr("I34Can") = I34Can : wr("I34Pvp") = I34Pvp
+        wr("I34Bru") = I34Bru : wr("I34Dct") = I34Dct : wr("I34Sub") = I34Sub : wr("I34Tax") = I34Tax
+        wr("I34Net") = I34Net : wr("I34DctP") = I34DctP : wr("I34TaxP") = I34TaxP : wr("I34St1") = I34St1
+        wr("I21Nam") = I21Nam
+        Dt34.Rows.Add(wr)
+        Dt34.AcceptChanges()
     End Sub
     Public Sub Modificar()
         IOerror = False

@@ -208,6 +208,9 @@ Public Class Ge2201a
     End Sub
 
     Private Sub ModificarCita()
+        ' As Ge1901's: the appointment's edit screen; the caller reloads the grid after it.
+        Dim objMod As Ge1901b = New Ge1901b
+        objMod.PrgGe1901b(SavIde)
     End Sub
 
 #Region "----- Eventos -----"

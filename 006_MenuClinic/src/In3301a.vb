@@ -128,8 +128,9 @@ Public Class In3301a
             ConsultaCC0106a()
         End If
 
-        ' LeeMaster reads by G10Cod.
+        ' LeeMaster reads by G10Cod; the last look-up's filter is cleared first.
         wg11a.G10Cod = wg11a.G11Cod
+        wg11a.strFiltro = ""
         wg11a.LeeMaster()
         If wg11a.HayError Then
             HayError = True
@@ -172,6 +173,14 @@ Public Class In3301a
     End Sub
 
     Private Sub ConsultaCC0106a()
+        ' The customers directory, as Ge2201a's VerDirectorio; the picked customer fills the boxes.
+        Dim Dir As Ge1106a = New Ge1106a
+        Dir.PrgGe1106a(82, wg11a.G11Nam, "")
+        If Dir.RetornoGe1106a IsNot Nothing Then
+            wg11a.G11Cod = Dir.RetornoGe1106a.G10Cod
+            TxtG11Cod.Text = CStr(wg11a.G11Cod)
+            TxtG11Nam.Text = Dir.RetornoGe1106a.G11Nam.Trim
+        End If
     End Sub
 
     Private Sub ConsultaFacturas()
@@ -198,6 +207,9 @@ Public Class In3301a
     End Sub
 
     Private Sub BtnCliente_Click(sender As Object, e As EventArgs) Handles BtnCliente.Click
+        ' The customer entry, as the main menu's Work with Customers.
+        Dim MiPrg As Ge1001 = New Ge1001
+        MiPrg.PrgCG1001()
     End Sub
 
     Private Sub TxtG11Nam_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtG11Nam.KeyPress

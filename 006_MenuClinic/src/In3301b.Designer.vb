@@ -228,7 +228,7 @@ Partial Class In3301b
         '
         'I44Seq
         '
-        Me.I44Seq.DataPropertyName = "I44Seq"
+        Me.I44Seq.DataPropertyName = "I34IDE34"
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.I44Seq.DefaultCellStyle = DataGridViewCellStyle4
         Me.I44Seq.HeaderText = "Nro."
@@ -238,7 +238,7 @@ Partial Class In3301b
         '
         'I44Tip
         '
-        Me.I44Tip.DataPropertyName = "I44Tip"
+        Me.I44Tip.DataPropertyName = "I34Tip"
         Me.I44Tip.HeaderText = "Tipo"
         Me.I44Tip.Name = "I44Tip"
         Me.I44Tip.ReadOnly = True
@@ -247,7 +247,7 @@ Partial Class In3301b
         '
         'I44Cod
         '
-        Me.I44Cod.DataPropertyName = "I44Cod"
+        Me.I44Cod.DataPropertyName = "I34Prd"
         Me.I44Cod.HeaderText = "Codigo"
         Me.I44Cod.Name = "I44Cod"
         Me.I44Cod.ReadOnly = True
@@ -265,7 +265,7 @@ Partial Class In3301b
         '
         'I44Fab
         '
-        Me.I44Fab.DataPropertyName = "I44Fab"
+        Me.I44Fab.DataPropertyName = "I34Prd"
         Me.I44Fab.HeaderText = "Cod./Fabrica"
         Me.I44Fab.Name = "I44Fab"
         Me.I44Fab.ReadOnly = True
@@ -280,7 +280,7 @@ Partial Class In3301b
         '
         'I44Can
         '
-        Me.I44Can.DataPropertyName = "I44Can"
+        Me.I44Can.DataPropertyName = "I34Can"
         DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.I44Can.DefaultCellStyle = DataGridViewCellStyle5
         Me.I44Can.HeaderText = "Cant."
@@ -290,7 +290,7 @@ Partial Class In3301b
         '
         'I44PvP
         '
-        Me.I44PvP.DataPropertyName = "I44PvP"
+        Me.I44PvP.DataPropertyName = "I34Pvp"
         Me.I44PvP.HeaderText = "P.V.P."
         Me.I44PvP.Name = "I44PvP"
         Me.I44PvP.ReadOnly = True
@@ -299,7 +299,7 @@ Partial Class In3301b
         '
         'I44Dc1P
         '
-        Me.I44Dc1P.DataPropertyName = "I44Dc1P"
+        Me.I44Dc1P.DataPropertyName = "I34DctP"
         Me.I44Dc1P.HeaderText = "Dct.%"
         Me.I44Dc1P.Name = "I44Dc1P"
         Me.I44Dc1P.ReadOnly = True
@@ -308,7 +308,7 @@ Partial Class In3301b
         '
         'W44Sub
         '
-        Me.W44Sub.DataPropertyName = "W44Sub"
+        Me.W44Sub.DataPropertyName = "I34Sub"
         DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle6.Format = "N2"
         DataGridViewCellStyle6.NullValue = Nothing
@@ -319,7 +319,7 @@ Partial Class In3301b
         '
         'I44IMV
         '
-        Me.I44IMV.DataPropertyName = "I44IMV"
+        Me.I44IMV.DataPropertyName = "I34Tax"
         DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle7.Format = "N2"
         Me.I44IMV.DefaultCellStyle = DataGridViewCellStyle7
@@ -330,7 +330,7 @@ Partial Class In3301b
         '
         'I44Net
         '
-        Me.I44Net.DataPropertyName = "I44Net"
+        Me.I44Net.DataPropertyName = "I34Net"
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle8.Format = "N2"
         Me.I44Net.DefaultCellStyle = DataGridViewCellStyle8
@@ -341,7 +341,7 @@ Partial Class In3301b
         '
         'I44ImvP
         '
-        Me.I44ImvP.DataPropertyName = "I44ImvP"
+        Me.I44ImvP.DataPropertyName = "I34TaxP"
         DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle9.Format = "N2"
         Me.I44ImvP.DefaultCellStyle = DataGridViewCellStyle9

@@ -90,7 +90,11 @@ Public Class In3301b
 
     End Sub
     Private Sub EliminaDt36()
-
+        ' As In4301a's Eliminar_44: the clicked product leaves the list, which is numbered again.
+        ww34.Dt34.Select("I34Prd = " & DG44n.CurrentRow.Cells("I44Cod").Value)(0).Delete()
+        ww34.Dt34.AcceptChanges()
+        Numerar44()
+        Muestra44enDg()
     End Sub
 
     Private Sub BtnFacturar_Click(sender As Object, e As EventArgs) Handles BtnFacturar.Click
@@ -144,7 +148,7 @@ Public Class In3301b
         Else
             strTabla = "Inv21Fab Left Join Inv20Prd ON I20CIA=I21CIA AND I20TIP=I21TIP AND I20COD=I21Cod Left Join INV22EXI ON I22CIA=I21CIA AND I22TIP=I21TIP AND I22COD=I21Cod and I22PRV=I21PRV AND I22AGE=" + CStr(ww33.I33Age) + " Left Join INV52LPR ON I52CIA=I21CIA AND I52TIP=I21TIP AND I52COD=I21Cod and I52PRV=I21PRV "
             strCampos = "I21Tip, I21Cod, I21Prv, I21Nam, I20Fx2, I20Tda, I52USD, I52Tasa, I52PVP, I52Imp, " + strDcp + " as I52Dcp, " + strDcc + " as I52Dcc, I22Ex1"
-            strFiltro = "I21CIA =" + CStr(ww33.I33Cia) + " and I21Sor=0"
+            strFiltro = "I21CIA =" + CStr(ww33.I33Cia) + " and I21Cod =" + CStr(ww34.I34Prd) + " and I21Sor=0"
             DTw = SaguComun.Conex.LeerDatos(strTabla, strCampos, strFiltro, "")
 
             If DTw.Rows.Count < 1 Then
@@ -167,6 +171,8 @@ Public Class In3301b
                     ' Only the first matching row supplies code, price, tax, discounts and stock.
                     Dim Fila As DataRow = DTw.Rows(0)
                     ww34.I34Prd = Fila.Item("I21COD")
+                    ww34.I34Tip = Fila.Item("I21TIP")
+                    ww34.I21Nam = Fila.Item("I21NAM")
                     I52Tasa = Fila.Item("I52Tasa")
                     ww34.I34Pvp = Fila.Item("I52PVP")
                     I52Imp = Fila.Item("I52IMP")
@@ -184,7 +190,11 @@ Public Class In3301b
         End If
     End Sub
     Private Sub ValidaPrdDup()
-
+        ' As In4301a's Ubicar_En_Dt: a product already in the list is refused.
+        If ww34.Dt34.Select("I34Prd = " & ww34.I34Prd).Length > 0 Then
+            TxtError = "Ese PRODUCTO ya esta en la Lista para ser FACTURADO "
+            HayError = True
+        End If
     End Sub
     Private Sub ValidaCan()
         ' A blank quantity becomes "0" so the conversion below has text to read; zero is then
@@ -232,11 +242,27 @@ Public Class In3301b
         End If
     End Sub
     Private Sub CalcularDcto()
-
+        ' As In4301a's Calcular_Dcto_2, Valida_IVA and Calcular_Neto: the discount is kept negative and
+        ' its rate capped at the list's I52DCP; "B" takes the typed amount as a rate of the gross.
+        ww34.I34DctP = 0
+        If TxtI44Dc2.Text <> "" Then ww34.I34DctP = TxtI44Dc2.Text
+        If ComboDcto.SelectedIndex = 1 Then ww34.I34DctP = Math.Round(ww34.I34DctP * 100 / ww34.I34Bru, 2)
+        If ww34.I34DctP > I52DCP Then ww34.I34DctP = I52DCP
+        ww34.I34Dct = Math.Round(ww34.I34Bru * (ww34.I34DctP / 100) * -1, 2)
+        ww34.I34Sub = ww34.I34Bru + ww34.I34Dct
+        ww34.I34TaxP = I52Imp
+        ww34.I34Tax = Math.Round(ww34.I34Sub * (ww34.I34TaxP / 100), 2)
+        ww34.I34Net = ww34.I34Sub + ww34.I34Tax
     End Sub
 
     Private Sub Arma44()
-
+        ' As In4301a's Arma44: the lines of this header (none for a new invoice) give Dt34 its columns.
+        ww34 = New ClInv34a
+        ww34.ww33 = ww33
+        ww34.strFiltro = "I34IDE33 = " & ww33.I33IDE
+        ww34.LeeReg()
+        ww34.Dt34.Columns.Add("I21Nam")
+        Muestra44enDg()
     End Sub
     Private Sub Muestra44enDg()
 
@@ -248,7 +274,7 @@ Public Class In3301b
 
 
     Private Sub Insertar44()
-
+        ww34.AgregaRegistro()
         Muestra44enDg()
 
         TxtI34Prd.Text = ""
@@ -274,11 +300,21 @@ Public Class In3301b
     End Sub
     Private Sub SumaDt44()
         If ww34.Dt34.Rows.Count > 0 Then
-
+            ' As clInv43.SumaDt44: the header's totals are the sums of the lines.
+            ww33.I33Bru = ww34.Dt34.Compute("Sum(I34Bru)", "") : ww33.I33Dct = ww34.Dt34.Compute("Sum(I34Dct)", "")
+            ww33.I33Sub = ww33.I33Bru + ww33.I33Dct : ww33.I33Tax = ww34.Dt34.Compute("Sum(I34Tax)", "")
+            ww33.I33Net = ww33.I33Sub + ww33.I33Tax
+            SubTotal = ww33.I33Sub
         End If
     End Sub
     Private Sub Numerar44()
-
+        ' As In4301a's Numerar44: the lines are numbered 1..n in table order.
+        ww34.I34IDE34 = 0
+        For Each wDr As DataRow In ww34.Dt34.Rows
+            ww34.I34IDE34 += 1
+            wDr("I34IDE34") = ww34.I34IDE34
+        Next
+        ww34.Dt34.AcceptChanges()
     End Sub
 
     Private Sub BtnIn2206a_Click(sender As Object, e As EventArgs) Handles BtnIn2206a.Click
@@ -287,7 +323,8 @@ Public Class In3301b
 
 
     Private Sub DG44n_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG44n.CellClick
-
+        If e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
+        If DG44n.Columns(e.ColumnIndex).Name.Trim().ToUpper = "BTNDELETE" Then EliminaDt36()
     End Sub
 
     Private Sub TxtNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI44Can.KeyPress

@@ -73,6 +73,37 @@ Public Class TrabajoCitasTests
     End Sub
 
     <Fact>
+    Public Sub Crear_Facturas_Modifica_La_Cita_Tarifada_Desde_Su_Linea()
+        Dim Ide = Clinica.Cita("2026-03-02")
+        BaseDatos.Sql("UPDATE Ges19App SET G19Tipo = @p1 WHERE G19Ide = @p0; UPDATE Ges19Cus SET G19Min3 = 60 WHERE G19Ide = @p0", Ide, Serv)
+        ' The service's transaction (Ge2001a), then the appointment rated with it (Ge2101a)
+        Dialogos.AlAbrir(Of Ge2001a)(Sub(f)
+                                         f.TxtG20Grup.Text = "A" : f.TxtG20Serv.Text = Serv : f.TxtG20Tran.Text = "T60" : f.TxtG20MinP.Text = "60" : f.TxtG20Mont.Text = "80"
+                                         f.BtnAdd.PerformClick() : f.Close()
+                                     End Sub)
+        Call New Ge2001a().PrgGe2001a()
+        Dialogos.AlAbrir(Of Ge2101a)(Sub(f)
+                                         Clinica.Clic(f.DgG20, "G20Tran", 0) : f.BtnGrabar.PerformClick() : f.Close()
+                                     End Sub)
+        Call New Ge2101a().PrgGe2101aUno(Ide, Clinica.Cus, " ")
+        ' Appointments: Rate -> Create Invoices -> Modify on the appointment's line
+        Dialogos.AlAbrir(Of Ge1931a)(Sub(f)
+                                         f.BtnInvoApp.PerformClick() : f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of Ge2201a)(Sub(f)
+                                         Clinica.Clic(f.DgG19, "BtnMod", f.DgG19.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("G19Ide").Value) = Ide).Index)
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of Ge1901b)(Sub(f)
+                                         f.TxtG19Tim1HH.Text = "10" : f.TxtG19Tim1MM.Text = "30" : f.TxtG19Min1.Text = "45"
+                                         f.BtnIns19.PerformClick()
+                                         If f.Visible Then f.Close()
+                                     End Sub)
+        Using f As New Ge1931a : f.PrgCG1931a() : End Using
+        Assert.Equal("10:30 11:15 45", Clinica.Fila("SELECT G19Tim1, G19Tim1E, G19Min1 FROM Ges19App WHERE G19Ide = @p0", Ide))
+    End Sub
+
+    <Fact>
     Public Sub Eliminar_Cita_Borra_Cita_Clientes_Y_Terapeutas()
         Dim Ide = Clinica.Cita("2026-03-02")
         BaseDatos.Sql("UPDATE Ges19Cus SET G19Fact = 5 WHERE G19Ide = @p0", Ide)

@@ -203,8 +203,8 @@ Public Class clInv20
         ' Any code set by the caller is ignored on insert.
         Nuevo_Codigo(I20Cia, I20Tip, I20Cod)
         IOerror = True
-        ' Existe is True only when Nuevo_Codigo found at least one product of this company and
-        ' type. Otherwise nothing is written and IOerror stays True.
+        ' Existe is True when Nuevo_Codigo read the maximum (the first product of a type gets 1).
+        ' Otherwise nothing is written and IOerror stays True.
         If Not Existe Then Exit Sub
         If I20Cod = 0 Then Exit Sub
         strTabla = tInv20Prd
@@ -343,14 +343,15 @@ Public Class clInv20
         ww20t.Graba_Reg(pTexto)
     End Sub
     ''' <summary>
-    ''' pCod is ByRef and is changed only when a row is found. Existe and TxtError report whether a
-    ''' row was found.
+    ''' pCod is ByRef and is changed only when the read returns its row. Existe and TxtError report
+    ''' whether it did.
     ''' </summary>
     Public Sub Nuevo_Codigo(pCia As Integer, pTip As Integer, ByRef pCod As Integer)
         Existe = False
         TxtError = "(Nuevo_Codigo): No existe el Tipo de Producto"
-        strLibre = "Select I20Cia, I20Tip, Max(I20Cod) as I20Cod From " & tInv20Prd &
-                   "Where I20Cia=" & pCia & " And I20Tip=" & pTip & " Group by I20Cia, I20Tip "
+        ' With no Group by the maximum comes back as one row, null when the type has no product yet.
+        strLibre = "Select Max(I20Cod) as I20Cod From " & tInv20Prd &
+                   "Where I20Cia=" & pCia & " And I20Tip=" & pTip
         Dtwr = SaguFact.Conex.LeerLibre(strLibre)
         If Dtwr.Rows.Count < 1 Then Exit Sub
         Try

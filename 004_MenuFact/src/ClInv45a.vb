@@ -394,6 +394,7 @@ Public Class ClInv45a
         End If
         ww41h.Generar_Contra_Partida(W_Agn)
         Sav41Ide = ww41h.I41IdeR
+        If ww41h.HayError Then TxtError = ww41h.TxtError : HayError = True : Exit Sub
         ' After both movements, the order quantities are repaired and its status re-evaluated.
         Calcular_Reparar_Orden()
     End Sub

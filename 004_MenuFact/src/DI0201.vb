@@ -34,6 +34,9 @@ Public Class DI0201
         strFiltro = ""
         strOrden = "Order by D01NRO"
         DTd01 = SaguFact.Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        ' The tick column is read as text ('False'); a Boolean column lets the grid's check box
+        ' show and toggle it.
+        DTd01.Columns.Remove("D01Chk") : DTd01.Columns.Add("D01Chk", GetType(Boolean))
         ' With no divisions, the message is shown, the form is closed and MarcaTilde is never
         ' called.
         If DTd01.Rows.Count < 1 Then
@@ -121,7 +124,22 @@ Public Class DI0201
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' Each division whose tick differs from its assignment is written through BtnInsertar_Click
+    ''' (ticked) or BtnEliminar_Click (unticked); the changes are taken first, since each write
+    ''' rebuilds the grid.
+    ''' </summary>
     Private Sub BtnModificar_Click(sender As Object, e As EventArgs) Handles BtnModificar.Click
+        DGDiv02.EndEdit()
+        Dim Cambios As New List(Of DataRow)
+        For Each row As DataRow In DTd01.Rows
+            If row("D01Chk") <> (row("D01Cia") = "Si") Then Cambios.Add(row)
+        Next
+        HayError = False
+        For Each row As DataRow In Cambios
+            SavDiv = row("D01Nro")
+            If row("D01Chk") Then BtnInsertar_Click(sender, e) Else BtnEliminar_Click(sender, e)
+        Next
     End Sub
 
 End Class

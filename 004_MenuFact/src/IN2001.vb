@@ -77,6 +77,8 @@ Public Class IN2001
     Private Sub ValidaPrd()
         TxtI20Cod.Focus()
         ww20.I20Cod = 0
+        ' A new product (code 0) must not keep Existe from the product saved or read before.
+        ww20.Existe = False
         LblPrdNam.Text = ""
         If TxtI20Cod.Text.Length > 0 Then ww20.I20Cod = CInt(TxtI20Cod.Text)
         ' An empty or zero code sets no error, so the maintenance form still opens, with I20Cod =

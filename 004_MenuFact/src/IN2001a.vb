@@ -176,6 +176,7 @@ Public Class IN2001a
         End If
 
         ww20p.I20Ara = TxtI20Ara.Text
+        ww20p.I20Prv = TxtI20Prv.Text
         ww20p.I20Lin = TxtI20Lin.Text
         ww20p.I20Sln = TxtI20Sln.Text
         ww20p.I20Fx1 = TxtI20Fx1.Text
@@ -251,16 +252,20 @@ Public Class IN2001a
             If .RetornoIN1106a Is Nothing Then
                 Exit Sub
             End If
-            ' The chosen line and sub-line go to ww20p and the name labels.
+            ' The chosen line and sub-line go to ww20p, their boxes (read by the next save) and the
+            ' name labels.
             ww20p.I20Lin = .RetornoIN1106a.I11Lin
+            TxtI20Lin.Text = ww20p.I20Lin
             LblI11Nam.Text = .RetornoIN1106a.I11Nam
             ww20p.I20Sln = .RetornoIN1106a.I12Sub
+            TxtI20Sln.Text = ww20p.I20Sln
             LblI12Nam.Text = .RetornoIN1106a.I12Nam
         End With
     End Sub
     '
     Private Sub BtnInsertar_Click(sender As Object, e As EventArgs) Handles BtnInsertar.Click
         Call ValidaResto()
+        If HayError Then Exit Sub
 
         ' This prefix is shown only if the insert or update sets IOerror.
         TxtError = "Operacion Errada "

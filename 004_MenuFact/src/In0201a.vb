@@ -2,19 +2,20 @@ Imports SaguFact
 
 Public Class In0201a
     Dim TxtError As String = ""
+    Dim ww02 As clInv02 = Nothing
 
     Public Sub PrgIn0201a(ByVal CodCia As Integer, ByVal CodAge As Integer)
         Me.Text = Me.Name & " Operador: " & SegSagu.Wp03a.P03aNIV & ", Nivel: " & SegSagu.Wp03a.P03aNIV
 
-        If FacDTMem.ww02a Is Nothing Then
-            FacDTMem.CargarInv02()
-        End If
-
-        FacDTMem.ww02a.Ubicar_En_Dt(CodCia, CodAge)
+        ' The branch is read whole into its own record, so the session's branch (FacDTMem.ww02a)
+        ' stays as it is.
+        ww02 = New clInv02
+        ww02.I02Cia = CodCia : ww02.I02Age = CodAge
+        ww02.Lee_Una_Age()
         ' When the branch is not found, the error text is kept and the form is closed without ever
         ' being shown.
-        If Not FacDTMem.ww02a.Existe Then
-            TxtError = FacDTMem.ww02a.TxtError : Me.Close()
+        If Not ww02.Existe Then
+            TxtError = "En la Compañia: " & CodCia & ", No Existe la Agencia Numero: " & CodAge : Me.Close()
             Exit Sub
         End If
 
@@ -23,24 +24,24 @@ Public Class In0201a
     End Sub
 
     Private Sub Mostrar_Datos()
-        TxtCodCia.Text = FacDTMem.ww02a.I02Cia
+        TxtCodCia.Text = ww02.I02Cia
         ' The company name comes from ww01a, not from the branch record.
         LblNamCia.Text = FacDTMem.ww01a.I01Nom
-        TxtCodAge.Text = FacDTMem.ww02a.I02Age
-        LblNamAge.Text = FacDTMem.ww02a.I02Nam
-        TxtDir.Text = FacDTMem.ww02a.I02Di1 & ", " & FacDTMem.ww02a.I02Di2
-        TxtEdo.Text = FacDTMem.ww02a.I02Edo
-        LblEdo.Text = FacDTMem.ww02a.U53Nam
-        TxtPob.Text = FacDTMem.ww02a.I02Pob
-        LblPob.Text = FacDTMem.ww02a.U54Nam
-        TxtReg.Text = FacDTMem.ww02a.I02Reg
-        TxtZop.Text = FacDTMem.ww02a.I02Zpt
-        TxtTlf1.Text = FacDTMem.ww02a.I02Tlf
-        TxtSit.Text = FacDTMem.ww02a.I02Sit
-        TxtFehIng.Text = FacDTMem.ww02a.I02Fehinc
-        TxtFehEgr.Text = FacDTMem.ww02a.I02Fehegr
-        TxtUso.Text = FacDTMem.ww02a.I02Uso
-        TxtTip.Text = FacDTMem.ww02a.I02Tip
+        TxtCodAge.Text = ww02.I02Age
+        LblNamAge.Text = ww02.I02Nam
+        TxtDir.Text = ww02.I02Di1 & ", " & ww02.I02Di2
+        TxtEdo.Text = ww02.I02Edo
+        LblEdo.Text = ww02.U53Nam
+        TxtPob.Text = ww02.I02Pob
+        LblPob.Text = ww02.U54Nam
+        TxtReg.Text = ww02.I02Reg
+        TxtZop.Text = ww02.I02Zpt
+        TxtTlf1.Text = ww02.I02Tlf
+        TxtSit.Text = ww02.I02Sit
+        TxtFehIng.Text = ww02.I02Fehinc
+        TxtFehEgr.Text = ww02.I02Fehegr
+        TxtUso.Text = ww02.I02Uso
+        TxtTip.Text = ww02.I02Tip
         ' This must run after the text boxes are filled, because it decodes their text rather than
         ' the record.
         AnalizarValores()

@@ -21,6 +21,8 @@ Public Class In4501c1
         ComboTrn.Items.Clear()
         If FacDTMem.ww05a.Dt05i IsNot Nothing Then
             For Each wr As DataRow In FacDTMem.ww05a.Dt05i.Rows
+                ' The process posts the counterpart (I05Trx) to the customer's agency.
+                If wr("I05Trx") = 0 Then Continue For
                 ComboTrn.Items.Add(wr("I05Trn").ToString & "-" & wr("I05Nom").ToString.Trim)
             Next
         End If

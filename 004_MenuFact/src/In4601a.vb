@@ -171,7 +171,8 @@ Public Class In4601a
 
     ''' <summary>
     ''' Writes the request header with a new document number (INV00 I00IDE5) and one line per
-    ''' product; the quantity to send starts as the quantity asked.
+    ''' product; the quantity to send starts as the quantity asked. The request is saved closed
+    ''' (I45Sta 'C'), the state the send (In4601e) lists.
     ''' </summary>
     Private Sub Grabar_Solicitud()
         Valida_Header()
@@ -197,7 +198,7 @@ Public Class In4601a
             "I45Que1, I45Aut1, I45Dat1, I45Que2, I45Aut2, I45Dat2, I45Itm, I45Sta, I45Sty, I45Cla)"
         Dim strValores As String = "(" & wCia & "; " & wAgeEnv & "; " & wDoc & "; " & wCia & "; " & wAgeSol & "; " & wDiv & "; '" & wHoy & "'; 0; " & wClt & "; ' '; " &
             "'" & Txt(TxtTx3a.Text) & "'; '" & Txt(TxtTx3b.Text) & "'; ' '; 0; ' '; ' '; ' '; ' '; '" & Txt(wCla) & "'; " &
-            "0; 0; ' '; 0; 0; 'A'; " & Dt46.Rows.Count & "; 'A'; ' '; '" & Txt(wCla) & "')"
+            "0; 0; ' '; 0; 0; 'A'; " & Dt46.Rows.Count & "; 'C'; ' '; '" & Txt(wCla) & "')"
         ' Same swap as the data classes: commas in the texts become periods, then ';' separates.
         strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")

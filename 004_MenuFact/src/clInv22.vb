@@ -293,12 +293,15 @@ Public Class clInv22
                 I22Prv = ww42.I42Prv
                 I22Age = ww42.I42Age
                 I22Fab = ww42.I21Fab
-                I22Ex1 = ww42.I42Can
+                I22Ex1 = 0
                 I22Ex2 = 0
                 I22Ex3 = 0
                 I22Ex7 = 0
                 I22Ex9 = 0
                 GrabaReg()
+                ' The new row takes the quantity in the Ixx bucket, from where a transfer's
+                ' confirmation (Confirma_Mercancia_Recibida) moves it to Iex.
+                Actualizar_Existencia(ww42.I42Cia, ww42.I42Tip, ww42.I42Cod, ww42.I42Prv, ww42.I42Age, ww42.I42Can, 0, ww42.I05Ixx)
             Else
                 ' Passing " " instead of the default "D" moves the quantity from Ixx into Iex,
                 ' or adds it to Ixx when Iex is 0.

@@ -685,13 +685,13 @@ Public Class clInv41
         I41St1 = 0
 
         ' Sets Existe, which Graba_Reg41 requires, and replaces I41Que and the T settings with
-        ' those of the new transaction. If the transaction is missing, it shows a message and sets
-        ' HayError.
+        ' those of the new transaction. If the transaction is missing, it shows a message and
+        ' leaves Existe False (Graba_Reg41 then writes nothing and clears HayError).
         Ubicar_Y_Completar_Inv05()
         Nuevo_Numero_Fac()
         Graba_Reg41()
 
-        If HayError = True Then
+        If HayError = True Or Existe = False Then
             TxtError = "Etiqueta: (Generar_Contra_Partida) " + vbCrLf _
                 + "No se grabo la nueva cabecera para la Contra_Partida. " _
                 + "IDE: " & I41IdeR & vbCrLf _

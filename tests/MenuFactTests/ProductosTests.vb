@@ -32,7 +32,7 @@ Public Class ProductosTests
                       "DELETE FROM INV41HED WHERE I41CLT = @p0; DELETE FROM INV32MOV WHERE I32COD = @p1; DELETE FROM INV31HED WHERE I31CLT = @p0;" &
                       "DELETE FROM INV29CAP WHERE I29COD = @p1; DELETE FROM ORC21 WHERE O21COD = @p1; DELETE FROM ORC22 WHERE O22COD = @p1; DELETE FROM ORC11 WHERE O11LIN = 97; DELETE FROM INV28EXM WHERE I28COD = @p1; DELETE FROM INV34MOV WHERE I34COD = @p1; DELETE FROM INV28A WHERE I28ACOD = @p1; DELETE FROM INV28B WHERE B28ATIP IN (87, 88); DELETE FROM INV22EXI WHERE I22COD = @p1; DELETE FROM INV52LPR WHERE I52COD = @p1;" &
                       "DELETE FROM INV21FAB WHERE I21COD = @p1; DELETE FROM INV20PRD WHERE I20COD = @p1; DELETE FROM CLT01 WHERE C01COD = @p0;" &
-                      "DELETE FROM INV05TRN WHERE I05TRN IN (145, 146); DELETE FROM INV04I WHERE I04AGE = @p2; DELETE FROM CXP10PRV WHERE E10COD = 97", Clt, Cod, Ag2)
+                      "DELETE FROM INV05TRN WHERE I05TRN IN (145, 146, 147, 148); DELETE FROM INV04I WHERE I04AGE = @p2; DELETE FROM CXP10PRV WHERE E10COD = 97", Clt, Cod, Ag2)
     End Sub
 
     <Fact>
@@ -95,6 +95,33 @@ Public Class ProductosTests
         Assert.Equal("1:6 97:4", Separado)
         Assert.True(Dialogos.Dijo("Mercancia Devuelta. Orden:"), String.Join(" | ", Dialogos.Mensajes) & Devuelto)
         Assert.Equal("1:10 97:0", Devuelto)
+    End Sub
+    <Fact>
+    Public Sub Separar_Ofrece_Solo_Transacciones_Con_Contrapartida_Y_Una_Contrapartida_Que_Falta_Detiene_El_Proceso()
+        BaseDatos.Sql("INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05PQD, I05TRX, I05ISG, I05IEX, I05IXX) VALUES " &
+                      "(147, 'SEPARA SIN CONTRAPARTIDA', 'N', 9, 5, 0, '-', 0, 1), (148, 'SEPARA CONTRAPARTIDA FALTANTE', 'N', 9, 5, 149, '-', 0, 1)")
+        SaguFact.FacDTMem.CargarInv05()
+        Dim Ofrece As String = "", Vista As Form = Nothing
+        Dialogos.AlAbrir(Of In4501c1)(Sub(f)
+                                          Try
+                                              Ofrece = String.Join(",", f.ComboTrn.Items.Cast(Of String).Select(Function(x) x.Split("-"c)(0)).Where(Function(x) x Like "14[5-8]"))
+                                              f.TxtClt.Text = Clt.ToString : f.TxtAg2.Text = Ag2.ToString
+                                              f.ComboTrn.SelectedIndex = f.ComboTrn.Items.IndexOf("148-SEPARA CONTRAPARTIDA FALTANTE")
+                                              f.BtnNueva.PerformClick()
+                                              f.TxtTip.Text = "1" : f.TxtFab.Text = Fab : f.TxtCan.Text = "4"
+                                              f.BtnAgregar.PerformClick()
+                                              Orden(f, "BtnSep")
+                                          Finally
+                                              f.Close() : Vista = f
+                                          End Try
+                                      End Sub)
+        Dim m As New MBtnProductos
+        Facturacion.Clic(m.BtnIn4501c)
+        m.Close() : m.Dispose() : Vista.Dispose()
+        Assert.Equal("145,146,148", Ofrece)
+        Assert.True(Dialogos.Dijo("Transaccion Errada. No existe: 149"), String.Join(" | ", Dialogos.Mensajes))
+        Assert.False(Dialogos.Dijo("Mercancia Separada"), String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal(0, CInt(BaseDatos.Valor("SELECT COUNT(*) FROM INV42MOV LEFT JOIN INV41HED ON I41IDER = I42IDER WHERE I42COD = @p0 AND I41IDER IS NULL", Cod)))
     End Sub
     <Fact>
     Public Sub Existencia_Nacional_Suma_Todas_Las_Agencias_Con_Su_Precio()

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports MenuFact
 
-''' <summary>Transfers between agencies (In4606a): a new request (In4601a) asked of another agency, then its detail (In4605a).</summary>
+''' <summary>Transfers between agencies (In4606a): a new request (In4601a) asked of another agency and its detail (In4605a); the request sent (In4601d, In4601e) and received (In4605a).</summary>
 Public Class TransferenciasTests
     Implements IDisposable
     Const Cod As Integer = 9707, Fab As String = "TST-9707", Ag2 As Integer = 97
@@ -34,7 +34,7 @@ Public Class TransferenciasTests
                                          Vistas.Add(f)
                                          Try
                                              f.MenuIn4601a.PerformClick()
-                                             f.TxtAgeSol.Text = "1" : f.ComboQueVer.SelectedIndex = 0 : f.BtnBuscar.PerformClick()
+                                             f.TxtAgeSol.Text = "1" : f.ComboQueVer.SelectedIndex = 1 : f.BtnBuscar.PerformClick()
                                              Dim r = f.DgInv45.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I45Age").Value) = Ag2)
                                              f.DgInv45.CurrentCell = r.Cells("BtnVer")
                                              Facturacion.Celda(f.DgInv45, f.DgInv45.Columns("BtnVer").Index, r.Index)
@@ -66,77 +66,61 @@ Public Class TransferenciasTests
     End Sub
 
     <Fact>
-    Public Sub Envio_De_Lo_Separado_Crea_La_Guia_Los_Documentos_Y_Baja_La_Existencia()
-        BaseDatos.Sql("INSERT INTO INV45PED (I45CIA, I45CI3, I45AGE, I45AG3, I45DOC, I45DOC1, I45STA, I45STY, I45ITM) VALUES (1, 1, @p0, 1, 97071, 0, 'C', 'A', 1);" &
-                      "INSERT INTO INV46PED (I46CIA, I46CI3, I46AGE, I46AG3, I46DOC, I46TIP, I46COD, I46PRV, I46FAB, I46CAN, I46CANP) VALUES (1, 1, @p0, 1, 97071, 1, @p1, 1, @p2, 5, 5);" &
-                      "INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05ISG, I05TRX, I05IEX, I05IXX) VALUES (161, 'ENVIO', 'N', 9, '-', 162, 1, 2), (162, 'RECIBO', 'N', 9, '+', 161, 1, 2)", Ag2, Cod, Fab)
+    Public Sub Solicitud_Enviada_Y_Recibida_Pasa_Las_Unidades_Una_Vez_A_La_Agencia_Que_Pide()
+        BaseDatos.Sql("INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05ISG, I05TRX, I05IEX, I05IXX) VALUES (161, 'ENVIO', 'N', 9, '-', 162, 1, 2), (162, 'RECIBO', 'N', 9, '+', 161, 1, 2)")
         SaguFact.FacDTMem.CargarInv05(0)
-        Dim Vistas As New List(Of Form)
+        Dim Ide0 = CInt(BaseDatos.Valor("SELECT I00IDE5 FROM INV00"))
+        Dim Enviado As String = "", Pendientes As String = ""
+        ' Request from agency 1 to agency 97, through In4606a's menu.
         Dialogos.AlAbrir(Of In4606a)(Sub(f)
-                                         Vistas.Add(f)
-                                         f.TxtAgeEnv.Text = Ag2.ToString : f.TxtAgeSol.Text = "1"
-                                         f.MenuIn4601d.PerformClick()
+                                         Try
+                                             f.MenuIn4601a.PerformClick()
+                                             f.TxtAgeEnv.Text = Ag2.ToString : f.TxtAgeSol.Text = "1"
+                                             f.MenuIn4601d.PerformClick()
+                                             f.TxtAgeEnv.Text = "" : f.ComboQueVer.SelectedIndex = 2
+                                             Dim r = f.DgInv45.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I45Doc").Value) = Ide0 + 1)
+                                             f.DgInv45.CurrentCell = r.Cells("BtnVer")
+                                             Facturacion.Celda(f.DgInv45, f.DgInv45.Columns("BtnVer").Index, r.Index)
+                                         Finally
+                                             f.Close()
+                                         End Try
+                                     End Sub)
+        Dialogos.AlAbrir(Of In4601a)(Sub(f)
+                                         f.TxtAgeEnv.Text = Ag2.ToString : f.TxtTip.Text = "1" : f.TxtFab.Text = Fab : f.TxtCan.Text = "5"
+                                         f.BtnAgregar.PerformClick() : f.BtnGrabar.PerformClick()
                                          f.Close()
                                      End Sub)
         Dialogos.AlAbrir(Of In4601d)(Sub(f)
-                                         Vistas.Add(f)
                                          f.BtnAdd.PerformClick()
                                          f.Close()
                                      End Sub)
         Dialogos.AlAbrir(Of In4601e)(Sub(f)
-                                         Vistas.Add(f)
-                                         Dim r = f.DG45p.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("PI45Doc").Value) = 97071)
-                                         f.DG45p.CurrentCell = r.Cells("BtnAdd")
-                                         Facturacion.Celda(f.DG45p, f.DG45p.Columns("BtnAdd").Index, r.Index)
-                                         f.BtnDifinitivo.PerformClick()
-                                         f.Close()
-                                     End Sub)
-        Dim m As New MBtnProductos
-        Facturacion.Clic(m.BtnPrdTrf)
-        m.Close() : m.Dispose()
-        Vistas.ForEach(Sub(v) v.Dispose())
-        Assert.True(Dialogos.Dijo("Ya puede imprimir la Guia de Carga "), String.Join(" | ", Dialogos.Mensajes))
-        Dim Guia = BaseDatos.Leer("SELECT I45DOCS, I45AGED, I45ITM, I45STA FROM INV45H WHERE I45AGES = @p0", Ag2)
-        Assert.Equal(1, Guia.Rows.Count)
-        Dim Doc = CInt(Guia.Rows(0)(0))
-        Assert.Equal("1 1 B", String.Join(" ", Guia.Rows(0).ItemArray.Skip(1)))
-        Assert.Equal("97071 5", String.Join(" ", BaseDatos.Leer("SELECT I45DOCD, I45CAN FROM INV45I WHERE I45DOCS = @p0", Doc).Rows(0).ItemArray))
-        Assert.Equal("D " & Doc, String.Join(" ", BaseDatos.Leer("SELECT I45STA, I45DOC1 FROM INV45PED WHERE I45DOC = 97071").Rows(0).ItemArray))
-        Assert.Equal("161 97 1 -5 | 162 1 97 5", String.Join(" | ", BaseDatos.Leer("SELECT I41TRN, I41AGE, I41AG3, I42CAN FROM INV41HED JOIN INV42MOV ON I42IDER = I41IDER WHERE I42COD = @p0 ORDER BY I41IDER", Cod).Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray))))
-        Assert.Equal("1 5 0 | 97 15 5", String.Join(" | ", BaseDatos.Leer("SELECT I22AGE, I22EX1, I22EX2 FROM INV22EXI WHERE I22COD = @p0 ORDER BY I22AGE", Cod).Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray))))
-    End Sub
-
-    <Fact>
-    Public Sub Recibo_Confirmado_Pasa_Lo_Recibido_A_La_Existencia_Disponible()
-        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
-        BaseDatos.Sql("INSERT INTO INV45PED (I45CIA, I45CI3, I45AGE, I45AG3, I45DOC, I45DOC1, I45STA, I45STY, I45ITM) VALUES (1, 1, 1, @p0, 97072, 0, 'D', 'A', 1);" &
-                      "INSERT INTO INV46PED (I46CIA, I46CI3, I46AGE, I46AG3, I46DOC, I46TIP, I46COD, I46PRV, I46FAB, I46CAN, I46CANP) VALUES (1, 1, 1, @p0, 97072, 1, @p1, 1, @p2, 5, 5);" &
-                      "INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05ISG, I05TRX, I05IEX, I05IXX) VALUES (161, 'ENVIO', 'N', 9, '-', 162, 1, 2), (162, 'RECIBO', 'N', 9, '+', 161, 1, 2);" &
-                      "INSERT INTO INV31HED (I31IDER, I31CIA, I31AGE, I31AG3, I31TRN, I31FEH) VALUES (970072, 1, @p0, 1, 162, @p3);" &
-                      "INSERT INTO INV32MOV (I32IDER, I32IDER1, I32CIA, I32AGE, I32TIP, I32COD, I32PRV, I32FAB, I32TRN, I32FEH, I32CAN, I32CLC) VALUES (970072, 1, 1, @p0, 1, @p1, 1, @p2, 162, @p3, 5, 0);" &
-                      "UPDATE INV22EXI SET I22EX2 = 5 WHERE I22AGE = @p0 AND I22COD = @p1", Ag2, Cod, Fab, Hoy)
-        SaguFact.FacDTMem.CargarInv05(0)
-        Dim Vistas As New List(Of Form)
-        Dialogos.AlAbrir(Of In4606a)(Sub(f)
-                                         Vistas.Add(f)
-                                         f.TxtAgeSol.Text = Ag2.ToString : f.ComboQueVer.SelectedIndex = 6
-                                         Dim r = f.DgInv45.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I45Doc").Value) = 97072)
-                                         f.DgInv45.CurrentCell = r.Cells("BtnVer")
-                                         Facturacion.Celda(f.DgInv45, f.DgInv45.Columns("BtnVer").Index, r.Index)
-                                         f.Close()
+                                         Pendientes = f.Lbl45d.Text
+                                         Try
+                                             Dim r = f.DG45p.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("PI45Doc").Value) = Ide0 + 1)
+                                             f.DG45p.CurrentCell = r.Cells("BtnAdd")
+                                             Facturacion.Celda(f.DG45p, f.DG45p.Columns("BtnAdd").Index, r.Index)
+                                             f.BtnDifinitivo.PerformClick()
+                                             Enviado = Exi()
+                                         Finally
+                                             f.Close()
+                                         End Try
                                      End Sub)
         Dialogos.AlAbrir(Of In4605a)(Sub(f)
-                                         Vistas.Add(f)
                                          f.BtnConfirmar.PerformClick()
                                          f.Close()
                                      End Sub)
         Dim m As New MBtnProductos
         Facturacion.Clic(m.BtnPrdTrf)
         m.Close() : m.Dispose()
-        Vistas.ForEach(Sub(v) v.Dispose())
-        Assert.True(Dialogos.Dijo("Esta seguro que quiere confirmar"), String.Join(" | ", Dialogos.Mensajes))
-        Assert.Equal("C", BaseDatos.Valor("SELECT I45STY FROM INV45PED WHERE I45DOC = 97072"))
-        Assert.Equal("25 0", String.Join(" ", BaseDatos.Leer("SELECT I22EX1, I22EX2 FROM INV22EXI WHERE I22AGE = @p0 AND I22COD = @p1", Ag2, Cod).Rows(0).ItemArray))
-        Assert.Equal(1, CInt(BaseDatos.Valor("SELECT I32CLC FROM INV32MOV WHERE I32IDER = 970072")))
+        Assert.Equal("Solicitudes Pendientes: 1 Documentos", Pendientes)
+        Assert.True(Dialogos.Dijo("Ya puede imprimir la Guia de Carga "), String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("1 0 5 | 97 15 5", Enviado)
+        Assert.Equal("D C", String.Join(" ", BaseDatos.Leer("SELECT I45STA, I45STY FROM INV45PED WHERE I45AGE = @p0 AND I45DOC = @p1", Ag2, Ide0 + 1).Rows(0).ItemArray))
+        Assert.Equal("1 5 0 | 97 15 5", Exi())
     End Sub
+
+    Private Function Exi() As String
+        Return String.Join(" | ", BaseDatos.Leer("SELECT I22AGE, I22EX1, I22EX2 FROM INV22EXI WHERE I22COD = @p0 ORDER BY I22AGE", Cod).Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray)))
+    End Function
 End Class

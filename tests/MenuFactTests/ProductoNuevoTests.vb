@@ -1,0 +1,50 @@
+Imports MenuFact
+
+''' <summary>Productos -> 1 -> Producto Nuevo (IN2001 -> IN2001a): new products of a type that has none yet.</summary>
+Public Class ProductoNuevoTests
+    Implements IDisposable
+    Const Tip As Integer = 97
+
+    Public Sub New()
+        Facturacion.Entrar()
+        Limpiar()
+        BaseDatos.Sql("INSERT INTO INV10TIP (I10TIP, I10NAM) VALUES (@p0, 'TIPO PRUEBA')", Tip)
+        SaguFact.FacDTMem.CargarInv10Tip()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Limpiar()
+        SaguFact.FacDTMem.CargarInv10Tip()
+    End Sub
+
+    Private Sub Limpiar()
+        BaseDatos.Sql("DELETE FROM INV20TXT WHERE I20XTIP = @p0; DELETE FROM INV20PRD WHERE I20TIP = @p0; DELETE FROM INV10TIP WHERE I10TIP = @p0", Tip)
+    End Sub
+
+    <Fact>
+    Public Sub Productos_Nuevos_En_La_Misma_Ventana_Toman_Codigos_Desde_Uno_Con_Su_Proveedor_Y_Sin_Nombre_No_Se_Graban()
+        Dim Vistas As New List(Of Form)
+        Dialogos.AlAbrir(Of IN2001)(Sub(f)
+                                        Vistas.Add(f)
+                                        For i = 1 To 3
+                                            f.TxtI20Tip.Text = Tip.ToString : f.BtnValidar.PerformClick()
+                                        Next
+                                        f.Close()
+                                    End Sub)
+        For Each Nombre In {"PRIMERO", "SEGUNDO", ""}
+            Dim n = Nombre
+            Dialogos.AlAbrir(Of IN2001a)(Sub(f)
+                                             Vistas.Add(f)
+                                             f.TxtI20Nam.Text = n : f.TxtI20Prv.Text = "97" : f.TxtI20Lin.Text = "1"
+                                             f.BtnInsertar.PerformClick()
+                                             f.Close()
+                                         End Sub)
+        Next
+        Dim m As New OcMenu1
+        Facturacion.Clic(m.BtnProducto)
+        m.Close() : m.Dispose()
+        Vistas.ForEach(Sub(v) v.Dispose())
+        Assert.Equal("1 PRIMERO 97 | 2 SEGUNDO 97", String.Join(" | ", BaseDatos.Leer("SELECT I20COD, I20NAM, I20PRV FROM INV20PRD WHERE I20TIP = @p0 ORDER BY I20COD", Tip).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
+        Assert.True(Dialogos.Dijo("Debe escribir la Descripcion o Nombre del Producto"), String.Join(" | ", Dialogos.Mensajes))
+    End Sub
+End Class

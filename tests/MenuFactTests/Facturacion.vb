@@ -99,4 +99,45 @@ Friend Module Facturacion
             f.BeginInvoke(Sub() f.Dispose())
         Next
     End Sub
+
+    ''' <summary>
+    ''' Documentos de Venta del Dia -> Doc. -> Aprobar e Imprimir -> Aprobar -> Imprimir, from the menu, for
+    ''' customer pClt's document: the situation the approval shows, the printed text and its number of rows.
+    ''' </summary>
+    Public Function Aprobar_E_Imprimir(pClt As Integer) As String()
+        Dim m = Menu, Vistas As New List(Of Form), Situacion As String = "", Reporte As String = "", Filas As Integer = 0
+        Dialogos.AlAbrir(Of In4306a)(Sub(f)
+                                         Vistas.Add(f)
+                                         Dim r = f.DGInv43.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I43Clt").Value) = pClt)
+                                         f.DGInv43.CurrentCell = r.Cells("BtnDoc")
+                                         Facturacion.Celda(f.DGInv43, f.DGInv43.Columns("BtnDoc").Index, r.Index)
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of IN4305a)(Sub(f)
+                                         Vistas.Add(f)
+                                         f.BtnAprobar.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of IN4302)(Sub(f)
+                                        Vistas.Add(f)
+                                        Situacion = f.LblMsg.Text
+                                        f.BtnAprobar.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of IN4321G)(Sub(f)
+                                         Vistas.Add(f)
+                                         f.BtnPrint.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of HsUtil.OpcionesImpresion)(Sub(f) CType(f.Controls.Find("BtnAceptar", True)(0), Button).PerformClick())
+        Dialogos.AlAbrir(Of HsUtil.ImpresionPantalla)(Sub(f)
+                                                          Reporte = f.CRViewer.Textos.Text
+                                                          Filas = f.CRViewer.Filas.RowCount
+                                                          f.Close()
+                                                      End Sub)
+        m.TxtDocNro.Text = ""
+        m.BtnIn4306a.PerformClick()
+        Vistas.ForEach(Sub(v) v.Dispose())
+        Return {Situacion, Reporte, Filas.ToString}
+    End Function
 End Module

@@ -8,7 +8,17 @@ Public Class ProductoNuevoTests
     Public Sub New()
         Facturacion.Entrar()
         Limpiar()
-        BaseDatos.Sql("INSERT INTO INV10TIP (I10TIP, I10NAM) VALUES (@p0, 'TIPO PRUEBA')", Tip)
+        ' The product type, as a user lays it: Parametros -> Tipos de Producto (IN1001 -> IN1001a)
+        Dim Vistas As New List(Of Form)
+        Dialogos.AlAbrir(Of IN1001)(Sub(f)
+                                        Vistas.Add(f) : f.TxtI10TIP.Text = Tip.ToString : f.BtnValidar.PerformClick() : f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of IN1001a)(Sub(f)
+                                         Vistas.Add(f) : f.TxtI10NAM.Text = "TIPO PRUEBA" : f.BtnInsertar.PerformClick()
+                                     End Sub)
+        Dim m As New MBtnParametros
+        Facturacion.Clic(m.BtnIn1001)
+        m.Close() : m.Dispose() : Vistas.ForEach(Sub(v) v.Dispose())
         SaguFact.FacDTMem.CargarInv10Tip()
     End Sub
 

@@ -191,6 +191,22 @@ Public Class Pa0201b
 
     End Sub
     '=====================================================================
+    Private Sub DgPar02b_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgPar02b.CellClick
+        If DgPar02b.RowCount > 0 And e.RowIndex >= 0 Then
+            If DgPar02b.Columns(e.ColumnIndex).Name.Trim.ToUpper = "BTNELI" Then Elimina_Preg()
+        End If
+    End Sub
+    Private Sub Elimina_Preg()
+        TxtError = "Esta SEGURO que quiere ELIMINAR la PREGUNTA de SEGURIDAD: " + DgPar02b.CurrentRow.Cells("P02aNro").Value.ToString + " ?"
+        If MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+            ' SoloSys stays False (ArmaDT), so only the question of this number and system goes.
+            wP02a.P02aSYS = w02aSys
+            wP02a.P02aNro = CInt(DgPar02b.CurrentRow.Cells("P02aNro").Value)
+            wP02a.EliminaReg()
+            ArmaDT()
+        End If
+    End Sub
+    '=====================================================================
     Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click
         Me.Close()
     End Sub

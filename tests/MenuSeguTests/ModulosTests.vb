@@ -89,6 +89,14 @@ Public Class ModulosTests
                                          f.TxtbNro.Text = "2" : f.TxtbNam.Text = "OTRA" : f.TxtbVal.Text = "SN"
                                          Hacer(f, Sub()
                                                       f.BtnAdd.PerformClick()
+                                                      f.TxtbVal.Text = "S,N" : f.BtnAdd.PerformClick()
+                                                      Dialogos.Respuesta = DialogResult.No
+                                                      Clic(f.DgPar02b, "BtnEli", Fila(f.DgPar02b, "P02aNro", "2"))
+                                                      Assert.Equal(2, f.DgPar02b.RowCount)
+                                                      Dialogos.Respuesta = DialogResult.Yes
+                                                      Clic(f.DgPar02b, "BtnEli", Fila(f.DgPar02b, "P02aNro", "2"))
+                                                      Assert.Equal({-1, 0}, {Fila(f.DgPar02b, "P02aNro", "2"), Fila(f.DgPar02b, "P02aNro", "1")})
+                                                      Assert.Equal("1", CStr(BaseDatos.Valor("SELECT GROUP_CONCAT(P02aNro) FROM Par02A WHERE P02aSYS = 'TMC' AND P02aNro > 0")))
                                                       f.Close()
                                                   End Sub)
                                      End Sub)
@@ -102,8 +110,12 @@ Public Class ModulosTests
                                                       f.Close()
                                                   End Sub)
                                      End Sub)
-        Dim Sis As New Pa0201a
-        Sis.SeguPa0101a() : Sis.Dispose()
+        Al(Of Pa0101a)(Sub(f) Hacer(f, Sub()
+                                           f.BtnAnt.PerformClick()
+                                           f.Close()
+                                       End Sub))
+        Dim Inf As New Pa0101a
+        Inf.SeguPa0101a() : Inf.Dispose()
         Assert.True(Dialogos.Dijo("No se detecto ni una coma"))
         Assert.Equal(0L, CLng(BaseDatos.Valor("SELECT COUNT(*) FROM Par02A WHERE P02aSYS = 'TMC'")))
         Assert.Equal(5L, CLng(BaseDatos.Valor("SELECT COUNT(*) FROM Par02A WHERE P02aSYS IN ('CLI', 'CON', 'FAC', 'SEG', 'SQL')")))

@@ -65,12 +65,15 @@ Public Class LanmedexConex
     ''' <summary>
     ''' The programs join texts with "+" as SQL Server does; MySQL adds them as numbers, so on
     ''' engine 2 a "+" chain holding a quoted text or a text function becomes Concat(...), as
-    ''' JalmeTo turns "+" into "||" for IBM i; SQL Server's Update ... From goes as UpdateFrom says.
+    ''' JalmeTo turns "+" into "||" for IBM i; SQL Server's Update ... From goes as UpdateFrom says;
+    ''' a number run into a keyword ("C07Cod=1Order By"), two tokens for SQL Server, gets a space.
     ''' </summary>
     Private Shared Function Dialecto(pSql As String) As String
         If parCualMotor.Trim <> "2" Then Return pSql
         pSql = UpdateFrom(pSql)
         Dim Txt As String = "'(?:[^']|'')*'"
+        pSql = Regex.Replace(pSql, Txt & "|\b\d+(?=(?:Order|Group|And|Or|Having|Union|Limit)\b)",
+            Function(m) If(m.Value.StartsWith("'"), m.Value, m.Value & " "), RegexOptions.IgnoreCase)
         Dim Op As String = "(?:" & Txt & "|[\w.]+(?:\((?:[^()']|" & Txt & ")*\))?)"
         Dim DeTexto As String = "(?:^|\+\s*)(?:'|(?:[LR]?Trim|Left|Right|Substring|Upper|Lower|Replace)\()"
         ' A quoted text alone is matched too, so the search never starts inside one.

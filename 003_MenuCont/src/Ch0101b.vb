@@ -175,6 +175,7 @@ Public Class Ch0101b
         If Not HayError Then ValidaCdC()
         ' The leading digit of the item is the budget level (0, 3, 4, 5 or 6), not its index.
         If Not HayError Then TxtC01NPP.Text = BoxNPP.SelectedItem.Substring(0, 1)
+        If Not HayError Then wCon01c.C01Npp = CInt(TxtC01NPP.Text)
         If Not HayError Then ValidaMNY()
 
         Mostrar_Error()

@@ -97,4 +97,13 @@ Public Class DialectoTests
         Assert.Equal("SIETE", BaseDatos.Valor("SELECT Nom FROM PruConex WHERE Cod = 7"))
         Assert.Equal("OTRO", BaseDatos.Valor("SELECT Nom FROM PruConMas WHERE Cod = 7"))
     End Sub
+
+    <Fact>
+    Public Sub Numero_Pegado_A_Una_Palabra_Clave_Se_Separa()
+        ' SQL Server reads "8Group" as two tokens (clCon07 sends "C07Cod=1Order By"); a quoted text stays.
+        Dialogos.Iniciar()
+        Dim Conex = BaseDatos.Conectar("SEG")
+        Dim Dt = Conex.LeerLibre("Select '8Order' as a, Count(*) as b From (Select 8 as Cod) x Where Cod=8Group By a Having Count(*)=1Order By a")
+        Assert.Equal("8Order 1", String.Join(" ", Dt.Rows.Cast(Of DataRow).Select(Function(r) r("a") & " " & r("b"))))
+    End Sub
 End Class

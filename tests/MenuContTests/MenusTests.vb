@@ -49,12 +49,12 @@ Public Class MenusTests
                                       f.Close()
                                   End Sub)
         Conta.AlAbrir(Of Ch0101b)(Sub(f)
-                                      f.TxtC01NOM.Text = "CIA CAMBIADA" : f.BoxUso.SelectedIndex = 2
+                                      f.TxtC01NOM.Text = "CIA CAMBIADA" : f.BoxUso.SelectedIndex = 2 : f.BoxNPP.SelectedIndex = 2
                                       f.BtnModificar.PerformClick()
                                       f.Close()
                                   End Sub)
         Menu(Of MBtnParametros)("BtnCH0101")
-        Assert.Equal("CIA CAMBIADA NUEVA CIA S.A. J-98 1 2026 3 2", Conta.Fila("SELECT C01Nom, C01NomL, C01RifC, C01Cta, C01Ejr, C01Pdo, C01Uso FROM Con01Cia WHERE C01Cia = 98"))
+        Assert.Equal("CIA CAMBIADA NUEVA CIA S.A. J-98 1 2026 3 2 4", Conta.Fila("SELECT C01Nom, C01NomL, C01RifC, C01Cta, C01Ejr, C01Pdo, C01Uso, C01NPP FROM Con01Cia WHERE C01Cia = 98"))
         ' The session stays on its company, with the dates of its period
         Assert.Equal("97 2026-12-01", SaguComun.ConDTMem.wCon01c.C01Cia & " " & SaguComun.ConDTMem.wCon01c.C01FehD)
     End Sub

@@ -141,6 +141,29 @@ Public Class ParametrosTests
     End Sub
 
     <Fact>
+    Public Sub Concepto_Se_Busca_Por_Codigo_Mostrando_Todos()
+        Conta.Comprobante("CONCEPTO BUSCADO", "1.1.01.01", "D", "5", "410", "H", "5")
+        Dim Cod = BaseDatos.Valor("SELECT C14Cod FROM Con14Cpb WHERE C14Cia = @p0", Conta.Cia)
+        Dim Visto As String = ""
+        Conta.AlAbrir(Of MBtnParametros)(Sub(f)
+                                             f.BtnCH0701.PerformClick()
+                                             f.Close()
+                                         End Sub)
+        Conta.AlAbrir(Of Ch0701c)(Sub(f)
+                                      ' "Mostrar Todos" is the screen's default
+                                      f.TxtCod.Text = CStr(Cod)
+                                      f.BtnBuscar.PerformClick()
+                                      Visto = f.LblCanReg.Text & String.Concat(f.DGCon07a.Rows.Cast(Of DataGridViewRow).Select(Function(r) " " & CStr(r.Cells("C07Nom").Value) & " " & r.Cells("C07CanTot").Value))
+                                      f.Close()
+                                  End Sub)
+        Dim m As New MBtnParametros
+        m.ContBtnParametros()
+        m.Dispose()
+        ' Its uses: the voucher and its posting, a header and two lines each
+        Assert.Equal("Registros: 1 CONCEPTO BUSCADO 6", Visto)
+    End Sub
+
+    <Fact>
     Public Sub Tipos_De_Comprobante_Agrega_Un_Tipo_Desde_La_Lista()
         Dim Visto As String = ""
         Conta.AlAbrir(Of Ch0801m)(Sub(f)

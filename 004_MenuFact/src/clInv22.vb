@@ -268,7 +268,7 @@ Public Class clInv22
 
     End Sub
 
-    Public Sub Mod_Exi_41_New(ByRef pw42 As clInv42)
+    Public Sub Mod_Exi_41_New(ByRef pw42 As clInv42, ByVal pRecibe As Boolean)
         Dim value As Integer = pw42.I42IdeR
 
         If value < 1 Then Exit Sub
@@ -293,19 +293,20 @@ Public Class clInv22
                 I22Prv = ww42.I42Prv
                 I22Age = ww42.I42Age
                 I22Fab = ww42.I21Fab
-                I22Ex1 = 0
+                I22Ex1 = IIf(pRecibe, 0, ww42.I42Can)
                 I22Ex2 = 0
                 I22Ex3 = 0
                 I22Ex7 = 0
                 I22Ex9 = 0
                 GrabaReg()
-                ' The new row takes the quantity in the Ixx bucket, from where a transfer's
-                ' confirmation (Confirma_Mercancia_Recibida) moves it to Iex.
-                Actualizar_Existencia(ww42.I42Cia, ww42.I42Tip, ww42.I42Cod, ww42.I42Prv, ww42.I42Age, ww42.I42Can, 0, ww42.I05Ixx)
+                ' Any other new row holds the quantity in I22EX1. A transfer's receiving line puts
+                ' it in the Ixx bucket alone, from where the confirmation
+                ' (Confirma_Mercancia_Recibida) moves it to Iex once.
+                If pRecibe Then Actualizar_Existencia(ww42.I42Cia, ww42.I42Tip, ww42.I42Cod, ww42.I42Prv, ww42.I42Age, ww42.I42Can, 0, ww42.I05Ixx)
             Else
                 ' Passing " " instead of the default "D" moves the quantity from Ixx into Iex,
-                ' or adds it to Ixx when Iex is 0.
-                Actualizar_Existencia(ww42.I42Cia, ww42.I42Tip, ww42.I42Cod, ww42.I42Prv, ww42.I42Age, ww42.I42Can, ww42.I05Iex, ww42.I05Ixx, " ")
+                ' or adds it to Ixx when Iex is 0, which a transfer's receiving line passes.
+                Actualizar_Existencia(ww42.I42Cia, ww42.I42Tip, ww42.I42Cod, ww42.I42Prv, ww42.I42Age, ww42.I42Can, IIf(pRecibe, 0, ww42.I05Iex), ww42.I05Ixx, " ")
             End If
 
             ' A zero cost is taken from the product cost. For example, I21Cop 12.50 and I42Can

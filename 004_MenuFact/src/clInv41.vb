@@ -613,8 +613,9 @@ Public Class clInv41
         '--------------------------------------------------
 
         ww22e = New clInv22
-        ' Uses ww42m as the caller left it; Lee_Reg41 does not load it.
-        ww22e.Mod_Exi_41_New(ww42m)
+        ' Uses ww42m as the caller left it; Lee_Reg41 does not load it. A "+" header of a
+        ' transfer (I41Rel 99161, written by clInv45h) is the receiving side.
+        ww22e.Mod_Exi_41_New(ww42m, I41Rel = 99161 And I41IsgT = "+")
 
         '--------------------------------------------------
         'Lee Datos de Inv41 para Actualizar

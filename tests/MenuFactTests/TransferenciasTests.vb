@@ -65,8 +65,12 @@ Public Class TransferenciasTests
         Assert.Equal(1, Agencia)
     End Sub
 
-    <Fact>
-    Public Sub Solicitud_Enviada_Y_Recibida_Pasa_Las_Unidades_Una_Vez_A_La_Agencia_Que_Pide()
+    <Theory>
+    <InlineData(False, "1 0 5 | 97 15 5", "1 5 0 | 97 15 5")>
+    <InlineData(True, "1 7 6 | 97 15 5", "1 12 1 | 97 15 5")>
+    Public Sub Solicitud_Enviada_Y_Recibida_Pasa_Las_Unidades_Una_Vez_A_La_Agencia_Que_Pide_Tenga_O_No_Su_Existencia(ConFila As Boolean, TrasEnvio As String, TrasRecibo As String)
+        ' Agency 1, the one asking, with a stock row of its own (7 available, 1 in transit): no screen makes it.
+        If ConFila Then BaseDatos.Sql("INSERT INTO INV22EXI (I22CIA, I22AGE, I22TIP, I22COD, I22PRV, I22FAB, I22EX1, I22EX2) VALUES (1, 1, 1, @p0, 1, @p1, 7, 1)", Cod, Fab)
         BaseDatos.Sql("INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05ISG, I05TRX, I05IEX, I05IXX) VALUES (161, 'ENVIO', 'N', 9, '-', 162, 1, 2), (162, 'RECIBO', 'N', 9, '+', 161, 1, 2)")
         SaguFact.FacDTMem.CargarInv05(0)
         Dim Ide0 = CInt(BaseDatos.Valor("SELECT I00IDE5 FROM INV00"))
@@ -115,9 +119,9 @@ Public Class TransferenciasTests
         m.Close() : m.Dispose()
         Assert.Equal("Solicitudes Pendientes: 1 Documentos", Pendientes)
         Assert.True(Dialogos.Dijo("Ya puede imprimir la Guia de Carga "), String.Join(" | ", Dialogos.Mensajes))
-        Assert.Equal("1 0 5 | 97 15 5", Enviado)
+        Assert.Equal(TrasEnvio, Enviado)
         Assert.Equal("D C", String.Join(" ", BaseDatos.Leer("SELECT I45STA, I45STY FROM INV45PED WHERE I45AGE = @p0 AND I45DOC = @p1", Ag2, Ide0 + 1).Rows(0).ItemArray))
-        Assert.Equal("1 5 0 | 97 15 5", Exi())
+        Assert.Equal(TrasRecibo, Exi())
     End Sub
 
     Private Function Exi() As String

@@ -128,14 +128,15 @@ Public Class In3301a
             ConsultaCC0106a()
         End If
 
-        ' LeeMaster reads by G10Cod; the last look-up's filter is cleared first.
+        ' LeeMaster reads by G10Cod; the last look-up's filter is cleared first. With no code (none
+        ' typed, none picked) nothing is read: ArmaComun's filter would hold no code.
         wg11a.G10Cod = wg11a.G11Cod
         wg11a.strFiltro = ""
-        wg11a.LeeMaster()
+        If wg11a.G11Cod > 0 Then wg11a.LeeMaster()
         If wg11a.HayError Then
             HayError = True
         Else
-            If Not wg11a.Existe Then
+            If wg11a.G11Cod < 1 OrElse Not wg11a.Existe Then
                 TxtError = "NO existe un CLIENTE con el codigo señalado. " +
                     "Para INCORPORAR haga click en el menu 'INCOPORAR CLIENTE'"
                 HayError = True

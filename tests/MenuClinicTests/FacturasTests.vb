@@ -60,6 +60,22 @@ Public Class FacturasTests
     End Sub
 
     <Fact>
+    Public Sub Factura_Nueva_Sin_Cliente_Dice_Que_No_Existe_Y_No_Abre_La_Factura()
+        Dialogos.AlAbrir(Of In3301b)(Sub(f)
+                                         Mensajes.Add("In3301b: " & f.TxtIde.Text) : f.Close()
+                                     End Sub)
+        ' Code and name left empty
+        Dialogos.AlAbrir(Of In3301a)(Sub(f)
+                                         f.BtnFactura.PerformClick() : Mensajes.Add("In3301a: " & f.TxtMsg.Text) : f.Close()
+                                     End Sub)
+        Using f As New In3301a
+            f.PrgIn3301a()
+        End Using
+        Assert.True(Dialogos.Dijo("In3301a: NO existe un CLIENTE con el codigo"), String.Join(vbLf, Mensajes))
+        Assert.False(Dialogos.Dijo("In3301b"), String.Join(vbLf, Mensajes))
+    End Sub
+
+    <Fact>
     Public Sub Factura_De_Productos_Graba_Las_Lineas_Y_Los_Totales()
         ClienteNuevo("Luis")
         Call New Ge1001().PrgCG1001()

@@ -67,17 +67,22 @@ Public Class ProductosTests
         Facturacion.Celda(f.DgInv45a, f.DgInv45a.Columns(pBoton).Index, r.Index)
     End Sub
 
+    ''' <summary>A new order of 4 units of the product for the special customer, with transaction pTrn, then Separar.</summary>
+    Private Sub Separar(f As In4501c1, pTrn As String)
+        f.TxtClt.Text = Clt.ToString : f.TxtAg2.Text = Ag2.ToString
+        f.ComboTrn.SelectedIndex = f.ComboTrn.Items.IndexOf(pTrn)
+        f.BtnNueva.PerformClick()
+        f.TxtTip.Text = "1" : f.TxtFab.Text = Fab : f.TxtCan.Text = "4"
+        f.BtnAgregar.PerformClick()
+        Orden(f, "BtnSep")
+    End Sub
+
     <Fact>
     Public Sub Separar_Para_Cliente_Especial_Pasa_La_Existencia_A_Su_Agencia_Y_Devolver_La_Regresa()
         Dim Separado As String = "", Devuelto As String = "", Vista As Form = Nothing
         Dialogos.AlAbrir(Of In4501c1)(Sub(f)
                                           Try
-                                          f.TxtClt.Text = Clt.ToString : f.TxtAg2.Text = Ag2.ToString
-                                          f.ComboTrn.SelectedIndex = f.ComboTrn.Items.IndexOf("145-SEPARA CLIENTE ESPECIAL")
-                                          f.BtnNueva.PerformClick()
-                                          f.TxtTip.Text = "1" : f.TxtFab.Text = Fab : f.TxtCan.Text = "4"
-                                          f.BtnAgregar.PerformClick()
-                                          Orden(f, "BtnSep")
+                                          Separar(f, "145-SEPARA CLIENTE ESPECIAL")
                                           Separado = Exi()
                                           f.ComboSt1.SelectedIndex = 2 : f.BtnRef.PerformClick()
                                           Orden(f, "BtnDev")
@@ -105,12 +110,7 @@ Public Class ProductosTests
         Dialogos.AlAbrir(Of In4501c1)(Sub(f)
                                           Try
                                               Ofrece = String.Join(",", f.ComboTrn.Items.Cast(Of String).Select(Function(x) x.Split("-"c)(0)).Where(Function(x) x Like "14[5-8]"))
-                                              f.TxtClt.Text = Clt.ToString : f.TxtAg2.Text = Ag2.ToString
-                                              f.ComboTrn.SelectedIndex = f.ComboTrn.Items.IndexOf("148-SEPARA CONTRAPARTIDA FALTANTE")
-                                              f.BtnNueva.PerformClick()
-                                              f.TxtTip.Text = "1" : f.TxtFab.Text = Fab : f.TxtCan.Text = "4"
-                                              f.BtnAgregar.PerformClick()
-                                              Orden(f, "BtnSep")
+                                              Separar(f, "148-SEPARA CONTRAPARTIDA FALTANTE")
                                           Finally
                                               f.Close() : Vista = f
                                           End Try

@@ -109,7 +109,7 @@ Public Class ClSag03
     ' S3File, S3Libr, S3Text
     Public Sub GrabaReg()
         S3Date = wDatF
-        strTabla = Lanmedex_SQL.Conex.parUtil.Trim + ".SAG03"
+        strTabla = tSag03.Trim
         strCampos = "(S3File, S3Libr, S3Text, S3Date)"
         strValores = "('" & Comillas(S3File) & "'; '" & Comillas(S3Libr) & "'; '" & Comillas(S3Text) & "'; '" & S3Date & "')"
         ' Commas in the values become periods first, so after the ";" to "," swap the only commas
@@ -119,7 +119,7 @@ Public Class ClSag03
     End Sub
     Public Sub ModificaReg()
         S3Date = wDatF
-        strTabla = Lanmedex_SQL.Conex.parUtil.Trim + ".SAG03"
+        strTabla = tSag03.Trim
         ' An empty S3File leaves only the library condition, so every entry of that library
         ' matches.
         strFiltro = "S3Libr = '" & Comillas(S3Libr) & "' "
@@ -134,19 +134,31 @@ Public Class ClSag03
 
 
     Public Sub EliminaReg()
-        strTabla = Lanmedex_SQL.Conex.parUtil.Trim + ".SAG03"
+        strTabla = tSag03.Trim
         strFiltro = "S3Libr = '" & Comillas(S3Libr) & "' "
         If S3File.Length > 0 Then
             strFiltro &= "And S3File = '" & Comillas(S3File) & "' "
+        End If
+        Dim wBorra As DataTable = Nothing
+        If S3File.Length = 0 Then
+            wBorra = Lanmedex_SQL.Conex.LeerDatos(tSag03, "Trim(S3File) as S3File", strFiltro, "")
         End If
         IOerror = Lanmedex_SQL.Conex.DeltDatos(strTabla, strFiltro)
         ' Sag04 rows are removed only when the Sag03 delete reports no error. Their filter has no
         ' library condition.
         If Not IOerror Then
             Existe = False
-            strTabla = Lanmedex_SQL.Conex.parUtil.Trim + ".SAG04"
-            strFiltro = "S4File = '" & Comillas(S3File) & "'"
-            IOerror = Lanmedex_SQL.Conex.DeltDatos(strTabla, strFiltro)
+            strTabla = tSag04.Trim
+            If wBorra Is Nothing Then
+                strFiltro = "S4File = '" & Comillas(S3File) & "'"
+                IOerror = Lanmedex_SQL.Conex.DeltDatos(strTabla, strFiltro)
+            Else
+                For Each wr As DataRow In wBorra.Rows
+                    strFiltro = "S4File = '" & Comillas(CStr(wr!S3File)) & "'"
+                    IOerror = Lanmedex_SQL.Conex.DeltDatos(strTabla, strFiltro)
+                    If IOerror Then Exit For
+                Next
+            End If
         End If
     End Sub
 

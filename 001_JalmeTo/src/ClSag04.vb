@@ -171,7 +171,7 @@ Public Class ClSag04
 
         strValores = "S4PDec = '" & Txt_Sql(S4PDec) & "'; " &
                      "S4Text = '" & Txt_Sql(S4Text) & "'; " &
-                     "S4Titu = '" & Txt_Sql(S4Titu) & "'; "
+                     "S4Titu = '" & Txt_Sql(S4Titu) & "' "
 
         strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")

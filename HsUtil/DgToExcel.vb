@@ -10,7 +10,7 @@ Public Class DgToExcel
     Public Shared Sub HojaDeExcel(ByVal pSistema As String, ByVal pDgv1 As DataGridView, ByVal pExName As String)
         Dim appl As Excel.Application
         Dim libro As Excel.Workbook
-        Dim hoja As Excel.Worksheet = New Excel.Worksheet
+        Dim hoja As Excel.Worksheet
         Dim optionalValue As Object = Reflection.Missing.Value
         Dim varRowsDg As Integer = 0
         Dim varColsDg As Integer = 0
@@ -83,6 +83,8 @@ Public Class DgToExcel
             MsgBox("Ubique su Hoja de Excel en:  " & miStr2)
 
         Catch
+            libro.Close(False)
+            appl.Quit()
 
             MsgBox("No se ha creado su HOJA de Excel", vbInformation)
         End Try

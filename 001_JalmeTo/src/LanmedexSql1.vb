@@ -208,6 +208,11 @@ Public Class LanmedexSql1
 
             DttLeer = DtsSqlLanmedex.Tables(0)
 
+            ' si es i5, todas las ñ pasan a ser ¥
+            For Each col In DttLeer.Columns
+                col.ColumnName = Replace(col.ColumnName, "¥", "Ñ")
+            Next
+
             ' Llenar el Grid
             Mostrar_Datos()
 
@@ -218,10 +223,6 @@ Public Class LanmedexSql1
         Finally
             If Conexion IsNot Nothing Then Conexion.Close() : Conexion.Dispose()
         End Try
-        ' si es i5, todas las ñ pasan a ser ¥
-        For Each col In DttLeer.Columns
-            col.ColumnName = Replace(col.ColumnName, "¥", "Ñ")
-        Next
 
     End Sub
 
@@ -419,9 +420,11 @@ Public Class LanmedexSql1
             MyArchivo = TxtDirectorio.Text.Trim & Path.DirectorySeparatorChar & TxtNombre.Text.Trim
             ' Validando que tome la extension TXT
             If MyArchivo.Length > 5 Then
-                If MyArchivo.Substring(MyArchivo.Length - 4, 4) <> ".txt" Then
-                    MyArchivo &= ".txt"
+                ' A typed .TXT in any case becomes .txt, the name the open dialog's filter lists.
+                If MyArchivo.Substring(MyArchivo.Length - 4, 4).ToLower = ".txt" Then
+                    MyArchivo = MyArchivo.Remove(MyArchivo.Length - 4)
                 End If
+                MyArchivo &= ".txt"
             End If
 
             ' Si ya existe y hay que destruir el contenido 

@@ -84,6 +84,14 @@ Public Class Sa0406
 
 
     Private Sub BtnEnter_Click(sender As Object, e As EventArgs) Handles BtnEnter.Click
+        Dim wFile As String = " From " + TxtS3Libr.Text.ToUpper() + "." + TxtS4File.Text.ToUpper() + " a Where Order By"
+        ' A typed table starts a new statement; Enter on the same table keeps the chosen columns.
+        If wFile <> TxtFile Then
+            TxtFile = wFile
+            TxtColu = ""
+            TxtSepa = "a."
+            Arma_Sel()
+        End If
         Valida_Todo()
     End Sub
 

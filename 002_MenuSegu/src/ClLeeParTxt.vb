@@ -74,7 +74,11 @@ Public Class ClLeeParTxt
         MatrizRetorno = Split(myUbicac, IO.Path.DirectorySeparatorChar)
         ParametroUbicado = False
         Dim I as integer = MatrizRetorno.Length - 1
-        If I < 2 Then Return
+        If I < 2 Then
+            TxtError = "Directorio de Parametros NO existe. Debe Crear Directorio: " & StrDirPar2
+            HayError = True
+            Return
+        End If
 
         While I > 1
             Dim wTxt as string = MatrizRetorno(I)

@@ -122,6 +122,7 @@ Public Class Pa0101a
     If wp01a.Existe Then
       TxtError = "El Registro Sistema: " + wp01a.P01aSYS + ", Motor: " + wp01a.P01QMotor + " Ya Existe"
       HayError = True
+      Mostrar_Error()
       Exit Sub
     End If
 

@@ -182,13 +182,13 @@ Public Class Pa0101b
         TxtP01QMotorN.Text = "Error"
         ' Only codes 1, 2 and 3 are accepted. Any other value, including an empty one, sets the
         ' error and returns focus to the engine code box.
-        If wp01a.P01QMotor = "1" Then
+        If TxtP01QMotor.Text = "1" Then
             TxtP01QMotorN.Text = "SQL"
         Else
-            If wp01a.P01QMotor = "2" Then
+            If TxtP01QMotor.Text = "2" Then
                 TxtP01QMotorN.Text = "My Sql"
             Else
-                If wp01a.P01QMotor = "3" Then
+                If TxtP01QMotor.Text = "3" Then
                     TxtP01QMotorN.Text = "IBM"
                 Else
                     TxtError = "Motor: 1-Sql Server, 2-My Sql, 3-IBM ISeries"

@@ -96,7 +96,7 @@ Public Class Pa0106a
     '_________________________________________________________________________________
     Private Sub DgPar01a_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgPar01a.CellClick
 
-        If DgPar01a.RowCount < 1 Then Exit Sub
+        If DgPar01a.RowCount < 1 OrElse e.RowIndex < 0 Then Exit Sub
         Dim colIdx = e.ColumnIndex
         If colIdx > 0 Then
             Dim ColName As String = DgPar01a.Columns(colIdx).Name.Trim.ToUpper

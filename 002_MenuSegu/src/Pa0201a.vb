@@ -141,7 +141,7 @@ Public Class Pa0201a
         If DgPar02a.RowCount > 0 Then
             Dim Wcol As Integer = e.ColumnIndex
             ' Column 0 holds the abbreviation and has no action, so clicks there are ignored.
-            If Wcol > 0 Then
+            If Wcol > 0 AndAlso e.RowIndex >= 0 Then
                 WrkSys = DgPar02a.CurrentRow.Cells("P02aSys").Value.ToString
                 WrkNam = DgPar02a.CurrentRow.Cells("P02aNam").Value.ToString
                 ' Column names are compared upper-cased, so each Case label must be written in

@@ -79,7 +79,9 @@ Public Class Pa0201b
         wP02a.P02aNro = 0
         If TxtbNro.Text.Length > 0 Then
             ' TxtbNro takes at most three characters, so the number is at most 999.
-            wP02a.P02aNro = CInt(TxtbNro.Text)
+            Dim wNro As Integer = 0
+            Integer.TryParse(TxtbNro.Text, wNro)
+            wP02a.P02aNro = wNro
         End If
 
         If wP02a.P02aNro = 0 Then
@@ -105,7 +107,7 @@ Public Class Pa0201b
     Private Sub ValidaVal()
         '-asigna valor por si vio error
         wP02a.P02aVal = TxtbVal.Text.Trim.ToUpper
-        If wP02a.P02aVal.Length < 1 Then
+        If wP02a.P02aVal.Length > 0 Then
             wP02a.P02aVal = wP02a.P02aVal.Replace(" ", "")
         End If
         If wP02a.P02aVal.Length > 2 Then

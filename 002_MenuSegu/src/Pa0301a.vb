@@ -49,7 +49,7 @@ Public Class Pa0301a
     Private Sub Ubicar_Usuarios_Por_Sistema()
         ww03 = New clPar03a
         ww03.P03aSYS = wSys.Trim
-        ww03.P03aUser = wUsr.Trim
+        ww03.P03aUser = If(wUsr, "").Trim
         ww03.Lee_Par03a()
         Mostrar_Tabla()
     End Sub

@@ -50,6 +50,22 @@ Public Class UsuariosTests
     End Sub
 
     <Fact>
+    Public Sub Sin_Su_Sistema_En_La_Lista_Elige_Otro_Y_Ve_Sus_Usuarios()
+        ' TSU has no system row, so the screen opens with none chosen and asks for one.
+        Sesion.Entrar("TSU", "TUANA")
+        Dim Filas As Integer = -1
+        Al(Of Pa0301a)(Sub(f) Hacer(f, Sub()
+                                           Elegir_Sistema(f, "SEG")
+                                           Filas = Fila(f.DGPar03a, "P03aUser", "ADMIN")
+                                           f.Close()
+                                       End Sub))
+        Dim Mant As New Pa0301a
+        Mant.SeguPa0301a() : Mant.Dispose()
+        Assert.True(Dialogos.Dijo("Seleccione el SISTEMA a utilizar"))
+        Assert.True(Filas >= 0)
+    End Sub
+
+    <Fact>
     Public Sub Agrega_Modifica_Y_Elimina_Usuario()
         Al(Of Pa0301b)(Sub(f)
                                          f.TxtAClave.Text = "clave9" : f.TxtANombre.Text = "luis gomez" : f.TxtAUbica.Text = "caja"

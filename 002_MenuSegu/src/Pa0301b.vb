@@ -276,7 +276,9 @@ Public Class Pa0301b
     Private Sub ValDias()
 
         If TxtADias.Text = "" Then TxtADias.Text = "0"
-        w03a.P03aDias = TxtADias.Text
+        Dim nDias As Integer = 0
+        Integer.TryParse(TxtADias.Text, nDias)
+        w03a.P03aDias = nDias
 
         If w03a.P03aDias < 2 Then
             TxtError = "La Cantidad de DIAS debe ser mayor o Igual a 2 (dos)"
@@ -329,7 +331,7 @@ Public Class Pa0301b
             w03a.UpdateRegTodo()
             Cursor = Cursors.Default
 
-            If HayError = True Then
+            If w03a.IOerror = True Then
                 TxtError = " No se pudo MODIFICAR su Registro en la Tabla" + strTabla + " (Avise a Sistemas)"
                 MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
@@ -376,7 +378,7 @@ Public Class Pa0301b
             w03a.EliminaReg()
             Cursor = Cursors.Default
 
-            If HayError = True Then
+            If w03a.IOerror = True Then
                 TxtError = " No se pudo ELIMINAR su Registro de la tabla: " + strTabla
                 MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
@@ -423,6 +425,7 @@ Public Class Pa0301b
         Select Case e.KeyCode
 
             Case Keys.F12
+                If SegSagu.Wp03a.P03aNIV > 0 Then Exit Sub
                 If NoseVE = True Then
                     NoseVE = False
                     TxtAClave.PasswordChar = ""

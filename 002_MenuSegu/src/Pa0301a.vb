@@ -3,7 +3,7 @@ Public Class Pa0301a
     Dim ww02 As clPar02a = Nothing
     Dim ww03 As clPar03a = Nothing
     Dim TxtError As String = Nothing
-    Dim PrgTitulo As String = Me.Name + " - Usuarios. Mantenimiento"
+    Dim PrgTitulo As String
     Dim HayError As Boolean = False
     Dim ModSyst As Boolean = False
     Dim FechaHoy As DateTime = DateTime.Now
@@ -12,6 +12,7 @@ Public Class Pa0301a
     Dim wNam As String = Nothing
     Dim wUsr As String = Nothing
     Sub SeguPa0301a()
+        PrgTitulo = Name + " - Usuarios. Mantenimiento"
         Text = Text + ",  Operador: " + SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " + SegSagu.Wp03a.P03aNiv.ToString
         Arma_Sistemas()
         ' Set only after the combo box is bound, so the selection changes made while loading do

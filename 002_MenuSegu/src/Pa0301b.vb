@@ -14,7 +14,7 @@ Public Class Pa0301b
     Dim SavaDias As Integer
 
     Dim TxtError As String
-    Dim PrgTitulo As String = Me.Name & "- Usuarios. Mantenimiento"
+    Dim PrgTitulo As String
     Dim HayError As Boolean
     Public Solo_Ver As Boolean = False
 
@@ -28,6 +28,7 @@ Public Class Pa0301b
     Public Sub SeguPa0301b(ByRef pw03a As clPar03a)
 
         w03a = pw03a
+        PrgTitulo = Name & "- Usuarios. Mantenimiento"
 
         Text = Text + ",  Operador: " + SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " + SegSagu.Wp03a.P03aNIV.ToString
 

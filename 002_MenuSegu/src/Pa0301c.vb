@@ -7,7 +7,7 @@ Public Class Pa0301c
     Private w03b  As clPar03b             '  Clase Respuestas Usuarios
 
     Private TxtError As String                   '  Mensaje de Error
-    Private PrgTitulo As String = Me.Name & " - Usuarios. Preguntas"
+    Private PrgTitulo As String
     Private HayError As Boolean             '  Marca Que Hay Error
     Private AreaRetorno As String
     Private MatrizV() As String
@@ -25,6 +25,7 @@ Public Class Pa0301c
         w03a = pw03a
         w03b = pw03b
 
+        PrgTitulo = Me.Name & " - Usuarios. Preguntas"
         Text = Name & ",  Operador: " & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.Wp03a.P03aNIV.ToString
 
         TxtASys.Text = w03a.P03aSYS

@@ -199,11 +199,13 @@ Public Class Pa0301d
         End If
         Cursor = Cursors.WaitCursor
         AgregaReg()
+        HayError = wwp03c.IOerror
         ' The table is reloaded so the grid and HayCiaCero reflect the row just written.
         ArmaDT()
         Cursor = Cursors.Default
         If HayError Then
             TxtError = " No se pudo incorporar su Registro en la Tabla" & strTabla & " (Avise a Sistemas)"
+            MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             TxtCia.Text = ""
             TxtSuc.Text = ""
@@ -234,10 +236,12 @@ Public Class Pa0301d
         wwp03c.P03cCaj = DGPar03c.CurrentRow.Cells("P03cCaj").Value.ToString
         wwp03c.P03cCod = DGPar03c.CurrentRow.Cells("P03cCod").Value
         wwp03c.EliminaReg()
+        HayError = wwp03c.IOerror
         ArmaDT()
         Cursor = Cursors.Default
         If HayError Then
             TxtError = " No se pudo ELIMINAR su Registro de la tabla: " & strTabla
+            MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             TxtCia.Focus()
         End If

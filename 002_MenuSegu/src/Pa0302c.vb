@@ -28,6 +28,7 @@ Public Class Pa0302c
             CambioOk = True
             Me.Close()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ibmSys.Disconnect(cwbx.cwbcoServiceEnum.cwbcoServiceAll)
         End Try

@@ -41,9 +41,9 @@ Public Class Pa0406a
 
     Private Sub DGPar04a_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGPar04a.CellClick
         If DGPar04a.RowCount <= 0 Then Exit Sub
-        If DGPar04a.CurrentRow.Index < 0 Then Exit Sub
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         ' The match is on DataPropertyName, so renaming "BtnDel" there disables deletion.
-        If DGPar04a.Columns(DGPar04a.CurrentCell.ColumnIndex).DataPropertyName = "BtnDel" Then
+        If DGPar04a.Columns(e.ColumnIndex).DataPropertyName = "BtnDel" Then
             TxtError = "Are you sure ?"
             wResp = MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
             If wResp = Windows.Forms.DialogResult.No Then

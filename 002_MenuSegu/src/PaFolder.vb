@@ -16,9 +16,8 @@ Public Class PaFolder
         RutaArchivo = pRuta
         OpenFileDialog1.InitialDirectory = RutaArchivo
         OpenFileDialog1.Filter = "All the Files (*.*)|*.*"
-        OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName <> "" Then
-            ' RutaArchivo starts as the given folder and is replaced only by a non-empty FileName.
+        If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso OpenFileDialog1.FileName <> "" Then
+            ' RutaArchivo starts as the given folder and is replaced only by a confirmed, non-empty FileName.
             RutaArchivo = OpenFileDialog1.FileName
         End If
 

@@ -87,6 +87,33 @@ Public Class clPar01a
         Return Replace(pTexto, "'", "''")
     End Function
 
+    Private Function Separadores(pTexto As String) As String
+        ' Turns each ";" outside the quoted values into ",". Quotes inside a value are doubled, so
+        ' the in-quote state stays correct.
+        Dim wDentro As Boolean = False
+        Dim wSb As New System.Text.StringBuilder(pTexto.Length)
+        For Each c As Char In pTexto
+            If c = "'"c Then wDentro = Not wDentro
+            If c = ";"c And Not wDentro Then wSb.Append(","c) Else wSb.Append(c)
+        Next
+        Return wSb.ToString()
+    End Function
+
+    Private Function ComparaVersion(pA As String, pB As String) As Integer
+        ' Compares dotted versions part by part, as numbers when both parts are numeric.
+        Dim wA() As String = pA.Split("."c)
+        Dim wB() As String = pB.Split("."c)
+        For i As Integer = 0 To Math.Max(wA.Length, wB.Length) - 1
+            Dim sA As String = If(i < wA.Length, wA(i), "")
+            Dim sB As String = If(i < wB.Length, wB(i), "")
+            Dim nA, nB As Long
+            Dim wRes As Integer
+            If Long.TryParse(sA, nA) And Long.TryParse(sB, nB) Then wRes = nA.CompareTo(nB) Else wRes = String.CompareOrdinal(sA, sB)
+            If wRes <> 0 Then Return Math.Sign(wRes)
+        Next
+        Return 0
+    End Function
+
     Public Sub LeeReg_Uno(pSys As String, pMotor As String)
         strFiltro = ""
         strSys = pSys.Trim.ToUpper
@@ -311,12 +338,10 @@ Public Class clPar01a
            & "P01Break = " & CStr(P01Break) & "; " _
            & "P01FehMod = '" & Comillas(P01FehMod) & "'"
 
-        ' Fields are joined with ";" so that any comma inside a value can first become "." and
-        ' only then ";" becomes the separator. Swapping the order would turn the separators into
-        ' dots. For example, "P01aNam = 'A,B'; P01Break = 5" becomes "P01aNam = 'A.B', P01Break =
-        ' 5".
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Fields are joined with ";" and only the separators outside the quoted values become ",",
+        ' so commas and semicolons inside a value are kept. For example, "P01aNam = 'A,B';
+        ' P01Break = 5" becomes "P01aNam = 'A,B', P01Break = 5".
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 
@@ -409,10 +434,10 @@ Public Class clPar01a
         Dim wVers1 As String = pVers1.Trim
         Dim wVers2 As String = pVers2.Trim
 
-        ' Versions compare as text, character by character, not as numbers, so "1.10" is lower
-        ' than "1.9". A higher incoming version is written back to the stored record and stamped
-        ' with today's date.
-        If wVersion > P01Version Then
+        ' Versions compare part by part, as numbers where both parts are numeric, so "1.10" is
+        ' higher than "1.9". A higher incoming version is written back to the stored record and
+        ' stamped with today's date.
+        If ComparaVersion(wVersion, P01Version) > 0 Then
             P01Version = wVersion
             ' This is the time the object was built, not the time of this call.
             P01FehMod = String.Format("{0:yyyy-MM-dd}", wHoy)
@@ -423,13 +448,13 @@ Public Class clPar01a
             Exit Sub
         End If
 
-        If wVersion < P01Version Then
+        If ComparaVersion(wVersion, P01Version) < 0 Then
             TxtError = "La Version de su Sistema ha Cambiado." & vbNewLine & "Pida la Version: " & P01Version
             Exit Sub
         End If
 
         HayError = False
-        If wVersion = P01Version Then
+        If ComparaVersion(wVersion, P01Version) = 0 Then
             ' The two stamps are checked only when both are non-blank. Otherwise an equal version
             ' passes.
             If wVers1.Length > 0 And wVers2.Length > 0 Then

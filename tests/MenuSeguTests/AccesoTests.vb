@@ -74,6 +74,31 @@ Public Class AccesoTests
     End Sub
 
     <Fact>
+    Public Sub Version_1_10_Es_Mas_Nueva_Que_La_1_9_Y_Entra()
+        ' CON (a parameter file, no program of its own here) gets version 1.9 on its module screen.
+        Try
+            Al(Of Pa0101b)(Sub(f)
+                               f.TxtP01Version.Text = "1.9"
+                               f.BtnGrabar.PerformClick()
+                           End Sub)
+            Dim Modulo As New clPar01a
+            Modulo.LeeReg_Var("CON", "2")
+            Dim Ficha As New Pa0101b
+            Ficha.SeguPa0101b(Modulo, "M") : Ficha.Dispose()
+            Assert.Equal("1.9", BaseDatos.Valor("SELECT P01Version FROM Par01A WHERE P01aSYS = 'CON'"))
+
+            Sesion.Firmar()
+            Dim Seg As New LanmedexSys("CON", "1.10", "2099-12-31")
+            Seg.Entrada_Principal(LanmedexComun.Conex)
+            Seg.Eliminar_Usuario()
+            Assert.False(Seg.HayErrorSalir)
+            Assert.Equal("1.10", BaseDatos.Valor("SELECT P01Version FROM Par01A WHERE P01aSYS = 'CON'"))
+        Finally
+            BaseDatos.Sql("UPDATE Par01A SET P01Version = ' ', P01St1 = ' ', P01St2 = ' ', P01FehMod = ' ' WHERE P01aSYS = 'CON'")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Lee_Archivo_De_Parametros()
         LanmedexConex.parRutaMotor = "" : LanmedexConex.parBaseDatos = "" : LanmedexConex.parEmailPort = ""
         Dim Par As New ClLeeParTxt

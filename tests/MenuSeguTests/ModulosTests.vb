@@ -60,6 +60,25 @@ Public Class ModulosTests
     End Sub
 
     <Fact>
+    Public Sub Modificar_Guarda_La_Coma_Del_Nombre()
+        Al(Of Pa0101b)(Sub(f)
+                           f.TxtP01aNam.Text = "MODULO A, C.A."
+                           f.BtnGrabar.PerformClick()
+                       End Sub)
+        Al(Of Pa0101a)(Sub(f)
+                           f.TxtSys.Text = "TMA"
+                           f.BtnEnter.PerformClick()
+                           Hacer(f, Sub()
+                                        Clic(f.DgPar01a, "BtnMod", 0)
+                                        f.Close()
+                                    End Sub)
+                       End Sub)
+        Dim Mant As New Pa0101a
+        Mant.SeguPa0101a() : Mant.Dispose()
+        Assert.Equal("MODULO A, C.A.", BaseDatos.Valor("SELECT P01aNam FROM Par01A WHERE P01aSYS = 'TMA'"))
+    End Sub
+
+    <Fact>
     Public Sub Copia_A_Prueba_Y_Parametros_De_Prueba()
         Dim EnPrueba As String = ""
         Al(Of Pa0101a)(Sub(f)

@@ -187,7 +187,7 @@ Public Class clPar04a
         P04IP = "*"
 
         ipEntry = Dns.GetHostEntry(strHostName)
-        For i = ipEntry.AddressList.Length - 1 To 1 Step -1
+        For i = ipEntry.AddressList.Length - 1 To 0 Step -1
             savIP = ipEntry.AddressList(i).ToString
             savIP = savIP.Trim
             If savIP.Length > 0 And savIP.Length <= 15 Then

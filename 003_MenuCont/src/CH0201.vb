@@ -92,7 +92,7 @@ Public Class CH0201
 
         If Me.DgEyP.RowCount > 0 Then
             Dim Fila As Integer = e.ColumnIndex
-            If Fila >= 0 Then
+            If Fila >= 0 AndAlso e.RowIndex >= 0 Then
 
                 Select Case Me.DgEyP.Columns(Fila).Name.Trim.ToUpper
                     Case "BTNSEL"

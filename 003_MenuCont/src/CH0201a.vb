@@ -49,6 +49,7 @@ Public Class CH0201a
     End Sub
     Private Sub BtnInsertar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnInsertar.Click
         Comun1()
+        TxtError = " Registros Incorporados correctamente "
         If Not HayError Then
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Close()
@@ -99,8 +100,7 @@ Public Class CH0201a
     Private Sub Suma_Dias()
         FechaIni = FechaFin.AddDays(1)
         If wC01CAN = 12 Then
-            FechaFin = FechaIni
-            FechaFin = FechaFin.AddMonths(1)
+            FechaFin = FechaIniEjr.AddMonths((FechaIni.Year - FechaIniEjr.Year) * 12 + FechaIni.Month - FechaIniEjr.Month + 1)
             FechaFin = FechaFin.AddDays(-1)
         ElseIf wC01CAN = 24 Then
             If FechaIniEjr.Day = 1 Then
@@ -117,13 +117,10 @@ Public Class CH0201a
                 End If
             Else
                 FechaFin = FechaFin.AddDays(15)
-                ' Crossing into a new month lands before the 15th, so the end is pulled to the day
-                ' before the start day. For a start on the 10th, Jan 25 to Feb 9.
-                If FechaFin.Day < 15 Then
-                    FechaFin = FechaFin.AddDays(5)
-                    While FechaFin.Day <> FechaIniEjr.Day - 1
-                        FechaFin = FechaFin.AddDays(-1)
-                    End While
+                ' An even period (the second half of a month) ends the day before the start day of
+                ' the next month. For a start on the 10th, Jan 25 to Feb 9.
+                If ConDTMem.wCon02e.C02Pdo Mod 2 = 0 Then
+                    FechaFin = FechaIniEjr.AddMonths(ConDTMem.wCon02e.C02Pdo \ 2).AddDays(-1)
                 End If
                 Exit Sub
             End If

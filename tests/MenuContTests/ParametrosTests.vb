@@ -182,15 +182,33 @@ Public Class ParametrosTests
         Assert.Equal("NOMINA N 0", Conta.Fila("SELECT C08Nom, C08Lok, C08Sts FROM Con08 WHERE C08Cia = @p0 AND C08Tip = 7", Conta.Cia))
     End Sub
     <Fact>
-    Public Sub Fechas_De_Periodos_Genera_Los_12_Periodos_Y_El_Del_Ejercicio()
+    Public Sub Fechas_De_Periodos_Quincenales_Desde_El_20_Terminan_Tras_Empezar()
+        BaseDatos.Sql("UPDATE Con01Cia SET C01Can = 24 WHERE C01Cia = @p0", Conta.Cia)
+        Conta.Entrar_Sin_Limpiar()
         Conta.AlAbrir(Of CH0201a)(Sub(f)
-                                      f.DtpC02FEHD.Value = New Date(2028, 1, 1)
+                                      f.DtpC02FEHD.Value = New Date(2028, 1, 20)
+                                      f.BtnInsertar.PerformClick()
+                                  End Sub)
+        Dim Frm As New CH0201a
+        Frm.MantCh0201a("2028")
+        Assert.Equal("2028-01-20 2028-02-03", Conta.Fila("SELECT C02FehD, C02FehH FROM Con02EyP WHERE C02Cia = @p0 AND C02Ejr = 2028 AND C02Pdo = 1", Conta.Cia))
+        Assert.Equal("2028-02-04 2028-02-19", Conta.Fila("SELECT C02FehD, C02FehH FROM Con02EyP WHERE C02Cia = @p0 AND C02Ejr = 2028 AND C02Pdo = 2", Conta.Cia))
+        Assert.Equal("2028-01-20 2029-01-19", Conta.Fila("SELECT C02FehD, C02FehH FROM Con02EyP WHERE C02Cia = @p0 AND C02Ejr = 2028 AND C02Pdo = 0", Conta.Cia))
+        Assert.True(Dialogos.Dijo("Registros Incorporados"), String.Join(" | ", Dialogos.Mensajes))
+    End Sub
+
+    <Theory>
+    <InlineData(1, "2028-02-01 2028-02-29", "2028-01-01 2028-12-31")>
+    <InlineData(31, "2028-02-29 2028-03-30", "2028-01-31 2029-01-30")>
+    Public Sub Fechas_De_Periodos_Genera_Los_12_Periodos_Y_El_Del_Ejercicio(pDia As Integer, pPeriodo2 As String, pEjercicio As String)
+        Conta.AlAbrir(Of CH0201a)(Sub(f)
+                                      f.DtpC02FEHD.Value = New Date(2028, 1, pDia)
                                       f.BtnInsertar.PerformClick()
                                   End Sub)
         Dim Frm As New CH0201a
         Frm.MantCh0201a("2028")
         Assert.Equal(13, CInt(BaseDatos.Valor("SELECT Count(*) FROM Con02EyP WHERE C02Cia = @p0 AND C02Ejr = 2028", Conta.Cia)))
-        Assert.Equal("2028-02-01 2028-02-29", Conta.Fila("SELECT C02FehD, C02FehH FROM Con02EyP WHERE C02Cia = @p0 AND C02Ejr = 2028 AND C02Pdo = 2", Conta.Cia))
-        Assert.Equal("2028-01-01 2028-12-31", Conta.Fila("SELECT C02FehD, C02FehH FROM Con02EyP WHERE C02Cia = @p0 AND C02Ejr = 2028 AND C02Pdo = 0", Conta.Cia))
+        Assert.Equal(pPeriodo2, Conta.Fila("SELECT C02FehD, C02FehH FROM Con02EyP WHERE C02Cia = @p0 AND C02Ejr = 2028 AND C02Pdo = 2", Conta.Cia))
+        Assert.Equal(pEjercicio, Conta.Fila("SELECT C02FehD, C02FehH FROM Con02EyP WHERE C02Cia = @p0 AND C02Ejr = 2028 AND C02Pdo = 0", Conta.Cia))
     End Sub
 End Class

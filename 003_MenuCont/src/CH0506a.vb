@@ -48,7 +48,7 @@ Public Class CH0506a
 
     Private Sub DGCon05t_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGCon05t.CellClick
         If (DGCon05t.RowCount < 1) Then Exit Sub
-        If (DGCon05t.CurrentRow.Index < 0) Then Exit Sub
+        If (DGCon05t.CurrentRow.Index < 0 OrElse e.RowIndex < 0) Then Exit Sub
         Dim ColIndex As Integer = e.ColumnIndex
         ' Skips the row header (-1) and the hidden company column (0).
         If ColIndex < 1 Then Exit Sub

@@ -68,7 +68,7 @@ Public Class CH0506b
     End Sub
     Private Sub DGCon05c_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGCon05c.CellClick
         If DGCon05c.RowCount < 1 Then Exit Sub
-        If DGCon05c.CurrentRow.Index < 1 Then Exit Sub
+        If DGCon05c.CurrentRow.Index < 0 Then Exit Sub
         If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         Dim columna As Integer
         'Aqui capturamos la celda cliqueada

@@ -59,8 +59,9 @@ Public Class CH0606a
 
             Dim Col As Integer = e.ColumnIndex
 
-            ' Skips the row header (-1) and the group column; only the button columns act.
-            If Col > 0 Then
+            ' Skips the row header (-1), the column header row (-1) and the group column; only the
+            ' button columns act.
+            If Col > 0 AndAlso e.RowIndex >= 0 Then
 
                 Dim ColName As String = DG06h.Columns(Col).Name.Trim.ToUpper
 

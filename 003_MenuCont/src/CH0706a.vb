@@ -43,7 +43,15 @@ Public Class CH0706a
         '
         SaguComun.ConDTMem.wCon07c.C07Cod = 0
         SaguComun.ConDTMem.wCon07c.C07Nom = ""
-        If TxtCod.Text.Length > 0 Then SaguComun.ConDTMem.wCon07c.C07Cod = CInt(TxtCod.Text)
+        If TxtCod.Text.Length > 0 Then
+            Dim xCod As Integer
+            If Not Integer.TryParse(TxtCod.Text.Trim, xCod) Then
+                Me.Cursor = Cursors.Default
+                MsgBox("Código no válido", MsgBoxStyle.Exclamation, PrgTitulo)
+                Exit Sub
+            End If
+            SaguComun.ConDTMem.wCon07c.C07Cod = xCod
+        End If
         If TxtNam.Text.Length > 0 Then SaguComun.ConDTMem.wCon07c.C07Nom = TxtNam.Text.Trim.ToUpper
         SaguComun.ConDTMem.wCon07c.LeeReg()
         Mostrar_Datos(SaguComun.ConDTMem.wCon07c.Dt07)
@@ -66,8 +74,9 @@ Public Class CH0706a
     Private Sub DGCon07a_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGCon07a.CellClick
         If DGCon07a.RowCount > 0 Then
             Dim xColIdx As Integer = e.ColumnIndex
-            ' A column index of -1 is the row header, which does nothing here.
-            If xColIdx >= 0 Then
+            ' A column index of -1 is the row header, and a row index of -1 a column header; neither
+            ' does anything here.
+            If xColIdx >= 0 AndAlso e.RowIndex >= 0 Then
                 Dim ColName As String = DGCon07a.Columns(xColIdx).Name.Trim.ToUpper
 
                 Select Case ColName

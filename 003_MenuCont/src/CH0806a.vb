@@ -50,7 +50,7 @@ Public Class CH0806a
     Private Sub DGCon08a_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGCon08a.CellClick
         '----------------------------------------------------------------------------------------------
         '--- Seleccion de detalle en GRID
-        If DGCon08a.RowCount <= 0 Then Exit Sub
+        If DGCon08a.RowCount <= 0 OrElse e.RowIndex < 0 Then Exit Sub
         '----------------------------------------------------------------------------------------------
         Dim IndiceColumna As Integer = e.ColumnIndex
         ' Index 0 is the hidden company column, and -1 is the row header.

@@ -182,7 +182,7 @@ Public Class CH1205a
     Private Sub DGCon13_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGCon13.CellClick
         If DGCon13.RowCount <= 0 Then Exit Sub
 
-        If DGCon13.CurrentRow.Index < 0 Then
+        If e.RowIndex < 0 OrElse DGCon13.CurrentRow.Index < 0 Then
             Exit Sub
         End If
 

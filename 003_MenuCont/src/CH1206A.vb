@@ -149,7 +149,14 @@ Public Class CH1206a
         If TxtC12IdeCpb.Text = "" Then
             Exit Sub
         End If
-        ww12.C12IdeCpb = CInt(TxtC12IdeCpb.Text)
+        Dim wIde As Integer
+        If Not Integer.TryParse(TxtC12IdeCpb.Text, wIde) Then
+            TxtError = "Identificador de Comprobante Errado o Fuera de Rango"
+            HayError = True
+            TxtC12IdeCpb.Focus()
+            Exit Sub
+        End If
+        ww12.C12IdeCpb = wIde
         If ww12.C12IdeCpb = 0 Then
             TxtC12IdeCpb.Text = ""
         Else
@@ -218,8 +225,8 @@ Public Class CH1206a
             Exit Sub
         End If
         Dim w_xColumNum As Integer = e.ColumnIndex
-        ' Clicks on the row header give column index -1.
-        If w_xColumNum < 0 Then
+        ' Clicks on the row header give column index -1, and clicks on a column header give row index -1.
+        If w_xColumNum < 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         ' Actions are matched on the upper-cased column Name, so renaming BtnVer or BtnSel

@@ -77,6 +77,7 @@ Public Class CH1307a
     ''' </summary>
     Private Sub ValidaTodo()
         HayError = False
+        TxtError = ""
         Me.Cursor = Cursors.WaitCursor
         ' A fresh clCon13 is built on each search, so year, periods and filters come only from the
         ' boxes.
@@ -212,6 +213,9 @@ Public Class CH1307a
             Exit Sub
         End If
         ConDTMem.wCon05c.C05Nv1 = 0
+        ConDTMem.wCon05c.C05Nv2 = 0
+        ConDTMem.wCon05c.C05Nv3 = 0
+        ConDTMem.wCon05c.C05Nv4 = 0
         If TxtC13NV1.Text.Length > 0 Then ConDTMem.wCon05c.C05Nv1 = TxtC13NV1.Text
         If TxtC13NV2.Text.Length > 0 Then ConDTMem.wCon05c.C05Nv2 = TxtC13NV2.Text
         If TxtC13NV3.Text.Length > 0 Then ConDTMem.wCon05c.C05Nv3 = TxtC13NV3.Text
@@ -565,7 +569,7 @@ Public Class CH1307a
 
     Private Sub DgCon13_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgCon13.CellClick
         If Me.DgCon13.RowCount <= 0 Then Exit Sub
-        If Me.DgCon13.CurrentRow.Index < 0 Then Exit Sub
+        If Me.DgCon13.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
         ' Dispatches on the DataPropertyName of the current cell's column.
         If Me.DgCon13.Columns(Me.DgCon13.CurrentCell.ColumnIndex).DataPropertyName = "BtnVer" Then
             Me.Cursor = Cursors.WaitCursor

@@ -289,10 +289,10 @@ Public Class CH1307a
         Me.DgCon13.AutoGenerateColumns = False
         Me.DgCon13.DataSource = ww13a.Dt13
         Me.LblCanReg.Text = "Registros:  " + CStr(ww13a.Dt13.Rows.Count) + " "
-        ' No rows is not an error: HayError stays False, so no message box comes up and the totals
-        ' show zero.
+        ' No rows shows its message box, and the totals show zero.
         If ww13a.Dt13.Rows.Count < 1 Then
             TxtError = "Esta Cuenta NO tiene registros en este Lapso "
+            HayError = True
             TxtTotDebe.Text = "0"
             TxtTotHaber.Text = "0"
             TxtSalActual.Text = "0"

@@ -177,20 +177,21 @@ Public Class CH1308a
 
         LblCanReg.Text = "Registros seleccionados " + CStr(DTCon13.Rows.Count) + " "
 
+        UbicaSaldoAnterior()
+
         If DTCon13.Rows.Count < 1 Then
             TxtError = "Esta Cuenta NO tiene registros en este Lapso "
+            HayError = True
             DgCon13.AutoGenerateColumns = False
             ' An empty result is still bound, so the grid clears instead of keeping the previous
             ' search.
             DgCon13.DataSource = DTCon13
             TxtTotDebe.Text = "0"
             TxtTotHaber.Text = "0"
-            TxtSalActual.Text = "0"
+            TxtSalActual.Text = Format(SaldoAnt, "#,##0.00")
         Else
             FormatearData()
         End If
-
-        UbicaSaldoAnterior()
 
     End Sub
 
@@ -441,8 +442,8 @@ Public Class CH1308a
 
         Dim xColEvento As Integer = e.ColumnIndex
 
-        ' Clicks on the row header report column -1 and are ignored.
-        If xColEvento < 0 Then Exit Sub
+        ' Clicks on the row header report column -1, and on a column header row -1; both are ignored.
+        If xColEvento < 0 OrElse e.RowIndex < 0 Then Exit Sub
 
         Dim xCol As String = DgCon13.Columns(xColEvento).Name.Trim.ToUpper
 

@@ -157,21 +157,22 @@ Public Class CH1309a
         strOrden = "Order by C13CDCL, C13CtaL, C13EJR, C13PDO, C13DoH"
         DTCon13 = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         LblCanReg.Text = "Registros seleccionados " + CStr(DTCon13.Rows.Count) + " "
+        UbicaSaldoAnterior()
         ' On an empty result the grid is still bound to the empty table, which clears earlier
-        ' rows, and the totals drop to "0".
+        ' rows, the totals drop to "0" and the current balance is the previous one.
         If DTCon13.Rows.Count < 1 Then
             TxtError = "Esta Cuenta NO tiene registros en este Lapso "
+            HayError = True
             DgCon13.AutoGenerateColumns = False
             DgCon13.DataSource = DTCon13
             TxtTotDebe.Text = "0"
             TxtTotHaber.Text = "0"
-            TxtSalActual.Text = "0"
+            TxtSalActual.Text = Format(SaldoAnt, "#,##0.00")
 
         Else
             FormatearData()
 
         End If
-        UbicaSaldoAnterior()
     End Sub
     Private Sub UbicaSaldoAnterior()
         ' The prior balance covers period 0 up to the period before the first listed one. With

@@ -83,6 +83,23 @@ Public Class CuentasInformesTests
     End Sub
 
     <Fact>
+    Public Sub Corte_De_Cuenta_Por_Auxiliar_Sin_Movimientos_Muestra_El_Saldo_Anterior()
+        BaseDatos.Sql("INSERT INTO Con11Sal (C11Cia, C11Ct1, C11Ct2, C11Ct3, C11Ct4, C11CtaL, C11Ide, C11Aux, C11AuxL, C11CdC, C11Nv1, C11Nv2, C11CdcL, C11Ejr, C11Pdo, C11Deb, C11Hab) VALUES " &
+                      "(@p0, 1, 1, 1, 1, '1101010000000', 97, 5, '970000005', ' ', 0, 0, ' ', 2026, 0, 50, 0)", Conta.Cia)
+        Dim Visto As String = ""
+        Conta.AlAbrir(Of CH1308a)(Sub(f)
+                                      f.TxtC13Ide.Text = "97" : f.TxtC13AUX.Text = "5"
+                                      f.TxtPdoD.Text = "12" : f.TxtPdoH.Text = "12"
+                                      f.BtnBuscar.PerformClick()
+                                      Visto = f.DgCon13.RowCount & " " & f.TxtSalAnter.Text & " " & f.TxtSalActual.Text
+                                      f.Close()
+                                  End Sub)
+        Conta.Informe("3.2")
+        Assert.Equal("0 50.00 50.00", Visto)
+        Assert.True(Dialogos.Dijo("NO tiene registros"), String.Join(" | ", Dialogos.Mensajes))
+    End Sub
+
+    <Fact>
     Public Sub Saldos_De_Cuentas_Con_Impresion_Y_Excel()
         BaseDatos.Sql("INSERT INTO Con11Tot (C1TCia, C1TEjr, C1TCtaL, C1TPdo, C1TNro, C1TDeb, C1THab) VALUES " &
                       "(@p0, 2026, '1100000000000', 12, 2, 100, 30), (@p0, 2026, '1101010000000', 12, 4, 100, 30), (@p0, 2026, '4100000000000', 12, 2, 0, 70)", Conta.Cia)

@@ -89,8 +89,9 @@ Public Class CH1606a
 
     Private Sub ValidaIde()
 
-        ' Option Strict Off lets the digit-only text convert to a number.
-        If TxtC16IdeCpb.Text.Length > 0 Then ww16.C16IdeCpb = TxtC16IdeCpb.Text
+        ' The text must be a whole number in range; otherwise the search stops with a message.
+        If TxtC16IdeCpb.Text.Length > 0 Then ww16.C16IdeCpb = LeeEntero(TxtC16IdeCpb)
+        If HayError Then Return
         If ww16.C16IdeCpb = 0 Then
             TxtC16IdeCpb.Text = ""
         Else
@@ -102,7 +103,8 @@ Public Class CH1606a
     End Sub
     Private Sub ValidaTipo()
 
-        If TxtC16TIP.Text.Length > 0 Then ww16.C16Tip = TxtC16TIP.Text
+        If TxtC16TIP.Text.Length > 0 Then ww16.C16Tip = LeeEntero(TxtC16TIP)
+        If HayError Then Return
         If ww16.C16Tip = 0 Then
             TxtC16TIP.Text = ""
             TxtC16CPB.Text = ""
@@ -111,12 +113,24 @@ Public Class CH1606a
     End Sub
     Private Sub ValidaComprobante()
 
-        If TxtC16CPB.Text.Length > 0 Then ww16.C16CPB = TxtC16CPB.Text
+        If TxtC16CPB.Text.Length > 0 Then ww16.C16CPB = LeeEntero(TxtC16CPB)
+        If HayError Then Return
         If ww16.C16CPB = 0 Then
             TxtC16CPB.Text = ""
         End If
 
     End Sub
+    Private Function LeeEntero(pCaja As TextBox) As Integer
+
+        Dim vValor As Integer = 0
+        If Not Integer.TryParse(pCaja.Text, vValor) Then
+            HayError = True
+            TxtError = "Valor no numérico o fuera de rango: " & pCaja.Text
+            vValor = 0
+        End If
+        Return vValor
+
+    End Function
     Private Sub ValidaSys()
 
         ' Trimmed and upper-cased, so lower-case input matches the same system code.
@@ -184,8 +198,8 @@ Public Class CH1606a
         Dim vColumnIndex As Integer = e.ColumnIndex
         Dim vColumnName As String
 
-        ' Header clicks give a negative column index and are ignored.
-        If vColumnIndex < 0 Then Return
+        ' Header clicks give a negative row or column index and are ignored.
+        If vColumnIndex < 0 OrElse e.RowIndex < 0 Then Return
         vColumnName = DgCon16.Columns(vColumnIndex).Name.Trim.ToUpper
 
         If DgCon16.RowCount > 0 Then

@@ -124,6 +124,7 @@ Public Class CH1806a
         ' Each check runs only if the earlier ones passed, so TxtError holds just the first
         ' failure. ValidaSys must stay last because it reads the Sav values the other checks set.
         HayError = False
+        SavCia = ConDTMem.wCon01c.C01Cia
         If Not HayError Then BuscaTipoCpb()
         If Not HayError Then ValidaEyP()
         If Not HayError Then ValidaComprobante()
@@ -146,6 +147,8 @@ Public Class CH1806a
         strFiltro = "C18CIA=" & SavCia
         If SavTip <> 0 Then strFiltro += " AND C18Tip=" & SavTip
         If SavCpb <> 0 Then strFiltro += " AND C18Cpb=" & SavCpb
+        If SavEjr <> 0 Then strFiltro += " AND C18Ej1=" & SavEjr
+        If SavPdo <> 0 Then strFiltro += " AND C18Pd1=" & SavPdo
         ' Doubling apostrophes keeps the system code inside the SQL literal. The match is a
         ' substring anywhere in C18Sys.
         If SavSys <> "" Then strFiltro += " AND C18Sys like '%" & SavSys.Replace("'", "''") & "%'"
@@ -279,7 +282,7 @@ Public Class CH1806a
         End If
     End Sub
 
-    Private Sub TxtC18CPB_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtC18CPB_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC18Cpb.KeyPress
         Dim tecla As Char = e.KeyChar
         If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False

@@ -263,11 +263,23 @@ Public Class Ch0101b
     Private Sub ValidaCodigoCIA()
         ' A blank value defaults to the company's own code.
         If TxtC01CTA.Text = "" Then TxtC01CTA.Text = TxtC01CIA.Text
+        If Not IsNumeric(TxtC01CTA.Text) Then
+            TxtError = " Código de Cia. para cuentas no es válido "
+            HayError = True
+            TxtC01CTA.Focus()
+            Exit Sub
+        End If
         wCon01c.C01Cta = CInt(TxtC01CTA.Text)
     End Sub
 
     Private Sub ValidaSAV()
         If TxtC01SAV.Text = "" Then TxtC01SAV.Text = "0"
+        If Not IsNumeric(TxtC01SAV.Text) Then
+            TxtError = " Cantidad de Ejercicios a Guardar no es válida "
+            HayError = True
+            TxtC01SAV.Focus()
+            Exit Sub
+        End If
         wCon01c.C01Sav = CInt(TxtC01SAV.Text)
     End Sub
 
@@ -279,6 +291,12 @@ Public Class Ch0101b
         ' A blank period becomes 1. It must lie between 1 and C01Can; with 24 periods, 25 is
         ' rejected.
         If TxtC01PDO.Text = "" Then TxtC01PDO.Text = "01"
+        If Not IsNumeric(TxtC01PDO.Text) Then
+            MessageBox.Show(" Período en proceso no es válido ", PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            HayError = True
+            TxtC01PDO.Focus()
+            Exit Sub
+        End If
         wCon01c.C01Pdo = CInt(TxtC01PDO.Text)
         ' These errors go to a message box and leave TxtError empty, so LblMsg is cleared rather
         ' than shown in maroon.
@@ -301,6 +319,12 @@ Public Class Ch0101b
 
         ' A blank year becomes 2000, and the accepted range is 2000 to 2045.
         If TxtC01EJR.Text = "" Then TxtC01EJR.Text = "2000"
+        If Not IsNumeric(TxtC01EJR.Text) Then
+            MessageBox.Show(" El Ejercicio que coloco NO es valido  ", PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            HayError = True
+            TxtC01EJR.Focus()
+            Exit Sub
+        End If
         wCon01c.C01Ejr = CInt(TxtC01EJR.Text)
         If wCon01c.C01Ejr < 2000 Or TxtC01EJR.Text > 2045 Then
             MessageBox.Show(" El Ejercicio que coloco NO es valido  ", PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -324,6 +348,14 @@ Public Class Ch0101b
         If TxtC01AX7.Text = "" Then TxtC01AX7.Text = "0"
         If TxtC01AX8.Text = "" Then TxtC01AX8.Text = "0"
 
+        For Each Tx As Control In {TxtC01AX1, TxtC01AX2, TxtC01AX3, TxtC01AX4, TxtC01AX5, TxtC01AX6, TxtC01AX7, TxtC01AX8}
+            If Not IsNumeric(Tx.Text) Then
+                TxtError = " Código de auxiliar no es válido "
+                HayError = True
+                Tx.Focus()
+                Exit Sub
+            End If
+        Next
         wCon01c.C01Ax1 = CInt(TxtC01AX1.Text)
         wCon01c.C01Ax2 = CInt(TxtC01AX2.Text)
         wCon01c.C01Ax3 = CInt(TxtC01AX3.Text)
@@ -345,9 +377,16 @@ Public Class Ch0101b
 
         ' Blank currencies default to 1 (national) and 2 (alternate).
         If TxtC01MNY1.Text = "" Then TxtC01MNY1.Text = "1"
-        wCon01c.C01Mny1 = CInt(TxtC01MNY1.Text)
-
         If TxtC01MNY2.Text = "" Then TxtC01MNY2.Text = "2"
+        For Each Tx As Control In {TxtC01MNY1, TxtC01MNY2}
+            If Not IsNumeric(Tx.Text) Then
+                TxtError = " Código de moneda no es válido "
+                HayError = True
+                Tx.Focus()
+                Exit Sub
+            End If
+        Next
+        wCon01c.C01Mny1 = CInt(TxtC01MNY1.Text)
         wCon01c.C01Mny2 = CInt(TxtC01MNY2.Text.Trim)
 
         ' Only an upper-case E or P is kept; anything else, including lower case, becomes E.

@@ -62,7 +62,7 @@ Public Class Ch0106a
             Dim ColIdx As Integer = e.ColumnIndex
             ' Index -1 is the row header and 0 is the company number column, so only clicks from
             ' column 1 on can trigger an action.
-            If ColIdx > 0 Then
+            If ColIdx > 0 AndAlso e.RowIndex >= 0 Then
                 Dim ColName As String = DgCon01.Columns(ColIdx).Name.Trim.ToUpper
                 Select Case ColName
                     Case "BTNMOD"

@@ -64,7 +64,7 @@ Public Class CH0206a
     End Sub
     Private Sub DG_Con02_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG_Con02.CellClick
         If DG_Con02.RowCount > 0 Then
-            If DG_Con02.CurrentRow.Index >= 0 Then
+            If e.RowIndex >= 0 Then
                 ' The clicked column's DataPropertyName decides the action: "Ver Ejr." narrows the
                 ' list to that row's year, "Selec." returns the row, and a click on any other
                 ' column reloads the full list.

@@ -312,7 +312,7 @@ Public Class Ch0301a
         ' that company.
         If ConDTMem.wCon01c.C01Cia <> ConDTMem.wCon01c.C01Cta Then
             TxtError = "Esta Compañia NO es la propietaria del Codigo Contable. " & vbCrLf _
-            & "Solo puede eliminar desde la Cia.: " & ConDTMem.wCon01c.C01Cia
+            & "Solo puede eliminar desde la Cia.: " & ConDTMem.wCon01c.C01Cta
             HayError = True
             MostrarError()
         Else

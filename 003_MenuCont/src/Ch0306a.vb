@@ -12,6 +12,8 @@ Public Class Ch0306a
         Me.Text = Me.Name + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
 
         Me.LblTit.Text = Me.LblTit.Text + vbNewLine + SaguComun.ConDTMem.wCon01c.C01Nom.Trim
+        ' The account passed in narrows the list, when it is what this box takes (digits and dots).
+        If pCuenta.Trim.Replace(".", "").All(AddressOf Char.IsDigit) Then TxtCuenta.Text = pCuenta.Trim
         ' Setting SelectedIndex raises SelectedIndexChanged, so the grid is already searched and
         ' filled before ShowDialog. Any pToM other than T or M selects all.
         If pToM = "T" Then
@@ -60,7 +62,7 @@ Public Class Ch0306a
         Dim nc = e.ColumnIndex
         ' Column index -1 is the row header. Only a click in the BtnSel button column returns a
         ' choice; other cells just move the current row.
-        If nc <= 0 Then Return
+        If nc <= 0 OrElse e.RowIndex < 0 Then Return
         Dim vname As String = DgCon03.Columns(nc).Name.Trim.ToUpper
         If vname <> "BTNSEL" Then Return
         RetornoCh0306a = New RetornoCh0306a()

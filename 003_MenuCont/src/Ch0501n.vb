@@ -143,7 +143,7 @@ Public Class Ch0501n
     End Sub
 
     Private Sub Dg05t_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles Dg05t.CellClick
-        If Dg05t.RowCount <= 0 Then Exit Sub
+        If Dg05t.RowCount <= 0 OrElse e.RowIndex < 0 Then Exit Sub
         Dim ColIdx As Integer = e.ColumnIndex
         ' Clicks on the row header give a column index of -1.
         If ColIdx < 0 Then Exit Sub

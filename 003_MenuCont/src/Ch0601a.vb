@@ -36,6 +36,7 @@ Public Class Ch0601a
         End If
 
         Busca_Grupo(SavIde)
+        If HayError Then Exit Sub
         ' Buscamos los Auxiliares del Grupo indicado, Todos los nombres
         Busca_Todos(SavIde, " ")
 
@@ -116,7 +117,12 @@ Public Class Ch0601a
         Dim pAux As Integer = 0
         Dim pNam As String = ""
         ' An empty code field means a search by description.
-        If TxtC06Aux.Text.Length > 0 Then pAux = CInt(TxtC06Aux.Text)
+        If TxtC06Aux.Text.Length > 0 AndAlso Not Integer.TryParse(TxtC06Aux.Text, pAux) Then
+            HayError = True
+            TxtError = "El Numero del AUXILIAR no es valido"
+            MostrarError()
+            Exit Sub
+        End If
 
         If pAux > 0 Then
             Busca_Uno(SavIde, pAux)
@@ -170,7 +176,12 @@ Public Class Ch0601a
             TxtC06Aux.Focus()
             Exit Sub
         End If
-        pAux = CInt(TxtC06Aux.Text)
+        If Not Integer.TryParse(TxtC06Aux.Text, pAux) Then
+            HayError = True
+            TxtError = "El Numero del AUXILIAR no es valido"
+            TxtC06Aux.Focus()
+            Exit Sub
+        End If
         If pAux = 0 Then
             HayError = True
             TxtError = "El Numero del AUXILIAR debe ser mayor a CERO "
@@ -179,7 +190,10 @@ Public Class Ch0601a
         End If
         ' When the typed number is the record already held in memory, it is not located again and
         ' the current record is kept.
-        If pAux = ConDTMem.wCon06i.C06Aux Then Exit Sub
+        If pAux = ConDTMem.wCon06i.C06Aux Then
+            BtnFuncion.Visible = True
+            Exit Sub
+        End If
 
         ' Me pidieron otro ---- Ubico los datos en la tabla de memoria
 
@@ -301,8 +315,9 @@ Public Class Ch0601a
 
         If DG06i.RowCount < 1 Then Exit Sub
         Dim NumCol As Integer = e.ColumnIndex
-        ' Skips the row header (-1) and the group column (0), which have no action.
-        If NumCol < 1 Then Exit Sub
+        ' Skips the row header (-1), the column headers (row -1) and the group column (0), which
+        ' have no action.
+        If NumCol < 1 OrElse e.RowIndex < 0 Then Exit Sub
         Dim NomCol As String = DG06i.Columns(NumCol).Name.Trim.ToUpper
 
         ' Boton para Eliminar

@@ -67,7 +67,7 @@ Public Class Ch0701c
 	End Sub
 
     Private Sub DGCon07a_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGCon07a.CellClick
-        If DGCon07a.RowCount > 0 Then
+        If DGCon07a.RowCount > 0 AndAlso e.RowIndex >= 0 Then
             Dim wCol = e.ColumnIndex
             If wCol >= 0 Then
                 Select Case DGCon07a.Columns(wCol).Name.Trim.ToUpper

@@ -95,7 +95,7 @@ Public Class Ch1111a
         ' Rows with the same C03CTAE are merged only when they are adjacent, so DT11a must arrive
         ' ordered by account.
         For Each XDr In DT11a.Rows
-            ' DT11b takes the schema of the first row. With no rows it stays Nothing.
+            ' DT11b takes the schema of the first row. With no rows it is cloned empty after the loop.
             If DT11b Is Nothing Then
                 DT11b = DT11a.Clone
                 DT11b.ImportRow(XDr)
@@ -124,6 +124,9 @@ Public Class Ch1111a
             End If
             DT11a.AcceptChanges()
         Next
+        If DT11b Is Nothing Then
+            DT11b = DT11a.Clone
+        End If
         ' EliminaCeros needs the C11PdoAnt values and wTot marks set by CalcularTotales. It runs
         ' before AgregarTotales, so inserted total lines are never hidden.
         CalcularTotales()
@@ -245,9 +248,8 @@ Public Class Ch1111a
             End If
             Try
                 ' The name is indented two spaces per level below 1, so level 3 gets four. Level 0
-                ' gives a negative count, which StrDup rejects, and the fallback text is used
-                ' instead.
-                wCta = StrDup((CInt(wRow2("C03Flg")) - 1) * 2, " ") & wRow2("C03NOM")
+                ' is not indented.
+                wCta = StrDup(Math.Max(CInt(wRow2("C03Flg")) - 1, 0) * 2, " ") & wRow2("C03NOM")
             Catch ex As Exception
                 wCta = "Error el Tratar De Armar"
             End Try
@@ -272,8 +274,10 @@ Public Class Ch1111a
                         wTots(wNivelMayor + 1) = Nothing
                     End If
                 Else
+                    w03Flg = wRow2("C03Flg")
                     Fin += InsertarTotal(I + Fin, wNivelMayor - 1, wTots, wSalTem, wIndicadorRuptura)
                     wNivelMayor = w03Flg
+                    wTots(w03Flg) = Nothing
                 End If
             Else
                 wNivelMayor = wRow2("C03Flg")

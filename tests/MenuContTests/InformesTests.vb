@@ -49,6 +49,19 @@ Public Class InformesTests
     End Sub
 
     <Fact>
+    Public Sub Balance_De_Comprobacion_De_Una_Compania_Sin_Cuentas_Muestra_Sus_Totales()
+        BaseDatos.Sql("DELETE FROM Con03 WHERE C03Cia = @p0", Conta.Cia)
+        Dim Visto As String = ""
+        Conta.AlAbrir(Of Ch1111a)(Sub(f)
+                                      Visto = f.LblCanReg.Text.Replace(vbNewLine, " ")
+                                      f.Close()
+                                  End Sub)
+        Dim Bal As New Ch1111a
+        Bal.PrgCh1111a(2026, 12, 6, "07")
+        Assert.Equal("LINEAS 2", Visto)
+    End Sub
+
+    <Fact>
     Public Sub Diario_De_Mayor_Y_Asiento_Legal_Del_Periodo()
         Conta.Comprobante("VENTA CONTADO", "1.1.01.01", "D", "80", "410", "H", "80")
         Dim Visto As New List(Of String)

@@ -102,6 +102,7 @@ Public Class Ch1121a
         ' are reset to zero.
         If DTCon11.Rows.Count < 1 Then
             TxtError = "Esta Cuenta NO tiene registros en este Lapso "
+            HayError = True
             DgCon11.DataSource = DTCon11
             TxtTotDebe.Text = "0"
             TxtTotHaber.Text = "0"

@@ -133,7 +133,7 @@ Public Class Ch1135
                     ' For a level-2 account, other rows under the same Ct1.Ct2 with level above 2
                     ' and a different order count as wrongly marked. This is only a warning:
                     ' HayError stays False and the listing remains available.
-                    Filtro = "C03Ct1=" & C03Ct1 & " and C03Ct2=" & C03Ct2 & " and C03Ordt <> '" & CtaOrd & "' and C03Flg>2"
+                    Filtro = "C03CIA = " & ConDTMem.wCon01c.C01Cta & " and C03Ct1=" & C03Ct1 & " and C03Ct2=" & C03Ct2 & " and C03Ordt <> '" & CtaOrd & "' and C03Flg>2"
                     dataRows = ConDTMem.wCon03a.Dt03.Select(Filtro)
                     If dataRows.Count() > 0 Then
                         DTCtaE = dataRows.CopyToDataTable()
@@ -156,7 +156,7 @@ Public Class Ch1135
         ''Validar Ejercicio NO Pasado y Mes entre 01-12
         ''Validar Ejercicio 
         If TxtEjercicio.Text.Trim = "" Then TxtEjercicio.Text = FechaHoy.Year
-        SavEjr = TxtEjercicio.Text
+        If Not Int32.TryParse(TxtEjercicio.Text.Trim, SavEjr) Then SavEjr = 0
 
         ' Accepted years run from 1990 to 2051 inclusive.
         If SavEjr < 1990 Or SavEjr > 2051 Then

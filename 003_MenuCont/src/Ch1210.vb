@@ -30,6 +30,7 @@ Public Class Ch1210
         If SaguComun.ConDTMem Is Nothing Then SaguComun.ConDTMem = pDtMem
         Comun()
         ww12 = pww12
+        SaguComun.ConDTMem.DameTipCpb(ww12.C12Tip, LblTipNam.Text)
         ww13 = New clCon13
         ww13.C13IdeCpb = ww12.C12IdeCpb
         ww13.LeeReg()

@@ -48,10 +48,10 @@ Public Class Ch1305a
             For wFi As Integer = 0 To ww13.Dt13.Rows.Count - 1
                 If ww13.Dt13.Rows(wFi).Item("C13IDEMOV") = ww13.w13IdeMov Then
                     NroFila = wFi
-                    MostrarDatos()
                 End If
             Next wFi
         End If
+        MostrarDatos()
 
         ShowDialog()
 

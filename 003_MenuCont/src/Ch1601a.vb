@@ -346,10 +346,9 @@ Public Class Ch1601a
     Private Sub BtnEliminar_Click(sender As Object, e As EventArgs) Handles BtnEliminar.Click
         If DGCon17.RowCount > 0 Then
             If Not DGCon17.CurrentRow.Index < 0 Then
-                Dim rowNumber As Integer = DGCon17.CurrentRow.Index
-                ' The grid row index is used as the table row position. This holds only while the
-                ' grid shows Dt17 rows in table order.
-                Dim wR17 As DataRow = ww17.Dt17.Rows(rowNumber)
+                ' The table row is taken from the grid row's bound item, so it is the selected
+                ' entry whatever order the grid shows.
+                Dim wR17 As DataRow = CType(DGCon17.CurrentRow.DataBoundItem, DataRowView).Row
                 wR17.Delete()
                 ' AcceptChanges right after Delete drops the row from Rows. Otherwise it stays as
                 ' a Deleted row, and ArmarTotales would fail reading its fields.

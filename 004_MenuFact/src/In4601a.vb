@@ -244,7 +244,7 @@ Public Class In4601a
     Private Sub DgInv46_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgInv46.CellClick
         If e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
         If DgInv46.Columns(e.ColumnIndex).Name.Trim.ToUpper <> "BTNELI" Then Exit Sub
-        Dt46.Rows(e.RowIndex).Delete()
+        CType(DgInv46.Rows(e.RowIndex).DataBoundItem, DataRowView).Row.Delete()
         Dt46.AcceptChanges()
         LblCanReg.Text = "Items: " & Dt46.Rows.Count
     End Sub

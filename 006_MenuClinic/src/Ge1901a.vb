@@ -315,7 +315,7 @@ Public Class Ge1901a
     Private Sub DgAtt_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgAtt.CellClick
         If DgAtt.RowCount <= 0 Or e.RowIndex < 0 Then Exit Sub
         If DgAtt.Columns(e.ColumnIndex).DataPropertyName = "BtnDel" Then
-            DtAtt.Rows(e.RowIndex).Delete()
+            CType(DgAtt.Rows(e.RowIndex).DataBoundItem, DataRowView).Row.Delete()
             DtAtt.AcceptChanges()
         End If
     End Sub
@@ -323,7 +323,7 @@ Public Class Ge1901a
     Private Sub DgCus_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgCus.CellClick
         If DgCus.RowCount <= 0 Or e.RowIndex < 0 Then Exit Sub
         If DgCus.Columns(e.ColumnIndex).DataPropertyName = "BtnDel" Then
-            DtCus.Rows(e.RowIndex).Delete()
+            CType(DgCus.Rows(e.RowIndex).DataBoundItem, DataRowView).Row.Delete()
             DtCus.AcceptChanges()
         End If
     End Sub

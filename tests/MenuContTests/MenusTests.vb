@@ -200,6 +200,26 @@ Public Class MenusTests
     End Sub
 
     <Fact>
+    Public Sub Linea_Eliminada_De_Comprobante_Automatico_Es_La_Elegida_En_La_Rejilla_Ordenada()
+        BaseDatos.Sql("INSERT INTO Con16Cpb (C16IdeCpb, C16Cia, C16Ejr, C16Pdo, C16Tip, C16Feh, C16Cpt, C16Can, C16Mon, C16Sys) VALUES (970001, @p0, 2026, 12, 1, '2026-12-05', 'FACTURA 1', 2, 5, 'CLI');" &
+                      "INSERT INTO Con17Det (C17IdeCpb, C17IdeMov, C17Cia, C17Ejr, C17Pdo, C17CtaL, C17AuxL, C17CdcL, C17DoH, C17Mon, C17FehR) VALUES (970001, 970001, @p0, 2026, 12, '1101010000000', '000000000', '  00000000', 'D', 5, '2026-12-05'), (970001, 970002, @p0, 2026, 12, '4100000000000', '000000000', '  00000000', 'H', 5, '2026-12-05')", Conta.Cia)
+        Dialogos.Iniciar(DialogResult.No)
+        Conta.AlAbrir(Of Ch1601)(Sub(f)
+                                     Conta.Clic(f.DgCon16, "BtnMod")
+                                     f.Close()
+                                 End Sub)
+        Conta.AlAbrir(Of Ch1601a)(Sub(f)
+                                      ' Sorted by D/H descending, the credit line shows first and is the one deleted
+                                      f.DGCon17.Sort(f.DGCon17.Columns("C17DoH"), System.ComponentModel.ListSortDirection.Descending)
+                                      f.DGCon17.CurrentCell = f.DGCon17.Rows(0).Cells(0)
+                                      f.BtnEliminar.PerformClick()
+                                      f.BtnSalir.PerformClick()
+                                  End Sub)
+        Menu(Of MBtnProcesos)("BtnCH1601")
+        Assert.Equal("970001", Conta.Fila("SELECT Group_Concat(C17IdeMov) FROM Con17Det WHERE C17IdeCpb = 970001"))
+    End Sub
+
+    <Fact>
     Public Sub Linea_De_Comprobante_Automatico_Se_Edita_Con_Doble_Clic()
         BaseDatos.Sql("INSERT INTO Con16Cpb (C16IdeCpb, C16Cia, C16Ejr, C16Pdo, C16Tip, C16Feh, C16Cpt, C16Can, C16Mon, C16Sys) VALUES (970001, @p0, 2026, 12, 1, '2026-12-05', 'FACTURA 1', 2, 5, 'CLI');" &
                       "INSERT INTO Con17Det (C17IdeCpb, C17IdeMov, C17Cia, C17Ejr, C17Pdo, C17CtaL, C17AuxL, C17CdcL, C17DoH, C17Mon, C17Cpt, C17FehR) VALUES (970001, 970001, @p0, 2026, 12, '1101010000000', '000000000', '  00000000', 'D', 5, 'COBRO FACTURA 1', '2026-12-05'), (970001, 970002, @p0, 2026, 12, '4100000000000', '000000000', '  00000000', 'H', 5, 'VENTA FACTURA 1', '2026-12-05')", Conta.Cia)

@@ -53,7 +53,9 @@ Public Class Ch3203
         Else
             ' Typing allows only digits, up to 2 for bank and 3 for account; zero is rejected
             ' below.
-            ww31.C31Bco = CInt(TxtC31Bco.Text)
+            Dim wNum As Integer
+            If Not Integer.TryParse(TxtC31Bco.Text, wNum) Then wNum = 0
+            ww31.C31Bco = wNum
             If ww31.C31Bco = 0 Then
                 TxtError = "Debe Colocar Banco y Cuenta"
                 HayError = True
@@ -65,7 +67,9 @@ Public Class Ch3203
             Muestra31()
             HayError = True
         Else
-            ww31.C31Cta = CInt(TxtC31Cta.Text)
+            Dim wNum As Integer
+            If Not Integer.TryParse(TxtC31Cta.Text, wNum) Then wNum = 0
+            ww31.C31Cta = wNum
             If ww31.C31Cta = 0 Then
                 TxtError = "Debe Colocar Banco y Cuenta"
                 HayError = True
@@ -87,13 +91,14 @@ Public Class Ch3203
     End Sub
     Private Sub Muestra31()
         Me.Cursor = Cursors.WaitCursor
-        Dim WfrmLista As New Ch3106a
-        WfrmLista.ContCh3106a()
-        Me.Cursor = Cursors.Default
-        ' Closing the list without a choice leaves both boxes as they were.
-        If WfrmLista.RetornoCh3106a Is Nothing Then Exit Sub
-        TxtC31Bco.Text = WfrmLista.RetornoCh3106a.C31Bco
-        TxtC31Cta.Text = WfrmLista.RetornoCh3106a.C31Cta
+        Using WfrmLista As New Ch3106a
+            WfrmLista.ContCh3106a()
+            Me.Cursor = Cursors.Default
+            ' Closing the list without a choice leaves both boxes as they were.
+            If WfrmLista.RetornoCh3106a Is Nothing Then Exit Sub
+            TxtC31Bco.Text = WfrmLista.RetornoCh3106a.C31Bco
+            TxtC31Cta.Text = WfrmLista.RetornoCh3106a.C31Cta
+        End Using
     End Sub
 
     Private Sub LlamarExcel()

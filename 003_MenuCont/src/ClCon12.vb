@@ -114,7 +114,7 @@ Public Class clCon12
                         "                        From " + Con13d + "c " + vbCrLf + _
                         "                        Where C13DoH = 'H' Group by C13IdeCpb) " + vbCrLf + _
                         "                        c On c.C13IdeCpb = C12IdeCpb " + _
-                        "Where a.C12Cia = " & C12Cia & " and (C13DebMon <> C13HabMon or C13DebCan < 1 or C13HabCan < 1 or C12Mon <> C13DebMon) "
+                        "Where a.C12Cia = " & C12Cia & " and (C13DebCan is null or C13HabCan is null or C13DebMon <> C13HabMon or C13DebCan < 1 or C13HabCan < 1 or C12Mon <> C13DebMon) "
 
         Dt12 = Conex.LeerLibre(strLibre)
 

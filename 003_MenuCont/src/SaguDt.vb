@@ -120,6 +120,12 @@ Public Class LanmedexDt
         '------------------------------------------------------
         TxtError = ""
         HayError = False
+        If wCon08a Is Nothing Then
+            pTipNam = ""
+            TxtError = "No encontre el Tipo de Comprobante solicitado "
+            HayError = True
+            Return TxtError
+        End If
         strFiltro = "C08Tip=" & pTipNro
         Dim wRow As System.Data.DataRow() = wCon08a.Dt08t.Select(strFiltro)
         If wRow.Count > 0 Then

@@ -161,6 +161,7 @@ Public Class clCon00
             Auditar_Contadores()
             If Not Conex.parCualMotor = "3" Then
                 C00Hoy = wHoy
+                C00Hora = Format(wFecha, "HH:mm:ss")
                 strValores = "C00Hoy = '" & C00Hoy & "'; C00Hora = '" & C00Hora & "'"
                 ModificarReg()
             End If
@@ -226,7 +227,7 @@ Public Class clCon00
         Dim NroTabla = 0
 
         If tt.Rows.Count > 0 Then
-            NroTabla = CInt(tt(0)(0))
+            NroTabla = CInt(tt.Rows(0)(0))
         End If
 
         If NroTabla > pNroC00 Then

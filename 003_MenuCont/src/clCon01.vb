@@ -246,6 +246,10 @@ Public Class clCon01
             Exit Sub
         End If
 
+        If Math.Round(CDbl(wCia)) > Integer.MaxValue OrElse Math.Round(CDbl(wCia)) < Integer.MinValue Then
+            TxtError = "El Codigo de la Compañia esta fuera de rango"
+            Exit Sub
+        End If
         XX = CInt(wCia)
         If XX = 0 Then
             TxtError = "El Numero de la Compañia no puede ser CERO"

@@ -87,7 +87,7 @@ Public Class clCon02
         Existe = False
         strTabla = Con02p
         strCampos = "*"
-        strFiltro = "C02CIA=" & C02Cia & " and C02FehD>='" & TxtLiteral(C02FehH) & "' and C02FehH<='" & TxtLiteral(C02FehH) & "'"
+        strFiltro = "C02CIA=" & C02Cia & " and C02FehD>='" & TxtLiteral(C02FehD) & "' and C02FehH<='" & TxtLiteral(C02FehH) & "'"
         Dt02 = Conex.LeerDatos(strTabla, strCampos, strFiltro, "")
         If Dt02.Rows.Count > 0 Then
             Dim wr As DataRow

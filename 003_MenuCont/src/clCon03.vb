@@ -594,7 +594,7 @@ Public Class clCon03
         pDatos = pDatos.Remove(0, pDatos.Length - pLargo)
     End Sub
 
-    Sub CreaCta_Separada(ByRef pCtaL As String, pCt1 As Integer, pCt2 As Integer, pCt3 As Integer, pCt4 As Integer, pCt5 As Integer, pCt6 As Integer, pCt7 As Integer)
+    Sub CreaCta_Separada(ByRef pCtaL As String, ByRef pCt1 As Integer, ByRef pCt2 As Integer, ByRef pCt3 As Integer, ByRef pCt4 As Integer, ByRef pCt5 As Integer, ByRef pCt6 As Integer, ByRef pCt7 As Integer)
         Dim wC1 As String = ""
         Dim wC2 As String = ""
         Dim wC3 As String = ""
@@ -692,7 +692,7 @@ Public Class clCon03
         Dw03 = Conex.LeerLibre(strTabla)
         If Dw03.Rows.Count > 0 Then
             Existe = True
-            wCan11 = Dw03(0)!C11Canti
+            wCan11 = Dw03.Rows(0)!C11Canti
         End If
     End Sub
 

@@ -8,6 +8,7 @@ Public Class clCon05t
    Private strTabla, strCampos, strValores As String
    Private strFiltro, strOrden As String
    Public Dt05t As DataTable = Nothing
+   Private bDt05tTodos As Boolean = False
 
    Public Existe As Boolean = False
    Public IOerror As Boolean = False
@@ -54,6 +55,7 @@ Public Class clCon05t
       strTabla = tCon05t
       strCampos = "*"
       strFiltro = "C05CIAt = " & Me.C05CiaT
+      bDt05tTodos = (Me.C05CdCT.Trim.Length = 0)
       If Me.C05CdCT.Trim.Length > 0 Then
          strFiltro += " and C05CdCt = '" & Replace(Me.C05CdCT, "'", "''") & "'"
       End If
@@ -132,12 +134,12 @@ Public Class clCon05t
       End If
    End Sub
    ''' <summary>
-   ''' The titles are read only once per instance, for the current company. LeeReg's first-row load
+   ''' The full list of titles is read once per instance, for the current company. LeeReg's first-row load
    ''' is then overwritten by the search below.
    ''' </summary>
    Public Sub UbicaCdCInDt(pCdC As String)
       ' Si no lee los titulos los lee
-      If Dt05t Is Nothing Then
+      If Dt05t Is Nothing OrElse Not bDt05tTodos Then
          Me.C05CiaT = ConDTMem.wCon01c.C01Cia
          Me.C05CdCT = ""
          LeeReg()
@@ -148,7 +150,7 @@ Public Class clCon05t
       Me.C05CiaT = ConDTMem.wCon01c.C01Cia
       Me.C05CdCT = pCdC.Trim.ToUpper
       wFilt = "C05CiaT=" & C05CiaT _
-            & " and C05CdCT = '" & Me.C05CdCT & "'"
+            & " and C05CdCT = '" & Replace(Me.C05CdCT, "'", "''") & "'"
       wRow = Dt05t.Select(wFilt)
       If wRow.Count > 0 Then
          TxtError = ""

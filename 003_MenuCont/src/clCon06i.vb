@@ -169,9 +169,9 @@ Public Class clCon06i
 
       Dim wRow() As DataRow
       strFiltro = "C06Ide = " & pIde
-      ' The length test uses the trimmed text, but the pattern takes pNam as passed, spaces
-      ' included; quotes are doubled for the DataTable expression.
-      If Nom.Length > 0 Then strFiltro &= " And C06Nom like '%" & Replace(pNam, "'", "''") & "%'"
+      ' The length test and the pattern both use the trimmed text; quotes are doubled for the
+      ' DataTable expression.
+      If Nom.Length > 0 Then strFiltro &= " And C06Nom like '%" & Replace(Nom, "'", "''") & "%'"
       wRow = Dt06i.Select(strFiltro)
       If wRow.Count > 0 Then
          Existe = True

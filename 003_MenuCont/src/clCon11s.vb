@@ -813,10 +813,11 @@ Public Class clCon11s
     End Sub
 
     Public Function ModificarComun() As Boolean
-        strValores = Replace(strValores, ", ", ".")
+        strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")
 
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
+        Return Not IOerror
     End Function
 
     ''' <summary>
@@ -857,11 +858,11 @@ Public Class clCon11s
     ''' row, nothing is updated.
     ''' </summary>
     Public Sub Ejecuta_Update_Por_Cuenta(ByVal pSig As String)
-        Dim wSETD As String = "C11Deb = (C11Deb" & pSig & ww13.C13Mon & "), " &
-                              "C11DebD= (C11DebD" & pSig & ww13.C13MonD & "), "
+        Dim wSETD As String = "C11Deb = (C11Deb" & pSig & Replace(CStr(ww13.C13Mon), ",", ".") & "), " &
+                              "C11DebD= (C11DebD" & pSig & Replace(CStr(ww13.C13MonD), ",", ".") & "), "
 
-        Dim wSETH As String = "C11Hab = (C11Hab" & pSig & ww13.C13Mon & "), " &
-                              "C11HabD= (C11HabD" & pSig & ww13.C13MonD & "), "
+        Dim wSETH As String = "C11Hab = (C11Hab" & pSig & Replace(CStr(ww13.C13Mon), ",", ".") & "), " &
+                              "C11HabD= (C11HabD" & pSig & Replace(CStr(ww13.C13MonD), ",", ".") & "), "
 
         StrLibre = "Update " & tCon11s & "Set "
         If ww13.C13DoH = "D" Then

@@ -111,7 +111,7 @@ Public Class clCon14
                         wDr(i)("C14St1N") = "Pdte."
                     Case 4
                         wDr(i)("C14St1N") = "Descuadre"
-                    Case 8
+                    Case 8, 9
                         wDr(i)("C14St1N") = "Ocupado"
                     Case Else
                         wDr(i)("C14St1N") = CInt(wDr(i)("C14St1")) & "Err."
@@ -388,7 +388,7 @@ Public Class clCon14
             C14Ejr = ww16.C16Ejr
             C14Pdo = ww16.C16Pdo
             C14Tip = ww16.C16Tip
-            C14Nro = C14IdeCpb ' obliga a generar un numero de nro en la tabla Cont08
+            C14Nro = 0 ' obliga a generar un numero de nro en la tabla Cont08
             C14CPB = ww16.C16CPB
             C14Feh = ww16.C16Feh
             C14Cod = ww16.C16Cod

@@ -557,6 +557,7 @@ Public Class clCon15
             Exit Sub
         End If
         Existe = True
+        If ConDTMem.wCon03a Is Nothing Then ConDTMem.CargarCon03()
 
         For Each ww17.Dr In ww17.Dt17.Rows
 
@@ -573,10 +574,12 @@ Public Class clCon15
             End If
         Next
 
-        ' The pending lines of the voucher are deleted even when some inserts failed.
-        ww17.C17IdeCpb = pIdeCpb
-        ww17.C17IdeMov = 0
-        ww17.EliminaReg()
+        ' The pending lines of the voucher are deleted only when every insert succeeded.
+        If wCan = ww17.Dt17.Rows.Count Then
+            ww17.C17IdeCpb = pIdeCpb
+            ww17.C17IdeMov = 0
+            ww17.EliminaReg()
+        End If
 
         HayError = False
         If wCan < 1 Then
@@ -605,6 +608,7 @@ Public Class clCon15
         C15Ct5 = wr.Item("C17Ct5")
         C15Ct6 = wr.Item("C17Ct6")
         C15Ct7 = wr.Item("C17Ct7")
+        ConDTMem.wCon03a.CreaCta_Lin_Edt(C15CtaL, C15CtaE, C15Ct1, C15Ct2, C15Ct3, C15Ct4, C15Ct5, C15Ct6, C15Ct7)
         C15CtaL = wr.Item("C17CtaL")
         C15Ide = wr.Item("C17Ide")
         C15Aux = wr.Item("C17Aux")

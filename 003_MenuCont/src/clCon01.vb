@@ -156,10 +156,8 @@ Public Class clCon01
                                 Comilla(C01RifC) & "'; '" & Comilla(C01NitC) & "'; " & C01Cta & "; " & C01Sav & "; " & C01Can & "; " & C01Ejr & "; " & C01Pdo & "; " &
                                 C01Ax1 & "; " & C01Ax2 & "; " & C01Ax3 & "; " & C01Ax4 & "; " & C01Ax5 & "; " & C01Ax6 & "; " & C01Ax7 & "; " & C01Ax8 & "; '" &
                                 Comilla(C01CdC) & "'; " & C01Npp & "; " & C01Mny1 & "; " & C01Mny2 & "; '" & Comilla(C01Numer) & "')"
-        ' After this swap a comma in a text field is stored as a dot. For example "Calle 5, Local
-        ' 2" becomes "Calle 5. Local 2".
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Text inside quotes is kept as typed, so "Calle 5, Local 2" is stored as it is.
+        strValores = Separadores(strValores)
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
@@ -187,8 +185,7 @@ Public Class clCon01
                     C01Ax1 & "; C01AX2 = " & C01Ax2 & "; C01AX3 = " & C01Ax3 & "; C01AX4 = " & C01Ax4 & "; C01AX5 = " & C01Ax5 & "; C01AX6 = " & C01Ax6 & "; C01AX7 = " & C01Ax7 & "; C01AX8 = " & C01Ax8 & "; C01CdC = '" &
                     Comilla(C01CdC) & "'; C01NPP = " & C01Npp & "; C01MNY1 = " & C01Mny1 & "; C01MNY2 = " & C01Mny2 & "; C01Numer = '" & Comilla(C01Numer) & "'"
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         Return Not Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Function

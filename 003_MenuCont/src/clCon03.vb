@@ -330,11 +330,9 @@ Public Class clCon03
         strValores &= Comillas(C03FMod) & "'; '"
         strValores &= Comillas(C03Clan) & "')"
 
-        ' Values are joined with ";" so every "," can first become "." and then each ";" the real
-        ' "," separator; swapping these two lines would turn the separators into dots. A comma
-        ' typed in any text field is stored as a dot, a semicolon as a comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Values are joined with ";" so that, outside quoted text, every "," can first become "."
+        ' and then each ";" the real "," separator. Text typed in a field is stored as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -412,8 +410,7 @@ Public Class clCon03
     ''' EliminaReg keep the WritDatos and DeltDatos results as returned.
     ''' </summary>
     Function ModificarComun() As Boolean
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         Return Not Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Function
 

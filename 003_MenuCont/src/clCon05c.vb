@@ -185,10 +185,9 @@ Public Class clCon05c
       strValores = "(" & Me.C05Cia & "; '" & Replace(Me.C05CdC, "'", "''") & "'; " & Me.C05Nv1 & "; " & Me.C05Nv2 & "; " & Me.C05Nv3 & "; " & Me.C05Nv4 & "; " & Me.C05Flg & "; " _
                  & "'" & Replace(Me.C05Top, "'", "''") & "'; '" & Replace(Me.C05Nom, "'", "''") & "'; '" & Replace(Me.C05Feh, "'", "''") & "'; '" & Replace(Me.C05CdCE, "'", "''") & "'; '" & Replace(Me.C05CdCw, "'", "''") & "'; " & Me.C05Nv1w & "; " _
                  & "'" & Replace(Me.C05Nom1, "'", "''") & "'; '" & Replace(Me.C05Nom2, "'", "''") & "'; '" & Replace(Me.C05Nom3, "'", "''") & "')"
-      ' Order matters: commas become periods before the ';' separators become commas. So any comma
-      ' typed in a text field is stored as a period, e.g. "Ventas, Norte" becomes "Ventas. Norte".
-      strValores = Replace(strValores, ",", ".")
-      strValores = Replace(strValores, ";", ",")
+      ' Outside quoted text commas become periods before the ';' separators become commas, so a
+      ' text such as "Ventas, Norte" is stored as typed.
+      strValores = Separadores(strValores)
 
       IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
    End Sub
@@ -215,8 +214,7 @@ Public Class clCon05c
    ''' Expects strValores with ';' separators. Returns the negated result of UpdaDatos.
    ''' </summary>
    Public Function ModificarComun() As Boolean
-      strValores = Replace(strValores, ",", ".")
-      strValores = Replace(strValores, ";", ",")
+      strValores = Separadores(strValores)
       Return Not Conex.UpdaDatos(strTabla, strValores, strFiltro)
    End Function
 

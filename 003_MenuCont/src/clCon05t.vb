@@ -91,9 +91,8 @@ Public Class clCon05t
                    & "'" & Replace(Me.C05Nv4T, "'", "''") & "'; " _
                    & "'" & Replace(Me.C05NomT, "'", "''") & "'; " _
                    & "'" & Replace(Me.C05FehT, "'", "''") & "')"
-      ' Commas in the texts become periods before the ';' separators turn into commas.
-      strValores = Replace(strValores, ",", ".")
-      strValores = Replace(strValores, ";", ",")
+      ' Commas outside the texts become periods before the ';' separators turn into commas.
+      strValores = Separadores(strValores)
       IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
    End Sub
 
@@ -111,8 +110,7 @@ Public Class clCon05t
                    & "C05NV4T = '" & Replace(Me.C05Nv4T, "'", "''") & "'; " _
                    & "C05NOMT = '" & Replace(Me.C05NomT, "'", "''") & "'; " _
                    & "C05FEHT = '" & Replace(Me.C05FehT, "'", "''") & "'"
-      strValores = Replace(strValores, ",", ".")
-      strValores = Replace(strValores, ";", ",")
+      strValores = Separadores(strValores)
       IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
    End Sub
 

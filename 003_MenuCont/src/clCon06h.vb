@@ -74,9 +74,9 @@ Public Class clCon06h
       "'" & Replace(C06NomH, "'", "''") & "'; " &
       "'" & Replace(C06CiaR, "'", "''") & "')"
 
-      ' Same order as elsewhere: commas to periods first, then semicolons become the separators.
-      strValores = Replace(strValores, ",", ".")
-      strValores = Replace(strValores, ";", ",")
+      ' Same as elsewhere: outside quoted text commas to periods first, then semicolons become the
+      ' separators.
+      strValores = Separadores(strValores)
 
       IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
       CargarDatos = True
@@ -94,8 +94,7 @@ Public Class clCon06h
 
       strFiltro = "C06IdeH = " & C06IdeH
 
-      strValores = Replace(strValores, ",", ".")
-      strValores = Replace(strValores, ";", ",")
+      strValores = Separadores(strValores)
 
       IOerror = SaguComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)
       CargarDatos = True

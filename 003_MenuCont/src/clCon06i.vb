@@ -92,8 +92,7 @@ Public Class clCon06i
       "'" & Replace(C06Sys, "'", "''") & "'; " & C06Cia & "; " &
       C06Cod & ")"
 
-      strValores = Replace(strValores, ",", ".")
-      strValores = Replace(strValores, ";", ",")
+      strValores = Separadores(strValores)
 
       IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
 
@@ -113,8 +112,7 @@ Public Class clCon06i
       ' cut only on insert.
       strFiltro = "C06Ide = " & C06Ide & " And C06Aux = " & C06Aux
 
-      strValores = Replace(strValores, ",", ".")
-      strValores = Replace(strValores, ";", ",")
+      strValores = Separadores(strValores)
 
       IOerror = SaguComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)
 

@@ -315,11 +315,10 @@ Public Class clCon07
         If C07Cod = 0 Then Call NuevoConcepto()
         strTabla = Con07c
         strCampos = "(C07Cod, C07NOM, C07FEH)"
-        ' Values are joined with ";" and then every "," becomes "." and every ";" becomes ",". A
-        ' name typed as "A;B, C" is stored as "A*B. C".
+        ' Values are joined with ";" and then, outside quoted text, every "," becomes "." and every
+        ' ";" becomes ",". A name typed as "A;B, C" is stored as typed.
         strValores = "(" & C07Cod & "; '" & SqlTxt(C07Nom) & "'; '" & C07Feh & "')"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         '------------------------------------------
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
         '------------------------------------------
@@ -341,8 +340,7 @@ Public Class clCon07
         strFiltro = "C07Cod=" & C07Cod
         ' Same separator swap as GrabaReg. The date is refreshed to C00Hoy.
         strValores = "C07Nom = '" & SqlTxt(C07Nom) & "'; C07FEH = '" & C07Feh & "'"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         '------------------------------------------
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
         '--------------------------------------------------

@@ -116,10 +116,9 @@ Public Class clCon08a
 
         strTabla = "Con08"
         strCampos = "(C08CIA, C08Tip, C08STS, C08Nro, C08NOM, C08LOK, C08NIV, C08IDECPB)"
-        ' Same ";" and "," swap as in Con07, so a comma in C08Nom or C08Lok is stored as ".".
+        ' Same ";" and "," swap as in Con07; a comma in C08Nom or C08Lok is stored as typed.
         strValores = "(" & C08Cia & "; " & C08Tip & "; " & C08Sts & "; " & C08Nro & "; '" & SqlTxt(C08Nom) & "'; '" & SqlTxt(C08Lok) & "'; " & C08Niv & "; " & C08IdeCpb & ")"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         '------------------------------------------
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
@@ -143,8 +142,7 @@ Public Class clCon08a
         strFiltro = "C08CIA=" & C08Cia & " and C08Tip=" & C08Tip & " and C08Sts=" & C08Sts
         If C08Sts > 0 Then strFiltro &= " and C08Nro=" & C08Nro
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         '------------------------------------------
         Modificar = Not Conex.UpdaDatos(strTabla, strValores, strFiltro)

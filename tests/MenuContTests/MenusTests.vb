@@ -274,6 +274,27 @@ Public Class MenusTests
     End Sub
 
     <Fact>
+    Public Sub Comprobante_Automatico_Guarda_Sus_Textos_Con_Coma()
+        BaseDatos.Sql("INSERT INTO Con16Cpb (C16IdeCpb, C16Cia, C16Ejr, C16Pdo, C16Tip, C16Feh, C16Cpt, C16Can, C16Mon, C16Sys) VALUES (970001, @p0, 2026, 12, 1, '2026-12-05', 'FACTURA 1, CAJA', 2, 5, 'CLI');" &
+                      "INSERT INTO Con17Det (C17IdeCpb, C17IdeMov, C17Cia, C17Ejr, C17Pdo, C17CtaL, C17AuxL, C17CdcL, C17DoH, C17Mon, C17Cpt, C17FehR) VALUES (970001, 970001, @p0, 2026, 12, '1101010000000', '000000000', '  00000000', 'D', 5, 'COBRO FACTURA 1', '2026-12-05'), (970001, 970002, @p0, 2026, 12, '4101000000000', '000000000', '  00000000', 'H', 5, 'VENTA FACTURA 1', '2026-12-05')", Conta.Cia)
+        Conta.AlAbrir(Of Ch1601)(Sub(f)
+                                     Conta.Clic(f.DgCon16, "BtnMod")
+                                     f.Close()
+                                 End Sub)
+        Conta.AlAbrir(Of Ch1601a)(Sub(f)
+                                      f.DGCon17.CurrentCell = f.DGCon17.Rows(0).Cells("C07NOM")
+                                      GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DGCon17, {EventArgs.Empty})
+                                      f.TxtC17Cpt.Text = "COBRO FACTURA 1, CAJA"
+                                      f.BtnGrabar.PerformClick()
+                                      f.BtnSalir.PerformClick()
+                                  End Sub)
+        Menu(Of MBtnProcesos)("BtnCH1601")
+        ' The header's concept and the edited line's concept keep their comma
+        Assert.Equal("FACTURA 1, CAJA|COBRO FACTURA 1, CAJA", Conta.Fila("SELECT C16Cpt FROM Con16Cpb WHERE C16IdeCpb = 970001") & "|" &
+                     Conta.Fila("SELECT C17Cpt FROM Con17Det WHERE C17IdeMov = 970001"))
+    End Sub
+
+    <Fact>
     Public Sub Fin_De_Dia_Borra_Los_Actualizados_Y_Deja_Los_Pendientes()
         Dialogos.Iniciar(DialogResult.No)
         Dim Pend = Conta.Comprobante("DESCUADRE", "1.1.01.01", "D", "10", "310", "H", "9")

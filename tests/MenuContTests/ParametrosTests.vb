@@ -137,7 +137,7 @@ Public Class ParametrosTests
         Dim Frm As New Ch0701m
         Frm.MantCh0701m(w)
         Assert.Equal("Coloque la Descripcion del CONCEPTO", Visto)
-        Assert.Equal("CONCEPTO NUEVO. REVISADO", Conta.Fila("SELECT C07Nom FROM Con07Cpt WHERE C07Cod = 9701"))
+        Assert.Equal("CONCEPTO NUEVO, REVISADO", Conta.Fila("SELECT C07Nom FROM Con07Cpt WHERE C07Cod = 9701"))
     End Sub
 
     <Fact>

@@ -102,7 +102,7 @@ Public Class clCon31
             strOrden = "Order By C31Cia, C31Bco, C31Cta"
         End If
 
-        Dt31 = Conex.LeerDatos(strTabla, strCampos, strFiltro, "")
+        Dt31 = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
 
         If Dt31.Rows.Count > 0 Then
             Existe = True
@@ -262,7 +262,7 @@ Public Class clCon31
         Modificar = Not Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Function
     Public Sub EliminaReg()
-        strTabla = "Con31Bco"
+        strTabla = tCon31b
         strFiltro = "C31CIA=" & C31Cia & " AND C31Bco=" & C31Bco & " AND C31Cta=" & C31Cta
         IOerror = Conex.DeltDatos(strTabla, strFiltro)
     End Sub

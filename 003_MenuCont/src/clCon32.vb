@@ -201,9 +201,8 @@ Public Class clCon32
                         Me.C32IdeCpb & "; " & Me.C32IdeMov & ")"
         ' Values are joined with ";" so that commas from decimal-comma number formatting can first
         ' become periods (1234,5 becomes 1234.5); only then do the ";" separators turn into SQL
-        ' commas. Swapping these two lines would turn the separators into periods.
-        Me.strValores = Replace(Me.strValores, ",", ".")
-        Me.strValores = Replace(Me.strValores, ";", ",")
+        ' commas. Text inside quotes is kept as it is.
+        Me.strValores = ConvSeparadores(Me.strValores)
         Me.IOerror = Conex.WritDatos(Me.strTabla, Me.strCampos, Me.strValores)
     End Sub
 
@@ -298,10 +297,27 @@ Public Class clCon32
         Me.strTabla = Me.tCon32b
         ' Same conversion as GrabaReg, so callers must separate SET assignments with ";", never
         ' with ",".
-        Me.strValores = Replace(Me.strValores, ",", ".")
-        Me.strValores = Replace(Me.strValores, ";", ",")
+        Me.strValores = ConvSeparadores(Me.strValores)
         wErrorIO = Conex.UpdaDatos(Me.strTabla, Me.strValores, Me.strFiltro)
         Return Not wErrorIO
+    End Function
+
+    Private Function ConvSeparadores(ByVal pTxt As String) As String
+        Dim sb As New System.Text.StringBuilder(pTxt.Length)
+        Dim enTexto As Boolean = False
+        For Each ch As Char In pTxt
+            If ch = "'"c Then
+                enTexto = Not enTexto
+                sb.Append(ch)
+            ElseIf Not enTexto AndAlso ch = ","c Then
+                sb.Append("."c)
+            ElseIf Not enTexto AndAlso ch = ";"c Then
+                sb.Append(","c)
+            Else
+                sb.Append(ch)
+            End If
+        Next
+        Return sb.ToString
     End Function
 
     Public Sub Agrupar_Banco_Por_Concepto(ByRef pMemo As String, ByRef pDoH As String)
@@ -344,7 +360,7 @@ Public Class clCon32
         ' reconciled.
         Me.strLibre = "Select C32Cia, C32Bco, C32Cta, C32Nro, " &
                         "sum(case when C32DoH = 'D' then C32Mon else (C32Mon * -1) end) as C32Mon " &
-                        "from " & Me.tCon32b & "where " & Me.strFiltro &
+                        "from " & Me.tCon32b & "where " & Me.strFiltro & " " &
                         "group by C32Cia, C32Bco, C32Cta, C32Nro Order by C32Cia, C32Bco, C32Cta, C32Nro "
         Me.Dt32 = Conex.LeerLibre(Me.strLibre)
         If Me.Dt32.Rows.Count < 1 Then

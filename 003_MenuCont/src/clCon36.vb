@@ -85,12 +85,14 @@ Public Class clCon36
         Auditoria()
         strTabla = tCon36b
         strCampos = "(C36CIA, C36Bco, C36CTA, C36Ord, C36Fecha, C36Nro, C36MonD, C36MonH, C36Memo, C36FehR, C36Err)"
-        strValores = "(" & C36Cia & "; " & C36Bco & "; " & C36Cta & "; " & C36Ord & "; '" & Esc(C36Fecha) & "'; '" & Esc(C36Nro) & "'; '" & Esc(C36MonD) & "'; '" & Esc(C36MonH) & "'; '" & Esc(C36Memo) & "'; '" & Esc(C36FehR) & "'; '" & Esc(C36Err) & "')"
-        ' Fields are joined with ";" so that commas inside values (such as a decimal comma in
+        strValores = "(" & C36Cia & "; " & C36Bco & "; " & C36Cta & "; " & C36Ord & "; '" & Esc(C36Fecha) & "'; '" & Esc(C36Nro) & "'; '" & Esc(C36MonD) & "'; '" & Esc(C36MonH) & "'; "
+        ' Fields up to the amounts are joined with ";" so that commas inside values (such as a decimal comma in
         ' "1234,50") can first become periods; only then do the ";" become the column separators.
         ' Swapping these two steps would turn the separators into periods.
         strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")
+        ' Memo and error text are appended afterwards so their punctuation is stored as entered.
+        strValores &= "'" & Esc(C36Memo) & "', '" & Replace(Esc(C36FehR), ",", ".") & "', '" & Esc(C36Err) & "')"
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -98,7 +100,7 @@ Public Class clCon36
         Auditoria()
         strFiltro = "C36CIA=" & C36Cia & " AND C36Bco=" & C36Bco & " AND C36Cta=" & C36Cta & " And C36Ord = " & C36Ord
         strValores = "C36Fecha = '" & Esc(C36Fecha) & "'; C36Nro = '" & Esc(C36Nro) & "'; C36MonD = '" & Esc(C36MonD) & "'; C36MonH = '" & Esc(C36MonH) & "'; C36Memo = '" & Esc(C36Memo) & "'; C36FehR = '" & Esc(C36FehR) & "'; C36Err = '" & Esc(C36Err) & "' "
-        Modificar_Reg()
+        IOerror = Not Modificar_Reg()
     End Sub
 
 

@@ -177,6 +177,7 @@ Public Class CC0106b
 
     Private Sub DgClt01_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgClt01.CellClick
         If DgClt01.RowCount < 1 Then Exit Sub
+        If e.RowIndex < 0 Then Exit Sub
         If DgClt01.CurrentRow.Index >= 0 Then
             ' Buttons are told apart by the column's DataPropertyName, so it must match the
             ' designer.

@@ -104,6 +104,8 @@ Public Class CC0401a
 
     Private Sub SiExisteClt04()
         NoExisteCliente = False
+        SavC04Ldc = ww04.C04Ldc
+        SavC04Sit = ww04.C04Sit
     End Sub
 
     Private Sub NoExisteClt04()
@@ -279,8 +281,15 @@ Public Class CC0401a
 
         If TxtC04Ldc.Text = "" Then TxtC04Ldc.Text = ww04.C04Ldc
         ' The keypress filter blocks typed non-digits but not pasted text. Text that is not a
-        ' whole number, or is larger than an Integer, makes CInt throw.
-        ww04.C04Ldc = CInt(TxtC04Ldc.Text)
+        ' whole number, or is larger than an Integer, is rejected with a message.
+        Try
+            ww04.C04Ldc = CInt(TxtC04Ldc.Text)
+        Catch ex As Exception
+            TxtError = "El Limite de Credito debe ser un numero valido"
+            HayError = True
+            TxtC04Ldc.Focus()
+            Exit Sub
+        End Try
 
         ' SelectedItem is an Object, so substring is late-bound. Its first character, the code
         ' digit before the colon, is converted to the numeric field. A new item must keep a
@@ -303,8 +312,11 @@ Public Class CC0401a
 
         If HayError = False Then
             ' The modification date is stamped with the process date only when the limit differs
-            ' from SavC04Ldc.
-            If ww04.C04Ldc <> SavC04Ldc Then ww04.C04Fel = SavFehPrc
+            ' from SavC04Ldc; with credit (levels 2 and 3) the variation is the change of the limit.
+            If ww04.C04Ldc <> SavC04Ldc Then
+                ww04.C04Fel = SavFehPrc
+                If ww04.C04Apr = 2 Or ww04.C04Apr = 3 Then ww04.C04LdcD = ww04.C04Ldc - SavC04Ldc
+            End If
         End If
 
     End Sub
@@ -317,6 +329,8 @@ Public Class CC0401a
 
         If TxtC04Lpr.Text = "" Then TxtC04Lpr.Text = ww04.C04Lpr
         ww04.C04Lpr = CType(TxtC04Lpr.Text, Integer)
+        If TxtC04LprD.Text = "" Then TxtC04LprD.Text = ww04.C04LprD
+        ww04.C04LprD = CType(TxtC04LprD.Text, Integer)
 
     End Sub
 
@@ -466,7 +480,7 @@ Public Class CC0401a
     Private Sub CltInsertar()
 
         ww04.GrabaReg()
-        If ww04.HayError = False Then
+        If ww04.IOerror = False Then
             TxtError = Programa & ": Cliente Incorporado Correctamente "
         Else
             TxtError = Programa & ": No se pudo Incorporar su Registro"
@@ -485,7 +499,7 @@ Public Class CC0401a
             & "; C04CLA = " & ww04.C04Cla & "; C04USER = '" & ww04.C04User & "'; C04FMOD = '" & ww04.C04FMod & "'"
         ww04.strFiltro = "C04CIA = " & ww04.C04Cia & " and C04COD = " & ww04.C04Cod
         ww04.Modificar()
-        If ww04.HayError = False Then
+        If ww04.IOerror = False Then
             TxtError = Programa & ": Registro Modificado Correctamente "
         Else
             TxtError = Programa & ": No se pudo MODIFICAR su Registro"
@@ -523,8 +537,9 @@ Public Class CC0401a
 
         Me.Cursor = Cursors.WaitCursor
         Dim frb As New NU5406a
-        ' The typed state code is passed to the lookup, so an empty state box fails here. The
-        ' reply may replace the state as well as the town.
+        ' The typed state code is passed to the lookup; an empty state box is first refilled
+        ' from ww04. The reply may replace the state as well as the town.
+        If TxtC04EDO.Text = "" Then TxtC04EDO.Text = ww04.C04Edo
         frb.ConsultaEdoPob(CInt(TxtC04EDO.Text))
         If (Not frb.RetornoNU5406a Is Nothing) Then
             TxtC04EDO.Text = frb.RetornoNU5406a.U53EDO
@@ -565,7 +580,7 @@ Public Class CC0401a
         Me.Cursor = Cursors.Default
 
         MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Error)
-        If HayError = False Then Close()
+        If ww04.IOerror = False Then Close()
     End Sub
 
     Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click

@@ -41,6 +41,19 @@ Public Class ClientesTests
     End Sub
 
     <Fact>
+    Public Sub Variacion_De_La_Lista_De_Precio_Se_Graba()
+        BaseDatos.Sql("INSERT INTO NU53EDO VALUES (97, 'ESTADO PRUEBA', 1); INSERT INTO NU54POB VALUES (97, 1, 'CIUDAD PRUEBA')")
+        Dialogos.AlAbrir(Of CC0401a)(Sub(f)
+                                         f.TxtC04Di1.Text = "CALLE UNO" : f.TxtC04EDO.Text = "97" : f.TxtC04POB.Text = "1" : f.TxtC04LprD.Text = "2"
+                                         f.BtnGrabar.PerformClick()
+                                     End Sub)
+        Dim w As New clClt01 With {.C01Cod = Clt}
+        w.LeeReg()
+        Call New CC0401a().Prg_CC0401a(w)
+        Assert.Equal("2", BaseDatos.Valor("SELECT C04LPRD FROM CLT04 WHERE C04CIA = 1 AND C04COD = @p0", Clt).ToString)
+    End Sub
+
+    <Fact>
     Public Sub Busqueda_Por_Nombre_Lista_Los_Clientes_Que_Coinciden()
         Dim Lista As String = ""
         Dialogos.AlAbrir(Of CC0106b)(Sub(f)

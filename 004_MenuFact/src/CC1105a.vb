@@ -128,7 +128,7 @@ Public Class CC1105a
         LblC11TotD.Text = Format(wClt11.C11TotD, "N2")
         LblC11MovD.Text = Format(wClt11.C11MovD, "N2")
         LblC11SalD.Text = Format(wClt11.C11SalD, "N2")
-        Rich11Txt.Text = " " & wClt11.C11Tx1 & vbNewLine & " " & wClt11.C11Tx2 & vbNewLine & " " & wClt11.C11Tx3 & vbNewLine & " " & wClt11.C11Tx4 & vbNewLine & " " & wClt11.C11Tx4 & vbNewLine & " " & wClt11.C11Tx4 & vbNewLine
+        Rich11Txt.Text = " " & wClt11.C11Tx1 & vbNewLine & " " & wClt11.C11Tx2 & vbNewLine & " " & wClt11.C11Tx3 & vbNewLine & " " & wClt11.C11Tx4 & vbNewLine & " " & wClt11.C11Tx5 & vbNewLine & " " & wClt11.C11Tx6 & vbNewLine
         TxtC11Cla.Text = wClt11.C11Clan & ", " & wClt11.C11FMod & ", " & wClt11.C11Hora
         BuscarNombres()
         CalculaAtraso()
@@ -187,8 +187,9 @@ Public Class CC1105a
         Dim wFilas As Int32 = DgClt12.RowCount
         If wFilas < 1 Then Exit Sub
         Dim wCol As Int32 = e.ColumnIndex
-        ' Column 0 never acts on click. Columns are matched by their upper-cased, trimmed name.
-        If wCol < 1 Then Exit Sub
+        ' Column 0 and the column headers (row -1) never act on click. Columns are matched by their
+        ' upper-cased, trimmed name.
+        If wCol < 1 OrElse e.RowIndex < 0 Then Exit Sub
         Dim wNomCol As String = DgClt12.Columns(wCol).Name.Trim.ToUpper
         If wNomCol = "BTNELI" Then
             ' The payment is located by the bound row's C12IdeR and C12IdeR1 fields.

@@ -59,12 +59,12 @@ Public Class CC1105b
         If DgClt12.RowCount > 0 Then
             Dim wColumna As Integer = e.ColumnIndex
             ' Clicks on the row header give -1 and are ignored.
-            If wColumna > 0 Then
+            If wColumna > 0 AndAlso e.RowIndex >= 0 Then
                 Dim wColumnName = DgClt12.Columns(wColumna).Name.Trim.ToUpper
                 Select Case wColumnName
                     Case "BTNVER"
                         ' Reads the hidden C12IdeR field from the bound row.
-                        wIde = DgClt12.CurrentRow.DataBoundItem("C12IdeR")
+                        wIde = DgClt12.Rows(e.RowIndex).DataBoundItem("C12IdeR")
                         wSeq = 0
                         Call Ver_Facturas(wIde, wSeq)
                     Case Else

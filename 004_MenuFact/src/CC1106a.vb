@@ -79,14 +79,14 @@ Public Class CC1106a
 
     Private Sub Val_Age()
         wAge = 0
-        If TxtAge.Text.Length > 0 Then wAge = CInt(TxtAge.Text)
+        If TxtAge.Text.Length > 0 AndAlso Not Integer.TryParse(TxtAge.Text, wAge) Then wAge = 0
         ' A branch of 0 and an empty box are treated alike.
         If wAge = 0 Then TxtAge.Text = ""
     End Sub
 
     Private Sub Val_Clt()
         wClt = 0
-        If TxtClt.Text.Length > 0 Then wClt = CInt(TxtClt.Text)
+        If TxtClt.Text.Length > 0 AndAlso Not Integer.TryParse(TxtClt.Text, wClt) Then wClt = 0
         ' A client code overrides the other filters: the name filter is cleared and the branch is
         ' reset to 0, so Val_Clt must run after Val_Age.
         If wClt > 0 Then

@@ -249,6 +249,9 @@ Public Class CC1106b
         End If
         ' ww01c is kept between searches, so a client already read is not read again.
         If ww11a.C11Cod = ww01c.C01Cod Then
+            If ww01c.Existe = True Then
+                ww11a.C01Nam = ww01c.C01NamL.Trim
+            End If
             Exit Sub
         End If
         ww01c.C01Cod = ww11a.C11Cod
@@ -428,14 +431,18 @@ Public Class CC1106b
                 ' is applied.
                 e.Value = "1"
             End If
-            ' Carries the first character of this row's C11QFac value to the C11Trn cell. This
-            ' relies on C11QFac being formatted before C11Trn; C11QFac comes earlier in the column
-            ' order.
+            ' Keeps the first character of this row's C11QFac value. The C11Trn cell reads it
+            ' again from its own row.
             wDoc = e.Value
             wDoc = wDoc.Substring(0, 1)
         End If
 
         If wCol = "C11TRN" Then
+            wDoc = "1"
+            Dim wQFac As Object = DGClt11.Rows(e.RowIndex).Cells("C11QFAC").Value
+            If wQFac IsNot Nothing AndAlso Not IsDBNull(wQFac) Then
+                wDoc = Strings.Left(wQFac.ToString, 1)
+            End If
             ' The first character of C11QFac picks the colour: "2" red, "3" yellow, "4" pink. Any
             ' other value keeps the row's normal style.
             If wDoc = "2" Then

@@ -144,7 +144,13 @@ Public Class CC1119a
         SavCodAge = 0
         SavNamAge = ""
 
-        If TxtCodAge.Text.Length > 0 Then SavCodAge = TxtCodAge.Text
+        If TxtCodAge.Text.Length > 0 AndAlso Not Integer.TryParse(TxtCodAge.Text, SavCodAge) Then
+            SavCodAge = 0
+            TxtError = "La Agencia NO existe"
+            HayError = True
+            TxtCodAge.Focus()
+            Exit Sub
+        End If
         ' A code of 0 skips the name lookup and is passed to the ledger as it is.
         If SavCodAge = 0 Then Exit Sub
 
@@ -194,8 +200,8 @@ Public Class CC1119a
         myRow = e.RowIndex
         myCol = e.ColumnIndex
 
-        ' Index -1 is the row header and column 0 is the hidden C11IdeR.
-        If myCol <= 0 Then
+        ' Column index -1 is the row header, row index -1 is the column header and column 0 is the hidden C11IdeR.
+        If myCol <= 0 OrElse myRow < 0 Then
             Exit Sub
         End If
 

@@ -27,9 +27,10 @@ Public Class CC1201
         FechaWrk = FechaWrk.AddDays(1)
         FechaIniMes = String.Format("{0:yyyy-MM-dd}", FechaWrk)
         DtpC12Femi.MaxDate = FacDTMem.ww00a.I00Hoy
-        DtpC12Femi.MinDate = FechaIniMes
         If FacDTMem.ww00a.I00Hoy < FechaWrk Then
-            DtpC12Femi.MinDate = FechaWrk
+            DtpC12Femi.MinDate = FacDTMem.ww00a.I00Hoy
+        Else
+            DtpC12Femi.MinDate = FechaIniMes
         End If
         ' The value is set after the range, since a value outside MinDate and MaxDate throws.
         DtpC12Femi.Value = FacDTMem.ww00a.I00Hoy

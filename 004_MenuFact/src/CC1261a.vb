@@ -114,6 +114,7 @@ Public Class CC1261a
         ' Each step runs only while no earlier step has set HayError. ArmaDatos runs last, after
         ' every value it needs has been saved.
         If Not HayError Then ValidaAge()
+        If Not HayError Then ValidaDiv()
         If Not HayError Then ValidaClt()
         If Not HayError Then ValidaTrn()
         If Not HayError Then ValidaVen()
@@ -133,6 +134,14 @@ Public Class CC1261a
         End If
         ' Zero means no filter, so the box is cleared rather than left showing 0.
         If SavAgeNro = 0 Then TxtAgeNro.Text = ""
+    End Sub
+
+    Private Sub ValidaDiv()
+        SavDivNro = 0
+        If TxtDivNro.Text.Length > 0 Then
+            SavDivNro = TxtDivNro.Text
+        End If
+        If SavDivNro = 0 Then TxtDivNro.Text = ""
     End Sub
 
     Private Sub ValidaClt()
@@ -211,9 +220,11 @@ Public Class CC1261a
         '
         CanReg = DtClt12.Rows.Count
         TxtCanReg.Text = "Reg.: " & CanReg
-        ' An empty result still replaces the grid's data source and record count, but the total
-        ' labels keep their previous values.
+        ' An empty result still replaces the grid's data source and record count, and the total
+        ' labels are reset to zero.
         If DtClt12.Rows.Count < 1 Then
+            LblMonBs.Text = Format(0D, "#,##0.00")
+            LblMonOt.Text = Format(0D, "#,##0.00")
             TxtError = "NO Hay datos para Mostrar "
             HayError = True
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -396,8 +407,8 @@ Public Class CC1261a
     Private Sub DgClt12_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgClt12.CellClick
         If DgClt12.RowCount > 0 Then
             Dim col As Integer = e.ColumnIndex
-            ' A negative index means the row header was clicked, and this check excludes it.
-            If col > 0 Then
+            ' A negative index means a row or column header was clicked, and this check excludes it.
+            If col > 0 AndAlso e.RowIndex >= 0 Then
                 Dim colName As String = DgClt12.Columns(col).Name.Trim.ToUpper
                 If colName = "C12FACTURA" Then
                     ' C12IdeR has no grid column, so it is read from the bound row rather than

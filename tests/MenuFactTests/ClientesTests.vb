@@ -274,6 +274,23 @@ Public Class ClientesTests
         Assert.Equal("Reg.: 2 " & Format(80D, "#,##0.00") & " " & Format(10D, "#,##0.00") & " 97-VENDEDOR PRUEBA 10000701", Vista)
     End Sub
     <Fact>
+    Public Sub Comision_Por_Transaccion_Lista_Los_Cobros_De_La_Division_Escrita()
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO CLT12 (C12CIA, C12AGE, C12DIV, C12CLT, C12COD, C12IDER, C12IDER1, C12QUE, C12FAC, C12FEMI, C12TRN, C12MON) VALUES " &
+                      "(1, 1, 2, @p0, @p0, 970042, 1, 1, 702, @p1, 352, 80)", Clt, Hoy)
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of CC1261a)(Sub(f)
+                                         f.DateHasta.Value = Date.ParseExact(Hoy, "yyyy-MM-dd", Nothing) : f.DateDesde.Value = f.DateHasta.Value
+                                         f.TxtCltNro.Text = Clt.ToString : f.TxtDivNro.Text = "2" : f.BtnEnter.PerformClick()
+                                         Vista = f.TxtCanReg.Text & " " & String.Join(",", f.DgClt12.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("C12Factura").Value))
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Clic(m.BtnP_CC1261a)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("Reg.: 1 10000702", Vista)
+    End Sub
+    <Fact>
     Public Sub Estado_De_Cuenta_Muestra_Los_Pendientes_Y_Con_Todos_Tambien_Los_Pagados()
         Dim Pendientes As String = "", Todos As String = ""
         Dialogos.AlAbrir(Of CC1106a)(Sub(f)

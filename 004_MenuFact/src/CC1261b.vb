@@ -270,7 +270,7 @@ Public Class CC1261b
         StrOrden = "Group by C12Cia, C12Div, C12Age, C12Cod, C12Que, C12Fac "
         StrOrden &= " Order By C12Cia, C12Div, C12Age, C12Cod, C12Que, C12Fac"
         DtClt12b = Conex.LeerDatos(StrTabla, StrCampos, StrFiltro, StrOrden)
-        If DtClt12b.Rows.Count > 0 Then
+        If DtClt12a.Rows.Count > 0 Then
             For Each w As Object In DtClt12a.Rows
                 w12Cia = w("C12Cia")
                 w12Age = w("C12Age")

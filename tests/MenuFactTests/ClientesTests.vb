@@ -332,6 +332,24 @@ Public Class ClientesTests
         Assert.Equal("Reg.: 1 CLIENTE SALDO 10000701 80 10 100 116 97", Vista)
     End Sub
     <Fact>
+    Public Sub Comision_Por_Factura_Con_Solo_Cobros_En_Moneda_Local_Los_Muestra_En_Positivo()
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO CLT12 (C12CIA, C12AGE, C12DIV, C12CLT, C12COD, C12IDER, C12SEQ, C12QUE, C12FAC, C12FEMI, C12TRN1, C12MON) VALUES " &
+                      "(1, 1, 1, @p0, @p0, 970062, 1, 1, 702, @p1, 11, -80)", Clt, Hoy)
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of CC1261b)(Sub(f)
+                                         f.DateHasta.Value = Date.ParseExact(Hoy, "yyyy-MM-dd", Nothing) : f.DateDesde.Value = f.DateHasta.Value
+                                         f.TxtCltNro.Text = Clt.ToString : f.BtnBuscar.PerformClick()
+                                         Dim r = f.DgClt12.Rows(0)
+                                         Vista = f.TxtCanReg.Text & " " & String.Join(" ", {"C12Factura", "C12MonBs", "C12MonOt"}.Select(Function(c) CDec(r.Cells(c).Value).ToString("0"))) & " " & f.LblMonBs.Text
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnClientes
+        Facturacion.Clic(m.BtnP_CC1261b)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("Reg.: 1 10000702 80 0 " & Format(80D, "#,##0.00"), Vista)
+    End Sub
+    <Fact>
     Public Sub Ventas_Por_Cliente_Suman_Sus_Facturas_Del_Periodo()
         Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
         BaseDatos.Sql("INSERT INTO INV33HED (I33IDER, I33CIA, I33AGE, I33DIV, I33CLT, I33FEH, I33BRU, I33IMV, I33NET) VALUES " &

@@ -88,7 +88,7 @@ Public Class CC1406a
     '
     Private Sub Val_Age()
         wAge = 0
-        If TxtAge.Text.Length > 0 Then wAge = TxtAge.Text
+        If TxtAge.Text.Length > 0 Then Integer.TryParse(TxtAge.Text, wAge)
         ' A typed "0" is blanked, so the box agrees with wAge = 0.
         If wAge = 0 Then TxtAge.Text = ""
     End Sub
@@ -96,7 +96,7 @@ Public Class CC1406a
     Private Sub Val_Clt()
         '
         wClt = 0
-        If TxtClt.Text.Length > 0 Then wClt = TxtClt.Text
+        If TxtClt.Text.Length > 0 Then Integer.TryParse(TxtClt.Text, wClt)
         '
         If wClt > 0 Then
             ' A customer number takes priority over the name, so the name filter is dropped.
@@ -149,7 +149,7 @@ Public Class CC1406a
             Dim rIdx As Integer = e.ColumnIndex
             ' Column -1 is the row header and column 0 is the hidden C14Cia column, so neither can
             ' trigger an action.
-            If rIdx > 0 Then
+            If rIdx > 0 AndAlso e.RowIndex >= 0 Then
                 '
                 Dim wCol As String = DGClt14.Columns(rIdx).Name.Trim.ToUpper
                 If wCol = "BTNVER" Then

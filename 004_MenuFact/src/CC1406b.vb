@@ -129,6 +129,7 @@ Public Class CC1406b
         xFo.FactCC0106b(" ")
         If xFo.RetornoCC0106b Is Nothing Then Exit Sub
         wClt = xFo.RetornoCC0106b.C01COD
+        wCltNam = xFo.RetornoCC0106b.C01NAML.Trim
         LblClt.Text = "Cliente: " & wClt & " - " & xFo.RetornoCC0106b.C01NAML.Trim
         ' The branch is cleared so the new customer is not filtered by the old branch.
         TxtAge.Text = ""
@@ -156,9 +157,10 @@ Public Class CC1406b
 
 
             Dim columna As Integer = e.ColumnIndex
-            ' Column 0 is the hidden C14IdeR column and -1 is the row header, so neither opens the
-            ' detail. The button is found by its name, so renaming BtnVer stops it working.
-            If columna > 0 Then
+            ' Column 0 is the hidden C14IdeR column, -1 is the row header and row -1 the column
+            ' header, so none opens the detail. The button is found by its name, so renaming BtnVer
+            ' stops it working.
+            If columna > 0 AndAlso e.RowIndex >= 0 Then
                 Dim variable As String = DGClt11.Columns(columna).Name.Trim.ToUpper
                 If variable = "BTNVER" Then
                     wIde = DGClt11.CurrentRow.DataBoundItem("C14IdeR")
@@ -174,9 +176,8 @@ Public Class CC1406b
     End Sub
 
     ''' <summary>
-    ''' C14Docu sets wDoc and C14Trn reads it, so this relies on C14Docu being formatted before
-    ''' C14Trn in the same row. Moving C14Trn to the left of C14Docu would colour each row by the
-    ''' previous row's document.
+    ''' C14Docu sets wDoc, and C14Trn reads the document of its own row before choosing the
+    ''' colour, so the order of the two columns does not matter.
     ''' </summary>
     Private Sub DgClt11_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DGClt11.CellFormatting
         Dim valor As String = DGClt11.Columns(e.ColumnIndex).Name.Trim.ToUpper
@@ -194,6 +195,12 @@ Public Class CC1406b
         End If
 
         If valor = "C14TRN" Then
+
+            Dim xDoc As Object = DGClt11.Rows(e.RowIndex).Cells("C14Docu").Value
+            wDoc = "1"
+            If Not IsDBNull(xDoc) AndAlso xDoc IsNot Nothing AndAlso xDoc.ToString.Length > 0 Then
+                wDoc = xDoc.ToString.Substring(0, 1)
+            End If
 
             If wDoc = "2" Then
                 e.CellStyle.BackColor = Color.Red

@@ -125,11 +125,13 @@ Public Class clInv04p
         If Not HayError Then
             ' Each pass reads the current counter and then raises it only if it still holds the
             ' value read. If another user took the number in between, no row changes and the loop
-            ' reads again. It leaves only on success or when the parameter row is missing.
+            ' reads again. It leaves on success, when the parameter row is missing or when the
+            ' update fails.
             Do
                 LeerAut()
                 If HayError Then Exit Do
                 ModificarAut()
+                If IOerror Then HayError = True : TxtError = "Error al Actualizar Numeracion Automatica INV04Par" : Exit Do
                 If Conex.CantRegAct > 0 Then
                     ' Conex.CantRegAct is taken as the rows changed by the last update. The number
                     ' handed back is the value read plus one, which is the value now stored: read

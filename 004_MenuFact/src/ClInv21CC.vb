@@ -105,11 +105,9 @@ Public Class ClInv21CC
             I21Cus & "; " & I21Cpa & "; " & I21Pvp & "; " & I21Pvpd & "; '" & I21Pvd & "'; " &
             I21Cop & "; " & I21Copd & "; '" & I21Copf & "')"
 
-        ' Order matters: commas from locale-formatted decimals become dots (12,5 -> 12.5), then
-        ' the ";" separators become commas. Swapping the two steps would turn the separators into
-        ' dots.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Outside quoted text, commas from locale-formatted decimals become dots (12,5 -> 12.5)
+        ' and the ";" separators become commas; quoted text is kept as written.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
     End Sub
@@ -120,9 +118,9 @@ Public Class ClInv21CC
 
         strValores = "I21CIA = '" & I21Cia & "'; I21TIP = '" & I21Tip & "'; I21COD = " & I21Cod & "; " &
             "I21PRV = '" & I21Prv & "'; " & "I21FAB = '" & Replace(I21Fab, "'", "''") & "'; I21FEH = '" & Replace(I21Feh, "'", "''") & "'; " & "I21HOR = '" & Replace(I21Hor, "'", "''") & "'; " & "I21COS = " & I21Cos & "; " &
-            "I21CUS = '" & I21Cus & "'; " & "I21CPA = " & I21Cpa & "; " & "I21PVP = " & I21Pvp & "; " &
-            "I21PVPD = '" & I21Pvpd & "'; " & "I21PVD = " & I21Pvd & "; " & "I21COP = " & I21Cop & "; " &
-            "I21COPD = '" & I21Copd & "'; " & "I21COPF = " & I21Copf
+            "I21CUS = '" & I21Cus.ToString(System.Globalization.CultureInfo.InvariantCulture) & "'; " & "I21CPA = " & I21Cpa & "; " & "I21PVP = " & I21Pvp & "; " &
+            "I21PVPD = '" & I21Pvpd.ToString(System.Globalization.CultureInfo.InvariantCulture) & "'; " & "I21PVD = " & I21Pvd & "; " & "I21COP = " & I21Cop & "; " &
+            "I21COPD = '" & I21Copd.ToString(System.Globalization.CultureInfo.InvariantCulture) & "'; " & "I21COPF = " & I21Copf
 
         ' Modificar uses whatever strValores holds, so callers that skip ModificarReg must set it
         ' first.
@@ -139,8 +137,7 @@ Public Class ClInv21CC
         Else
             strFiltro &= " AND I21Fab='" & Replace(I21Fab, "'", "''") & "'"
         End If
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -183,6 +183,9 @@ Public Class ClInv27w
         Dt34 = Conex.LeerDatos(StrTabla, StrCampos, StrFiltro, StrOrden)
 
         StrTabla = tInv27w
+        StrCampos = "(I27Opera, I27Desde, I27Hasta, I27Cia, I27Age, I27Tip, I27Comm, I27Lin, " &
+            "I27Cant1, I27Neto1, I27Cant2, I27Neto2, I27Cant3, I27Neto3, " &
+            "I27CiaNam, I27AgeNam, I27TipNam, I27ComNam, I27LinNam)"
         For Each FilaT In Dt34.Rows
             I27Cia = FilaT("I34Cia")
             I27Age = FilaT("I34Age")
@@ -219,6 +222,9 @@ Public Class ClInv27w
         Dt34 = Conex.LeerDatos(StrTabla, StrCampos, StrFiltro, StrOrden)
 
         StrTabla = tInv27w
+        StrCampos = "(I27Opera, I27Desde, I27Hasta, I27Cia, I27Age, I27Tip, I27Comm, I27Lin, " &
+            "I27Cant1, I27Neto1, I27Cant2, I27Neto2, I27Cant3, I27Neto3, " &
+            "I27CiaNam, I27AgeNam, I27TipNam, I27ComNam, I27LinNam)"
         For Each FilaT In Dt34.Rows
             I27Cia = FilaT("I34Cia")
             I27Age = FilaT("I34Age")

@@ -160,9 +160,9 @@ Public Class ClInv28
         If I28FinMes.Length = 10 Then
             strFiltro += " and I28FinMes = '" & Comillas(I28FinMes) & "' "
         End If
-        ' The default order is used only when strOrden is empty. Any value left from an earlier
-        ' call is reused as is, including the Group by clause that LeeReg28_SinAge leaves there.
-        If strOrden.Length < 1 Then strOrden = "Order by I28Cia, I28Tip, I28Cod, I28Prv, I28FinMes desc, I28Age "
+        ' The default order is used when strOrden is empty or holds the Group by clause that
+        ' LeeReg28_SinAge leaves there. Any other value left from an earlier call is reused as is.
+        If strOrden.Length < 1 OrElse strOrden.TrimStart.StartsWith("Group by", StringComparison.OrdinalIgnoreCase) Then strOrden = "Order by I28Cia, I28Tip, I28Cod, I28Prv, I28FinMes desc, I28Age "
 
         ' FinMes desc puts the latest month first, so when no month is given, Rows(0) is the most
         ' recent month of the first product and branch. Only that row is loaded; the rest stay in

@@ -232,19 +232,20 @@ Public Class ClInv45a
         strTabla = tInv45a
         strCampos = "(I45aIde, I45aCia, I45aAg1, I45aClt, I45aOdc, I45aVen, I45aDiv, I45aFeh, I45aTrn, I45aAg2, I45aMny, I45aItm, I45aSt1, I45aCla, I45aMod) "
         strValores = "(" & I45aIde & "; " & I45aCia & "; " & I45aAg1 & "; " & I45aClt & "; " & _
-            "'" & Replace(I45aOdc, "'", "''") & "'; " & _
+            "'" & Replace(Replace(I45aOdc, "'", "''"), ",", ChrW(1)) & "'; " & _
             I45aVen & "; " & I45aDiv & "; " & _
             "'" & I45aFeh & "'; " & _
             I45aTrn & "; " & I45aAg2 & "; " & _
             "'" & I45aMny & "'; " & I45aItm & "; " & _
             "'" & I45aSt1 & "'; " & _
-            "'" & Replace(I45aCla, "'", "''") & "'; " & _
+            "'" & Replace(Replace(I45aCla, "'", "''"), ",", ChrW(1)) & "'; " & _
             "'" & I45aMod & "') "
         ' The fields are built with ";" separators so decimal commas can first become points. Then
-        ' ";" becomes the column comma. Both swaps run over the whole string, text values
-        ' included.
+        ' ";" becomes the column comma. Commas in the order reference and user name are held
+        ' aside during the first swap and put back afterwards.
         strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")
+        strValores = Replace(strValores, ChrW(1), ",")
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub Ubicar_Y_Modificar(ByVal pIde As Integer)
@@ -260,7 +261,7 @@ Public Class ClInv45a
         strTabla = tInv45a
         strValores = "I45aItm = " & I45bItems & "; " & _
             "I45aSt1 = '" & NewSt1 & "'; " & _
-            "I45aCla = '" & Replace(I45aCla, "'", "''") & "'; " & _
+            "I45aCla = '" & Replace(Replace(I45aCla, "'", "''"), ",", ChrW(1)) & "'; " & _
             "I45aMod = '" & I45aMod & "'"
         strFiltro = "I45aIde=" & I45aIde
         Modificar()
@@ -304,6 +305,7 @@ Public Class ClInv45a
         ' in GrabaReg.
         strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")
+        strValores = Replace(strValores, ChrW(1), ",")
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     ''' <summary>
@@ -371,7 +373,7 @@ Public Class ClInv45a
             ww41h.Arma_Datos_Inv42()
             Crea_Inv42_Sep()
             Generar_41_Comun()
-            Generar_41_Contra()
+            If Not HayError Then Generar_41_Contra()
         End If
     End Sub
     Public Sub Generar_41_Contra()
@@ -467,7 +469,7 @@ Public Class ClInv45a
             ww41h.Arma_Datos_Inv42()
             Crea_Inv42_Dev()
             Generar_41_Comun()
-            Generar_41_Contra()
+            If Not HayError Then Generar_41_Contra()
         End If
     End Sub
     Private Sub Crea_Inv41()

@@ -102,6 +102,24 @@ Public Class ProductosTests
         Assert.Equal("1:10 97:0", Devuelto)
     End Sub
     <Fact>
+    Public Sub Orden_Nueva_Guarda_Su_Referencia_Como_Se_Escribio()
+        Dim Vista As Form = Nothing
+        Dialogos.AlAbrir(Of In4501c1)(Sub(f)
+                                          Try
+                                              f.TxtClt.Text = Clt.ToString : f.TxtAg2.Text = Ag2.ToString : f.TxtOdc.Text = "OC 12,5"
+                                              f.ComboTrn.SelectedIndex = f.ComboTrn.Items.IndexOf("145-SEPARA CLIENTE ESPECIAL")
+                                              f.BtnNueva.PerformClick()
+                                          Finally
+                                              f.Close() : Vista = f
+                                          End Try
+                                      End Sub)
+        Dim m As New MBtnProductos
+        Facturacion.Clic(m.BtnIn4501c)
+        m.Close() : m.Dispose() : Vista.Dispose()
+        Assert.True(Dialogos.Dijo("Creada. Agregue los Productos."), String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("OC 12,5", Trim(BaseDatos.Valor("SELECT I45AODC FROM INV45A WHERE I45ACLT = @p0", Clt)))
+    End Sub
+    <Fact>
     Public Sub Separar_Ofrece_Solo_Transacciones_Con_Contrapartida_Y_Una_Contrapartida_Que_Falta_Detiene_El_Proceso()
         BaseDatos.Sql("INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05PQD, I05TRX, I05ISG, I05IEX, I05IXX) VALUES " &
                       "(147, 'SEPARA SIN CONTRAPARTIDA', 'N', 9, 5, 0, '-', 0, 1), (148, 'SEPARA CONTRAPARTIDA FALTANTE', 'N', 9, 5, 149, '-', 0, 1)")

@@ -394,6 +394,7 @@ Public Class ClInv45b
     End Sub
 
     Public Sub Suma_Cantidad(ByRef pDt As DataTable)
+        w32CanPed = 0
         w32CanSum = 0
         w32CanRes = 0
         w32CanTot = 0
@@ -564,7 +565,7 @@ Public Class ClInv45b
                            I45bTip & "; " &
                            I45bCod & "; " &
                            I45bPrv & "; " &
-              "'" & Replace(I45bFab, "'", "''") & "'; " &
+              "'" & Chr(1) & "'; " &
                            I45bSeq & "; " &
                            I45bCan1 & "; " &
                            I45bCan2 & "; " &
@@ -575,7 +576,7 @@ Public Class ClInv45b
                            I45bPVPd & "; " &
                            I45bNETd & "; " &
                            I45bDcto & "; " &
-              "'" & Replace(I45bCla, "'", "''") & "'; " &
+              "'" & Chr(1) & "'; " &
               "'" & I45bMod & "') "
         ' Values are joined with ";" so that decimal commas from the current culture can be turned
         ' into periods first, and only then does ";" become the SQL list comma. For example, "(5;
@@ -583,6 +584,10 @@ Public Class ClInv45b
         ' into a period.
         strValores = Replace(strValores, ",", ".")
         strValores = Replace(strValores, ";", ",")
+        Dim wPos As Integer = strValores.LastIndexOf(Chr(1))
+        strValores = strValores.Remove(wPos, 1).Insert(wPos, Replace(I45bCla, "'", "''"))
+        wPos = strValores.IndexOf(Chr(1))
+        strValores = strValores.Remove(wPos, 1).Insert(wPos, Replace(I45bFab, "'", "''"))
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 

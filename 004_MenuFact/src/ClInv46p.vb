@@ -187,18 +187,16 @@ Public Class clInv46p
                       I46Tx1, I46St1, 
                       I46Que1, I46Aut1, I46Que2, I46Aut2, 
                       I46Dat1, I46Cla2)"
-        strValores = "(" + I46Cia.ToString + "; " + I46Age.ToString + "; " +
-            I46Doc.ToString + "; '" + I46Feh.Replace("'", "''") + "'; " + ValorSql(I46Ci3) + "; " + I46Ag3.ToString + "; " +
-            I46Tip.ToString + "; " + I46Cod.ToString + "; " + I46Prv.ToString + "; '" + I46Fab.Replace("'", "''") + "'; " +
-            "'" + I46Ser.Replace("'", "''") + "'; " + I46Can.ToString + "; " + I46CanP.ToString + "; " + I46CanC.ToString + "; " +
-            I46CanF.ToString + "; '" + I46Tx1.Replace("'", "''") + "'; '" + I46St1.Replace("'", "''") + "'; " +
-            I46Que1.ToString + "; " + I46Aut1.ToString + "; " + I46Que2.ToString + "; " + ValorSql(I46Aut2) + "; " +
-            ValorSql(I46Dat1) + "; '" + I46Cla2.Replace("'", "''") + "')"
-        ' The values are joined with ";" so that decimal commas can become periods first: 12.5
-        ' formatted as "12,5" is sent as 12.5. The ";" separators then turn into ",". Any comma in
-        ' a text value also ends up as a period, and any semicolon as a comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = "(" + I46Cia.ToString + ", " + I46Age.ToString + ", " +
+            I46Doc.ToString + ", '" + I46Feh.Replace("'", "''") + "', " + ValorSql(I46Ci3) + ", " + I46Ag3.ToString + ", " +
+            I46Tip.ToString + ", " + I46Cod.ToString + ", " + I46Prv.ToString + ", '" + I46Fab.Replace("'", "''") + "', " +
+            "'" + I46Ser.Replace("'", "''") + "', " + I46Can.ToString + ", " + I46CanP.ToString + ", " + I46CanC.ToString + ", " +
+            I46CanF.ToString + ", '" + I46Tx1.Replace("'", "''") + "', '" + I46St1.Replace("'", "''") + "', " +
+            I46Que1.ToString(Globalization.CultureInfo.InvariantCulture) + ", " + I46Aut1.ToString(Globalization.CultureInfo.InvariantCulture) + ", " +
+            I46Que2.ToString(Globalization.CultureInfo.InvariantCulture) + ", " + ValorSql(I46Aut2) + ", " +
+            ValorSql(I46Dat1) + ", '" + I46Cla2.Replace("'", "''") + "')"
+        ' Decimal values are formatted with the invariant culture, so 12.5 is sent as 12.5 in any
+        ' culture. Text values are sent as typed.
         IOerror = Conex.WritDatos(Me.strTabla, Me.strCampos, strValores)
     End Sub
 
@@ -207,7 +205,7 @@ Public Class clInv46p
         ' A string that parses as a number is written unquoted, so "007" is sent as 7. Anything
         ' else is quoted, with its single quotes doubled.
         If Decimal.TryParse(pValor, Globalization.NumberStyles.Float, Globalization.CultureInfo.CurrentCulture, wNum) Then
-            Return wNum.ToString
+            Return wNum.ToString(Globalization.CultureInfo.InvariantCulture)
         End If
         Return "'" + pValor.Replace("'", "''") + "'"
     End Function

@@ -337,9 +337,8 @@ Public Class ClInv52l
         ' Parts are separated with ";" so the comma swap below can turn decimal commas into dots
         ' first. The ";" then become the SQL commas.
         strValores = "Set I52USD = (I52USD * " + PorcIncr.ToString + "); I52FehC = '" + I52FehC + "'; I52ClaN = '" + I52ClaN.Replace("'", "''") + "'; I52Hora = '" + I52Hora + "' "
-        ' The swap covers the whole string, text values included.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' The swap covers the text outside quotes only.
+        strValores = Separadores(strValores)
         ' The complete statement goes in the first argument, and the other two are emptied.
         StrLibre = "Update " + tInv52Lpr + strValores + strFiltro
 
@@ -353,13 +352,13 @@ Public Class ClInv52l
     ''' missing name does not blank the others.
     ''' </summary>
     Public Sub CargarRegistro_21(ByRef wr As DataRow)
-        I21Cia = wr.Item("I21Cia")
-        I21Tip = wr.Item("I21Tip")
-        I21Cod = wr.Item("I21Cod")
-        I21Prv = wr.Item("I21Prv")
-        I21Fab = wr.Item("I21Fab").Trim
-        I21Sor = wr.Item("I21Sor")
-        I21Tec = wr.Item("I21Tec").Trim
+        I21Cia = If(IsDBNull(wr.Item("I21Cia")), 0, wr.Item("I21Cia"))
+        I21Tip = If(IsDBNull(wr.Item("I21Tip")), 0, wr.Item("I21Tip"))
+        I21Cod = If(IsDBNull(wr.Item("I21Cod")), 0, wr.Item("I21Cod"))
+        I21Prv = If(IsDBNull(wr.Item("I21Prv")), 0, wr.Item("I21Prv"))
+        I21Fab = wr.Item("I21Fab").ToString.Trim
+        I21Sor = If(IsDBNull(wr.Item("I21Sor")), 0, wr.Item("I21Sor"))
+        I21Tec = wr.Item("I21Tec").ToString.Trim
         Try
             I10Nam = wr.Item("I10Nam").trim
         Catch ex As Exception
@@ -472,9 +471,8 @@ Public Class ClInv52l
                         + I52Tdd.ToString + "; " + I52Imp.ToString + "; " + I52Imt.ToString + "; '" + I52FehC + "'; '" + I52ClaN.Replace("'", "''") + "'; '" + I52Hora + "'; " _
                         + "'" + I52Fab.Replace("'", "''") + "'; " + I52Lin.ToString + "; " + I52Sln.ToString + "; '" + I52FehM.Replace("'", "''") + "'; '" + I52Uso.Replace("'", "''") + "'; '" + I52FehV.Replace("'", "''") + "'; " _
                         + "'" + I52Tdc.Replace("'", "''") + "'; " + I52Mdc.ToString + ")"
-        ' Same two-step swap as in the increase. Numbers use ToString in the current culture.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Commas become dots and ";" become commas, outside quoted text only. Numbers use ToString in the current culture.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -502,8 +500,7 @@ Public Class ClInv52l
         strTabla = tInv52Lpr
 
         strFiltro = "I52CIA = " + I52Cia.ToString + " AND I52Nro = " + I52Nro.ToString + " AND I52TIP = " + I52Tip.ToString + " AND I52COD = " + I52Cod.ToString + " AND I52PRV = " + I52Prv.ToString
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

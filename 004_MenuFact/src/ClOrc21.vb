@@ -1,6 +1,7 @@
 Imports SaguFact
 Imports SaguFact.SegSagu
 Imports SaguFact.FacDtMem
+Imports System.Globalization
 Public Class ClOrc21
     '''<resumen>
     ''' Plandificacion de Compras
@@ -74,6 +75,7 @@ Public Class ClOrc21
         ' Only the first row, in strOrden order, is loaded into the fields. Dt21p keeps every
         ' matching row.
         If Dt21p.Rows.Count > 0 Then Existe = True : CargarRegistro(Dt21p.Rows(0))
+        strFiltro = ""
     End Sub
     Public Sub CargarRegistro(ByRef wr As DataRow)
 
@@ -102,17 +104,12 @@ Public Class ClOrc21
                     O21ExiHoy, O21ExiPed, O21ExiSug, O21ExiVir, 
                     O21CanMin, O21CanMax, O21CanSug, 
                     O21FCAL, O21User)"
-        strValores = "(" & O21Cia & "; " & O21Tip & "; " & O21Cod & "; " & O21Prv & "; '" & Replace(O21Fab, "'", "''") & "'; " & O21Lin & "; " & O21Sub & "; '" & Replace(O21Orden, "'", "''") & "'; " & O21CosB & "; " & O21CosD &
-                    "; '" & Replace(O21Cpa, "'", "''") & "'; '" & Replace(O21Pvd, "'", "''") & "'; " & O21Cop & "; " & O21CopD & "; '" & Replace(O21CopF, "'", "''") & "'; " & O21Meses & "; " & O21CanVta & "; " & O21CanFal & "; " & O21CanVir &
-                     "; " & O21CanFac & "; " & O21CanFMi & "; " & O21PrmVta & "; " & O21PrmFac & "; " & O21ExiHoy & "; " & O21ExiPed & "; " & O21ExiSug & "; " & O21ExiVir &
-                     "; " & O21CanMin & "; " & O21CanMax & "; " & O21CanSug & "; '" & Replace(O21FCal, "'", "''") & "'; '" & Replace(O21User, "'", "''") & "')"
-        ' Decimals may be written with a comma under the current culture, so fields are joined
-        ' with ";" first, every comma then becomes a dot, and only then do the semicolons become
-        ' SQL commas. For example, 12,5 gives "12,5;", then "12.5;", then "12.5,". The replacement
-        ' runs over the whole string, so a comma typed in a quoted text field is also stored as a
-        ' dot.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = "(" & O21Cia & ", " & O21Tip & ", " & O21Cod & ", " & O21Prv & ", '" & Replace(O21Fab, "'", "''") & "', " & O21Lin & ", " & O21Sub & ", '" & Replace(O21Orden, "'", "''") & "', " & NumSql(O21CosB) & ", " & NumSql(O21CosD) &
+                    ", '" & Replace(O21Cpa, "'", "''") & "', '" & Replace(O21Pvd, "'", "''") & "', " & NumSql(O21Cop) & ", " & NumSql(O21CopD) & ", '" & Replace(O21CopF, "'", "''") & "', " & O21Meses & ", " & O21CanVta & ", " & O21CanFal & ", " & O21CanVir &
+                     ", " & O21CanFac & ", " & O21CanFMi & ", " & NumSql(O21PrmVta) & ", " & NumSql(O21PrmFac) & ", " & O21ExiHoy & ", " & O21ExiPed & ", " & O21ExiSug & ", " & O21ExiVir &
+                     ", " & O21CanMin & ", " & O21CanMax & ", " & O21CanSug & ", '" & Replace(O21FCal, "'", "''") & "', '" & Replace(O21User, "'", "''") & "')"
+        ' Decimals are written with the invariant culture, so they always use a dot and fields
+        ' are joined with SQL commas directly; quoted text fields are stored as typed.
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
@@ -120,8 +117,8 @@ Public Class ClOrc21
     Public Sub EliminaReg()
         IOerror = False
         strTabla = tORC21
-        ' An existing strFiltro is reused as it stands. After LeeReg it still holds that read
-        ' filter, so a delete can then match every row the read matched.
+        ' An existing strFiltro is reused as it stands. LeeReg and EliminaReg clear it when done,
+        ' so it only holds a filter the caller set.
         If strFiltro.Length < 1 Then
             ' The built filter never uses O21Cod, so it removes whole lines or sublines. With
             ' O21Tip at 0 it removes every row of the company.
@@ -134,6 +131,7 @@ Public Class ClOrc21
         End If
 
         IOerror = Conex.DeltDatos(strTabla, strFiltro)
+        strFiltro = ""
 
     End Sub
 
@@ -151,7 +149,7 @@ Public Class ClOrc21
                     "O11Orden as O21Orden, I21Cos as O21CosB, I21Cus as O21CosD, I21Cpa as O21Cpa, I21Pvd as O21PVD, I21Cop as O21Cop, I21CopD as O21CopD, I21CopF as O21CopF, O11Meses as O21Meses, " &
                     "Coalesce(h.O21CanVta, 0) as O21CanVta, 0 as O21CanFal, 0 as O21CanVir, Coalesce(h.O21CanFac, 0) as O21CanFac, 0 as O21CanFmi, " &
                     "0 as O21PrmVta, 0 as O21PrmFac, Coalesce(e.O21ExiHoy, 0) as O21ExiHoy, Coalesce(p.O21ExiPed, 0) as O21ExiPed, Coalesce(q.O21ExiSug, 0) as O21ExiSug, " &
-                    "Coalesce((O21ExiHoy+O21ExiPed+O21ExiSug),0) as O21ExiVir, 0 as O21CanMin, 0 as O21CanMax, 0 as O21CanSug, " &
+                    "(Coalesce(e.O21ExiHoy, 0)+Coalesce(p.O21ExiPed, 0)+Coalesce(q.O21ExiSug, 0)) as O21ExiVir, 0 as O21CanMin, 0 as O21CanMax, 0 as O21CanSug, " &
                     "'" & Replace(FacDTMem.ww00a.I00Hoy, "'", "''") & "' as O21FCal, 'SAGU' as O21User "
 
         strLibre += "From " & tORC11 & "a "
@@ -171,6 +169,9 @@ Public Class ClOrc21
         ' Only Dt21p and Existe are set here; the O21 fields keep their previous values.
         Existe = False : Dt21p = Conex.LeerLibre(strLibre) : If Dt21p.Rows.Count > 0 Then Existe = True
     End Sub
+    Private Function NumSql(ByVal d As Decimal) As String
+        Return d.ToString(CultureInfo.InvariantCulture)
+    End Function
     Private Sub Pon_Auditoria()
         O21FCal = FacDTMem.ww00a.I00Hoy
         O21User = SegSagu.Wp03a.P03aNombre.Trim

@@ -268,7 +268,7 @@ Public Class ProductosTests
     End Sub
     <Fact>
     Public Sub Calculo_De_Minimos_Y_Maximos_Graba_Existencia_Y_Venta_Historica_Del_Producto()
-        BaseDatos.Sql("UPDATE INV21FAB SET I21LIN = 97 WHERE I21COD = @p0;" &
+        BaseDatos.Sql("UPDATE INV21FAB SET I21LIN = 97, I21FAB = 'TST,9706' WHERE I21COD = @p0;" &
                       "INSERT INTO ORC11 (O11CIA, O11TIP, O11LIN, O11SUB, O11MESES, O11FACT) VALUES (1, 1, 97, 0, 6, 1);" &
                       "INSERT INTO INV28EXM (I28CIA, I28TIP, I28COD, I28PRV, I28FINMES, I28CE4, I28CE5) VALUES (1, 1, @p0, 1, '2026-10-31', 4, 2)", Cod)
         Dim Vistas As New List(Of Form)
@@ -290,6 +290,7 @@ Public Class ProductosTests
         Vistas.ForEach(Sub(v) v.Dispose())
         Assert.True(Dialogos.Dijo("Se Completo el Proceso de Calculo de Minimos y Maximos"), String.Join(" | ", Dialogos.Mensajes))
         Assert.Equal("97 10 6", String.Join(" ", BaseDatos.Leer("SELECT O21LIN, O21EXIHOY, O21CANVTA FROM ORC21 WHERE O21COD = @p0", Cod).Rows(0).ItemArray.Select(Function(x) CDec(x).ToString("0"))))
+        Assert.Equal("TST,9706", CStr(BaseDatos.Valor("SELECT O21FAB FROM ORC21 WHERE O21COD = @p0", Cod)))
     End Sub
     <Fact>
     Public Sub Compras_Sugeridas_Pasan_Lo_Sugerido_Al_Modulo_De_Compras()

@@ -22,7 +22,7 @@ Public Class DI0201
         TxtD02CIA.Text = pCiaNro
         LblNAMCIA.Text = pCiaNam.Trim
         ArmaDataGrid()
-        Me.ShowDialog()
+        If DTd01.Rows.Count > 0 Then Me.ShowDialog()
         ' This always returns "Ok", whatever happened on the screen.
         Return "Ok"
     End Function
@@ -93,6 +93,7 @@ Public Class DI0201
 
     Private Sub BtnInsertar_Click(sender As Object, e As EventArgs)
 
+        HayError = False
         If HayError = False Then
             strTabla = tDiv02
             strCampos = "(D02CIA,D02NRO,D02ST1,D02ST2)"

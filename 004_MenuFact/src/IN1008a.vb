@@ -39,7 +39,7 @@ Public Class IN1008a
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtComm.KeyPress, TxtTip.KeyPress
         Dim wChar As Char = e.KeyChar
         ' ChrW(8) is backspace, allowed so digits can still be deleted.
-        If Char.IsNumber(wChar) Or wChar = ChrW(8) Then
+        If (wChar >= "0"c AndAlso wChar <= "9"c) Or wChar = ChrW(8) Then
             e.Handled = False
         Else
             e.Handled = True

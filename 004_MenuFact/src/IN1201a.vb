@@ -183,7 +183,7 @@ Public Class IN1201a
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI12Sub.KeyPress
         Dim Caracter As Char = e.KeyChar
         Dim Teclado As Boolean = False
-        If Char.IsNumber(Caracter) Or Caracter = ChrW(Keys.Back) Then
+        If (Caracter >= "0"c AndAlso Caracter <= "9"c) Or Caracter = ChrW(Keys.Back) Then
             Teclado = False
         Else
             Teclado = True

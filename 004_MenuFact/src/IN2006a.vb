@@ -168,7 +168,7 @@ Public Class IN2006a
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI20Cod.KeyPress, TxtI20Lin.KeyPress, TxtI20Sln.KeyPress, TxtI20Tip.KeyPress
         Dim key As Char = e.KeyChar
         ' Only digits and backspace reach the numeric boxes.
-        If Char.IsNumber(key) Or key = ChrW(Keys.Back) Then
+        If (key >= "0"c AndAlso key <= "9"c) Or key = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

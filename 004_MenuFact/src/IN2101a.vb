@@ -278,7 +278,7 @@ Public Class IN2101a
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI21Prv.KeyPress, TxtI21Sor.KeyPress
         Dim tecla As Char = e.KeyChar
-        If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

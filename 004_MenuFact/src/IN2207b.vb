@@ -313,7 +313,7 @@ Public Class IN2207b
 
     Private Sub TxtPvpNro_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtLinNro.KeyPress
         Dim wKey As Char = e.KeyChar
-        If Char.IsNumber(wKey) Or wKey = ControlChars.Back Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -262,7 +262,7 @@ OtroFiltro:
         Dim Grabar As Char = e.KeyChar
         ' Only digits and backspace are accepted, so CInt in Valida_Fab gets numeric text from
         ' typing.
-        If Char.IsNumber(Grabar) Or Grabar = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
+        If (Grabar >= "0"c AndAlso Grabar <= "9"c) Or Grabar = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
 
         If TxtI21Fab.Text.Length > 0 Then TxtI21Fab.Text = ""
         If TxtI21Nam.Text.Length > 0 Then TxtI21Nam.Text = ""
@@ -272,7 +272,7 @@ OtroFiltro:
 
     Private Sub TxtI21Lin_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI21Lin.KeyPress
         Dim Grabar As Char = e.KeyChar
-        If Char.IsNumber(Grabar) Or Grabar = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
+        If (Grabar >= "0"c AndAlso Grabar <= "9"c) Or Grabar = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
         ' Changing the line invalidates the sub-line.
         If TxtI21Sln.Text.Length > 0 Then TxtI21Sln.Text = ""
 
@@ -280,7 +280,7 @@ OtroFiltro:
 
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI21Sln.KeyPress, TxtTip.KeyPress
         Dim Grabar As Char = e.KeyChar
-        If Char.IsNumber(Grabar) Or Grabar = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
+        If (Grabar >= "0"c AndAlso Grabar <= "9"c) Or Grabar = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
     End Sub
 
     Private Sub BtnLinea_Click(sender As Object, e As EventArgs) Handles BtnLinea.Click

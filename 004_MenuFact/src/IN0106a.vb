@@ -23,10 +23,10 @@ Public Class IN0106a
     Private Sub DgInv01_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGInv01.CellClick
 
         If DGInv01.RowCount > 0 Then
-            If DGInv01.CurrentRow.Index >= 0 Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
                 ' Buttons are told apart by DataPropertyName, so these strings must match the
                 ' designer's column settings.
-                Select Case DGInv01.Columns(DGInv01.CurrentCell.ColumnIndex).DataPropertyName
+                Select Case DGInv01.Columns(e.ColumnIndex).DataPropertyName
                     Case "BtnSel"
                         RetornoIN0106a = New RetornoIN0106a()                 ' Envía Valores (Seleccionados)- Constructor de la clase RetornoIN0106a
                         RetornoIN0106a.I01CIA = DGInv01.CurrentRow.Cells("I01CIA").Value

@@ -11,10 +11,11 @@ Public Class IN0205b
 
         Call FacDTMem.ww02a.Ubicar_En_Dt(CodCia, CodAge)
 
-        ' When the branch is missing, the lookup's error text is kept and the form closes before
-        ' ShowDialog, so it is never shown.
+        ' When the branch is missing, the lookup's error text is kept and shown in a message, and
+        ' the form closes before ShowDialog.
         If Not FacDTMem.ww02a.Existe Then
             TxtError = FacDTMem.ww02a.TxtError
+            MessageBox.Show(TxtError)
             Close()
             Exit Sub
         End If

@@ -78,7 +78,7 @@ Public Class IN0206a
         Dim Col As Integer
         Dim SCol As String
 
-        If DgInv02.RowCount < 1 Then Exit Sub
+        If DgInv02.RowCount < 1 OrElse e.RowIndex < 0 Then Exit Sub
         Col = e.ColumnIndex
         If Col >= 0 Then
             SCol = (DgInv02.Columns(Col).Name.Trim).ToUpper

@@ -171,12 +171,26 @@ Public Class IN0505a
     Private Sub ValidaNivel()
         ' An empty field is stored as 0.
         If TxtI05NIV.Text = "" Then TxtI05NIV.Text = "0"
-        ww05.I05NIV = CInt(TxtI05NIV.Text)
+        Dim wNiv As Integer
+        If Not Integer.TryParse(TxtI05NIV.Text, wNiv) Then
+            MessageBox.Show(" El Nivel debe ser numérico ", PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            HayError = True
+            TxtI05NIV.Focus()
+            Exit Sub
+        End If
+        ww05.I05NIV = wNiv
     End Sub
     Private Sub ValidaContraPartida()
         ' An empty field is stored as 0.
         If TxtI05TRX.Text = "" Then TxtI05TRX.Text = "0"
-        ww05.I05TRX = CInt(TxtI05TRX.Text)
+        Dim wTrx As Integer
+        If Not Integer.TryParse(TxtI05TRX.Text, wTrx) Then
+            MessageBox.Show(" La Contrapartida debe ser numérica ", PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            HayError = True
+            TxtI05TRX.Focus()
+            Exit Sub
+        End If
+        ww05.I05TRX = wTrx
     End Sub
 
     ''' <summary>

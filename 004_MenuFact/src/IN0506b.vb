@@ -78,20 +78,20 @@ Public Class IN0506b
 
         '-- Ningun Registro.
         If DGInv05.RowCount <= 0 Then Exit Sub
-        If DGInv05.CurrentRow.Index < 0 Then Exit Sub
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
 
         ' Button columns are told apart by DataPropertyName, not by index.
-        If DGInv05.Columns(DGInv05.CurrentCell.ColumnIndex).DataPropertyName = "BtnSel" Then
+        If DGInv05.Columns(e.ColumnIndex).DataPropertyName = "BtnSel" Then
 
             RetornoIN0506b = New RetornoIN0506b
 
-            RetornoIN0506b.I05Trn = CInt(DGInv05.CurrentRow.Cells("I05Trn").Value.ToString)
-            RetornoIN0506b.I05Nom = DGInv05.CurrentRow.Cells("I05Nom").Value.ToString
+            RetornoIN0506b.I05Trn = CInt(DGInv05.Rows(e.RowIndex).Cells("I05Trn").Value.ToString)
+            RetornoIN0506b.I05Nom = DGInv05.Rows(e.RowIndex).Cells("I05Nom").Value.ToString
             Me.Close()
 
-        ElseIf DGInv05.Columns(DGInv05.CurrentCell.ColumnIndex).DataPropertyName = "BtnVer" Then
+        ElseIf DGInv05.Columns(e.ColumnIndex).DataPropertyName = "BtnVer" Then
 
-            Call VerDetalle(DGInv05.CurrentRow.Cells("I05Trn").Value)
+            Call VerDetalle(DGInv05.Rows(e.RowIndex).Cells("I05Trn").Value)
 
         End If
 

@@ -25,7 +25,8 @@ Public Class IN1001
         ww10t.I10Tip = 0
         ' An empty box leaves the code at 0, which is rejected below. KeyPress and MaxLength 2
         ' keep the text to at most two digits.
-        If TxtI10TIP.Text.Length > 0 Then ww10t.I10Tip = CInt(TxtI10TIP.Text)
+        Dim Tip As Integer = 0
+        If TxtI10TIP.Text.Length > 0 AndAlso Integer.TryParse(TxtI10TIP.Text, Tip) Then ww10t.I10Tip = Tip
         If ww10t.I10Tip = 0 Then
             TxtError = "El TIPO de Producto No puede ser Ceros "
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -38,7 +39,7 @@ Public Class IN1001
         If ww10t.Existe = True Then
             SiExiste = True
         Else
-            SiExiste = True
+            SiExiste = False
         End If
 
         Return

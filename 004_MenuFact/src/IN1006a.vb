@@ -32,7 +32,7 @@ Public Class IN1006a
         If Not Dg10.RowCount > 0 Then
             Exit Sub
         End If
-        If Dg10.CurrentRow.Index < 0 Then
+        If e.RowIndex < 0 OrElse Dg10.CurrentRow.Index < 0 Then
             Exit Sub
         End If
         If NomCol = "BTNSEL" Then

@@ -53,7 +53,7 @@ Public Class IN1008a
         If j >= 0 Then
             Dim wNomCol As String = Dg10.Columns(j).Name.Trim.ToUpper
             If Dg10.RowCount > 0 Then
-                Select Case Dg10.CurrentRow.Index
+                Select Case e.RowIndex
                     Case Is >= 0
                         Select Case wNomCol
                             Case "BTNSEL"

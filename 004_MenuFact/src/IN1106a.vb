@@ -148,7 +148,7 @@ Public Class IN1106a
 
     Private Sub DGInv11_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgInv11.CellClick
         Dim ColIndex As Integer = e.ColumnIndex
-        If ColIndex >= 0 Then
+        If ColIndex >= 0 AndAlso e.RowIndex >= 0 Then
             Dim SavColName As String = DgInv11.Columns(ColIndex).Name.Trim.ToUpper
             If DgInv11.RowCount > 0 Then
                 If DgInv11.CurrentRow.Index >= 0 Then

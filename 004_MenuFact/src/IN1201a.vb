@@ -145,7 +145,7 @@ Public Class IN1201a
         ArmaDg12()
     End Sub
     Private Sub Dg12_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles Dg12.CellClick
-        If Dg12.CurrentRow.Index < 0 Then
+        If Dg12.CurrentRow Is Nothing OrElse Dg12.CurrentRow.Index < 0 Then
             Exit Sub
         End If
         If e.RowIndex < 0 Then

@@ -4,7 +4,7 @@ Imports System.Drawing.Color
 Public Class IN2001
 
     Dim ww20 As clInv20
-    Dim PrgTitulo As String = Me.Name & ": Mantenimiento Maestro de Productos "
+    Dim PrgTitulo As String = ": Mantenimiento Maestro de Productos "
     Dim TxtError As String
     Dim HayError As Boolean
 
@@ -37,7 +37,7 @@ Public Class IN2001
     End Sub
     Private Sub Mostrar_Error()
         If TxtError.Length > 0 Then
-            MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(TxtError, Me.Name & PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
         TxtError = ""
     End Sub
@@ -61,7 +61,9 @@ Public Class IN2001
             HayError = True
             Exit Sub
         End If
-        ww20.I20Tip = CInt(TxtI20Tip.Text)
+        Dim Tip As Integer
+        Integer.TryParse(TxtI20Tip.Text, Tip)
+        ww20.I20Tip = Tip
         If ww20.I20Tip < 1 Then
             TxtError = "El Tipo de Producto NO puede ser Cero "
             HayError = True
@@ -80,7 +82,13 @@ Public Class IN2001
         ' A new product (code 0) must not keep Existe from the product saved or read before.
         ww20.Existe = False
         LblPrdNam.Text = ""
-        If TxtI20Cod.Text.Length > 0 Then ww20.I20Cod = CInt(TxtI20Cod.Text)
+        Dim Cod As Integer
+        If TxtI20Cod.Text.Length > 0 AndAlso Not Integer.TryParse(TxtI20Cod.Text, Cod) Then
+            TxtError = "El Producto codigo: " & TxtI20Cod.Text & " No Existe"
+            HayError = True
+            Exit Sub
+        End If
+        ww20.I20Cod = Cod
         ' An empty or zero code sets no error, so the maintenance form still opens, with I20Cod =
         ' 0.
         If ww20.I20Cod <= 0 Then

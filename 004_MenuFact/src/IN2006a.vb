@@ -42,6 +42,7 @@ Public Class IN2006a
     End Sub
 
     Private Sub Entrada_Comun()
+        PrgTitulo = Me.Name & ": Consulta Productos para la Venta "
         Me.Text = Me.Name & ", Operador: " & SaguFact.SegSagu.Wp03a.P03aNombre.Trim & ",  Nivel: " & SaguFact.SegSagu.Wp03a.P03aNIV.ToString
         LblCia.Text = SaguFact.FacDTMem.ww01a.I01Nom.Trim
 
@@ -62,11 +63,11 @@ Public Class IN2006a
         HayError = False
         wIn20p = New clInv20
         wIn20p.I20Cia = SaguFact.FacDTMem.ww01a.I01Cia
-        wIn20p.I20Nam = TxtI20Nam.Text.Trim.ToUpper
         If HayError = False Then Valida_Tipo()
         ' Must run before Valida_Linea and Valida_Sub_Linea. A code above zero blanks the line and
         ' sub-line boxes, so those steps then read zero and the search is by code alone.
         If HayError = False Then Valida_Codigo()
+        wIn20p.I20Nam = TxtI20Nam.Text.Trim.ToUpper
         If HayError = False Then Valida_Linea()
         If HayError = False Then Valida_Sub_Linea()
         If HayError = False Then Valida_Sit()

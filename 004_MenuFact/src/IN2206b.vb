@@ -42,6 +42,7 @@ Public Class IN2206b
                                   pCodFab As String,
                                   pCodVen As Integer,
                                   pCodClt As Integer) As String
+        PrgTitulo = Me.Name & ": Consulta Productos para la Venta "
         Me.Text = Me.Name & ",  Operador: " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel: " & SegLanmedex.Wp03a.P03aNIV
         TxtCodCia.Text = FacDTMem.ww01a.I01Cia
         TxtCodAge.Text = FacDTMem.ww02a.I02Age

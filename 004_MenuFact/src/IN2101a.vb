@@ -237,6 +237,7 @@ Public Class IN2101a
 
         ww21f.I21Prv = SavPrv
         ww21f.I21Sor = SavSor
+        ww21f.I21Fab = wFab.Trim.ToUpper
         ' strValores is a raw SET fragment, so single quotes are doubled before they go into the
         ' SQL literals.
         ww21f.strValores = "I21Fab = '" & SavFab.Replace("'", "''") & "'; I21Tec = '" & SavTec.Replace("'", "''") & "'"
@@ -246,7 +247,7 @@ Public Class IN2101a
 
     Private Sub Dg21_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG21.CellClick
         Call Mostrar_Error()
-        If DG21.CurrentRow.Index < 0 Then Exit Sub
+        If DG21.CurrentRow Is Nothing OrElse DG21.CurrentRow.Index < 0 Then Exit Sub
         If e.RowIndex < 0 Then Exit Sub
         Dim wColNum = e.ColumnIndex : If wColNum < 0 Then Exit Sub
         Dim wColNom = DG21.Columns(wColNum).Name.Trim.ToUpper

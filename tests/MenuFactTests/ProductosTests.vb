@@ -56,6 +56,40 @@ Public Class ProductosTests
         Assert.Equal("97 PROVEEDOR PRUEBA", Vista)
         Assert.Empty(Dialogos.Mensajes)
     End Sub
+    <Fact>
+    Public Sub Modificar_Un_Codigo_De_Fabrica_Alias_Cambia_Solo_El_Codigo_Elegido()
+        Dim Vistas As New List(Of Form), Aviso As String = ""
+        Dialogos.AlAbrir(Of IN2001)(Sub(f)
+                                        Vistas.Add(f)
+                                        f.TxtI20Tip.Text = "1" : f.TxtI20Cod.Text = Cod.ToString : f.BtnValidar.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of IN2001a)(Sub(f)
+                                         Vistas.Add(f)
+                                         Facturacion.Clic(f.BtnCodFab)
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of IN2101a)(Sub(f)
+                                         Vistas.Add(f)
+                                         For Each a In {"A", "B"}
+                                             f.TxtI21Prv.Text = "1" : f.TxtI21Fab.Text = Fab & "-" & a : f.TxtI21Tec.Text = "ALIAS " & a
+                                             f.BtnAgregar.PerformClick()
+                                         Next
+                                         Dim r = f.DG21.Rows.Cast(Of DataGridViewRow).First(Function(x) Trim(x.Cells("I21Fab").Value) = Fab & "-A")
+                                         f.DG21.CurrentCell = r.Cells("BtnMod")
+                                         Facturacion.Celda(f.DG21, f.DG21.Columns("BtnMod").Index, r.Index)
+                                         f.TxtI21Fab.Text = Fab & "-C" : f.TxtI21Tec.Text = "ALIAS C"
+                                         f.BtnAgregar.PerformClick()
+                                         Aviso = f.LblMsg.Text
+                                         f.Close()
+                                     End Sub)
+        Dim m As New OcMenu1
+        Facturacion.Clic(m.BtnProducto)
+        m.Close() : m.Dispose()
+        Vistas.ForEach(Sub(v) v.Dispose())
+        Assert.StartsWith("El Registro fue MODIFICADO", Aviso)
+        Assert.Equal(Fab & " " & Fab & "-B:ALIAS B " & Fab & "-C:ALIAS C", String.Join(" ", BaseDatos.Leer("SELECT I21FAB, I21TEC FROM INV21FAB WHERE I21COD = @p0 ORDER BY I21FAB", Cod).Rows.Cast(Of DataRow).Select(Function(x) If(CStr(x(1)) = "", CStr(x(0)), x(0) & ":" & x(1)))))
+    End Sub
 
     Private Function Exi() As String
         Return String.Join(" ", BaseDatos.Leer("SELECT I22AGE, I22EX1 FROM INV22EXI WHERE I22COD = @p0 ORDER BY I22AGE", Cod).Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1)))

@@ -175,8 +175,8 @@ Public Class IN2206b
         HayError = False
         If TxtCant.Text = "" Then
             SavCanti = 0
-        Else
-            SavCanti = TxtCant.Text
+        ElseIf Not Decimal.TryParse(TxtCant.Text, SavCanti) Then
+            SavCanti = 0
         End If
         If SavCanti < 1 Then
             TxtError = "Debe colocar la cantidad solicitada por el Cliente"
@@ -197,7 +197,7 @@ Public Class IN2206b
         Dim ColIdx As Integer
         Dim WkCampo As String
         ColIdx = e.ColumnIndex
-        If ColIdx < 0 Then Return
+        If ColIdx < 0 Or e.RowIndex < 0 Then Return
         WkCampo = DG21.Columns(ColIdx).Name.Trim().ToUpper()
         If DG21.RowCount > 0 Then
             If DG21.CurrentRow.Index < 0 Then Exit Sub

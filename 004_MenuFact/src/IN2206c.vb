@@ -64,7 +64,7 @@ Public Class IN2206c
         Dim SavDato As Decimal = Nothing
         Dim ColIdx As Integer = e.ColumnIndex
         ' A row header click gives ColumnIndex -1.
-        If ColIdx < 0 Then Exit Sub
+        If ColIdx < 0 Or e.RowIndex < 0 Then Exit Sub
         Dim ColTxt As String = DgInv22.Columns.Item(ColIdx).Name.Trim.ToUpper
 
         If DgInv22.RowCount > 0 Then

@@ -324,7 +324,7 @@ Public Class IN2207b
         If DG22.RowCount < 1 Then Exit Sub
         '
         Dim RowNro As Integer = e.ColumnIndex
-        If RowNro < 0 Then Exit Sub
+        If RowNro < 0 Or e.RowIndex < 0 Then Exit Sub
         Dim wcol As String = DG22.Columns(RowNro).Name.Trim.ToUpper
         '
         If wcol = "I21FAB" Then

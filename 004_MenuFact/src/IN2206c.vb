@@ -45,8 +45,10 @@ Public Class IN2206c
         ' Sum over no rows returns DBNull, which cannot go into a Decimal, so totals are set only
         ' with rows; otherwise both labels stay blank.
         If ww22.Dt22.Rows.Count > 0 And ww22.Existe Then
-            SavI22Ex1 = ww22.Dt22.Compute("Sum(I22EX1)", "")
-            SavI22ExT = ww22.Dt22.Compute("Sum(I22EXT)", "")
+            Dim SumEx1 As Object = ww22.Dt22.Compute("Sum(I22EX1)", "")
+            Dim SumExT As Object = ww22.Dt22.Compute("Sum(I22EXT)", "")
+            SavI22Ex1 = If(IsDBNull(SumEx1), 0D, CDec(SumEx1))
+            SavI22ExT = If(IsDBNull(SumExT), 0D, CDec(SumExT))
             LblCanDis.Text = Format(SavI22Ex1, "N0")
             LblCanTot.Text = Format(SavI22ExT, "N0")
         End If

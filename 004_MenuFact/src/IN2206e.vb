@@ -70,7 +70,7 @@ Public Class IN2206e
             ww22e.I22Cod = CInt(dr("I32Cod"))
             ww22e.I22Prv = CInt(dr("I32Prv"))
             ww22e.I22Age = CInt(dr("I32Age"))
-            ww22e.I22Fab = CStr(dr("I21Fab"))
+            ww22e.I22Fab = If(IsDBNull(dr("I21Fab")), "", CStr(dr("I21Fab")))
             ww22e.I22Ex1 = 0
             ww22e.I22Ex2 = 0
             ww22e.I22Ex3 = 0

@@ -116,6 +116,27 @@ Public Class ParametrosTests
         Assert.Equal("TST-9702", BaseDatos.Valor("SELECT Trim(I22FAB) FROM INV22EXI WHERE I22CIA = 1 AND I22AGE = 1 AND I22COD = @p0", Cod))
     End Sub
     <Fact>
+    Public Sub Productos_Sin_Existencia_Repara_Tambien_El_Movimiento_Sin_Codigo_De_Fabrica()
+        BaseDatos.Sql("INSERT INTO INV32MOV (I32CIA, I32AGE, I32TIP, I32COD, I32PRV) VALUES (1, 1, 1, @p0, 1)", Cod)
+        Dim Fallo As String = ""
+        Dialogos.AlAbrir(Of IN2206e)(Sub(f)
+                                         f.BeginInvoke(Sub()
+                                                           Try
+                                                               f.Btn_Reparar.PerformClick()
+                                                               f.Btn_Reparar.PerformClick()
+                                                           Catch ex As Exception
+                                                               Fallo = ex.Message
+                                                           Finally
+                                                               f.Close()
+                                                           End Try
+                                                       End Sub)
+                                     End Sub)
+        Dim w As New IN2206e
+        w.Prg_In2206e()
+        Assert.True(Dialogos.Dijo("Ya han sido Reparados"), Fallo & String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("", BaseDatos.Valor("SELECT Trim(I22FAB) FROM INV22EXI WHERE I22CIA = 1 AND I22AGE = 1 AND I22COD = @p0", Cod))
+    End Sub
+    <Fact>
     Public Sub Tasa_Global_De_La_Lista_Se_Graba_Desde_La_Existencia_Nacional()
         BaseDatos.Sql("INSERT INTO INV51LPR (I51CIA, I51NRO, I51NAM) VALUES (1, 97, 'LISTA PRUEBA')")
         Dim Vistas As New List(Of Form), Tasa As String = ""

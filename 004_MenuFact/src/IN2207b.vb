@@ -141,8 +141,8 @@ Public Class IN2207b
         Me.Cursor = Cursors.WaitCursor
         '
         StrFil_1 = "Where I22Cia = " + SavCiaNro.ToString
-        ' StrFil_1 is applied to the grouped result, while StrFil_2 filters rows before grouping
-        ' inside the subquery.
+        ' StrFil_1 is the base of StrFil_2, which filters rows before grouping inside the
+        ' subquery.
         If SavTipNro > 0 Then StrFil_1 += " And I22Tip = " + SavTipNro.ToString
         '
         Strfil_2 = StrFil_1
@@ -154,14 +154,14 @@ Public Class IN2207b
             Strfil_2 += " And (I22Ex1<>0 or I22Ex2<>0 or I22Ex3<>0 or I22Ex7<>0 or I22Ex9<>0 or I22Dat2 > '0001-01-01') "
         End If
         '
-        Strcam_1 = "Select a.I22Cia, a.I22Tip, a.I22Age, I22Exi, I22Dat2 From(Select I22Cia, I22Tip, I22Age, Sum(I22Ex1+I22Ex2+I22Ex3+I22Ex7+I22Ex9) As I22Exi, Max(I22Dat2) as I22Dat2 "
+        Strcam_1 = "Select a.I22Cia, a.I22Age, I22Exi, I22Dat2 From(Select I22Cia, I22Age, Sum(I22Ex1+I22Ex2+I22Ex3+I22Ex7+I22Ex9) As I22Exi, Max(I22Dat2) as I22Dat2 "
         Strtab_1 = "From " + tInv22e
         Strtab_2 = ""
         ' I21Lin lives only in tInv21f, so that join is needed only when filtering by line.
         If SavLinNro > 0 Then
             StrTab_2 = "Left Join " + tInv21f + "b On b.I21Cia=I22Cia And b.I21Tip=I22Tip And b.I21Cod=I22Cod And b.I21Prv=I22Prv And b.I21sor=0 "
         End If
-        StrFiltro = " Group by I22Cia, I22Tip, I22Age) as a " + StrFil_1
+        StrFiltro = " Group by I22Cia, I22Age) as a Where a.I22Cia = " + SavCiaNro.ToString
         StrOrden = " Order by a.I22Cia, a.I22Age"
         '
         StrLibre = StrCam_1 + StrTab_1 + StrTab_2 + StrFil_2 + StrFiltro + StrOrden
@@ -226,6 +226,9 @@ Public Class IN2207b
     '
     Private Sub Agregar_Age()
         '
+        For i As Integer = DG22.Columns.Count - 1 To 0 Step -1
+            If DG22.Columns(i).DataPropertyName.StartsWith("I22Exi") AndAlso DG22.Columns(i).DataPropertyName.Length > 6 Then DG22.Columns.RemoveAt(i)
+        Next
         If DTAge Is Nothing Then Exit Sub
         Dim I22Age As String
         '

@@ -285,6 +285,29 @@ Public Class ProductosTests
         Assert.Equal("Total Cia.: 15 " & Fab & " 15 10 5 2026-11-20", Vista)
     End Sub
     <Fact>
+    Public Sub Existencia_Nacional_Lineal_De_Todos_Los_Tipos_Da_Una_Columna_Por_Agencia()
+        BaseDatos.Sql("INSERT INTO INV22EXI (I22CIA, I22AGE, I22TIP, I22COD, I22PRV, I22FAB, I22EX1) VALUES (1, 1, 2, @p0, 1, @p1, 3)", Cod, Fab)
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of IN2207b)(Sub(f)
+                                         Try
+                                             f.ComboTipoPrd.SelectedIndex = 0 : f.CBConVenta.Checked = False
+                                             f.BtnBuscar.PerformClick() : f.BtnBuscar.PerformClick()
+                                             Dim Filas = f.DG22.Rows.Cast(Of DataGridViewRow).Select(Function(x) CType(x.DataBoundItem, DataRowView)).Where(Function(x) CInt(x("I22Cod")) = Cod)
+                                             Vista = f.DG22.Columns.Cast(Of DataGridViewColumn).Count(Function(c) c.DataPropertyName = "I22Exi01") & " " &
+                                                     String.Join(",", Filas.OrderBy(Function(x) CInt(x("I22Tip"))).Select(Function(x) x("I22Tip") & ":" & CDec(x("I22Exi01")).ToString("0")))
+                                         Catch ex As Exception
+                                             Vista = ex.Message
+                                         Finally
+                                             Facturacion.Cerrar(f)
+                                         End Try
+                                     End Sub)
+        Dim m As New MBtnConsultaPrd
+        m.MenuIn2207b_m.PerformClick()
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("1 1:10,2:3", Vista)
+        Assert.Empty(Dialogos.Mensajes)
+    End Sub
+    <Fact>
     Public Sub Resumen_De_Ventas_Da_El_Costo_Y_La_Rata_Sobre_El_Costo()
         Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
         BaseDatos.Sql("INSERT INTO INV34MOV (I34IDER, I34CIA, I34AGE, I34DIV, I34TIP, I34COD, I34PRV, I34FEH, I34CAN, I34BRU, I34COT) VALUES " &

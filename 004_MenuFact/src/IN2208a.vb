@@ -32,7 +32,7 @@ Public Class IN2208a
             MessageBox.Show(TxtError, Me.Name, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Close() : Exit Sub
         End If
-        LblTit.Text = SaguFact.FacDTMem.ww01a.I01Cia.ToString + " - " + SaguFact.FacDTMem.ww01a.I01Nom.Trim() + "         " + PrgTitulo
+        LblTit.Text = SaguFact.FacDTMem.ww01a.I01Cia.ToString + " - " + SaguFact.FacDTMem.ww01a.I01Nom.Trim() + "         " + PrgTitulo + " Al: " + SaguFact.FacDTMem.ww00a.I00Hoy.Substring(8, 2) + SaguFact.FacDTMem.ww00a.I00Hoy.Substring(4, 4) + SaguFact.FacDTMem.ww00a.I00Hoy.Substring(0, 4)
         TxtTip.Text = CStr(SaguFact.FacDTMem.wwD01.D01Nro)
         ' ww04p is loaded on demand because its list number is used both in the label and in the
         ' price join of every search.
@@ -126,11 +126,11 @@ Public Class IN2208a
         ' average USD cost, for example 15 / 10 = 1.5.
         StrLibre += " Select a.I21Cia, a.I21Tip, a.I21Cod, a.I21Prv, a.I21Fab, Trim(a.I21Nam) as I21Nam, a.I21Lin, a.I21Sln, a.I21Cop, " &
                     "a.I21CopD, a.I21Cos, a.I21Cus, a.I21Cpa, Coalesce(e.I22Exi, 0) As I22Exi, p.I52PVP, p.I52USD, p.I52USDF, p.I52Tasa, p.I52FehC, " &
-                    "(p.I52USD / a.I21CopD) as I52Rata " &
+                    "(p.I52USD / NullIf(a.I21CopD, 0)) as I52Rata " &
                     "From " + tInv21Fab + "a Left Join Cal_Exi e On e.I22Cia = a.I21Cia and e.I22Tip = a.I21Tip and e.I22Cod = a.I21Cod and " &
                                      "e.I22Prv = a.I21Prv Left Join Ubi_PVP p On p.I52Cia = a.I21Cia and " &
                                      "p.I52Nro = " + CStr(SaguFact.FacDTMem.ww04p.I04LprN) + " and p.I52Tip = a.I21Tip and " &
-                                     "p.I52Cod = a.I21Cod and p.I52Prv = a.I21Prv and p.I52Nro=1 " &
+                                     "p.I52Cod = a.I21Cod and p.I52Prv = a.I21Prv " &
                     "Where a.I21CIA=" + CStr(SaguFact.FacDTMem.ww01a.I01Cia) + " And a.I21Sor = 0"
 
         ' A code search skips the stock, USD price, type, line and text filters and keeps only the

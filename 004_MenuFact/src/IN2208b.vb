@@ -167,11 +167,11 @@ Public Class IN2208b
                     "Coalesce(c.CanVta, 0) As CanVta, (Coalesce(b.CanMov, 0)+Coalesce(c.CanVta, 0)) As TotExi, "
         ' For example, I32CosB 1500 over CanCpa 10 gives BsCosUni 150, and a stock of 4 gives
         ' BsCosTot 600. BsCosPro is I21Cop times the same stock.
-        StrLibre &= "Coalesce(a.I32CosB, 0) As I32CosB, (Coalesce(a.I32CosB, 1) / Coalesce(a.CanCpa, 1)) As BsCosUni, " &
-                    "((Coalesce(a.I32CosB, 1) / Coalesce(a.CanCpa, 1)) * (Coalesce(b.CanMov, 0)+Coalesce(c.CanVta, 0))) As BsCosTot, " &
+        StrLibre &= "Coalesce(a.I32CosB, 0) As I32CosB, Coalesce(a.I32CosB / NullIf(a.CanCpa, 0), 0) As BsCosUni, " &
+                    "(Coalesce(a.I32CosB / NullIf(a.CanCpa, 0), 0) * (Coalesce(b.CanMov, 0)+Coalesce(c.CanVta, 0))) As BsCosTot, " &
                     "I21Cop, (I21Cop * (Coalesce(b.CanMov, 0)+Coalesce(c.CanVta, 0))) As BsCosPro, "
-        StrLibre &= "Coalesce(a.I32CosD, 0) As I32CosD, (Coalesce(a.I32CosD, 1) / Coalesce(a.CanCpa, 1)) As UsCosUni, " &
-                    "((Coalesce(a.I32CosD, 1) / Coalesce(a.CanCpa, 1)) * (Coalesce(b.CanMov, 0)+Coalesce(c.CanVta, 0))) As UsCosTot, " &
+        StrLibre &= "Coalesce(a.I32CosD, 0) As I32CosD, Coalesce(a.I32CosD / NullIf(a.CanCpa, 0), 0) As UsCosUni, " &
+                    "(Coalesce(a.I32CosD / NullIf(a.CanCpa, 0), 0) * (Coalesce(b.CanMov, 0)+Coalesce(c.CanVta, 0))) As UsCosTot, " &
                     "I21CopD, (I21CopD * (Coalesce(b.CanMov, 0)+Coalesce(c.CanVta, 0))) As UsCosPro "
         StrLibre &= "From " & tInv21Fab & "f Left Join " &
                     vbTab & "Cpa_32 a On a.I32Cia = f.I21Cia And a.I32Tip=f.I21Tip And a.I32Cod=f.I21Cod And a.I32Prv=f.I21Prv Left Join " &

@@ -135,16 +135,16 @@ Public Class IN2707a
     Private Sub Valida_Tip()
         SavTip = 0
         If Not TxtTip.Text.Length = 0 Then
-            ' The conversion relies on SoloNumeros_KeyPress letting only digits and backspace
-            ' through. MaxLength keeps the value to two digits.
-            SavTip = TxtTip.Text
+            ' SoloNumeros_KeyPress lets only digits and backspace through when typing; text that
+            ' is not a number leaves the value at 0. MaxLength keeps the value to two digits.
+            Integer.TryParse(TxtTip.Text, SavTip)
         End If
     End Sub
 
     Private Sub Valida_Age()
         SavAge = 0
         If Not TxtAge.Text.Length = 0 Then
-            SavAge = TxtAge.Text
+            Integer.TryParse(TxtAge.Text, SavAge)
         End If
     End Sub
 
@@ -152,13 +152,13 @@ Public Class IN2707a
         SavLin = 0
         If Not TxtLin.Text.Length = 0 Then
             ' MaxLength keeps line and group codes to three digits.
-            SavLin = TxtLin.Text
+            Integer.TryParse(TxtLin.Text, SavLin)
         End If
         ' A line code takes precedence, and the line group code is cleared and ignored.
         If SavLin > 0 Then TxtComm.Text = ""
         SavCom = 0
         If Not TxtComm.Text.Length = 0 Then
-            SavCom = TxtComm.Text
+            Integer.TryParse(TxtComm.Text, SavCom)
         End If
     End Sub
 

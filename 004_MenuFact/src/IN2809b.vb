@@ -73,7 +73,7 @@ Public Class IN2809b
             Exit Sub
         End If
 
-        TxtLibInv.Text = SegLanmedex.Wp01a.P01LInvD.Trim
+        TxtLibInv.Text = TxtLibInv.Text.Trim
         If SegLanmedex.Wp03a.P03aNIV > "0" Then TxtLibInv.ReadOnly = True
         LblTit.Text = PrgTitulo + vbCrLf +
                       SavCia.ToString + " - " + FacDTMem.ww01a.I01Nom.Trim

@@ -41,8 +41,6 @@ Public Class IN2208b
 
         'Titulo en Pantalla
         Text = Name & ",  Operador: " & SaguFact.SegSagu.Wp03a.P03aNombre.Trim() & ", Nivel: " & SaguFact.SegSagu.Wp03a.P03aNIV
-        ' I00Hoy is read as yyyy-MM-dd, so the three pieces rebuild it as dd-MM-yyyy.
-        LblTit.Text = LblTit.Text.Trim() & " Al: " & SaguFact.FacDTMem.ww00a.I00Hoy.Substring(8, 2) & SaguFact.FacDTMem.ww00a.I00Hoy.Substring(4, 4) & SaguFact.FacDTMem.ww00a.I00Hoy.Substring(0, 4)
         ' NIV is compared as a string, so levels above "2" are refused and any level above "0"
         ' gets a read-only library box.
         If SaguFact.SegSagu.Wp03a.P03aNIV > "2" Then
@@ -56,6 +54,8 @@ Public Class IN2208b
 
             'Titulo en Pantalla
             LblTit.Text = PrgTitulo & vbCrLf & SavCia.ToString & " - " & SaguFact.FacDTMem.ww01a.I01Nom.Trim
+            ' I00Hoy is read as yyyy-MM-dd, so the three pieces rebuild it as dd-MM-yyyy.
+            LblTit.Text = LblTit.Text.Trim() & " Al: " & SaguFact.FacDTMem.ww00a.I00Hoy.Substring(8, 2) & SaguFact.FacDTMem.ww00a.I00Hoy.Substring(4, 4) & SaguFact.FacDTMem.ww00a.I00Hoy.Substring(0, 4)
             TxtTip.Text = SaguFact.FacDTMem.wwD01.D01Nro
 
             ' Inv04p is loaded only when it has not been loaded before; ShowDialog then blocks

@@ -61,11 +61,6 @@ Public Class IN2809b
         Me.Text = Me.Name + ",  Operador: " + SegLanmedex.Wp03a.P03aNombre.Trim +
                             ", Nivel: " & SegLanmedex.Wp03a.P03aNIV
 
-        LblTit.Text = LblTit.Text.Trim + " Al: " +
-                      FacDTMem.ww00a.I00Hoy.Substring(8, 2) +
-                      FacDTMem.ww00a.I00Hoy.Substring(4, 4) +
-                      FacDTMem.ww00a.I00Hoy.Substring(0, 4)
-
         If SegLanmedex.Wp03a.P03aNIV > "2" Then
             TxtError = "Su Nivel de Clave NO le permite Utilizar este Modulo"
             MessageBox.Show(TxtError, Me.Name, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -77,6 +72,10 @@ Public Class IN2809b
         If SegLanmedex.Wp03a.P03aNIV > "0" Then TxtLibInv.ReadOnly = True
         LblTit.Text = PrgTitulo + vbCrLf +
                       SavCia.ToString + " - " + FacDTMem.ww01a.I01Nom.Trim
+        LblTit.Text = LblTit.Text.Trim + " Al: " +
+                      FacDTMem.ww00a.I00Hoy.Substring(8, 2) +
+                      FacDTMem.ww00a.I00Hoy.Substring(4, 4) +
+                      FacDTMem.ww00a.I00Hoy.Substring(0, 4)
         TxtTip.Text = SavTip
         Me.ShowDialog()
     End Sub

@@ -50,6 +50,7 @@ Public Class IN2809c
     Public Sub FactIN2809c(pCia As Integer, pTip As Integer, pCod As Integer, pPrv As Integer, pFeh As String, Optional pLib As String = "")
         Text = Name & ",  Operador: " & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.Wp03a.P03aNIV
 
+        LblTit.Text = PrgTitulo
         ' Expects I00Hoy as year-month-day text, and rebuilds it day first. For example,
         ' "yyyy-MM-dd" becomes "dd-MM-yyyy".
         LblTit.Text = LblTit.Text.Trim & " Al: " & FacDTMem.ww00a.I00Hoy.Substring(8, 2) &
@@ -71,7 +72,6 @@ Public Class IN2809c
         ' Operators with a level above zero cannot change the library.
         If SegSagu.Wp03a.P03aNIV > 0 Then TxtLibInv.ReadOnly = True
 
-        LblTit.Text = PrgTitulo
         ' The product labels and grid are filled before ShowDialog, because ShowDialog does not
         ' return until the form closes.
         Ubicar_Prod()

@@ -55,6 +55,9 @@ Public Class IN3305a
         ' Operators above level 3 get the cost tab hidden.
         If SaguFact.SegSagu.Wp03a.P03aNIV > 3 Then
             TabP_Costo.Visible = False
+            If TabP_Costo.Parent IsNot Nothing Then
+                TabP_Costo.Parent.Controls.Remove(TabP_Costo)
+            End If
         End If
 
         PrgTitulo = Me.Name & PrgTitulo

@@ -229,11 +229,12 @@ Public Class In4206a
     Private Sub Valida_Doc()
 
         ww42m.I42Doc = 0
-        If TxtDocNro.Text.Length > 0 Then
+        If TxtDocNro.Text.Length > 0 And ww42m.I42Aut = 0 Then
             ww42m.I42Doc = TxtDocNro.Text
         End If
 
-        ' A document number overrides the queue and automatic number filters read just before.
+        ' A document number overrides the queue filter read just before. It is not read when an
+        ' automatic number was given.
         If ww42m.I42Doc > 0 Then
             ww42m.I42Ag3 = 0
             ww42m.I42Que = 0
@@ -246,7 +247,7 @@ Public Class In4206a
     Private Sub Valida_Trn()
 
         ww42m.I42Trn = 0
-        If TxtTrnNro.Text.Length > 0 Then
+        If TxtTrnNro.Text.Length > 0 And ww42m.I42Aut = 0 And ww42m.I42Doc = 0 Then
             ww42m.I42Trn = TxtTrnNro.Text
         End If
 
@@ -255,7 +256,7 @@ Public Class In4206a
     Private Sub Valida_Clt()
 
         ww42m.I42Clt = 0
-        If TxtCltNro.Text.Length > 0 Then
+        If TxtCltNro.Text.Length > 0 And ww42m.I42Aut = 0 Then
 
             ww42m.I42Clt = TxtCltNro.Text
         End If

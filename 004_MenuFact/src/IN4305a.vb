@@ -149,6 +149,8 @@ Partial Public Class IN4305a
 
         If ww43.I43Rel > 0 Then
             LblRel.Text = "Relacion: " & ww43.I43Rel
+        Else
+            LblRel.Text = ""
         End If
         ' This appends, so with I43Rel at 0 the label shows only " Guia:n".
         If ww43.I43GuiN > 0 Then

@@ -122,10 +122,9 @@ Public Class IN4305b
 
         LblTrn.Text = ww43.I43Trn
         LblTrnNam.Text = ww43.I05Nom.Trim
-        If ww43.I43Rel > 0 Then LblRel.Text = "Relacion: " & ww43.I43Rel
+        If ww43.I43Rel > 0 Then LblRel.Text = "Relacion: " & ww43.I43Rel Else LblRel.Text = ""
 
-        ' Added after the relation text. If I43Rel is 0, the guide text is added to whatever
-        ' LblRel already held.
+        ' Added after the relation text. If I43Rel is 0, LblRel holds only the guide text.
         If ww43.I43GuiN > 0 Then LblRel.Text &= " Guia:" & ww43.I43GuiN.ToString
 
         LblRoj.Text = "Control: " & ww43.I33Rojo

@@ -33,7 +33,7 @@ Public Class IN4321G
     Private tUti54 As String = "NU54Pob "
 
     Public Sub Prg_In4321g(ByRef pww43 As clInv43)
-        Dim Impresora As String = ""
+        Impresora = ""
 
         Pon_Librerias()
 
@@ -189,6 +189,10 @@ Public Class IN4321G
 
         ' A new data set and report each time keep rows from piling up. Assigning the WithEvents
         ' field also hooks NuevaPagina to the new report.
+        If repIN4321GFactura IsNot Nothing Then
+            repIN4321GFactura.Close()
+            repIN4321GFactura.Dispose()
+        End If
         dsIN4321GFactura = New dsIN4332GFactura
         repIN4321GFactura = New IN4321gFactura
 
@@ -289,6 +293,7 @@ Public Class IN4321G
             ImpresionPantalla.Dispose()
             ImpresionPantalla = Nothing
         End If
+        Opciones.Dispose()
 
         ' Refreshes the labels with the numbers this run used.
         cbNumeroRojoFactura_CheckedChanged(Nothing, Nothing)

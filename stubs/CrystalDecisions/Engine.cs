@@ -42,6 +42,9 @@ namespace CrystalDecisions.CrystalReports.Engine
             Console.WriteLine("PrintToPrinter(" + PrintOptions.PrinterName + "): " + GetType().Name + ", " + nCopies + " copia(s)");
         }
 
+        /// <summary>Lets go of the data source; the report holds nothing else here.</summary>
+        public void Close() { DataSource = null; }
+
         /// <summary>Text objects as "name: text" lines, section by section.</summary>
         public string TextosComoTexto()
         {

@@ -85,6 +85,7 @@ Public Class IN4357
         ww43.Ubicar_En_Dt43()
         If Not ww43.Existe Then
             TxtError = ww43.TxtError
+            Cursor = Cursors.Default
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
@@ -97,6 +98,7 @@ Public Class IN4357
         ww43.Ubicar_En_Dt43()
         If Not ww43.Existe Then
             TxtError = ww43.TxtError
+            Cursor = Cursors.Default
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If

@@ -104,9 +104,14 @@ Public Class IN4706a
         DGInv47.AutoGenerateColumns = False
         DGInv47.DataSource = ww47a.Dt47
         LblCanReg.Text = "Registros: " + CStr(ww47a.Dt47.Rows.Count)
-        ' With no rows, Compute("Sum(...)") returns DBNull and CDec would throw, so the sums and
-        ' the currency refresh are skipped.
-        If ww47a.Dt47.Rows.Count < 1 Then Exit Sub
+        ' With no rows, Compute("Sum(...)") returns DBNull and CDec would throw, so the sums are
+        ' set to zero instead.
+        If ww47a.Dt47.Rows.Count < 1 Then
+            wSubB = 0D : wImvB = 0D : wNetB = 0D
+            wSubD = 0D : wImvD = 0D : wNetD = 0D
+            Cambio_Moneda()
+            Exit Sub
+        End If
         wSubB = CDec(ww47a.Dt47.Compute("Sum(I47SubB)", ""))
         wImvB = CDec(ww47a.Dt47.Compute("Sum(I47Imv)", ""))
         wNetB = CDec(ww47a.Dt47.Compute("Sum(I47Net)", ""))
@@ -198,6 +203,7 @@ Public Class IN4706a
     '==============================================================================================================================
     Private Sub DGInv47_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGInv47.CellClick
         If DGInv47.RowCount < 1 Then Exit Sub
+        If e.RowIndex < 0 Then Exit Sub
         Dim wCol As Integer = e.ColumnIndex
         ' Index -1 is the row header and 0 is the I47Age column. Neither holds a button.
         If wCol < 1 Then Exit Sub

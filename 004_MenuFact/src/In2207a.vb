@@ -232,6 +232,9 @@ Public Class In2207a
     End Sub
 
     Private Sub Agregar_Age()
+        For i As Integer = DG22.Columns.Count - 1 To 0 Step -1
+            If "AgeCol".Equals(DG22.Columns(i).Tag) Then DG22.Columns.RemoveAt(i)
+        Next
         If DTAge Is Nothing Then Exit Sub
 
         Dim Crt As String
@@ -297,6 +300,7 @@ Public Class In2207a
             wnomage = wAge + "-" + wnomage
             Dim DG_1 As DataGridViewTextBoxColumn = New DataGridViewTextBoxColumn()
             DG_1.DataPropertyName = wcoln_exi
+            DG_1.Tag = "AgeCol"
             DG_1.HeaderText = wnomage
             DG_1.Width = 50
             DG_1.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -305,6 +309,7 @@ Public Class In2207a
 
             Dim DG_2 As DataGridViewTextBoxColumn = New DataGridViewTextBoxColumn()
             DG_2.DataPropertyName = wcoln_dat
+            DG_2.Tag = "AgeCol"
             DG_2.HeaderText = "Ult.Vta"
             DG_2.Width = 64
             DG_2.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter

@@ -308,6 +308,24 @@ Public Class ProductosTests
         Assert.Empty(Dialogos.Mensajes)
     End Sub
     <Fact>
+    Public Sub Existencia_Por_Agencia_Buscada_Otra_Vez_Da_Las_Mismas_Columnas()
+        BaseDatos.Sql("UPDATE INV21FAB SET I21LIN = 97 WHERE I21COD = @p0;" &
+                      "INSERT INTO INV22EXI (I22CIA, I22AGE, I22TIP, I22COD, I22PRV, I22FAB, I22EX1, I22DAT2) VALUES (1, @p1, 1, @p0, 1, @p2, 5, '2026-11-20')", Cod, Ag2, Fab)
+        Dim Vista As New List(Of String)
+        Dialogos.AlAbrir(Of In2207a)(Sub(f)
+                                         f.TxtLinNro.Text = "97"
+                                         For i = 1 To 2
+                                             f.BtnBuscar.PerformClick()
+                                             Vista.Add(String.Join(",", f.DG22.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.DataPropertyName.StartsWith("I22Exi0") Or c.DataPropertyName.StartsWith("I22Exi9")).Select(Function(c) c.HeaderText)))
+                                         Next
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnConsultaPrd
+        m.MenuIn2207a_m.PerformClick()
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal({"01-CEN,97-AGE", "01-CEN,97-AGE"}, Vista.ToArray())
+    End Sub
+    <Fact>
     Public Sub Resumen_De_Ventas_Da_El_Costo_Y_La_Rata_Sobre_El_Costo()
         Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
         BaseDatos.Sql("INSERT INTO INV34MOV (I34IDER, I34CIA, I34AGE, I34DIV, I34TIP, I34COD, I34PRV, I34FEH, I34CAN, I34BRU, I34COT) VALUES " &

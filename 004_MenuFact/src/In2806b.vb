@@ -260,9 +260,9 @@ Public Class In2806b
         Ejr3Has = String.Format("{0:yyyy-MM-dd}", wrkFechaH)
 
 
-        wrkFehEj1 = "Venta: " + String.Format("{0:dd-MM-yyyy}", Ejr1Has)
-        wrkFehEj2 = "Venta: " + String.Format("{0:dd-MM-yyyy}", Ejr2Has)
-        wrkFehEj3 = "Venta: " + String.Format("{0:dd-MM-yyyy}", Ejr3Has)
+        wrkFehEj1 = "Venta: " + String.Format("{0:dd-MM-yyyy}", DateHasta.Value.Date)
+        wrkFehEj2 = "Venta: " + String.Format("{0:dd-MM-yyyy}", DateHasta.Value.Date.AddYears(-1))
+        wrkFehEj3 = "Venta: " + String.Format("{0:dd-MM-yyyy}", wrkFechaH)
         Dim iAno As Integer
         Dim iMes As Integer
         Dim iAno2 As Integer
@@ -491,7 +491,7 @@ Public Class In2806b
 
     Private Sub DgInv28_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgInv28.CellClick
         Dim columnIndex As Integer
-        If DgInv28.RowCount < 0 Then Exit Sub
+        If DgInv28.RowCount < 1 Or e.RowIndex < 0 Then Exit Sub
         columnIndex = e.ColumnIndex
         If columnIndex < 0 Then Exit Sub
         Dim columnName As String = DgInv28.Columns(columnIndex).Name.Trim.ToUpper

@@ -85,8 +85,14 @@ Public Class IN2901a
         XX29.I29Trn = 888
         XX29.I29Que = 8
         XX29.I29Aut = 8888888
-        XX29.I29Cos = CDec(TxtCosBsNew.Text)
-        XX29.I29Cus = CDec(TxtCosUsNew.Text)
+        Try
+            XX29.I29Cos = CDec(TxtCosBsNew.Text)
+            XX29.I29Cus = CDec(TxtCosUsNew.Text)
+        Catch ex As Exception
+            TxtError = "Monto Errado. Tiene un Caracter NO Numerico. "
+            HayError = True
+            Exit Sub
+        End Try
         XX29.Graba_Reg29()
         ' The caller shows this with Mostrar_Error once the reload has finished.
         TxtError = "Registro Incorporado Ok"
@@ -239,8 +245,8 @@ Public Class IN2901a
         ww29.strTabla += " And I29Tip = " + ww29.I29Tip.ToString
         ww29.strTabla += " And I29Cod = " + ww29.I29Cod.ToString
         ww29.strTabla += " And I29Prv = " + ww29.I29Prv.ToString
-        ww29.strTabla += " And I29Cos = " + SelCosb.ToString
-        ww29.strTabla += " And I29Cus = " + SelCosD.ToString + " "
+        ww29.strTabla += " And I29Cos = " + SelCosb.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        ww29.strTabla += " And I29Cus = " + SelCosD.ToString(System.Globalization.CultureInfo.InvariantCulture) + " "
         ww29.strValores = ""
         ww29.strFiltro = ""
         ww29.Modifica()
@@ -257,8 +263,8 @@ Public Class IN2901a
         ww29.strTabla += " And I32Tip = " + ww29.I29Tip.ToString
         ww29.strTabla += " And I32Cod = " + ww29.I29Cod.ToString
         ww29.strTabla += " And I32Prv = " + ww29.I29Prv.ToString
-        ww29.strTabla += " And I32Cos = " + SelCosb.ToString
-        ww29.strTabla += " And I32Cus = " + SelCosD.ToString + " "
+        ww29.strTabla += " And I32Cos = " + SelCosb.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        ww29.strTabla += " And I32Cus = " + SelCosD.ToString(System.Globalization.CultureInfo.InvariantCulture) + " "
         ww29.strValores = ""
         ww29.strFiltro = ""
         ww29.Modifica()
@@ -273,8 +279,8 @@ Public Class IN2901a
         ww29.strTabla += " And I34Tip = " + ww29.I29Tip.ToString
         ww29.strTabla += " And I34Cod = " + ww29.I29Cod.ToString
         ww29.strTabla += " And I34Prv = " + ww29.I29Prv.ToString
-        ww29.strTabla += " And I34Cos = " + SelCosb.ToString
-        ww29.strTabla += " And I34CosD = " + SelCosD.ToString + " "
+        ww29.strTabla += " And I34Cos = " + SelCosb.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        ww29.strTabla += " And I34CosD = " + SelCosD.ToString(System.Globalization.CultureInfo.InvariantCulture) + " "
         ww29.strValores = ""
         ww29.strFiltro = ""
         ww29.Modifica()
@@ -300,6 +306,7 @@ Public Class IN2901a
         TxtError += "registrada con el Documento Nro.: " + SelNAut.ToString
         wResp = MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.YesNo,
                                   MessageBoxIcon.Question)
+        TxtError = ""
         If wResp = Windows.Forms.DialogResult.No Then Exit Sub
         ww29.strTabla = "DELETE FROM " + ww29.tInv29c
         ww29.strTabla += "Where I29Cia = " + ww29.I29Cia.ToString
@@ -308,8 +315,8 @@ Public Class IN2901a
         ww29.strTabla += " And I29Prv = " + ww29.I29Prv.ToString
         ww29.strTabla += " And I29Age = " + SelAgen.ToString
         ww29.strTabla += " And I29Aut = " + SelNAut.ToString
-        ww29.strTabla += " And I29Cos = " + SelCosb.ToString
-        ww29.strTabla += " And I29Cus = " + SelCosD.ToString + " "
+        ww29.strTabla += " And I29Cos = " + SelCosb.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        ww29.strTabla += " And I29Cus = " + SelCosD.ToString(System.Globalization.CultureInfo.InvariantCulture) + " "
         ww29.strValores = ""
         ww29.strFiltro = ""
         ww29.Elimina_Reg()

@@ -123,7 +123,7 @@ Public Class In2901m
         Dim wMonto As Decimal = 0
         Dim wCampo As String
         Dim ncol As Integer = e.ColumnIndex
-        If ncol < 1 Then Exit Sub
+        If ncol < 1 OrElse e.RowIndex < 0 Then Exit Sub
         wCampo = Me.DG32.Columns.Item(ncol).Name.Trim.ToUpper
         If DG32.RowCount < 1 Then Exit Sub
         If DG32.CurrentRow.Index >= 0 Then
@@ -146,7 +146,7 @@ Public Class In2901m
         Dim wMonto As Decimal = 0
         Dim wCampo As String
         Dim ncol As Integer = e.ColumnIndex
-        If ncol < 1 Then Exit Sub
+        If ncol < 1 OrElse e.RowIndex < 0 Then Exit Sub
         wCampo = Me.DG34.Columns.Item(ncol).Name.Trim.ToUpper
         If DG34.RowCount < 1 Then Exit Sub
         If DG34.CurrentRow.Index >= 0 Then

@@ -211,13 +211,13 @@ Public Class In3106a
         ww31h.I05Trn2 = 0
         ww31h.I05Trn3 = 0
         '
-        If TxtTrnNro1.Text.Length = 3 Then
+        If TxtTrnNro1.Text.Length = 3 AndAlso IsNumeric(TxtTrnNro1.Text) Then
             ww31h.I31Trn = TxtTrnNro1.Text
         End If
-        If TxtTrnNro2.Text.Length = 3 Then
+        If TxtTrnNro2.Text.Length = 3 AndAlso IsNumeric(TxtTrnNro2.Text) Then
             ww31h.I05Trn2 = TxtTrnNro2.Text
         End If
-        If TxtTrnNro3.Text.Length = 3 Then
+        If TxtTrnNro3.Text.Length = 3 AndAlso IsNumeric(TxtTrnNro3.Text) Then
             ww31h.I05Trn3 = TxtTrnNro3.Text
         End If
     End Sub

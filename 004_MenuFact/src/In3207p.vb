@@ -105,6 +105,7 @@ Public Class In3207p
             ' printed before the page breaks.
             If yPosition >= e.MarginBounds.Bottom Then
                 e.HasMorePages = True  'indica que imprima una siguiente pagina
+                fontHeader.Dispose() : fontTitulo.Dispose() : fontTituUnde.Dispose() : fontdata.Dispose() : brush.Dispose()
                 Exit Sub
             End If
         Loop
@@ -113,10 +114,13 @@ Public Class In3207p
         i = 0
 
         ' Closing rule drawn only on the last page, under the final row.
-        e.Graphics.DrawLine(New Pen(brush), e.MarginBounds.Left, yPosition, _
-                            e.MarginBounds.Right, yPosition)
+        Using pen As New Pen(brush)
+            e.Graphics.DrawLine(pen, e.MarginBounds.Left, yPosition, _
+                                e.MarginBounds.Right, yPosition)
+        End Using
 
         yPosition += lineHeight
+        fontHeader.Dispose() : fontTitulo.Dispose() : fontTituUnde.Dispose() : fontdata.Dispose() : brush.Dispose()
 
     End Sub
 

@@ -102,7 +102,13 @@ Public Class In3306
         ww33h.I33Clt = 0
         ww33h.C01NamL = ""
         If Not TxtI33Clt.Text = "" Then
-            ww33h.I33Clt = CInt(TxtI33Clt.Text)
+            Dim wClt As Integer = 0
+            If Integer.TryParse(TxtI33Clt.Text, wClt) Then
+                ww33h.I33Clt = wClt
+            Else
+                TxtError = " Numero de Cliente invalido "
+                HayError = True
+            End If
         End If
         ' A customer number wins over the name. The name box is cleared, so C01NamL stays empty
         ' and any name picked through the lookup is not used.
@@ -146,6 +152,10 @@ Public Class In3306
         DgInv33.DataSource = ww33h.Dt33
         If ww33h.Dt33.Rows.Count < 1 Then
             TxtError = "No hay Registros para Mostrar"
+            LblCanReg.Text = "Reg.: 0"
+            LblBruto.Text = ""
+            LblIva.Text = ""
+            LblNeto.Text = ""
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             LblCanReg.Text = "Reg.: " + CStr(ww33h.Dt33.Rows.Count)

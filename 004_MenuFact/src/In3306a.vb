@@ -215,7 +215,7 @@ Public Class In3306a
     Private Sub Valida_Trn()
 
         ww33h.I33Trn = 0
-        If TxtTrn.Text.Length > 0 Then
+        If TxtTrn.Text.Length > 0 AndAlso ww33h.I33Aut = 0 AndAlso ww33h.I33Doc = 0 Then
             ww33h.I33Trn = TxtTrn.Text
         End If
 
@@ -290,7 +290,7 @@ Public Class In3306a
     End Sub
 
 
-    Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDoc.KeyPress, TxtClt.KeyPress, TxtAut.KeyPress, TxtQue.KeyPress, TxtAge.KeyPress, TxtDiv.KeyPress, TxtVen.KeyPress
+    Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDoc.KeyPress, TxtClt.KeyPress, TxtAut.KeyPress, TxtQue.KeyPress, TxtAge.KeyPress, TxtDiv.KeyPress, TxtVen.KeyPress, TxtTrn.KeyPress
 
         '// Solo digitos
         Dim ch As Char = e.KeyChar

@@ -381,4 +381,22 @@ Public Class ClientesTests
         m.Close() : m.Dispose() : Facturacion.Liberar()
         Assert.Equal("Registros: 2 Bs.: " & Format(174D, "N2"), Vista)
     End Sub
+    <Fact>
+    Public Sub Documentos_De_Venta_Por_Numero_De_Factura_No_Miran_La_Transaccion()
+        ' Invoice 1-74 is of transaction 202; the 201 left in its box from an earlier search does not hide it.
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO INV33HED (I33IDER, I33CIA, I33AGE, I33DIV, I33CLT, I33QUE, I33AUT, I33TRN, I33FEH, I33BRU, I33IMV, I33NET) VALUES " &
+                      "(970073, 1, 1, 1, @p0, 1, 73, 201, @p1, 100, 16, 116), (970074, 1, 1, 1, @p0, 1, 74, 202, @p1, 50, 8, 58)", Clt, Hoy)
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of In3306a)(Sub(f)
+                                         f.TxtClt.Text = Clt.ToString : f.TxtTrn.Text = "201" : f.CBUsd.Checked = False : f.BtnBuscar.PerformClick()
+                                         f.TxtAut.Text = "74" : f.BtnBuscar.PerformClick()
+                                         Vista = f.LblCanReg.Text & " " & f.LblTotNet.Text
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnConsultaPrd
+        m.MenuIn3306a_m.PerformClick()
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("Registros: 1 Bs.: " & Format(58D, "N2"), Vista)
+    End Sub
 End Class

@@ -312,6 +312,10 @@ Public Class In3406a
             wCIvaD = DtInv34a.Compute("Sum(I34ImtD)", "")
             wCNetD = DtInv34a.Compute("Sum(I34CosNetD)", "")
             Ver_Columnas()
+        Else
+            Me.LblCanReg.Text = "Registros: 0"
+            Me.TxtCan.Text = Format(0, "N0")
+            Mostrar_Total()
         End If
     End Sub
 
@@ -347,7 +351,7 @@ Public Class In3406a
         If SavAge > 0 Then Str32f += " and I32Age=" & SavAge
         If SavDoc > 0 Then Str32f += " and I32doc=" & SavDoc
         If SavTrn > 0 Then Str32f += " and I32Trn=" & SavTrn
-        If SavClt > 0 Then Str32f += " and I32TRN=200 "
+        If SavClt > 0 Then Str32f += " and I32Clt=" & SavClt
         If Me.CBFechas.Checked = False Then Str32f += " and I32Feh >= '" + SavDes + "' and I32Feh <= '" + SavHas + "' "
     End Sub
 
@@ -376,7 +380,7 @@ Public Class In3406a
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub SoloNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtClt.KeyPress, TxtTrn.KeyPress, TxtAge.KeyPress
+    Private Sub SoloNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtClt.KeyPress, TxtTrn.KeyPress, TxtAge.KeyPress, TxtDoc.KeyPress
         Dim key As Char = e.KeyChar
         ' ChrW(8) is backspace, so the user can still delete.
         If Char.IsNumber(key) Or key = ChrW(8) Then

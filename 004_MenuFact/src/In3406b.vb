@@ -89,6 +89,9 @@ Public Class In3406b
         If Not HayError Then ValidaFeh()
 
         If Not HayError Then LeeInv34()
+        ' The product and supplier passed in are applied once; later searches read the boxes.
+        SavPrd = 0
+        SavPrv = 0
 
         Me.Cursor = Cursors.Default
         ' The message is shown only after the wait cursor is restored.
@@ -235,7 +238,7 @@ Public Class In3406b
 
         Me.Cursor = Cursors.Default
     End Sub
-    Private Sub SoloNro_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI34Age.KeyPress, TxtI34Div.KeyPress, TxtCodPrd.KeyPress, TxtCodClt.KeyPress, TxtCodLin.KeyPress
+    Private Sub SoloNro_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI34Age.KeyPress, TxtI34Div.KeyPress, TxtCodPrd.KeyPress, TxtCodPrv.KeyPress, TxtCodClt.KeyPress, TxtCodLin.KeyPress
         Dim Tecla As Char = e.KeyChar
         If Char.IsNumber(Tecla) Or Tecla = ChrW(Keys.Back) Then
             e.Handled = False
@@ -259,6 +262,8 @@ Public Class In3406b
         Dim Wx As Integer = e.ColumnIndex
         ' A click on the row header gives column index -1.
         If Wx < 0 Then Exit Sub
+        ' A click on a column header gives row index -1.
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim wCol As String
         wCol = DGInv34.Columns(Wx).Name.Trim.ToUpper

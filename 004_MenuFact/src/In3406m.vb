@@ -343,7 +343,7 @@ Public Class In3406m
         If DgInv34.Rows.Count < 1 Then
             Exit Sub
         End If
-        If DgInv34.CurrentRow.Index < 0 Then
+        If e.RowIndex < 0 Then
             Exit Sub
         End If
 

@@ -278,7 +278,7 @@ Public Class In3406r
     Private Sub DGInv34_CellClick(sender As Object,
                                 e As DataGridViewCellEventArgs) Handles DgInv34.CellClick
         If DgInv34.Rows.Count < 1 Then Exit Sub
-        If DgInv34.CurrentRow.Index < 0 Then Exit Sub
+        If e.RowIndex < 0 Then Exit Sub
         Dim iCol As Integer = e.ColumnIndex
         If iCol < 0 Then Exit Sub
         Dim iName As String = DgInv34.Columns(iCol).Name.Trim.ToUpper

@@ -62,9 +62,6 @@ Public Class In3406c
     'LLenar controles del Mantenimiento
     SavCia = FacDTMem.ww01a.I01Cia
     SavAge = pAgeNro
-    ' Setting Checked here raises CBCia_CheckedChanged, which runs a search before the dialog is
-    ' shown.
-    If SavAge = 0 Then CBCia.Checked = True
     SavDiv = pDivNro
     SavFab = ""
     SavDes = pDes
@@ -100,6 +97,10 @@ Public Class In3406c
     End If
     DateDesde.Value = wrkFecha
     SavDes = String.Format("{0:yyyy-MM-dd}", wrkFecha)
+
+    ' Setting Checked here raises CBCia_CheckedChanged, which runs a search before the dialog is
+    ' shown.
+    If SavAge = 0 Then CBCia.Checked = True
 
     Me.ShowDialog()
   End Sub
@@ -587,7 +588,7 @@ Public Class In3406c
     wCod = Me.DGInv34.CurrentRow.Cells("I34COD").Value
     wPrv = Me.DGInv34.CurrentRow.Cells("I34PRV").Value
 
-    Dim wFab As String = Me.DGInv34.CurrentRow.Cells("I21FAB").Value
+    Dim wFab As String = Me.DGInv34.CurrentRow.Cells("I21FAB").Value.ToString
     ' The action depends on the clicked column. Clicks on factory code or line copy the value into
     ' the matching filter box.
     If ColNom = "BTNMOD" Then

@@ -129,6 +129,7 @@ Public Class In3406m
         If SavFehDes > SavFehHas Then
             TxtError = "Fecha DESDE no puede ser mayor a Fecha HASTA"
             HayError = True
+            MsgBox(TxtError, MsgBoxStyle.Exclamation, PrgTitulo)
             DateDesde.Focus()
             Exit Sub
         End If
@@ -356,7 +357,7 @@ Public Class In3406m
 
         Select Case ColNam
             Case "BTNVER"
-                Ver_Detalle(DgInv34.CurrentRow.DataBoundItem("I34AGE"), DgInv34.CurrentRow.DataBoundItem("I34TIP"))
+                Ver_Detalle(DgInv34.CurrentRow.DataBoundItem("I02AGE"), DgInv34.CurrentRow.DataBoundItem("I10TIP"))
 
             Case Else
 

@@ -109,6 +109,7 @@ Public Class In3406r
         If SavFehDes > SavFehHas Then
             TxtError = "Fecha DESDE no puede ser mayor a Fecha HASTA"
             HayError = True
+            MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
             DateDesde.Focus()
         End If
     End Sub

@@ -91,14 +91,14 @@ Public Class In3406r
         SavAge = 0
         ' SoloNumeros_KeyPress limits typing to digits and MaxLength is 2. A blank or 0 means all
         ' agencies and clears the box.
-        If TxtAge.Text.Length > 0 Then SavAge = TxtAge.Text
+        If TxtAge.Text.Length > 0 Then Integer.TryParse(TxtAge.Text, SavAge)
         If SavAge = 0 Then TxtAge.Text = ""
     End Sub
     '
     Private Sub ValidaTip()
         SavTip = 0
         ' A blank or 0 means no single type and clears the box.
-        If TxtTip.Text.Length > 0 Then SavTip = TxtTip.Text
+        If TxtTip.Text.Length > 0 Then Integer.TryParse(TxtTip.Text, SavTip)
         If SavTip = 0 Then TxtTip.Text = ""
     End Sub
     '
@@ -118,12 +118,12 @@ Public Class In3406r
         '
         Dim CadenaCriterio As String = ""
         Dim CadenaCriterioTipo As String = ""
-        If SavAge > 0 Then CadenaCriterio = " and I22AGE = " & SavAge
+        If SavAge > 0 Then CadenaCriterio = " and I34AGE = " & SavAge
         ' With no type entered, only types below 90 are included.
         If SavTip = 0 Then
-            CadenaCriterioTipo = " and I22TIP < 90 "
+            CadenaCriterioTipo = " and I34TIP < 90 "
         Else
-            CadenaCriterioTipo = " and I22TIP = " & SavTip
+            CadenaCriterioTipo = " and I34TIP = " & SavTip
         End If
         ' The stock value is grouped by company, agency and type, then right joined to the
         ' movements. That join repeats it on every movement row, so the outer query takes max, not
@@ -155,6 +155,11 @@ Public Class In3406r
         TotExiUs = 0.0
         TotFac = 0.0
         TotClt = 0.0
+        ' A movement with no stock row in its agency and type has no stock value: it counts as 0.
+        For Each row As DataRow In DTw.Rows
+            If IsDBNull(row("I22ExiBs")) Then row("I22ExiBs") = 0
+            If IsDBNull(row("I22ExiUs")) Then row("I22ExiUs") = 0
+        Next
         ' The totals are computed only when there are rows, and they stay 0 otherwise.
         If DTw.Rows.Count > 0 Then
             TotBruBs = DTw.Compute("Sum(I34BruBs)", "")
@@ -296,6 +301,7 @@ Public Class In3406r
     Private Sub BtnPrint_Click(sender As Object, e As EventArgs) Handles BtnPrint.Click
         Dim TheDs As New dsIN3406cAnalisisSituacional
         Dim TextoObjeto As CrystalDecisions.CrystalReports.Engine.TextObject
+        If DTw Is Nothing Then Exit Sub
         '
         Dim f2 As New OpcionesImpresion
         ' If the options dialog is cancelled, nothing is built or printed.

@@ -428,6 +428,22 @@ Public Class ProductosTests
         Assert.Equal(String.Join(" ", {100D, 50D, 0D, 150D}.Select(Function(x) Format(x, "N2"))), Vista)
     End Sub
     <Fact>
+    Public Sub Analisis_Situacional_De_Una_Agencia_Sin_Existencia_Muestra_Sus_Ventas()
+        BaseDatos.Sql("INSERT INTO INV34MOV (I34IDER, I34CIA, I34AGE, I34TIP, I34COD, I34PRV, I34FEH, I34BRU) VALUES (970098, 1, @p1, 1, @p0, 1, '2026-11-10', 40)", Cod, Ag2)
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of In3406r)(Sub(f)
+                                         f.DateDesde.Value = New Date(2026, 11, 1) : f.DateHasta.Value = New Date(2026, 11, 30)
+                                         f.TxtAge.Text = Ag2.ToString : f.TxtTip.Text = "1" : f.CBUsd.Checked = False
+                                         f.BtnBuscar.PerformClick()
+                                         Vista = f.DgInv34.Rows.Count & " " & f.LblTotBru.Text
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnConsultaPrd
+        m.MenuIn3406r_m.PerformClick()
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("1 B: " & Format(40D, "N2"), Vista)
+    End Sub
+    <Fact>
     Public Sub Ventas_Del_Cliente_Por_Linea_Suman_Unidades_Y_Neto_Del_Dia()
         Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
         BaseDatos.Sql("INSERT INTO INV34MOV (I34IDER, I34CIA, I34AGE, I34DIV, I34TIP, I34COD, I34PRV, I34CLT, I34FEH, I34CAN, I34BRU, I34IMV, I34NET) VALUES " &

@@ -269,7 +269,7 @@ Public Class In3407a
     Private Sub DgInv33_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgInv33.CellClick
         If ww33h Is Nothing Then Exit Sub
         ww33h.I33Clt = 0
-        If DgInv33.RowCount < 0 Then
+        If DgInv33.RowCount < 1 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         Dim wCol As Integer = CInt(e.ColumnIndex)

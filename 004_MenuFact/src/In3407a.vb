@@ -135,6 +135,7 @@ Public Class In3407a
 
         If ww33h.Dt33.Rows.Count < 1 Then
             TxtError = "No hay Registros para Mostrar"
+            TxtCanReg.Text = ""
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             TxtCanReg.Text = "Reg.: " + ww33h.Dt33.Rows.Count.ToString

@@ -147,6 +147,12 @@ Public Class In3407b
         DgInv34.DataSource = ww34m.Dt34
         If ww34m.Dt34.Rows.Count < 1 Then
             TxtError = "No hay Registros para Mostrar"
+            TxtCanReg.Text = ""
+            TxtCan.Text = ""
+            TxtBru.Text = ""
+            TxtIVA.Text = ""
+            TxtNet.Text = ""
+            TxtNetD.Text = ""
             MessageBox.Show(Me.TxtError, Me.PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             TxtCanReg.Text = "R: " + CStr(ww34m.Dt34.Rows.Count)

@@ -122,6 +122,8 @@ Public Class In3407c
             LblCltNam.Text = ww01c.C01NamL.Trim
         Else
             LblCltNam.Text = "Cliente Not Existe"
+            TxtError = "No EXISTE el CLIENTE solicitado"
+            HayError = True
             ' Reset to 0 so the next validation reads the record again.
             ww01c.C01Cod = 0
         End If
@@ -206,6 +208,11 @@ Public Class In3407c
         DGInv34.DataSource = ww34m.Dt34
         If ww34m.Dt34.Rows.Count < 1 Then
             TxtError = "No hay Registros para Mostrar"
+            LblCanReg.Text = ""
+            TxtCan.Text = ""
+            TxtBru.Text = ""
+            TxtIVA.Text = ""
+            TxtNet.Text = ""
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             LblCanReg.Text = "Reg.: " & ww34m.Dt34.Rows.Count

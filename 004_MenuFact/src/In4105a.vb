@@ -153,7 +153,7 @@ Public Class In4105a
 
     Private Sub Dg42_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG42.CellClick
         If DG42.Rows.Count < 1 Then Exit Sub
-        If DG42.CurrentRow.Index < 0 Then Exit Sub
+        If e.RowIndex < 0 Then Exit Sub
         '-------------------------------------------------
         Dim Indx As Integer = e.ColumnIndex
         If Indx < 0 Then Exit Sub

@@ -303,7 +303,7 @@ Partial Public Class In4301a
         Existe = False
         If ww43.ww44.Dt44 Is Nothing Then Exit Sub
         If ww43.ww44.Dt44.Rows.Count < 1 Then Exit Sub
-        Dim strFiltro As String = "I44Fab='" & pFab.Trim & "'"
+        Dim strFiltro As String = "I44Fab='" & pFab.Trim.Replace("'", "''") & "'"
         wDr2 = ww43.ww44.Dt44.Select(strFiltro)
         If wDr2.Count > 0 Then
             Existe = True
@@ -387,7 +387,6 @@ Partial Public Class In4301a
     Private Sub Valida_PVP_Manual()
         If TxtPVP.Text.Length < 1 Then Exit Sub
         LanmedexFact.FacDTMem.Recibe_Monto(w44PvpM, TxtPVP.Text)
-        w44PvpM = TxtPVP.Text
         If w44PvpM <= 0 Then Exit Sub
         If CBUsd.Checked = True Then
             w44MnyS = "USD"
@@ -655,6 +654,7 @@ Partial Public Class In4301a
         ww43.ww44.EliminaReg()
         ' After a deletion, sequence numbers are rebuilt as 1..n in table order.
         Numerar44()
+        ww43.SumaDt44()
         Muestra44enDg()
     End Sub
     Private Sub Separar_Unidades()
@@ -745,6 +745,16 @@ Partial Public Class In4301a
         End If
         ww43.SumaDt44()
 
+        ' The due date is recalculated so the saved header matches the current credit days.
+        HayError = False
+        Valida_Dias_Cred()
+        If HayError Then
+            MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            TxtError = ""
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
+
         ' The header is deleted and written again rather than updated.
         If ww43.Existe Then ww43.Elimina_Reg43()
 
@@ -753,8 +763,6 @@ Partial Public Class In4301a
         Else
             ww43.I43Mda = "N"
         End If
-        ' The due date is recalculated so the saved header matches the current credit days.
-        Valida_Dias_Cred()
         ww43.Calcular_St_Doc_Nuevo()
         ww43.GrabaReg()
         ww43.ww44.GrabaFromDt(ww43)
@@ -909,6 +917,12 @@ Partial Public Class In4301a
 
     End Sub
     Private Sub BtnFacturar_Click(sender As Object, e As EventArgs) Handles BtnFacturar.Click
+        HayError = False
+        If ww43.ww44.Dt44.Rows.Count > 0 Then Valida_Dias_Cred()
+        If HayError Then
+            MostrarError()
+            Exit Sub
+        End If
         Salvar_Documento()
         PuedoSalir = True
         Me.Close()

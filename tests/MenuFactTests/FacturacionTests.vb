@@ -71,6 +71,28 @@ Public Class FacturacionTests
     End Sub
 
     <Fact>
+    Public Sub Borrar_Una_Linea_La_Quita_De_Los_Totales()
+        BaseDatos.Sql("INSERT INTO INV20PRD (I20CIA, I20TIP, I20COD, I20TDA) VALUES (1, 1, @p0, 0);" &
+                      "INSERT INTO INV21FAB (I21CIA, I21TIP, I21COD, I21PRV, I21FAB, I21NAM, I21SOR) VALUES (1, 1, @p0, 1, @p1, 'OTRO PRODUCTO', 0);" &
+                      "INSERT INTO INV22EXI (I22CIA, I22AGE, I22TIP, I22COD, I22PRV, I22EX1) VALUES (1, 1, 1, @p0, 1, 10);" &
+                      "INSERT INTO INV52LPR (I52CIA, I52NRO, I52TIP, I52COD, I52PRV, I52PVP, I52USDF) VALUES (1, 1, 1, @p0, 1, 50, 1)", Srv, FabS)
+        Dim m = Facturacion.Menu
+        m.TxtCltNro.Text = Clt.ToString : m.TxtTrnNro.Text = "297" : m.TxtDocNro.Text = ""
+        Dim Total As String = ""
+        Dialogos.AlAbrir(Of In4301a)(Sub(f)
+                                         f.TxtI44Fab.Text = Fab : f.TxtI44Can.Text = "3" : f.BtnContinuar.PerformClick()
+                                         f.TxtI44Fab.Text = FabS : f.TxtI44Can.Text = "2" : f.BtnContinuar.PerformClick()
+                                         Dim r = f.DG44n.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells("I44Fab").Value).Trim = Fab)
+                                         f.DG44n.CurrentCell = r.Cells("I44Fab")
+                                         Facturacion.Celda(f.DG44n, f.DG44n.Columns("BtnDelete").Index, r.Index)
+                                         Total = f.DG44n.RowCount & " " & f.LblVtaBruta.Text
+                                         f.BtnSalir.PerformClick()
+                                     End Sub)
+        m.BtnIn4301a.PerformClick()
+        Assert.Equal("1 " & Format(100D, "N2"), Total)
+    End Sub
+
+    <Fact>
     Public Sub Factura_De_Servicios_Se_Aprueba_Toma_Su_Numero_Y_Se_Imprime()
         BaseDatos.Sql("INSERT INTO INV20PRD (I20CIA, I20TIP, I20COD, I20TDA) VALUES (1, 1, @p0, 9);" &
                       "INSERT INTO INV21FAB (I21CIA, I21TIP, I21COD, I21PRV, I21FAB, I21NAM, I21SOR) VALUES (1, 1, @p0, 1, @p1, 'SERVICIO PRUEBA', 0);" &

@@ -51,6 +51,7 @@ Public Class In4301t
         ' Sequence numbers restart at 1 and count only non-blank lines: "A", "", "B" are saved as
         ' 1 and 2.
         Dim xSeq As Integer = 0
+        HayError = False
         ' The last grid row is the blank new-row placeholder and is never saved.
         Dim nReg As Integer = DGInv36.RowCount - 1
         Dim wTxt As String
@@ -66,6 +67,8 @@ Public Class In4301t
                         ww36.I36Seq = xSeq
                         ww36.I36Nam = wTxt
                         ww36.GrabaReg()
+                        ' The connection has already shown the failed write; the screen stays open with its lines.
+                        If ww36.IOerror Then HayError = True
                     End If
 
                 Catch
@@ -76,7 +79,7 @@ Public Class In4301t
     End Sub
     Private Sub BtnGrabar_Click(sender As Object, e As EventArgs) Handles BtnGrabar.Click
         Inserta_Dt36()
-        Close()
+        If Not HayError Then Close()
     End Sub
 
     Private Sub DGInv36_ControlAdded(sender As Object, e As ControlEventArgs) Handles DGInv36.ControlAdded

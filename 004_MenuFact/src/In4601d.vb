@@ -85,7 +85,14 @@ Public Class In4601d
         BtnAdd.Text = "Crear Envio Nuevo"
         ww45h.I45DocS = 0
         If TxtI45DocS.Text.Length > 0 Then
-            ww45h.I45DocS = TxtI45DocS.Text
+            Try
+                ww45h.I45DocS = TxtI45DocS.Text
+            Catch ex As InvalidCastException
+                TxtError = "El ENVIO Numero: " + TxtI45DocS.Text + ", NO Existe"
+                TxtI45DocS.Text = ""
+                HayError = True
+                Exit Sub
+            End Try
         End If
         If ww45h.I45DocS = 0 Then
             Exit Sub
@@ -328,7 +335,7 @@ Public Class In4601d
         If DG45a.Rows.Count < 1 Then
             Exit Sub
         End If
-        If DG45a.CurrentRow.Index < 0 Then
+        If e.RowIndex < 0 OrElse DG45a.CurrentRow.Index < 0 Then
             Exit Sub
         End If
         Dim wColNdx As Integer = e.ColumnIndex

@@ -174,6 +174,11 @@ Public Class In4601e
         Prd_Cod = 0
         Prd_Prv = 0
         Eliminar_Productos_Del_DT()
+        For Each wFila As DataRow In ww45p.Dt45p.Select("PI45Doc = " & Doc_Dst.ToString())
+            wFila.Item("I45DocD") = 0
+        Next
+        ww45p.Dt45p.AcceptChanges()
+        If ww45h.ww45i.Dt45i.Rows.Count < 1 Then BtnDifinitivo.Visible = False
     End Sub
     Private Sub Eliminar_Productos_Del_DT()
         If ww45h.ww45i.Dt45i.Rows.Count < 1 Then Exit Sub
@@ -229,10 +234,17 @@ Public Class In4601e
         End If
 
         Crear_Solicitud()
+        If ww45h.HayError Then Exit Sub
 
         Me.Cursor = Cursors.WaitCursor
         ww45h.Generar_41_desde_45h()
         Me.Cursor = Cursors.Default
+        Dim wFallo As Boolean = ww45h.HayError
+        If wFallo Then
+            TxtError = ww45h.TxtError
+            HayError = True
+            Mostrar_Error()
+        End If
 
         ' Copied first because Prg_In4601e_Consulta replaces ww45h with a new object read back by
         ' company and document.
@@ -243,10 +255,10 @@ Public Class In4601e
         No_Comun = True
         Prg_In4601e_Consulta(wCia, wDoc)
 
-        If HayError Then Exit Sub
+        If wFallo Then Exit Sub
 
         TxtError = "Ya puede imprimir la Guia de Carga "
-        MessageBox.Show(TxtError, Me.Name, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        MessageBox.Show(TxtError, Me.Name, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
     Private Sub Ver_Documento(ByVal pCia As Integer, ByVal pAge As Integer, ByVal pDoc As Integer)
         Dim Obj4605a As New In4605a()

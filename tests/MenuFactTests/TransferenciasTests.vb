@@ -124,6 +124,49 @@ Public Class TransferenciasTests
         Assert.Equal(TrasRecibo, Exi())
     End Sub
 
+    <Fact>
+    Public Sub Solicitud_Quitada_De_La_Guia_Deja_La_Guia_Sin_Confirmar()
+        Dim Ide0 = CInt(BaseDatos.Valor("SELECT I00IDE5 FROM INV00"))
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of In4606a)(Sub(f)
+                                         Try
+                                             f.MenuIn4601a.PerformClick()
+                                             f.TxtAgeEnv.Text = Ag2.ToString : f.TxtAgeSol.Text = "1"
+                                             f.MenuIn4601d.PerformClick()
+                                         Finally
+                                             f.Close()
+                                         End Try
+                                     End Sub)
+        Dialogos.AlAbrir(Of In4601a)(Sub(f)
+                                         f.TxtAgeEnv.Text = Ag2.ToString : f.TxtTip.Text = "1" : f.TxtFab.Text = Fab : f.TxtCan.Text = "5"
+                                         f.BtnAgregar.PerformClick() : f.BtnGrabar.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of In4601d)(Sub(f)
+                                         f.BtnAdd.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of In4601e)(Sub(f)
+                                         Try
+                                             Dim r = f.DG45p.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("PI45Doc").Value) = Ide0 + 1)
+                                             f.DG45p.CurrentCell = r.Cells("BtnAdd")
+                                             Facturacion.Celda(f.DG45p, f.DG45p.Columns("BtnAdd").Index, r.Index)
+                                             Vista = f.DG45i.RowCount & " " & f.BtnDifinitivo.Visible
+                                             r = f.DG45p.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("PI45Doc").Value) = Ide0 + 1)
+                                             f.DG45p.CurrentCell = r.Cells("BtnEliP")
+                                             Facturacion.Celda(f.DG45p, f.DG45p.Columns("BtnEliP").Index, r.Index)
+                                             r = f.DG45p.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("PI45Doc").Value) = Ide0 + 1)
+                                             Vista &= " | " & f.DG45i.RowCount & " " & f.BtnDifinitivo.Visible & " " & CType(r.DataBoundItem, DataRowView)("I45DocD").ToString
+                                         Finally
+                                             f.Close()
+                                         End Try
+                                     End Sub)
+        Dim m As New MBtnProductos
+        Facturacion.Clic(m.BtnPrdTrf)
+        m.Close() : m.Dispose()
+        Assert.Equal("1 True | 0 False 0", Vista)
+    End Sub
+
     Private Function Exi() As String
         Return String.Join(" | ", BaseDatos.Leer("SELECT I22AGE, I22EX1, I22EX2 FROM INV22EXI WHERE I22COD = @p0 ORDER BY I22AGE", Cod).Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray)))
     End Function

@@ -46,7 +46,7 @@ Public Class In4605a
         Ubicar_Header(pCia, pAge, pDoc)           'Ubico el Header
         ww45p = New clInv45p
         ww45p.I45Cia = pCia
-        ww45p.I45Ag3 = pAge
+        ww45p.I45Age = pAge
         ww45p.I45Doc = pDoc
         ww45p.LeeReg()
         If ww45p.Existe Then
@@ -370,7 +370,7 @@ Public Class In4605a
     Private Sub Repetir_Busqueda(ByVal pCia As Integer, ByVal pAge As Integer, ByVal pDoc As Integer)
         Ubicar_Header(pCia, pAge, pDoc)           'Ubico el Header
         If HayError Then
-            MessageBox.Show(TxtError, "Transferencias", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(LblMsg.Text, "Transferencias", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If
         Ubicar_Productos()
@@ -419,7 +419,10 @@ Public Class In4605a
 
         Me.Cursor = Cursors.WaitCursor
         ' With no product lines the confirmation is abandoned after the question.
-        If ww46p.Dt46p.Rows.Count < 1 Then Return
+        If ww46p.Dt46p.Rows.Count < 1 Then
+            Me.Cursor = Cursors.Default
+            Return
+        End If
 
         'Analizo el Status de la Confirmacion
         ww46p.strFiltro = "I46CanF > 0 "
@@ -441,6 +444,7 @@ Public Class In4605a
         ww22e.Confirma_Mercancia_Recibida(0, ww45p.I45Cia, ww45p.I45Ag3, ww45p.I45Que2, ww45p.I45Aut2)
         If ww22e.HayError = True Then
             TxtError = ww22e.TxtError
+            Me.Cursor = Cursors.Default
             MessageBox.Show(TxtError, "Transferencias", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
 

@@ -273,6 +273,7 @@ Public Class In4601e
         Dim wCol As Integer = e.ColumnIndex
         ' Column -1 is the row header.
         If wCol < 0 Then Exit Sub
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim wColNam As String = DG45p.Columns(wCol).Name.Trim.ToUpper
 
@@ -342,6 +343,7 @@ Public Class In4601e
 
         Dim wCol As Integer = e.ColumnIndex
         If wCol < 0 Then Exit Sub
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim wColNam As String = DG45i.Columns(wCol).Name.Trim.ToUpper
 

@@ -493,6 +493,7 @@ Public Class In4605a
 
         Dim ColIdx As Integer = e.ColumnIndex
         If ColIdx < 0 Then Return
+        If e.RowIndex < 0 Then Return
         Dim ColNam As String = DgInv46.Columns(ColIdx).Name.Trim.ToUpper
 
         wTip = CInt(DgInv46.CurrentRow.Cells("I46Tip").Value)

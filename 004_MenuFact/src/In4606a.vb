@@ -243,8 +243,8 @@ Public Class In4606a
 
         '*** Que campo fue el presionado
         Dim mCol As Integer = e.ColumnIndex
-        ' A click on the row header has a column index of -1.
-        If mCol < 0 Then Exit Sub
+        ' A click on the row header has a column index of -1, and a click on a column header has a row index of -1.
+        If mCol < 0 Or e.RowIndex < 0 Then Exit Sub
 
         wCampo = DgInv45.Columns(mCol).Name.Trim.ToUpper
 

@@ -21,6 +21,7 @@ Public Class In4646a
         ' date.
         DateHasta.MaxDate = wDate
         DateHasta.Value = wDate
+        If FacDTMem.ww02a Is Nothing Then FacDTMem.CargarInv02()
         UbicaInv02(ComboAgeSol, FacDTMem.ww02a.I02Age)
         UbicaInv02(ComboAgeEnv, 0)
         TxtI46Tip.Text = CStr(FacDTMem.wwD01.D01Nro)
@@ -94,7 +95,14 @@ Public Class In4646a
 
         ww46p.I46Tip = 0
         If TxtI46Tip.Text.Length > 0 Then
-            ww46p.I46Tip = CInt(TxtI46Tip.Text)
+            Dim wTip As Integer
+            If Not Integer.TryParse(TxtI46Tip.Text, wTip) Then
+                TxtError = "Division NO valida"
+                MessageBox.Show(TxtError, "Transferencias", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                HayError = True
+                Exit Sub
+            End If
+            ww46p.I46Tip = wTip
         Else
             TxtI46Tip.Text = ""
         End If
@@ -181,6 +189,7 @@ Public Class In4646a
 
     Private Sub DgInv46_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgInv46.CellClick
         If DgInv46.RowCount < 1 Then Exit Sub
+        If e.RowIndex < 0 Then Exit Sub
         Dim ndx As Integer = e.ColumnIndex
         If ndx < 0 Then Exit Sub
         Dim Col As String = DgInv46.Columns(ndx).Name.Trim.ToUpper

@@ -177,7 +177,7 @@ Public Class In5202a
         QueRow = e.RowIndex
         QueCol = e.ColumnIndex
         ' A negative column index is the row header, which has no action.
-        If QueCol < 0 Then
+        If QueCol < 0 Or QueRow < 0 Then
             Exit Sub
         End If
 
@@ -191,9 +191,10 @@ Public Class In5202a
         ElseIf LetraCampo = "BTNSEL" Then
             ww52t1.I51Cia = CInt(Dg52a.CurrentRow.Cells("I51Cia").Value)
             ww52t1.I51Nro = CInt(Dg52a.CurrentRow.Cells("I51Nro").Value)
-            Ubicar_En_Dt()
-            Mostrar_Datos()
             Apaga_Botones()
+            Ubicar_En_Dt()
+            If HayError = True Then Exit Sub
+            Mostrar_Datos()
             If ww52t1.I51Cia = ww52t1.I521Cia Then
                 Btn_Calcular.Visible = True
             End If

@@ -34,6 +34,8 @@ Public Class In5202b
         ' Recalculate is hidden when the price list has no rate rows.
         If ww52t2.Dt52t2.Rows.Count < 1 Then
             Btn_Calcular.Visible = False
+        Else
+            Btn_Calcular.Visible = True
         End If
         Dg52b.AutoGenerateColumns = False
         Me.Dg52b.DataSource = ww52t2.Dt52t2
@@ -132,7 +134,15 @@ Public Class In5202b
         TxtTip.Text = ww52t2.I522Tip
         Lbl10Nam.Text = ww52t2.I10Nam
         TxtLin.Text = ww52t2.I522Lin
-        Lbl11Nam.Text = Lbl11Nam.Text.Trim
+        If ww52t2.I522Lin = 0 Then
+            Lbl11Nam.Text = "Vale Para TODAS las Lineas "
+        Else
+            If FacDTMem.ww11a Is Nothing Then
+                FacDTMem.CargarInv11()
+            End If
+            FacDTMem.ww11a.Ubica_Linea_EnDt(ww52t2.I522Lin, Lbl11Nam.Text)
+            Lbl11Nam.Text = Lbl11Nam.Text.Trim
+        End If
         TxtI522Tasa.Text = ww52t2.I522Tasa
         TxtI522Dia.Text = ww52t2.I522Dia
     End Sub
@@ -235,7 +245,7 @@ Public Class In5202b
         If Dg52b.RowCount < 1 Then Exit Sub
         Dim Col As Integer = e.ColumnIndex
         ' A click on the row header gives a negative column index and is ignored.
-        If Col >= 0 Then
+        If Col >= 0 And e.RowIndex >= 0 Then
         Else
             Exit Sub
         End If

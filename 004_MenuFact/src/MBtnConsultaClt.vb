@@ -62,12 +62,13 @@ Public Class MBtnConsultaClt
 
     Private Sub CBoxDir_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBoxDir.SelectedIndexChanged
         ' The first two characters are the option code; the header starts with spaces and opens
-        ' nothing. Picking the same entry again raises no change event.
+        ' nothing. The list goes back to the header, so the same entry can be picked again.
         wStr = CBoxDir.SelectedItem.substring(0, 2)
         Select Case wStr
             Case "01" : MenuCC0106()
             Case "02" : MenuCC0406()
         End Select
+        If CBoxDir.SelectedIndex <> 0 Then CBoxDir.SelectedIndex = 0
     End Sub
 
     Private Sub CBoxVta_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBoxVta.SelectedIndexChanged
@@ -77,6 +78,7 @@ Public Class MBtnConsultaClt
             Case "02" : MenuIn3407b()
 
         End Select
+        If CBoxVta.SelectedIndex <> 0 Then CBoxVta.SelectedIndex = 0
     End Sub
 
     Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click

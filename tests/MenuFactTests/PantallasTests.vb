@@ -89,6 +89,20 @@ Public Class PantallasTests
     End Sub
 
     <Fact>
+    Public Sub Consulta_Clientes_Abre_Otra_Vez_La_Misma_Entrada_De_Sus_Listas()
+        Dim m As New MBtnConsultaClt
+        Dim Vistas As New List(Of String)
+        For Each c In {m.CBoxDir, m.CBoxVta}
+            For i = 1 To 2
+                Facturacion.Hacer(m, Sub() c.SelectedIndex = 1)
+                Vistas.AddRange(Facturacion.Abiertas) : Assert.Empty(Facturacion.Errores)
+            Next
+        Next
+        m.Close()
+        Assert.Equal({"CC0106b", "CC0106b", "In3407a", "In3407a"}, Vistas.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub Consulta_Productos_Abre_Sus_Analisis_Desde_El_Menu()
         Dim m As New MBtnConsultaPrd
         Dim Informe As New List(Of String)

@@ -326,6 +326,7 @@ Public Class Oc1101a
     Private Sub BtnInsertar_Click(sender As Object, e As EventArgs) Handles BtnInsertar.Click
         ' ValidaResto copies the values into wOc11 as it goes, and the record is saved only when
         ' every check passed.
+        HayError = False
         ValidaResto()
         If HayError Then
             Exit Sub
@@ -335,6 +336,7 @@ Public Class Oc1101a
     End Sub
 
     Private Sub BtnModificar_Click(sender As Object, e As EventArgs) Handles BtnModificar.Click
+        HayError = False
         ValidaResto()
         If HayError Then
             Exit Sub

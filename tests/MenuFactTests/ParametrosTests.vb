@@ -44,6 +44,30 @@ Public Class ParametrosTests
     End Sub
 
     <Fact>
+    Public Sub Parametro_De_Minimos_Y_Maximos_Se_Graba_Tras_Corregir_Un_Dato()
+        BaseDatos.Sql("INSERT INTO INV11LIN (I11LIN, I11NAM, I11CMT) VALUES (97, 'LINEA PRUEBA', 0)")
+        SaguFact.FacDTMem.ww11a = Nothing
+        Dialogos.AlAbrir(Of Oc1101)(Sub(f)
+                                        f.TxtO11Tip.Text = "1" : f.TxtO11Lin.Text = "97" : f.TxtO11Sub.Text = "0" : f.ComboRangoCosto.SelectedIndex = 0
+                                        f.BtnAgregar.PerformClick()
+                                        Facturacion.Cerrar(f)
+                                    End Sub)
+        Dialogos.AlAbrir(Of Oc1101a)(Sub(f)
+                                         f.TxtO11TpoRep.Text = "0" : f.TxtO11FSegr.Text = "15" : f.TxtO11Ciclo.Text = "1" : f.TxtO11CostoD.Text = "0"
+                                         f.TxtO11CostoH.Text = "100" : f.TxtO11Fact.Text = "2" : f.TxtO11FacMes.Text = "6"
+                                         f.BtnInsertar.PerformClick()
+                                         f.TxtO11TpoRep.Text = "30"
+                                         f.BtnInsertar.PerformClick()
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnParametros
+        Facturacion.Clic(m.BtnOc1101)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal(1, Dialogos.Mensajes.Count)
+        Assert.Equal("1 30 15 1 100 2 6", String.Join(" ", BaseDatos.Leer("SELECT O11TIP, O11TPOREP, O11FSEGR, O11CICLO, O11COSTOH, O11FACT, O11FACMES FROM ORC11 WHERE O11LIN = 97").Rows(0).ItemArray.Select(Function(x) CDec(x).ToString("0.##"))))
+    End Sub
+
+    <Fact>
     Public Sub Incremento_Porcentual_Multiplica_El_Precio_En_Dolares_De_La_Linea()
         BaseDatos.Sql("INSERT INTO INV11LIN (I11LIN, I11NAM, I11CMT) VALUES (97, 'LINEA PRUEBA', 0);" &
                       "INSERT INTO INV52LPR (I52CIA, I52NRO, I52TIP, I52COD, I52PRV, I52LIN, I52USD, I52PVP) VALUES (1, 1, 1, @p0, 1, 97, 2, 9)", Cod)

@@ -85,6 +85,7 @@ Public Class Oc2101
         Oc2101a.MantOrc21a(wOc11)
 
         ' Reloads the grid so changes made by the calculation show.
+        ValidaTip()
         Cargar_Parametros_EnCl()
         Me.Cursor = Cursors.Default
     End Sub
@@ -123,7 +124,7 @@ Public Class Oc2101
             Exit Sub
         End If
         Dim curcol As Integer = e.ColumnIndex
-        If curcol >= 0 Then
+        If curcol >= 0 AndAlso e.RowIndex >= 0 Then
         Else    'Click Fuera de una Columna
             Exit Sub
         End If
@@ -184,6 +185,7 @@ Public Class Oc2101
             TxtO11Tip.Text = CBTipoPrd.SelectedItem("I10Tip")
             Valida_Y_Carga()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' "00" reads back as type 0 in ValidaTip.
             TxtO11Tip.Text = "00"
         End Try

@@ -231,4 +231,27 @@ Public Class LanmedexConex
         Return Ejecutar(wSql)
     End Function
 
+    ''' <summary>
+    ''' The separator swap of the programs' write methods, outside quoted text only: "," becomes "."
+    ''' (a decimal comma) and ";" becomes the "," separator. Text inside quotes is kept as typed.
+    ''' </summary>
+    Public Shared Function Separadores(ByVal pValores As String) As String
+        Dim sb As New System.Text.StringBuilder(pValores.Length)
+        Dim enTexto As Boolean = False
+        For Each c As Char In pValores
+            Dim ch As Char = c
+            If ch = "'"c Then
+                enTexto = Not enTexto
+            ElseIf Not enTexto Then
+                If ch = ","c Then
+                    ch = "."c
+                ElseIf ch = ";"c Then
+                    ch = ","c
+                End If
+            End If
+            sb.Append(ch)
+        Next
+        Return sb.ToString
+    End Function
+
 End Class

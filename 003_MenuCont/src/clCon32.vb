@@ -202,7 +202,7 @@ Public Class clCon32
         ' Values are joined with ";" so that commas from decimal-comma number formatting can first
         ' become periods (1234,5 becomes 1234.5); only then do the ";" separators turn into SQL
         ' commas. Text inside quotes is kept as it is.
-        Me.strValores = ConvSeparadores(Me.strValores)
+        Me.strValores = Separadores(Me.strValores)
         Me.IOerror = Conex.WritDatos(Me.strTabla, Me.strCampos, Me.strValores)
     End Sub
 
@@ -297,27 +297,9 @@ Public Class clCon32
         Me.strTabla = Me.tCon32b
         ' Same conversion as GrabaReg, so callers must separate SET assignments with ";", never
         ' with ",".
-        Me.strValores = ConvSeparadores(Me.strValores)
+        Me.strValores = Separadores(Me.strValores)
         wErrorIO = Conex.UpdaDatos(Me.strTabla, Me.strValores, Me.strFiltro)
         Return Not wErrorIO
-    End Function
-
-    Private Function ConvSeparadores(ByVal pTxt As String) As String
-        Dim sb As New System.Text.StringBuilder(pTxt.Length)
-        Dim enTexto As Boolean = False
-        For Each ch As Char In pTxt
-            If ch = "'"c Then
-                enTexto = Not enTexto
-                sb.Append(ch)
-            ElseIf Not enTexto AndAlso ch = ","c Then
-                sb.Append("."c)
-            ElseIf Not enTexto AndAlso ch = ";"c Then
-                sb.Append(","c)
-            Else
-                sb.Append(ch)
-            End If
-        Next
-        Return sb.ToString
     End Function
 
     Public Sub Agrupar_Banco_Por_Concepto(ByRef pMemo As String, ByRef pDoH As String)

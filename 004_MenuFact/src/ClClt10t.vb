@@ -66,10 +66,9 @@ Public Class ClClt10t
         strCampos = "(C10Tip, C10Nam)"
         strValores = "(" & C10Tip & "; '" & SqlTxt(C10Nam) & "') "
 
-        ' Values are joined with ";" so that commas can be turned into periods first. Any comma in
-        ' C10Nam is stored as a period, and any ";" in it becomes a comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Values are joined with ";" so that commas can be turned into periods first. Quoted text
+        ' (C10Nam) is kept as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
     End Sub
@@ -88,8 +87,7 @@ Public Class ClClt10t
     ''' </summary>
     Public Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
 
     End Sub

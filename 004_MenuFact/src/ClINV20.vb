@@ -239,8 +239,7 @@ Public Class clInv20
         ' Values are joined with ";" so that every comma left in the string can be read as a
         ' locale decimal comma and turned into a period before the separators become commas. For
         ' example, I20Ps2 = 1,5 gives "1.5".
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = False
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
@@ -278,8 +277,7 @@ Public Class clInv20
     End Sub
     Public Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguFact.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -71,9 +71,9 @@ Public Class clInv04p
                      Txt(I04LprU) & "'; " & I04LprN & "; '" & Txt(I04CrD) & "'; '" & Txt(I04FinDCxC) & "'; '" & Txt(I04FQTC) & "'; " & I04CpbC & "; " & _
                      I04Sc1 & "; " & I04Sc2 & "; " & I04Sc3 & ")"
         ' Values are joined with ";" so that decimal commas from the regional format can become
-        ' dots first. Only then do the ";" become the comma separators. This runs on the whole
-        ' string, so a comma in a text value is stored as a dot and a semicolon as a comma.
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")
+        ' dots first. Only then do the ";" become the comma separators. This skips quoted
+        ' text, so a text value is stored as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub ModificaReg()
@@ -95,7 +95,7 @@ Public Class clInv04p
         IOerror = False
         ' Callers must have set strTabla, strFiltro and a ";"-separated strValores before calling
         ' this.
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 
@@ -271,7 +271,7 @@ Public Class clInv05
         strValores = "(" & I05TRN & "; '" & Txt(I05NOM) & "'; '" & Txt(I05LOK) & "'; " & I05NIV & "; '" & Txt(I05PRN) & "'; " & I05PQD & "; " & _
                           I05TRX & "; '" & Txt(I05ISG) & "'; " & I05IEX & "; " & I05IXX & "; '" & Txt(I05AGE) & "'; '" & Txt(I05CAP) & "'; '" & Txt(I05CHK) & "'; " & _
                           I05ORI & "; '" & Txt(I05CSG) & "'; " & I05CEX & "; " & I05COR & ")"
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub ModificarReg()
@@ -280,7 +280,7 @@ Public Class clInv05
                     "I05TRX = " & I05TRX & "; I05ISG = '" & Txt(I05ISG) & "'; I05IEX = " & I05IEX & "; I05IXX = " & I05IXX & "; " & _
                     "I05AGE = '" & Txt(I05AGE) & "'; I05CAP = '" & Txt(I05CAP) & "'; I05CHK = '" & Txt(I05CHK) & "'; " & _
                     "I05ORI = " & I05ORI & "; I05CSG = '" & Txt(I05CSG) & "'; I05CEX = " & I05CEX & "; I05COR = " & I05COR
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     Private Function Txt(ByVal p As String) As String

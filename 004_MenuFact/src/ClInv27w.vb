@@ -368,16 +368,14 @@ Public Class ClInv27w
         StrValores = StrValores & I27CiaNam & "'; '" & I27AgeNam & "'; '" & I27TipNam & "'; '"
         StrValores = StrValores & I27ComNam & "'; '" & I27LinNam & "')"
 
-        StrValores = Replace(StrValores, ",", ".")
-        StrValores = Replace(StrValores, ";", ",")
+        StrValores = Separadores(StrValores)
 
         HayError = Conex.WritDatos(StrTabla, StrCampos, StrValores)
 
     End Sub
 
     Private Sub BtnModificar()
-        StrValores = Replace(StrValores, ",", ".")
-        StrValores = Replace(StrValores, ";", ",")
+        StrValores = Separadores(StrValores)
         HayError = Conex.UpdaDatos(StrTabla, StrValores, StrFiltro)
     End Sub
 

@@ -243,8 +243,7 @@ Public Class ClInv45a
         ' The fields are built with ";" separators so decimal commas can first become points. Then
         ' ";" becomes the column comma. Commas in the order reference and user name are held
         ' aside during the first swap and put back afterwards.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         strValores = Replace(strValores, ChrW(1), ",")
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
@@ -303,8 +302,7 @@ Public Class ClInv45a
         IOerror = False
         ' Callers build strValores with ";" between assignments for the same comma/point swap as
         ' in GrabaReg.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         strValores = Replace(strValores, ChrW(1), ",")
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub

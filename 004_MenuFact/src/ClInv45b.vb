@@ -582,8 +582,7 @@ Public Class ClInv45b
         ' into periods first, and only then does ";" become the SQL list comma. For example, "(5;
         ' 12,50)" ends up as "(5, 12.50)". Swapping these two lines would turn every separator
         ' into a period.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         Dim wPos As Integer = strValores.LastIndexOf(Chr(1))
         strValores = strValores.Remove(wPos, 1).Insert(wPos, Replace(I45bCla, "'", "''"))
         wPos = strValores.IndexOf(Chr(1))

@@ -84,8 +84,7 @@ Public Class ClInv51
         strValores = "(" + I51Cia.ToString + "; " + I51Nro.ToString + "; '" + ChrW(1) + "'; " + I51Seq.ToString + "; '" + I51Mod + "'; " + I51TdM.ToString + "; '" + Replace(I51USA, "'", "''") + "')"
         ' Commas become dots before ";" becomes ",", so decimal commas and the separators cannot
         ' be confused.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         strValores = Replace(strValores, ChrW(1), Replace(I51Nam, "'", "''"))
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
@@ -105,8 +104,7 @@ Public Class ClInv51
     ''' </summary>
     Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         strValores = Replace(strValores, ChrW(1), Replace(I51Nam, "'", "''"))
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub

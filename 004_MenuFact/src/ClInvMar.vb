@@ -106,8 +106,7 @@ Public Class ClInv52t1
         strTabla = tInv521
         strCampos = "(I521Cia, I521Nro, I521TasaC, I521TasaH, I521Dat, I521Hor, I521Usr) "
         strValores = "(" & I521Cia & "; " & I521Nro & "; " & I521TasaC & "; " & I521TasaH & "; '" & I521Dat & "'; '" & I521Hor & "'; '" & I521Usr & "') "
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
@@ -133,8 +132,7 @@ Public Class ClInv52t1
     End Sub
     Sub Modifica_Libre()
         IOerror = False
-        StrLibre = Replace(StrLibre, ",", ".")
-        StrLibre = Replace(StrLibre, ";", ",")
+        StrLibre = Separadores(StrLibre)
         IOerror = Conex.UpdaDatos(StrLibre, "", "")
     End Sub
     Public Sub Modifica_Reg()
@@ -147,8 +145,7 @@ Public Class ClInv52t1
     End Sub
     Public Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     Public Sub EliminaReg()
@@ -344,8 +341,7 @@ Public Class ClInv52t2
         strValores = "(" & I522Cia & "; " & I522Nro & "; " & I522Tip & "; " & I522Lin & "; " & I522Tasa & "; '" &
             I522Dia & "'; '" & I522Dat & "'; '" & I522Hor & "'; '" & I522Usr & "') "
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
@@ -365,8 +361,7 @@ Public Class ClInv52t2
 
     Public Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub

@@ -160,8 +160,7 @@ Public Class ClOrc11
                            O11Moneda & "'; " & O11CostoD & "; " & O11CostoH & "; " &
                            O11Fact & "; " & O11FacMes & "; '" & O11User & "'; '" & O11Mod & "')"
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub ModificarReg()
@@ -182,8 +181,7 @@ Public Class ClOrc11
                      "O11Mod = '" & O11Mod & "' "
 
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     Public Sub EliminaReg()

@@ -238,8 +238,7 @@ Public Class IN2901a
         ' separators become commas after. Example: "I29Cos = 12,5; I29Cus = 0,8" becomes "I29Cos =
         ' 12.5, I29Cus = 0.8". Swapping the two replaces would turn the separators into dots.
         ww29.strValores = "I29Cos = " + NewCosb.ToString + "; I29Cus = " + NewCosD.ToString + "; I29Que = 8; I29FULM = '" + wHoy + "'; I29FVCM = '" + wHoy + "' "
-        ww29.strValores = Replace(ww29.strValores, ",", ".")
-        ww29.strValores = Replace(ww29.strValores, ";", ",")
+        ww29.strValores = Separadores(ww29.strValores)
         ww29.strTabla = "Update " + ww29.tInv29c + "SET " + ww29.strValores
         ww29.strTabla += "Where I29Cia = " + ww29.I29Cia.ToString
         ww29.strTabla += " And I29Tip = " + ww29.I29Tip.ToString

@@ -199,9 +199,8 @@ Public Class In4601a
         Dim strValores As String = "(" & wCia & "; " & wAgeEnv & "; " & wDoc & "; " & wCia & "; " & wAgeSol & "; " & wDiv & "; '" & wHoy & "'; 0; " & wClt & "; ' '; " &
             "'" & Txt(TxtTx3a.Text) & "'; '" & Txt(TxtTx3b.Text) & "'; ' '; 0; ' '; ' '; ' '; ' '; '" & Txt(wCla) & "'; " &
             "0; 0; ' '; 0; 0; 'A'; " & Dt46.Rows.Count & "; 'C'; ' '; '" & Txt(wCla) & "')"
-        ' Same swap as the data classes: commas in the texts become periods, then ';' separates.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Same swap as the data classes: commas outside the quoted texts become periods, then ';' separates.
+        strValores = Separadores(strValores)
         If Conex.WritDatos(tInv45p, strCampos, strValores) Then
             Me.Cursor = Cursors.Default
             TxtError = "No se pudo Grabar la Solicitud"

@@ -196,8 +196,7 @@ Public Class clClt01
         strValores = strValores + "'" + C01Tdc + "'; '"
         strValores = strValores + C01User + "'; " + "'" + C01FehM + "')"
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
@@ -241,8 +240,7 @@ Public Class clClt01
 
         IOerror = False
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
 

@@ -183,10 +183,9 @@ Public Class clClt04
         strCampos = "(C04CIA, C04COD, C04AGE, C04CCT, C04PERS, C04DI1, C04DI2, C04EDO, C04POB, C04ZOP, C04TLF, C04LDC, C04LDCD, C04FEL, C04SIT, C04INC, C04RET, C04APR, C04CND, C04ZCB, C04ZCS, C04DAD, C04LPR, C04LPRD, C04TIP, C04CLA, C04USER, C04FMOD)"
         strValores = "(" & C04Cia & "; " & C04Cod & "; " & C04Age & "; " & C04Cct & "; '" & SqlTxt(C04Pers) & "'; '" & SqlTxt(C04Di1) & "'; '" & SqlTxt(C04Di2) & "'; " & C04Edo & "; " & C04Pob & "; '" & SqlTxt(C04Zop) & "'; '" & SqlTxt(C04Tlf) & "'; " & C04Ldc & "; " & C04LdcD & "; '" & SqlTxt(C04Fel) & "'; '" & SqlTxt(C04Sit) & "'; '" & SqlTxt(C04Inc) & "'; '" & SqlTxt(C04Ret) & "'; " & C04Apr & "; " & C04Cnd & "; " & C04ZCb & "; " & C04Zcs & "; " & C04Dad & "; " & C04Lpr & "; " & C04LprD & "; " & C04Tip & "; " & C04Cla & "; '" & SqlTxt(C04User) & "'; '" & SqlTxt(C04FMod) & "')"
 
-        ' The ";"-joined values have their commas turned into periods, so commas in the text
-        ' fields are stored as periods.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' The ";"-joined values have their commas turned into periods outside quoted text, so the
+        ' text fields are stored as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -197,8 +196,7 @@ Public Class clClt04
     Public Sub Modificar()
         IOerror = False
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
 

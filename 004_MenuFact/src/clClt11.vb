@@ -590,8 +590,7 @@ Public Class clClt11
         strValores = strValores & "'" & Replace(C11FMod, "'", "''") & "'; "
         strValores = strValores & "'" & Replace(C11Hora, "'", "''") & "')"
         '
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         '
         ' *******************************************************************************************************************************************
         ' Graba el registro

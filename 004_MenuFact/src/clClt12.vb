@@ -280,10 +280,7 @@ Public Class ClClt12
                 C12Mon & "; " & C12Mon1 & "; " & C12Mon2 & "; " & C12MonD & "; " & C12Tasa & "; " & C12Cpb & "; " &
                 C12Cpb1 & "; " & C12Cpb2 & "; '" & Replace(C12ClaN, "'", "''") & "'; '" & Replace(C12FMod, "'", "''") & "'; '" & Replace(C12Hora, "'", "''") & "')"
         '---------------------------------------------
-        strValores = Replace(strValores, ",", ".")
-        ' This must run after the comma-to-dot step. In the other order, the separators would
-        ' become dots too.
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         '---------------------------------------------
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
         ' Clt11 is refreshed and the Clt15 entry flagged only when the insert succeeded.

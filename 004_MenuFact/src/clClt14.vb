@@ -291,8 +291,7 @@ Public Class clClt14
         ' Values are joined with ';' so that a decimal comma from the regional settings can first
         ' become a point, then ';' becomes the SQL separator. Swapping these two steps would turn
         ' the separators into points too. Example: C14Bru 1234,50 is written as 1234.50.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)
         ' RegGrabadoOk is only set here and never cleared, so reset it before reusing the object.
         If Not IOerror Then RegGrabadoOk = True

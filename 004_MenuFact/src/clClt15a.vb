@@ -362,10 +362,9 @@ Public Class clClt15a
             "; " & C15MonD & "; " & C15Tasa & "; " & C15Flg & ")"
 
         ' Values are joined with ";" first. Every "," (such as a decimal comma) then becomes ".",
-        ' and every ";" becomes the column separator. Any comma in C15Caja, C15Femi or C15Feh2
-        ' also turns into a dot.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' and every ";" becomes the column separator. Quoted text (C15Caja, C15Femi, C15Feh2)
+        ' is kept as typed.
+        strValores = Separadores(strValores)
 
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
@@ -404,8 +403,7 @@ Public Class clClt15a
     Public Sub ModificarInterno()
 
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
 

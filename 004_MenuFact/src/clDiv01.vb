@@ -108,7 +108,7 @@ Public Class ClDiv01
         ' joined with ";" and turned into "," on the next line.
         strValores = "(" + CStr(D01Nro) + "; '" + Replace(D01Nam, "'", "''") _
                     + "'; '" + Replace(D01St1, "'", "''") + "'; '" + Replace(D01St2, "'", "''") + "')"
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         '---------------------------------------------------------
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)
         '---------------------------------------------------------
@@ -126,7 +126,7 @@ Public Class ClDiv01
     ''' </summary>
     Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         '-------------------------------------------------------
         IOerror = SaguFact.Conex.UpdaDatos(strTabla, strValores, strFiltro)
         '-------------------------------------------------------

@@ -144,8 +144,7 @@ Public Class clInv00
                    + CStr(I00Clt) + "; " + CStr(I00Prd) + ")"
         ' The order matters here. Commas (decimal marks) become dots first, then the ";"
         ' separators become commas. Swapping these two steps would turn the separators into dots.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         '--------------------------------------------------------------
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)

@@ -120,11 +120,11 @@ Public Class clInv01
             & I01Aac & "; " & I01mmc & "; '" & SqlTexto(I01Crd) & "'; '" & SqlTexto(I01Ex1) & "'; '" & SqlTexto(I01Ex2) & "'; '" _
             & SqlTexto(I01Ex3) & "'; '" & SqlTexto(I01Ex7) & "'; '" & SqlTexto(I01Ex9) & "'; '" _
             & SqlTexto(I01Age) & "'; '" & SqlTexto(I01Div) & "')"
-        ' Values are joined with ";" so that commas typed inside the text can first be turned into
+        ' Values are joined with ";" so that commas outside quoted text can first be turned into
         ' periods. Only then do the ";" become the real separators. Swapping the two replaces
-        ' would turn the separators into periods too. For example, a name "Norte, 2" is stored as
-        ' "Norte. 2".
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")
+        ' would turn the separators into periods too. A name "Norte, 2" is stored as
+        ' typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -150,7 +150,7 @@ Public Class clInv01
     ''' </summary>
     Public Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -159,9 +159,9 @@ Public Class clInv02
         strValores = "(" & I02Cia & "; " & I02Age & "; '" & SqlTexto(I02Nam) & "'; '" & SqlTexto(I02Di1) & "'; '" & SqlTexto(I02Di2) & "'; " & I02Edo _
             & "; " & I02Pob & "; " & I02Reg & "; '" & SqlTexto(I02Zpt) & "'; '" & SqlTexto(I02Tlf) & "'; '" & SqlTexto(I02Sit) & "'; '" & SqlTexto(I02Fehinc) _
             & "'; '" & SqlTexto(I02Fehegr) & "'; " & I02Cod & "; " & I02Uso & "; " & I02Pc1 & "; " & I02Tip & ")"
-        ' Same separator swap as the control record, so commas inside the text are stored as
-        ' periods.
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")
+        ' Same separator swap as the control record; text inside quotes is stored as
+        ' typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -180,7 +180,7 @@ Public Class clInv02
 
     Public Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -93,11 +93,10 @@ Public Class clInv07
         strTabla = tInv07u
         strCampos = "(I07Cia, I07Age, I07Ubi, I07Nam)"
         strValores = "(" & I07Cia & "; " & I07Age & "; '" & Replace(I07Ubi, "'", "''") & "'; '" & Replace(I07Nam, "'", "''") & "')"
-        ' Values are joined with ";" so that every comma can first become a period, and only then
+        ' Values are joined with ";" so that every comma outside quotes can first become a period, and only then
         ' does ";" become the real separator. Swapping the two Replace calls would turn the
-        ' separators into periods. A name typed as "A;B,C" is stored as "A,B.C".
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' separators into periods. A name typed as "A;B,C" is stored as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
     End Sub
@@ -114,8 +113,7 @@ Public Class clInv07
         strFiltro = "I07CIA=" & I07Cia & " and I07AGE=" & I07Age & " and I07UBI='" & Replace(I07Ubi, "'", "''") & "'"
         strValores = "I07Nam= '" & Replace(I07Nam, "'", "''") & "'"
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
 
     End Sub

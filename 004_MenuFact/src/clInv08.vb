@@ -94,10 +94,9 @@ Public Class clInv08
         strTabla = tInv08m
         strCampos = "(I08Tdm, I08Maq, I08Nam, I08Tip, I08Cod) "
         ' Fields are separated by ";" here. The Replace steps below turn commas into periods and
-        ' then ";" into ",", so a comma typed in I08NAM is stored as a period.
+        ' then ";" into ",", outside quoted text, so I08NAM is stored as typed.
         strValores = "(" & I08TDM & "; " & I08MAQ & "; '" & Replace(I08NAM, "'", "''") & "'; " & I08TIP & "; " & I08COD & ")"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
     End Sub
@@ -111,7 +110,7 @@ Public Class clInv08
 
         strTabla = tInv08m
         strFiltro = "I08TDM=" & I08TDM & " and I08MAQ=" & I08MAQ
-        ' Assignments are separated by ";" because Modificar turns each comma into a period and
+        ' Assignments are separated by ";" because Modificar turns each comma outside quoted text into a period and
         ' only then makes ";" the real separator.
         strValores = "I08Nam= '" & Replace(I08NAM, "'", "''") & "'; I08Tip = " & I08TIP & "; I08Cod = " & I08COD
         Modificar()
@@ -127,8 +126,7 @@ Public Class clInv08
         ' Uses strTabla, strFiltro and strValores exactly as last set, so it must run after
         ' ModificaReg has filled all three.
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -96,8 +96,7 @@ Public Class clInv10
         strTabla = tInv10Tip
         strCampos = "(I10Tip, I10Nam, I10Iva, I10Dc1, I10Dc2, I10Dc3, I10Seq, I10FxU)"
         strValores = "(" & I10Tip & "; '" & Replace(I10Nam, "'", "''") & "'; " & I10Iva & "; " & I10Dc1 & "; " & I10Dc2 & "; " & I10Dc3 & "; '" & Replace(I10SEQ, "'", "''") & "'; '" & Replace(I10FxU, "'", "''") & "')"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
     End Sub
@@ -111,7 +110,7 @@ Public Class clInv10
 
         strTabla = tInv10Tip
         strFiltro = "I10Tip=" & I10Tip
-        ' Assignments use ";" as separator. Modificar turns commas inside values into periods
+        ' Assignments use ";" as separator. Modificar turns commas outside quoted text into periods
         ' before making ";" the real separator.
         strValores = "I10Nam= '" & Replace(I10Nam, "'", "''") & "'; I10Iva = " & I10Iva & "; I10Dc1 = " & I10Dc1 & "; I10Dc2 = " & I10Dc2 & "; I10Dc3 = " & I10Dc3 & "; I10Seq = '" & Replace(I10SEQ, "'", "''") & "'; I10fxU = '" & Replace(I10FxU, "'", "''") & "'"
 
@@ -127,8 +126,7 @@ Public Class clInv10
     Public Sub Modificar()
         ' Relies on strTabla, strFiltro and strValores as left by ModificaReg.
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

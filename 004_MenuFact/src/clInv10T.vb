@@ -143,8 +143,7 @@ Public Class clInv10t
         strTabla = "INV10TYC"
         strCampos = "(I10CTip, I10COMM, I10CNam) "
         strValores = "(" & I10CTip & "; " & I10COMM & "; '" & Replace(I10CNam, "'", "''") & "')"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -170,8 +169,7 @@ Public Class clInv10t
     Public Sub Modificar()
 
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
 
     End Sub

@@ -114,11 +114,10 @@ Public Class clInv11
         strTabla = tI11Lin
         strCampos = "(I11Lin, I11Nam, I11Cmt)"
         ' Fields are separated with ';' first. Commas then become periods, and only after that ';'
-        ' becomes the comma separator, so a comma in the name is stored as a period. Swapping the
+        ' becomes the comma separator, outside quoted text, so the name is stored as typed. Swapping the
         ' two Replace calls would turn the separators into periods.
         strValores = "(" & I11Lin & "; '" & Replace(I11Nam, "'", "''") & "'; " & I11Cmt & ")"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Sub ModificaReg()
@@ -129,8 +128,7 @@ Public Class clInv11
     End Sub
     Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     ''' <summary>

@@ -57,11 +57,10 @@ Public Class clInv12
     Sub GrabaReg()
         strTabla = tI12Sli
         strCampos = "(I12Lin, I12Sub, I12Nam)"
-        ' ';' separates fields until the Replace calls below. A comma in the name is stored as a
-        ' period.
+        ' ';' separates fields until the Replace calls below. The quoted name is stored as
+        ' typed.
         strValores = "(" & I12Lin & "; " & I12Sub & ";'" & Replace(I12Nam, "'", "''") & "')"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -74,8 +73,7 @@ Public Class clInv12
     End Sub
     Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -393,9 +393,8 @@ Public Class clInv21
                      I21Cop & "; " & I21Copd & "; '" & SqlTxt(I21Copf) & "')"
         ' Decimals concatenated under a comma-decimal culture come out with commas, so fields are
         ' joined with ";" and every comma becomes a dot before ";" becomes ",". For example, 12,50
-        ' becomes 12.50. A comma inside a text value also becomes a dot.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' becomes 12.50. Quoted text values are kept as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 

@@ -198,8 +198,7 @@ Public Class clInv22
         strValores = "(" & I22Cia & "; " & I22Tip & "; " & I22Cod & "; " & I22Prv & "; " & I22Age & "; '" & Literal(I22Fab) & "'; " & I22Ex1 & "; " & I22Ex2 & "; " & I22Ex3 & "; " & I22Ex7 & "; " & I22Ex9 & "; '" & Literal(I22Dat1) & "'; " & I22OrdC & "; " & I22OrdV & "; " & I22Min & "; " & I22Max & "; '" & Literal(I22Dat2) & "'; '" & Literal(I22Ubi) & "'; '" & Literal(I22Ubi2) & "'; '" & Literal(I22Ubi3) & "')"
         ' Same two-step swap as in Modificar, so "5,75" written by the culture becomes 5.75
         ' before ";" turns into the column separator.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
@@ -416,10 +415,9 @@ Public Class clInv22
 
         ' Assignments are built with ";" between them so that decimal commas written by the
         ' current culture can first become dots. Only after that does ";" become the SQL
-        ' comma. Callers must therefore separate assignments with ";". A comma typed inside a
-        ' text value also ends up as a dot.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' comma. Callers must therefore separate assignments with ";". Text inside quotes is
+        ' kept as typed.
+        strValores = Separadores(strValores)
 
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub

@@ -454,8 +454,7 @@ Public Class clInv22Exi
         ' Culture-formatted decimals may carry a comma, so commas become dots first and the ";"
         ' separators become commas afterwards. For example "2; 1,5; 0,12" is sent as "2, 1.5,
         ' 0.12".
-        StrValores = Replace(StrValores, ",", ".")
-        StrValores = Replace(StrValores, ";", ",")
+        StrValores = Separadores(StrValores)
         HayError = SaguFact.Conex.WritDatos(StrTabla, StrCampos, StrValores)
         If HayError = True Then
             TxtError = " El Documento: Cia:" & SavCia.ToString
@@ -483,8 +482,7 @@ Public Class clInv22Exi
         ' part are written with a dot decimal, and ";" becomes the SET separator only after the
         ' comma swap.
         StrFiltro = Replace(StrFiltro, ",", ".")
-        StrValores = Replace(StrValores, ",", ".")
-        StrValores = Replace(StrValores, ";", ",")
+        StrValores = Separadores(StrValores)
         HayError = SaguFact.Conex.UpdaDatos(StrTabla, StrValores, StrFiltro)
         If HayError = True Then
             TxtError = " In2201a - Error al hacer Update al Inv29Cap para Actualizar la Existencia en Unidades. " &

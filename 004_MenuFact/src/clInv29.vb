@@ -500,8 +500,7 @@ Public Class clInv29
                                 I29FInc & "'; " & I29Ex1 & "; " & I29Cos & "; " & I29Imp & "; " & I29Cus & "; " &
                                 I29ImpD & "; '" & I29FVcm & "'; " & I29Ex2 & "; '" & I29FUlm & "')"
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
@@ -523,8 +522,7 @@ Public Class clInv29
 
         strValores = "I29Ex2 = (I29Ex2 + " & wCan & "); I29FUlm = '" & FacDTMem.ww00a.I00Hoy & "'"
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         Modifica()
 
@@ -679,8 +677,7 @@ Public Class clInv29
         strValores = ""
         strFiltro = ""
 
-        strTabla = Replace(strTabla, ",", ".")
-        strTabla = Replace(strTabla, ";", ",")
+        strTabla = Separadores(strTabla)
 
         Modifica()
 

@@ -212,8 +212,7 @@ Public Class clInv31
                        I31ImpD & "; " & I31St2 & "; '" & TextoSql(I31Cla) & "'; " &
                        I31Clc & "; '" & TextoSql(I31Cfe) & "'; '" & TextoSql(I31Ccl) & "')"
         '
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)
         If Not IOerror Then HayError = False
     End Sub

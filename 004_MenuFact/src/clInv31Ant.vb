@@ -491,8 +491,7 @@ Public Class clInv31Ant
 
         ' Decimals formatted with a comma separator become dots (12,5 becomes 12.5). The fields
         ' were joined with ";" so they survive this step, and only then become commas.
-        StrValores = Replace(StrValores, ",", ".")
-        StrValores = Replace(StrValores, ";", ",")
+        StrValores = Separadores(StrValores)
 
         HayError = SaguFact.Conex.WritDatos(StrTabla, StrCampos, StrValores)
 
@@ -621,8 +620,7 @@ Public Class clInv31Ant
         ' sets to 0.
         StrValores += "0; " & I31St2 & ")"
 
-        StrValores = Replace(StrValores, ",", ".")
-        StrValores = Replace(StrValores, ";", ",")
+        StrValores = Separadores(StrValores)
 
         HayError = SaguFact.Conex.WritDatos(StrTabla, StrCampos, StrValores)
 

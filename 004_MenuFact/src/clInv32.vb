@@ -378,10 +378,8 @@ Public Class clInv32
                             I32Clc & "; " & I32St2 & ")"
         ' Commas are swapped to dots before semicolons become commas, so a culture decimal such as
         ' 12,5 is written as 12.5. In the reverse order every field separator would end up a dot.
-        ' The swap also reaches the quoted texts: a comma in I32Fab, I32Ser or I32Vcm is stored as
-        ' a dot, and a semicolon as a comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' The swap skips the quoted texts: I32Fab, I32Ser and I32Vcm are stored as typed.
+        strValores = Separadores(strValores)
 
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)
 

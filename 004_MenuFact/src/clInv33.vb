@@ -312,8 +312,7 @@ Public Class clInv33
         ' Decimals are written with the current culture, so a comma decimal mark is turned into a
         ' dot first (36,5 becomes 36.5); the values are separated with ";" so that step leaves
         ' them alone, and only then does ";" become the SQL comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 

@@ -430,8 +430,7 @@ Public Class clInv33Ant
         ' the decimal mark. The fields are therefore joined with ";", every comma is turned into
         ' "." and only then is ";" turned into the SQL separator. For example "(12; 3,5; 7)"
         ' becomes "(12, 3.5, 7)". Keep the two Replace calls in this order.
-        StrValores = Replace(StrValores, ",", ".")
-        StrValores = Replace(StrValores, ";", ",")
+        StrValores = Separadores(StrValores)
         HayError = SaguFact.Conex.WritDatos(StrTabla, StrCampos, StrValores)
         If HayError Then
             TxtError = " El Documento: Cia:" & SavCia.ToString
@@ -585,8 +584,7 @@ Public Class clInv33Ant
         StrValores &= I34BruD & "; " & I34Dc1D & "; " & I34Dc2D & "; " & I34ImvD & "; " & I34NetD & "; "
         StrValores &= I34Dc1P & "; " & I34Dc2P & "; " & I34ImvP & "; '" & TextoSql(I34Ori) & "'; "
         StrValores &= I34NroV & "; " & I34GuiN & "; " & I34St2 & "; '" & TextoSql(I34Mot) & "')"
-        StrValores = Replace(StrValores, ",", ".")
-        StrValores = Replace(StrValores, ";", ",")
+        StrValores = Separadores(StrValores)
         HayError = SaguFact.Conex.WritDatos(StrTabla, StrCampos, StrValores)
         If HayError Then
             TxtError = " El Documento: Cia:" & SavCia.ToString

@@ -408,10 +408,9 @@ Public Class clInv34
         ' Values are first joined with ";" so that the decimal commas some cultures give
         ' Decimal.ToString can be turned into dots here, e.g. "12,5" becomes "12.5". Only then
         ' does ";" become the column comma. Swapping these two steps would turn every separator
-        ' into a dot. A comma inside I34Fab, I34Ser or I34Mot is stored as a dot, and a semicolon
-        ' as a comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' into a dot. I34Fab, I34Ser and I34Mot, quoted, are stored as
+        ' typed.
+        strValores = Separadores(strValores)
 
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)
 

@@ -95,11 +95,9 @@ Public Class clInv35c
                      "'; " & I35Clt & "; '" + I35Nam & "'; '" + I35Dcm & "'; '" + I35Di1 & _
                      "'; '" + I35Di2 & "'; '" + I35Tlf & "'; '" + I35Rf1 & "'; " & I35Rf2 & _
                      "; " & I35Rf3 & "; '" + I35Nit & "')"
-        ' Fields are joined with ';' so any comma typed in the text can first become '.', and only
-        ' then does ';' become the real separator. For example, "Perez, Juan" is stored as "Perez.
-        ' Juan". A ';' inside a text field also ends up as a comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Fields are joined with ';' so any comma outside quoted text can first become '.', and only
+        ' then does ';' become the real separator. Text such as "Perez, Juan" is stored as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub ModificarReg()
@@ -137,8 +135,7 @@ Public Class clInv35c
     ''' </summary>
     Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     Private Sub Eliminar_Reg()

@@ -388,10 +388,9 @@ Public Class clInv41
 
         ' Decimals are joined using the current culture, so a comma decimal separator becomes a
         ' dot here (12,50 goes out as 12.50). Fields were separated with ";" so the separators
-        ' survive, and only then become real commas. A comma inside I41Cla or I41Feh also ends up
-        ' as a dot.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' survive, and only then become real commas. Quoted I41Cla and I41Feh are kept
+        ' as typed.
+        strValores = Separadores(strValores)
 
         ' The write result is left in IOerror; HayError is not set here.
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
@@ -428,8 +427,7 @@ Public Class clInv41
 
         ' Same conversion as in Graba_Reg41: callers must separate the assignments in strValores
         ' with ";", never ",".
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
 
     End Sub

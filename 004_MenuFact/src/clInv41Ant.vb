@@ -400,10 +400,9 @@ Public Class clInv41Ant
     Private Sub WriteData()
         ' Every value list is built with semicolons between values, because formatted decimals may
         ' carry a comma as the decimal mark. Commas become periods first and then semicolons
-        ' become commas, so "12,5; 'A'" is sent as "12.5, 'A'". This also turns any comma inside a
-        ' text value into a period.
-        StrValores = Replace(StrValores, ",", ".")
-        StrValores = Replace(StrValores, ";", ",")
+        ' become commas, so "12,5; 'A'" is sent as "12.5, 'A'". Quoted text values are kept as
+        ' typed.
+        StrValores = Separadores(StrValores)
         HayError = Conex.WritDatos(StrTabla, StrCampos, StrValores)
     End Sub
 

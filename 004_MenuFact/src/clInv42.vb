@@ -366,8 +366,8 @@ Public Class clInv42
                   & "I42Cot, I42CotD, I42Imt, I42ImtD, I42St1, I42St2, I42Err)"
 
         ' Values are joined with ";" so that the next two replaces can turn decimal commas into
-        ' dots, for example 12,5 into 12.5, and then turn ";" into the column separator. Any comma
-        ' or semicolon typed inside the quoted text fields is converted the same way.
+        ' dots, for example 12,5 into 12.5, and then turn ";" into the column separator. The quoted
+        ' text fields are kept as typed.
         strValores = "(" & I42IdeR & "; " & I42IdeR1 & "; " & I42Cia & "; " & I42Age & "; " & I42Doc & "; " _
                    & I42Que & "; " & I42Aut & "; '" & Replace(I42Feh, "'", "''") & "'; " & I42Trn & "; " _
                    & I42Ag3 & "; " & I42Clt & "; " & I42Ven & "; " & I42Tip & "; " & I42Cod & "; " _
@@ -375,8 +375,7 @@ Public Class clInv42
                    & I42Fx2 & "; " & I42Lin & "; " & I42Sln & "; " & I42Can & "; " & I42Cos & "; " & I42Cus & "; " _
                    & I42Imp & "; " & I42ImpD & "; " & I42Cot & "; " & I42CotD & "; " & I42Imt & "; " & I42ImtD & "; " _
                    & I42St1 & "; " & I42St2 & "; " & I42Err & ")"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     '------------------------------------------------------------

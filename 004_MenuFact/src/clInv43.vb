@@ -346,7 +346,7 @@ Public Class clInv43
         ' current culture, can first become periods. Only then does ";" become the column
         ' separator. The order matters: with the swaps reversed, every separator would end up as a
         ' period. For example, a rate written as "6,5" becomes "6.5".
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)                                  'writing RECORD... 2
     End Sub
 
@@ -385,9 +385,9 @@ Public Class clInv43
             strTabla = tInv43h
         End If
         IOerror = False
-        ' Callers must separate assignments with ";" and never with ",". Every comma in strValores
+        ' Callers must separate assignments with ";" and never with ",". Every comma outside quoted text
         ' becomes a period before the semicolons are turned into commas.
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")                    'PARA LOS CAMPOS NUMERICOS... 1
+        strValores = Separadores(strValores)                    'PARA LOS CAMPOS NUMERICOS... 1
         IOerror = SaguFact.Conex.UpdaDatos(strTabla, strValores, strFiltro)                                  'writing RECORD... 2
     End Sub
 

@@ -475,10 +475,9 @@ Public Class clInv43Ant
         ' StrValores is built with ";" between values so that decimal commas can be told apart.
         ' Every comma, such as the decimal comma a culture may use when formatting a Decimal,
         ' becomes a dot, and only then does each ";" become the real "," separator. A cost of 12,5
-        ' is sent as 12.5. Text values go through the same replacement, so a comma inside a name
-        ' is stored as a dot and a semicolon as a comma.
-        StrValores = Replace(StrValores, ",", ".")
-        StrValores = Replace(StrValores, ";", ",")
+        ' is sent as 12.5. Quoted text values are skipped, so a name is
+        ' stored as typed.
+        StrValores = Separadores(StrValores)
 
         HayError = SaguFact.Conex.WritDatos(StrTabla, StrCampos, StrValores)
 

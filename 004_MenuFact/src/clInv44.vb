@@ -331,8 +331,7 @@ Public Class clInv44
         strValores = strValores & "; " & I44Err
         strValores = strValores & ")"
         '---------------------
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         '---------------------
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub

@@ -162,8 +162,7 @@ Public Class clInv45h
 
         ' Values are joined with ";" so that commas can first become periods. The two replaces
         ' must stay in this order, or the separators would turn into periods too.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Sub Modificar_Salida()
@@ -201,10 +200,9 @@ Public Class clInv45h
     End Sub
     Sub Modificar()
         IOerror = False
-        ' Callers must separate assignments with ";". Every comma, including one inside text, ends
-        ' up as a period.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Callers must separate assignments with ";". Every comma outside quoted text ends up as
+        ' a period.
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     Sub Elimina_Reg45i(ByVal pCia As Integer, ByVal pDoc As Integer)

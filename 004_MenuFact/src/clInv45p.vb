@@ -342,14 +342,13 @@ Public Class clInv45p
     End Sub
 
 	''' <summary>
-	''' strValores uses ';' between assignments. Commas are turned into periods first, so "Recibido,
-	''' ok" is stored as "Recibido. ok". Swapping the two Replace calls would turn every separator
+	''' strValores uses ';' between assignments. Commas outside quoted text are turned into periods first;
+	''' "Recibido, ok" is stored as typed. Swapping the two Replace calls would turn every separator
 	''' into a period.
 	''' </summary>
 	Public Sub Modificar()
 		IOerror = False
-		strValores = Replace(strValores, ",", ".")
-		strValores = Replace(strValores, ";", ",")
+		strValores = Separadores(strValores)
 		IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
 	End Sub
 

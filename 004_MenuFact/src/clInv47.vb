@@ -201,9 +201,8 @@ Public Class clInv47
 
         ' Numbers are joined with "; " so the decimal comma some cultures produce can become a dot
         ' first, and the ";" can then become the column comma. For example, 12,5 turns into 12.5.
-        ' Commas and semicolons typed inside text fields go through the same swap.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Commas and semicolons typed inside text fields are kept as typed.
+        strValores = Separadores(strValores)
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 

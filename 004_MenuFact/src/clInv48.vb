@@ -209,8 +209,7 @@ Public Class clInv48
         ' Decimals may format with a comma under the current culture. Commas become dots first,
         ' then the ";" separators become commas. Reversing the order would turn the separators
         ' into dots.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 

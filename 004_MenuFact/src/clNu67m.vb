@@ -108,8 +108,7 @@ Public Class clNu67m
         strValores = "(" & U67Mny & "; '" & U67FehC & "'; " & U67Chg & "; '" &
                                       U67Fec & "'; '" & U67Hor & "'; '" & U67Usr & "')"
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub EliminaReg()

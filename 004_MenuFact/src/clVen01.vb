@@ -147,8 +147,7 @@ Public Class clVen01
                                 V01CdV & "; " & V01CdC & ")"
         ' Fields are joined with ";" so commas can first become periods, then ";" becomes the real
         ' separator. Reversing the two steps would turn the separators into periods.
-        strValores = Replace(strValores, ",", ".") 'Punto por Coma Decimal
-        strValores = Replace(strValores, ";", ",") 'Coma por Punto y Coma
+        strValores = Separadores(strValores)
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -172,8 +171,7 @@ Public Class clVen01
 
     Private Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ",", ".") 'Cambia Comas por Puntos
-        strValores = Replace(strValores, ";", ",") 'Cambia Punto y Coma por Coma
+        strValores = Separadores(strValores)
         IOerror = SaguFact.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -148,7 +148,7 @@ Public Class ClientesTests
                                         Facturacion.Cerrar(f)
                                     End Sub)
         Dialogos.AlAbrir(Of CC0101a)(Sub(f)
-                                         f.TxtC01NamL.Text = "Cliente Nuevo" : f.TxtC01Di1.Text = "Calle 1" : f.TxtC01Edo.Text = "1" : f.TxtC01Pob.Text = "1"
+                                         f.TxtC01NamL.Text = "Cliente Nuevo" : f.TxtC01Di1.Text = "Calle 1, Local 2; Piso 3" : f.TxtC01Edo.Text = "1" : f.TxtC01Pob.Text = "1"
                                          f.BtnGrabar.PerformClick()
                                          Facturacion.Cerrar(f)
                                      End Sub)
@@ -157,6 +157,7 @@ Public Class ClientesTests
         m.Close() : m.Dispose() : Facturacion.Liberar()
         Assert.True(Dialogos.Dijo("Cliente Incorporado Correctamente, Codigo: " & (Cod0 + 1)), String.Join(" | ", Dialogos.Mensajes))
         Assert.Equal("CLIENTE NUEVO V 97000099 A", String.Join(" ", BaseDatos.Leer("SELECT C01NAM, C01RF1, C01RF2, C01SIT FROM CLT01 WHERE C01COD = @p0", Cod0 + 1).Rows(0).ItemArray))
+        Assert.Equal("CALLE 1, LOCAL 2; PISO 3", CStr(BaseDatos.Valor("SELECT C01DI1 FROM CLT01 WHERE C01COD = @p0", Cod0 + 1)).Trim)
     End Sub
 
     <Fact>

@@ -151,7 +151,7 @@ Public Class CC0406a
     End Sub
 
     Private Sub DgClt04_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DGClt04.CellClick
-        If DGClt04.RowCount < 1 Then Exit Sub
+        If DGClt04.RowCount < 1 OrElse e.RowIndex < 0 Then Exit Sub
         If Not DGClt04.CurrentRow.Index < 0 Then
             ' The button column is found by its DataPropertyName, not its position, so it still
             ' works after the user reorders columns.

@@ -23,7 +23,7 @@ Public Class DI0206a
     End Sub
 
     Private Sub Dg_Div02_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG_Div02.CellClick
-        If DG_Div02.RowCount = 0 Then Exit Sub
+        If DG_Div02.RowCount = 0 OrElse e.RowIndex < 0 Then Exit Sub
         If DG_Div02.CurrentRow.Index < 0 Then Exit Sub
 
         ' Only the button column returns a row. Clicks on other cells are ignored.

@@ -319,7 +319,7 @@ Public Class IN3207a
     Private Sub DgInv31_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGInv32.CellClick
 
         ' A click on the row header column gives a negative ColumnIndex and is ignored.
-        If DGInv32.Rows.Count < 1 Then Exit Sub
+        If DGInv32.Rows.Count < 1 OrElse e.RowIndex < 0 Then Exit Sub
         If DGInv32.CurrentRow.Index < 0 Then Exit Sub
 
         Dim xCol As Integer = e.ColumnIndex

@@ -249,6 +249,7 @@ Public Class IN3305a
     End Sub
 
     Private Sub Dg34v_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles Dg34v.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim wRowIde As Integer
         Dim wTit As String
 

@@ -335,7 +335,7 @@ Public Class In4206a
         If DGInv42.Rows.Count < 1 Then
             Exit Sub
         End If
-        If DGInv42.CurrentRow.Index < 0 Then Exit Sub
+        If DGInv42.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
         Dim wColNro = e.ColumnIndex
         If wColNro < 0 Then Exit Sub
         Dim wColNom = DGInv42.Columns(wColNro).Name.Trim.ToUpper

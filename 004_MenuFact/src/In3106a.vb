@@ -338,6 +338,7 @@ Public Class In3106a
     End Sub
     ' ====================================================================================================
     Private Sub DgInv31_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGInv31.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         '
         Dim wind As Integer
         Dim wNomCol As String

@@ -490,7 +490,7 @@ Public Class In3406a
         If wCol < 0 Then Exit Sub
         wNomCol = Me.DgInv34.Columns(wCol).Name.Trim.ToUpper
         If Me.DgInv34.RowCount <= 0 Then Exit Sub
-        If Me.DgInv34.CurrentRow.Index < 0 Then Exit Sub
+        If Me.DgInv34.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
         If wNomCol = "BTNDOC" Then
             Ver_Documento(Me.DgInv34.CurrentRow.Cells("I34IdeR").Value, Me.DgInv34.CurrentRow.Cells("I34Trn").Value)
             Exit Sub

@@ -79,8 +79,8 @@ Public Class NU5406a
     Call Valida_Todo()
   End Sub
 
-  Private Sub DG54__CellClick(sender As Object, e As EventArgs) Handles DG54.CellClick
-    If DG54.RowCount < 1 Then Exit Sub
+  Private Sub DG54__CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG54.CellClick
+    If DG54.RowCount < 1 OrElse e.RowIndex < 0 Then Exit Sub
     If DG54.CurrentRow.Index >= 0 Then        'SI EL DG NO ESTA VACIO
       If DG54.Columns(DG54.CurrentCell.ColumnIndex).DataPropertyName = "BtnSel" Then  'SI DA CLIIK EN seleccionar
         RetornoNU5406a = New RetornoNU5406a

@@ -246,6 +246,7 @@ Public Class Oc1101
     End Sub
 
     Private Sub Dg11p_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles Dg11p.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If Dg11p.RowCount > 0 Then
             ' Holds the column index, so clicks on column 0 or on any non-button column do
             ' nothing.

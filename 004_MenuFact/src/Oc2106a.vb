@@ -270,7 +270,7 @@ Public Class Oc2106a
         Dim Valor1 As Decimal = 0
         Dim ColAct As Integer = e.ColumnIndex
         ' Clicking a row header gives column index -1.
-        If ColAct < 0 Then
+        If ColAct < 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         StrNomCol = DG21.Columns(ColAct).Name.Trim.ToUpper

@@ -71,6 +71,7 @@ Public Class VE0106a
         If TxtSup.Text.Length > 0 Then FacDTMem.wwV01.V01SUP = CInt(TxtSup.Text)
     End Sub
     Private Sub DgVen01_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVen01.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DGVen01.RowCount > 0 Then
             If Not DGVen01.CurrentRow.Index < 0 Then
                 If DGVen01.Columns(DGVen01.CurrentCell.ColumnIndex).DataPropertyName = "BtnSel" Then 'btn : seleccionar

@@ -169,7 +169,7 @@ Public Sub FactCc0101(pRf1 As String, pRf2 As Integer, pClt As Integer)
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC01COD.KeyPress, TxtC01Rf2.KeyPress
         Dim Grupo As Char
         Grupo = e.KeyChar
-        If Char.IsNumber(Grupo) Or Grupo = ChrW(Keys.Back) Then
+        If (Grupo >= "0"c AndAlso Grupo <= "9"c) Or Grupo = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

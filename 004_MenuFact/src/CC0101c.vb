@@ -184,7 +184,7 @@ Public Class CC0101c
 
     Private Sub txtCltOld_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCltOld.KeyPress
         Dim car As Char = e.KeyChar
-        If (Char.IsNumber(car) Or car = ChrW(Keys.Back)) Then
+        If ((car >= "0"c AndAlso car <= "9"c) Or car = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -192,7 +192,7 @@ Public Class CC0101c
     End Sub
     Private Sub txtCltNew_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCltNew.KeyPress
         Dim car As Char = e.KeyChar
-        If (Char.IsNumber(car) Or car = ChrW(Keys.Back)) Then
+        If ((car >= "0"c AndAlso car <= "9"c) Or car = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -153,7 +153,7 @@ Public Class CC0106b
     Private Sub TxtRif_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRif.KeyPress
         'para que solo permita numeros
         Dim keyascii As Char = e.KeyChar
-        If Char.IsNumber(keyascii) Or keyascii = ChrW(Keys.Back) Then
+        If (keyascii >= "0"c AndAlso keyascii <= "9"c) Or keyascii = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -165,7 +165,7 @@ Public Class CC0106b
     Private Sub TxtClt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtClt.KeyPress
         'para que solo permita numeros
         Dim keyascii As Char = e.KeyChar
-        If Char.IsNumber(keyascii) Or keyascii = ChrW(Keys.Back) Then
+        If (keyascii >= "0"c AndAlso keyascii <= "9"c) Or keyascii = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -588,9 +588,8 @@ Public Class CC0401a
     End Sub
     Private Sub TxtC04LDC_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC04Ldc.KeyPress
         Dim numeros As Char = e.KeyChar
-        ' Only digits and Backspace pass. Char.IsNumber also accepts other Unicode number
-        ' characters, which CInt may not parse.
-        If Char.IsNumber(numeros) = True Or numeros = ChrW(Keys.Back) Then
+        ' Only the digits 0 to 9 and Backspace pass.
+        If (numeros >= "0"c AndAlso numeros <= "9"c) = True Or numeros = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -598,7 +597,7 @@ Public Class CC0401a
     End Sub
     Private Sub TxtC04Lpr_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC04Lpr.KeyPress
         Dim numeros As Char = e.KeyChar
-        If Char.IsNumber(numeros) = True Or numeros = ChrW(Keys.Back) Then
+        If (numeros >= "0"c AndAlso numeros <= "9"c) = True Or numeros = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -607,7 +606,7 @@ Public Class CC0401a
 
     Private Sub TxtC04LprD_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC04LprD.KeyPress
         Dim numeros As Char = e.KeyChar
-        If Char.IsNumber(numeros) = True Or numeros = ChrW(Keys.Back) Then
+        If (numeros >= "0"c AndAlso numeros <= "9"c) = True Or numeros = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -616,7 +615,7 @@ Public Class CC0401a
 
     Private Sub TxtC04EDO_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC04EDO.KeyPress
         Dim numeros As Char = e.KeyChar
-        If Char.IsNumber(numeros) = True Or numeros = ChrW(Keys.Back) Then
+        If (numeros >= "0"c AndAlso numeros <= "9"c) = True Or numeros = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -624,7 +623,7 @@ Public Class CC0401a
     End Sub
     Private Sub TxtC04POB_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC04POB.KeyPress
         Dim numeros As Char = e.KeyChar
-        If Char.IsNumber(numeros) = True Or numeros = ChrW(Keys.Back) Then
+        If (numeros >= "0"c AndAlso numeros <= "9"c) = True Or numeros = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -633,7 +632,7 @@ Public Class CC0401a
 
     Private Sub TxtC04TDE_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC04Tip.KeyPress
         Dim numeros As Char = e.KeyChar
-        If Char.IsNumber(numeros) = True Or numeros = ChrW(Keys.Back) Then
+        If (numeros >= "0"c AndAlso numeros <= "9"c) = True Or numeros = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -642,7 +641,7 @@ Public Class CC0401a
 
     Private Sub TxtC04Zcb_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC04Zcb.KeyPress
         Dim numeros As Char = e.KeyChar
-        If Char.IsNumber(numeros) = True Or numeros = ChrW(Keys.Back) Then
+        If (numeros >= "0"c AndAlso numeros <= "9"c) = True Or numeros = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -650,7 +649,7 @@ Public Class CC0401a
     End Sub
     Private Sub TxtC04Zcs_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC04Zcs.KeyPress
         Dim numeros As Char = e.KeyChar
-        If Char.IsNumber(numeros) = True Or numeros = ChrW(Keys.Back) Then
+        If (numeros >= "0"c AndAlso numeros <= "9"c) = True Or numeros = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -658,7 +657,7 @@ Public Class CC0401a
     End Sub
     Private Sub TxtC04Tip_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC04Tip.KeyPress
         Dim numeros As Char = e.KeyChar
-        If Char.IsNumber(numeros) = True Or numeros = ChrW(Keys.Back) Then
+        If (numeros >= "0"c AndAlso numeros <= "9"c) = True Or numeros = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -137,7 +137,7 @@ Public Class CC0406a
     Private Sub SoloNros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtClt.KeyPress, TxtAge.KeyPress, TxtTip.KeyPress
         Dim KeyPress As Char
         KeyPress = CChar(e.KeyChar)
-        If Char.IsNumber(KeyPress) Or KeyPress = ChrW(Keys.Back) Then
+        If (KeyPress >= "0"c AndAlso KeyPress <= "9"c) Or KeyPress = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -108,7 +108,7 @@ Public Class CC1106a
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) _
     Handles TxtAge.KeyPress, TxtClt.KeyPress
         Dim wKey As Char = e.KeyChar
-        If Char.IsNumber(wKey) Or wKey = ControlChars.Back Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -278,7 +278,7 @@ Public Class CC1106b
         'Validamos que solo se introduzcan numeros
         Dim ch As Char
         ch = e.KeyChar
-        If Char.IsNumber(ch) Or ch = ControlChars.Back Then
+        If (ch >= "0"c AndAlso ch <= "9"c) Or ch = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -180,7 +180,7 @@ Public Class CC1119a
 
         Dim datoKey = e.KeyChar
         ' ChrW(8) is Backspace.
-        If (Char.IsNumber(datoKey) = True Or datoKey = ChrW(8)) Then
+        If ((datoKey >= "0"c AndAlso datoKey <= "9"c) = True Or datoKey = ChrW(8)) Then
             e.Handled = False
         Else
             e.Handled = True

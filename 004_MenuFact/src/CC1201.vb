@@ -160,7 +160,7 @@ Public Class CC1201
     Private Sub TxtCodClt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodClt.KeyPress
         Dim keyAscii As Char = e.KeyChar
         ' Only digits and backspace (ChrW(8)) are accepted.
-        If Char.IsNumber(keyAscii) Or keyAscii = ChrW(8) Then
+        If (keyAscii >= "0"c AndAlso keyAscii <= "9"c) Or keyAscii = ChrW(8) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -117,7 +117,7 @@ Public Class CC1206a
     End Sub
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAge.KeyPress, TxtClt.KeyPress, TxtTrn.KeyPress
-        If Char.IsNumber(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -289,7 +289,7 @@ Public Class CC1261a
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCltNro.KeyPress, TxtAgeNro.KeyPress, TxtDivNro.KeyPress, TxtDivNro.KeyPress, TxtVenNro.KeyPress
         Dim Abc As Char = e.KeyChar
         'A=65 a=97 Z=90 z=122
-        If Char.IsNumber(Abc) Or Abc = ChrW(Keys.Back) Then 'Numeros
+        If (Abc >= "0"c AndAlso Abc <= "9"c) Or Abc = ChrW(Keys.Back) Then 'Numeros
             e.Handled = False
             Return
         End If
@@ -382,7 +382,7 @@ Public Class CC1261a
     Private Sub SoloNros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCltNro.KeyPress, TxtTrnNro.KeyPress, TxtAgeNro.KeyPress, TxtVenNro.KeyPress
         Dim Abc As Char = e.KeyChar
         'A=65 a=97 Z=90 z=122
-        If Char.IsNumber(Abc) Or Abc = ChrW(Keys.Back) Then 'Numeros
+        If (Abc >= "0"c AndAlso Abc <= "9"c) Or Abc = ChrW(Keys.Back) Then 'Numeros
             e.Handled = False
             Return
         End If

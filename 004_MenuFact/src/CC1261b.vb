@@ -457,7 +457,7 @@ Public Class CC1261b
 
     Private Sub TxtAgeNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAgeNro.KeyPress
         Dim w As Char = e.KeyChar
-        If Char.IsNumber(w) Or w = ChrW(Keys.Back) Then
+        If (w >= "0"c AndAlso w <= "9"c) Or w = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -466,7 +466,7 @@ Public Class CC1261b
 
     Private Sub TxtCltNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCltNro.KeyPress
         Dim w As Char = e.KeyChar
-        If Char.IsNumber(w) Or w = ChrW(Keys.Back) Then
+        If (w >= "0"c AndAlso w <= "9"c) Or w = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -475,7 +475,7 @@ Public Class CC1261b
 
     Private Sub TxtVenNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtVenNro.KeyPress
         Dim w As Char = e.KeyChar
-        If Char.IsNumber(w) Or w = ChrW(Keys.Back) Then
+        If (w >= "0"c AndAlso w <= "9"c) Or w = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

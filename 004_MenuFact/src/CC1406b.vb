@@ -102,7 +102,7 @@ Public Class CC1406b
         Dim caracter As Char = e.KeyChar
 
         ' Permitir sólo números y teclas de control (Backspace)
-        If Char.IsNumber(caracter) Or caracter = ChrW(Keys.Back) Then
+        If (caracter >= "0"c AndAlso caracter <= "9"c) Or caracter = ChrW(Keys.Back) Then
             e.Handled = False ' Permite la entrada
         Else
             e.Handled = True ' Bloquea la entrada

@@ -148,7 +148,7 @@ Public Class Di0101
         Dim tecla As Char = e.KeyChar
         ' Backspace is allowed so a typed digit can be corrected; all other non-numeric keys are
         ' dropped.
-        If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -57,7 +57,7 @@ Public Class IN0501
 
     Private Sub TxtNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI05TRN.KeyPress
         ' Only digits and Backspace are accepted from the keyboard.
-        If Char.IsNumber(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

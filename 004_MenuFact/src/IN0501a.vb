@@ -240,7 +240,7 @@ Public Class IN0501a
     Private Sub ValNro_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI05NIV.KeyPress, TxtI05TRX.KeyPress
         Dim c As Char = e.KeyChar
         ' Only digits and backspace (ChrW(8)) reach the level and counterpart boxes.
-        If Char.IsNumber(c) Or c = ChrW(8) Then
+        If (c >= "0"c AndAlso c <= "9"c) Or c = ChrW(8) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -198,7 +198,7 @@ Public Class IN0505a
     ''' </summary>
     Private Sub ValNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI05NIV.KeyPress, TxtI05TRX.KeyPress
         ' Aceptar solo numeros 0-9 
-        If Char.IsNumber(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

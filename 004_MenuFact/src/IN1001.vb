@@ -69,7 +69,7 @@ Public Class IN1001
     Private Sub TxtI10TIP_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI10TIP.KeyPress
         Dim Car As Char = e.KeyChar
 
-        If Char.IsNumber(Car) Or Car = ControlChars.Back Then
+        If (Car >= "0"c AndAlso Car <= "9"c) Or Car = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -155,7 +155,7 @@ Public Class IN1001a
 
     Private Sub SoloMontos_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI10DC1.KeyPress, TxtI10DC1.KeyPress, TxtI10DC2.KeyPress, TxtI10DC3.KeyPress, TxtI10IVA.KeyPress
         Dim e1 As Char = e.KeyChar
-        If Char.IsNumber(e1) Or (e1 = ChrW(Keys.Back)) Or (e1 = ChrW(Keys.Oemcomma)) Then 'Si es numero o borrar
+        If (e1 >= "0"c AndAlso e1 <= "9"c) Or (e1 = ChrW(Keys.Back)) Or (e1 = ChrW(Keys.Oemcomma)) Then 'Si es numero o borrar
             e.Handled = False
         Else
             ' Rejected keys are marked Handled so they never reach the text box.

@@ -133,7 +133,7 @@ Public Class IN1101
         End If
     End Sub
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI11Lin.KeyPress, TxtI11Cmt.KeyPress
-        If Char.IsNumber(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

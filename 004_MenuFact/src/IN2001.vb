@@ -126,7 +126,7 @@ Public Class IN2001
         ' Obtiene el caracter pulsado
         Dim key As Char = e.KeyChar
         ' Comprueba si el caracter pulsado es un número o la tecla de retroceso
-        If Char.IsNumber(key) Or key = ChrW(System.Windows.Forms.Keys.Back) Then
+        If (key >= "0"c AndAlso key <= "9"c) Or key = ChrW(System.Windows.Forms.Keys.Back) Then
             e.Handled = False ' Permite pulsar el caracter en el TextBox
         Else
             e.Handled = True  ' No permite pulsar el caracter en el TextBox

@@ -322,7 +322,7 @@ Public Class IN2001a
         Dim k As Char = e.KeyChar
         ' This handler accepts digits, backspace, "." and ",". ValDec_KeyPress below accepts only
         ' digits and backspace.
-        If Char.IsNumber(k) Or k = ChrW(Keys.Back) Or CStr(k) = "." Or CStr(k) = "," Then
+        If (k >= "0"c AndAlso k <= "9"c) Or k = ChrW(Keys.Back) Or CStr(k) = "." Or CStr(k) = "," Then
             e.Handled = False
         Else
             e.Handled = True
@@ -334,7 +334,7 @@ Public Class IN2001a
                                                                                   TxtI20Tm2.KeyPress,
                                                                                   TxtI20Ps2.KeyPress
         Dim k As Char = e.KeyChar
-        If Char.IsNumber(k) Or (k = ChrW(Keys.Back)) Then
+        If (k >= "0"c AndAlso k <= "9"c) Or (k = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -261,7 +261,7 @@ Public Class IN2206b
     ''' </summary>
     Private Sub TxtCant_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCant.KeyPress
         Dim KeyChar As Char = e.KeyChar
-        If (Char.IsNumber(KeyChar) Or
+        If ((KeyChar >= "0"c AndAlso KeyChar <= "9"c) Or
             KeyChar = ChrW(Keys.Back)) Then
             e.Handled = False
         Else

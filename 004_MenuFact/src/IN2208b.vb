@@ -264,7 +264,7 @@ Public Class IN2208b
         Dim Key As Char = e.KeyChar
 
         ' Verificar si la tecla pulsada no es un digito
-        If Char.IsNumber(Key) Or Key = Convert.ToChar(Keys.Back) Then
+        If (Key >= "0"c AndAlso Key <= "9"c) Or Key = Convert.ToChar(Keys.Back) Then
 
             e.Handled = False
 

@@ -363,7 +363,7 @@ Public Class IN2707a
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtLin.KeyPress, TxtComm.KeyPress, TxtTip.KeyPress, TxtAge.KeyPress
         Dim CarEntra As Char = e.KeyChar
-        If Char.IsNumber(CarEntra) Or CarEntra = ChrW(Keys.Back) Then
+        If (CarEntra >= "0"c AndAlso CarEntra <= "9"c) Or CarEntra = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -125,7 +125,7 @@ Public Class In2807a
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAge.KeyPress, TxtLin.KeyPress, TxtTip.KeyPress
         Dim caracter As Char = e.KeyChar
         ' Verificar si la tecla pulsada no es un digito
-        If Char.IsNumber(caracter) Or caracter = ControlChars.Back Then
+        If (caracter >= "0"c AndAlso caracter <= "9"c) Or caracter = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -372,7 +372,7 @@ Public Class IN2809b
     Private Sub SoloNumeros_KeyPress(sender As Object,
                                      e As KeyPressEventArgs) Handles TxtI21Cod.KeyPress, TxtI21Lin.KeyPress, TxtTip.KeyPress
         Dim Key As Char = e.KeyChar
-        If Char.IsNumber(Key) Or Key = ChrW(8) Then
+        If (Key >= "0"c AndAlso Key <= "9"c) Or Key = ChrW(8) Then
             e.Handled = False
         Else
             e.Handled = True

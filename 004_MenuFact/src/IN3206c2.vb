@@ -330,7 +330,7 @@ Public Class In3206c2
         Dim tecla As Char = e.KeyChar
 
         ' Only numbers and Backspace get through. Every other key is swallowed.
-        If Char.IsNumber(tecla) = True Or tecla = ControlChars.Back Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) = True Or tecla = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -290,7 +290,7 @@ Public Class IN3207a
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCltNro.KeyPress, TxtAgeNro.KeyPress, TxtAgeAlt.KeyPress, TxtPrdNro.KeyPress, TxtPrvNro.KeyPress, TxtTipNro.KeyPress, TxtDocNro.KeyPress
         Dim car As Char = e.KeyChar
-        If (Char.IsNumber(car) = True) Or (car = ChrW(Keys.Back)) Then
+        If ((car >= "0"c AndAlso car <= "9"c) = True) Or (car = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True

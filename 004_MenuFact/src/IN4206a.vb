@@ -323,7 +323,7 @@ Public Class In4206a
         sKey = e.KeyChar
         ' Only digits and Backspace pass, because these boxes are later assigned to numeric filter
         ' fields.
-        If Char.IsNumber(sKey) Or sKey = ControlChars.Back Then
+        If (sKey >= "0"c AndAlso sKey <= "9"c) Or sKey = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

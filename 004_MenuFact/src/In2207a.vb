@@ -342,7 +342,7 @@ Public Class In2207a
     Private Sub TxtPvpNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtLinNro.KeyPress
         Dim wTecla As Char
         wTecla = CType(e.KeyChar, Char)
-        If Char.IsNumber(wTecla) = True Or wTecla = vbBack Then
+        If (wTecla >= "0"c AndAlso wTecla <= "9"c) = True Or wTecla = vbBack Then
             e.Handled = False
         Else
             e.Handled = True

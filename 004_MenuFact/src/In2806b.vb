@@ -470,7 +470,7 @@ Public Class In2806b
         Dim wKey As Char = e.KeyChar
         ' Only digits and Backspace reach the text boxes, so the CInt calls receive digit strings
         ' when the text is typed.
-        If Char.IsNumber(wKey) Or wKey = ControlChars.Back Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

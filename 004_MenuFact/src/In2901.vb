@@ -198,7 +198,7 @@ Public Partial Class In2901
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtTip.KeyPress, TxtPrv.KeyPress, TxtLin.KeyPress
         Dim caracter As Char = e.KeyChar
         ' Verificar si la tecla pulsada no es un digito
-        If Char.IsNumber(caracter) Or caracter = ChrW(Keys.Back) Then
+        If (caracter >= "0"c AndAlso caracter <= "9"c) Or caracter = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -207,7 +207,7 @@ Public Partial Class In2901
     Private Sub TxtPrd_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPrd.KeyPress
         Dim caracter As Char = e.KeyChar
         ' Verificar si la tecla pulsada no es un digito
-        If Char.IsNumber(caracter) Or caracter = ChrW(Keys.Back) Then
+        If (caracter >= "0"c AndAlso caracter <= "9"c) Or caracter = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

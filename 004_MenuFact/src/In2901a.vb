@@ -401,7 +401,7 @@ Public Class IN2901a
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAge.KeyPress, TxtAgeNew.KeyPress
         Dim Ch As Char
         Ch = e.KeyChar
-        If Char.IsNumber(Ch) Or Ch = ChrW(Keys.Back) Then
+        If (Ch >= "0"c AndAlso Ch <= "9"c) Or Ch = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -414,7 +414,7 @@ Public Class IN2901a
     Private Sub SoloMontos_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCosBs.KeyPress, TxtCosUs.KeyPress, TxtCosBsNew.KeyPress, TxtCosUsNew.KeyPress
         Dim Ch As Char
         Ch = e.KeyChar
-        If Char.IsNumber(Ch) Or Ch = ChrW(Keys.Back) Or Ch = SaguFact.SegSagu.Signo_Dec_User Then
+        If (Ch >= "0"c AndAlso Ch <= "9"c) Or Ch = ChrW(Keys.Back) Or Ch = SaguFact.SegSagu.Signo_Dec_User Then
             e.Handled = False
         Else
             e.Handled = True

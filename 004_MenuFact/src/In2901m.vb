@@ -170,7 +170,7 @@ Public Class In2901m
     End Sub
     Private Sub LblTip_KeyPress(sender As Object, e As KeyPressEventArgs)
         Dim Carac As Char = e.KeyChar
-        If (Char.IsNumber(Carac)) Or (Carac = ChrW(Keys.Back)) Then
+        If ((Carac >= "0"c AndAlso Carac <= "9"c)) Or (Carac = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -178,7 +178,7 @@ Public Class In2901m
     End Sub
     Private Sub LblPrd_KeyPress(sender As Object, e As KeyPressEventArgs)
         Dim Carac As Char = e.KeyChar
-        If (Char.IsNumber(Carac)) Or (Carac = ChrW(Keys.Back)) Then
+        If ((Carac >= "0"c AndAlso Carac <= "9"c)) Or (Carac = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True

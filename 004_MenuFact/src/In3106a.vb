@@ -305,7 +305,7 @@ Public Class In3106a
         '
         Dim caracter As Char = e.KeyChar
         '
-        If Char.IsNumber(caracter) Or caracter = ChrW(Keys.Back) Then
+        If (caracter >= "0"c AndAlso caracter <= "9"c) Or caracter = ChrW(Keys.Back) Then
             ' Only typed digits and Backspace pass. The transaction code boxes are not handled
             ' here.
             e.Handled = False

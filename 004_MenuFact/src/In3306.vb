@@ -282,7 +282,7 @@ Public Class In3306
     TxtI33Clt.KeyPress, TxtI33Age.KeyPress, TxtI33Div.KeyPress
         Dim wKeyAscii As Short = Asc(e.KeyChar)
         ' Only digits and backspace (code 8) are accepted.
-        If Char.IsNumber(e.KeyChar) Or wKeyAscii = 8 Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or wKeyAscii = 8 Then
             e.Handled = False
         Else
             e.Handled = True

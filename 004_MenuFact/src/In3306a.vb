@@ -295,7 +295,7 @@ Public Class In3306a
         '// Solo digitos
         Dim ch As Char = e.KeyChar
         ' Backspace is let through so typed digits can still be erased.
-        If Char.IsNumber(ch) Or ch = ControlChars.Back Then
+        If (ch >= "0"c AndAlso ch <= "9"c) Or ch = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -240,7 +240,7 @@ Public Class In3406b
     End Sub
     Private Sub SoloNro_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI34Age.KeyPress, TxtI34Div.KeyPress, TxtCodPrd.KeyPress, TxtCodPrv.KeyPress, TxtCodClt.KeyPress, TxtCodLin.KeyPress
         Dim Tecla As Char = e.KeyChar
-        If Char.IsNumber(Tecla) Or Tecla = ChrW(Keys.Back) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -567,7 +567,7 @@ Public Class In3406c
     Dim k As Char
     k = e.KeyChar
     ' ChrW(8) is backspace, which is allowed so that entries can be deleted.
-    If Char.IsNumber(k) Or k = ChrW(8) Then
+    If (k >= "0"c AndAlso k <= "9"c) Or k = ChrW(8) Then
       e.Handled = False
     Else
       e.Handled = True

@@ -267,7 +267,7 @@ Public Class In3406r
     End Sub
     '
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAge.KeyPress, TxtTip.KeyPress
-        If Char.IsNumber(e.KeyChar) Or e.KeyChar = ControlChars.Back Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -259,8 +259,8 @@ Public Class In3407a
 
     Private Sub SoloNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI33Div.KeyPress, TxtI33Clt.KeyPress
         Dim pKey = e.KeyChar
-        ' Only numeric characters and Backspace are accepted from the keyboard.
-        If Char.IsNumber(pKey) Or pKey = Chr(Keys.Back) Then
+        ' Only the digits 0 to 9 and Backspace are accepted from the keyboard.
+        If (pKey >= "0"c AndAlso pKey <= "9"c) Or pKey = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -263,7 +263,7 @@ Public Class In3407b
         Dim wrkCar As Char = e.KeyChar
         ' Only digits and backspace get through. MaxLength of 7, 5 and 2 keeps CInt within Integer
         ' range.
-        If Char.IsNumber(wrkCar) Or wrkCar = ControlChars.Back Then
+        If (wrkCar >= "0"c AndAlso wrkCar <= "9"c) Or wrkCar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -309,7 +309,7 @@ Public Class In3407c
         Dim wChr As Char = e.KeyChar
         ' Only digits and Backspace reach the box. Every other key is swallowed by setting
         ' Handled.
-        If Char.IsNumber(wChr) Or wChr = ChrW(Keys.Back) Then
+        If (wChr >= "0"c AndAlso wChr <= "9"c) Or wChr = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

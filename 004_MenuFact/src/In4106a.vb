@@ -281,7 +281,7 @@ Public Class In4106a
     ''' </summary>
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtDocNro.KeyPress, TxtTrnNro3.KeyPress, TxtTrnNro2.KeyPress, TxtTrnNro1.KeyPress, TxtAutNro.KeyPress, TxtAgeNro2.KeyPress, TxtCltNro.KeyPress, TxtAgeNro1.KeyPress
         Dim wrkChar As Char = e.KeyChar
-        If Char.IsNumber(wrkChar) Or wrkChar = ControlChars.Back Then
+        If (wrkChar >= "0"c AndAlso wrkChar <= "9"c) Or wrkChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -382,7 +382,7 @@ Public Class In4501c1
     End Sub
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCltBus.KeyPress, TxtClt.KeyPress, TxtAg2.KeyPress, TxtVen.KeyPress, TxtDiv.KeyPress, TxtTip.KeyPress, TxtCan.KeyPress
-        If Char.IsNumber(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -272,7 +272,7 @@ Public Class In4601a
     End Sub
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAgeSol.KeyPress, TxtAgeEnv.KeyPress, TxtDiv.KeyPress, TxtClt.KeyPress, TxtTip.KeyPress, TxtCan.KeyPress
-        If Char.IsNumber(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -315,8 +315,8 @@ Public Class In4601d
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI45AgeS.KeyPress, TxtI45AgeD.KeyPress, TxtDocS.KeyPress, TxtAgeS.KeyPress, TxtAgeD.KeyPress
         Dim vKey As Char
         vKey = e.KeyChar
-        ' Only numeric characters and Backspace are accepted.
-        If Char.IsNumber(vKey) Or vKey = ChrW(Keys.Back) Then 'Solo Numeros
+        ' Only the digits 0 to 9 and Backspace are accepted.
+        If (vKey >= "0"c AndAlso vKey <= "9"c) Or vKey = ChrW(Keys.Back) Then 'Solo Numeros
             e.Handled = False
         Else
             e.Handled = True

@@ -469,7 +469,7 @@ Public Class In4605a
     ''' </summary>
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI46Can.KeyPress, TxtI46CanP.KeyPress, TxtI46CanF.KeyPress
         Dim vKey As Char = e.KeyChar
-        If Char.IsNumber(vKey) Or vKey = ChrW(8) Then
+        If (vKey >= "0"c AndAlso vKey <= "9"c) Or vKey = ChrW(8) Then
             e.Handled = False
         Else
             e.Handled = True

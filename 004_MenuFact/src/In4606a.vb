@@ -184,7 +184,7 @@ Public Class In4606a
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDocSol.KeyPress, TxtCltSol.KeyPress, TxtAgeEnv.KeyPress, TxtAgeSol.KeyPress
         Dim wTecla As Char
         wTecla = e.KeyChar
-        If Char.IsNumber(wTecla) Or wTecla = ChrW(Keys.Back) Then
+        If (wTecla >= "0"c AndAlso wTecla <= "9"c) Or wTecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

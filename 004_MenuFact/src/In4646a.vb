@@ -164,7 +164,7 @@ Public Class In4646a
 
     Private Sub Solo_Numeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI46Tip.KeyPress
         Dim ch As Char = e.KeyChar
-        If Char.IsNumber(ch) Or ch = ControlChars.Back Then
+        If (ch >= "0"c AndAlso ch <= "9"c) Or ch = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

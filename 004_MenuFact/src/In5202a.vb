@@ -157,7 +157,7 @@ Public Class In5202a
 
         ' Allows only digits, backspace and the user's decimal sign, so a minus sign cannot be
         ' typed.
-        If Char.IsNumber(ValKey) = True Or ValKey = ChrW(Keys.Back) Or CStr(ValKey) = SegLanmedex.Signo_Dec_User Then
+        If (ValKey >= "0"c AndAlso ValKey <= "9"c) = True Or ValKey = ChrW(Keys.Back) Or CStr(ValKey) = SegLanmedex.Signo_Dec_User Then
             e.Handled = False
         Else
             e.Handled = True

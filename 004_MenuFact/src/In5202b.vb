@@ -213,7 +213,7 @@ Public Class In5202b
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtNro.KeyPress, TxtTip.KeyPress, TxtLin.KeyPress
         Dim tecla As Char = e.KeyChar
-        If Char.IsNumber(tecla) Or tecla = vbBack Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = vbBack Then
             e.Handled = False
         Else
             e.Handled = True
@@ -224,7 +224,7 @@ Public Class In5202b
         Dim tecla As Char = e.KeyChar
         ' Both dot and comma are let through. How the text becomes a number is left to
         ' Recibe_Monto.
-        If Char.IsNumber(tecla) Or tecla = vbBack Or tecla = "." Or tecla = "," Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = vbBack Or tecla = "." Or tecla = "," Then
             e.Handled = False
         Else
             e.Handled = True

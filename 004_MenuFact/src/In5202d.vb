@@ -230,7 +230,7 @@ Public Class In5202d
     Private Sub SoloTipo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtTip.KeyPress
         Dim Key As Char = e.KeyChar
 
-        If Char.IsNumber(Key) = True Or Key = ChrW(Keys.Back) Then
+        If (Key >= "0"c AndAlso Key <= "9"c) = True Or Key = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -249,7 +249,7 @@ Public Class In5202d
     Private Sub SoloLinea_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtLin.KeyPress
         Dim Key As Char = e.KeyChar
 
-        If Char.IsNumber(Key) = True Or Key = ChrW(Keys.Back) Then
+        If (Key >= "0"c AndAlso Key <= "9"c) = True Or Key = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -266,7 +266,7 @@ Public Class In5202d
     Private Sub SoloOmitir_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtLin1.KeyPress, TxtLin2.KeyPress, TxtLin3.KeyPress, TxtLin4.KeyPress, TxtLin5.KeyPress
         Dim Key As Char = e.KeyChar
 
-        If Char.IsNumber(Key) = True Or Key = ChrW(Keys.Back) Then
+        If (Key >= "0"c AndAlso Key <= "9"c) = True Or Key = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -284,7 +284,7 @@ Public Class In5202d
         Dim Key As Char = e.KeyChar
 
         ' Both "." and "," are accepted; parsing is left to Recibe_Monto.
-        If Char.IsNumber(Key) = True Or Key = ChrW(Keys.Back) Or Key = "." Or Key = "," Then
+        If (Key >= "0"c AndAlso Key <= "9"c) = True Or Key = ChrW(Keys.Back) Or Key = "." Or Key = "," Then
             e.Handled = False
         Else
             e.Handled = True

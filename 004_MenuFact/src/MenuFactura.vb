@@ -430,7 +430,7 @@ Public Class MenuFactura
     Private Sub TxtNumero_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCIANro.KeyPress, TxtAGENro.KeyPress,
             TxtDIVNro.KeyPress, TxtCltNro.KeyPress, TxtDocNro.KeyPress, TxtTrnNro.KeyPress
         Dim Tecla = e.KeyChar
-        If Char.IsNumber(Tecla) = True Or Tecla = Chr(8) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) = True Or Tecla = Chr(8) Then
             e.Handled = False
         ElseIf Tecla = Chr(13) Then
             e.Handled = True

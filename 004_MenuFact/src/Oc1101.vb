@@ -287,7 +287,7 @@ Public Class Oc1101
 
         Dim Tecla As Char
         Tecla = e.KeyChar
-        If Char.IsNumber(Tecla) Or Tecla = ChrW(Keys.Back) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

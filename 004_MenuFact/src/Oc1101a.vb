@@ -308,7 +308,7 @@ Public Class Oc1101a
         Dim keyAscii = AscW(e.KeyChar)
         ' Only digits and backspace (code 8) get through. A decimal point or minus sign cannot be
         ' typed, so entered values are whole numbers.
-        If Char.IsNumber(e.KeyChar) Or keyAscii = 8 Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or keyAscii = 8 Then
             e.Handled = False
         Else
             e.Handled = True

@@ -240,7 +240,7 @@ Public Class Oc2106a
     ''' </summary>
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtO21Lin.KeyPress, TxtO21Sub.KeyPress
         Dim Tecla As Char = e.KeyChar
-        If Char.IsNumber(Tecla) Or Tecla = ChrW(Keys.Back) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -261,7 +261,7 @@ Public Class Oc2206a
 
     Private Sub TxtO22CanPed_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtO22CanPed.KeyPress
         Dim CodAsc As Char = e.KeyChar
-        If Char.IsNumber(CodAsc) Or CodAsc = ChrW(8) Then
+        If (CodAsc >= "0"c AndAlso CodAsc <= "9"c) Or CodAsc = ChrW(8) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -270,7 +270,7 @@ Public Class Oc2206a
 
     Private Sub TxtO22PrvPed_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtO22PrvPed.KeyPress
         Dim CodAsc As Char = e.KeyChar
-        If Char.IsNumber(CodAsc) Or CodAsc = ChrW(8) Then
+        If (CodAsc >= "0"c AndAlso CodAsc <= "9"c) Or CodAsc = ChrW(8) Then
             e.Handled = False
         Else
             e.Handled = True

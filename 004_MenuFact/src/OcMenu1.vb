@@ -285,7 +285,7 @@ Public Class OcMenu1
     Private Sub TxtVenNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtVenNro.KeyPress, TxtTrnNro.KeyPress
         Dim Tecla As Char = e.KeyChar
 
-        If Char.IsNumber(Tecla) Or Tecla = ChrW(8) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(8) Then
             e.Handled = False
 
         Else
@@ -297,7 +297,7 @@ Public Class OcMenu1
     Private Sub TxtCltNro_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCltCod.KeyPress
         Dim Tecla As Char = e.KeyChar
 
-        If Char.IsNumber(Tecla) Or Tecla = ChrW(8) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(8) Then
             e.Handled = False
 
         Else

@@ -1,12 +1,13 @@
 Public Class CC0101c
     Dim DTc, DTw As DataTable
-    Dim PrgTitulo As String = Me.Name & ": Cambio de Codigo de Cliente "
+    Dim PrgTitulo As String
     Dim strTabla, strCampos, strFiltro, strOrden As String
     Dim CltOld, CltNew, CodClt As Integer
     Dim AreaRetorno As String = "0¬ ¬ "
     Dim TxtError As String
     Dim HayError As Boolean = False
     Public Function CambiaClt01() As String
+        PrgTitulo = Me.Name & ": Cambio de Codigo de Cliente "
 
         Me.Text = Me.Name & ", Operador: " & SaguFact.SegSagu.Wp03a.P03aNIV & ",  Nivel: " & SaguFact.SegSagu.Wp03a.P03aNIV.ToString
         BtnCambiar.Enabled = False

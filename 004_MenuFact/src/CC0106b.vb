@@ -24,7 +24,7 @@ Public Class CC0106b
         Entrada_Comun()
     End Sub
     Dim wwC01 As clClt01 = Nothing
-    Dim PrgTitulo As String = Me.Name + " - Consulta Clientes "
+    Dim PrgTitulo As String
 
     Dim SavSit As String = "A"
     Dim TxtError As String
@@ -39,6 +39,7 @@ Public Class CC0106b
     ''' RetornoCC0106b stays Nothing unless a row is picked with Selec.
     ''' </summary>
     Private Sub Entrada_Comun()
+        PrgTitulo = Me.Name + " - Consulta Clientes "
         Me.Text = Me.Name + ",  Operador:" & LanmedexFact.SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel:" & LanmedexFact.SegLanmedex.Wp03a.P03aNIV
         RetornoCC0106b = Nothing
         ' This runs before BuscarAhora is set, so on first entry the initial "A" selection only

@@ -3,11 +3,12 @@ Imports SaguFact.FacDtMem
 
 
 Public Class IN0501
-    Dim PrgTitulo As String = Me.Name & ": Mant. Transacciones"
+    Dim PrgTitulo As String
     Dim TxtError As String
     Dim HayError As Boolean = False
     Dim trn1 As Integer
     Public Function FactIn0501() As String
+        PrgTitulo = Me.Name & ": Mant. Transacciones"
         Me.Text = Me.Name & ", Operador: " & SaguFact.SegSagu.Wp03a.P03aNIV & _
             ", Nivel: " & SaguFact.SegSagu.Wp03a.P03aNIV
         CargarTrn()

@@ -9,7 +9,7 @@ Imports LanmedexFact.FacDTMem
 ''' </summary>
 Public Class IN2206b
     Public RetornoIN2206b As RetornoIN2206b = Nothing
-    Dim PrgTitulo As String = Me.Name + ": Consulta Productos para la Venta "
+    Dim PrgTitulo As String
     Dim DtWk As DataTable
     Dim Dt22 As DataTable
     Dim Fila As DataRow
@@ -42,6 +42,7 @@ Public Class IN2206b
                                   pCodFab As String,
                                   pCodVen As Integer,
                                   pCodClt As Integer) As String
+        PrgTitulo = Me.Name + ": Consulta Productos para la Venta "
         PrgTitulo = Me.Name & ": Consulta Productos para la Venta "
         Me.Text = Me.Name & ",  Operador: " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel: " & SegLanmedex.Wp03a.P03aNIV
         TxtCodCia.Text = FacDTMem.ww01a.I01Cia

@@ -2,12 +2,13 @@ Imports SaguFact
 
 Public Class IN4357
     Dim ww43 As clInv43 = Nothing
-    Dim PrgTitulo As String = Me.Name & ": Aprobacion de Facturas en CxC"
+    Dim PrgTitulo As String
     Dim TxtError As String
     Dim HayError As Boolean
     Dim wDate As Date = Date.Now
 
     Public Sub FactIn4357(pCltNro As Integer, pDocNro As Integer)
+        PrgTitulo = Me.Name & ": Aprobacion de Facturas en CxC"
         Me.Text = Me.Name & ", Operador: " & SegSagu.Wp03a.P03aNombre.Trim() & ", Nivel:" & SegSagu.Wp03a.P03aNIV
         wDate = FacDTMem.ww00a.I00Hoy
         LblCia.Text = FacDTMem.ww01a.I01Nom.Trim()

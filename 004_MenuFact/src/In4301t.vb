@@ -4,12 +4,13 @@ Public Class In4301t
 
     Dim ww36 As clInv36 = Nothing
 
-    Private PrgTitulo As String = Me.Name + " - TEXTO ADICIONAL DE PRODUCTOS Y SERVICIOS"
+    Private PrgTitulo As String
     Private HayError As Boolean
     Private TxtError As String = ""
 
     Dim w36Nam as String= ""
     Public Sub Fact_In4301t(ByRef pww36 As clInv36, pPrdFab As String, pPrdNam As String)
+        PrgTitulo = Me.Name + " - TEXTO ADICIONAL DE PRODUCTOS Y SERVICIOS"
 
         [Text] = "Operador: " + SaguFact.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " +
                   CStr(SaguFact.SegSagu.Wp03a.P03aNIV)

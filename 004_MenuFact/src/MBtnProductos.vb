@@ -2,11 +2,12 @@ Imports SaguFact
 
 Public Class MBtnProductos
 
-  Dim PrgTitulo As String = Me.Name + "Control de Inventario"
+  Dim PrgTitulo As String
   Dim TxtError As String = ""
   Dim HayError As Boolean = False
 
   Public Sub MenuBtnProductos()
+    PrgTitulo = Me.Name + "Control de Inventario"
     Me.Text = Me.Name + ", Operador: " + SegSagu.Wp03a.P03aNombre.Trim + ", Nivel:" + CStr(SegSagu.Wp03a.P03aNIV)
 
     ' Loads the division table only once; later openings of the menu reuse it.

@@ -5,7 +5,7 @@ Public Class Oc2101
     ''' </summary>
     Dim wOc11 As ClOrc11 = Nothing
 
-    Dim PrgTitulo As String = Me.Name & ": Cálculo de Máximos y Mínimos "
+    Dim PrgTitulo As String
     Dim TxtError As String
     Dim HayError As Boolean
     Dim ClickLinea As Boolean = False
@@ -18,6 +18,7 @@ Public Class Oc2101
     Dim SavOrden As String = " "
     Dim QueIndex As Integer = 0
     Public Sub MantOrc21()
+        PrgTitulo = Me.Name & ": Cálculo de Máximos y Mínimos "
         Me.Text = Me.Name & ", Operador: " & SaguFact.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel:" & SaguFact.SegSagu.Wp03a.P03aNIV
         Me.SavCia = SaguFact.FacDTMem.ww01a.I01Cia
         LblCiaNam.Text = SaguFact.FacDTMem.ww01a.I01Nom.Trim

@@ -34,7 +34,7 @@ Public Class Oc2101a
     Private Valores As String
     Private Orden As String
     '-----------------------------------------------------------------
-    Dim PrgTitulo As String = Me.Name & ":" & " Cálculo de Máximos y Mínimos "
+    Dim PrgTitulo As String
     Dim TxtError As String
     Dim HayError As Boolean
     Dim NoExiste As Boolean = True
@@ -54,6 +54,7 @@ Public Class Oc2101a
     Dim tInv22 As String = "INV22EXI "
     Dim tInv28 As String = "INV28EXM "
     Public Sub MantOrc21a(ByRef pOc11 As ClOrc11)
+        PrgTitulo = Me.Name & ":" & " Cálculo de Máximos y Mínimos "
         Me.Text = Name & ", Operador:  " & SegLanmedex.Wp03a.P03aNombre.Trim & ", Nivel:" & SegLanmedex.Wp03a.P03aNIV
 
         wOc11 = pOc11

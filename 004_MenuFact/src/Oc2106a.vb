@@ -1,6 +1,6 @@
 Public Class Oc2106a
     Public RetornoOc2106a As RetornoOc2106a = Nothing
-    Private PrgTitulo As String = Me.Name & ": Consulta Productos para la Venta "
+    Private PrgTitulo As String
     Dim DtIc21 As DataTable
     Dim DtWork As DataTable
     Dim Fila As DataRow
@@ -34,6 +34,7 @@ Public Class Oc2106a
     Dim tInv28 As String = "INV28EXM "
 
     Public Sub ConsultaOrc21(CodTip As Integer, NamTip As String, CodLin As Integer, NamLin As String, CodSub As Integer, NamSub As String)
+        PrgTitulo = Me.Name & ": Consulta Productos para la Venta "
         Me.Text = Me.Name & ", Operador: " & SaguFact.SegSagu.Wp03a.P03aNombre.Trim &
                   ", Nivel:" & CStr(SaguFact.SegSagu.Wp03a.P03aNIV)
         ' The schema prefix is added onto the current field values, so this method must run only

@@ -1,5 +1,5 @@
 Public Class Oc2206a
-    Private PrgTitulo As String = Me.Name & ": Consulta Productos con FALLAS de Existencia"
+    Private PrgTitulo As String
     Dim DtIc22 As DataTable, DtWork As DataTable, Fila As DataRow, SavCia As Integer, SavTip As Integer,
         SavPrd As Integer, SavSor As String, StrSit As String = "A", SavLin As Integer, SavSub As Integer,
         CanReg As Integer, In49 As Boolean = False, HayError As Boolean = False, SinData As Boolean = True,
@@ -10,6 +10,7 @@ Public Class Oc2206a
     Public Function ConsultaOrc22(CodTip As Integer, NamTip As String,
                         CodLin As Integer, NamLin As String,
                         CodSub As Integer, NamSub As String) As String
+        PrgTitulo = Me.Name & ": Consulta Productos con FALLAS de Existencia"
 
         Text = Me.Name & ", Operador: " & SaguFact.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel:" & SaguFact.SegSagu.Wp03a.P03aNIV
         SavCia = SaguFact.FacDTMem.ww01a.I01Cia

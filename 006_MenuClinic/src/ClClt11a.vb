@@ -608,17 +608,16 @@ Public Class ClClt11a
         strCampos = "(C11Ide, C11CIA, C11Cus, C11CLT, C11AGE, C11FAC, " _
         & "C11TRN, C11Doc, C11Feh, C11BRU, C11IVA, C11Net, C11Mov, " _
         & "C11SAL, C11IVAp, C11UPAG, C11CPB, C11User, C11FMod)"
-        ' Values are separated with ";" at this stage. Commas are then turned into periods so
+        ' Values are separated with ";" at this stage. Commas outside quoted text become periods so
         ' decimals written with a comma reach SQL with a period. Only after that does ";" become
-        ' the real separator. Any comma inside a text value is stored as a period.
+        ' the real separator. Quoted text is kept as typed.
         strValores = "(" & C11Ide & "; " & C11Cia & "; " & C11Cus & "; " _
         & C11Clt & "; " & C11Age & "; " & C11Fac & "; " & C11Trn & "; " _
         & C11Doc & "; '" & Replace(C11Feh, "'", "''") & "'; " & C11Bru & "; " & C11IVA & "; " _
         & C11Net & "; " & C11Mov & "; " & C11Sal & "; " & C11IVAp & "; '" _
         & Replace(C11UPag, "'", "''") & "'; " & C11Cpb _
         & "; '" & Replace(C11User, "'", "''") & "'; '" & Replace(C11FMod, "'", "''") & "')"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
         If Not IOerror Then
             CanGrabados += 1
@@ -654,8 +653,7 @@ Public Class ClClt11a
         ' Callers that pass a complete statement in strTabla leave strValores empty. The swap is
         ' skipped, so the commas in that statement survive.
         If strValores.Length > 1 Then
-            strValores = Replace(strValores, ",", ".")
-            strValores = Replace(strValores, ";", ",")
+            strValores = Separadores(strValores)
         End If
 
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)

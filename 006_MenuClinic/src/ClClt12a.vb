@@ -201,8 +201,7 @@ Public Class ClClt12a
 		' Values are joined with semicolons so that the comma-to-point swap turns a decimal comma
 		' in C12Mon (1234,5) into 1234.5. The semicolons then become the SQL separators.
 		strValores = "(" & C12Ide & "; " & C12Id11 & "; " & C12Cia & "; " & C12Clt & "; " & C12Age & "; " & C12Trn & "; " & C12Doc & "; '" & Replace(C12Feh, "'", "''") & "'; " & C12Mon & "; " & C12Cpb & "; '" & Replace(C12User, "'", "''") & "'; '" & Replace(C12FMod, "'", "''") & "')"
-		strValores = Replace(strValores, ",", ".")
-		strValores = Replace(strValores, ";", ",")
+		strValores = Separadores(strValores)
 
 		IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
 

@@ -73,10 +73,9 @@ Public Class ClCon61p
 		strTabla = "Con61p"
 		strCampos = "(C61CIA, C61Trn, C61Tip, C61Mon, C61Tax, C61Net)"
 		strValores = "(" & C61CIA & "; " & C61Trn & "; " & C61Tip & "; '" & Replace(C61Mon, "'", "''") & "'; '" & Replace(C61Tax, "'", "''") & "'; '" & Replace(C61Net, "'", "''") & "')"
-		' Semicolons stand in for separators until commas are turned into points, then become the
-		' SQL commas.
-		strValores = Replace(strValores, ",", ".")
-		strValores = Replace(strValores, ";", ",")
+		' Semicolons stand in for separators until commas outside quoted text are turned into
+		' points, then become the SQL commas; quoted text is kept as typed.
+		strValores = Separadores(strValores)
 		IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
 	End Sub
 	Public Sub ModificarReg()
@@ -88,8 +87,7 @@ Public Class ClCon61p
 
 	Public Sub ModificarInterno()
 		IOerror = False
-		strValores = Replace(strValores, ",", ".")
-		strValores = Replace(strValores, ";", ",")
+		strValores = Separadores(strValores)
 		IOerror = SaguComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)
 	End Sub
 	Public Sub EliminarReg()

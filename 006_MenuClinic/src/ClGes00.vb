@@ -80,11 +80,9 @@ Public Class ClGes00
                      & "; " & G00Mem _
                      & "; " & G00App _
                      & ")"
-        ' Values are first joined with ";" so that commas inside the text can be turned into "."
-        ' before the ";" separators become ",". Reversing these two lines would turn the
-        ' separators into periods. For example, a version "1,2" is stored as "1.2".
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Values are first joined with ";"; outside quoted text, commas become "." and the ";"
+        ' separators become ",". Quoted text is kept: a version "1,2" is stored as "1,2".
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -101,8 +99,7 @@ Public Class ClGes00
 
     Private Sub ModificarInterno()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

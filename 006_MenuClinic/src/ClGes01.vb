@@ -61,9 +61,8 @@ Public Class ClGes01
                      & "'; '" & Replace(G01Rif, "'", "''") _
                      & "'; '" & Replace(G01Tip, "'", "''") _
                      & "')"
-        ' A comma in the name, month-end or Rif text is stored as a period.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' A comma in the name, month-end or Rif text is stored as typed.
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -81,8 +80,7 @@ Public Class ClGes01
 
     Public Sub ModificarInterno()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -82,10 +82,9 @@ Public Class ClGes02
                      & "'; '" & Replace(G02ZIP, "'", "''") _
                      & "'; '" & Replace(G02Pais, "'", "''") _
                      & "')"
-        ' As in ClGes00, a comma inside any text becomes a period. For example, "Suite 4, Floor 2"
-        ' is stored as "Suite 4. Floor 2".
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' As in ClGes00, a comma inside any text is kept. For example, "Suite 4, Floor 2"
+        ' is stored as typed.
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -107,8 +106,7 @@ Public Class ClGes02
 
     Public Sub ModificarInterno()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -77,9 +77,9 @@ Public Class ClGes03Dpt
         strTabla = "Ges03Dpt"
         strCampos = "(G03dCia, G03dDpt, G03dNam)"
         strValores = "(" & G03dCia & "; '" & Replace(G03dDpt, "'", "''") & "'; '" & Replace(G03dNam, "'", "''") & "')"
-        ' Values are written with ";" between them and turned into "," in one pass, so a ";" typed
-        ' into the code or name is stored as ",".
-        strValores = Replace(strValores, ";", ",")
+        ' Values are written with ";" between them and turned into "," outside quoted text, so a
+        ' ";" typed into the code or name is stored as typed.
+        strValores = Separadores(strValores)
         IOerror = LanmedexComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     '// -----------------------------------------------------------------------------------

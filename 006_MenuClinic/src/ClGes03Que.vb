@@ -69,7 +69,7 @@ Public Class ClGes03Que
         strTabla = "Ges03Que"
         strCampos = "(G03qQue, G03qNam)"
         strValores = "(" & G03qQue & "; '" & Replace(G03qNam, "'", "''") & "')"
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = LanmedexComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     '// -----------------------------------------------------------------------------------

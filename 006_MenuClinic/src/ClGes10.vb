@@ -153,10 +153,9 @@ Public Class ClGes10
                                    "'" & Replace(G10Dpt, "'", "''") & "'; " &
                                    "'" & Replace(G10User, "'", "''") & "'; " &
                                    "'" & Replace(G10FMod, "'", "''") & "')"
-                ' Commas inside values become periods first, and then the ";" separators become
-                ' commas. G10Dpt "A,B" is stored as "A.B".
-                strValores = Replace(strValores, ",", ".")
-                strValores = Replace(strValores, ";", ",")
+                ' Outside quoted text, commas become periods and the ";" separators become
+                ' commas. G10Dpt "A,B" is stored as typed.
+                strValores = Separadores(strValores)
                 IOerror = LanmedexComun.Conex.WritDatos(strTabla, strCampos, strValores)
             End If
         End If
@@ -179,10 +178,9 @@ Public Class ClGes10
     '// -----------------------------------------------------------------------------------
     Public Sub ModificarInterno()
         IOerror = False
-        ' Assignments in strValores must be separated with ";", since any "," is turned into "."
-        ' here.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Assignments in strValores must be separated with ";", since any "," outside quoted text
+        ' is turned into "." here.
+        strValores = Separadores(strValores)
         IOerror = LanmedexComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     '// -----------------------------------------------------------------------------------

@@ -125,10 +125,9 @@ Public Class ClGes10Soc
                         ' Values are first joined with semicolons so that a decimal comma from the
                         ' current culture can become a period before the semicolons become the
                         ' commas SQL needs. Commas typed in G10sRel or G10sCta are stored as
-                        ' periods too.
+                        ' typed (quoted text is skipped).
                         strValores = "(" & G10sCia & "; " & G10sCod & "; " & G10sSoc & ";'" & Replace(G10sRel, "'", "''") & "' ;'" & Replace(G10sCta, "'", "''") & "')"
-                        strValores = Replace(strValores, ",", ".")
-                        strValores = Replace(strValores, ";", ",")
+                        strValores = Separadores(strValores)
 
                         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
                     End If

@@ -571,11 +571,10 @@ Public Class ClGes11
             strValores = "(" & G11Cod & "; " & G11Tip & "; '" & SqlTexto(G11Ape) & "'; '" & SqlTexto(G11Nam) & "'; '" & SqlTexto(G11Nac) & "'; '" &
                                 SqlTexto(G11SSN) & "'; '" & SqlTexto(G11Sex) & "'; '" & SqlTexto(G11Edc) & "'; '" & SqlTexto(G11BusNam) & "'; '" &
                                 SqlTexto(G11Gru) & "'; '" & SqlTexto(G11User) & "'; '" & SqlTexto(G11FMod) & "')"
-            ' Values are joined with ";" so that every comma already in the text can become a
-            ' period before the ";" become commas, e.g. "SMITH, JR" is stored as "SMITH. JR"; a
-            ' ";" typed in a text value also turns into a comma.
-            strValores = Replace(strValores, ",", ".")
-            strValores = Replace(strValores, ";", ",")
+            ' Values are joined with ";"; outside quoted text, commas become periods and the ";"
+            ' become commas, so "SMITH, JR" is stored as typed, and so is a ";" typed in a text
+            ' value.
+            strValores = Separadores(strValores)
             IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
             ' The master table is reloaded whether or not the write succeeded.
             ClinDTMem.CargarGes11Clientes()                               ' Actualiza el DataTable Maestro
@@ -597,10 +596,9 @@ Public Class ClGes11
 
     Sub ModificarInterno()
         IOerror = False
-        ' Same separator swap as GrabaReg: commas inside values become periods, then ";" become
-        ' the commas between assignments.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Same separator swap as GrabaReg: outside quoted text, commas become periods and ";"
+        ' become the commas between assignments.
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

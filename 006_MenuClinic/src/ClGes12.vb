@@ -99,11 +99,9 @@ Public Class ClGes12
                          EscTxt(G12CIU) & "'; '" & EscTxt(G12EDO) & "'; '" & EscTxt(G12ZIP) & "'; '" & EscTxt(G12Pais) & "'; '" &
                          EscTxt(G12User) & "'; '" & EscTxt(G12FMod) & "')"
 
-        ' Values are joined with ';' so that commas typed by the user can be turned into periods
-        ' first. Doing the two replacements in the other order would turn the separators into
-        ' periods too. Example: "Main St, 4" is stored as "Main St. 4".
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Values are joined with ';'; outside quoted text, commas become periods and ';' commas.
+        ' Text typed by the user is kept: "Main St, 4" is stored as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
     End Sub
@@ -133,8 +131,7 @@ Public Class ClGes12
     Public Sub ModificarInterno()
         '.-Conversiones adicionales antes de Grabar
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

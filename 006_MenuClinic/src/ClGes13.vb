@@ -87,8 +87,7 @@ Public Class ClGes13
         strValores = "(" & G13Cod & "; '" & EscTxt(G13QUE) & "'; '" & EscTxt(G13Coun) & "'; '" & EscTxt(G13Area) & "'; '" &
                          EscTxt(G13Numb) & "'; '" & EscTxt(G13Extc) & "'; '" & EscTxt(G13User) & "'; '" & EscTxt(G13FMod) & "')"
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
     End Sub
@@ -121,8 +120,7 @@ Public Class ClGes13
     Public Sub ModificarInterno()
         '.-Conversiones adicionales antes de Grabar
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

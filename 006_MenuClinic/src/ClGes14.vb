@@ -107,8 +107,7 @@ Public Class ClGes14
         strCampos = "(G14COD, G14Que, G14Mail, G14Doma, G14User, G14FMod)"
         strValores = "(" & G14Cod & "; '" & EscTxt(G14QUE) & "'; '" & EscTxt(G14Mail) & "'; '" & EscTxt(G14Doma) & "'; '" & EscTxt(G14User) & "'; '" & EscTxt(G14FMod) & "')"
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -123,8 +122,7 @@ Public Class ClGes14
     Public Sub ModificarInterno()
         '.-Conversiones adicionales antes de Grabar
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub

@@ -695,9 +695,9 @@ Public Class ClGes19App
         strTabla = "Ges19App"
         strCampos = "(G19Ide, G19Cia, G19Att, G19Date, G19Tim1, G19Min1, G19Tim1E, G19StepG, G19Tex0G, G19Tex1, G19Tipo, G19Lugar, G19CanCus, G19CanAtt)"
         strValores = "(" & G19Ide & "; " & G19Cia & "; " & G19Att & "; '" & SqlTexto(G19Date) & "'; '" & SqlTexto(G19Tim1) & "'; '" & G19Min1 & "'; '" & SqlTexto(G19Tim1E) & "'; " & G19StepG & "; '" & SqlTexto(G19Tex0G) & "'; '" & SqlTexto(G19Tex1) & "'; '" & SqlTexto(G19Tipo) & "'; '" & SqlTexto(G19Lugar) & "'; " & G19CanCus & "; " & G19CanAtt & ")"
-        ' Only ";" is swapped here, so a semicolon inside any text value reaches WritDatos as a
-        ' comma, e.g. "a;b" becomes "a,b".
-        strValores = Replace(strValores, ";", ",")
+        ' The swap skips quoted text, so a semicolon inside any text value reaches WritDatos as
+        ' typed, e.g. "a;b" stays "a;b".
+        strValores = Separadores(strValores)
         Me.IOerror = LanmedexComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub GrabaRegCus()
@@ -711,7 +711,7 @@ Public Class ClGes19App
         strTabla = "Ges19Cus"
         strCampos = "(G19Ide, G19Cus, G19Tim2, G19Tim3, G19Tim4, G19Min2, G19Min2a, G19Min3, G19Fact, G19Step, G19Tex0, G19Tex2, G19User, G19FMod)"
         strValores = "(" & G19Ide & "; " & G19Cus & "; '" & SqlTexto(G19Tim2) & "'; '" & SqlTexto(G19Tim3) & "'; '" & SqlTexto(G19Tim4) & "'; " & G19Min2 & "; " & G19Min2a & "; " & G19Min3 & "; " & G19Fact & "; " & G19Step & "; '" & SqlTexto(G19Tex0) & "'; '" & SqlTexto(G19Tex2) & "'; '" & SqlTexto(G19User) & "'; '" & SqlTexto(G19FMod) & "')"
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         Me.IOerror = LanmedexComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub ModificarNewLead()
@@ -839,12 +839,10 @@ Public Class ClGes19App
     End Sub
     Public Sub ModificarInterno()
         Me.IOerror = False
-        ' Assignment lists are written with ";" between columns. Commas are turned into periods
-        ' first, and only then ";" into ",". A comma typed inside a text value therefore reaches
-        ' UpdaDatos as a period, e.g. "Smith, J" becomes "Smith. J". Swapping the two lines would
-        ' turn every separator into a period.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Assignment lists are written with ";" between columns. Outside quoted text, commas are
+        ' turned into periods and ";" into ",". A comma typed inside a text value reaches
+        ' UpdaDatos as typed, e.g. "Smith, J" stays "Smith, J".
+        strValores = Separadores(strValores)
         Me.IOerror = LanmedexComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     Public Sub Eliminar_Citas_Pdtes(ByVal pCod As Integer)

@@ -158,9 +158,9 @@ Public Class ClGes19Blk
         strTabla = "Ges19Blk"
         strCampos = "(G19Ide, G19Cia, G19Att, G19Date, G19Tim1, G19Min1, G19Tim1E, G19StepG, G19Tex0G, G19Tex1, G19Tipo, G19Lugar, G19CanCus, G19CanAtt)"
         strValores = "(" & G19Ide & "; " & G19Cia & "; " & G19Att & "; '" & SqlTxt(G19Date) & "'; '" & SqlTxt(G19Tim1) & "'; '" & G19Min1 & "'; '" & SqlTxt(G19Tim1E) & "'; " & G19StepG & "; '" & SqlTxt(G19Tex0G) & "'; '" & SqlTxt(G19Tex1) & "'; '" & SqlTxt(G19Tipo) & "'; '" & SqlTxt(G19Lugar) & "'; " & G19CanCus & "; " & G19CanAtt & ")"
-        ' The list is built with semicolons and then turned into commas, so a semicolon typed
-        ' in a text field becomes a comma as well.
-        strValores = Replace(strValores, ";", ",")
+        ' The list is built with semicolons and then turned into commas outside quoted text, so
+        ' a semicolon typed in a text field is kept.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
     End Sub
@@ -218,10 +218,9 @@ Public Class ClGes19Blk
     Public Sub ModificarInterno()
 
         IOerror = False
-        ' Commas in the values become periods first, and only then do the semicolon separators
-        ' become commas. In the reverse order the separators would also end as periods.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Outside quoted text, commas become periods and the semicolon separators become
+        ' commas; quoted text is kept as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
 
     End Sub

@@ -141,9 +141,9 @@ Public Class ClGes19Cus
                                      "G19Tex0, G19Tex2, G19User, G19FMod)"
         strValores = "(" & G19Ide & "; " & G19Cus & "; '" & SqlTxt(G19Tim2) & "'; '" & SqlTxt(G19Tim3) & "'; '" & SqlTxt(G19Tim4) & "'; " & G19Min2 & "; " & G19Min2a & "; " & G19Min3 & "; " &
                             G19Fact & "; " & G19Step & "; '" & SqlTxt(G19Tex0) & "'; '" & SqlTxt(G19Tex2) & "'; '" & SqlTxt(G19User) & "'; '" & SqlTxt(G19FMod) & "')"
-        ' Values are joined with ';' and then every ';' becomes ','. A semicolon inside a text
-        ' field is stored as a comma.
-        strValores = Replace(strValores, ";", ",")
+        ' Values are joined with ';' and then every ';' outside quoted text becomes ','. A
+        ' semicolon inside a text field is stored as typed.
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -164,11 +164,9 @@ Public Class ClGes19Cus
 
     Public Sub ModificarInterno()
         IOerror = False
-        ' The order matters here. Commas, including decimal commas, become dots first, and then
-        ' the ';' separators become commas. Swapping the two lines would turn the separators into
-        ' dots.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Outside quoted text, commas, including decimal commas, become dots and the ';'
+        ' separators become commas; quoted text is kept as typed.
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

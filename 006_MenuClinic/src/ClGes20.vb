@@ -95,7 +95,7 @@ Public Class ClGes20
         strTabla = "Ges20Trn"
         strCampos = "(G20Grup, G20Serv, G20Tran, G20MinP, G20Mont)"
         strValores = "('" & SqlTxt(G20Grup) & "'; '" & SqlTxt(G20Serv) & "'; '" & SqlTxt(G20Tran) & "'; " & G20MinP & "; " & G20Mont & ")"
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub EliminarReg()

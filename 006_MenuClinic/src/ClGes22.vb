@@ -204,7 +204,7 @@ Public Class ClGes22
             strValores &= G22Fac & ")"
             ' Fields are joined with ";" so that separators can be told apart until this point,
             ' where they become the commas the column list expects.
-            strValores = Replace(strValores, ";", ",")
+            strValores = Separadores(strValores)
             IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
 
             ' After the insert, the Ges21Mon row for this service and customer is created if

@@ -124,7 +124,7 @@ Public Class ClGes29Res
             strCampos = "(G29rCia, G29rAtt, G29rYea, G29rSem, G29rIni, G29rFin, G29rMin1, G29rHoM1, G29rMon1, G29rMin2, G29rHoM2, G29rMon2, G29rPag, G29rDat)"
             ' Values are separated by ";" here and turned into commas on the next line.
             strValores = "(" & G29rCia & "; " & G29rAtt & "; " & G29rYea & "; " & G29rSem & "; '" & Replace(G29rIni, "'", "''") & "'; '" & Replace(G29rFin, "'", "''") & "'; " & G29rMin1 & "; '" & Replace(G29rHoM1, "'", "''") & "'; " & G29rMon1 & "; " & G29rMin2 & "; '" & Replace(G29rHoM2, "'", "''") & "'; " & G29rMon2 & "; '" & Replace(G29rPag, "'", "''") & "'; '" & Replace(G29rDat, "'", "''") & "')"
-            strValores = Replace(strValores, ";", ",")
+            strValores = Separadores(strValores)
             IOerror = False
             IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
         End If
@@ -141,8 +141,7 @@ Public Class ClGes29Res
     End Sub
     Public Sub ModificarInterno()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -92,7 +92,7 @@ Public Class ClGes30
             strTabla = "Ges30"
             strCampos = "(G30Cia, G30Att, G30Ctto, G30Mon1, G30Mon2, G30User, G30FMod)"
             strValores = "(" & G30Cia & "; " & G30Att & "; '" & Replace(G30Ctto, "'", "''") & "'; " & G30Mon1 & "; " & G30Mon2 & "; '" & Replace(G30User, "'", "''") & "'; '" & G30FMod & "')"
-            strValores = Replace(strValores, ";", ",")
+            strValores = Separadores(strValores)
             IOerror = False
             IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
         End If
@@ -110,11 +110,9 @@ Public Class ClGes30
     End Sub
     Public Sub ModificarInterno()
         IOerror = False
-        ' Commas become dots first, turning decimal commas in the amounts into dots; only then do
-        ' the ";" separators become commas. Swapping the two lines would turn the separators into
-        ' dots.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Outside quoted text, commas become dots, turning decimal commas in the amounts into
+        ' dots, and the ";" separators become commas; quoted text is kept as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -53,11 +53,10 @@ Public Class ClINV05t
         strTabla = "INV05t"
         strCampos = "(I05TRN, I05NOM, I05NIV, I05TRX, I05Sig, I05Doc, I05Que, I05Abr)"
         strValores = "(" & I05TRN & "; '" & SqlTexto(I05NOM) & "'; " & I05NIV & "; " & I05TRX & "; '" & SqlTexto(I05Sig) & "'; " & I05Doc & "; " & I05Que & "; '" & SqlTexto(I05Abr) & "')"
-        ' Values are first joined with ";" so commas inside them can become periods before ";"
-        ' becomes the SQL separator. Example: the name "Compra, local" is saved as "Compra.
-        ' local", and a ";" typed in a text ends up as ",".
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Values are first joined with ";"; outside quoted text, commas become periods and ";"
+        ' becomes the SQL separator. Example: the name "Compra, local" is saved as typed, and so
+        ' is a ";" typed in a text.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Sub ModificarReg()
@@ -67,8 +66,7 @@ Public Class ClINV05t
         strValores = "I05NOM = '" & SqlTexto(I05NOM) & "'; I05NIV = " & I05NIV & "; I05TRX = " & I05TRX &
                     "; I05Sig = '" & SqlTexto(I05Sig) & "'; I05Doc = " & I05Doc & "; I05Que = " & I05Que & "; " &
                     "I05Abr = '" & SqlTexto(I05Abr) & "'"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     Sub EliminaReg()

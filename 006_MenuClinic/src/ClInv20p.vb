@@ -44,9 +44,8 @@ Public Class ClInv20p
                       "'" & SqlTexto(I20Nam) & "'; '" & SqlTexto(I20Cla) & "'; " & I20PvP & ")"
         ' I20PvP is turned into text with the current culture, so 12,50 under a comma-decimal
         ' setting becomes 12.50 before ";" turns into the column separator. Commas inside
-        ' I20Nam also become periods.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' I20Nam are kept as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Sub ModificarReg()
@@ -59,13 +58,12 @@ Public Class ClInv20p
         ModificarInterno()
     End Sub
     ''' <summary>
-    ''' Callers must separate assignments with ";" and leave no ";" inside values, since this
-    ''' swap turns every ";" into a comma.
+    ''' Callers must separate assignments with ";"; this swap turns every ";" outside quoted
+    ''' text into a comma.
     ''' </summary>
     Sub ModificarInterno()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     Sub EliminarReg()    ' Anula el codigo

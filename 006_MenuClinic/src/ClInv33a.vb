@@ -142,8 +142,7 @@ Public Class ClInv33a
                          I33Fac & "; '" & Replace(I33Feh, "'", "''") & "'; " & I33Trn & "; " & I33Ref & "; " & I33Ven & "; " & I33Bru & "; " &
                          I33Dct & "; " & I33Sub & "; " & I33Tax & "; " & I33Net & "; '" & Replace(I33User, "'", "''") & "'; '" & Replace(I33FMod, "'", "''") & "')"
 
-            strValores = Replace(strValores, ",", ".")
-            strValores = Replace(strValores, ";", ",")
+            strValores = Separadores(strValores)
             IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
         End If
     End Sub

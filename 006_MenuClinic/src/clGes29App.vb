@@ -120,7 +120,7 @@ Public Class ClGes29App
             strValores = "(" & G29Ide & "; " & G29Cia & "; " & G29Att & "; '" & Replace(G29Date, "'", "''") & "'; '" & Replace(G29Time1, "'", "''") & "'; " & G29Minu1 & "; " & G29Minu2 & "; '" &
                                Replace(G29Time2, "'", "''") & "'; '" & Replace(G29Texto, "'", "''") & "'; " & G29Cus & "; " & G29PagoC & "; '" & Replace(G29User, "'", "''") & "'; '" & Replace(G29FMod, "'", "''") & "')"
             ' The ";" placeholders become the commas that separate the values for WritDatos.
-            strValores = Replace(strValores, ";", ",")
+            strValores = Separadores(strValores)
 
             IOerror = False
             IOerror = Conex.WritDatos(strTabla, strCampos, strValores)

@@ -30,8 +30,10 @@ Public Class ClientesTests
         Clinica.Clic(pDg, pCol, pDg.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(pBus).Value).Trim = pValor).Index)
     End Sub
 
-    <Fact>
-    Public Sub Agregar_Cliente_Graba_Persona_Direccion_Telefono_Y_Clasificacion()
+    <Theory>
+    <InlineData("1 Main St")>
+    <InlineData("1 Main St, Apt 2; Rear")>
+    Public Sub Agregar_Cliente_Graba_Persona_Direccion_Telefono_Y_Clasificacion(pDir As String)
         Dialogos.AlAbrir(Of Ge1001)(Sub(f)
                                         f.ComboTipoPersona.SelectedIndex = 1
                                         f.BtnNewCust.PerformClick()
@@ -39,7 +41,7 @@ Public Class ClientesTests
                                     End Sub)
         Dialogos.AlAbrir(Of Ge1101a)(Sub(f)
                                          f.TxtG11Nam.Text = "Ana" : f.TxtG11Ape.Text = Ape
-                                         f.TxtG12Dir.Text = "1 Main St" : f.TxtG12Ciu.Text = "Miami" : f.TxtG12Edo.Text = "FL" : f.TxtG12Zip.Text = "33101"
+                                         f.TxtG12Dir.Text = pDir : f.TxtG12Ciu.Text = "Miami" : f.TxtG12Edo.Text = "FL" : f.TxtG12Zip.Text = "33101"
                                          f.TxtG13Area.Text = "305" : f.TxtG13Numb.Text = "5551234"
                                          ' Country given: the default "+1" is misread by HsUtil's "+" join rewrite (see report)
                                          f.TxtG13Coun.Text = "1"
@@ -54,7 +56,7 @@ Public Class ClientesTests
         Dim Cod = CInt(BaseDatos.Valor("SELECT G11Cod FROM Ges11 WHERE G11Ape = @p0", Ape))
         Assert.Equal(Cod, CInt(BaseDatos.Valor("SELECT G00Clt FROM Ges00 WHERE G00Clave = '1'")))
         Assert.Equal("ANA 0", Clinica.Fila("SELECT G11Nam, G11Tip FROM Ges11 WHERE G11Cod = @p0", Cod))
-        Assert.Equal("H 1 MAIN ST MIAMI FL 33101 USA", Clinica.Fila("SELECT G12Que, G12Dir, G12Ciu, G12Edo, G12Zip, G12Pais FROM Ges12 WHERE G12Cod = @p0", Cod))
+        Assert.Equal("H " & pDir.ToUpper & " MIAMI FL 33101 USA", Clinica.Fila("SELECT G12Que, G12Dir, G12Ciu, G12Edo, G12Zip, G12Pais FROM Ges12 WHERE G12Cod = @p0", Cod))
         Assert.Equal("A 1 305 5551234", Clinica.Fila("SELECT G13Que, G13Coun, G13Area, G13Numb FROM Ges13 WHERE G13Cod = @p0", Cod))
         Assert.Equal("1 1 A", Clinica.Fila("SELECT G10Cia, G10Que, G10Sit FROM Ges10 WHERE G10Cod = @p0", Cod))
     End Sub

@@ -406,7 +406,7 @@ Public Class Cc1201b
 
         Dim ColIdx As Integer = e.ColumnIndex
         ' A click on the row header gives column index -1 and is ignored.
-        If ColIdx < 0 Then
+        If ColIdx < 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
 
@@ -438,7 +438,7 @@ Public Class Cc1201b
 
     End Sub
     Private Sub DgC12_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgC12.CellClick
-        If DgC12.RowCount <= 0 Then
+        If DgC12.RowCount <= 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
 

@@ -281,6 +281,7 @@ Public Class Cc1106c
 
     '.........................................Click the View button to see the invoice detail'
     Private Sub DgC11a_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgC11a.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DgC11a.RowCount > 0 Then
             Dim wColumnIndex As Integer = e.ColumnIndex
             ' The button column is found by its upper-cased Name, so renaming BtnVer stops the

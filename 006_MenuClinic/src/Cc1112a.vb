@@ -261,6 +261,7 @@ Public Class Cc1112a
         End If
     End Sub
     Private Sub DgC11a_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgC11a.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DgC11a.RowCount > 0 Then
             Dim wNCol As Integer = e.ColumnIndex
             ' Column 0 is skipped. Only the View button column opens the detail, using the C11Ide

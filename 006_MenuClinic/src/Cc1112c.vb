@@ -273,6 +273,7 @@ Public Class Cc1112c
     End Sub
 
     Private Sub DgC11a_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgC11a.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DgC11a.RowCount > 0 Then
             Dim wColCli As Integer = e.ColumnIndex
             ' Column 0 is the I.D. column and never the button. The button is found by its column

@@ -131,6 +131,7 @@ Public Class Ge1001
         End If
     End Sub
     Private Sub DgGes11_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGGes11.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim Cod As Integer
         If DGGes11.RowCount > 0 Then
             If DGGes11.CurrentRow.Index >= 0 Then

@@ -191,6 +191,7 @@ Public Class Ge1002a
     End Sub
 
     Private Sub DGRelations_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGRelations.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DGRelations.RowCount > 0 Then
             If DGRelations.CurrentRow.Index >= 0 Then
                 ' A delete is detected by the clicked column's DataPropertyName, not by its

@@ -250,7 +250,7 @@ Partial Public Class Ge1101a
     End Sub
 
     Private Sub DGCiaRole_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGCiaRole.CellClick
-        If Me.DGCiaRole.RowCount <= 0 OrElse Me.DGCiaRole.CurrentRow.Index < 0 Then Exit Sub
+        If Me.DGCiaRole.RowCount <= 0 OrElse Me.DGCiaRole.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
         ' The action is chosen by the clicked column's DataPropertyName. Clicks on data columns
         ' fall through to Case Else and do nothing.
         Select Case Me.DGCiaRole.Columns(Me.DGCiaRole.CurrentCell.ColumnIndex).DataPropertyName
@@ -285,6 +285,7 @@ Partial Public Class Ge1101a
     End Sub
 
     Private Sub DGAdress_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGAdress.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If Me.DGAdress.RowCount <= 0 OrElse Me.DGAdress.CurrentRow.Index < 0 Then
             MostrarError()
             Exit Sub
@@ -325,6 +326,7 @@ Partial Public Class Ge1101a
     End Sub
 
     Private Sub DGPhones_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGPhones.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If Me.DGPhones.RowCount <= 0 OrElse Me.DGPhones.CurrentRow.Index < 0 Then
             MostrarError()
             Exit Sub
@@ -351,6 +353,7 @@ Partial Public Class Ge1101a
     End Sub
 
     Private Sub DGMail_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGMail.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If Me.DGMail.RowCount <= 0 OrElse Me.DGMail.CurrentRow.Index < 0 Then
             MostrarError()
             Exit Sub

@@ -269,6 +269,7 @@ Public Class Ge1106a
     End Sub
         '
     Private Sub DgGes11_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgGes11.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DgGes11.RowCount > 0 Then
             If DgGes11.CurrentRow.Index >= 0 Then ' Si la línea está seleccionada.
                 ' Any cell click clears the filter boxes.

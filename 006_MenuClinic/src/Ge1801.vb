@@ -221,7 +221,7 @@ Public Class Ge1801
     '26-ENE-2020  Evento que captura el click en Modificar o en Borrar de la Linea correspondiente.
     Private Sub DgGes18_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgGes18.CellClick
         If DgGes18.RowCount <= 0 Then Exit Sub
-        If DgGes18.CurrentRow.Index < 0 Then Exit Sub
+        If DgGes18.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
 
         If DgGes18.Columns(DgGes18.CurrentCell.ColumnIndex).DataPropertyName = "BtnMod" Then
             SaguComun.ClinDTMem.wg18T1.G181Ct1 = DgGes18.CurrentRow.Cells("G181Ct1").Value

@@ -181,7 +181,7 @@ Public Class Ge1806a
         If DgGes18.RowCount <= 0 Then Exit Sub
         Dim ColIndex As Integer = e.ColumnIndex
         ' Index 0 is the level-1 column and -1 is the row header, so neither acts as a button.
-        If ColIndex <= 0 Then Exit Sub
+        If ColIndex <= 0 OrElse e.RowIndex < 0 Then Exit Sub
         Dim ColName As String = DgGes18.Columns(ColIndex).Name.Trim.ToUpper
         If ColName = "BTNSEL" Then
             RetornoGe1806a = New RetornoGe1806a

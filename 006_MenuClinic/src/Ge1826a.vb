@@ -179,6 +179,7 @@ Public Class Ge1826a
     ''' G10Cod cell.
     ''' </summary>
     Private Sub DgGes11_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGGes11.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DGGes11.RowCount() > 0 Then
             If DGGes11.CurrentRow.Index >= 0 Then
                 Dim wCod As Integer

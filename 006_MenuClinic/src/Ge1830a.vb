@@ -144,6 +144,7 @@ Public Class Ge1830a
     End Sub
 
     Private Sub DgGes19_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGGes19.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DGGes19.RowCount > 0 Then
             If DGGes19.CurrentRow.Index >= 0 Then
                 ' Buttons are matched by DataPropertyName, and View does nothing.

@@ -358,7 +358,7 @@ Public Class Ge1901
     Private Sub DgG19_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19.CellClick
         ' Clicks with no rows, or on a header row, are ignored.
         If DgG19.RowCount <= 0 Then Exit Sub
-        If DgG19.CurrentRow.Index < 0 Then Exit Sub
+        If DgG19.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
 
         If DgG19.Columns(DgG19.CurrentCell.ColumnIndex).DataPropertyName = "BtnVer" Then
             SavIde = DgG19.CurrentRow.Cells.Item("G19Ide").Value

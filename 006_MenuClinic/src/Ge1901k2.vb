@@ -239,6 +239,7 @@ Public Class Ge1901k2
     End Sub
 
     Private Sub DgG19_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DgG19.RowCount > 0 Then
             If DgG19.CurrentRow.Index >= 0 Then
                 ' The row key is stored on any cell click, before the button is checked. BtnOff

@@ -158,7 +158,7 @@ Public Class Ge1906a
 
     Private Sub DgG19_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgG19.CellClick
         If DgG19.RowCount > 0 Then
-            If DgG19.CurrentRow.Index < 0 Then Exit Sub
+            If DgG19.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
         Else
             Exit Sub
         End If

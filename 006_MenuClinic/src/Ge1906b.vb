@@ -362,6 +362,7 @@ Public Class Ge1906b
     End Sub
 
     Private Sub DgG19_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DgG19.RowCount > 0 Then
             With DgG19
                 If .CurrentRow.Index >= 0 Then

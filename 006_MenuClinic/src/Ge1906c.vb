@@ -223,7 +223,7 @@ Public Class Ge1906c
         If DgG19.RowCount <= 0 Then
             Exit Sub
         End If
-        If DgG19.CurrentRow.Index < 0 Then
+        If DgG19.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         ' Only the "View App" button column acts; clicks on other cells are ignored.

@@ -323,7 +323,7 @@ Public Class Ge1906d
 
         If DgG19.RowCount <= 0 Then Exit Sub
 
-        If DgG19.CurrentRow.Index < 0 Then Exit Sub
+        If DgG19.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
 
         ' The view button is found by its DataPropertyName, not by its column position.
         If DgG19.Columns(DgG19.CurrentCell.ColumnIndex).DataPropertyName = "BtnVer" Then

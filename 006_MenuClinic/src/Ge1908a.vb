@@ -100,6 +100,7 @@ Public Class Ge1908a
     End Sub
     '--------------------------------------------------------------------------------
     Private Sub DgG19a_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19a.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DgG19a.RowCount > 0 Then
             If DgG19a.CurrentRow.Index >= 0 Then
                 ' The action is chosen by the DataPropertyName of the current cell's column.
@@ -129,6 +130,7 @@ Public Class Ge1908a
     End Sub
     '--------------------------------------------------------------------------------
     Private Sub DgG19b_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19b.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DgG19b.RowCount > 0 Then
             If DgG19b.CurrentRow.Index >= 0 Then
                 If DgG19b.Columns(DgG19b.CurrentCell.ColumnIndex).DataPropertyName = "BtnRet1" Then
@@ -168,6 +170,7 @@ Public Class Ge1908a
     End Sub
     '--------------------------------------------------------------------------------
     Private Sub DgG19c_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19c.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DgG19c.RowCount > 0 Then
             If DgG19c.CurrentRow.Index >= 0 Then
                 If DgG19c.Columns(DgG19c.CurrentCell.ColumnIndex).DataPropertyName = "BtnRet2" Then

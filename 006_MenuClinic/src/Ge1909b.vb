@@ -345,6 +345,7 @@ Public Class Ge1909b
     End Sub
 
     Private Sub DgG19_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgG19.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DgG19.RowCount > 0 Then
             If Not DgG19.CurrentRow.Index < 0 Then
                 ' The action is chosen by the DataPropertyName of the current cell's column.

@@ -226,7 +226,7 @@ Public Class Ge1931a
     End Sub
     Private Sub DgG19_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DgG19.CellClick
         If DgG19.RowCount > 0 Then
-            If DgG19.CurrentRow.Index < 0 Then Exit Sub
+            If DgG19.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
             ' The button columns are told apart by DataPropertyName.
             If DgG19.Columns(DgG19.CurrentCell.ColumnIndex).DataPropertyName = "BtnVer" Then
                 SavIde = DgG19.CurrentRow.Cells("G19Ide").Value

@@ -210,6 +210,7 @@ Public Class Ge1931b
         ValidaTodo()
     End Sub
     Private Sub DgG19_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If DgG19.RowCount > 0 Then
             If DgG19.CurrentRow.Index >= 0 Then
                 ' Buttons are matched by DataPropertyName, so renaming "BtnVer" or "BtnPvp" breaks

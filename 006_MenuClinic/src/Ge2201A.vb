@@ -248,7 +248,7 @@ Public Class Ge2201a
     Private Sub DgG19_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19.CellClick
         ' Clicks on an empty grid or with no current row do nothing.
         If DgG19.RowCount > 0 Then
-            If DgG19.CurrentRow.Index < 0 Then
+            If DgG19.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then
                 Exit Sub
             End If
         Else

@@ -195,7 +195,7 @@ Partial Public Class Ge2901a
         If DgG19.RowCount <= 0 Then Exit Sub
         Dim nCol As Int32 = e.ColumnIndex
         ' Index 0 is the ID column and -1 is the row header, so neither opens anything.
-        If nCol <= 0 Then Exit Sub
+        If nCol <= 0 OrElse e.RowIndex < 0 Then Exit Sub
         Dim sCol As String
         sCol = DgG19.Columns.Item(nCol).Name.Trim.ToUpper
         If sCol = "BTNVER" Then

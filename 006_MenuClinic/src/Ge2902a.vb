@@ -227,7 +227,7 @@ Public Class Ge2902a
     Private Sub DgG29_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG29.CellClick
 
         If DgG29.RowCount > 0 Then
-            If DgG29.CurrentRow.Index < 0 Then
+            If DgG29.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then
             Else
                 If DgG29.Columns(DgG29.CurrentCell.ColumnIndex).DataPropertyName = "BtnVer" Then
 

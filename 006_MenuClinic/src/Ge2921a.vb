@@ -284,7 +284,7 @@ Public Class Ge2921a
 
     Private Sub DgG29_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgG29.CellClick
         If DgG29.RowCount <= 0 Then Exit Sub
-        If DgG29.CurrentRow.Index < 0 Then Exit Sub
+        If DgG29.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
         ' The button column is identified by DataPropertyName, so column order does not matter.
         If DgG29.Columns(DgG29.CurrentCell.ColumnIndex).DataPropertyName = "BtnVer" Then
             Dim wAtt As Integer = CInt(DgG29.CurrentRow.Cells("G29rAtt").Value)

@@ -118,7 +118,7 @@ Public Class Ge9106a
     Private Sub DG91_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG91.CellClick
         If DG91.RowCount > 0 Then
             ' ==== Verifica que Exista la Linea ========================================================
-            If DG91.CurrentRow.Index < 0 Then Exit Sub
+            If DG91.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
             ' Only the button column picks a row.
             If DG91.Columns(DG91.CurrentCell.ColumnIndex).DataPropertyName = "BtnSel" Then
                 RetornoGe9106a = New RetornoGe9106a()

@@ -128,7 +128,7 @@ Public Class In0501a
     Private Sub DgInv05_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgInv05.CellClick
 
         If DgInv05.RowCount <= 0 Then : Exit Sub : End If
-        If DgInv05.CurrentRow.Index < 0 Then : Exit Sub : End If
+        If DgInv05.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then : Exit Sub : End If
 
         ' Button columns are recognised by the DataPropertyName set in the designer.
         If DgInv05.Columns(DgInv05.CurrentCell.ColumnIndex).DataPropertyName = "BtnMod" Then

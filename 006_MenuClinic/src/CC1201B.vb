@@ -354,7 +354,7 @@ Public Class Cc1201b
         Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' KeyAscii 8 is Backspace, which stays allowed so the user can edit.
-        If Char.IsNumber(e.KeyChar) = True Or KeyAscii = 8 Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or KeyAscii = 8 Then
             e.Handled = False
         Else
             e.Handled = True
@@ -364,7 +364,7 @@ Public Class Cc1201b
 
         Dim KeyAscii As Short = Asc(e.KeyChar)
 
-        If Char.IsNumber(e.KeyChar) = True Or KeyAscii = 8 Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or KeyAscii = 8 Then
             e.Handled = False
         Else
             e.Handled = True
@@ -379,7 +379,7 @@ Public Class Cc1201b
 
         Dim KeyAscii As Short = Asc(e.KeyChar)
 
-        If Char.IsNumber(e.KeyChar) = True Or KeyAscii = 8 Or e.KeyChar = "." Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or KeyAscii = 8 Or e.KeyChar = "." Then
             e.Handled = False
         Else
             e.Handled = True

@@ -254,7 +254,7 @@ Public Class Cc1106c
     Private Sub TxtCodClt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodClt.KeyPress
         Dim wChar As Char = e.KeyChar
         ' Only digits and backspace reach the box; every other key is swallowed.
-        If Char.IsNumber(wChar) Or wChar = Chr(Keys.Back) Then
+        If (wChar >= "0"c AndAlso wChar <= "9"c) Or wChar = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -268,7 +268,7 @@ Public Class Cc1106c
 
     Private Sub TxtCodCus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim wChar As Char = e.KeyChar
-        If Char.IsNumber(wChar) Or wChar = Chr(Keys.Back) Then
+        If (wChar >= "0"c AndAlso wChar <= "9"c) Or wChar = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

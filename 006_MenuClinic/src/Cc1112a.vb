@@ -237,7 +237,7 @@ Public Class Cc1112a
         Dim e_asc As Integer = AscW(e.KeyChar)
         ' Only digits and backspace (character 8) are accepted, so the code converts to an Integer
         ' in the Valida routines.
-        If Char.IsNumber(e.KeyChar) = True Or e_asc = 8 Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or e_asc = 8 Then
             e.Handled = False
         Else
             e.Handled = True
@@ -251,7 +251,7 @@ Public Class Cc1112a
     '
     Private Sub TxtCodCus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim e_asc As Integer = AscW(e.KeyChar)
-        If Char.IsNumber(e.KeyChar) = True Or e_asc = 8 Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or e_asc = 8 Then
             e.Handled = False
         Else
             e.Handled = True

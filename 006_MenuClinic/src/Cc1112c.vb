@@ -251,7 +251,7 @@ Public Class Cc1112c
 
     Private Sub TxtCodClt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodClt.KeyPress
         Dim wKey As Char = e.KeyChar
-        If Char.IsNumber(wKey) Or wKey = Chr(08) Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = Chr(08) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -263,7 +263,7 @@ Public Class Cc1112c
     End Sub
     Private Sub TxtCodCus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim wKey As Char = e.KeyChar
-        If Char.IsNumber(wKey) Or wKey = Chr(08) Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = Chr(08) Then
             e.Handled = False
         Else
             e.Handled = True

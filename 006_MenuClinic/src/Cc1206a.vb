@@ -111,7 +111,7 @@ Public Class Cc1206a
     End Sub
 
     Private Sub TxtCodClt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodClt.KeyPress
-        If Char.IsNumber(e.KeyChar) Or e.KeyChar = Chr(Keys.Back) Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or e.KeyChar = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

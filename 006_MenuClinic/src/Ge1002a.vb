@@ -168,7 +168,7 @@ Public Class Ge1002a
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtG10sSoc.KeyPress
         Dim K As Char = CChar(e.KeyChar)
         ' Only digits and backspace are accepted from the keyboard.
-        If (Char.IsNumber(K)) Or (K = ChrW(Keys.Back)) Then
+        If (K >= "0"c AndAlso K <= "9"c) Or (K = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True

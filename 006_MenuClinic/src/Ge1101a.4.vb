@@ -91,13 +91,12 @@ Partial Public Class Ge1101a
     End Sub
 
     ''' <summary>
-    ''' Only digit keys and Backspace reach these boxes. Char.IsNumber also accepts non-ASCII
-    ''' numeric characters.
+    ''' Only the digits 0 to 9 and Backspace reach these boxes.
     ''' </summary>
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtG11SSN.KeyPress,
             TxtG13Numb.KeyPress, TxtG13Area.KeyPress
         Dim c As Char = e.KeyChar
-        If Char.IsNumber(c) Or c = ControlChars.Back Then
+        If (c >= "0"c AndAlso c <= "9"c) Or c = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -199,7 +199,7 @@ Public Class Ge1106a
     Private Sub txtCOD_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCOD.KeyPress
         Dim wChar As Char = e.KeyChar
         ' Digits, backspace and comma only, the comma separating two codes.
-        If Char.IsNumber(wChar) Or wChar = ChrW(Keys.Back) Or wChar = "," Then
+        If (wChar >= "0"c AndAlso wChar <= "9"c) Or wChar = ChrW(Keys.Back) Or wChar = "," Then
             e.Handled = False
         Else
             e.Handled = True
@@ -213,7 +213,7 @@ Public Class Ge1106a
         '
     Private Sub txtTel_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTelArea.KeyPress, txtTelNumb.KeyPress
         Dim wChar As Char = e.KeyChar
-        If Char.IsNumber(wChar) Or wChar = ChrW(Keys.Back) Then
+        If (wChar >= "0"c AndAlso wChar <= "9"c) Or wChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

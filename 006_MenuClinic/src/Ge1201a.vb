@@ -134,7 +134,7 @@ Public Class Ge1201a
         Dim Key As Integer
         Key = AscW((e.KeyChar))
         ' Key 8 is Backspace; all other non-numeric keys are discarded.
-        If Char.IsNumber(e.KeyChar) Or Key = 8 Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or Key = 8 Then
             e.Handled = False
         Else
             e.Handled = True

@@ -103,7 +103,7 @@ Public Class Ge1301a
     Private Sub SoloCountry_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtG13Coun.KeyPress
 
         Dim Caracter As Char = e.KeyChar
-        If Char.IsNumber(Caracter) Or Caracter = Chr(8) Or Caracter = "+" Then
+        If (Caracter >= "0"c AndAlso Caracter <= "9"c) Or Caracter = Chr(8) Or Caracter = "+" Then
             e.Handled = False
         Else
             e.Handled = True
@@ -115,7 +115,7 @@ Public Class Ge1301a
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtG13Area.KeyPress, TxtG13Numb.KeyPress, TxtG13Extc.KeyPress
 
         Dim Caracter As Char = e.KeyChar
-        If Char.IsNumber(Caracter) Or Caracter = Chr(8) Then
+        If (Caracter >= "0"c AndAlso Caracter <= "9"c) Or Caracter = Chr(8) Then
             e.Handled = False
         Else
             e.Handled = True

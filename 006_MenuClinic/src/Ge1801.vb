@@ -175,7 +175,7 @@ Public Class Ge1801
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCt2.KeyPress, TxtCt1.KeyPress, TxtCt3.KeyPress
         Dim lChar = e.KeyChar
         ' Only digits and backspace are accepted from the keyboard.
-        If Char.IsNumber(lChar) Or lChar = ControlChars.Back Then
+        If (lChar >= "0"c AndAlso lChar <= "9"c) Or lChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -135,7 +135,7 @@ Public Class Ge1806a
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCt1.KeyPress, TxtCt2.KeyPress, TxtCt3.KeyPress
         Dim Key As Char = e.KeyChar
-        If Char.IsNumber(Key) Or Key = ChrW(Keys.Back) Then
+        If (Key >= "0"c AndAlso Key <= "9"c) Or Key = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -324,7 +324,7 @@ Public Class Ge1901
     Private Sub TxtCodAtt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodAtt.KeyPress
         Dim caracter As Char = e.KeyChar
         ' Only digits and backspace reach the code box.
-        If Char.IsNumber(caracter) Or caracter = Chr(Keys.Back) Then
+        If (caracter >= "0"c AndAlso caracter <= "9"c) Or caracter = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -337,7 +337,7 @@ Public Class Ge1901
 
     Private Sub TxtCodCus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim caracter As Char = e.KeyChar
-        If Char.IsNumber(caracter) Or caracter = Chr(Keys.Back) Then
+        If (caracter >= "0"c AndAlso caracter <= "9"c) Or caracter = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -407,7 +407,7 @@ Public Class Ge1901b
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCodAtt.KeyPress, TxtCodCus.KeyPress, TxtG19Tim1HH.KeyPress, TxtG19Tim1MM.KeyPress, TxtG19Min1.KeyPress
         Dim car As Char = e.KeyChar
         '==> Acepte solo Números y tecla BackSpace
-        If Char.IsNumber(car) Or car = Chr(Keys.Back) Then
+        If (car >= "0"c AndAlso car <= "9"c) Or car = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -174,7 +174,7 @@ Public Class Ge1901b1
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtG19Tim2HH.KeyPress, TxtG19Tim2MM.KeyPress, TxtG19Tim3HH.KeyPress, TxtG19Tim3MM.KeyPress, TxtG19Tim4HH.KeyPress, TxtG19Tim4MM.KeyPress, TxtG19Min2.KeyPress, TxtG19Min3.KeyPress, TxtG19Fact.KeyPress
         Dim car As Char = e.KeyChar
         '==> Acepte solo Números y tecla BackSpace
-        If Char.IsNumber(car) Or car = Chr(Keys.Back) Then
+        If (car >= "0"c AndAlso car <= "9"c) Or car = Chr(Keys.Back) Then
             e.Handled = False
         Else
             ' Marking the key handled drops it, so only digits and Backspace reach these boxes.

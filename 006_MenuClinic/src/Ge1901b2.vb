@@ -205,7 +205,7 @@ Public Class Ge1901b2
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtG19Tim2HH.KeyPress, TxtG19Tim2MM.KeyPress, TxtG19Tim3HH.KeyPress, TxtG19Tim3MM.KeyPress, TxtG19Min2.KeyPress, TxtG19Min2a.KeyPress
         Dim car As Char = e.KeyChar
         '==> Acepte solo Números y tecla BackSpace
-        If Char.IsNumber(car) Or car = Chr(Keys.Back) Then
+        If (car >= "0"c AndAlso car <= "9"c) Or car = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

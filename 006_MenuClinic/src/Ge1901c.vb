@@ -84,7 +84,7 @@ Public Class Ge1901c
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtHoraHH.KeyPress, TxtHoraMM.KeyPress
         Dim car As Char = e.KeyChar
         '==> Acepte solo Números y tecla BackSpace
-        If Char.IsNumber(car) Or car = Chr(Keys.Back) Then
+        If (car >= "0"c AndAlso car <= "9"c) Or car = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -196,7 +196,7 @@ Public Class Ge1901k2
     Private Sub TxtCodAtt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodAtt.KeyPress
         Dim wKey As Char = e.KeyChar
         ' Only digits and Backspace are accepted.
-        If Char.IsNumber(wKey) Or wKey = ChrW(Keys.Back) Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

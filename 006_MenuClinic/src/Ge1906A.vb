@@ -145,7 +145,7 @@ Public Class Ge1906a
 
         ' Only digits and Backspace reach the ID boxes; MaxLength 7 keeps the value inside
         ' Integer.
-        If Char.IsNumber(caracter) Or caracter = ChrW(Keys.Back) Then
+        If (caracter >= "0"c AndAlso caracter <= "9"c) Or caracter = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -312,7 +312,7 @@ Public Class Ge1906b
         Dim wChr = e.KeyChar
         ' Only digits and backspace are accepted. With MaxLength 7 the code fits in an Integer for
         ' CInt.
-        If Char.IsNumber(wChr) Or wChr = ChrW(Keys.Back) Then
+        If (wChr >= "0"c AndAlso wChr <= "9"c) Or wChr = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

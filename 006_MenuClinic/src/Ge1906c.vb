@@ -194,7 +194,7 @@ Public Class Ge1906c
     End Sub
     Private Sub TxtCodCus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim wTecla As Char = e.KeyChar
-        If Char.IsNumber(wTecla) Or wTecla = ChrW(Keys.Back) Then
+        If (wTecla >= "0"c AndAlso wTecla <= "9"c) Or wTecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

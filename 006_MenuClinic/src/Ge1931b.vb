@@ -195,7 +195,7 @@ Public Class Ge1931b
     End Sub
     Private Sub TxtCodCus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim KeyAscii As Short = AscW(e.KeyChar)
-        If Char.IsNumber(e.KeyChar) Or KeyAscii = Keys.Back Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or KeyAscii = Keys.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -234,7 +234,7 @@ Public Class Ge2201a
 
     Private Sub TxtCodCus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim Carac As Char = e.KeyChar
-        If Char.IsNumber(Carac) Or (Carac = ChrW(Keys.Back)) Then
+        If (Carac >= "0"c AndAlso Carac <= "9"c) Or (Carac = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -183,7 +183,7 @@ Partial Public Class Ge2901a
     End Sub
     Private Sub TxtCodAtt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodAtt.KeyPress
         Dim wKey As Char = e.KeyChar
-        If Char.IsNumber(wKey) Or wKey = ChrW(Keys.Back) Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

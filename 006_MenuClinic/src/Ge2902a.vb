@@ -215,7 +215,7 @@ Public Class Ge2902a
 
     Private Sub TxtCodAtt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodAtt.KeyPress
         Dim key As Char = e.KeyChar
-        If Char.IsNumber(key) = True Or key = Chr(Keys.Back) Then
+        If (key >= "0"c AndAlso key <= "9"c) = True Or key = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

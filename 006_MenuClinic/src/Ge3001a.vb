@@ -129,7 +129,7 @@ Public Class Ge3001a
     End Sub
 
     Private Sub TxtG30Att_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtG30Att.KeyPress
-        If Char.IsNumber(e.KeyChar) Or e.KeyChar = Chr(Keys.Back) Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or e.KeyChar = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -92,7 +92,7 @@ Public Class In0501a
 
         Dim wChar As Char = e.KeyChar
 
-        If Char.IsNumber(wChar) Or wChar = ControlChars.Back Then
+        If (wChar >= "0"c AndAlso wChar <= "9"c) Or wChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -217,7 +217,7 @@ Public Class In0501b
 
         Dim vchar As Char = e.KeyChar
         ' Only digits and Backspace reach the text box.
-        If (Char.IsNumber(vchar) Or vchar = ChrW(Keys.Back)) Then
+        If ((vchar >= "0"c AndAlso vchar <= "9"c) Or vchar = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True

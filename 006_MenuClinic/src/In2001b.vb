@@ -96,7 +96,7 @@ Public Class In2001b
                              Handles TxtI20Pvp.KeyPress
         Dim Tecla As Char = e.KeyChar
         ' Only digits, backspace, "." and "," are let through. Every other key is dropped.
-        If Char.IsNumber(Tecla) Or Tecla = ControlChars.Back Or _
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ControlChars.Back Or _
             Tecla = "." Or Tecla = "," Then
             e.Handled = False
         Else : e.Handled = True

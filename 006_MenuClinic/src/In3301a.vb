@@ -232,7 +232,7 @@ Public Class In3301a
     Private Sub TxtCltNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtG11Cod.KeyPress
         Dim teclas As Char = e.KeyChar
         ' Only digits and backspace are accepted.
-        If Char.IsNumber(teclas) Or teclas = ControlChars.Back Then
+        If (teclas >= "0"c AndAlso teclas <= "9"c) Or teclas = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -331,7 +331,7 @@ Public Class In3301b
         Dim tecla = e.KeyChar
         ' Chr(8) is backspace. Only digits are accepted, so a quantity cannot be typed with a sign
         ' or decimals.
-        If Char.IsNumber(tecla) Or tecla = Chr(8) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = Chr(8) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -341,7 +341,7 @@ Public Class In3301b
         Dim tecla = e.KeyChar
         ' Both '.' and ',' are accepted here, but the conversion uses the current culture's
         ' separator.
-        If Char.IsNumber(tecla) Or tecla = Chr(8) Or tecla = "." Or tecla = "," Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = Chr(8) Or tecla = "." Or tecla = "," Then
             e.Handled = False
         Else
             e.Handled = True

@@ -1,7 +1,7 @@
 Imports SaguComun
 
 Public Class In0501a
-    Dim PrgTitulo As String = Me.Name & ": Mant. Transacciones"
+    Dim PrgTitulo As String
     Dim TxtError As String
     Dim HayError As Boolean = False
     Dim wTrn0 As String
@@ -10,6 +10,7 @@ Public Class In0501a
 
     Public Function PrgIn0501a() As String
 
+        PrgTitulo = Me.Name & ": Mant. Transacciones"
         Text = Name & ", Operador: " & SegSagu.Wp03a.P03aNombre & ", Nivel: " & SegSagu.Wp03a.P03aNIV
         ' Setting Checked here does not raise Click, so the grid is loaded explicitly below; wTrn1
         ' already starts at 6 to match.

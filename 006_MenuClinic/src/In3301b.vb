@@ -3,7 +3,7 @@ Public Class In3301b
     Dim ww34 As ClInv34a
 
     Dim DTw As DataTable, Fila As DataRow
-    Dim PrgTitulo As String = Me.Name + " - FACTURACION DE PRODUCTOS Y SERVICIOS"
+    Dim PrgTitulo As String
     Dim strTabla As String, strCampos As String, strFiltro As String, strOrden As String, strValores As String
     Dim I22Ex1 As Integer = 0
     Dim SubTotal As Decimal, w44PvpM As Decimal
@@ -14,6 +14,7 @@ Public Class In3301b
     Dim wFecha As Date
 
     Public Function FacturacionIn4301a(ByRef pww33 As ClInv33a) As String
+        PrgTitulo = Me.Name + " - FACTURACION DE PRODUCTOS Y SERVICIOS"
         Me.Text = Me.Name + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " + CStr(SaguComun.SegSagu.Wp03a.P03aNIV)
 
         ww33 = pww33

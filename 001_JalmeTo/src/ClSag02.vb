@@ -56,10 +56,10 @@ Public Class ClSag02
     Public Sub GrabaReg()
         strTabla = tSag02
         strCampos = "(S2Libr, S2Syst,  S2Text)"
-        ' Values are joined with ";" and then turned into ",", so a ";" typed in a value also
-        ' becomes ",".
+        ' Values are joined with ";" and then, outside quoted text, turned into ",", so a ";"
+        ' typed in a value is kept as typed.
         strValores = "('" & Comillas(S2Libr) & "'; '" & Comillas(S2Syst) & "'; '" & Comillas(S2Text) & "')"
-        strValores = Replace(strValores, ";", ",")
+        strValores = HsUtil.LanmedexConex.Separadores(strValores)
         IOerror = Lanmedex_SQL.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -74,7 +74,7 @@ Public Class ClSag02
 
     Public Sub Modificar()
         IOerror = False
-        strValores = Replace(strValores, ";", ",")
+        strValores = HsUtil.LanmedexConex.Separadores(strValores)
         IOerror = Lanmedex_SQL.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -112,9 +112,9 @@ Public Class ClSag03
         strTabla = tSag03.Trim
         strCampos = "(S3File, S3Libr, S3Text, S3Date)"
         strValores = "('" & Comillas(S3File) & "'; '" & Comillas(S3Libr) & "'; '" & Comillas(S3Text) & "'; '" & S3Date & "')"
-        ' Commas in the values become periods first, so after the ";" to "," swap the only commas
-        ' are separators. A ";" typed in a value also becomes ",".
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")
+        ' Outside quoted text, commas become periods first, so after the ";" to "," swap the only
+        ' bare commas are separators. A "," or ";" typed in a value is kept as typed.
+        strValores = HsUtil.LanmedexConex.Separadores(strValores)
         IOerror = Lanmedex_SQL.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub ModificaReg()
@@ -128,7 +128,7 @@ Public Class ClSag03
         End If
 
         strValores = "S3Text = '" & Comillas(S3Text) & "'; S3Date = '" & S3Date & "'"
-        strValores = Replace(strValores, ",", ".") : strValores = Replace(strValores, ";", ",")
+        strValores = HsUtil.LanmedexConex.Separadores(strValores)
         IOerror = Lanmedex_SQL.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -151,10 +151,9 @@ Public Class ClSag04
                              Txt_Sql(S4PDec) & "'; '" &
                              Txt_Sql(S4Text) & "'; '" & Txt_Sql(S4Titu) & "')"
 
-        ' Commas inside the texts become periods, then ";" becomes the real separator. "a, b" is
-        ' stored as "a. b", and a ";" typed in a text becomes a comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Outside the texts, commas become periods, then ";" becomes the real separator. "a, b" or
+        ' "a; b" typed in a text is stored as typed.
+        strValores = HsUtil.LanmedexConex.Separadores(strValores)
 
         IOerror = Lanmedex_SQL.Conex.WritDatos(strTabla, strCampos, strValores)
 
@@ -173,8 +172,7 @@ Public Class ClSag04
                      "S4Text = '" & Txt_Sql(S4Text) & "'; " &
                      "S4Titu = '" & Txt_Sql(S4Titu) & "' "
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = HsUtil.LanmedexConex.Separadores(strValores)
 
         IOerror = Lanmedex_SQL.Conex.UpdaDatos(strTabla, strValores, strFiltro)
 

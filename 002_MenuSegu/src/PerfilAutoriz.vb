@@ -98,9 +98,8 @@ Public Class clPar02a
     Public Sub GrabaReg()
         strTabla = tPar02A
         strCampos = "(P02aSYS, P02aNro, P02aNam, P02aVal)"
-        strValores = "('" & SqlTxt(P02aSYS) & "'; " & P02aNro & "; '" & SqlTxt(P02aNam) & "'; '" & Replace(SqlTxt(P02aVal), ",", ";") & "')"   'la lista de valores conserva sus comas
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = "('" & SqlTxt(P02aSYS) & "'; " & P02aNro & "; '" & SqlTxt(P02aNam) & "'; '" & SqlTxt(P02aVal) & "')"   'la lista de valores conserva sus comas
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -108,8 +107,7 @@ Public Class clPar02a
         strTabla = tPar02A
         strFiltro = "P02aSYS = '" & SqlTxt(P02aSYS) & "' AND P02aNro = " & P02aNro
         strValores = "P02aNam = '" & SqlTxt(P02aNam) & "'; " & "P02aVal = '" & SqlTxt(P02aVal) & "'"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 
@@ -332,8 +330,7 @@ Public Class clPar03a
         strValores = "('" & SqlTxt(P03aSYS) & "'; '" & SqlTxt(P03aUser) & "'; '" & SqlTxt(P03aClave) & "'; '" & SqlTxt(P03aNombre) & "'; '" & SqlTxt(P03aUbica) & "'; " &
                         P03aNIV & "; '" & SqlTxt(P03aSIT) & "'; " & P03aDias & "; " &
                         "'" & SqlTxt(P03aFEHInc) & "'; '" & SqlTxt(P03aFEHChg) & "'; '" & SqlTxt(P03aFEHExp) & "'; '" & SqlTxt(P03aFEHUso) & "'; '" & SqlTxt(P03aIP) & "')"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -361,8 +358,7 @@ Public Class clPar03a
         strTabla = tPar03A
         strFiltro = "P03aSYS='" & SqlTxt(P03aSYS) & "' AND P03aUSER='" & SqlTxt(P03aUser) & "'"
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 
@@ -521,8 +517,7 @@ Public Class clPar03b
         strCampos = "(P03bSYS, P03bUSER, P03bNRO, P03bRESP)"
         strValores = "('" & SqlTxt(P03bSYS) & "'; '" & SqlTxt(P03bUser) & "'; " & P03bNRO &
                       "; '" & SqlTxt(P03bRESP) & "')"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -531,8 +526,7 @@ Public Class clPar03b
         strValores = "P03bRESP='" & SqlTxt(P03bRESP) & "'"
         strFiltro = "P03bSYS='" & SqlTxt(P03bSYS) & "' AND P03bUSER='" & SqlTxt(P03bUser) & "' AND P03BNRO=" & P03bNRO
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -70,8 +70,7 @@ Public Class clPar03c
                             "'" & P03cCaj & "'; " &
                              P03cCod & "; " &
                             "'" & P03cFehInc & "')"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Sub UpdateReg()
@@ -83,8 +82,7 @@ Public Class clPar03c
                     "P03cCia=" & P03cCia & " and " &
                     "P03cSuc=" & P03cSuc & " and " &
                     "P03cDiv=" & P03cDiv
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     Sub EliminaReg()

@@ -122,8 +122,7 @@ Public Class clPar04a
                      "'" & P04IP & "')"
         SavPc = P04PC
         SavIp = P04IP
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
         Exit Sub
     End Sub

@@ -120,8 +120,7 @@ Public Class clPar05Fac
                             "'" & P05fCxC0 & "'; " & "'" & P05fCxC1 & "'; " & "'" & P05fCxC2 & "'; " &
                             "'" & P05fCxC3 & "'; " & "'" & P05fCxC4 & "'; " &
                             "'" & P05fFehM & "')"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Sub UpdateReg()
@@ -153,8 +152,7 @@ Public Class clPar05Fac
         strFiltro = "P05Sys = '" & P05Sys & "' and " &
                     "P05Usr = '" & P05Usr & "' and " &
                     "P05Cia =  " & P05Cia
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     Sub EliminaReg()

@@ -146,13 +146,12 @@ Public Class clPar51IBM
         strTabla = tPar51i
         strCampos = "(P51Prog, P51Situ, P51Sys, P51Ide, P51Cia, P51Age, P51Clt, P51Que, P51Fac, P51Des, P51Has, P51Feh, P51Hor, P51Oper)"
 
-        ' Values are joined with ';' instead of ','. Every comma already in the values becomes a
+        ' Values are joined with ';' instead of ','. Outside quoted text every comma becomes a
         ' point, and only then do the ';' become the real separators. For example, ('A'; 1,5)
         ' becomes ('A', 1.5).
         strValores = "('" & SqlTxt(P51Prog) & "'; '" & SqlTxt(P51Situ) & "'; '" & SqlTxt(P51Sys) & "'; " & P51Ide & "; " & P51Cia & "; " & P51Age & "; " & P51Clt & "; " & P51Que & "; " & P51Fac & "; '" & SqlTxt(P51Des) & "'; '" & SqlTxt(P51Has) & "'; '" & SqlTxt(P51Feh) & "'; '" & SqlTxt(P51Hor) & "'; '" & SqlTxt(P51Oper) & "')"
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         '
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
         ' The batch program starts only when the insert reports no error.
@@ -175,8 +174,7 @@ Public Class clPar51IBM
         strTabla = tPar51i
         strFiltro = "P51Prog = '" & SqlTxt(P51Prog) & "'; And P51Feh  = '" & SqlTxt(P51Feh) & "'; And P51Hor  = '" & SqlTxt(P51Hor) & "'; And P51Ide  = " & P51Ide & "; And P51Cia  = " & P51Cia & "; And P51Age  = " & P51Age & "; And P51Clt  = " & P51Clt & "; And P51Que  = " & P51Que & "; And P51Fac  = " & P51Fac & " "
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
 

@@ -93,8 +93,7 @@ Public Class clCon08m
                    "'" & C08Fech & "'; " & _
                    "'" & C08Hora & "')"
         ' Same comma and semicolon swap as in Modificar.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     '*
@@ -127,10 +126,9 @@ Public Class clCon08m
         IOerror = Modificar()
     End Sub
     Public Function Modificar() As Boolean
-        ' Values are joined with ";" so they survive the comma-to-dot swap. Any comma in a
-        ' value becomes a dot before ";" turns into the SQL separator.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' Values are joined with ";" so they survive the comma-to-dot swap. Outside quoted text a
+        ' comma becomes a dot before ";" turns into the SQL separator.
+        strValores = Separadores(strValores)
         ' The result of UpdaDatos is inverted into IOerror.
         Return Not Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Function

@@ -178,8 +178,7 @@ Public Class clCon12
         ' Run the two replacements in this order: decimals print with the current culture (12,5
         ' under a comma culture becomes "12.5"), and only then do the ";" placeholders become real
         ' commas. Swapping them would turn the separators into dots.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -207,8 +206,7 @@ Public Class clCon12
         strValores += "C12USER = '" & Comillas(C12User) & "'; "
         strValores += "C12FEHM = '" & Comillas(C12FehM) & "'"
         ' Same two-step replacement as in GrabaReg, and the order matters for the same reason.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub

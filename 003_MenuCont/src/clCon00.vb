@@ -115,12 +115,11 @@ Public Class clCon00
         strCampos = "(C00Ide, C00Hoy, C00Hora, C00Version, " &
                     "C00IdeCpb, C00IdeMov, C00IdeAut1, C00IdeAut2, C00Cpt, C00Mem)"
 
-        ' Values are split with ';' first. Any ',' then becomes '.', and only then does ';' become
-        ' ','. A comma inside a text value is therefore stored as a dot.
+        ' Values are split with ';' first. Outside quoted text any ',' then becomes '.', and only then
+        ' does ';' become ','. A comma inside a text value is stored as typed.
         strValores = "('" & C00Ide & "'; '" & C00Hoy & "'; '" & C00Hora & "'; '" & C00Version & "'; " &
                                 C00IdeCpb & "; " & C00IdeMov & "; " & C00IdeAut1 & "; " & C00IdeAut2 & "; " & C00Cpt & "; " & C00Mem & ")"
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
@@ -137,8 +136,7 @@ Public Class clCon00
 
     Private Sub ModificarInterno()
         IOerror = False
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

@@ -112,11 +112,10 @@ Public Class clCon02
         strValores = "(" & C02Cia & "; " & C02Ejr & "; " & C02Pdo & "; " & C02Ano & "; " & C02Mes & "; " & C02Dia & "; " _
          & "'" & TxtLiteral(C02FehD) & "'; " _
          & "'" & TxtLiteral(C02FehH) & "')"
-        ' Fields are joined with ";" so any comma inside a value, quoted dates included, becomes
+        ' Fields are joined with ";" so any comma outside the quoted dates becomes
         ' "." before ";" is turned into the real separator, e.g. "(1; 2024; 3" becomes "(1, 2024,
         ' 3".
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub EliminaReg()

@@ -103,9 +103,8 @@ Public Class clCon06a
       "'" & Replace(C06AuxE, "'", "''") & "')"
 
       ' Commas become periods before semicolons become the separators; in the other order the
-      ' separators would turn into periods. Any comma in the name or date is stored as a period.
-      strValores = Replace(strValores, ",", ".")
-      strValores = Replace(strValores, ";", ",")
+      ' separators would turn into periods. A comma in the name or date is stored as typed.
+      strValores = Separadores(strValores)
 
       IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
 

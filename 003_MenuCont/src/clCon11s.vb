@@ -714,11 +714,10 @@ Public Class clCon11s
                      C11Ejr & "; " & C11Pdo & "; " & C11Deb & "; " & C11Hab & "; " &
                      C11DebD & "; " & C11HabD & "; " & C11Can & ")"
         ' Decimal values are turned into text using the current culture. Under a comma decimal
-        ' separator, 1234,5 becomes 1234.5 here, and then the ";" separators become ",". The same
-        ' swap also turns any comma in C11CtaL, C11AuxL, C11CdC or C11CdcL into a dot, and any
-        ' semicolon in them into a comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' separator, 1234,5 becomes 1234.5 here, and then the ";" separators become ",". Commas
+        ' and semicolons inside C11CtaL, C11AuxL, C11CdC or C11CdcL are left out of the swap and
+        ' kept as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 

@@ -124,8 +124,7 @@ Public Class clCon11t
         ' Order matters. Fields are joined with ";" so that decimal commas from number formatting
         ' can become periods first, e.g. "12,5" becomes "12.5". The ";" separators then become SQL
         ' commas. Swapping the two replaces would turn the separators into periods.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub

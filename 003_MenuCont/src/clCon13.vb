@@ -326,10 +326,9 @@ Public Class clCon13
                     "; " & C13Ref & "; '" & TxtSql(C13FehR) & "'; " & C13Orden & "; " & C13Clb & "; '" & TxtSql(C13Sys) & "')"
         ' Values are first joined with semicolons. A decimal comma that the culture may give
         ' C13Mon and C13MonD then becomes a dot (1234,5 to 1234.5), and the semicolons become the
-        ' real separators. Every comma inside a text value also turns into a dot, and every
-        ' semicolon into a comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' real separators. Commas and semicolons inside a text value are left out of the
+        ' swap and kept as typed.
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
 
     End Sub

@@ -184,9 +184,8 @@ Public Class clCon14
             C14MonD & "; '" & Replace(C14User, "'", "''") & "'; '" & C14FehM & "')"
         ' Fields are joined with ";" so that any decimal comma from the current culture can become
         ' a dot here (1234,5 becomes 1234.5). Only then do the semicolons become the SQL value
-        ' separators. A comma inside C14Sys, C14User or a date string is also stored as a dot.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' separators. A comma inside C14Sys, C14User or a date string is kept as typed.
+        strValores = Separadores(strValores)
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Function Modificar() As Boolean
@@ -211,9 +210,8 @@ Public Class clCon14
         strValores &= "C14USER = '" & Replace(C14User, "'", "''") & "'; "
         strValores &= "C14FEHM = '" & C14FehM & "'"
         ' Same two-step swap as GrabaReg. Commas become dots, then ";" becomes the SET separator,
-        ' so text values cannot keep a comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' outside quoted text, so text values keep their commas.
+        strValores = Separadores(strValores)
         ' UpdaDatos returns an error flag, as MarcaPasadoA12 reads it, so True here means the
         ' update succeeded.
         Return Not SaguComun.Conex.UpdaDatos(strTabla, strValores, strFiltro)

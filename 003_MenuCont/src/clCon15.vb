@@ -201,10 +201,9 @@ Public Class clCon15
                       C15Ejr & "; " & C15Pdo & "; " & C15Tip & "; " & C15Nro & "; " & C15CPB & "; '" & TxtSql(C15Feh) & "'; '" & TxtSql(C15DoH) & "'; " & C15Mon & "; " & C15MonD & "; " & C15Cod & "; " & C15Ref & "; '" & TxtSql(C15FehR) & "'; " & C15Orden & "; " & C15Clb & "; '" & TxtSql(C15Sys) & "'; " & C15St1 & ")"
         ' Amounts are concatenated with the current culture, so a comma decimal separator is
         ' turned into a dot here, for example 1234,50 becomes 1234.50. This must run before the
-        ' semicolon swap, or the field separators would become dots. Text values go through the
-        ' same swaps, so a comma in them is stored as a dot and a semicolon as a comma.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        ' semicolon swap, or the field separators would become dots. Text values are left out
+        ' of the swaps, so a comma or semicolon in them is stored as typed.
+        strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
 
     End Sub
@@ -303,8 +302,7 @@ Public Class clCon15
 
         ' Same two-step swap as in GrabaReg: decimal commas become dots first, then the semicolon
         ' separators become commas.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
 
     End Function

@@ -148,8 +148,7 @@ Public Class clCon16
         ' Values are joined with ";" first so that decimal commas from the current culture can be
         ' turned into dots before ";" becomes the real column separator. The order of these two
         ' replacements matters.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         strValores = String.Format(strValores, Replace(C16Cpt, "'", "''"), Replace(C16User, "'", "''"))
 
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
@@ -181,8 +180,7 @@ Public Class clCon16
         strValores += "C16USER = '{1}'; "
         strValores += "C16FEHM = '" & C16FehM & "'"
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
         strValores = String.Format(strValores, Replace(C16Cpt, "'", "''"), Replace(C16User, "'", "''"))
 
         ' UpdaDatos returns an error flag, so True here means the update succeeded.

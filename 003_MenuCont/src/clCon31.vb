@@ -223,8 +223,7 @@ Public Class clCon31
         ' Order matters. Commas, such as a decimal comma in C31Mon, become dots first, and only
         ' then do the ";" separators become commas. Swapping the two lines would turn every
         ' separator into a dot.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
@@ -245,8 +244,7 @@ Public Class clCon31
         strValores += "C31Fg1 = " & C31Fg1 & "; "
         strValores += "C31Fg2 = " & C31Fg2 & "; "
 
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
+        strValores = Separadores(strValores)
 
         ModificarTodo = Not Conex.UpdaDatos(strTabla, strValores, strFiltro)
 

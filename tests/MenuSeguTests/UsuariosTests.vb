@@ -68,7 +68,7 @@ Public Class UsuariosTests
     <Fact>
     Public Sub Agrega_Modifica_Y_Elimina_Usuario()
         Al(Of Pa0301b)(Sub(f)
-                                         f.TxtAClave.Text = "clave9" : f.TxtANombre.Text = "luis gomez" : f.TxtAUbica.Text = "caja"
+                                         f.TxtAClave.Text = "clave9" : f.TxtANombre.Text = "luis gomez" : f.TxtAUbica.Text = "caja 1, piso 2; b"
                                          f.ComboNiv.SelectedIndex = 2
                                          f.BtnAddMod.PerformClick()
                                      End Sub)
@@ -83,6 +83,7 @@ Public Class UsuariosTests
                                                       f.TxtAUser.Text = "tu luis"
                                                       f.BtnAgregar.PerformClick()
                                                       Assert.Equal("LUIS GOMEZ|CLAVE9|2", BaseDatos.Valor("SELECT CONCAT(P03aNOMBRE, '|', P03aCLAVE, '|', P03aNIV) FROM Par03A WHERE P03aSYS = 'SEG' AND P03aUSER = 'TULUIS'"))
+                                                      Assert.Equal("CAJA 1, PISO 2; B", BaseDatos.Valor("SELECT P03aUBICA FROM Par03A WHERE P03aSYS = 'SEG' AND P03aUSER = 'TULUIS'"))
                                                       Clic(f.DGPar03a, "BtnMod", Fila(f.DGPar03a, "P03aUser", "TULUIS"))
                                                       Assert.Equal("LUIS GOMEZ R", BaseDatos.Valor("SELECT P03aNOMBRE FROM Par03A WHERE P03aUSER = 'TULUIS'"))
                                                       Clic(f.DGPar03a, "BtnMod", Fila(f.DGPar03a, "P03aUser", "TULUIS"))

@@ -74,7 +74,7 @@ Public Class Pa0506a
         If Me.DGCon01.RowCount > 0 Then
             Dim columnIndex As Integer = e.ColumnIndex
             ' Index -1 is the row header and 0 the company code; neither acts.
-            If columnIndex > 0 Then
+            If columnIndex > 0 AndAlso e.RowIndex >= 0 Then
                 Dim ColName As String = DGCon01.Columns(columnIndex).Name.Trim.ToUpper
                 'Boton de Sel.
                 If ColName = "BTNSEL" Then

@@ -96,7 +96,7 @@ Public Class Qt9706a
     Private Sub DG97Lic_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG97Lic.CellClick
 
         If DG97Lic.RowCount < 1 Then Exit Sub
-        If DG97Lic.CurrentRow.Index < 0 Then Exit Sub
+        If DG97Lic.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then Exit Sub
         Dim NumCampo As Integer = e.ColumnIndex
         If NumCampo < 0 Then Exit Sub
 

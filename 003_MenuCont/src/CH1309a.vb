@@ -373,7 +373,7 @@ Public Class CH1309a
         ' This variable holds the column index, not a row. It is negative on row headers.
         If Me.DgCon13.RowCount < 1 Then Exit Sub
         Dim Fila As Integer = e.ColumnIndex
-        If Fila < 0 Then Exit Sub
+        If Fila < 0 OrElse e.RowIndex < 0 Then Exit Sub
         Dim ColName As String = Me.DgCon13.Columns(Fila).Name.Trim.ToUpper
         Select Case ColName
             Case "BTNCPB"

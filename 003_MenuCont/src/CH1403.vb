@@ -97,7 +97,7 @@ Public Class Ch1403
         If DgCon14.RowCount > 0 Then
             Dim columna = e.ColumnIndex
             ' Clicks on the first column and on the headers are ignored.
-            If columna > 0 Then
+            If columna > 0 AndAlso e.RowIndex >= 0 Then
                 Dim ColName = DgCon14.Columns(columna).Name.Trim.ToUpper
                 If ColName = "BTNMOD" Then
                     Exit Sub

@@ -151,7 +151,7 @@ Public Class Ch0701u
         If DgC07a.RowCount > 0 Then
             Dim CurrentCol As Integer = e.ColumnIndex
 
-            If CurrentCol >= 0 Then
+            If CurrentCol >= 0 AndAlso e.RowIndex >= 0 Then
                 Dim NomCol As String = DgC07a.Columns(CurrentCol).Name.Trim.ToUpper
 
                 Select Case NomCol

@@ -321,7 +321,7 @@ Public Class Ch1121a
         If DTCon11.Rows.Count < 1 Then Exit Sub
         If DgCon11.RowCount > 0 Then
             Dim columnactual = e.ColumnIndex
-            If columnactual < 0 Then Exit Sub
+            If columnactual < 0 OrElse e.RowIndex < 0 Then Exit Sub
             Dim nombreColumna As String = DgCon11.Columns(columnactual).Name.Trim.ToUpper
             If nombreColumna = "BTNVER" Then
                 Dim wlaclase As String = DgCon11.CurrentRow.Cells("C03Top").Value

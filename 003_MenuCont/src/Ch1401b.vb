@@ -657,7 +657,7 @@ Public Class Ch1401b
     If DGCon15.RowCount > 0 Then
       Dim C As Int32 = e.ColumnIndex
       ' Column 0 is ignored. The row buttons are recognised by column name.
-      If C > 0 Then
+      If C > 0 AndAlso e.RowIndex >= 0 Then
         Dim wNomCol As String = DGCon15.Columns(C).Name.Trim.ToUpper
         If wNomCol = "BTNSEL" Then
           ww15.C15IdeCpb = DGCon15.CurrentRow.Cells("C15IdeCpb").Value

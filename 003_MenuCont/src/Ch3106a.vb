@@ -52,7 +52,7 @@ Public Class Ch3106a
 
     Private Sub DgCon31_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgCon31.CellClick
         If DgCon31.RowCount > 0 Then
-            If DgCon31.CurrentRow.Index >= 0 Then
+            If DgCon31.CurrentRow.Index >= 0 AndAlso e.RowIndex >= 0 Then
                 If DgCon31.Columns(DgCon31.CurrentCell.ColumnIndex).DataPropertyName = "BtnVer" Then
                     pw31 = ww31
                     pw31.C31Cia = DgCon31.CurrentRow.Cells("C31CIA").Value

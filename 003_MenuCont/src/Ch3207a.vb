@@ -103,7 +103,7 @@ Public Class Ch3207a
     End Sub
     Private Sub DgCon32_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgCon32.CellClick
         If DgCon32.RowCount > 0 Then
-            If DgCon32.CurrentRow.Index >= 0 Then
+            If DgCon32.CurrentRow.Index >= 0 AndAlso e.RowIndex >= 0 Then
                 If DgCon32.Columns.Item(DgCon32.CurrentCell.ColumnIndex).DataPropertyName = "BtnMod" Then
                     ww32.C32Nro = CInt(DgCon32.CurrentRow.Cells("C32Nro").Value)
                     Dim ofrm1 As New Ch3207b

@@ -78,7 +78,7 @@ Public Class Nu6106a
 
         If DG61Bco.RowCount > 0 Then
 
-            If DG61Bco.CurrentRow.Index < 0 Then
+            If DG61Bco.CurrentRow.Index < 0 OrElse e.RowIndex < 0 Then
                 Exit Sub
             End If
 

@@ -414,7 +414,7 @@ Public Class Pa0301b
 
         Dim Tecla As Char = e.KeyChar
 
-        If Char.IsNumber(Tecla) = True Or Tecla = ChrW(Keys.Back) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) = True Or Tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

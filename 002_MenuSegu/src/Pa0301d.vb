@@ -282,7 +282,7 @@ Public Class Pa0301d
         Dim Tecla As Char = e.KeyChar
 
         ' Only digits and backspace (Chr(8)) reach the box. Every other key is discarded.
-        If Char.IsNumber(Tecla) Or Tecla = Chr(8) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = Chr(8) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -380,7 +380,7 @@ Public Class Pa0501f
 
         Dim carcater As Char = e.KeyChar
 
-        If Char.IsNumber(carcater) = True Or carcater = Chr(Keys.Back) Then
+        If (carcater >= "0"c AndAlso carcater <= "9"c) = True Or carcater = Chr(Keys.Back) Then
 
             e.Handled = False
 

@@ -80,7 +80,7 @@ Public Class CH0201
         Caracter = e.KeyChar
 
         ' Only digits and backspace reach the box; every other key is swallowed.
-        If Char.IsNumber(Caracter) Or Caracter = ChrW(Keys.Back) Then
+        If (Caracter >= "0"c AndAlso Caracter <= "9"c) Or Caracter = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

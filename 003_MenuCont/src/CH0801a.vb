@@ -100,7 +100,7 @@ Public Class CH0801a
     Private Sub TxtNumero_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC08NRO.KeyPress, TxtC08NIV.KeyPress
         Dim ch As Char = e.KeyChar
         ' Backspace is let through so digits can still be erased.
-        If Char.IsNumber(ch) = True Or ch = ChrW(Keys.Back) Then  ' Tambien permite Borrar
+        If (ch >= "0"c AndAlso ch <= "9"c) = True Or ch = ChrW(Keys.Back) Then  ' Tambien permite Borrar
             e.Handled = False
         Else
             e.Handled = True

@@ -88,7 +88,7 @@ Public Class CH1111
 
     Private Sub TxtNumero_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtEjrNro.KeyPress, TxtCiaNro.KeyPress
         Dim wCar As Char = e.KeyChar
-        If Char.IsNumber(wCar) Or wCar = ChrW(Keys.Back) Then
+        If (wCar >= "0"c AndAlso wCar <= "9"c) Or wCar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -216,7 +216,7 @@ Public Class CH1206a
         Dim swValido As Boolean
         Dim caracter As Char = e.KeyChar
 
-        swValido = Char.IsNumber(caracter) Or caracter = ChrW(Keys.Back)
+        swValido = (caracter >= "0"c AndAlso caracter <= "9"c) Or caracter = ChrW(Keys.Back)
         e.Handled = Not swValido
     End Sub
 

@@ -403,7 +403,7 @@ Public Class CH1307a
     Private Sub Numeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtEjr.KeyPress, TxtC13NV4.KeyPress, TxtC13NV3.KeyPress, TxtC13NV2.KeyPress, TxtC13NV1.KeyPress, TxtPdoD.KeyPress, TxtPdoH.KeyPress
         Dim RecCaracter As Char
         RecCaracter = e.KeyChar
-        If Char.IsNumber(RecCaracter) = True Or RecCaracter = ChrW(Keys.Back) Then
+        If (RecCaracter >= "0"c AndAlso RecCaracter <= "9"c) = True Or RecCaracter = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

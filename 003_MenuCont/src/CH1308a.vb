@@ -511,7 +511,7 @@ Public Class CH1308a
         ch = e.KeyChar()
 
         ' Check for a backspace or a number. 
-        If Char.IsNumber(ch) Or ch = ControlChars.Back Then
+        If (ch >= "0"c AndAlso ch <= "9"c) Or ch = ControlChars.Back Then
             ' Allow the key press to be handled normally. 
             e.Handled = False
         Else

@@ -431,8 +431,8 @@ Public Class CH1309a
                 TxtPdoH.KeyPress
 
         Dim key As Char = e.KeyChar
-        ' Only numeric characters and Backspace get through. Every other key is swallowed.
-        If Char.IsNumber(key) Or (key = ChrW(Keys.Back)) Then
+        ' Only the digits 0 to 9 and Backspace get through. Every other key is swallowed.
+        If (key >= "0"c AndAlso key <= "9"c) Or (key = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True

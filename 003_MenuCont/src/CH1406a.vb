@@ -71,7 +71,7 @@ Public Class CH1406a
 
     Private Sub TxtNumero_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TxtC14Tip.KeyPress, TxtC14Ejr.KeyPress, TxtC14Pdo.KeyPress
         Dim ch As Char = e.KeyChar
-        e.Handled = Not (Char.IsNumber(ch) Or ch = ChrW(Keys.Back))
+        e.Handled = Not ((ch >= "0"c AndAlso ch <= "9"c) Or ch = ChrW(Keys.Back))
     End Sub
 
     Private Sub BtnBuscar_Click(sender As Object, e As EventArgs) Handles BtnBuscar.Click

@@ -185,7 +185,7 @@ Public Class CH1606a
         'Solo 0,1,2,3,4,5,6,7,8 y 9 para validar el ingreso de un caracter
         Dim vChar As Char = e.KeyChar
 
-        If Char.IsNumber(vChar) Or vChar = ChrW(Keys.Back) Then
+        If (vChar >= "0"c AndAlso vChar <= "9"c) Or vChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -243,7 +243,7 @@ Public Class CH1806a
     End Sub
     Private Sub TxtC18Ejr_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC18Ejr.KeyPress
         Dim tecla As Char = e.KeyChar
-        If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -252,7 +252,7 @@ Public Class CH1806a
 
     Private Sub TxtC18Pdo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC18Pdo.KeyPress
         Dim tecla As Char = e.KeyChar
-        If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -275,7 +275,7 @@ Public Class CH1806a
 
     Private Sub TxtC18TIP_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC18TIP.KeyPress
         Dim tecla As Char = e.KeyChar
-        If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -284,7 +284,7 @@ Public Class CH1806a
 
     Private Sub TxtC18CPB_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC18Cpb.KeyPress
         Dim tecla As Char = e.KeyChar
-        If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

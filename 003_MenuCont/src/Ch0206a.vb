@@ -56,7 +56,7 @@ Public Class CH0206a
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs)
         Dim caracter As Char = e.KeyChar
         ' Verificar si la tecla pulsada no es un digito
-        If Char.IsNumber(caracter) Or (caracter = ChrW(Keys.Back)) Then
+        If (caracter >= "0"c AndAlso caracter <= "9"c) Or (caracter = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -86,7 +86,7 @@ Public Class Ch0306a
 
     Private Sub TxtCuenta_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCuenta.KeyPress
         Dim caracter As Char = e.KeyChar
-        If Char.IsNumber(caracter) Or caracter = ControlChars.Back Or caracter = "." Then
+        If (caracter >= "0"c AndAlso caracter <= "9"c) Or caracter = ControlChars.Back Or caracter = "." Then
             e.Handled = False
         Else
             e.Handled = True

@@ -117,7 +117,7 @@ Public Class Ch0701c
 
     Private Sub TxtCod_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCod.KeyPress
         Dim wKey As Char = e.KeyChar
-        If Char.IsNumber(wKey) Or wKey = ChrW(Keys.Back) Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -62,7 +62,7 @@ Public Class Ch0801m
 
     Private Sub TxtNumero_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC08Tip.KeyPress
         Dim ch As Char = e.KeyChar
-        If Char.IsNumber(ch) = True Or ch = ChrW(Keys.Back) Then
+        If (ch >= "0"c AndAlso ch <= "9"c) = True Or ch = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

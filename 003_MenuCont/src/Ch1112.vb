@@ -69,7 +69,7 @@ Public Class Ch1112
 
     Private Sub TxtNumero_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TxtEjr.KeyPress, TxtPdoD.KeyPress, TxtPdoH.KeyPress
         Dim ch As Char = e.KeyChar
-        e.Handled = Not (Char.IsNumber(ch) Or ch = ChrW(Keys.Back))
+        e.Handled = Not ((ch >= "0"c AndAlso ch <= "9"c) Or ch = ChrW(Keys.Back))
     End Sub
 
     Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click

@@ -60,7 +60,7 @@ Public Class Ch1113
 
     Private Sub TxtNumero_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TxtEjr.KeyPress, TxtPdo.KeyPress, TxtNiv.KeyPress
         Dim ch As Char = e.KeyChar
-        e.Handled = Not (Char.IsNumber(ch) Or ch = ChrW(Keys.Back))
+        e.Handled = Not ((ch >= "0"c AndAlso ch <= "9"c) Or ch = ChrW(Keys.Back))
     End Sub
 
     Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click

@@ -221,7 +221,7 @@ Public Class Ch1121a
     End Sub
     Private Sub TxtEjr_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtEjr.KeyPress
         Dim tecla As Char = e.KeyChar
-        If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -230,7 +230,7 @@ Public Class Ch1121a
 
     Private Sub TxtCuentaD_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCuentaD.KeyPress
         Dim tecla As Char = e.KeyChar
-        If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -240,7 +240,7 @@ Public Class Ch1121a
 
     Private Sub TxtCuentaH_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCuentaH.KeyPress
         Dim tecla As Char = e.KeyChar
-        If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -317,7 +317,7 @@ Public Class Ch1210
     Private Sub Numeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC12Ejr.KeyPress, TxtC12Pdo.KeyPress, TxtC12CPB.KeyPress, TxtC12TIP.KeyPress
         '---Acepta Solo Numeros.
         Dim chrCaracter As Char = e.KeyChar
-        If Char.IsNumber(chrCaracter) Or chrCaracter = ChrW(Keys.Back) Then
+        If (chrCaracter >= "0"c AndAlso chrCaracter <= "9"c) Or chrCaracter = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -332,7 +332,7 @@ Public Class Ch1210
     Private Sub NumeroID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtC12IdeCpb.KeyPress
         '---Acepta Solo Numeros.
         Dim chrCaracter As Char = e.KeyChar
-        If Char.IsNumber(chrCaracter) Or chrCaracter = ChrW(Keys.Back) Then
+        If (chrCaracter >= "0"c AndAlso chrCaracter <= "9"c) Or chrCaracter = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

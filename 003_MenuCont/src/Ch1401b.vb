@@ -518,7 +518,7 @@ Public Class Ch1401b
   End Sub
   Private Sub ValNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC15Orden.KeyPress, TxtC15Ref.KeyPress, TxtC15Nv4.KeyPress, TxtC15Nv3.KeyPress, TxtC15Nv2.KeyPress, TxtC15Nv1.KeyPress, TxtC15Aux.KeyPress, TxtC15CtaE.KeyPress
     Dim wCarac As Char = e.KeyChar
-    If Char.IsNumber(wCarac) Or wCarac = ChrW(Keys.Back) Then
+    If (wCarac >= "0"c AndAlso wCarac <= "9"c) Or wCarac = ChrW(Keys.Back) Then
       e.Handled = False
     Else
       e.Handled = True
@@ -526,7 +526,7 @@ Public Class Ch1401b
   End Sub
   Private Sub ValMontos_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC15Mon.KeyPress
     Dim wCarac As Char = e.KeyChar
-    If Char.IsNumber(wCarac) Or wCarac = ChrW(Keys.Back) Or wCarac = "." Then
+    If (wCarac >= "0"c AndAlso wCarac <= "9"c) Or wCarac = ChrW(Keys.Back) Or wCarac = "." Then
       e.Handled = False
     Else
       e.Handled = True
@@ -534,7 +534,7 @@ Public Class Ch1401b
   End Sub
   Private Sub ValCtaAut_KeyPress(sender As Object, e As KeyPressEventArgs) Handles BoxCtaNro.KeyPress
     Dim wCarac As Char = e.KeyChar
-    If Char.IsNumber(wCarac) Or wCarac = ChrW(Keys.Back) Or wCarac = "." Then
+    If (wCarac >= "0"c AndAlso wCarac <= "9"c) Or wCarac = ChrW(Keys.Back) Or wCarac = "." Then
       e.Handled = False
     Else
       e.Handled = True

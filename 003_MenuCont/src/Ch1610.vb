@@ -338,7 +338,7 @@ Public Class Ch1610
         TxtC16Ejr.KeyPress, TxtC16Pdo.KeyPress, TxtC16CPB.KeyPress
         '---
         Dim tecla As Char = e.KeyChar
-        If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -349,7 +349,7 @@ Public Class Ch1610
     Private Sub NumeroID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC16IdeCpb.KeyPress
         '---
         Dim tecla As Char = e.KeyChar
-        If Char.IsNumber(tecla) Or tecla = ChrW(Keys.Back) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -108,7 +108,7 @@ Public Class Ch3203
 
     Private Sub ValNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC31Cta.KeyPress, TxtC31Bco.KeyPress
         Dim strCar As Char = e.KeyChar
-        If Char.IsNumber(strCar) Or strCar = ChrW(Keys.Back) Then
+        If (strCar >= "0"c AndAlso strCar <= "9"c) Or strCar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

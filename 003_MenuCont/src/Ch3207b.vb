@@ -47,7 +47,7 @@ Public Class Ch3207b
     End Sub
 
     Private Sub TxtC32Cpb_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC32Cpb.KeyPress
-        e.Handled = Not (Char.IsNumber(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back))
+        e.Handled = Not ((e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or e.KeyChar = ChrW(Keys.Back))
     End Sub
 
     Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click

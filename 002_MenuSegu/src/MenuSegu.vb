@@ -5,13 +5,14 @@ Public Class MenuSegu
     Public StrVers2 As String = "HU"
     Public StrExpira As String = "2026-07-21"  '- Maximo 3 meses (2024-02-09) usar yyyy-mm-dd
     ''Parametros Obligatorios Para SAGU
-    Private PrgTitulo As String = Me.Name + " - SEGURIDAD "
+    Private PrgTitulo As String
     Private TxtError As String = ""
     Private HayError As Boolean
     ''Variables Usadas En El Proceso De Seguridad
     Private wPrueba As String = " "
 
     Private Sub MenuSegu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        PrgTitulo = Me.Name + " - SEGURIDAD "
         ' Shown before the checks, so the form is on screen while Entrada_Comun runs and sits
         ' behind any error message.
         Me.Show()

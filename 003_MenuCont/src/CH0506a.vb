@@ -7,7 +7,7 @@ Public Class CH0506a
     ''' no pick.
     ''' </summary>
     Public RetornoCh0506a As RetornoCh0506a = Nothing
-    Private PrgTitulo As String = Me.Name & ": Consulta Grupo de Centros de Costo"
+    Private PrgTitulo As String
     Private HayError As Boolean
     Private TxtError As String
 
@@ -25,6 +25,7 @@ Public Class CH0506a
     ''' takes precedence. Shows modally and returns after the dialog closes.
     ''' </summary>
     Public Sub ContCh0506a(Optional ByVal pConex As LanmedexConex = Nothing, Optional pDtMem As LanmedexDt = Nothing)
+        PrgTitulo = Me.Name & ": Consulta Grupo de Centros de Costo"
         If (SaguComun.Conex Is Nothing) Then SaguComun.Conex = pConex
         If (SaguComun.ConDTMem Is Nothing) Then SaguComun.ConDTMem = pDtMem
         ' Loads the groups cache only on first use; later calls reuse it.

@@ -2,7 +2,7 @@ Imports HsUtil.ConexDb
 Public Class CH0506b
     Public RetornoCh0506b As RetornoCh0506b
     Private Dt05a, Dt05v As DataTable
-    Dim PrgTitulo As String = Me.Name + ": Consulta de C/Costo"
+    Dim PrgTitulo As String
     Private HayError As Boolean
     Private TxtError As String
     Private w05CiaCta As Integer = 0
@@ -10,6 +10,7 @@ Public Class CH0506b
     Private wRow() As DataRow
     Public Sub ConCh0506b(pCdcGru As String, Optional pConex As HsUtil.LanmedexConex = Nothing,
                            Optional pDtMem As LanmedexDt = Nothing)
+        PrgTitulo = Me.Name + ": Consulta de C/Costo"
         ' The caller's connection and cache are used only while the shared ones are unset.
         If SaguComun.Conex Is Nothing Then SaguComun.Conex = pConex
         If SaguComun.ConDTMem Is Nothing Then SaguComun.ConDTMem = pDtMem

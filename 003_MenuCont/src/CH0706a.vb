@@ -6,6 +6,7 @@ Public Class CH0706a
     ''' </summary>
     Public RetornoCh0706a As RetornoCh0706a = Nothing
     Public Sub ConCh0706a(ByVal pTexto As String)
+        PrgTitulo = Me.Name & ": Consulta Conceptos o memos"
         Me.Text = Me.Name & ",  Operador: " & SaguComun.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
 
         ' The shared concept data is loaded only once and reused on later openings.
@@ -32,7 +33,7 @@ Public Class CH0706a
         Me.ShowDialog()
     End Sub
     Dim DT_Con07a As DataTable
-    Dim PrgTitulo As String = Me.Name & ": Consulta Conceptos o memos"
+    Dim PrgTitulo As String
     Dim HayError As Boolean
     Dim TxtError As String
 

@@ -4,7 +4,7 @@ Public Class CH0801a
 
 #Region "Declaro Variables del Formulario"
 
-    Private PrgTitulo As String = Me.Name & ": Mantenimiento de Tipo de Comprobantes y Número Automático "
+    Private PrgTitulo As String
     Private TxtError As String
     Private HayError As Boolean
     Private QueItem As Integer = 0
@@ -12,6 +12,7 @@ Public Class CH0801a
 #End Region
 
     Public Sub PrgCh0801a(ByVal pTip As Integer)
+        PrgTitulo = Me.Name & ": Mantenimiento de Tipo de Comprobantes y Número Automático "
         Me.Text = Me.Name & ",  Operador: " & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.Wp03a.P03aNIV
 
         ' wCon08a must be positioned on pTip before MostrarTip reads its fields.

@@ -4,13 +4,14 @@ Public Class CH0806a
     ''' </summary>
     Public RetornoCh0806a As RetornoCh0806a = Nothing
 
-    Dim PrgTitulo As String = Me.Name & ": Consulta de Tipo de Comprobante"
+    Dim PrgTitulo As String
     Dim MatrizRetorno() As String
     Dim HayError As Boolean
     Dim TxtError As String
     Dim w08StsNro As Integer = 0
 
     Sub ConCh0806a(Optional ByVal pCia As Integer = 0, Optional ByVal pConex As HsUtil.LanmedexConex = Nothing)
+        PrgTitulo = Me.Name & ": Consulta de Tipo de Comprobante"
         '-----------------
         '--- Arreglo de Conexión
         If SaguComun.Conex Is Nothing Then SaguComun.Conex = pConex

@@ -9,7 +9,7 @@ Public Class CH1206a
     Public RetornoCh1206a As RetornoCh1206a = Nothing
 
     Dim ww12 As clCon12 = Nothing
-    Dim Titulo As String = Me.Name + ": Consulta Comprobantes de Contabilidad "
+    Dim Titulo As String
     Dim TxtError As String
     Dim HayError As Boolean
     Dim C08Nom As String = ""
@@ -19,6 +19,7 @@ Public Class CH1206a
     ''' Opens with the current fiscal year filled in. No search runs until the user presses Enter.
     ''' </summary>
     Sub ConCH1206a()
+        Titulo = Me.Name + ": Consulta Comprobantes de Contabilidad "
         TxtC12Ejr.Text = ConDTMem.wCon01c.C01Ejr
         Entrada_Comun()
     End Sub
@@ -28,6 +29,7 @@ Public Class CH1206a
     ''' new instance, so pWW12 is only read.
     ''' </summary>
     Sub ConCH1206b(ByVal pWW12 As clCon12)
+        Titulo = Me.Name + ": Consulta Comprobantes de Contabilidad "
         ww12 = pWW12
         TxtC12TIP.Text = ww12.C12Tip
         TxtC12Ejr.Text = ww12.C12Ejr

@@ -13,7 +13,7 @@ Public Class CH1307a
     Dim FechaHoy As Date = ConDTMem.wCon00a.C00Hoy
     Dim FechaIso As String = String.Format("{0:yyyy-MM-dd}", Me.FechaHoy)                        'aaaa-mm-dd
 
-    Dim PrgTitulo As String = Me.Name + ": Consulta: Estado de Cuenta de Contabilidad  "
+    Dim PrgTitulo As String
     Dim TxtError As String
     Dim HayError As Boolean
     Dim SaldoAnt As Decimal
@@ -39,6 +39,7 @@ Public Class CH1307a
     End Sub
 
     Private Sub Comun()
+        PrgTitulo = Me.Name + ": Consulta: Estado de Cuenta de Contabilidad  "
         Me.Text = Me.Name + ",  Operador: " + SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " + CStr(SegSagu.Wp03a.P03aNIV)
         LblCia.Text = CStr(ConDTMem.wCon01c.C01Cia) + ": " + ConDTMem.wCon01c.C01Nom
         ' Con03 must be loaded before CargarAutoCompletar, which reads wCon03a.

@@ -2,7 +2,7 @@ Public Class Ch1403
     Private ww11 As clCon11s = Nothing
     Private ww14 As clCon14 = Nothing
     Private ww15 As clCon15 = Nothing
-    Private PrgTitulo As String = Me.Name & ": Cierre de Dia y/o Periodo "
+    Private PrgTitulo As String
     Private TxtError As String
     Private HayError As Boolean
     Private WrkDate As Date
@@ -18,6 +18,7 @@ Public Class Ch1403
     ''' list before showing the dialog; always returns "Ok" once the dialog closes.
     ''' </summary>
     Public Function ContCh1403() As String
+        PrgTitulo = Me.Name & ": Cierre de Dia y/o Periodo "
         Me.Text = Me.Name + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
         LblCia.Text = SaguComun.ConDTMem.wCon01c.C01Nom.Trim
         Me.DtpFechaPrc.Value = CDate(SaguComun.ConDTMem.wCon00a.C00Hoy)

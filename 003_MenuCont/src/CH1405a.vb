@@ -5,7 +5,7 @@ Public Class CH1405a
     Dim ww14 As clCon14
     Dim ww15 As clCon15
 
-    Dim Titulo As String = Me.Name & ": Consulta Comprobantes de Contabilidad "
+    Dim Titulo As String
     Dim TxtError As String
     Dim IN49 As Boolean
 
@@ -25,6 +25,7 @@ Public Class CH1405a
     Dim wrkDate As Date
 #End Region
     Public Function ContCH1405a(ByVal pIde As Object) As String
+        Titulo = Me.Name & ": Consulta Comprobantes de Contabilidad "
         Me.Text = Me.Name & ",  Operador: " & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.Wp03a.P03aNIV
 
         ww14 = New clCon14

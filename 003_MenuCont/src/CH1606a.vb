@@ -17,7 +17,7 @@ Public Class CH1606a
     Dim AreaRetorno As String
     Dim MatrizRetorno As String()
 
-    Dim Titulo As String = Me.Name + ": Consulta Comprobantes de Contabilidad "
+    Dim Titulo As String
 
     Dim TxtError As String
     Dim HayError As Boolean
@@ -32,6 +32,7 @@ Public Class CH1606a
     Dim SavSys As String = ""
 
     Public Function ConCH1606a(pTip As Integer, pEjr As Integer, pPdo As Integer) As String
+        Titulo = Me.Name + ": Consulta Comprobantes de Contabilidad "
 
         Text = Me.Name + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", " +
                     "Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV

@@ -3,7 +3,7 @@ Imports SaguComun
 Public Class Ch0101b
     Dim wCon01c As clCon01
 
-    Private PrgTitulo As String = Me.Name & " - Incorporación y Modificación de Compañías "
+    Private PrgTitulo As String
     Dim TxtError As String
     Dim HayError As Boolean
     Dim StatusValida As Boolean
@@ -22,6 +22,7 @@ Public Class Ch0101b
     ''' failed validation leaves the earlier fields already changed.
     ''' </summary>
     Sub PrgModCia(ByRef pwCon01c As clCon01)
+        PrgTitulo = Me.Name & " - Incorporación y Modificación de Compañías "
         wCon01c = pwCon01c
         Text = Me.Name & ",  Operador:" & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.Wp03a.P03aNIV
 

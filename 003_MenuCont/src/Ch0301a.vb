@@ -9,7 +9,7 @@ Imports Hs_Util
 Public Class Ch0301a
     Dim wgC03 As clCon03 = Nothing
     Dim Dr As DataRow = Nothing
-    Dim PrgTitulo As String = Me.Name & " - Mantenimiento de Codigo Contable "
+    Dim PrgTitulo As String
     Dim TxtError As String
     Dim HayError As Boolean
     Dim SiExiste As Boolean = True
@@ -64,6 +64,7 @@ Public Class Ch0301a
     ''' items. ShowDialog blocks until the form closes.
     ''' </summary>
     Private Sub RutinaComun()
+        PrgTitulo = Me.Name & " - Mantenimiento de Codigo Contable "
         Me.Text = Me.Text & " Operador: " & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.Wp03a.P03aNIV
         ArmarCentroCosto()
         ArmarTipoComprobante()

@@ -4,11 +4,12 @@
 Public Class Ch0501c
     Dim wC05 As clCon05c = Nothing
     Dim SavCdC As String = ""
-    Dim PrgTitulo As String = Me.Name & " - Centros de Costo "
+    Dim PrgTitulo As String
     Dim TxtError As String = ""
     Dim HayError As Boolean
 
     Public Sub MantCh0501(ByRef pC05t As clCon05t)
+        PrgTitulo = Me.Name & " - Centros de Costo "
         Me.Text = Me.Text & " Operador: " & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.Wp03a.P03aNIV
         SavCdC = pC05t.C05CdCT.Trim.ToUpper
         LblTit.Text = "GRUPO: " & SavCdC & " - " & pC05t.C05NomT.Trim

@@ -1,12 +1,13 @@
 Public Class Ch0701c
     Private wC07 As clCon07 = Nothing
 
-    Private PrgTitulo As String = Me.Name & ": Consulta Conceptos o memos"
+    Private PrgTitulo As String
     Private HayError As Boolean
     Private TxtError As String
     Private wResp As System.Windows.Forms.DialogResult
 
     Public Sub MantCh0701c(pTexto As String)
+        PrgTitulo = Me.Name & ": Consulta Conceptos o memos"
         Me.Text = Me.Name & ",  Operador: " & SaguComun.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
         LblTit.Text = LblTit.Text & vbCrLf & SaguComun.ConDTMem.wCon01c.C01Nom.Trim
         HayError = False

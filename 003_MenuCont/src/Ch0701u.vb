@@ -6,13 +6,14 @@ Imports SaguComun.ConDTMem
 
 Public Class Ch0701u
     Dim wC07 As clCon07 = Nothing
-    Dim PrgTitulo As String = Me.Name + ": Repara Conceptos o memos"
+    Dim PrgTitulo As String
 
     Dim HayError As Boolean = False
     Dim TxtError As String = ""
     Dim SavCod As Integer = 0
 
     Public Sub MantCh0701u(pCod As Integer)
+        PrgTitulo = Me.Name + ": Repara Conceptos o memos"
         Me.Text = Me.Name + ",  Operador: " + SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " & SegSagu.Wp03a.P03aNIV
 
         LblTit.Text += vbCrLf + ConDTMem.wCon01c.C01Nom.Trim

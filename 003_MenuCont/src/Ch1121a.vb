@@ -19,7 +19,7 @@ Public Class Ch1121a
 
     Private FechaHoy As Date = Date.Now
     Private FechaIso As String = String.Format("{0:yyyy-MM-dd}", FechaHoy)
-    Private PrgTitulo As String = Me.Name & ": Saldos de Cuentas "
+    Private PrgTitulo As String
     Private TxtError As String
     Private HayError As Boolean
     Private wNoBusqueNivel As Boolean = True
@@ -36,6 +36,7 @@ Public Class Ch1121a
     Private tCon11t As String = "Con11Tot "
 
     Public Function ContCh1121a() As String
+        PrgTitulo = Me.Name & ": Saldos de Cuentas "
         Text = Me.Name & ",  Operador: " & SegSagu.wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.wp03a.P03aNIV
         If parCualMotor = 3 Then
             ' With engine 3 the table names are qualified with the configured prefix.

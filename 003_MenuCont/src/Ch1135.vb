@@ -10,7 +10,7 @@ Imports CrystalDecisions.Shared  ''PARA CONTROL DE PROPIEDADES DE REPORTE
 ''' accounts to Ch1135a.
 ''' </summary>
 Public Class Ch1135
-    Dim PrgTitulo As String = Me.Name & " - Estado de Resultado x Centro de Costo "
+    Dim PrgTitulo As String
     Dim ValeHasta As String = "2011-12-01"
 
 
@@ -37,6 +37,7 @@ Public Class Ch1135
 
 
     Public Function BalanceCh1135() As String
+        PrgTitulo = Me.Name & " - Estado de Resultado x Centro de Costo "
         Me.Text = Me.Name & ",  Operador: " & SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SegSagu.Wp03a.P03aNIV
         TxtCia.Text = ConDTMem.wCon01c.C01Cia.ToString & " - " & ConDTMem.wCon01c.C01Nom.Trim
         SavCiaNro = ConDTMem.wCon01c.C01Cta

@@ -1,7 +1,7 @@
 Public Class Ch1305a
     Dim ww12 As clCon12
     Dim ww13 As clCon13
-    Dim PrgTitulo As String = Me.Name & ": Consulta de Comprobantes (Actualizados en el Mayor) "
+    Dim PrgTitulo As String
     Dim Fila, FilaW As DataRow
     Dim NroFila As Integer = 0
     Dim CanReg As Integer = 0
@@ -10,6 +10,7 @@ Public Class Ch1305a
     Dim HayError As Boolean
 
     Public Function ConCh1305a(ByVal pww12 As clCon12, ByVal pww13 As clCon13) As Object
+        PrgTitulo = Me.Name & ": Consulta de Comprobantes (Actualizados en el Mayor) "
 
         Me.Text = Me.Name + ",  Operador: " & SaguComun.SegSagu.Wp03a.P03aNombre & ", Nivel:" & SaguComun.SegSagu.Wp03a.P03aNIV
 
@@ -60,6 +61,7 @@ Public Class Ch1305a
     End Function
 
     Public Sub ConCh1305_Uno(ByVal pIdeMov As Integer)
+        PrgTitulo = Me.Name & ": Consulta de Comprobantes (Actualizados en el Mayor) "
 
 
         ww13 = New clCon13

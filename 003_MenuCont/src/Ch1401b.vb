@@ -14,7 +14,7 @@ Public Class Ch1401b
   Dim wHaber As Decimal    ' = 0
   Dim wDife As Decimal    ' = 0
 
-  Dim PrgTitulo As String = Me.Name + ": Comprobantes Contables"
+  Dim PrgTitulo As String
   Dim TxtError As String
   Dim HayError As Boolean
   Dim ReallyExit As Boolean = True
@@ -25,6 +25,7 @@ Public Class Ch1401b
   ''' always returns "Ok".
   ''' </summary>
   Public Function ConCh1401b(ByVal pww14 As clCon14) As String
+    PrgTitulo = Me.Name + ": Comprobantes Contables"
     Text = Me.Name + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
     ww14 = pww14
     Cargar_Con15_Dt()

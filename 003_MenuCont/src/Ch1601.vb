@@ -4,10 +4,11 @@
 ''' </summary>
 Public Class Ch1601
     Private ww16 As clCon16 = Nothing
-    Private PrgTitulo As String = Me.Name & ": Comprobantes Automaticos "
+    Private PrgTitulo As String
     Private TxtError As String = ""
 
     Public Function ContCh1601() As String
+        PrgTitulo = Me.Name & ": Comprobantes Automaticos "
         Me.Text = Me.Name + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim + ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
         LblCia.Text = SaguComun.ConDTMem.wCon01c.C01Nom.Trim
         Buscar_Con16Cpb()

@@ -7,12 +7,13 @@ Public Class Ch1601a
     Dim wDebe As Decimal
     Dim wHaber As Decimal
     Dim wDife As Decimal
-    Dim PrgTitulo As String = Me.Name & ": Comprobantes Contables"
+    Dim PrgTitulo As String
     Dim TxtError As String
     Dim HayError As Boolean
     Dim FechaProc As Date
     Dim Respuesta As MsgBoxResult
     Public Sub ConCh1601a(ByVal pww16 As clCon16)
+        PrgTitulo = Me.Name & ": Comprobantes Contables"
         Me.Text = Me.Name & ",  Operador: " & SaguComun.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
         ww16 = pww16
         Ubicar_Con17(ww16.C16IdeCpb)

@@ -4,10 +4,11 @@
 ''' </summary>
 Public Class Ch3207b
     Dim ww32 As clCon32 = Nothing
-    Dim PrgTitulo As String = Me.Name & ": Movimiento a Conciliar"
+    Dim PrgTitulo As String
     Dim TxtError As String = ""
 
     Public Sub ContCh3207b(ByRef pww32 As clCon32)
+        PrgTitulo = Me.Name & ": Movimiento a Conciliar"
         Me.Text = Me.Name & ",  Operador: " & SaguComun.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
         ww32 = pww32
         Dim wr() As DataRow = ww32.Dt32.Select("C32Nro = " & ww32.C32Nro)

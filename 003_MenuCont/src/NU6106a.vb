@@ -9,7 +9,7 @@ Public Class Nu6106a
     Public RetornoNu6106a As RetornoNu6106a = Nothing
 
     Dim Dt31 As DataTable
-    Dim PrgTitulo As String = Me.Name & " - Bancos"
+    Dim PrgTitulo As String
 
     Dim strTabla As String
     Dim strCampos As String
@@ -21,6 +21,7 @@ Public Class Nu6106a
     Dim TxtError As String
 
     Public Function PrgNu6106a() As String
+        PrgTitulo = Me.Name & " - Bancos"
 
         Me.Text = Me.Name & ",  Operador: " & SaguComun.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
 

@@ -87,18 +87,6 @@ Public Class clPar01a
         Return Replace(pTexto, "'", "''")
     End Function
 
-    Private Function Separadores(pTexto As String) As String
-        ' Turns each ";" outside the quoted values into ",". Quotes inside a value are doubled, so
-        ' the in-quote state stays correct.
-        Dim wDentro As Boolean = False
-        Dim wSb As New System.Text.StringBuilder(pTexto.Length)
-        For Each c As Char In pTexto
-            If c = "'"c Then wDentro = Not wDentro
-            If c = ";"c And Not wDentro Then wSb.Append(","c) Else wSb.Append(c)
-        Next
-        Return wSb.ToString()
-    End Function
-
     Private Function ComparaVersion(pA As String, pB As String) As Integer
         ' Compares dotted versions part by part, as numbers when both parts are numeric.
         Dim wA() As String = pA.Split("."c)

@@ -264,23 +264,22 @@ Public Class Ch0101b
     Private Sub ValidaCodigoCIA()
         ' A blank value defaults to the company's own code.
         If TxtC01CTA.Text = "" Then TxtC01CTA.Text = TxtC01CIA.Text
-        If Not IsNumeric(TxtC01CTA.Text) Then
-            TxtError = " Código de Cia. para cuentas no es válido "
-            HayError = True
-            TxtC01CTA.Focus()
-            Exit Sub
-        End If
+        If NoEsNumero(TxtC01CTA, " Código de Cia. para cuentas no es válido ") Then Exit Sub
         wCon01c.C01Cta = CInt(TxtC01CTA.Text)
     End Sub
 
+    ''' <summary>True, with pError in TxtError and the focus on pCaja, when pCaja holds no number.</summary>
+    Private Function NoEsNumero(pCaja As Control, pError As String) As Boolean
+        If IsNumeric(pCaja.Text) Then Return False
+        TxtError = pError
+        HayError = True
+        pCaja.Focus()
+        Return True
+    End Function
+
     Private Sub ValidaSAV()
         If TxtC01SAV.Text = "" Then TxtC01SAV.Text = "0"
-        If Not IsNumeric(TxtC01SAV.Text) Then
-            TxtError = " Cantidad de Ejercicios a Guardar no es válida "
-            HayError = True
-            TxtC01SAV.Focus()
-            Exit Sub
-        End If
+        If NoEsNumero(TxtC01SAV, " Cantidad de Ejercicios a Guardar no es válida ") Then Exit Sub
         wCon01c.C01Sav = CInt(TxtC01SAV.Text)
     End Sub
 
@@ -350,12 +349,7 @@ Public Class Ch0101b
         If TxtC01AX8.Text = "" Then TxtC01AX8.Text = "0"
 
         For Each Tx As Control In {TxtC01AX1, TxtC01AX2, TxtC01AX3, TxtC01AX4, TxtC01AX5, TxtC01AX6, TxtC01AX7, TxtC01AX8}
-            If Not IsNumeric(Tx.Text) Then
-                TxtError = " Código de auxiliar no es válido "
-                HayError = True
-                Tx.Focus()
-                Exit Sub
-            End If
+            If NoEsNumero(Tx, " Código de auxiliar no es válido ") Then Exit Sub
         Next
         wCon01c.C01Ax1 = CInt(TxtC01AX1.Text)
         wCon01c.C01Ax2 = CInt(TxtC01AX2.Text)
@@ -380,12 +374,7 @@ Public Class Ch0101b
         If TxtC01MNY1.Text = "" Then TxtC01MNY1.Text = "1"
         If TxtC01MNY2.Text = "" Then TxtC01MNY2.Text = "2"
         For Each Tx As Control In {TxtC01MNY1, TxtC01MNY2}
-            If Not IsNumeric(Tx.Text) Then
-                TxtError = " Código de moneda no es válido "
-                HayError = True
-                Tx.Focus()
-                Exit Sub
-            End If
+            If NoEsNumero(Tx, " Código de moneda no es válido ") Then Exit Sub
         Next
         wCon01c.C01Mny1 = CInt(TxtC01MNY1.Text)
         wCon01c.C01Mny2 = CInt(TxtC01MNY2.Text.Trim)

@@ -142,14 +142,12 @@ Public Class clCon16
         strTabla = Con16c
         strCampos = "(C16IDECPB, C16CIA, C16EJR, C16PDO, C16TIP, C16CPB, C16FEH, C16COD, C16CPT, C16CAN, C16ST1, C16ST2, C16SYS, C16MON, C16MOND, C16USER, C16FEHM)"
         strValores = "(" & C16IdeCpb & "; " & C16Cia & "; " & C16Ejr & "; " & C16Pdo & "; " & C16Tip & "; " & C16CPB & "; " &
-            "'" & C16Feh & "'; " & C16Cod & "; '{0}'; " & C16Can & "; " & C16St1 & "; " & C16St2 & "; " &
+            "'" & C16Feh & "'; " & C16Cod & "; '" & Replace(C16Cpt, "'", "''") & "'; " & C16Can & "; " & C16St1 & "; " & C16St2 & "; " &
             "'" & C16Sys & "'; " & C16Mon & "; " & C16MonD & "; " &
-            "'{1}'; '" & C16FehM & "')"
+            "'" & Replace(C16User, "'", "''") & "'; '" & C16FehM & "')"
         ' Values are joined with ";" first so that decimal commas from the current culture can be
-        ' turned into dots before ";" becomes the real column separator. The order of these two
-        ' replacements matters.
+        ' turned into dots before ";" becomes the real column separator; quoted text is kept.
         strValores = Separadores(strValores)
-        strValores = String.Format(strValores, Replace(C16Cpt, "'", "''"), Replace(C16User, "'", "''"))
 
         IOerror = SaguComun.Conex.WritDatos(strTabla, strCampos, strValores)
 
@@ -170,18 +168,17 @@ Public Class clCon16
         strValores += "C16CPB = " & C16CPB & "; "
         strValores += "C16FEH = '" & C16Feh & "'; "
         strValores += "C16COD = " & C16Cod & "; "
-        strValores += "C16CPT = '{0}'; "
+        strValores += "C16CPT = '" & Replace(C16Cpt, "'", "''") & "'; "
         strValores += "C16CAN = " & C16Can & "; "
         strValores += "C16ST1 = " & C16St1 & "; "
         strValores += "C16ST2 = " & C16St2 & "; "
         strValores += "C16SYS = '" & C16Sys & "'; "
         strValores += "C16MON = " & C16Mon & "; "
         strValores += "C16MOND = " & C16MonD & "; "
-        strValores += "C16USER = '{1}'; "
+        strValores += "C16USER = '" & Replace(C16User, "'", "''") & "'; "
         strValores += "C16FEHM = '" & C16FehM & "'"
 
         strValores = Separadores(strValores)
-        strValores = String.Format(strValores, Replace(C16Cpt, "'", "''"), Replace(C16User, "'", "''"))
 
         ' UpdaDatos returns an error flag, so True here means the update succeeded.
         Return (Not SaguComun.Conex.UpdaDatos(strTabla, strValores, strFiltro))

@@ -245,20 +245,16 @@ Public Class clCon17
 
         ' Build the values with ';' as the separator and only then swap. The first swap turns
         ' decimal commas in C17Mon and C17MonD into dots, and the second turns ';' into the SQL
-        ' comma. Commas and semicolons inside text values are held as markers by Literal and
-        ' restored after both swaps.
-        strValores = Replace(strValores, ",", ".")
-        strValores = Replace(strValores, ";", ",")
-        strValores = strValores.Replace(ChrW(1), ","c).Replace(ChrW(2), ";"c)
+        ' comma, both outside quoted text only, so commas and semicolons typed in text are kept.
+        strValores = Separadores(strValores)
 
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
     Private Shared Function Literal(ByVal pTexto As String) As String
         ' Nothing becomes an empty literal, and single quotes are doubled for SQL.
-        ' Commas and semicolons become markers that GrabaReg turns back after its swaps.
         If pTexto Is Nothing Then Return ""
-        Return pTexto.Replace("'", "''").Replace(","c, ChrW(1)).Replace(";"c, ChrW(2))
+        Return pTexto.Replace("'", "''")
     End Function
 
     Public Sub GrabarFromDt17()

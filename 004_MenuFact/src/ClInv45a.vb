@@ -232,19 +232,18 @@ Public Class ClInv45a
         strTabla = tInv45a
         strCampos = "(I45aIde, I45aCia, I45aAg1, I45aClt, I45aOdc, I45aVen, I45aDiv, I45aFeh, I45aTrn, I45aAg2, I45aMny, I45aItm, I45aSt1, I45aCla, I45aMod) "
         strValores = "(" & I45aIde & "; " & I45aCia & "; " & I45aAg1 & "; " & I45aClt & "; " & _
-            "'" & Replace(Replace(I45aOdc, "'", "''"), ",", ChrW(1)) & "'; " & _
+            "'" & Replace(I45aOdc, "'", "''") & "'; " & _
             I45aVen & "; " & I45aDiv & "; " & _
             "'" & I45aFeh & "'; " & _
             I45aTrn & "; " & I45aAg2 & "; " & _
             "'" & I45aMny & "'; " & I45aItm & "; " & _
             "'" & I45aSt1 & "'; " & _
-            "'" & Replace(Replace(I45aCla, "'", "''"), ",", ChrW(1)) & "'; " & _
+            "'" & Replace(I45aCla, "'", "''") & "'; " & _
             "'" & I45aMod & "') "
         ' The fields are built with ";" separators so decimal commas can first become points. Then
-        ' ";" becomes the column comma. Commas in the order reference and user name are held
-        ' aside during the first swap and put back afterwards.
+        ' ";" becomes the column comma, outside quoted text only, so the order reference and user
+        ' name keep their commas.
         strValores = Separadores(strValores)
-        strValores = Replace(strValores, ChrW(1), ",")
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
     Public Sub Ubicar_Y_Modificar(ByVal pIde As Integer)
@@ -260,7 +259,7 @@ Public Class ClInv45a
         strTabla = tInv45a
         strValores = "I45aItm = " & I45bItems & "; " & _
             "I45aSt1 = '" & NewSt1 & "'; " & _
-            "I45aCla = '" & Replace(Replace(I45aCla, "'", "''"), ",", ChrW(1)) & "'; " & _
+            "I45aCla = '" & Replace(I45aCla, "'", "''") & "'; " & _
             "I45aMod = '" & I45aMod & "'"
         strFiltro = "I45aIde=" & I45aIde
         Modificar()
@@ -303,7 +302,6 @@ Public Class ClInv45a
         ' Callers build strValores with ";" between assignments for the same comma/point swap as
         ' in GrabaReg.
         strValores = Separadores(strValores)
-        strValores = Replace(strValores, ChrW(1), ",")
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     ''' <summary>

@@ -565,7 +565,7 @@ Public Class ClInv45b
                            I45bTip & "; " &
                            I45bCod & "; " &
                            I45bPrv & "; " &
-              "'" & Chr(1) & "'; " &
+              "'" & Replace(I45bFab, "'", "''") & "'; " &
                            I45bSeq & "; " &
                            I45bCan1 & "; " &
                            I45bCan2 & "; " &
@@ -576,17 +576,13 @@ Public Class ClInv45b
                            I45bPVPd & "; " &
                            I45bNETd & "; " &
                            I45bDcto & "; " &
-              "'" & Chr(1) & "'; " &
+              "'" & Replace(I45bCla, "'", "''") & "'; " &
               "'" & I45bMod & "') "
         ' Values are joined with ";" so that decimal commas from the current culture can be turned
         ' into periods first, and only then does ";" become the SQL list comma. For example, "(5;
         ' 12,50)" ends up as "(5, 12.50)". Swapping these two lines would turn every separator
         ' into a period.
         strValores = Separadores(strValores)
-        Dim wPos As Integer = strValores.LastIndexOf(Chr(1))
-        strValores = strValores.Remove(wPos, 1).Insert(wPos, Replace(I45bCla, "'", "''"))
-        wPos = strValores.IndexOf(Chr(1))
-        strValores = strValores.Remove(wPos, 1).Insert(wPos, Replace(I45bFab, "'", "''"))
         IOerror = SaguFact.Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 

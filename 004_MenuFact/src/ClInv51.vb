@@ -81,11 +81,10 @@ Public Class ClInv51
         I51Mod = FacDTMem.ww00a.I00Hoy
         strTabla = tInv51a
         strCampos = "(I51Cia, I51Nro, I51Nam, I51Seq, I51Mod, I51TdM, I51USA) "
-        strValores = "(" + I51Cia.ToString + "; " + I51Nro.ToString + "; '" + ChrW(1) + "'; " + I51Seq.ToString + "; '" + I51Mod + "'; " + I51TdM.ToString + "; '" + Replace(I51USA, "'", "''") + "')"
+        strValores = "(" + I51Cia.ToString + "; " + I51Nro.ToString + "; '" + Replace(I51Nam, "'", "''") + "'; " + I51Seq.ToString + "; '" + I51Mod + "'; " + I51TdM.ToString + "; '" + Replace(I51USA, "'", "''") + "')"
         ' Commas become dots before ";" becomes ",", so decimal commas and the separators cannot
         ' be confused.
         strValores = Separadores(strValores)
-        strValores = Replace(strValores, ChrW(1), Replace(I51Nam, "'", "''"))
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -94,7 +93,7 @@ Public Class ClInv51
         strTabla = tInv51a
         strFiltro = "I51Cia=" + I51Cia.ToString + " and I51Nro=" + I51Nro.ToString
         ' Assignments are separated by ";", which Modificar later turns into commas.
-        strValores = "I51Nam= '" + ChrW(1) + "'; I51Seq = " + I51Seq.ToString + "; I51Mod = '" + I51Mod + "'; I51TdM = " + I51TdM.ToString +
+        strValores = "I51Nam= '" + Replace(I51Nam, "'", "''") + "'; I51Seq = " + I51Seq.ToString + "; I51Mod = '" + I51Mod + "'; I51TdM = " + I51TdM.ToString +
                                         "; I51USA = '" + Replace(I51USA, "'", "''") + "' "
         Modificar()
     End Sub
@@ -105,7 +104,6 @@ Public Class ClInv51
     Sub Modificar()
         IOerror = False
         strValores = Separadores(strValores)
-        strValores = Replace(strValores, ChrW(1), Replace(I51Nam, "'", "''"))
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
 

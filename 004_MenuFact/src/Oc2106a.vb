@@ -254,7 +254,7 @@ Public Class Oc2106a
         IN1106a.PrgIn1106a(Linea)
         If IN1106a.RetornoIN1106a IsNot Nothing Then
             TxtO21Lin.Text = IN1106a.RetornoIN1106a.I11Lin
-            LblO21Lin.Text = IN1106a.RetornoIN1106a.I12Sub
+            ValidarLinea()
         End If
     End Sub
     Private Sub TxtO21Sub_DoubleClick(sender As Object, e As EventArgs) Handles TxtO21Sub.DoubleClick
@@ -263,7 +263,8 @@ Public Class Oc2106a
         If IN1106a.RetornoIN1106a IsNot Nothing Then
             TxtO21Lin.Text = IN1106a.RetornoIN1106a.I11Lin
             TxtO21Sub.Text = IN1106a.RetornoIN1106a.I12Sub
-            LblO21Lin.Text = IN1106a.RetornoIN1106a.I11Lin
+            ValidarLinea()
+            ValidarSubLinea()
         End If
     End Sub
     Private Sub DG21_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG21.CellClick

@@ -102,11 +102,7 @@ Public Class RptIn4309b
     Private Sub btnImprimir_Click(sender As Object, e As EventArgs) Handles btnImprimir.Click
         Try
             ' Usar el diálogo de impresión estándar del ReportViewer y mostrar el diálogo
-            Dim dlgImpresion As New PrintDialog()
-            If dlgImpresion.ShowDialog() = DialogResult.OK Then
-                ' El usuario seleccionó imprimir
-                reportViewer1.PrintDialog()
-            End If
+            reportViewer1.PrintDialog()
         Catch ex As Exception
             MessageBox.Show("Error al imprimir: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

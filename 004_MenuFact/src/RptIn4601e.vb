@@ -116,12 +116,8 @@ Public Class RptIn4601e
     End Sub
     Private Sub btnImprimir_Click(sender As Object, e As EventArgs) Handles btnImprimir.Click
         Try
-            Dim printDialog As New PrintDialog()
-            If printDialog.ShowDialog() = DialogResult.OK Then
-
-                ' Configurar opciones adicionales si es necesario
-                reportViewer1.PrintDialog()
-            End If
+            ' Configurar opciones adicionales si es necesario
+            reportViewer1.PrintDialog()
         Catch ex As Exception
             MessageBox.Show($"Error al imprimir: {ex.Message}",
                        "Error",

@@ -21,10 +21,10 @@ Public Class VE0106a
         CBSit.SelectedIndex = 0
         SavTip = pTipo
         CBTipo.SelectedIndex = 0
-        If SavTip = 1 Then CBTipo.SelectedIndex = 1
-        If SavTip = 2 Then CBTipo.SelectedIndex = 2
-        If SavTip = 5 Then CBTipo.SelectedIndex = 3
-        If SavTip = 6 Then CBTipo.SelectedIndex = 4
+        If pTipo = 1 Then CBTipo.SelectedIndex = 1
+        If pTipo = 2 Then CBTipo.SelectedIndex = 2
+        If pTipo = 5 Then CBTipo.SelectedIndex = 3
+        If pTipo = 6 Then CBTipo.SelectedIndex = 4
         ' The full list is loaded only when nothing is cached yet, so later openings reuse the
         ' same rows.
         If FacDTMem.wwV01 Is Nothing Then Cargar_Todo()

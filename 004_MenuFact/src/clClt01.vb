@@ -171,6 +171,7 @@ Public Class clClt01
         C01Nit = Replace(C01Nit, "'", "|")
         C01Tdc = Replace(C01Tdc, "'", "|")
 
+        HayError = False
         Call DameNroCliente()
         If HayError Then Exit Sub
 
@@ -397,7 +398,7 @@ Public Class clClt01
         TxtError = "(ClClt01) Cliente NO esta en la Base de Datos"
         pNam = ""
         If DtCodNam Is Nothing Then Crear_Nombres_Clientes()
-        If DtCodNam.Rows.Count < 1 Then Exit Sub
+        If DtCodNam Is Nothing Then Exit Sub
         strFiltro = "C01Cod = " + pClt.ToString
         wr = DtCodNam.Select(strFiltro)
         If wr.Count > 0 Then

@@ -74,6 +74,7 @@ Public Class clClt04
 
         Dt04 = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         ' Only the first row is copied into the fields; Dt04 holds them all.
+        Existe = False
         If Dt04.Rows.Count > 0 Then
             Existe = True
             CargarRegistro(Dt04.Rows(0))

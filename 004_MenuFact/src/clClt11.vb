@@ -328,6 +328,7 @@ Public Class clClt11
                 End If
                 ' Types 3 and 4 get the debit or credit column filled, and their own document
                 ' number is blanked.
+                wClave = drl.Item("C11QFac").ToString
                 If drl.Item("C11Que") = 3 Then
                     drl("C11Debi") = wClave
                     drl("C11QFac") = " "
@@ -405,6 +406,7 @@ Public Class clClt11
                                       strFiltro + _
                                       " Group by C11Cia, C11Age, C11Clt, C01Nam, I02Age, I02Nam " + strOrden
 
+        Existe = False
         Dt11 = Conex.LeerLibre(StrBalance)
         If Dt11.Rows.Count > 0 Then Existe = True
     End Sub
@@ -636,11 +638,11 @@ Public Class clClt11
         strTabla = tClt11a
         If C11Ider > 0 Then
             strFiltro = "C11IdeR = " & C11Ider
-            If TodasLasCuotas Then strFiltro = strFiltro & " and C11Seq=" & C11Seq
+            If Not TodasLasCuotas Then strFiltro = strFiltro & " and C11Seq=" & C11Seq
         Else
             ' Without an id, the document is found by company, customer, branch, type and number.
             strFiltro = "C11CIA=" & C11Cia & " and C11Clt=" & C11Clt & " and C11AGE=" & C11Age & " and C11Que=" & C11Que & " and C11Fac=" & C11Fac
-            If TodasLasCuotas Then strFiltro = strFiltro & " and C11Seq=" & C11Seq
+            If Not TodasLasCuotas Then strFiltro = strFiltro & " and C11Seq=" & C11Seq
         End If
         '
         IOerror = Conex.DeltDatos(strTabla, strFiltro)

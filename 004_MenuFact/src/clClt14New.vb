@@ -120,6 +120,12 @@ Public Class clClt14New
         wwI43.strFiltro = "I43IdeR = " & wwI43.I43IDER
 
         wwI43.Modificar()
+        If wwI43.IOerror Then
+            HayError = True
+            TxtError = ""
+            TxtError += " La Venta IDE: " & wwI43.I43IDER.ToString()
+            TxtError += " NO PUDO SER MARCADA COMO CONTABILIZADA EN LA TABLA INV43HED. AVISE DE INMEDIATO A SISTEMAS"
+        End If
 
     End Sub
 

@@ -358,7 +358,7 @@ Public Class clClt15a
                     "C15Cob2, C15Caja, C15Femi, C15Bco, C15Cta, C15Chq, C15Feh2, C15Mon, C15Mon1, C15MonD, C15Tasa, C15Flg)"
         strValores = "(" & C15IdeR & "; " & C15Seq & "; " & C15IdeR1 & "; " & C15Cia & "; " & C15Cod & "; " & C15Age & "; " & C15Que & "; " & C15Fac & "; " &
             C15Trn & "; " & C15Trn1 & "; " & C15Trn2 & "; " & C15Trn3 & "; " & C15Div & "; " & C15Qud & "; " & C15Doc & "; " & C15Rlc & "; " & C15Ven & "; " &
-            C15Cob2 & "; " & "'" & Replace(C15Caja, "'", "''") & "'; '" & Replace(C15Femi, "'", "''") & "'; " & C15Bco & "; " & C15Cta & "; " & C15Chq & "; " & "'" & Replace(C15Feh2, "'", "''") & "'; " & C15Mon & "; " & C15Mon1 &
+            C15Cob2 & "; " & "'" & Replace(C15Caja, "'", "''") & "'; '" & Replace(C15Femi, "'", "''") & "'; " & C15Bco & "; " & C15Cta & "; " & C15Chq & "; " & "'" & Replace(C15Feh2, "'", "''") & "'; " & C15Mon & "; " & "'" & Replace(C15Mon1, "'", "''") & "'" &
             "; " & C15MonD & "; " & C15Tasa & "; " & C15Flg & ")"
 
         ' Values are joined with ";" first. Every "," (such as a decimal comma) then becomes ".",
@@ -379,7 +379,7 @@ Public Class clClt15a
             "; C15Que = " & C15Que & "; C15Fac = " & C15Fac & "; C15Trn = " & C15Trn & "; C15Trn1 = " & C15Trn1 & "; C15Trn2 = " & C15Trn2 & "; C15Trn3 = " & C15Trn3 &
             "; C15Div = " & C15Div & "; C15Qud = " & C15Qud & "; C15Doc = " & C15Doc & "; C15Rlc = " & C15Rlc & "; C15Ven = " & C15Ven & "; " &
             "C15Cob2 = " & C15Cob2 & "; " & "C15Caja = '" & Replace(C15Caja, "'", "''") & "'; C15Femi = " & "'" & Replace(C15Femi, "'", "''") & "'; C15Bco = " & C15Bco & "; C15Cta = " & C15Cta & "; " &
-            "C15Chq = " & C15Chq & "; C15Feh2 = " & "'" & Replace(C15Feh2, "'", "''") & "'; C15Mon = " & C15Mon & "; C15Mon1 = " & C15Mon1 & "; C15MonD = " & C15MonD & "; C15Tasa = " & C15Tasa & "; C15Flg = " & C15Flg
+            "C15Chq = " & C15Chq & "; C15Feh2 = " & "'" & Replace(C15Feh2, "'", "''") & "'; C15Mon = " & C15Mon & "; C15Mon1 = '" & Replace(C15Mon1, "'", "''") & "'; C15MonD = " & C15MonD & "; C15Tasa = " & C15Tasa & "; C15Flg = " & C15Flg
 
 
         ' An update targets a single C15IdeR1 when one is known. Otherwise it targets C15IdeR,
@@ -442,6 +442,8 @@ Public Class clClt15a
         ' The Clt12 record is removed before its Clt15 record.
         wC12a.EliminarReg()
 
+        C15IdeR = pIdeR
+        C15IdeR1 = pIdeC
         Eliminar_Reg()
 
     End Sub

@@ -195,6 +195,11 @@ Public Class clClt15w
                 Catch ex As Exception
                     C15Mon = 0
                 End Try
+                Try
+                    C15MonD = dr("C15MonD")
+                Catch ex As Exception
+                    C15MonD = 0
+                End Try
                 '
                 C11SalBs = dr("C11SalBs")
                 ' The staged amount is added to the balance: C11SalBs 100 with C15Mon 20 gives

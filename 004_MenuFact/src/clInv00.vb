@@ -204,6 +204,7 @@ Public Class clInv00
             If SaguFact.Conex.parCualMotor = "3" Then
             Else
                 Auditar_Contadores()
+                I00Hora = Format(wFecha, "HH:mm:ss")
                 I00Hoy = wFec
                 strValores = "I00Hoy = '" + I00Hoy + "'; I00Hora = '" + I00Hora + "'"
 
@@ -240,8 +241,9 @@ Public Class clInv00
             strValores = pCampo + " = " + CStr(NroNuevo)
             strFiltro = "I00Clave ='1' and " + pCampo + " = " + CStr(NroLeido)
             '---------------------------------------------------------------------------------------
-            SaguFact.Conex.UpdaDatos(strTabla, strValores, strFiltro)
+            IOerror = SaguFact.Conex.UpdaDatos(strTabla, strValores, strFiltro)
             '---------------------------------------------------------------------------------------
+            If IOerror Then Exit Do
 
             If SaguFact.Conex.CantRegAct > 0 Then
                 'Actualizo el Numerador

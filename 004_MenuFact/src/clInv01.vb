@@ -9,6 +9,7 @@ Public Class clInv01
     Public Dt01 As DataTable = Nothing
     Private wFilt As String
     Private wr() As DataRow
+    Private wDtTodas As Boolean = False
     Public Existe As Boolean = False
     Public IOerror As Boolean = False
     Public HayError As Boolean = False
@@ -61,11 +62,12 @@ Public Class clInv01
     End Sub
 
     Public Sub LeeReg()
-        strTabla = tInv01c : strCampos = "*" : strFiltro = ""
+        strTabla = tInv01c : strCampos = "*" : strFiltro = "" : Existe = False
         ' With I01Cia at 0 there is no filter, so Dt01 gets every company and the fields take the
-        ' first row. Existe is only set True here, never cleared.
+        ' first row. Existe is cleared first and set True only when a row is found.
         If I01Cia > 0 Then strFiltro = "I01Cia = " & I01Cia
         Dt01 = Conex.LeerDatos(strTabla, strCampos, strFiltro, "")
+        wDtTodas = (strFiltro = "")
         If Dt01.Rows.Count > 0 Then
             Existe = True : CargarRegistro(Dt01.Rows(0))
         End If
@@ -131,7 +133,8 @@ Public Class clInv01
     Public Sub ModificarReg()
         strTabla = tInv01c
         strValores = "I01NOM = '" & SqlTexto(I01Nom) & "'; I01DI1 = '" & SqlTexto(I01Di1) & "'; I01DI2 = '" & SqlTexto(I01Di2) _
-            & "'; I01TLF = '" & SqlTexto(I01Tlf) & "'; I01RIF = '" & SqlTexto(I01Rif) & "'; I01USO = " & I01Uso _
+            & "'; I01TLF = '" & SqlTexto(I01Tlf) & "'; I01RIF = '" & SqlTexto(I01Rif) & "'; I01NIT = '" & SqlTexto(I01Nit) _
+            & "'; I01USO = " & I01Uso _
             & "; I01PMM = " & I01Pmm & "; I01TIP = '" & SqlTexto(I01Tip) & "'; I01Si1 = " & I01Si1 _
             & "; I01Si2 = " & I01Si2 & "; I01FINMES = '" & SqlTexto(I01Finmes) _
             & "'; I01UCV = '" & SqlTexto(I01Ucv) & "'; I01UCC = '" & SqlTexto(I01Ucc) & "'; I01SIC = '" & SqlTexto(I01Sic) _
@@ -173,12 +176,12 @@ Public Class clInv01
     ''' </summary>
     Public Function UbicarEnDt() As String
         Existe = False : TxtError = ""
-        If Dt01 Is Nothing Then
+        If Dt01 Is Nothing OrElse Not wDtTodas Then
             Dim wCia As Integer
             ' I01Cia is zeroed so that LeeReg loads every company, then restored because
             ' CargarRegistro overwrote it. If the company is then not found, the other fields keep
             ' the first row's values.
-            wCia = I01Cia : I01Cia = 0 : LeeReg() : I01Cia = wCia
+            wCia = I01Cia : I01Cia = 0 : LeeReg() : I01Cia = wCia : Existe = False
         End If
         wFilt = "I01Cia = " & I01Cia
         wr = Dt01.Select(wFilt)

@@ -53,10 +53,11 @@ Public Class CompaniaTests
         Assert.True(Dialogos.Dijo("Registro Grabado Correctamente"), String.Join(" | ", Dialogos.Mensajes))
         Assert.Equal("COMPANIA PRUEBA|CALLE 1|PISO 2|0212-1234567|J-12345678-9|7|24|2026-11-01|18|2026|6|Disp|Especial prueba|Sucursal|Seccion", Fila())
         Mantener(Function(f)
-                     f.TxtIN01NOM.Text = "COMPANIA CAMBIADA" : f.BoxMes2.SelectedIndex = 11
+                     f.TxtIN01NOM.Text = "COMPANIA CAMBIADA" : f.BoxMes2.SelectedIndex = 11 : f.TxtIN01NIT.Text = "NIT-123"
                      Return f.BtnModificar
                  End Function)
         Assert.True(Dialogos.Dijo("Registro Modificado Correctamente"), String.Join(" | ", Dialogos.Mensajes))
         Assert.Equal("COMPANIA CAMBIADA|CALLE 1|PISO 2|0212-1234567|J-12345678-9|7|24|2026-12-01|18|2026|6|Disp|Especial prueba|Sucursal|Seccion", Fila())
+        Assert.Equal("NIT-123", BaseDatos.Leer("SELECT I01NIT FROM INV01CIA WHERE I01CIA = @p0", Cia).Rows(0)(0))
     End Sub
 End Class

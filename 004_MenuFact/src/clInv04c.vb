@@ -141,6 +141,11 @@ Public Class clInv04c
             If HayError Then Exit Sub
 
             ModificarAut()
+            If IOerror Then
+                HayError = True
+                TxtError = "ClINV04C: Error al actualizar numerador"
+                Exit Sub
+            End If
             If Conex.CantRegAct > 0 Then
                 w04NewNro = w04NewNro + 1
                 pNro = w04NewNro
@@ -162,6 +167,10 @@ Public Class clInv04c
             I04Fc1 = 0
             I04Fc2 = 0
             GrabaReg()
+            If IOerror Then
+                HayError = True
+                TxtError = "ClINV04C: Error al crear numerador"
+            End If
             w04NewNro = 0
         Else
             w04NewNro = CInt(Dt04c.Rows(0)(w04QueCampo))

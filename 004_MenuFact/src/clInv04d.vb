@@ -153,6 +153,11 @@ Public Class clInv04d
             If HayError Then Exit Sub
 
             ModificarAut()
+            If IOerror Then
+                HayError = True
+                TxtError = "ClINV04D: Error al actualizar numerador"
+                Exit Sub
+            End If
             If Conex.CantRegAct > 0 Then
                 w04NewNro = w04NewNro + 1
                 pNro = w04NewNro
@@ -176,6 +181,10 @@ Public Class clInv04d
             I04Rlc = 0
 
             GrabaReg()
+            If IOerror Then
+                HayError = True
+                TxtError = "ClINV04D: Error al crear numerador"
+            End If
             w04NewNro = 0
         Else
             w04NewNro = CInt(Dt04d.Rows(0)(w04QueCampo))

@@ -155,6 +155,17 @@ Public Class clInv04f
                 pNro = w04NewNro
                 Exit Sub
             End If
+            If IOerror Then
+                HayError = True
+                TxtError = "ClInv04f: Error al Actualizar Contador de Facturas"
+                Exit Sub
+            End If
+            LeerAut()
+            If w04QueCampo = "I04Fv1" Then
+                w04NewNro = I04Fv1
+            Else
+                w04NewNro = I04Fv2
+            End If
         Loop
 
     End Sub

@@ -62,9 +62,9 @@ Public Class clInv10t
         ' both.
         strCampos = "a.I10CTip, a.I10Comm, Trim(a.I10CNam) as I10CNam, " _
             & "Trim(b.I10Nam) as I10Nam, 0 as I11Lin, ' ' as I11Nam"
-        ' The type filter is built only when strFiltro is empty. A filter left by an earlier
-        ' ModificaReg, EliminaReg, UbicarEnDt or CrearDataView is reused as it stands. I10CTip 0
+        ' The type filter is built again on each call. I10CTip 0
         ' reads all types.
+        strFiltro = ""
         If strFiltro.Length < 1 Then
             If I10CTip > 0 Then
                 strFiltro = "I10CTip = " & I10CTip
@@ -140,7 +140,7 @@ Public Class clInv10t
     ''' </sumary>
     '''
     Public Sub GrabaReg()
-        strTabla = "INV10TYC"
+        strTabla = tInv10TyC.Trim
         strCampos = "(I10CTip, I10COMM, I10CNam) "
         strValores = "(" & I10CTip & "; " & I10COMM & "; '" & Replace(I10CNam, "'", "''") & "')"
         strValores = Separadores(strValores)
@@ -154,7 +154,7 @@ Public Class clInv10t
     '''
     Public Sub ModificaReg()
 
-        strTabla = "INV10TYC"
+        strTabla = tInv10TyC.Trim
         strFiltro = "I10CTip=" & I10CTip & " AND I10COMM=" & I10COMM
         strValores = "I10CNam= '" & Replace(I10CNam, "'", "''") & "'"
         Modificar()
@@ -181,7 +181,7 @@ Public Class clInv10t
     '''
     Public Sub EliminaReg()
         IOerror = False
-        strTabla = "INV10TYC"
+        strTabla = tInv10TyC.Trim
         strFiltro = "I10Ctip=" & I10CTip & " AND I10COMM=" & I10COMM
         IOerror = Conex.DeltDatos(strTabla, strFiltro)
     End Sub

@@ -132,8 +132,8 @@ Public Class clInv11
         IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     ''' <summary>
-    ''' Sub-lines of the line are deleted before the line itself. IOerror keeps only the result of
-    ''' the second delete.
+    ''' Sub-lines of the line are deleted before the line itself. IOerror is set if either delete
+    ''' fails.
     ''' </summary>
     Sub EliminaReg()
         IOerror = False
@@ -142,7 +142,7 @@ Public Class clInv11
         IOerror = Conex.DeltDatos(strTabla, strFiltro)
         strTabla = tI11Lin '                                    'Eliminar l'inea
         strFiltro = "I11Lin=" & I11Lin & ""
-        IOerror = Conex.DeltDatos(strTabla, strFiltro)
+        IOerror = Conex.DeltDatos(strTabla, strFiltro) Or IOerror
     End Sub
     Sub UbicarEnDt(pLin As Integer, pSub As Integer, ByRef pNamL As String, ByRef pNamS As String)
         'Ubica I11Lin, I11Nam, I12Sub, I12Nam On DataTable Dt11y12 (con l'inea y sub-l'inea

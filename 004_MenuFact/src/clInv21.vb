@@ -246,9 +246,9 @@ Public Class clInv21
         ' "D" compares I21Cus, and any other currency compares I21Cos. The lower bound is excluded
         ' and the upper included: 10 to 20 skips 10 and keeps 20.
         If pMny = "D" Then
-            strFiltro += " and I21Cus > " & pCosDes & " and I21Cus <= " & pCosHas
+            strFiltro += " and I21Cus > " & pCosDes.ToString(System.Globalization.CultureInfo.InvariantCulture) & " and I21Cus <= " & pCosHas.ToString(System.Globalization.CultureInfo.InvariantCulture)
         Else
-            strFiltro += " and I21Cos > " & pCosDes & " and I21Cos <= " & pCosHas
+            strFiltro += " and I21Cos > " & pCosDes.ToString(System.Globalization.CultureInfo.InvariantCulture) & " and I21Cos <= " & pCosHas.ToString(System.Globalization.CultureInfo.InvariantCulture)
         End If
         strFiltro += " And I21Sor = 0"
         StrLibre =
@@ -341,7 +341,7 @@ Public Class clInv21
         End Try
         Try
             I11Nam = wr.Item("I11Nam").trim
-            I11Cmt = wr.Item("I11Cmt").trim
+            I11Cmt = wr.Item("I11Cmt")
         Catch ex As Exception
             I11Nam = " " : I11Cmt = 0
         End Try
@@ -410,8 +410,6 @@ Public Class clInv21
                      & "; I21SLN = " & I21Sln _
                      & "; I21NAM = '" & SqlTxt(I21Nam) & "'" _
                      & "; I21TEC = '" & SqlTxt(I21Tec) & "'" _
-                     & "; I21INC = '" & SqlTxt(I21Inc) & "'" _
-                     & "; I21CLA = '" & SqlTxt(I21Cla) & "'" _
                      & "; I21COS = " & I21Cos _
                      & "; I21CUS = '" & I21Cus & "'" _
                      & "; I21CPA = '" & SqlTxt(I21Cpa) & "'" _

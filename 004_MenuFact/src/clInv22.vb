@@ -156,7 +156,7 @@ Public Class clInv22
         End Try
 
         Try
-            I02Ini = wr.Item("I02Nam")
+            I02Ini = wr.Item("I02Ini")
         Catch ex As Exception
             I02Ini = " "
         End Try
@@ -405,7 +405,7 @@ Public Class clInv22
     Public Sub ModificarExistencia()
         strTabla = tInv22e
         strFiltro = "I22CIA=" & I22Cia & " AND I22TIP=" & I22Tip & " AND I22COD=" & I22Cod & " AND I22PRV=" & I22Prv & " AND I22AGE=" & I22Age
-        strValores = strValores & ", I22Dat1='" & FacDTMem.ww00a.I00Hoy & "'"
+        strValores = strValores & "; I22Dat1='" & FacDTMem.ww00a.I00Hoy & "'"
         Modificar()
     End Sub
 
@@ -472,8 +472,8 @@ Public Class clInv22
             Inv44_Existencia_Uno("S")
         Next
 
-        ' Every line of the document gets St1 = 0 and St2 = 3, including the lines skipped
-        ' above. St2 = 3 is what keeps a repeated call from moving the same line twice.
+        ' Every line of the document not yet at St1 = 1 gets St1 = 0 and St2 = 3, including
+        ' the lines skipped above. St2 = 3 is what keeps a repeated call from moving the same line twice.
         wSt1 = 0
         wst2 = 3
         Inv44_Mod_Status_Todos(wSt1, wst2)
@@ -505,7 +505,7 @@ Public Class clInv22
     End Sub
 
     Private Sub Inv44_Mod_Status_Todos(ByVal pSt1 As Integer, pSt2 As Integer)
-        ww43.ww44.strFiltro = "I44Cia = " & ww43.I43Cia & " And I44Age = " & ww43.I43Age & " And I44Doc = " & ww43.I43Doc & " And I44Clt = " & ww43.I43Clt
+        ww43.ww44.strFiltro = "I44Cia = " & ww43.I43Cia & " And I44Age = " & ww43.I43Age & " And I44Doc = " & ww43.I43Doc & " And I44Clt = " & ww43.I43Clt & " And I44St1 <> 1"
         ww43.ww44.strValores = "I44St1 = " & pSt1 & "; I44St2 = " & pSt2
         ww43.ww44.Modificar()
     End Sub
@@ -599,6 +599,7 @@ Public Class clInv22
 
         ' Engine 3 runs one UPDATE per movement line, while other engines use a single UPDATE
         ' ... FROM join. In both cases a movement with no matching stock row changes nothing.
+        IOerror = False
         If Conex.parCualMotor = 3 Then
             Update_UnaPorUna()
         Else
@@ -610,15 +611,18 @@ Public Class clInv22
 
             IOerror = Conex.UpdaDatos(strLibre, "", "")
         End If
+        If IOerror Then
+            TxtError = "ClInv22 - Error al actualizar existencia del Doc.: " & ww31.I31IDER.ToString
+            Exit Sub
+        End If
 
         ' Lines are marked only after the buckets have moved. Both steps select I32Clc = 0, so
         ' running this first would mark the lines without moving any stock.
         strLibre = "Update " & tInv32m & "Set I32Clc = 1 Where I32IdeR = " & ww31.I31IDER & " and I32CLC = 0"
 
         IOerror = Conex.UpdaDatos(strLibre, "", "")
-        ' HayError is cleared whatever IOerror holds, so a write failure shows only in
-        ' IOerror.
-        HayError = False
+        ' HayError follows IOerror, so a write failure also shows in HayError.
+        HayError = IOerror
 
     End Sub
 

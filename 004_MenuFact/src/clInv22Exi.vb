@@ -238,6 +238,7 @@ Public Class clInv22Exi
         DtInv22 = SaguFact.Conex.LeerDatos(StrTabla, StrCampos, StrFiltro, "")
         I22Leidos = DtInv22.Rows.Count
         If I22Leidos < 1 Then
+            I22Ex1 = 0 : I22Ex2 = 0 : I22Ex3 = 0 : I22Ex7 = 0 : I22Ex9 = 0
             ''=== Incorpora Tabla 22 ===	
             IncorporaTabla22()
         Else   ''Ahora Sí se actualiza normalmente.
@@ -260,8 +261,8 @@ Public Class clInv22Exi
         StrCampos = "(I22CIA, I22Tip, I22Cod, I22Prv, I22AGE, I22Fab, "
         StrValores = "(" & SavCia & ", " & SavTip & ", " & SavCod & ", " & SavPrv & ", " & SavAge & ", '" & SavFab & "', "
         StrCampos += "I22Ex1, I22Ex2, I22Ex3, I22Ex7, I22Ex9, I22Dat1, "
-        ' The new row starts with the I22Ex values held in the fields. These are zero on a fresh
-        ' instance, or the last row read by this instance.
+        ' The new row starts with the I22Ex values held in the fields, which are set to zero
+        ' before the insert.
         StrValores += I22Ex1 & ", " & I22Ex2 & ", " & I22Ex3 & ", " & I22Ex7 & ", " & I22Ex9 & ", '" & FechaHoy & "', " ''SavFeh = Fecha Hoy
         ''ESTOS ESTAN EN DUDA PARA CASO DE AJUSTES (Sobrantes y Faltantes) 
         StrCampos += "I22Ordc, I22Ordv, I22Min, I22Max, I22Dat2, " ''Faltarían I22Dat3, I22Dat4
@@ -300,13 +301,13 @@ Public Class clInv22Exi
                     ' The inner parentheses keep a negative amount valid. With I05Iex=1, I05Ixx=2
                     ' and 3 fractions this gives "I22Ex1=(I22Ex1 + (3))" and "I22Ex2=(I22Ex2 -
                     ' (3))".
-                    StrI22ExA = C & "=(" & C & " + (" & I22Fracciones.ToString & "))"
-                    StrI22ExB = D & "=(" & D & " - (" & I22Fracciones.ToString & "))"
+                    StrI22ExA = C & "=(" & C & " + (" & I22Fracciones.ToString(System.Globalization.CultureInfo.InvariantCulture) & "))"
+                    StrI22ExB = D & "=(" & D & " - (" & I22Fracciones.ToString(System.Globalization.CultureInfo.InvariantCulture) & "))"
                 End If
             End If
             If SavI22a = "2" Then
                 If I05Ixx > 0 Then    ''Agregar a exi
-                    StrI22ExB = D & "=(" & D & " + (" & I22Fracciones.ToString & "))"
+                    StrI22ExB = D & "=(" & D & " + (" & I22Fracciones.ToString(System.Globalization.CultureInfo.InvariantCulture) & "))"
                 End If
             End If
             ' A comma is added only when both assignments exist, so a single assignment is sent
@@ -327,6 +328,7 @@ Public Class clInv22Exi
                     If HayError = True Then
                         DaError22()
                     Else
+                        StrValores = StrI22ExA & StrI22ExB
                         ActualizaExistencia22()
                         If HayError = True Then
                             DaError22()
@@ -392,7 +394,7 @@ Public Class clInv22Exi
                             W_Encontrócosto = True
                             Exit For
                         Else
-                            If (I22Fracciones * -1) >= w29Ex2 Then
+                            If w29Ex2 >= (I22Fracciones * -1) Then
                                 UpdateTabla29()
                                 W_Encontrócosto = True
                                 Exit For
@@ -404,6 +406,7 @@ Public Class clInv22Exi
                         If SavCosB = w29CosB Then
                             UpdateTabla29()
                             W_Encontrócosto = True
+                            Exit For
                         End If
                     End If
                 Next

@@ -750,6 +750,9 @@ Public Class clInv29
 
                 End If
 
+                ' Rereads the layers so the next line sees this write.
+                Lee_42m(ww41h.I41IdeR)
+
                 ' The line's costs are overwritten with the layer's, and the totals follow from
                 ' them. Example: 10 units at 2.50 give I42Cot 25.00. Tax totals use the line's own
                 ' I42Imp and I42ImpD.

@@ -124,7 +124,7 @@ Public Class clInv34
 
         ' The left join keeps lines whose product has no Inv21Fab row with I21SOR=0. I21Nam then
         ' comes back null.
-        strTabla = tInv34Mov + "a left JOIN " + tInv21Fab + "f on I21CIA=I34CIA AND I21TIP=I34TIP AND I21COD=I34COD AND I21PRV=I34PRV AND I21SOR=0"
+        strTabla = tInv34Mov + "a left JOIN " + tInv21Fab + "f on I21CIA=I34CIA AND I21TIP=I34TIP AND I21COD=I34COD AND I21PRV=I34PRV AND I21SOR=0 Left Join " + tClt01a + "c On C01Cod=I34Clt "
         ' The 0.0 columns reserve I34PvPBn and I34PvPDn so Calcular_PvPn has somewhere to write.
         ' I34Sub adds both discounts to the gross amount. I34Fac joins I34Que and I34Aut with a
         ' dash.
@@ -429,6 +429,9 @@ Public Class clInv34
             I34Que = ww33.I33Que
             I34Aut = ww33.I33Aut
             I34Feh = ww33.I33Feh
+            I34Dia = I34Feh.Substring(8, 2)
+            I34Mes = I34Feh.Substring(5, 2)
+            I34Ano = I34Feh.Substring(0, 4)
             I34Trn = ww33.I33Trn
             I34Rel = ww33.I33Rel
             I34Clt = ww33.I33Clt

@@ -157,12 +157,12 @@ Public Class clInv35c
     Public Sub PonAuditoria()
     End Sub
     ''' <summary>
-    ''' Filter precedence is document, then internal id, then company with optional branch and
+    ''' Filter precedence is document within company and branch, then internal id, then company with optional branch and
     ''' client.
     ''' </summary>
     Private Sub Arma_Filtro()
         If I35Doc > 0 Then
-            strFiltro = "I35Doc = " & I35Doc
+            strFiltro = "I35Cia = " & I35Cia & " and I35Age = " & I35Age & " and I35Doc = " & I35Doc
         Else
             If I35IdeR > 0 Then
                 strFiltro = "I35IdeR = " & I35IdeR

@@ -339,6 +339,7 @@ Public Class clInv41
         Nuevo_Numero_Doc()
         ' Existe must have been set by Lee_Reg41 or Ubicar_Y_Completar_Inv05.
         If Existe = False Then
+            HayError = True
             Exit Sub
         End If
 
@@ -392,8 +393,9 @@ Public Class clInv41
         ' as typed.
         strValores = Separadores(strValores)
 
-        ' The write result is left in IOerror; HayError is not set here.
+        ' The write result is left in IOerror and copied to HayError.
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
+        HayError = IOerror
 
     End Sub
     Sub Modificar_1()
@@ -685,7 +687,7 @@ Public Class clInv41
 
         ' Sets Existe, which Graba_Reg41 requires, and replaces I41Que and the T settings with
         ' those of the new transaction. If the transaction is missing, it shows a message and
-        ' leaves Existe False (Graba_Reg41 then writes nothing and clears HayError).
+        ' leaves Existe False (Graba_Reg41 then writes nothing and sets HayError).
         Ubicar_Y_Completar_Inv05()
         Nuevo_Numero_Fac()
         Graba_Reg41()

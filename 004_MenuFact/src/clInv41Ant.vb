@@ -213,7 +213,7 @@ Public Class clInv41Ant
 
             StrTabla = "Inv42Mov"
             StrFiltro = "I42Cia = " & I41Cia & " and I42Age = " & I41Age & " and I42Doc = " & SavDoc & " and I42Aut=0"
-            HayError = Conex.DeltDatos(StrTabla, StrFiltro)
+            If Not HayError Then HayError = Conex.DeltDatos(StrTabla, StrFiltro)
 
         End If
     End Sub
@@ -297,6 +297,7 @@ Public Class clInv41Ant
             '********** Pasar Movimiento de Piezas EN 0 ****************
             SeparaMercancia()
             GrabaInv42()
+            If HayError Then Exit Sub
         Next
 
         ' The header is written only when at least one line was saved. An empty line table, or one

@@ -342,6 +342,7 @@ Public Class clInv44
     ''' </summary>
     Public Sub GrabaFromDt(ByRef pWW43 As clInv43)
         Dim wr As DataRow
+        Dim bHuboError As Boolean = False
         ww43 = pWW43
         ' I43Srv stays "S" only if every pending line has I44Tda = 9, or if there are no pending
         ' lines.
@@ -372,8 +373,10 @@ Public Class clInv44
                 End If
 
                 Call GrabaReg()
+                If IOerror Then bHuboError = True
             End If
         Next
+        If bHuboError Then IOerror = True
     End Sub
     ''' <summary>
     ''' Rebuilds the filter from the key fields. Modificar, by contrast, uses whatever filter is
@@ -500,6 +503,7 @@ Public Class clInv44
         I44IDER = pIdeR
         I44IDER1 = 0
         Con_Existencia = False
+        strFiltro = ""
         Call LeeReg()
         Dim wr As DataRow
         If Dt44.Rows.Count < 1 Then Exit Sub
@@ -508,9 +512,9 @@ Public Class clInv44
             Call CargarRegistro(wr)
             If I44IDER1 = 0 Then
                 Call Nuevo_Numero_Ide44()
-                ' The line is found by header and product key, so every line with that same
-                ' product gets this update.
-                strFiltro = "I44IdeR = " & I44IDER & " AND I44TIP = " & I44Tip & " AND I44COD = " & I44Cod & " AND I44PRV = " & I44Prv
+                ' The line is found by header, product key and sequence, so only that line
+                ' gets this update.
+                strFiltro = "I44IdeR = " & I44IDER & " AND I44TIP = " & I44Tip & " AND I44COD = " & I44Cod & " AND I44PRV = " & I44Prv & " AND I44SEQ = " & I44Seq
                 strValores = "I44IdeR1 = " & I44IDER1
                 Call Modificar()
             End If

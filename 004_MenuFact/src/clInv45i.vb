@@ -162,6 +162,7 @@ Public Class clInv45i
             HayError = True
             Exit Sub
         End If
+        Dim huboIOerror As Boolean = False
         For Each wr As DataRow In Dt45i.Rows
             CargarRegistro(wr)
             ' Only rows whose I45DocS is 0 are written, and they get pDoc. Lee_Pedido always
@@ -169,8 +170,14 @@ Public Class clInv45i
             If I45DocS = 0 Then
                 I45DocS = pDoc
                 GrabaReg()
+                If IOerror Then huboIOerror = True
             End If
         Next
+        IOerror = huboIOerror
+        If IOerror Then
+            TxtError = "ClInv45i: No pude grabar las Lineas del Pedido"
+            HayError = True
+        End If
     End Sub
     Public Sub GrabaReg()
         strTabla = tInv45i

@@ -324,10 +324,11 @@ Public Class clInv45p
                  + " And I45Sta = 'D' "
         IOerror = Conex.UpdaDatos(strLibre, "", "")
 
-		strLibre = "Update " + tInv46p + "Set I46St1 = 'C' Where I46Cia = " + CStr(I45Cia) + " And I46Age = " + CStr(I45Age) + " And I46Doc = " + CStr(I45Doc) + " And I46CanF = 0 "
+        Dim wSoloD As String = " And Exists (Select 1 From " + tInv45p + "Where I45Cia = " + CStr(I45Cia) + " And I45Age = " + CStr(I45Age) + " And I45Doc = " + CStr(I45Doc) + " And I45Sta = 'D') "
+		strLibre = "Update " + tInv46p + "Set I46St1 = 'C' Where I46Cia = " + CStr(I45Cia) + " And I46Age = " + CStr(I45Age) + " And I46Doc = " + CStr(I45Doc) + " And I46CanF = 0 " + wSoloD
         IOerror = Conex.UpdaDatos(strLibre, "", "")
         If I45Sty = "R" Then
-            strLibre = "Update " + tInv46p + "Set I46St1 = 'R' Where I46Cia = " + CStr(I45Cia) + " And I46Age = " + CStr(I45Age) + " And I46Doc = " + CStr(I45Doc) + " And I46CanF > 0 "
+            strLibre = "Update " + tInv46p + "Set I46St1 = 'R' Where I46Cia = " + CStr(I45Cia) + " And I46Age = " + CStr(I45Age) + " And I46Doc = " + CStr(I45Doc) + " And I46CanF > 0 " + wSoloD
             IOerror = Conex.UpdaDatos(strLibre, "", "")
         End If
     End Sub

@@ -164,7 +164,7 @@ Public Class clInv47
         ' A number is drawn only when I47Doc is zero, so a preset number is inserted as is.
         NuevoNumeroDoc()
         PonAuditoria()
-        strTabla = "Inv47HED"
+        strTabla = tInv47h
         strCampos = "(I47CIA, I47AGE, I47DOC, I47Emi, I47Vcm, I47Ent, I47Trn, I47Clt, I47CltN, I47Ven, I47Div, I47Mda, I47Taz, I47Pag, I47Inp, I47Itm, I47Bru, I47Dc1, I47Dc2, I47Imv, I47Net, I47BruD, I47Dc1D, I47Dc2D, I47ImvD, I47NetD, I47Srv, I47Tx1, I47Tx2, I47St1, I47Err, I47Cla)"
         strValores = "(" & I47Cia & "; " &
                      I47Age & "; " &
@@ -224,6 +224,7 @@ Public Class clInv47
         ww48.I48Age = I47Age
         ww48.I48Doc = I47Doc
         ww48.EliminaReg()
+        IOerror = ww48.IOerror
         If ww48.IOerror = False Then
             IOerror = False
             strTabla = tInv47h

@@ -114,7 +114,7 @@ Public Class clOrc22
         StrValores += "'" & Replace(O22FCal, "'", "''") & "', '" & Replace(O22Fab, "'", "''") & "', " & O22Lin & ", " & O22Sub & ", '" & Replace(O22Orden, "'", "''") & "', "
         StrValores += O22CanMin & ", " & O22CanMax & ", " & O22CanSug & ", "
         StrValores += O22PrvPed & ", " & O22CanPed & ", "
-        StrValores += O22CosB & ", " & O22CosBt & ", " & O22CosD & ", " & O22CosDt & ", "
+        StrValores += O22CosB.ToString(Globalization.CultureInfo.InvariantCulture) & ", " & O22CosBt.ToString(Globalization.CultureInfo.InvariantCulture) & ", " & O22CosD.ToString(Globalization.CultureInfo.InvariantCulture) & ", " & O22CosDt.ToString(Globalization.CultureInfo.InvariantCulture) & ", "
         StrValores += "'" & Replace(O22User, "'", "''") & "', '" & Replace(O22Mod, "'", "''") & "')"
         HayError = Conex.WritDatos(StrTabla, StrCampos, StrValores)
         ' A failed insert only shows a message; ORC21 is left untouched for that row and the loop

@@ -153,9 +153,16 @@ Public Class Cc1201b
     End Sub
     Private Sub ValidaMonComun(ByRef pMon As String, ByRef pTrn As String, ByRef wMon As Decimal)
         wMon = 0
-        ' An empty box counts as 0. Any other text is converted to Decimal.
+        ' An empty box counts as 0. Any other text is converted to Decimal, and text that is not a
+        ' number is reported as an error.
         If pMon.Length > 0 Then
-            wMon = pMon
+            Try
+                wMon = pMon
+            Catch ex As InvalidCastException
+                TxtError = "Enter a valid amount"
+                HayError = True
+                Exit Sub
+            End Try
         End If
         ' A zero amount clears its box and skips all further checks for that slot.
         If wMon = 0 Then

@@ -90,7 +90,7 @@ Public Class Cc1112a
         TxtError = ""
     End Sub
     Private Sub CargarDt11()
-        wC11a = New ClClt11a
+        If wC11a Is Nothing Then wC11a = New ClClt11a
         wC11a.wFehDes = FechaDesde
         wC11a.wFehHas = FechaHasta
         wC11a.C11Cia = ClinDTMem.wg01.G01CIA

@@ -159,7 +159,7 @@ Public Class Cc1112c
 
             wC11a.G11NamClt = wg10a.G11NamApe.Trim
 
-            UsaAutoComplete = True
+            UsaAutoComplete = False
             BoxNamClt.Text = wg10a.G11NamApe.Trim
         Else
             SavClt = 0
@@ -193,7 +193,7 @@ Public Class Cc1112c
 
             wC11a.G11NamCus = wg10a.G11NamApe.Trim
 
-            UsaAutoComplete = True
+            UsaAutoComplete = False
             BoxNamCus.Text = wg10a.G11NamApe.Trim
         Else
             SavCus = 0

@@ -29,9 +29,10 @@ Public Class Cc1201a
         ' MaxDate is set before MinDate so the new month start is never checked against the
         ' designer's older MaxDate. Setting MinDate above MaxDate throws.
         DtpC12Feh.MaxDate = CDate(ClinDTMem.wg00.G00Hoy)
-        DtpC12Feh.MinDate = CDate(FechaIniMes)
         If CDate(ClinDTMem.wg00.G00Hoy) < FechaWrk Then
-            DtpC12Feh.MinDate = FechaWrk
+            DtpC12Feh.MinDate = CDate(ClinDTMem.wg00.G00Hoy)
+        Else
+            DtpC12Feh.MinDate = CDate(FechaIniMes)
         End If
 
         ' The value must fall inside MinDate..MaxDate, so it is assigned only after both are set.

@@ -166,6 +166,20 @@ Public Class ClientesTests
         Assert.True(Mensajes.Count = 1, String.Join(vbLf, Mensajes))
     End Sub
 
+    <Fact>
+    Public Sub Registro_De_Cobranza_Abre_El_Dia_Del_Cierre_De_Mes()
+        ' The month was closed today, so the current month starts tomorrow: only today can be chosen
+        Dim Hoy = SaguComun.ClinDTMem.wg00.G00Hoy
+        SaguComun.ClinDTMem.wg01.G01FinMes = Hoy
+        Dialogos.AlAbrir(Of Cc1201a)(Sub(f)
+                                         Mensajes.Add("Cc1201a: " & f.DtpC12Feh.MinDate.ToString("yyyy-MM-dd") & " " & f.DtpC12Feh.MaxDate.ToString("yyyy-MM-dd")) : f.Close()
+                                     End Sub)
+        Using f As New Cc1201a
+            f.PrgCc1201a()
+        End Using
+        Assert.True(Dialogos.Dijo("Cc1201a: " & Hoy & " " & Hoy), String.Join(vbLf, Mensajes))
+    End Sub
+
     ''' <summary>Opens a screen through its entry and closes it once shown.</summary>
     Private Shared Sub Ver(Of T As Form)(pForm As T, pAbrir As Action(Of T))
         Dialogos.AlAbrir(Of T)(Sub(x) x.Close())

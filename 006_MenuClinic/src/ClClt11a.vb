@@ -200,6 +200,7 @@ Public Class ClClt11a
     ''' and PagMes cover the period.
     ''' </summary>
     Public Sub LeeBalance_Resumen_Pagador()
+        Existe = False
 
         ' "0.0 as Saldo" creates the column that the loop below fills in.
         strBalance = "Select a.C11Clt, " _
@@ -207,14 +208,14 @@ Public Class ClClt11a
 & "PagAnt, FacMes, PagMes, 0.0 as Saldo " _
 & "From Clt11a a Left Join Ges11  b on b.G11Cod = a.C11Clt " _
 & "Left Join(select C11Clt, Sum(C11Net) as SalAnt from clt11a " _
-& "where c11Feh < '" & TextoSql(wFehDes) & "' group by C11Clt) c on c.C11Clt = a.C11Clt " _
-& "Left Join(Select C12Clt, Sum(C12Mon) As PagAnt from clt12a where c12Feh < '" _
+& "where C11Cia = " & C11Cia & " and c11Feh < '" & TextoSql(wFehDes) & "' group by C11Clt) c on c.C11Clt = a.C11Clt " _
+& "Left Join(Select C12Clt, Sum(C12Mon) As PagAnt from clt12a Left Join clt11a on C12Id11=C11Ide where C11Cia = " & C11Cia & " and c12Feh < '" _
 & TextoSql(wFehDes) & "' group by C12Clt) d on d.C12Clt = a.C11Clt " _
 & "Left Join(select C11Clt, Sum(C11Net) as FacMes from clt11a " _
-& "where c11Feh >= '" & TextoSql(wFehDes) & "' and c11Feh <= '" & TextoSql(wFehHas) _
+& "where C11Cia = " & C11Cia & " and c11Feh >= '" & TextoSql(wFehDes) & "' and c11Feh <= '" & TextoSql(wFehHas) _
 & "' group by C11Clt) e on e.C11Clt = a.C11Clt " _
-& "Left Join(select C12Clt, Sum(C12Mon) as PagMes from clt12a " _
-& "where c12Feh >= '" & TextoSql(wFehDes) & "' and c12Feh <= '" & TextoSql(wFehHas) _
+& "Left Join(select C12Clt, Sum(C12Mon) as PagMes from clt12a Left Join clt11a on C12Id11=C11Ide " _
+& "where C11Cia = " & C11Cia & " and c12Feh >= '" & TextoSql(wFehDes) & "' and c12Feh <= '" & TextoSql(wFehHas) _
 & "' group by C12Clt) f on f.C12Clt = a.C11Clt " _
 & "where a.C11Cia = " & C11Cia & " and a.C11Feh <= '" & TextoSql(wFehHas) _
 & "'group by a.C11Clt, G11Nam, G11Ape, SalAnt, PagAnt, FacMes, PagMes " _
@@ -499,8 +500,10 @@ Public Class ClClt11a
             For Each dr As DataRow In Dt11a.Rows
                 wfh = dr("C11Feh")
                 dr("C11FehE") = String.Format("{0:MMM-dd-yyyy}", wfh)
-                wfh = dr("G19Date")
-                dr("G19Date") = String.Format("{0:MMM-dd-yyyy}", wfh)
+                If Not IsDBNull(dr("G19Date")) Then
+                    wfh = dr("G19Date")
+                    dr("G19Date") = String.Format("{0:MMM-dd-yyyy}", wfh)
+                End If
                 wIde = dr("C11Ide")
                 ' A document linked to several services repeats on several rows. Its amounts are
                 ' kept only on the first row so column totals count each document once. This

@@ -194,6 +194,7 @@ Public Class ClientesTests
         Ver(New Cc1106c, Sub(f) f.PrgCc1106c())
         Ver(New Cc1107a, Sub(f) f.PrgCc1107a())
         Ver(New Cc1112a, Sub(f) f.PrgCc1112a_Clt(Clinica.Cus, Clinica.Cus, "2000-01-01", "2099-12-31"))
+        Ver(New Cc1112c, Sub(f) f.PrgCc1112c_Clt(Clinica.Cus, Clinica.Cus, "2000-01-01", "2099-12-31"))
         Ver(New Cc1206a, Sub(f) f.PrgCc1206a())
         Ver(New Cc1208a, Sub(f) f.PrgCc1208a_Ver("2000-01-01", "2099-12-31", Clinica.Cus))
         Assert.True(Mensajes.Count = 1, String.Join(vbLf, Mensajes))

@@ -104,6 +104,7 @@ Public Class ClClt11b
 		Else
 			ModificarReg()
 		End If
+		HayError = IOerror
 
 	End Sub
 

@@ -9,6 +9,7 @@ Public Class ClCon61p
 	Public strValores As String = ""
 
 	Public Dt As DataTable = Nothing
+	Private DtCompleto As Boolean = False
 	Public dr As DataRow()
 	Public Existe As Boolean = False
 	Public IOerror As Boolean = False
@@ -45,6 +46,7 @@ Public Class ClCon61p
 		End If
 
 		strOrden = "Order by C61Cia, C61Trn"
+		DtCompleto = Not (C61Trn > 0)
 		Dt = SaguComun.Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
 		If Dt.Rows.Count > 0 Then
 			Existe = True
@@ -102,7 +104,7 @@ Public Class ClCon61p
 	''' are left as they were.
 	''' </summary>
 	Public Sub BuscarEnDt(ByRef pTrn As Integer)
-		If Dt Is Nothing Then
+		If Dt Is Nothing OrElse Not DtCompleto Then
 			C61Trn = 0
 			LeeReg()
 		End If

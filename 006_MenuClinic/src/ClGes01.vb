@@ -38,6 +38,7 @@ Public Class ClGes01
         Dt = SaguComun.Conex.LeerDatos(strTabla, strCampos,
                                 strFiltro, strOrden)
 
+        Existe = False
         If Dt.Rows.Count > 0 Then
             Existe = True
             CargarRegistro(Dt.Rows(0))
@@ -131,6 +132,8 @@ Public Class ClGes01
         End If
         If TxtError.Length > 0 Then
             HayError = True
+        Else
+            HayError = False
         End If
         Return (TxtError)
     End Function

@@ -45,6 +45,7 @@ Public Class ClGes02
         Dt = SaguComun.Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
 
         ' The fields take the first row in company and branch order.
+        Existe = False
         If Dt.Rows.Count > 0 Then
             Existe = True
             CargarRegistro(Dt.Rows(0))
@@ -141,6 +142,7 @@ Public Class ClGes02
                 TxtError = "El Codigo de la Agencia debe ser Numerico"
                 pAgeNro = "0"
             Else
+                HayError = False
                 G02CIA = SaguComun.ClinDTMem.wg01.G01CIA
                 ' CInt rounds decimals, so "2.6" is checked as branch 3.
                 G02AGE = CInt(strAge)

@@ -44,10 +44,10 @@ Public Class ClGes03Dpt
                 strFiltro = " And G03dCia = " & G03dCia
             End If
             If G03dDpt.Length > 0 Then
-                strFiltro = " And G03dDpt = '" & Replace(G03dDpt, "'", "''") & "'"
+                strFiltro &= " And G03dDpt = '" & Replace(G03dDpt, "'", "''") & "'"
             End If
             If G03dNam.Length > 0 Then
-                strFiltro = " and G03dNam = '" & Replace(G03dNam, "'", "''") & "'"
+                strFiltro &= " and G03dNam = '" & Replace(G03dNam, "'", "''") & "'"
             End If
             ' Conditions are written with a leading " And " of 5 characters, which is removed
             ' here: " And G03dCia = 1" becomes "G03dCia = 1".

@@ -40,7 +40,7 @@ Public Class ClGes03Que
                 strFiltro = " and G03qQue = " & G03qQue
             End If
             If G03qNam.Length > 0 Then
-                strFiltro = " and G03qNam = '" & Replace(G03qNam, "'", "''") & "'"
+                strFiltro = strFiltro & " and G03qNam = '" & Replace(G03qNam, "'", "''") & "'"
             End If
             ' Drops the leading " and " of 5 characters so the filter starts with the condition
             ' itself.

@@ -276,6 +276,7 @@ Public Class ClGes10
             Next
         End If
         G10Que = 0
+        strFiltro = ""
         LeeReg()
     End Sub
     '// -----------------------------------------------------------------------------------

@@ -173,7 +173,7 @@ Public Class ClGes10Soc
         If Dt10Soc IsNot Nothing Then
             For Each dw In Dt10Soc.Rows
                 Call CargarRegistro(dw)
-                If G10sCod = 0 Then NewCode = G10sCod
+                If G10sCod = 0 Then G10sCod = NewCode
                 If G10sSoc > 0 Then GrabaReg()
             Next
         End If

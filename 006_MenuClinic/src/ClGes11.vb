@@ -278,6 +278,7 @@ Public Class ClGes11
 
         wCltAre = ""
         wCltTel = ""
+        strOrden = ""
     End Sub
 
     Public Sub Lee_Clientes()
@@ -655,7 +656,7 @@ Public Class ClGes11
         strLibre = "Select Count(*) as CanReg from " & wTabla & " Where " & wDato & " = " & wCust
         Dt = Conex.LeerLibre(strLibre)
         ' A Count(*) query returns one row, so the value is the number of linked rows.
-        If Dt.Rows.Count > 0 Then wRet = Dt(0).Item(0)
+        If Dt.Rows.Count > 0 Then wRet = Dt.Rows(0).Item(0)
         Return wRet
     End Function
 

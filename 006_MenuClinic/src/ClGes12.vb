@@ -55,6 +55,7 @@ Public Class ClGes12
         If G12QUE.Length > 0 Then strFiltro &= " and G12Que = '" & EscTxt(G12QUE) & "'"
         strOrden = "Order by G12Cod, G12Que"
 
+        Existe = False
         Dt12 = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         If Dt12.Rows.Count > 0 Then
             Existe = True
@@ -87,7 +88,7 @@ Public Class ClGes12
         ww12.G12Cod = G12Cod
         ww12.G12QUE = G12QUE
         ww12.LeeReg()
-        If ww12.Existe Then
+        If ww12.Existe AndAlso ww12.G12QUE.Trim() = G12QUE.Trim() Then
             ModificarReg()
             Return
         End If

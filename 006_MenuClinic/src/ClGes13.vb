@@ -56,6 +56,7 @@ Public Class ClGes13
         strOrden = "Order by G13Cod, G13Que, G13Area, G13Numb"
 
         Dt13 = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        Existe = False
         If Dt13.Rows.Count > 0 Then
             Existe = True
             Call CargarRegistro(Dt13.Rows(0))
@@ -249,6 +250,8 @@ Public Class ClGes13
             Next
         End If
         G13QUE = " "
+        G13Area = " "
+        G13Numb = " "
         Call LeeReg()
     End Sub
 

@@ -57,6 +57,7 @@ Public Class ClGes14
         If G14Doma.Length > 0 Then strFiltro &= " and G14Doma = '" & EscTxt(G14Doma) & "'"
         strOrden = "Order by G14Cod, G14Que"
 
+        Existe = False
         Dt14 = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         If Dt14.Rows.Count > 0 Then
             Existe = True
@@ -249,6 +250,9 @@ Public Class ClGes14
             Next
         End If
         G14QUE = " "
+        G14Mail = ""
+        G14Doma = ""
+        strFiltro = ""
         Call LeeReg()
     End Sub
 

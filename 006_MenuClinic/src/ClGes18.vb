@@ -292,6 +292,7 @@ Public Class ClGes18Hi4
             G11NamCus = wr("G11NamCus")
         Catch ex As Exception
             wr("G11NamCus") = " "
+            G11NamCus = " "
         End Try
     End Sub
     Public Sub GrabaReg()

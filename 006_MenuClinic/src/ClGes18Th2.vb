@@ -62,14 +62,14 @@ Public Class ClGes18Th2
         PonAuditoria()
         strTabla = tGes18Th2
         strCampos = "(G181Ct1, G181Ct2, G182Ct3, G182Tex, G182Usr, G182Mod)"
-        strValores = "(" & G181Ct1 & ", " & G181Ct2 & ", " & G182Ct3 & ", '" & G182Tex.Replace("'", "''") & "', '" & G182Usr & "', '" & G182Mod & "')"
+        strValores = "(" & G181Ct1 & ", " & G181Ct2 & ", " & G182Ct3 & ", '" & G182Tex.Replace("'", "''") & "', '" & G182Usr.Replace("'", "''") & "', '" & G182Mod & "')"
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
     Public Sub Modificar()
         PonAuditoria()
         strTabla = tGes18Th2
-        strValores = "G182Tex = '" & G182Tex.Replace("'", "''") & "', G182Usr = '" & G182Usr & "', G182Mod = '" & G182Mod & "'"
+        strValores = "G182Tex = '" & G182Tex.Replace("'", "''") & "', G182Usr = '" & G182Usr.Replace("'", "''") & "', G182Mod = '" & G182Mod & "'"
         ' All three codes identify one sub-entry, so only that row is updated.
         strFiltro = "G181Ct1=" & G181Ct1 & " and G181Ct2=" & G181Ct2 & " and G182Ct3=" & G182Ct3
         IOerror = ModificarComun()

@@ -236,8 +236,8 @@ Public Class ClGes19App
         ' position. Keep the same count and order as strCamApp, strCamCus, strCamAtt and the two
         ' name columns. Time-off rows carry G19Cus 0 and 'N/A' as the customer name. G19Clash gets
         ' the id of an appointment of the same attendant and date that either starts at or before
-        ' the block start and ends after it, or starts before the block end and ends after it.
-        ' Each such appointment gives its own row.
+        ' the block start and ends after it, or starts before the block end and ends after the block
+        ' start. Each such appointment gives its own row.
         strTimeOff = "Select 
                       a.G19Ide, a.G19Cia, a.G19Date, a.G19Tim1, a.G19Min1, a.G19Tim1E, a.G19StepG, a.G19CanAtt, a.G19CanCus, 
                       RTrim(a.G19Tex0G) as G19Tex0G,  
@@ -258,7 +258,7 @@ Public Class ClGes19App
                       From Ges19Blk a 
                            Left Join Ges19App b on b.G19Att = a.G19Att and b.G19Date = a.G19Date and 
                                                  ((b.G19Tim1 <= a.G19Tim1  and b.G19Tim1E > a.G19Tim1)  or
-							                      (b.G19Tim1 <  a.G19Tim1E and b.G19Tim1E > a.G19Tim1E))
+							                      (b.G19Tim1 <  a.G19Tim1E and b.G19Tim1E > a.G19Tim1))
                            Left Join Ges11  On G11Cod = a.G19Att "
         strTimeOff = strTimeOff & "Where a.G19Cia = " & Me.G19Cia
         If Me.G19Att > 0 Then strTimeOff = strTimeOff & " And a.G19Att = " & Me.G19Att
@@ -276,6 +276,7 @@ Public Class ClGes19App
         End If
         Arma_Campos()
         Arma_Tablas()
+        If wDpt.Length > 0 Then strTabla = strTabla & "Left Join Ges10 g On g.G10Cia = a.G19Cia And g.G10Cod = c.G19Att "
         Arma_Filtro()
         Arma_Orden()
         strLibre = "Select " & strCampos & "From " & strTabla & "Where " & strFiltro
@@ -449,7 +450,7 @@ Public Class ClGes19App
         strTabla = "Ges21Mon a Join Ges22Mon b on G22Cia = G21Cia and G22Cod = G21Cod and G22Ide = G21Ide Join Ges19Cus d on d.G19Ide = G21Ide and d.G19Cus = G21Cod Join Ges19App e on e.G19Ide = G21Ide "
         strCampos = "a.*, b.*, d.*, e.* "
         strFiltro = "G21Cia = " & LanmedexComun.ClinDTMem.wg01.G01CIA & " and G21Cod = " & Me.G19Cus & " and e.G19Tipo = '" & SqlTexto(Me.G19Tipo) & "'"
-        strOrden = strOrden & "Order by G21Cia, G21Cod, G21Ide desc "
+        strOrden = "Order by G21Cia, G21Cod, G21Ide desc "
         Existe = False
         Me.Dt19workE = LanmedexComun.Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         If Me.Dt19workE.Rows.Count > 0 Then
@@ -477,7 +478,7 @@ Public Class ClGes19App
         AnalisisDeCitas("b.G19Step")
         strFiltro = strFiltro & strCitas
         If strFiltro.Length > 5 Then strFiltro = strFiltro.Remove(0, 5)
-        If strOrden.Length < 1 Then strOrden = "Order by a.G19Cia, a.G19Cus, a.G19Date "
+        If strOrden.Length < 1 Then strOrden = "Order by a.G19Cia, b.G19Cus, a.G19Date "
         Existe = False
         Me.Dt19App = LanmedexComun.Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         If Me.Dt19App.Rows.Count > 0 Then
@@ -680,6 +681,7 @@ Public Class ClGes19App
         ' The appointment is written first because GrabaRegApp assigns G19Ide when it is 0. The
         ' attendant rows then receive that id.
         Me.GrabaRegApp()
+        If Me.HayError = True Then Exit Sub
         If Me.HayError = False Then Me.GrabarTodoElDt()
         wg19Att.ColocarIDEaTodos(Me.G19Ide)
         wg19Att.GrabarTodoElDt()
@@ -897,9 +899,9 @@ Public Class ClGes19App
         IOerror = LanmedexComun.Conex.DeltDatos(strDelete, strFiltro)
     End Sub
     Public Sub UbicarCitasSinClientes()
-        ' With the left join, count(*) gives 1 even for an appointment without customer rows,
-        ' because the join yields one row of NULLs. The statement is only stored in strTabla.
-        strTabla = "Select a.G19Ide As w19Ide, a.G19CanCus As w19CanCus, count(*) As NewCanCus 
+        ' With the left join, counting b.G19Ide gives 0 for an appointment without customer rows,
+        ' because NULLs are not counted. The statement is only stored in strTabla.
+        strTabla = "Select a.G19Ide As w19Ide, a.G19CanCus As w19CanCus, count(b.G19Ide) As NewCanCus 
                    From GES19APP a
                    Left Join GES19CUS b ON b.G19Ide=a.G19Ide
                    Group by a.G19Ide, a.G19CanCus Order by a.G19Ide;"
@@ -1051,7 +1053,7 @@ Public Class ClGes19App
         Dim strWOrd As String = "Order by G19Ide, G19Att, G19Cus"
         Dim i As Integer
         If pDTable.Rows.Count < 1 Then Exit Sub
-        wAtt = "G19Ide = " & wIde & " and G19Cus = " & wCus & " and G19Att = " & wAtt
+        Dim strWDup As String = "G19Ide = " & wIde & " and G19Cus = " & wCus & " and G19Att = " & wAtt
         Dr = pDTable.Select(strWFil, strWOrd)
         If Dr.Length > 1 Then
             Existe = True
@@ -1158,6 +1160,12 @@ Public Class ClGes19App
                     From Ges19App c
                     Left Join Ges19Cus b on b.G19Ide = c.G19Ide
                     where b.G19Ide is null"
+        Call EliminarComun()
+
+        strDelete = "DELETE a 
+                    From Ges19Att a
+                    Left Join Ges19App c on c.G19Ide = a.G19Ide
+                    where c.G19Ide is null"
         Call EliminarComun()
     End Sub
     Public Sub Repara_SQL_R1()

@@ -165,7 +165,7 @@ Public Class ClGes20
     ''' <summary>
     ''' G20MinP of 900 or more pays the full amount. From 101 to 899, the minutes are capped at
     ''' G20MinP minus 100: 160 caps at 60, so 75 minutes pay the full G20Mont, and 30 minutes with
-    ''' an amount of 50 pay 30/160*50 = 9.375. From 1 to 100, the amount scales with the minutes: 45
+    ''' an amount of 50 pay 30/60*50 = 25. From 1 to 100, the amount scales with the minutes: 45
     ''' minutes at 15 per 20 pay 60.00. Zero or negative sets HayError.
     ''' </summary>
     Public Sub CalcularPagoMinutos(ByRef TxtG22Mon As String, ByRef TxtG22Min As String, ByRef wMinutRR As Integer)
@@ -185,7 +185,7 @@ Public Class ClGes20
                 If wMin = G20MinP - 100 Then
                     wMont = G20Mont
                 Else
-                    wMont = wMin / G20MinP * G20Mont
+                    wMont = wMin / (G20MinP - 100) * G20Mont
                 End If
             Else
                 wMin = 0 : wMont = 0

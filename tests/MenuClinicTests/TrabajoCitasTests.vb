@@ -141,6 +141,25 @@ Public Class TrabajoCitasTests
     End Sub
 
     <Fact>
+    Public Sub Tarifa_Con_Minimo_Sobre_100_Paga_La_Parte_De_Los_Minutos()
+        Dim Ide = Clinica.Cita("2026-03-02"), Vistos = ""
+        BaseDatos.Sql("UPDATE Ges19App SET G19Tipo = @p1 WHERE G19Ide = @p0; UPDATE Ges19Cus SET G19Min3 = 30 WHERE G19Ide = @p0", Ide, Serv)
+        ' Minimum 160: the whole 50 pays 60 minutes, so 30 minutes pay half
+        Dialogos.AlAbrir(Of Ge2001a)(Sub(f)
+                                         f.TxtG20Grup.Text = "A" : f.TxtG20Serv.Text = Serv : f.TxtG20Tran.Text = "T160" : f.TxtG20MinP.Text = "160" : f.TxtG20Mont.Text = "50"
+                                         f.BtnAdd.PerformClick() : f.Close()
+                                     End Sub)
+        Call New Ge2001a().PrgGe2001a()
+        Dialogos.AlAbrir(Of Ge2101a)(Sub(f)
+                                         Clinica.Clic(f.DgG20, "G20Tran", 0)
+                                         Vistos = f.TxtG22Min.Text & " " & f.TxtG22Mon.Text
+                                         f.Close()
+                                     End Sub)
+        Call New Ge2101a().PrgGe2101aUno(Ide, Clinica.Cus, " ")
+        Assert.Equal("30 25", Vistos)
+    End Sub
+
+    <Fact>
     Public Sub Nuevo_Documento_Toma_Numeros_De_Ges00_Signo_De_La_Transaccion_Y_Notas()
         Dim Cxc = CInt(BaseDatos.Valor("SELECT G00Cxc FROM Ges00 WHERE G00Clave = '1'"))
         Dim Fac = CInt(BaseDatos.Valor("SELECT G00Fac FROM Ges00 WHERE G00Clave = '1'")), Msg = ""

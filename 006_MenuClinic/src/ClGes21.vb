@@ -62,6 +62,7 @@ Public Class ClGes21
                 strTabla = "Ges21Mon"
                 strFiltro = "G21Cia = " & G21Cia & " And G21Cod = " & G21Cod & " And G21Ide = " & G21Ide & " "
                 EliminarComun()
+                Existe = False
             Else
                 ' The stored amount is overwritten with the detail total so both always match
                 ' after a read.

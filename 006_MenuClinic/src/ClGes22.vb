@@ -260,7 +260,7 @@ Public Class ClGes22
             If G22Trn.Length > 0 Then strFiltro &= " and G22Trn = '" & SqlTexto(G22Trn) & "'"
             If G22Min > 0 Then strFiltro &= " and G22Min = " & G22Min
             ' A nonzero amount also narrows the delete to shares of that amount.
-            If G22Mon <> 0 Then strFiltro &= " and G22Mon = " & G22Mon
+            If G22Mon <> 0 Then strFiltro &= " and G22Mon = " & G22Mon.ToString(System.Globalization.CultureInfo.InvariantCulture)
         End If
         EliminarComun()
     End Sub
@@ -489,11 +489,10 @@ Public Class ClGes22
         Dim wMinutos  As String = ""
 
 
+        wMinFacT = wg19a.G19Min3                       ' Cantidad minutos Facturados Reales
         ' Cargo y verifico el patron
         For Each wRow As DataRow In wg22a.Dt22.Rows
             wg22a.CargarRegistro(wRow)
-
-            wMinFacT = wg19a.G19Min3                   ' Cantidad minutos Facturados Reales
             wMoneda = ""
             wMinutos = ""
 

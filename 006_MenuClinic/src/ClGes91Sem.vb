@@ -42,6 +42,7 @@ Public Class ClGes91Sem
             strOrden += "desc"
         End If
 
+        Existe = False
         Dt = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
 
         If (Dt.Rows.Count > 0) Then
@@ -157,7 +158,7 @@ Public Class ClGes91Sem
         If (WrkIni = WrkFin) Then
             WrkFin = WrkIni.AddDays(6)
         ElseIf (WrkIni > WrkFin) Then
-            WrkFin = WrkIni.AddDays(7)
+            WrkFin = WrkIni.AddDays(6)
         End If
 
         ' The year's existing weeks are deleted first, so running again replaces them.

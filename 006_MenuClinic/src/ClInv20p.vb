@@ -10,12 +10,14 @@ Public Class ClInv20p
     Public HayError As Boolean = False, TxtError As String = ""
     '---
     Dim PrgTitulo As String = "ClInv20: Registro de Productos"
+    Dim DtCompleto As Boolean = False
     Public I20Prd As Integer = 0, I20Cia As Integer = ClinDTMem.wg01.G01CIA, I20Nam As String = "", I20Cla As String = "S", I20PvP As Decimal = 0D
     '-----------------------------------------------------------
     Sub New()
         strTabla = "Inv20p" : strCampos = "*"
     End Sub
     Sub LeeReg()
+        Existe = False : DtCompleto = False
         strTabla = "Inv20p"
         strCampos = "*"
         strFiltro = ""
@@ -47,6 +49,7 @@ Public Class ClInv20p
         ' I20Nam are kept as typed.
         strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
+        DtCompleto = False
     End Sub
     Sub ModificarReg()
         strTabla = "Inv20p"
@@ -73,12 +76,12 @@ Public Class ClInv20p
         IOerror = Conex.DeltDatos(strTabla, strFiltro)
     End Sub
     Sub UbicarPrd(ByRef wPrd As Integer)
-        If Dt Is Nothing Then
+        If Dt Is Nothing OrElse Not DtCompleto Then
             ' On the first lookup I20Prd is zeroed so LeeReg loads every product of the
             ' company, and later lookups reuse Dt. On a miss, Existe is False and the other
             ' fields keep their old values.
             I20Cia = ClinDTMem.wg01.G01CIA : I20Prd = 0
-            LeeReg()
+            LeeReg() : DtCompleto = True
         End If
         I20Prd = wPrd
         strFiltro = "I20Prd = " & I20Prd

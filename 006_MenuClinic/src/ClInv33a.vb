@@ -133,14 +133,14 @@ Public Class ClInv33a
 
         If Not (HayError) Then
             strTabla = "INV33h"
-            strCampos = "(I33Ide, I33CIA, I33Clt, I33Age, I33Que, I33Fac, I33Feh, I33Trn, I33Ref, I33Ven, I33Bru, I33Dct, I33Sub," &
-                         " I33Tax, I33Net, I33User, I33FMod)"
+            strCampos = "(I33Ide, I33CIA, I33Clt, I33Age, I33Que, I33Fac, I33Feh, I33Vcm, I33Trn, I33Ref, I33Ven, I33Bru, I33Dct, I33Sub," &
+                         " I33Tax, I33Net, I33St1, I33User, I33FMod)"
 
             ' Values are split by ';' so that decimal commas can first become points and only then
             ' ';' become the SQL comma.
             strValores = "(" & I33IDE & "; " & I33Cia & "; " & I33Clt & "; " & I33Age & "; " & I33Que & "; " &
-                         I33Fac & "; '" & Replace(I33Feh, "'", "''") & "'; " & I33Trn & "; " & I33Ref & "; " & I33Ven & "; " & I33Bru & "; " &
-                         I33Dct & "; " & I33Sub & "; " & I33Tax & "; " & I33Net & "; '" & Replace(I33User, "'", "''") & "'; '" & Replace(I33FMod, "'", "''") & "')"
+                         I33Fac & "; '" & Replace(I33Feh, "'", "''") & "'; '" & Replace(I33Vcm, "'", "''") & "'; " & I33Trn & "; " & I33Ref & "; " & I33Ven & "; " & I33Bru & "; " &
+                         I33Dct & "; " & I33Sub & "; " & I33Tax & "; " & I33Net & "; " & I33St1 & "; '" & Replace(I33User, "'", "''") & "'; '" & Replace(I33FMod, "'", "''") & "')"
 
             strValores = Separadores(strValores)
             IOerror = Conex.WritDatos(strTabla, strCampos, strValores)

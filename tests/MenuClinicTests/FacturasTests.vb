@@ -116,6 +116,8 @@ Public Class FacturasTests
         Assert.True(Dialogos.Dijo("Su Factura ha sido enviada a RECOLECTA"), String.Join(vbLf, Mensajes))
         Dim Ide = CInt(BaseDatos.Valor("SELECT I33Ide FROM INV33h WHERE I33Clt = @p0", Clt))
         Assert.Equal($"1 1 201 {SaguComun.ClinDTMem.wg00.G00Hoy} 51.00 -3.10 47.90 3.35 51.25", Clinica.Fila("SELECT I33Cia, I33Age, I33Trn, I33Feh, I33Bru, I33Dct, I33Sub, I33Tax, I33Net FROM INV33h WHERE I33Ide = @p0", Ide))
+        ' The due date is stored with the header: ClInv33a's own, the working date
+        Assert.Equal(SaguComun.ClinDTMem.wg00.G00Hoy, Clinica.Fila("SELECT I33Vcm FROM INV33h WHERE I33Ide = @p0", Ide))
         Assert.Equal($"1 97 {Prd2} 2.00 15.50 31.00 -3.10 27.90 1.95 29.85 10.00 7.00 {Clt}|2 97 {Prd1} 1.00 20.00 20.00 0.00 20.00 1.40 21.40 0.00 7.00 {Clt}",
                      String.Join("|", BaseDatos.Leer("SELECT I34IDE34, I34Tip, I34Prd, I34Can, I34Pvp, I34Bru, I34Dct, I34Sub, I34Tax, I34Net, I34DctP, I34TaxP, I34Clt FROM INV34m WHERE I34IDE33 = @p0 ORDER BY I34IDE34", Ide).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
     End Sub

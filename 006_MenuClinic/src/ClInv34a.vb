@@ -10,6 +10,7 @@ Public Class ClInv34a
     Public strValores As String
     Public strFiltro As String
     Public strOrden As String
+    Private strFiltroAuto As String = ""    ' Filtro armado por la clase a partir de los campos clave
 
     Public ww33 As ClInv33a    ' M/M Cabecera
 
@@ -55,6 +56,7 @@ Public Class ClInv34a
         strTabla = "INV34m"
         strCampos = "*"
 
+        If strFiltro = strFiltroAuto Then strFiltro = ""
         If strFiltro.Length < 1 Then
             ' The header ID wins, narrowed by the line ID when set; a line ID alone comes next;
             ' otherwise the company key fields, skipping zeros.
@@ -82,6 +84,7 @@ Public Class ClInv34a
                     End If
                 End If
             End If
+            strFiltroAuto = strFiltro
         End If
 
         ' No ordering is passed, so which row lands in the fields is up to the database.
@@ -194,6 +197,7 @@ Public Class ClInv34a
         If I34IDE34 > 0 Then
             strFiltro += " AND I34IDE34 = " & I34IDE34
         End If
+        strFiltroAuto = strFiltro
         IOerror = Conex.DeltDatos(strTabla, strFiltro)
     End Sub
 

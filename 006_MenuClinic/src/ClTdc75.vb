@@ -66,6 +66,7 @@ Public Class ClTdc75
         End If
         strOrden = "Order by Q75Sys, Q75Trn"
 
+        Existe = False
         Dt75 = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         If Dt75.Rows.Count > 0 Then
             Existe = True
@@ -122,6 +123,7 @@ Public Class ClTdc75
         End If
         Existe = False
         TxtError = ""
+        HayError = False
         strFiltro = "Q75Trn = " & pTrn
         wr = Dt75.Select(strFiltro)
         If wr.Count > 0 Then

@@ -30,7 +30,8 @@ Public Class Ge1001
         wg11.G10Sit = ""
         ' Each new ClGes11 reads its table once; later filters reuse it.
         If wg11.Dt11 Is Nothing Then wg11.LeeReg()
-        If Me.TxtCod.Text.Length > 0 Then Codigo = CInt(TxtCod.Text)
+        Codigo = 0
+        If Me.TxtCod.Text.Length > 0 AndAlso IsNumeric(TxtCod.Text) Then Codigo = CInt(TxtCod.Text)
         If Me.TxtNam.Text.Length > 0 Then Me.TxtNam.Text = Me.TxtNam.Text.Trim
         If Me.TxtApe.Text.Length > 0 Then Me.TxtApe.Text = Me.TxtApe.Text.Trim
         wg11.CrearDataView(Codigo, Me.TxtNam.Text, Me.TxtApe.Text)
@@ -79,7 +80,7 @@ Public Class Ge1001
             TxtError = "Select Kind of Customer"
             HayError = True
             MostrarError()
-            ComboTipoPersona.TabIndex = 0
+            ComboTipoPersona.Focus()
             Exit Sub
         End If
         wg11 = New ClGes11

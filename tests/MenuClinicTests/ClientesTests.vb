@@ -78,6 +78,22 @@ Public Class ClientesTests
     End Sub
 
     <Fact>
+    Public Sub Trabajar_Con_Clientes_Busca_Por_Nombre_Despues_De_Buscar_Por_Codigo()
+        Dim Filas As New List(Of String)
+        Dialogos.AlAbrir(Of Ge1001)(Sub(f)
+                                        Clinica.Teclear(f.TxtCod, CStr(Clinica.Cus)) : f.BtnEnter.PerformClick()
+                                        ' Typing a name empties the code box, so the name is the filter
+                                        Clinica.Teclear(f.TxtNam, "Terapeuta") : f.BtnEnter.PerformClick()
+                                        Filas = f.DGGes11.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("G11Cod").Value).Trim).ToList()
+                                        f.Close()
+                                    End Sub)
+        Using f As New Ge1001
+            f.PrgCG1001()
+        End Using
+        Assert.Contains(CStr(Clinica.Att), Filas)
+    End Sub
+
+    <Fact>
     Public Sub Titulos_De_Terapias_Y_Evaluacion_Inicial_Con_Objetivos()
         ' Title 1 and under it title 2, added from the therapies titles screen
         Dialogos.AlAbrir(Of Ge1801)(Sub(f)

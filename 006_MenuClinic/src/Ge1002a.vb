@@ -98,8 +98,9 @@ Public Class Ge1002a
     Private Sub ValidaSoc()
         wg10b = New ClGes10
         ' Empty text skips the conversion, and the check below then rejects any code under 1.
+        Dim wCod As Integer = 0
         If Me.TxtG10sSoc.Text.Length > 0 Then
-            wg10b.G10Cod = CInt(TxtG10sSoc.Text)
+            If Integer.TryParse(TxtG10sSoc.Text, wCod) Then wg10b.G10Cod = wCod
         End If
         If wg10b.G10Cod < 1 Then
             TxtError = "Write The Customer Code Asociated"
@@ -173,7 +174,7 @@ Public Class Ge1002a
         Else
             e.Handled = True
         End If
-        If TxtG10sSocNam.Text.Length > 0 Then TxtG10sSoc.Text = ""
+        If TxtG10sSocNam.Text.Length > 0 Then TxtG10sSocNam.Text = ""
     End Sub
 
     Private Sub BtnValidar_Click(sender As Object, e As EventArgs) Handles BtnValidar.Click
@@ -212,6 +213,8 @@ Public Class Ge1002a
                         ' Reload so the grid no longer shows the deleted row.
                         MostrarTeam()
                         TxtError = "Record Deleted Ok"
+                    Else
+                        TxtError = ""
                     End If
                 End If
             End If

@@ -19,7 +19,7 @@ Public Class ClientesTests
     Private Sub Borrar()
         BaseDatos.Sql("DELETE g FROM Ges12 g JOIN Ges11 c ON c.G11Cod = g.G12Cod WHERE c.G11Ape = @p0; DELETE g FROM Ges13 g JOIN Ges11 c ON c.G11Cod = g.G13Cod WHERE c.G11Ape = @p0;" &
                       "DELETE g FROM Ges14 g JOIN Ges11 c ON c.G11Cod = g.G14Cod WHERE c.G11Ape = @p0; DELETE g FROM Ges10 g JOIN Ges11 c ON c.G11Cod = g.G10Cod WHERE c.G11Ape = @p0;" &
-                      "DELETE FROM Ges11 WHERE G11Ape = @p0; DELETE FROM Ges10 WHERE G10Cod = 0; DELETE FROM Ges18Hi1 WHERE G18H1Cus = @p1; DELETE FROM Ges18Hi2 WHERE G18H2Cus = @p1;" &
+                      "DELETE FROM Ges11 WHERE G11Ape = @p0; DELETE FROM Ges10 WHERE G10Cod = 0; DELETE FROM Ges10Soc WHERE G10sCod = @p1; DELETE FROM Ges18Hi1 WHERE G18H1Cus = @p1; DELETE FROM Ges18Hi2 WHERE G18H2Cus = @p1;" &
                       "DELETE FROM Ges18Hi3 WHERE G18H3Cus = @p1; DELETE FROM Ges18Th1 WHERE G181Ct1 = 97; DELETE FROM Ges18Th2 WHERE G181Ct1 = 97;" &
                       "DELETE FROM Clt11b WHERE C11Ide IN (SELECT C11Ide FROM Clt11a WHERE C11Clt = @p1); DELETE FROM Clt12a WHERE C12Clt = @p1; DELETE FROM Clt11a WHERE C11Clt = @p1;" &
                       "DELETE FROM Inv20p WHERE I20Nam LIKE 'ZZ%'; DELETE FROM INV34m WHERE I34Clt = @p1; DELETE FROM INV33h WHERE I33Clt = @p1; DELETE FROM INV05t WHERE I05Nom LIKE 'ZZ%'", Ape, Clinica.Cus)
@@ -91,6 +91,22 @@ Public Class ClientesTests
             f.PrgCG1001()
         End Using
         Assert.Contains(CStr(Clinica.Att), Filas)
+    End Sub
+
+    <Fact>
+    Public Sub Relaciones_Agrega_El_Codigo_Tecleado_Despues_De_Validar_Otro()
+        Dialogos.AlAbrir(Of Ge1002a)(Sub(f)
+                                         Clinica.Teclear(f.TxtG10sSoc, "1") : f.BtnValidar.PerformClick()
+                                         ' The name of customer 1 is shown; the box is emptied and another code typed
+                                         f.TxtG10sSoc.Text = ""
+                                         Clinica.Teclear(f.TxtG10sSoc, CStr(Clinica.Att))
+                                         f.BtnNewSoc.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Using f As New Ge1002a
+            f.PrgGe1002a(Clinica.Cus)
+        End Using
+        Assert.Equal(CStr(Clinica.Att), Clinica.Fila("SELECT G10sSoc FROM Ges10Soc WHERE G10sCod = @p0", Clinica.Cus))
     End Sub
 
     <Fact>

@@ -162,6 +162,7 @@ Public Class Ge1003a
         wg10.G10Cod = vG1106a.RetornoGe1106a.G10Cod
         BuscarG10()
         If wg10.Existe Then
+            SavSit = wg10.G10Sit
             MostrarG10()
         End If
 

@@ -418,7 +418,9 @@ Partial Public Class Ge1101a
         BoxG12Que.Visible = True
         BoxG13Que.Visible = True
         BoxG14Que.Visible = True
-        BtnIns10.Text = "ADD NEW"
+        BtnIns12.Text = "ADD NEW"
+        BtnIns13.Text = "ADD PHONE NUMBER"
+        BtnIns14.Text = "ADD E-Mail"
         PanelG10.Enabled = True
         PanelPersonal.Enabled = True
         PanelG12.Enabled = True

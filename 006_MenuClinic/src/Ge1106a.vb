@@ -288,7 +288,7 @@ Public Class Ge1106a
                     Try
                         ' If reading the mail throws, a single space is returned, as in the
                         ' double-click path.
-                        RetornoGe1106a.G14MailDoma = DgGes11.CurrentRow.Cells("G14MailDoma").Value.ToString
+                        RetornoGe1106a.G14MailDoma = If(IsDBNull(DgGes11.CurrentRow.Cells("G14MailDoma").Value), " ", DgGes11.CurrentRow.Cells("G14MailDoma").Value.ToString)
                     Catch ex As Exception
                         RetornoGe1106a.G14MailDoma = " "
                     End Try

@@ -147,6 +147,8 @@ Public Class Ge1201a
             If wg12.Existe Then
                 TxtError = "Adress Doubled"
                 HayError = True
+                BtnInsertar.Visible = False
+                Call MostrarError()
             Else
                 wg12.GrabaReg()
                 TxtG12Dir.Text = ""

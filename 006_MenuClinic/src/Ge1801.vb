@@ -75,10 +75,12 @@ Public Class Ge1801
         TxtCt1.Focus()
         'la CT1 si admite 0(cero)
         SaguComun.ClinDTMem.wg18T1.G181Ct1 = 0
-        If TxtCt1.Text.Length > 0 Then SaguComun.ClinDTMem.wg18T1.G181Ct1 = TxtCt1.Text
+        Dim nCt1 As Integer
+        If TxtCt1.Text.Length > 0 AndAlso Integer.TryParse(TxtCt1.Text, nCt1) Then SaguComun.ClinDTMem.wg18T1.G181Ct1 = nCt1
         ' Level 1 of 0 or empty skips the lookup, so the add button is not offered and the view is
         ' built with level 1 at 0.
         If SaguComun.ClinDTMem.wg18T1.G181Ct1 < 1 Then
+            BtnAdd.Visible = False
             Call Armar_Vista_De_Datos()
             Exit Sub
         End If
@@ -97,7 +99,8 @@ Public Class Ge1801
 
         'la CT2 si admite 0(cero)
         SaguComun.ClinDTMem.wg18T1.G181Ct2 = 0
-        If TxtCt2.Text.Length > 0 Then SaguComun.ClinDTMem.wg18T1.G181Ct2 = TxtCt2.Text
+        Dim nCt2 As Integer
+        If TxtCt2.Text.Length > 0 AndAlso Integer.TryParse(TxtCt2.Text, nCt2) Then SaguComun.ClinDTMem.wg18T1.G181Ct2 = nCt2
         ' Zero is accepted here but leaves SigueNextLevel False, so level 3 is not checked.
         If SaguComun.ClinDTMem.wg18T1.G181Ct2 < 1 Then
             'pasó sin error porque el nro 0 es valido.
@@ -119,7 +122,8 @@ Public Class Ge1801
 
         'la CT3 si admite 0(cero)
         SaguComun.ClinDTMem.wg18T1.G182Ct3 = 0
-        If TxtCt3.Text.Length > 0 Then SaguComun.ClinDTMem.wg18T1.G182Ct3 = TxtCt3.Text
+        Dim nCt3 As Integer
+        If TxtCt3.Text.Length > 0 AndAlso Integer.TryParse(TxtCt3.Text, nCt3) Then SaguComun.ClinDTMem.wg18T1.G182Ct3 = nCt3
         If SaguComun.ClinDTMem.wg18T1.G182Ct3 < 1 Then
             'pasó sin error porque el nro 0 es valido.
             Exit Sub

@@ -187,7 +187,7 @@ Partial Class Ge1806a
         Me.TxtG181Tex.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.TxtG181Tex.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TxtG181Tex.Location = New System.Drawing.Point(163, 66)
-        Me.TxtG181Tex.MaxLength = 3
+        Me.TxtG181Tex.MaxLength = 32767
         Me.TxtG181Tex.Name = "TxtG181Tex"
         Me.TxtG181Tex.Size = New System.Drawing.Size(641, 24)
         Me.TxtG181Tex.TabIndex = 248

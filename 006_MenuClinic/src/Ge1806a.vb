@@ -86,7 +86,7 @@ Public Class Ge1806a
         SigueNextLevel = False
         TxtCt1.TabIndex = 1
         SaguComun.ClinDTMem.wg18T1.G181Ct1 = 0
-        If TxtCt1.Text.Length > 0 Then SaguComun.ClinDTMem.wg18T1.G181Ct1 = CInt(TxtCt1.Text)
+        If TxtCt1.Text.Length > 0 AndAlso Integer.TryParse(TxtCt1.Text, Nothing) Then SaguComun.ClinDTMem.wg18T1.G181Ct1 = CInt(TxtCt1.Text)
         If SaguComun.ClinDTMem.wg18T1.G181Ct1 < 1 Then
             TxtCt1.TabIndex = 0
             TxtCt2.Text = ""
@@ -99,7 +99,7 @@ Public Class Ge1806a
     Private Sub ValidaCt2()
         SigueNextLevel = False
         SaguComun.ClinDTMem.wg18T1.G181Ct2 = 0
-        If TxtCt2.Text.Length > 0 Then SaguComun.ClinDTMem.wg18T1.G181Ct2 = CInt(TxtCt2.Text)
+        If TxtCt2.Text.Length > 0 AndAlso Integer.TryParse(TxtCt2.Text, Nothing) Then SaguComun.ClinDTMem.wg18T1.G181Ct2 = CInt(TxtCt2.Text)
         If SaguComun.ClinDTMem.wg18T1.G181Ct2 < 1 Then
             TxtCt3.Text = ""
         Else
@@ -109,7 +109,7 @@ Public Class Ge1806a
     Private Sub ValidaCt3()
         SigueNextLevel = False
         SaguComun.ClinDTMem.wg18T1.G182Ct3 = 0
-        If TxtCt3.Text.Length > 0 Then SaguComun.ClinDTMem.wg18T1.G182Ct3 = CInt(TxtCt3.Text)
+        If TxtCt3.Text.Length > 0 AndAlso Integer.TryParse(TxtCt3.Text, Nothing) Then SaguComun.ClinDTMem.wg18T1.G182Ct3 = CInt(TxtCt3.Text)
         If SaguComun.ClinDTMem.wg18T1.G182Ct3 < 1 Then
             Exit Sub
         End If
@@ -161,6 +161,7 @@ Public Class Ge1806a
     ''' filter runs.
     ''' </summary>
     Private Sub TxtG181Tex_TextChanged(sender As Object, e As EventArgs) Handles TxtG181Tex.TextChanged
+        If TxtG181Tex.Text.Length = 0 Then Exit Sub
         TxtCt2.Text = ""
         TxtCt3.Text = ""
     End Sub

@@ -51,7 +51,10 @@ Public Class Ge1821a
         wG11Fi = New ClGes11
         wG11Fi.G11Cod = pCod
         wG11Fi.LeeReg()
-        If wG11Fi.Existe = False Then Exit Sub
+        If wG11Fi.Existe = False Then
+            HayError = True
+            Exit Sub
+        End If
 
         wG18H1 = New ClGes18Hi1
         wG18H1.G18H2Cus = wG11Fi.G11Cod
@@ -85,6 +88,7 @@ Public Class Ge1821a
             ' DateDiff with "m" counts month boundaries crossed, not full months. Jan 31 to Feb 1
             ' counts as 1.
             wMonths = DateDiff("m", wDateBorn, wDateWork)
+            If wDateBorn.AddMonths(wMonths) > wDateWork Then wMonths = wMonths - 1
             If wMonths < 12 Then
                 wYears = 0
             Else

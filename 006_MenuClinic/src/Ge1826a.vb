@@ -50,7 +50,7 @@ Public Class Ge1826a
 
     Private Sub MostrarDirectorio()
 
-        If TxtCod.Text.Length > 0 Then Codigo = CInt(TxtCod.Text)
+        If IsNumeric(TxtCod.Text) Then Codigo = CInt(TxtCod.Text) Else Codigo = 0
         If TxtNam.Text.Length > 0 Then TxtNam.Text = TxtNam.Text.Trim()
         If TxtApe.Text.Length > 0 Then TxtApe.Text = TxtApe.Text.Trim()
 

@@ -112,6 +112,7 @@ Public Class Ge1830a
         ' A row whose goal codes were reset to 0 gives nothing to modify.
         If wG18h4.G18H4Ct3 = Nothing Then Return
 
+        wG18h4.G18H4Cus = wG18h4.G19Cus
         wG18h4.BuscarEnDt_Codigo(wG18h4.G18H4Cus, wG18h4.G18H4App,
                                      wG18h4.G18H4Ct1, wG18h4.G18H4Ct2, wG18h4.G18H4Ct3)
         If wG18h4.Existe = False Then

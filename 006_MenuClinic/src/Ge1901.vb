@@ -427,6 +427,7 @@ Public Class Ge1901
         ' it runs.
         NoDisparar = True
         ComboCualApp.SelectedIndex = 0 'Forzar cargue de citas
+        NoDisparar = False
 
         ValidaTodo()
         RefrescarSinValidar()

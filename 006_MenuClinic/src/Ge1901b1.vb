@@ -91,7 +91,7 @@ Public Class Ge1901b1
             ClinDTMem.wg03s.Buscar_Step_Texto(wg19App.wg19Cus.G19Step, wg19App.wg19Cus.G19Tex0)
 
             TxtG19Tex0.Text = wg19App.wg19Cus.G19Tex0.Trim
-            ApuntarCombo(ComboStep, TxtG19Tex0.Text)
+            ApuntarCombo(ComboStep, wg19App.wg19Cus.G19Step)
         End If
 
     End Sub

@@ -20,8 +20,8 @@ Public Class Ge1901k2
         DTPDesde.Value = wrkDate
         DTPHasta.Value = wrkDate
         ' Operators of level 3 or more are held to one attendant. With no code passed in they get
-        ' their own P03cCod, and both attendant boxes are disabled so they cannot change the
-        ' filter.
+        ' their own P03cCod, and both attendant boxes and the directory button are disabled so
+        ' they cannot change the filter.
         If LanmedexComun.SegLanmedex.Wp03a.P03aNIV < 3 Then
         Else
             If SavAtt = 0 Then
@@ -29,6 +29,7 @@ Public Class Ge1901k2
             End If
             TxtCodAtt.Enabled = False
             BoxNamApeAtt.Enabled = False
+            BtnDirAtt.Enabled = False
         End If
         If SavAtt > 0 Then
             TxtCodAtt.Text = SavAtt

@@ -185,7 +185,7 @@ Public Class Ge1906b
         ' A range of more than one day forces mode 99 (index 1). The flag stops that change from
         ' starting a nested ValidaTodo while this one is still running.
         If wg19.wFehDes <> wg19.wFehHas Then
-            NoDisparar = True
+            NoDisparar = (ComboCualApp.SelectedIndex <> 1)
             ComboCualApp.SelectedIndex = 1
         End If
 
@@ -273,7 +273,9 @@ Public Class Ge1906b
 
     Private Sub Modificar_TimeOff()
         Dim f As New Ge1901k1()
-        f.PrgGe1901k(wg19.G19Att)
+        Dim wAtt As Integer = wg19.G19Att
+        If wAtt = 0 Then wAtt = CInt(DgG19.CurrentRow.Cells("G19Att").Value)
+        f.PrgGe1901k(wAtt)
         ValidaTodo()
     End Sub
     Private Sub Confirmar_TimeOff()
@@ -488,7 +490,7 @@ Public Class Ge1906b
                 Email_Body_Dato(CStr(Dw(I)("G19Tipo")), 20)
                 Email_Body_Dato(CStr(Dw(I)("G11NamCus")), 40)
                 ' Status text is appended only for rows whose step is above 0.
-                If Dw(I)("G19Step") > 0 Then
+                If Not IsDBNull(Dw(I)("G19Step")) AndAlso CInt(Dw(I)("G19Step")) > 0 Then
                     Email_Body_Dato(CStr(Dw(I)("G19Tex0")), 26)
                 End If
                 wEBody += " " + vbCrLf
@@ -543,7 +545,7 @@ Public Class Ge1906b
         ' This local wg10 hides the form field, so the field keeps its last validated attendant.
         Dim wg10 As New ClGes10()
         wg10.G10Cia = ClinDTMem.wg01.G01CIA
-        wg10.G10Cod = CInt(TxtCodAtt.Text)
+        If TxtCodAtt.Text.Length > 0 Then wg10.G10Cod = CInt(TxtCodAtt.Text)
 
         If wg10.G10Cod > 0 Then
             wg10.LeeReg()
@@ -567,7 +569,7 @@ Public Class Ge1906b
         DTPDesde.Value = CDate(ClinDTMem.wg00.G00Hoy)
         DTPHasta.Value = CDate(ClinDTMem.wg00.G00Hoy)
         ' This stops the index change from starting a reload before the dates are validated below.
-        NoDisparar = True
+        NoDisparar = (ComboCualApp.SelectedIndex <> 0)
         ComboCualApp.SelectedIndex = 0
         ValidaTodo()
     End Sub

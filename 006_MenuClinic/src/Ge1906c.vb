@@ -51,6 +51,7 @@ Public Class Ge1906c
         Cursor = Cursors.WaitCursor
         ' A fresh wg19 for each run keeps filters from an earlier search from carrying over.
         wg19 = New ClGes19App
+        BtnMail.Enabled = False
         ' Each step runs only if the one before raised no error. MostrarError always runs, so the
         ' message box is refreshed or cleared.
         If Not HayError Then ValidaDate()
@@ -300,11 +301,11 @@ Public Class Ge1906c
         For Each MyReg As DataRow In wg19.Dt19App.Rows
 
             EmailBodyDato(MyReg.Item("G19Date"), 10)
-            EmailBodyDato(MyReg.Item("G19Tim1"), 8)
-            EmailBodyDato(MyReg.Item("G19Min1"), 5)
-            EmailBodyDato(MyReg.Item("G19Tim1E"), 5)
-            EmailBodyDato(MyReg.Item("G19Tex0"), 30)
-            EmailBodyDato(MyReg.Item("G11NamAtt"), 45)
+            EmailBodyDato(MyReg.Item("G19Tim1"), 6)
+            EmailBodyDato(MyReg.Item("G19Min1"), 6)
+            EmailBodyDato(MyReg.Item("G19Tim1E"), 6)
+            EmailBodyDato(MyReg.Item("G19Tex0"), 25)
+            EmailBodyDato(MyReg.Item("G11NamAtt"), 40)
             wEBody += " " + vbCrLf
         Next
 

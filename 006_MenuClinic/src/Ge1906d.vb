@@ -145,8 +145,8 @@ Public Class Ge1906d
             End If
         Else
             TxtNamAtt.Text = ""
-            ' wg10a is kept between runs and only read again when the code changes.
-            If wg10a.G10Cod <> wg19a.G19Att Then
+            ' wg10a is kept between runs and only read again when the code changes or the last read found nothing.
+            If wg10a.G10Cod <> wg19a.G19Att OrElse Not wg10a.Existe Then
                 wg10a = New ClGes10
                 wg10a.G10Cod = wg19a.G19Att
                 wg10a.LeeUnAttendant()

@@ -211,9 +211,8 @@ Public Class Ge1909b
                 wRow("Wt2015") = " "
                 wRow("WError") = " "
 
-                ' The error flag is reset per attendant. TxtError keeps only the last message
+                ' The error flag is kept for the whole load. TxtError keeps only the last message
                 ' found.
-                HayError = False
             End If
 
             '  Pintar cabecera
@@ -248,6 +247,9 @@ Public Class Ge1909b
                             ' Each pass marks one 15-minute slot, and any remainder takes a whole
                             ' slot. For example, 09:30 with 40 minutes marks Wt0930, Wt0945 and
                             ' Wt1000.
+                            ' A start such as 09:10 is moved back to its slot, 09:00, with the
+                            ' 10 minutes added to the length.
+                            w19Min1 = w19Min1 + Minu Mod 15 : Minu = Minu - Minu Mod 15
                             While w19Min1 > 0
                                 Nam1 = "Wt"
                                 Nam2 = CStr(Hora)
@@ -385,9 +387,7 @@ Public Class Ge1909b
 
     Private Sub DgG19_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DgG19.CellFormatting
 
-        ' The slot cells use the colour set by the last name cell formatted. They depend on the
-        ' name cell of the same row being formatted first. When names repeat, the colour comes
-        ' from the first match.
+        ' The slot cells take the colour from the G10Color value of their own row.
         If DgG19.Columns(e.ColumnIndex).Name = "G11NamAtt" Then
             Dim Holder As String = e.Value
             Holder = Holder.Trim()
@@ -410,6 +410,8 @@ Public Class Ge1909b
             If e.Value IsNot Nothing Then
                 If CStr(e.Value) = "*" Then
                     Try
+                        Dim wDrv As DataRowView = CType(DgG19.Rows(e.RowIndex).DataBoundItem, DataRowView)
+                        SavColor = CStr(wDrv("G10Color"))
                         wColor = System.Drawing.Color.FromName(SavColor)
                         e.CellStyle.BackColor = wColor
                         ' The "*" is blanked so only the colour shows.

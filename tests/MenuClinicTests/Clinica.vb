@@ -36,12 +36,12 @@ Friend Module Clinica
                       "DELETE FROM Ges11 WHERE G11Cod IN (@p0, @p1); DELETE FROM Ges14 WHERE G14Cod IN (@p0, @p1); DELETE FROM Ges19Blk WHERE G19Att = @p0", Att, Cus)
     End Sub
 
-    ''' <summary>A new appointment of the test attendant and customer on pFecha at 09:00 for 60 minutes,
-    ''' entered in Ge1901a as Appointments: New does; returns the attendant's last id.</summary>
-    Public Function Cita(pFecha As String) As Integer
+    ''' <summary>A new appointment of the test attendant and customer on pFecha at 09:00 (or pHH:pMM) for 60
+    ''' (or pMin) minutes, entered in Ge1901a as Appointments: New does; returns the attendant's last id.</summary>
+    Public Function Cita(pFecha As String, Optional pHH As String = "09", Optional pMM As String = "00", Optional pMin As String = "60") As Integer
         Dim wg19 As New ClGes19App With {.G19Date = pFecha, .G19Att = Att, .G19Cus = Cus}, Msg = "(not pressed)"
         Dialogos.AlAbrir(Of Ge1901a)(Sub(f)
-                                         f.TxtG19Tim1HH.Text = "09" : f.TxtG19Tim1MM.Text = "00" : f.TxtG19Min1.Text = "60"
+                                         f.TxtG19Tim1HH.Text = pHH : f.TxtG19Tim1MM.Text = pMM : f.TxtG19Min1.Text = pMin
                                          ' Pressed once the action has returned, as a user's click comes
                                          f.BeginInvoke(New MethodInvoker(Sub()
                                                                              f.BtnIns19.PerformClick()

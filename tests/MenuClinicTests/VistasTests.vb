@@ -84,6 +84,8 @@ Public Class VistasTests
     <Fact>
     Public Sub Plan_Del_Dia_Por_Departamento_Pone_La_Cita_En_Sus_Horas()
         Clinica.Cita(SaguComun.ClinDTMem.wg00.G00Hoy)
+        ' A second one starting off the quarter hour, 10:10 for 20 minutes, takes the 10:00 and 10:15 slots
+        Clinica.Cita(SaguComun.ClinDTMem.wg00.G00Hoy, "10", "10", "20")
         BaseDatos.Sql("UPDATE Ges10 SET G10Dpt = 'TER' WHERE G10Cod = @p0; UPDATE Ges19App SET G19Tipo = 'Office', G19Lugar = 'Sala 1' WHERE G19Att = @p0", Clinica.Att)
         Dim Col = "", Filas = ""
         Dialogos.AlAbrir(Of Ge1909e)(Sub(f)
@@ -110,7 +112,7 @@ Public Class VistasTests
                                          End Try
                                      End Sub)
         Using f As New Ge1909b : f.PrgCG1909b() : End Using
-        Assert.Equal("Terapeuta Prueba Blue Wt0900,Wt0915,Wt0930,Wt0945", Filas)
+        Assert.Equal("Terapeuta Prueba Blue Wt0900,Wt0915,Wt0930,Wt0945,Wt1000,Wt1015", Filas)
     End Sub
 
     <Fact>

@@ -71,7 +71,16 @@ Public Class Ge1931b
         wg19.G19Cus = 0
         ' The KeyPress handler admits only digits and backspace, and MaxLength 7 keeps the value
         ' within Integer range.
-        If TxtCodCus.Text.Length > 0 Then : wg19.G19Cus = CInt(TxtCodCus.Text) : End If
+        If TxtCodCus.Text.Length > 0 Then
+            Dim nCus As Integer = 0
+            If Integer.TryParse(TxtCodCus.Text, nCus) = False Then
+                TxtError = "The Customer Code must contain only digits"
+                HayError = True
+                TxtCodCus.Focus()
+                Exit Sub
+            End If
+            wg19.G19Cus = nCus
+        End If
         TxtNamCus.Text = TxtNamCus.Text.Trim.ToUpper
         ' With neither a code nor a name, there is no customer filter and G19Cus stays 0.
         If wg19.G19Cus = 0 And TxtNamCus.Text.Length < 1 Then
@@ -182,8 +191,10 @@ Public Class Ge1931b
             ' On an empty table Compute returns DBNull, which CDec cannot convert. Any failure
             ' leaves the remaining totals at 0.
             If wg19.Dt19App.Rows.Count > 0 Then
-                vG21Mon = CDec(wg19.Dt19App.Compute("sum(G21Mon)", Nothing))
-                vG22Mon = CDec(wg19.Dt19App.Compute("sum(G22Mon)", Nothing))
+                Dim oG21Mon As Object = wg19.Dt19App.Compute("sum(G21Mon)", Nothing)
+                If Not IsDBNull(oG21Mon) Then : vG21Mon = CDec(oG21Mon) : End If
+                Dim oG22Mon As Object = wg19.Dt19App.Compute("sum(G22Mon)", Nothing)
+                If Not IsDBNull(oG22Mon) Then : vG22Mon = CDec(oG22Mon) : End If
             End If
         Catch ex As Exception
         End Try

@@ -42,7 +42,7 @@ Partial Public Class Ge2901a
             BtnDirAtt.Visible = False
         End If
         ValidaTodo()
-        TxtMsg.Text = "Important: ONLY PROCESSED Appointments are shown here "
+        If Not HayError Then TxtMsg.Text = "Important: ONLY PROCESSED Appointments are shown here "
         ShowDialog()
     End Sub
     Public Sub PrgGe2901a2(pDateHas As String)
@@ -53,7 +53,7 @@ Partial Public Class Ge2901a
         TxtCodAtt.Enabled = False
         BtnDirAtt.Visible = False
         ValidaTodo()
-        TxtMsg.Text = "Important: ONLY PROCESSED Appointments are shown here "
+        If Not HayError Then TxtMsg.Text = "Important: ONLY PROCESSED Appointments are shown here "
         ShowDialog()
     End Sub
     Private Sub Comun()
@@ -247,17 +247,23 @@ Partial Public Class Ge2901a
             Me.Cursor = Cursors.WaitCursor
             wg29App = New ClGes29App
             wg29App.ImportarData(wG19Att)
-            TxtError = "Appointments Exported"
-            HayError = True
-            MostrarError()
             ValidaTodo()
+            If Not HayError Then
+                TxtError = "Appointments Exported"
+                MostrarError()
+            End If
             Me.Cursor = Cursors.Default
         End If
     End Sub
 
     Private Sub BtnPayRoll_Click(sender As Object, e As EventArgs) Handles BtnPayRoll.Click
-        ' Only the attendant is checked again. The week bounds come from the last ValidaDate.
-        ValidaAttendant()
+        ' The attendant is checked again. The week bounds come from the last ValidaDate, which
+        ' is run again only if no week was found.
+        HayError = False
+        TxtError = ""
+        If Not wg91Sem.Existe Then ValidaDate()
+        If Not HayError Then ValidaAttendant()
+        If HayError Then MostrarError()
         If HayError = False Then
             Me.Visible = False
             Dim wGe2902a As New Ge2902a

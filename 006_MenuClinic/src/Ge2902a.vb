@@ -262,8 +262,10 @@ Public Class Ge2902a
         VerDirectorio(83, wCod, wNam, wApe)
         ' Auto-complete is turned off before the name is written, so that change is not parsed
         ' again.
-        If wCod > 0 Then TxtCodAtt.Text = wCod : UsaAutoComplete = False :
+        If wCod > 0 Then
+            TxtCodAtt.Text = wCod : UsaAutoComplete = False
             BoxNamApeAtt.Text = RTrim(wNam) + " " + RTrim(wApe) : ValidaTodo()
+        End If
     End Sub
 
     Private Sub BtnPayRoll_Click(sender As Object, e As EventArgs) Handles BtnPayRoll.Click

@@ -36,8 +36,8 @@ Public Class Ge2921a
 
         PrgTitulo = LblTitulo.Text
         LblTitulo.Text = ClinDTMem.wg01.G01NAM.Trim + vbCrLf + PrgTitulo
-        DateDes = CDate(ClinDTMem.wg00.G00Hoy)
-        LblFechaHoy.Text = "Today's Date: " + String.Format("{0:MMM-dd-yyyy}", DateDes)
+        Dim wHoy As Date = CDate(ClinDTMem.wg00.G00Hoy)
+        LblFechaHoy.Text = "Today's Date: " + String.Format("{0:MMM-dd-yyyy}", wHoy)
         BoxNamApeAtt.AutoCompleteMode = AutoCompleteMode.Suggest
         BoxNamApeAtt.AutoCompleteCustomSource = ClinDTMem.ACG11NamApe
         If DateDes = New Date(0) Then DateDes = CDate(ClinDTMem.wg00.G00Hoy)
@@ -50,8 +50,8 @@ Public Class Ge2921a
 
     ''' <summary>
     ''' The order matters. A valid week number rewrites the pickers before ValidaDate reads them,
-    ''' and the summary runs only if every earlier step passed. MostrarError always runs and clears
-    ''' TxtError.
+    ''' and the summary runs only if every earlier step passed. MostrarError runs unless a message
+    ''' was already shown, and clears TxtError.
     ''' </summary>
     Private Sub ValidaTodo()
         HayError = False
@@ -60,7 +60,7 @@ Public Class Ge2921a
         If Not HayError Then ValidaDate()
         If Not HayError Then ValidaAttendant()
         If Not HayError Then Calcular_Resumen()
-        MostrarError()
+        If Not (HayError AndAlso TxtError = "") Then MostrarError()
     End Sub
 
     Private Sub ValidaSemana()
@@ -76,7 +76,13 @@ Public Class Ge2921a
         If wSema < 1 Then Exit Sub
         ClinDTMem.Buscar_Fecha_PorSemana(wYear, wSema)
         LblSemana.Text = ""
-        If Not ClinDTMem.wg91.Existe Then Exit Sub
+        If Not ClinDTMem.wg91.Existe Then
+            TxtError = "Week Nr.: " & wSema.ToString & " does not exist for year " & wYear.ToString
+            wSema = 0
+            HayError = True
+            TxtWeek.Focus()
+            Exit Sub
+        End If
         ' Weeks that end after today are rejected, so a summary is only built for a finished week.
         If ClinDTMem.wg91.G91sFin > ClinDTMem.wg00.G00Hoy Then
             TxtError = "Week Nr.: " & ClinDTMem.wg91.G91sNro &

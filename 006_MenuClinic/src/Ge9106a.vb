@@ -31,7 +31,9 @@ Public Class Ge9106a
         ' Only level 0 may create or delete years.
         If SegLanmedex.Wp03a.P03aNIV = 0 Then BtnNewYear.Visible = True
         wg91 = New ClGes91Sem()
+        RemoveHandler DateTime1.ValueChanged, AddressOf DateTime1_ValueChanged
         DateTime1.Value = WrkDate
+        AddHandler DateTime1.ValueChanged, AddressOf DateTime1_ValueChanged
         wg91.G91sFin = String.Format("{0:yyyy-MM-dd}", WrkDate)
         ValidaTodo()
         ' Blocks until closed; RetornoGe9106a stays Nothing unless a row was chosen.

@@ -46,7 +46,7 @@ Public Class In2001b
         '----
         If Not HayError Then
             SaguComun.ClinDTMem.wp20.I20Nam = TxtI20Nam.Text.Trim.ToUpper
-            If TxtI20Nam.Text.Length < 1 Then
+            If TxtI20Nam.Text.Trim.Length < 1 Then
                 TxtError = "Insert Product Description"
                 HayError = True
                 TxtI20Nam.Focus()
@@ -60,7 +60,15 @@ Public Class In2001b
                 TxtError = "Insert Product Price per Unit"
                 HayError = True
                 TxtI20Pvp.Focus()
-            Else : SaguComun.ClinDTMem.wp20.I20PvP = CDec(TxtI20Pvp.Text)
+            Else
+                Dim wPvp As Decimal
+                If Decimal.TryParse(TxtI20Pvp.Text.Trim, System.Globalization.NumberStyles.AllowDecimalPoint Or System.Globalization.NumberStyles.AllowThousands, System.Globalization.CultureInfo.CurrentCulture, wPvp) Then
+                    SaguComun.ClinDTMem.wp20.I20PvP = wPvp
+                Else
+                    TxtError = "Insert a valid Product Price per Unit"
+                    HayError = True
+                    TxtI20Pvp.Focus()
+                End If
             End If
         End If
         MostrarError()

@@ -277,11 +277,19 @@ Public Class ClientesTests
     Public Sub Productos_Y_Servicios_Agrega_Con_El_Numero_De_Ges00_Y_Pide_Descripcion_Y_Precio()
         Dim Prd0 = CInt(BaseDatos.Valor("SELECT G00Prd FROM Ges00 WHERE G00Clave = '1'"))
         Dialogos.AlAbrir(Of In2001a)(Sub(f)
-                                         f.BtnAdd.PerformClick() : f.BtnAdd.PerformClick() : f.Close()
+                                         f.BtnAdd.PerformClick() : f.BtnAdd.PerformClick() : f.BtnAdd.PerformClick() : f.Close()
                                      End Sub)
         Dialogos.AlAbrir(Of In2001b)(Sub(f)
                                          f.TxtI20Nam.Text = "ZZ Terapia" : f.BtnMod.PerformClick()
                                          Mensajes.Add("Sin precio: " & f.TxtMsg.Text) : f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of In2001b)(Sub(f)
+                                         Try
+                                             f.TxtI20Nam.Text = "ZZ Terapia" : Clinica.Teclear(f.TxtI20Pvp, ".") : f.BtnMod.PerformClick()
+                                             Mensajes.Add("Solo punto: " & f.TxtMsg.Text)
+                                         Finally
+                                             f.Close()
+                                         End Try
                                      End Sub)
         Dialogos.AlAbrir(Of In2001b)(Sub(f)
                                          ' The price typed key by key: digits and the decimal point stay, a letter is dropped
@@ -292,6 +300,7 @@ Public Class ClientesTests
             f.PrgIn2001a()
         End Using
         Assert.True(Dialogos.Dijo("Sin precio: Insert Product Price per Unit"), String.Join(vbLf, Mensajes))
+        Assert.True(Dialogos.Dijo("Solo punto: Insert a valid Product Price per Unit"), String.Join(vbLf, Mensajes))
         Assert.Equal(Prd0 + 1 & " ZZ TERAPIA P 80.50", Clinica.Fila("SELECT I20Prd, I20Nam, I20Cla, I20PvP FROM Inv20p WHERE I20Nam LIKE 'ZZ%'"))
     End Sub
     <Fact>

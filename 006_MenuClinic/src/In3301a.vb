@@ -155,6 +155,12 @@ Public Class In3301a
     End Sub
     Private Sub ValidaTrn()
         ' An item must be selected. The transaction code is its first three characters.
+        If ComboTrnV.SelectedItem Is Nothing Then
+            TxtError = "Usted NO selecciono ninguna Transaccion"
+            HayError = True
+            ComboTrnV.Focus()
+            Exit Sub
+        End If
         wwI33.I33Trn = ComboTrnV.SelectedItem.substring(0, 3)
         ' A non-empty returned text means the code was rejected.
         TxtError = ClinDTMem.wp05.UbicarEnDt(wwI33.I33Trn)

@@ -216,7 +216,7 @@ Public Class SaguDt
             ' FindString matches the first item that starts with pValor, ignoring case.
             Dim wPos As Integer = pBox.FindString(pValor)
             pBox.SelectedIndex = wPos
-            Existe = True
+            Existe = wPos >= 0
         Catch ex As Exception
             Existe = False
         End Try
@@ -228,8 +228,13 @@ Public Class SaguDt
             ' Each step changes the selection, so SelectedIndexChanged fires for every item tried.
             ' SelectedValue needs ValueMember to be set.
             pBox.SelectedIndex = wCont
-            If pBox.SelectedValue = pNro Then Exit Sub
+            If pBox.SelectedValue = pNro Then
+                Existe = True
+                Exit Sub
+            End If
         Next
+        pBox.SelectedIndex = -1
+        Existe = False
     End Sub
     '--------------------------------------------------------------------
     Public Sub Buscar_Semana_PorFecha(ByVal pDate As String)

@@ -118,9 +118,8 @@ Public Class ClClt12
         strTabla = tClt12
         strCampos = "* "
         strFiltro = "C12IdeR = " & pIdeF
-        ' Whether the second key is added depends on the current C12IdeR1 field, while the value
-        ' compared is pIdeC.
-        If C12IdeR1 > 0 Then
+        ' The second key is added only when pIdeC is positive.
+        If pIdeC > 0 Then
             strFiltro += " and C12IdeR1 = " & pIdeC
         End If
         strOrden = ""
@@ -331,7 +330,7 @@ Public Class ClClt12
         '======================================================================
         strTabla = tClt12
         strFiltro = "C12IdeR = " & PIdeR
-        ' As in Lee_Solo_Uno, the condition reads the current C12IdeR1 field while the value comes
+        ' The condition reads the current C12IdeR1 field while the value comes
         ' from PIdeR1.
         If Me.C12IdeR1 > 0 Then
             strFiltro += " and C12IdeR1 = " & PIdeR1

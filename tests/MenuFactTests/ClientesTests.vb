@@ -206,11 +206,16 @@ Public Class ClientesTests
                       "INSERT INTO CLT15 (C15IDER, C15IDER1, C15CIA, C15AGE, C15COD, C15QUE, C15FAC, C15SEQ, C15FEMI, C15TRN, C15MON, C15MOND) VALUES " &
                       "(970021, 1, 1, 1, @p0, 1, 501, 1, @p1, 352, -80, -2), (970021, 2, 1, 1, @p0, 1, 501, 2, @p1, 353, -5, 0);" &
                       "INSERT INTO CLT12 (C12CIA, C12AGE, C12CLT, C12COD, C12IDER, C12IDER1, C12SEQ, C12FEMI, C12TRN, C12MON) VALUES (1, 1, @p0, @p0, 970021, 1, 1, @p1, 352, -80)", Clt, Hoy)
-        Dim Cobros As String = "", Resumen As String = ""
+        Dim Cobros As String = "", Resumen As String = "", Quedan As String = ""
         Dialogos.AlAbrir(Of CC1506a)(Sub(f)
                                          f.TxtClt.Text = Clt.ToString : f.BtnRef.PerformClick()
                                          Cobros = f.LblCanReg.Text & " " & f.LblMonBs.Text & " " & String.Join(",", f.DGClt15.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("C15Pend").Value))
                                          Resumen = String.Join(",", f.DGResumen.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("I05Abr").Value & ":" & CDec(r.Cells("C15MonBs").Value + r.Cells("C15AjuBs").Value).ToString("0")))
+                                         ' Eliminating the pending payment leaves the applied one.
+                                         Dim p = f.DGClt15.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("C15Pend").Value = "Pdte.")
+                                         f.DGClt15.CurrentCell = p.Cells("BtnEli")
+                                         Facturacion.Celda(f.DGClt15, f.DGClt15.Columns("BtnEli").Index, p.Index)
+                                         Quedan = String.Join(",", f.DGClt15.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("C15IdeR1").Value & r.Cells("C15Pend").Value))
                                          Facturacion.Cerrar(f)
                                      End Sub)
         Dim m As New MBtnClientes
@@ -218,6 +223,7 @@ Public Class ClientesTests
         m.Close() : m.Dispose() : Facturacion.Liberar()
         Assert.Equal("Registros: 2 " & Format(-85D, "N2") & " Act.,Pdte.", Cobros)
         Assert.Equal("Efectivo:80,Ajustes:5", Resumen)
+        Assert.Equal("1Act.", Quedan)
     End Sub
     <Fact>
     Public Sub Resumen_De_Cobranza_Del_Cliente_Separa_Cobros_Y_Ajustes()

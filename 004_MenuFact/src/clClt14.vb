@@ -181,7 +181,7 @@ Public Class clClt14
                       " Group by C14Cia, C14Age, C14Clt, C01Nam " & strOrden
 
         Dt14 = SaguFact.Conex.LeerLibre(StrBalance)
-        If Dt14.Rows.Count > 0 Then Existe = True
+        Existe = (Dt14.Rows.Count > 0)
 
     End Sub
     ''' <summary> Cargar Datos de Clt14 a Memoria </summary>

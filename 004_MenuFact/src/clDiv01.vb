@@ -74,13 +74,13 @@ Public Class ClDiv01
     Sub LeeDiv02()
         ' A left join keeps every DIV02 row, even when no DIV01 row has that number.
         strTabla = tDiv02 + "Left Join " + tDiv01 + "On D01Nro = D02Nro "
-        strCampos = "D02Cia, D01Nro, Trim(D01Nam) As D01Nam "
+        strCampos = "D02Cia, D02Nro As D01Nro, Trim(D01Nam) As D01Nam "
         strFiltro = ""
         ' A company number of zero or less leaves the filter empty, so all companies are read.
         If D02Cia > 0 Then
             strFiltro = "D02Cia = " + CStr(D02Cia)
         End If
-        strOrden = "Order by D02Cia, D01Nro "
+        strOrden = "Order by D02Cia, D02Nro "
         '----------------------------------------------------------------------------------------
         Dt02 = SaguFact.Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         '----------------------------------------------------------------------------------------
@@ -99,7 +99,7 @@ Public Class ClDiv01
     Sub CargarRegistro_2(ByRef wr As DataRow)
         D02Cia = wr("D02Cia")
         D01Nro = wr("D01Nro")
-        D01Nam = wr("D01Nam")
+        D01Nam = wr("D01Nam").ToString
     End Sub
     Sub GrabaReg()
         strTabla = tDiv01

@@ -18,7 +18,8 @@ Public Class ParametrosTests
         BaseDatos.Sql("DELETE FROM INV01CIA WHERE I01CIA = @p0; DELETE FROM INV32MOV WHERE I32COD = @p1; DELETE FROM INV52LPR WHERE I52COD = @p1;" &
                       "DELETE FROM INV21FAB WHERE I21COD = @p1; DELETE FROM INV22EXI WHERE I22COD = @p1; DELETE FROM INV20PRD WHERE I20COD = @p1;" &
                       "DELETE FROM INV11LIN WHERE I11LIN = 97; DELETE FROM ORC11 WHERE O11LIN = 97;" &
-                      "DELETE FROM INV51LPR WHERE I51NRO = 97; DELETE FROM INV52TC1 WHERE I521NRO = 97; DELETE FROM INV52TC2 WHERE I522NRO = 97", Cia, Cod)
+                      "DELETE FROM INV51LPR WHERE I51NRO = 97; DELETE FROM INV52TC1 WHERE I521NRO = 97; DELETE FROM INV52TC2 WHERE I522NRO = 97;" &
+                      "DELETE FROM DIV01 WHERE D01NRO = 97; DELETE FROM DIV02 WHERE D02NRO = 97", Cia, Cod)
     End Sub
 
     <Fact>
@@ -105,6 +106,41 @@ Public Class ParametrosTests
         m.Close() : m.Dispose() : Vista.Dispose()
         Assert.Equal("LINEA PRUEBA", BaseDatos.Valor("SELECT Trim(I11NAM) FROM INV11LIN WHERE I11LIN = 97"))
         Assert.True(Dialogos.Dijo("Tiene:1 Productos Asociados"), String.Join(" | ", Dialogos.Mensajes))
+    End Sub
+
+    <Fact>
+    Public Sub Division_Asignada_Y_Luego_Eliminada_No_Impide_Consultar_Las_Divisiones()
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of Di0101)(Sub(f)
+                                        f.TxtD01NRO.Text = "97" : f.BtnValidar.PerformClick()
+                                        f.TxtD01NAM.Text = "DIVISION PRUEBA" : f.BtnInsertar.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of DI0201)(Sub(f)
+                                        CType(f.DGDiv02.DataSource, DataTable).Select("D01Nro = 97")(0)("D01Chk") = True
+                                        f.BtnModificar.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of Di0101)(Sub(f)
+                                        f.TxtD01NRO.Text = "97" : f.BtnValidar.PerformClick()
+                                        f.BtnEliminar.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of DI0206a)(Sub(f)
+                                         Vista = String.Join(" ", f.DG_Div02.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("D01Nro").Value & ":" & r.Cells("D01Nam").Value))
+                                         f.Close()
+                                     End Sub)
+        Dim m As New MBtnParametros, c As New MBtnConsultaPar, Antes = SaguFact.FacDTMem.wwD01
+        Facturacion.Clic(m.BtnDi0101) : Facturacion.Clic(m.BtnDi0201) : Facturacion.Clic(m.BtnDi0101)
+        ' The division list is read again, as on its first use in a session.
+        SaguFact.FacDTMem.wwD01 = Nothing
+        Try
+            Facturacion.Clic(c.BtnDi0206)
+        Finally
+            SaguFact.FacDTMem.wwD01 = Antes
+            m.Close() : m.Dispose() : c.Close() : c.Dispose()
+        End Try
+        Assert.Equal("1:GENERAL 97:", Vista)
     End Sub
 
     <Fact>

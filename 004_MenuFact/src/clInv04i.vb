@@ -144,6 +144,11 @@ Public Class clInv04i
             If HayError Then Exit Sub
 
             ModificarAut()
+            If IOerror Then
+                HayError = True
+                TxtError = "ClINV04I: Error al actualizar numerador"
+                Exit Sub
+            End If
             If Conex.CantRegAct > 0 Then
                 w04NewNro = w04NewNro + 1
                 pNro = w04NewNro
@@ -164,6 +169,10 @@ Public Class clInv04i
             I04Fi1 = 0
             I04Fi2 = 0
             GrabaReg()
+            If IOerror Then
+                HayError = True
+                TxtError = "ClINV04I: Error al crear numerador"
+            End If
             w04NewNro = 0
         Else
             w04NewNro = CInt(Dt04i.Rows(0)(w04QueCampo))

@@ -33,6 +33,8 @@ Public Class clInv31Ant
     Dim SavDoc As Integer
     ''' <summary> Para salvar valor de la secuencia de la factura </summary>
     Dim SavQue As Integer
+    ''' <summary> Para salvar valor original de la secuencia del documento </summary>
+    Dim SavQueOri As Integer
     ''' <summary> Para salvar valor del numero de la factura </summary>
     Dim SavAut As Integer
     ''' <summary> Para salvar el nuevo numero de la secuencia de la factura </summary>
@@ -337,6 +339,7 @@ Public Class clInv31Ant
     Private Sub UbicaNroFactura()
 
         '...VALIDA VALOR DEL TIPO DE DOCUMENTO
+        SavQueOri = SavQue
         If SavQue < 5 Or SavQue > 6 Then
             TxtError = " El Tipo de Documento para Mov. Interno de Inventario debe ser 5 o 6 " & vbCrLf
             TxtError += vbCrLf & " Procedo a colocar el 5 como valor Default. El proceso continua."
@@ -352,6 +355,8 @@ Public Class clInv31Ant
             If SavQue = 5 Then TipF = 1     'FACTURA DE MOVIMIENTO INTERNO DE INVENTARIO
             If SavQue = 6 Then TipF = 2     'DEVOLUCION EN COMPRAS
             ww04i.Nuevo_Numero_Aut(SavCia, SavAge, TipF, NewNro)
+        Else
+            NewNro = SavAut
         End If
 
         VerificaDuplicado()
@@ -379,8 +384,9 @@ Public Class clInv31Ant
             TxtError += ", Age:" & SavAge.ToString
             TxtError += ", Doc:" & SavDoc.ToString
             TxtError += ", Fac:" & SavQue.ToString & "-" & NewNro.ToString
-            TxtError += vbCrLf & " ESTA DUPLICADO. PROCEDO A BUSCAR EL PROXIMO NUMERO EN SECUENCIA"
+            TxtError += vbCrLf & " ESTA DUPLICADO. NO SE EJECUTA EL PROCESO."
             Duplicado = True
+            HayError = True
         Else    'No existe
             Duplicado = False
         End If
@@ -397,7 +403,7 @@ Public Class clInv31Ant
         StrValores = "I41Aut=" & NewNro & ", I41St1=1"
 
         StrFiltro = "I41Cia = " & SavCia & " and I41Age = " & SavAge & " and I41Doc = " & SavDoc &
-                                      " and I41Que = " & SavQue & " and I41Aut = " & SavAut
+                                      " and I41Que = " & SavQueOri & " and I41Aut = " & SavAut
 
         HayError = SaguFact.Conex.UpdaDatos(StrTabla, StrValores, StrFiltro)
 
@@ -423,7 +429,7 @@ Public Class clInv31Ant
         StrValores = "I42Aut=" & NewNro & ", I42St1=1"
 
         StrFiltro = "I42Cia = " & SavCia & " and I42Age = " & SavAge & " and I42Doc = " & SavDoc &
-                                      " and I42Que = " & SavQue & " and I42Aut = " & SavAut
+                                      " and I42Que = " & SavQueOri & " and I42Aut = " & SavAut
 
         HayError = SaguFact.Conex.UpdaDatos(StrTabla, StrValores, StrFiltro)
 
@@ -582,9 +588,10 @@ Public Class clInv31Ant
                 I31Imp += I32Imt
                 I31ImpD += I32ImtD
 
-                ' A failed insert sets HayError and TxtError, but the loop goes on with the next
-                ' line; the last line written decides HayError for ActualizaInv31.
+                ' A failed insert sets HayError and TxtError and stops the loop, so
+                ' ActualizaInv31 does not run.
                 GrabaInv32b()   'Grabo Registro en Inv32Mov
+                If HayError Then Exit For
 
             End If
 

@@ -254,8 +254,8 @@ Public Class clInv32
                 If I32Prv > 0 Then strFiltro = strFiltro + " and I32Prv = " & I32Prv
                 If I32Clt > 0 Then strFiltro = strFiltro + " and I32Clt = " & I32Clt
                 ' I21Fab and I21Nam filters rely on the f join in Arma_Tabla.
-                If I21Fab.Length > 0 Then strFiltro = strFiltro + " and I21Fab Like'%" + I21Fab.Replace("'", "''") + "%'"
-                If I21Nam.Length > 0 Then strFiltro = strFiltro + " and I21Nam Like'%" + I21Nam.Replace("'", "''") + "%'"
+                If I21Fab.Trim.Length > 0 Then strFiltro = strFiltro + " and I21Fab Like'%" + I21Fab.Replace("'", "''") + "%'"
+                If I21Nam.Trim.Length > 0 Then strFiltro = strFiltro + " and I21Nam Like'%" + I21Nam.Replace("'", "''") + "%'"
                 ' Dates are applied only when exactly 10 characters long and are compared as text.
                 If FechaDes.Length = 10 Then strFiltro = strFiltro + " and I32Feh >= '" + FechaDes.Replace("'", "''") + "'"
                 If FechaHas.Length = 10 Then strFiltro = strFiltro + " and I32Feh <= '" + FechaHas.Replace("'", "''") + "'"
@@ -437,7 +437,7 @@ Public Class clInv32
     Public Sub Modificar()
 
         IOerror = False
-        strTabla = "Inv32MOV"
+        strTabla = tInv32m
 
         ' Uses strValores and strFiltro as the last method that built them left them, with the
         ' same ";"/"," convention as Graba_Reg32.
@@ -450,7 +450,7 @@ Public Class clInv32
 
     Public Sub EliminaReg()
         IOerror = False
-        strTabla = "Inv32MOV"
+        strTabla = tInv32m
 
         ' With I32IDER1 = 0, every row with this I32IdeR is deleted.
         strFiltro = "I32IdeR = " & I32IDER

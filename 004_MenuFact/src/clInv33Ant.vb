@@ -287,13 +287,14 @@ Public Class clInv33Ant
             NewQue = 1
         End If
         '-- Ubica nuevo Nro Cuando Le Pasan Nro 0
+        NewNro = SavAut
         If SavAut = 0 Then
             Dim clInv04f As New clInv04f
             Dim pTip As Integer = 1
             If NewQue = 5 Then
                 pTip = 1
             End If
-            If NewQue = 6 Then
+            If NewQue = 2 Then
                 pTip = 2
             End If
             clInv04f.Nuevo_Numero_Aut(SavCia, SavAge, pTip, NewNro)
@@ -524,6 +525,7 @@ Public Class clInv33Ant
             I34GuiN = Fila("I44GuiN")
             I34St2 = Fila("I44St2")
             I34Mot = Fila("I44Mot")
+            I44St1 = Fila("I44St1").ToString
             If I44St1 <> "1" Then
                 ActualizaExistencia()
                 ' Cost and tax totals per line are quantity times unit value. For example Can 3
@@ -550,6 +552,9 @@ Public Class clInv33Ant
                 I33ImvD = I33ImvD + I34ImvD
                 I33NetD = I33BruD + I33Dc1D + I33Dc2D + I33ImvD
                 GrabaInv34b()
+                If HayError Then
+                    Exit For
+                End If
             End If
         Next
     End Sub

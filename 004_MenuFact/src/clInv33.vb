@@ -123,6 +123,7 @@ Public Class clInv33
         strCampos = "a.*, (I33Bru+I33Dc1+I33Dc2) as I33Sub, (I33BruD+I33Dc1D+I33Dc2D) as I33SubD, Concat(Digits(I33Que), "
         strCampos += "Concat('-', Digits(I33Aut))) as I33Fac, Trim(I05Nom) as I05Nom, Trim(C01NamL) as C01NamL "
         strFiltro = ""
+        strOrden = ""
         ' A positive I33IDER wins and every other key is ignored; otherwise each key left at zero
         ' adds no condition.
         If I33IDER > 0 Then
@@ -178,7 +179,7 @@ Public Class clInv33
             ' A leading "*" matches names ending with the text, a trailing "*" matches names
             ' starting with it, and otherwise any name containing it; "*ABC" gives Like '%ABC'.
             ' The asterisk is removed from C01NamL itself.
-            If C01NamL.Length > 0 Then
+            If C01NamL.Trim.Length > 0 Then
                 If C01NamL.Substring(0, 1) = "*" Then
                     C01NamL = C01NamL.Remove(0, 1)
                     strFiltro += " AND C01NAML Like '%" & Replace(C01NamL, "'", "''") & "'"
@@ -355,6 +356,8 @@ Public Class clInv33
             strTabla = tInv33h
             strFiltro = "I33IdeR = " & I33IDER
             IOerror = Conex.DeltDatos(strTabla, strFiltro)
+        Else
+            IOerror = True
         End If
     End Sub
 

@@ -291,14 +291,15 @@ Public Class clInv42
         I42Err = wr.Item("I42Err")
         ' The joined columns are missing when the row comes from a query without them, and a
         ' DBNull from an unmatched left join also throws on assignment. Either case falls back to
-        ' the defaults below. In this block only I05Nom is reset, so I05Iex and I05Ixx keep their
-        ' earlier values.
+        ' the defaults below.
         Try
             I05Nom = wr.Item("I05Nom")
             I05Iex = wr.Item("I05Iex")
             I05Ixx = wr.Item("I05Ixx")
         Catch ex As Exception
             I05Nom = " "
+            I05Iex = 0
+            I05Ixx = 0
         End Try
         Try
             I21Nam = wr.Item("I21Nam")

@@ -202,6 +202,7 @@ Public Class clInv43Ant
 
     Private Sub Prepara43()
 
+        I43IDER = 0
         I43Rel = 0
         I43Taz = 0
         ' Any payment code other than 1 is stored as 6. Only code 1 gets the "Venta Contado"
@@ -239,10 +240,13 @@ Public Class clInv43Ant
             I43IDER = SaguFact.FacDTMem.NuevoNumeroIdeRegINV()
         End If
 
-        ' The fields here are class-level, so a field not read in a branch keeps the previous
-        ' row's value, or its initial value on the first row. The "34" branch does not read Seq,
+        ' The fields here are class-level, so the fields read in only one branch are set back to
+        ' their initial values at the start of each row. The "34" branch does not read Seq,
         ' Tdx, Cpe, prices, discounts, Ori or NroV. Neither branch reads I44CosD.
         For Each jj In DtInv44.Rows
+            I44Ser = " " : I44Seq = 0 : I44Tdx = 0 : I44Cpe = 0 : I44Cos = 0 : I44Imp = 0 : I44ImpD = 0
+            I44Pvu = 0 : I44Pvp = 0 : I44Bru = 0 : I44Dc1 = 0 : I44Dc2 = 0 : I44Imv = 0 : I44Net = 0
+            I44Dc1P = 0 : I44Dc2P = 0 : I44ImvP = 0 : I44Ori = Nothing : I44NroV = 0
             If CualTabla = 34 Then ' tiene un .34" que son campos diferentes
                 I44Tip = jj.Item("I34Tip")
                 I44Cod = jj.Item("I34Cod")
@@ -305,12 +309,13 @@ Public Class clInv43Ant
             End If
 
             GrabaInv44()
+            If HayError Then Exit For
 
         Next
 
-        ' The header is written only if at least one line was written. With an empty table, or
-        ' with every line failing, no Inv43Hed row is created.
-        If I43Itm > 0 Then
+        ' The header is written only if at least one line was written and no write failed. With
+        ' an empty table, or after a failed write, no Inv43Hed row is created.
+        If I43Itm > 0 AndAlso Not HayError Then
             GrabaInv43()
         End If
 
@@ -463,9 +468,13 @@ Public Class clInv43Ant
             ' and semicolon swap in WriteData. Only integers and one quoted name go in here.
             ValoresS = "(" & pI43IDER & " , " & T36IDER & " , " & I43Cia & " , " & I43Age & " , " & I43Doc & " , " & I43Que & " , " & I43Aut & " , "
             ValoresS += T36TIP & " , " & T36COD & " , " & T36PRV & " , " & T36SEQ & " , '" & Replace(T36NAM, "'", "''") & "')"
-            ' Each serial write replaces HayError, and the next write replaces it again. The
-            ' caller sees only the outcome of the most recent write.
+            ' A failed serial write stops the loop and leaves HayError set for the caller.
             HayError = SaguFact.Conex.WritDatos(TablaS, CamposS, ValoresS)
+            If HayError Then
+                TxtError = " El Documento: Cia:" & I43Cia.ToString & ", Age:" & I43Age.ToString & ", Doc:" & I43Doc.ToString
+                TxtError += vbCrLf & " NO PUDO SER GRABADO EN LA TABLA INV36MOV. AVISE DE INMEDIATO A SISTEMAS"
+                Exit For
+            End If
         Next
 
     End Sub

@@ -97,7 +97,8 @@ Public Class clInv48
     End Sub
 
     ''' <summary>
-    ''' Every column is converted straight into a typed field, so a DBNull in any of them throws.
+    ''' Numeric columns are converted straight into typed fields, so a DBNull in any of them throws;
+    ''' text columns read DBNull as empty.
     ''' Only I48Nam is trimmed.
     ''' </summary>
     Sub CargarRegistro(ByRef wr As DataRow)
@@ -110,12 +111,12 @@ Public Class clInv48
         I48Tip = wr("I48Tip")
         I48Cod = wr("I48Cod")
         I48Prv = wr("I48Prv")
-        I48Fab = wr("I48Fab")
+        I48Fab = wr("I48Fab").ToString
         I48Tda = wr("I48Tda")
         I48Inp = wr("I48Inp")
-        I48Nam = wr("I48Nam").trim
-        I48Tx1 = wr("I48Tx1")
-        I48Tx2 = wr("I48Tx2")
+        I48Nam = wr("I48Nam").ToString.trim
+        I48Tx1 = wr("I48Tx1").ToString
+        I48Tx2 = wr("I48Tx2").ToString
         I48Can = wr("I48Can")
         I48Pvu = wr("I48Pvu")
         I48Pvp = wr("I48Pvp")
@@ -132,7 +133,7 @@ Public Class clInv48
         I48Dc1P = wr("I48Dc1P")
         I48Dc2P = wr("I48Dc2P")
         I48ImvP = wr("I48ImvP")
-        I48Err = wr("I48Err")
+        I48Err = wr("I48Err").ToString
     End Sub
 
     ''' <summary>
@@ -218,6 +219,7 @@ Public Class clInv48
     ''' after it.
     ''' </summary>
     Sub GrabaFromDt(ByRef pWW47 As clInv47)
+        Dim hayFallo As Boolean = False
         For Each wr As DataRow In Dt48.Rows
             CargarRegistro(wr)
             I48Cia = pWW47.I47Cia
@@ -228,7 +230,9 @@ Public Class clInv48
             ' back.
             If I48Tda <> 9 Then pWW47.I47Srv = "N"
             GrabaReg()
+            If IOerror Then hayFallo = True
         Next
+        IOerror = hayFallo
     End Sub
 
     ''' <summary>

@@ -58,6 +58,8 @@ Public Class clNu67m
         End If
         Existe = False
         pDt = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        strFiltro = ""
+        strOrden = ""
         If pDt.Rows.Count > 0 Then
             Existe = True
             CargarRegistro(pDt.Rows(0))
@@ -106,7 +108,7 @@ Public Class clNu67m
         strCampos = "(U67Mny, U67FehC, U67Chg, 
                       U67Fec, U67Hor, U67Usr)"
         strValores = "(" & U67Mny & "; '" & U67FehC & "'; " & U67Chg & "; '" &
-                                      U67Fec & "'; '" & U67Hor & "'; '" & U67Usr & "')"
+                                      U67Fec & "'; '" & U67Hor & "'; '" & Replace(U67Usr, "'", "''") & "')"
 
         strValores = Separadores(strValores)
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
@@ -121,6 +123,7 @@ Public Class clNu67m
             End If
         End If
         IOerror = Conex.DeltDatos(strTabla, strFiltro)
+        strFiltro = ""
     End Sub
     Public Sub UbicarEnDt(pMny As Integer, pFeh As String)
         ' ------------------------------------------------------------------------------
@@ -140,8 +143,7 @@ Public Class clNu67m
         Existe = False
         TxtError = "(clNu67m) No Encontre tasa de Cambio: " & pFeh.ToString
         wFilt = "U67Mny = " & U67Mny & " and U67FehC <= '" & U67FehC & "' "
-        strOrden = "U67FehC Desc"
-        wr1 = pDt.Select(wFilt, strOrden)
+        wr1 = pDt.Select(wFilt, "U67FehC Desc")
         If wr1.Count > 0 Then
             Existe = True
             TxtError = ""

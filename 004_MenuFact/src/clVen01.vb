@@ -64,9 +64,9 @@ Public Class clVen01
         If Dtv01.Rows.Count > 0 Then
             Existe = True
             CargarRegistro(Dtv01.Rows(0))
-            ' DtMem is only filled here when empty. A first read filtered by code or name leaves
-            ' later UbicarEnDt and CreaACVen01 searching just those rows.
-            If DtMem Is Nothing Then
+            ' DtMem is only filled here when empty and the read was not filtered by code or name,
+            ' so later UbicarEnDt and CreaACVen01 load the full table themselves.
+            If DtMem Is Nothing AndAlso Not strFiltro.Contains(" And V01Cod = ") AndAlso Not strFiltro.Contains(" And V01Nom Like ") Then
                 DtMem = Dtv01
             End If
         End If

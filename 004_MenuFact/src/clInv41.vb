@@ -443,6 +443,7 @@ Public Class clInv41
 
         ' Detail lines go first; if their delete fails, the header is kept.
         If ww42m.IOerror = True Then
+            IOerror = True
             Exit Sub
         End If
 

@@ -416,6 +416,8 @@ Public Class clInv43
                 strFiltro = "I43CIA=" & I43Cia & " and I43AGE=" & I43Age & " and I43DOC=" & I43Doc
             End If
             IOerror = SaguFact.Conex.DeltDatos(strTabla, strFiltro)
+        Else
+            IOerror = True
         End If
     End Sub
 

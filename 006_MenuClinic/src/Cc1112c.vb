@@ -111,7 +111,9 @@ Public Class Cc1112c
             LaNet = wC11a.Dt11a.Compute("Sum(C11Net)", "")
             LaMov = wC11a.Dt11a.Compute("Sum(C11Mov)", "")
             LaSal = wC11a.Dt11a.Compute("Sum(C11Sal)", "")
-            LaMon = wC11a.Dt11a.Compute("Sum(G22Mon)", "")
+            ' G22Mon comes from a left join, so it is Null on every row when no document has a service.
+            Dim wMon As Object = wC11a.Dt11a.Compute("Sum(G22Mon)", "")
+            If Not IsDBNull(wMon) Then LaMon = wMon
         End If
         LblC11Net.Text = "Total:  " & Format(LaNet, "N2") & "  "
         LblC11Mov.Text = "Collection:  " & Format(LaMov, "N2") & "  "

@@ -280,14 +280,14 @@ Public Class ClClt11a
 & "PagAnt, FacMes, PagMes, 0.0 as Saldo " _
 & "From Clt11a a Left Join Ges11  b on b.G11Cod = a.C11Clt Left Join Ges11  h on h.G11Cod = a.C11Cus " _
 & "Left Join(select C11Clt, C11Cus, Sum(C11Net) as SalAnt from clt11a " _
-& "where c11Feh < '" & TextoSql(wFehDes) & "' group by C11Clt, C11Cus) c on c.C11Clt = a.C11Clt and c.C11Cus = a.C11Cus " _
-& "Left Join(Select C12Clt, C11Cus, Sum(C12Mon) As PagAnt from Clt12a Left Join clt11a on C12Id11=C11Ide where C12Feh < '" _
+& "where C11Cia = " & C11Cia & " and c11Feh < '" & TextoSql(wFehDes) & "' group by C11Clt, C11Cus) c on c.C11Clt = a.C11Clt and c.C11Cus = a.C11Cus " _
+& "Left Join(Select C12Clt, C11Cus, Sum(C12Mon) As PagAnt from Clt12a Left Join clt11a on C12Id11=C11Ide where C11Cia = " & C11Cia & " and C12Feh < '" _
 & TextoSql(wFehDes) & "' group by C12Clt, C11Cus) d on d.C12Clt = a.C11Clt and d.C11Cus = a.C11Cus " _
 & "Left Join(select C11Clt, C11Cus, Sum(C11Net) as FacMes from clt11a " _
-& "where c11Feh >= '" & TextoSql(wFehDes) & "' and c11Feh <= '" & TextoSql(wFehHas) _
+& "where C11Cia = " & C11Cia & " and c11Feh >= '" & TextoSql(wFehDes) & "' and c11Feh <= '" & TextoSql(wFehHas) _
 & "' group by C11Clt, C11Cus) e on e.C11Clt = a.C11Clt and e.C11Cus = a.C11Cus " _
 & "Left Join(select C12Clt, C11Cus, Sum(C12Mon) as PagMes from Clt12a " _
-& " Left Join clt11a on C12Id11=C11Ide where c12Feh >= '" & TextoSql(wFehDes) & "' and c12Feh <= '" & TextoSql(wFehHas) _
+& " Left Join clt11a on C12Id11=C11Ide where C11Cia = " & C11Cia & " and c12Feh >= '" & TextoSql(wFehDes) & "' and c12Feh <= '" & TextoSql(wFehHas) _
 & "' group by C12Clt, C11Cus) f on f.C12Clt = a.C11Clt and f.C11Cus = a.C11Cus " _
 & "where a.C11Cia = " & C11Cia & " and a.C11Feh <= '" & TextoSql(wFehHas) & "'" & wq _
 & " group by a.C11Clt, b.G11Nam, b.G11Ape, a.C11Cus, h.G11Nam, h.G11Ape, SalAnt, PagAnt, FacMes, PagMes " _

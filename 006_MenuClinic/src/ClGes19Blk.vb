@@ -78,7 +78,7 @@ Public Class ClGes19Blk
         strTabla = "Ges19Blk a 
                     Left Join Ges19App b on b.G19Att = a.G19Att and b.G19Date = a.G19Date and 
                                                 ((b.G19Tim1 <= a.G19Tim1  and b.G19Tim1E > a.G19Tim1)  or
-							                     (b.G19Tim1 <  a.G19Tim1E and b.G19Tim1E > a.G19Tim1E))
+							                     (b.G19Tim1 <  a.G19Tim1E and b.G19Tim1E > a.G19Tim1))
                     Left Join Ges11 d On d.G11Cod = a.G19Att "
         strCampos = "a.G19Ide, a.G19Cia, a.G19Att, a.G19Date, a.G19Tim1, a.G19Min1, a.G19Tim1E, a.G19StepG,
                      RTrim(a.G19Tex0G) As G19Tex0G, 

@@ -145,6 +145,25 @@ Public Class VistasTests
     End Sub
 
     <Fact>
+    Public Sub Tiempo_No_Disponible_Marca_La_Cita_Que_Cae_Dentro_Del_Bloque()
+        Dim Ide = Clinica.Cita(Dia), Choque = ""
+        Dialogos.AlAbrir(Of Ge1901k2)(Sub(f)
+                                          f.DTPDesde.Value = CDate(Dia) : f.DTPHasta.Value = CDate(Dia)
+                                          f.BtnOff.PerformClick() : f.BtnRefresh.PerformClick()
+                                          Choque = f.DgG19.Rows(0).Cells("G19Clash").Value.ToString
+                                          f.Close()
+                                      End Sub)
+        ' The 09:00 to 10:00 appointment lies inside an 08:00 to 11:00 block
+        Dialogos.AlAbrir(Of Ge1901k1)(Sub(f)
+                                          f.DTPDate.Value = CDate(Dia)
+                                          f.TxtTim1HH.Text = "08" : f.TxtTim1MM.Text = "00" : f.TxtTim1EHH.Text = "11" : f.TxtTim1EMM.Text = "00"
+                                          f.BtnIns19.PerformClick() : f.Close()
+                                      End Sub)
+        Using f As New Ge1901k2 : f.PrgGe1901K2(Clinica.Att) : End Using
+        Assert.Equal(Ide.ToString, Choque)
+    End Sub
+
+    <Fact>
     Public Sub Mis_Citas_Muestra_Solo_Las_Del_Terapeuta_Que_Entra()
         Clinica.Cita(SaguComun.ClinDTMem.wg00.G00Hoy)
         SaguComun.SegSagu.Wp03a.P03aNIV = 4 : SaguComun.SegSagu.Wp03a.P03cCod = Clinica.Att

@@ -114,6 +114,7 @@ Public Class ClGes19Cus
             G11NamCus = wr("G11NamCus")
         Catch ex As Exception
             wr("G11NamCus") = " "
+            G11NamCus = " "
         End Try
     End Sub
 
@@ -154,11 +155,8 @@ Public Class ClGes19Cus
         strValores = "G19Tim2 = '" & SqlTxt(G19Tim2) & "'; G19Tim3 = '" & SqlTxt(G19Tim3) & "'; G19Tim4 = '" & SqlTxt(G19Tim4) & "'; G19Min2 = " & G19Min2 &
                      "; G19Min2a = " & G19Min2a & "; G19Min3 = " & G19Min3 & "; G19Fact = " & G19Fact &
                      "; G19Step = " & G19Step & "; G19Tex0 = '" & SqlTxt(G19Tex0) & "'; G19Tex2 = '" & SqlTxt(G19Tex2) & "'; G19User = '" & SqlTxt(G19User) & "'; G19FMod = '" & SqlTxt(G19FMod) & "'"
-        ' A filter of 6 or more characters left by an earlier call, such as BuscarEnDt, is used
-        ' instead of the keys.
-        If strFiltro.Length < 6 Then
-            strFiltro = "G19IDE = " & G19Ide & " and G19Cus = " & G19Cus
-        End If
+        ' The filter is always built from the keys, so a filter left by an earlier call is not used.
+        strFiltro = "G19IDE = " & G19Ide & " and G19Cus = " & G19Cus
         ModificarInterno()
     End Sub
 
@@ -211,8 +209,11 @@ Public Class ClGes19Cus
         If Dt19Cus Is Nothing Then Exit Sub
         If Dt19Cus.Rows.Count < 1 Then Exit Sub
         ' G19Ide is not taken from each row. The current G19Ide field is used for every insert, so
-        ' set it first.
-        For Each wr In Dt19Cus.Rows
+        ' set it first. Dt19Cus is set aside while saving, so GrabaReg does not find each row in
+        ' the buffer itself, and an error of any row reaches the caller.
+        Dim wDt As DataTable = Dt19Cus, wHayError As Boolean = False, wIOerror As Boolean = False
+        Dt19Cus = Nothing
+        For Each wr In wDt.Rows
             G19Cus = wr("G19Cus")
             G19Tim2 = wr("G19Tim2") : G19Tim3 = wr("G19Tim3") : G19Tim4 = wr("G19Tim4")
             G19Min2 = wr("G19Min2") : G19Min2a = wr("G19Min2a") : G19Min3 = wr("G19Min3")
@@ -220,7 +221,10 @@ Public Class ClGes19Cus
             G19Tex0 = wr("G19Tex0") : G19Tex2 = wr("G19Tex2")
             G19User = wr("G19User") : G19FMod = wr("G19FMod")
             GrabaReg()
+            wHayError = wHayError Or HayError : wIOerror = wIOerror Or IOerror
         Next
+        Dt19Cus = wDt
+        HayError = wHayError : IOerror = wIOerror
     End Sub
 
     Public Sub MoveNewIde(pNewIde As Integer)

@@ -139,8 +139,8 @@ Public Class ClGes29App
 
     Public Sub EliminarRegCus()
         strTabla = "Ges29App"
-        ' A filter already 6 or more characters long is kept, so this may delete by a filter left
-        ' from an earlier read.
+        ' The filter is always rebuilt from the id, so a filter left from an earlier read is not used.
+        strFiltro = ""
         If strFiltro.Length < 6 Then
             strFiltro = "G29Ide = " & G29Ide
             If G29Att > 0 Then strFiltro += " and G29Att = " & G29Att
@@ -182,6 +182,8 @@ Public Class ClGes29App
         wr.Item("G29Time2") = G29Time2
 
         wr.Item("G29Texto") = G29Texto
+        wr.Item("G29Cus") = G29Cus
+        wr.Item("G29PagoC") = G29PagoC
         wr.Item("G29User") = G29User
         wr.Item("G29FMod") = G29FMod
 

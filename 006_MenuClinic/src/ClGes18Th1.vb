@@ -160,7 +160,7 @@ Public Class ClGes18Th1
         strTabla = tGes18Th1
         strCampos = "(G181Ct1, G181Ct2, G181Tex, G181Usr, G181Mod)"
         strValores = "(" & G181Ct1 & ", " & G181Ct2
-        strValores &= ", '" & G181Tex.Replace("'", "''") & "', '" & G181Usr & "', '" & G181Mod & "')"
+        strValores &= ", '" & G181Tex.Replace("'", "''") & "', '" & G181Usr.Replace("'", "''") & "', '" & G181Mod & "')"
         IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
     End Sub
 
@@ -180,7 +180,7 @@ Public Class ClGes18Th1
         End If
         PonAuditoria()
         strTabla = tGes18Th1
-        strValores = "G181Tex = '" & G181Tex.Replace("'", "''") & "', G181Usr = '" & G181Usr & "', G181Mod = '" & G181Mod & "'"
+        strValores = "G181Tex = '" & G181Tex.Replace("'", "''") & "', G181Usr = '" & G181Usr.Replace("'", "''") & "', G181Mod = '" & G181Mod & "'"
         strFiltro = "G181Ct1=" & G181Ct1 & " and G181Ct2=" & G181Ct2
         IOerror = ModificarComun()
     End Sub

@@ -242,8 +242,9 @@ Public Class Ge1931a
             ElseIf DgG19.Columns(DgG19.CurrentCell.ColumnIndex).DataPropertyName = "BtnMod" Then
                 SavIde = DgG19.CurrentRow.Cells("G19Ide").Value
                 SavCus = DgG19.CurrentRow.Cells("G19Cus").Value
+                HayError = False
                 Call ModificarCita()
-                Call ValidaTodo()
+                If HayError = False Then Call ValidaTodo()
             Else
             End If
         Else

@@ -406,11 +406,11 @@ Public Class CC0401a
         '
         '===================================================================================================
 
-        If TxtC04EDO.Text = "" Then TxtC04EDO.Text = ww04.C04Edo
-        ' An empty box is refilled from ww04 before conversion. A state or town of 0 is rejected
-        ' afterwards.
+        If Not IsNumeric(TxtC04EDO.Text) Then TxtC04EDO.Text = ww04.C04Edo
+        ' An empty box, or one that is not a number, is refilled from ww04 before conversion. A
+        ' state or town of 0 is rejected afterwards.
         ww04.C04Edo = CInt(TxtC04EDO.Text)
-        If TxtC04POB.Text = "" Then TxtC04POB.Text = ww04.C04Pob
+        If Not IsNumeric(TxtC04POB.Text) Then TxtC04POB.Text = ww04.C04Pob
         ww04.C04Pob = CInt(TxtC04POB.Text)
 
         If ww04.C04Edo = 0 Then
@@ -435,14 +435,14 @@ Public Class CC0401a
         '                   DATOS DE LA ZONA 
         '==================================================================================================
 
-        If TxtC04Zcb.Text = "" Then TxtC04Zcb.Text = ww04.C04ZCb
+        If Not IsNumeric(TxtC04Zcb.Text) Then TxtC04Zcb.Text = ww04.C04ZCb
         ww04.C04ZCb = CInt(TxtC04Zcb.Text)
         ' The collection zone is clamped to 0..9999, so 12345 is saved as 9999. The sequence is
         ' clamped to 0..999.
         If ww04.C04ZCb < 1 Then ww04.C04ZCb = 0
         If ww04.C04ZCb > 9999 Then ww04.C04ZCb = 9999
 
-        If TxtC04Zcs.Text = "" Then TxtC04Zcs.Text = ww04.C04Zcs
+        If Not IsNumeric(TxtC04Zcs.Text) Then TxtC04Zcs.Text = ww04.C04Zcs
         ww04.C04Zcs = CInt(TxtC04Zcs.Text)
         If ww04.C04Zcs < 1 Then ww04.C04Zcs = 0
         If ww04.C04Zcs > 999 Then ww04.C04Zcs = 999
@@ -454,7 +454,7 @@ Public Class CC0401a
         '                   TIPO DE CLIENTE
         '==================================================================================================
 
-        If TxtC04Tip.Text = "" Then TxtC04Tip.Text = ww04.C04Tip
+        If Not IsNumeric(TxtC04Tip.Text) Then TxtC04Tip.Text = ww04.C04Tip
         ww04.C04Tip = CInt(TxtC04Tip.Text)
 
     End Sub
@@ -539,7 +539,7 @@ Public Class CC0401a
         Dim frb As New NU5406a
         ' The typed state code is passed to the lookup; an empty state box is first refilled
         ' from ww04. The reply may replace the state as well as the town.
-        If TxtC04EDO.Text = "" Then TxtC04EDO.Text = ww04.C04Edo
+        If Not IsNumeric(TxtC04EDO.Text) Then TxtC04EDO.Text = ww04.C04Edo
         frb.ConsultaEdoPob(CInt(TxtC04EDO.Text))
         If (Not frb.RetornoNU5406a Is Nothing) Then
             TxtC04EDO.Text = frb.RetornoNU5406a.U53EDO

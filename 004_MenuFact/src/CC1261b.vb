@@ -126,7 +126,7 @@ Public Class CC1261b
     End Sub
 
     Private Sub ValidaAge()
-        If TxtAgeNro.Text = "" Then TxtAgeNro.Text = "0"
+        If Not IsNumeric(TxtAgeNro.Text) Then TxtAgeNro.Text = "0"
         Dim xAgeNro As Integer = CInt(TxtAgeNro.Text)
         If xAgeNro = SavAgeNro Then
             TxtAgeNro.Text = SavAgeNro
@@ -159,7 +159,7 @@ Public Class CC1261b
     End Sub
 
     Private Sub ValidaClt()
-        If TxtCltNro.Text = "" Then TxtCltNro.Text = "0"
+        If Not IsNumeric(TxtCltNro.Text) Then TxtCltNro.Text = "0"
         Dim xCltNro As Integer = CInt(TxtCltNro.Text)
         If xCltNro = SavCltNro Then
             TxtCltNro.Text = SavCltNro
@@ -192,7 +192,7 @@ Public Class CC1261b
     End Sub
 
     Private Sub ValidaVen()
-        If TxtVenNro.Text = "" Then TxtVenNro.Text = "0"
+        If Not IsNumeric(TxtVenNro.Text) Then TxtVenNro.Text = "0"
         Dim xVenNro As Integer = CInt(TxtVenNro.Text)
         If xVenNro = SavVenNro Then
             TxtVenNro.Text = SavVenNro

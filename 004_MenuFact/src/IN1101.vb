@@ -41,7 +41,7 @@ Public Class IN1101
     End Sub
     Private Sub Valida_Lin()
         ww11.I11Lin = 0
-        If TxtI11Lin.Text.Length > 0 Then ww11.I11Lin = CInt(TxtI11Lin.Text)
+        If TxtI11Lin.Text.Length > 0 AndAlso IsNumeric(TxtI11Lin.Text) Then ww11.I11Lin = CInt(TxtI11Lin.Text)
         If ww11.I11Lin = 0 Then
             TxtError = " El Código de la Linea No puede ser Ceros "
             HayError = True
@@ -61,7 +61,7 @@ Public Class IN1101
             HayError = True
             Exit Sub
         End If
-        If TxtI11Cmt.Text.Trim.Length < 1 Then TxtI11Cmt.Text = "0"
+        If Not IsNumeric(TxtI11Cmt.Text) Then TxtI11Cmt.Text = "0"
     End Sub
     Private Sub BtnAgregar_Click(sender As Object, e As EventArgs) Handles BtnAgregar.Click
         HayError = False

@@ -175,7 +175,7 @@ Public Class In2806b
     '====================================================================================================
     Private Sub ValidaDiv()
         ' An empty division is treated as 0, which is always rejected.
-        If TxtDiv.Text.Length < 1 Then TxtDiv.Text = "0"
+        If Not IsNumeric(TxtDiv.Text) Then TxtDiv.Text = "0"
         SavTip = CInt(TxtDiv.Text)
         If SavTip = 0 Then
             LblDiv.Text = ""
@@ -202,7 +202,7 @@ Public Class In2806b
         SavLin = 0
         SavSln = 0
         Dim wNameLin As String = " "
-        If TxtI21Lin.Text.Length > 0 Then SavLin = CInt(TxtI21Lin.Text)
+        If TxtI21Lin.Text.Length > 0 AndAlso IsNumeric(TxtI21Lin.Text) Then SavLin = CInt(TxtI21Lin.Text)
         If SavLin = 0 Then
             LblI11nam.Text = "Todas Las Lineas"
             TxtI21Sln.Text = ""
@@ -215,7 +215,7 @@ Public Class In2806b
         SaguFact.FacDTMem.ww11a.UbicarEnDt(SavLin, SavSln, LblI11nam.Text, LblI12Nam.Text)
 
 
-        If TxtI21Sln.Text.Length > 0 Then SavSln = CInt(TxtI21Sln.Text)
+        If TxtI21Sln.Text.Length > 0 AndAlso IsNumeric(TxtI21Sln.Text) Then SavSln = CInt(TxtI21Sln.Text)
         If SavSln = 0 Then
             TxtI21Sln.Text = ""
             LblI12Nam.Text = "Todas Las Sub Lineas"
@@ -279,7 +279,7 @@ Public Class In2806b
     End Sub
     '====================================================================================================
     Private Sub ValidaPrv()
-        If TxtI21Prv.Text = "" Then TxtI21Prv.Text = "0"
+        If Not IsNumeric(TxtI21Prv.Text) Then TxtI21Prv.Text = "0"
         SavPrv = CInt(TxtI21Prv.Text)
         ' Supplier 0 means no supplier filter.
         If SavPrv = 0 Then
@@ -440,7 +440,7 @@ Public Class In2806b
     Private Sub BuscaLinea()
         Me.Cursor = Cursors.WaitCursor
         Dim f28Lin As New IN1106a
-        If TxtI21Lin.Text = "" Then TxtI21Lin.Text = "0"
+        If Not IsNumeric(TxtI21Lin.Text) Then TxtI21Lin.Text = "0"
         SavLin = CInt(TxtI21Lin.Text)
         f28Lin.PrgIn1106a(SavLin)
         ' The text boxes change only when the lookup returns a selection.

@@ -90,7 +90,7 @@ Public Class MenuFactura
             TxtCIANro.Text = wCia
             TxtCIANro.Enabled = False
         ElseIf TxtCIANro.Text <> "" Then
-            wCia = CInt(TxtCIANro.Text)
+            wCia = Numero(TxtCIANro)
         End If
         If wCia = 0 Then
             TxtError = "La Compañía NO puede ser CEROS"
@@ -126,7 +126,7 @@ Public Class MenuFactura
             TxtAGENro.Text = FacDTMem.ww02a.DtCB.Rows(0)("I02Age")
         End If
         If TxtAGENro.Text = "" Then TxtAGENro.Text = "0"
-        Dim wAge As Integer = CInt(TxtAGENro.Text)
+        Dim wAge As Integer = Numero(TxtAGENro)
         If wAge = 0 Then
             TxtAGENro.Text = ""
             TxtError = "La Agencia NO puede ser CEROS"
@@ -151,7 +151,7 @@ Public Class MenuFactura
             TxtDIVNro.Text = FacDTMem.wwD01.Dt02.Rows(0)("D01Nro")
         End If
         If TxtDIVNro.Text = "" Then TxtDIVNro.Text = "0"
-        Dim wDiv As Integer = CInt(TxtDIVNro.Text)
+        Dim wDiv As Integer = Numero(TxtDIVNro)
         LblDivNam.Text = ""
         If wDiv = 0 Then
             TxtDIVNro.Text = ""

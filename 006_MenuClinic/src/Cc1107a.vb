@@ -93,7 +93,7 @@ Public Class Cc1107a
         Dim Late As Integer = 0
         ' KeyPress accepts only digits and backspace, and MaxLength is 3, so a typed value stays
         ' within 0 to 999. An empty box counts as 0.
-        If TxtLate.Text.Length > 0 Then Late = CInt(TxtLate.Text)
+        If IsNumeric(TxtLate.Text) Then Late = CInt(TxtLate.Text)
         If Late > 0 Then
             ' Late is negated so that AddDays moves back from today. For example, today Mar-10
             ' with 30 days late gives a cutoff of Feb-08.
@@ -116,7 +116,7 @@ Public Class Cc1107a
         wg10a = New ClGes10
         SavClt = 0
         wC11a.G11NamClt = ""
-        If TxtCodClt.Text.Length > 0 Then wg10a.G10Cod = CInt(TxtCodClt.Text)
+        If IsNumeric(TxtCodClt.Text) Then wg10a.G10Cod = CInt(TxtCodClt.Text)
         ' A code of 0 leaves SavClt at 0 and raises no error.
         If wg10a.G10Cod = 0 Then Exit Sub
 
@@ -138,7 +138,7 @@ Public Class Cc1107a
         wg10a = New ClGes10
         SavCus = 0
         wC11a.G11NamCus = ""
-        If TxtCodCus.Text.Length > 0 Then wg10a.G10Cod = CInt(TxtCodCus.Text)
+        If IsNumeric(TxtCodCus.Text) Then wg10a.G10Cod = CInt(TxtCodCus.Text)
         ' A code of 0 leaves SavCus at 0 and raises no error.
         If wg10a.G10Cod = 0 Then Exit Sub
 

@@ -148,7 +148,7 @@ Public Class Cc1112c
 
         ' KeyPress admits only digits and backspace, and MaxLength 7 keeps the number within
         ' Integer range for CInt.
-        If TxtCodClt.Text.Length > 0 Then wg10a.G10Cod = CInt(TxtCodClt.Text)
+        If IsNumeric(TxtCodClt.Text) Then wg10a.G10Cod = CInt(TxtCodClt.Text)
 
         ' A blank or zero payer is not an error. SavClt stays 0 and the statement is read with
         ' payer 0.
@@ -179,7 +179,7 @@ Public Class Cc1112c
 
         SavCus = 0
         wC11a.G11NamCus = ""
-        If TxtCodCus.Text.Length > 0 Then wg10a.G10Cod = CInt(TxtCodCus.Text)
+        If IsNumeric(TxtCodCus.Text) Then wg10a.G10Cod = CInt(TxtCodCus.Text)
 
         If wg10a.G10Cod = 0 Then
             TxtError = "Enter de Customer Code"

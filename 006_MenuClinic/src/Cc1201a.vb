@@ -102,7 +102,7 @@ Public Class Cc1201a
         wc12a.C12Clt = 0
         wc12a.G11NamClt = ""
 
-        If TxtCodClt.Text.Length > 0 Then
+        If IsNumeric(TxtCodClt.Text) Then
             ' MaxLength 7 caps the code at 9,999,999, which fits in an Integer.
             wg10b.G10Cod = CInt(TxtCodClt.Text)
         End If

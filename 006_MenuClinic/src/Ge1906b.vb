@@ -197,7 +197,7 @@ Public Class Ge1906b
         wg19.G19Att = 0
         wg19.G11NamAtt = ""
 
-        If TxtCodAtt.Text.Length > 0 Then
+        If IsNumeric(TxtCodAtt.Text) Then
             wg10.G10Cod = CInt(TxtCodAtt.Text)
         End If
 
@@ -545,7 +545,7 @@ Public Class Ge1906b
         ' This local wg10 hides the form field, so the field keeps its last validated attendant.
         Dim wg10 As New ClGes10()
         wg10.G10Cia = ClinDTMem.wg01.G01CIA
-        If TxtCodAtt.Text.Length > 0 Then wg10.G10Cod = CInt(TxtCodAtt.Text)
+        If IsNumeric(TxtCodAtt.Text) Then wg10.G10Cod = CInt(TxtCodAtt.Text)
 
         If wg10.G10Cod > 0 Then
             wg10.LeeReg()

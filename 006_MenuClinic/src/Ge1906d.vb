@@ -123,7 +123,7 @@ Public Class Ge1906d
         wg19a.G19Att = 0
 
         ' MaxLength 7 caps the code at 9999999, well inside Integer range.
-        If TxtCodAtt.Text.Length > 0 Then wg19a.G19Att = CInt(TxtCodAtt.Text)
+        If IsNumeric(TxtCodAtt.Text) Then wg19a.G19Att = CInt(TxtCodAtt.Text)
 
         TxtNamAtt.Text = TxtNamAtt.Text.Trim.ToUpper
 
@@ -168,7 +168,7 @@ Public Class Ge1906d
 
         wg19a.G19Cus = 0
 
-        If TxtCodCus.Text.Length > 0 Then wg19a.G19Cus = CInt(TxtCodCus.Text)
+        If IsNumeric(TxtCodCus.Text) Then wg19a.G19Cus = CInt(TxtCodCus.Text)
 
         TxtNamCus.Text = TxtNamCus.Text.Trim.ToUpper
 

@@ -122,7 +122,7 @@ Partial Public Class Ge2901a
         wg10a = New ClGes10
         wG19Att.G19Att = 0
         wG19Att.G11NamAtt = ""
-        If TxtCodAtt.Text.Length > 0 Then wg10a.G10Cod = CInt(TxtCodAtt.Text)
+        If IsNumeric(TxtCodAtt.Text) Then wg10a.G10Cod = CInt(TxtCodAtt.Text)
         ' With no code, G19Att stays 0 and no error is raised.
         If wg10a.G10Cod = 0 Then Exit Sub
         wg10a.LeeUnAttendant()

@@ -64,11 +64,11 @@ Public Class Ge2921a
     End Sub
 
     Private Sub ValidaSemana()
-        If TxtYear.Text.Length < 4 Then TxtYear.Text = ClinDTMem.wg00.G00Hoy.Substring(0, 4)
+        If TxtYear.Text.Length < 4 OrElse Not IsNumeric(TxtYear.Text) Then TxtYear.Text = ClinDTMem.wg00.G00Hoy.Substring(0, 4)
         wYear = CInt(TxtYear.Text)
         wSema = 0
 
-        If TxtWeek.Text.Length < 1 Then Exit Sub
+        If Not IsNumeric(TxtWeek.Text) Then Exit Sub
         wSema = CInt(TxtWeek.Text)
         ' The week box is cleared once it has been read. A week number applies to one validation
         ' only; later runs fall back to the date pickers.
@@ -147,7 +147,7 @@ Public Class Ge2921a
         wg10a.G10Cod = 0
         ' The code box accepts only digits and at most 7 characters. An empty code or 0 means no
         ' attendant filter.
-        If TxtCodAtt.Text.Length > 0 Then wg10a.G10Cod = CInt(TxtCodAtt.Text)
+        If IsNumeric(TxtCodAtt.Text) Then wg10a.G10Cod = CInt(TxtCodAtt.Text)
         If wg10a.G10Cod = 0 Then Exit Sub
 
         wg10a.LeeUnAttendant()

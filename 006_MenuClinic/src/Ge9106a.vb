@@ -65,7 +65,7 @@ Public Class Ge9106a
         wg91.G91sYea = 0
         wg91.G91sNro = 0
         ' Fewer than four digits discards the year.
-        If TxtYear.Text.Length < 4 Then
+        If TxtYear.Text.Length < 4 OrElse Not IsNumeric(TxtYear.Text) Then
             TxtYear.Text = ""
         Else
             wg91.G91sYea = CInt(TxtYear.Text)
@@ -74,7 +74,7 @@ Public Class Ge9106a
     '-----------------------------------------------------------------------
     Private Sub ValidaWeek()
         wg91.G91sNro = 0
-        If TxtWeek.Text.Length > 0 Then wg91.G91sNro = CInt(TxtWeek.Text)
+        If IsNumeric(TxtWeek.Text) Then wg91.G91sNro = CInt(TxtWeek.Text)
         If wg91.G91sNro < 1 Then
             TxtWeek.Text = ""
         Else

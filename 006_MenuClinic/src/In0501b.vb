@@ -160,7 +160,7 @@ Public Class In0501b
     End Sub
 
     Private Sub ValidaNivel()
-        If TxtI05NIV.Text = "" Then
+        If Not IsNumeric(TxtI05NIV.Text) Then
             ' An empty level is stored as 5.
             TxtI05NIV.Text = "5"
         End If
@@ -170,7 +170,7 @@ Public Class In0501b
     End Sub
 
     Private Sub ValidaContraPartida()
-        If TxtI05TRX.Text = "" Then
+        If Not IsNumeric(TxtI05TRX.Text) Then
             TxtI05TRX.Text = "0"
         End If
 

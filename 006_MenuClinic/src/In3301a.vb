@@ -113,7 +113,7 @@ Public Class In3301a
     Private Sub ValidaClt()
         ' An empty code becomes "0" so CInt does not fail. MaxLength 7 keeps the value within
         ' Integer range.
-        If TxtG11Cod.Text.Length < 1 Then
+        If Not IsNumeric(TxtG11Cod.Text) Then
             TxtG11Cod.Text = "0"
         End If
         wg11a.G11Cod = CInt(TxtG11Cod.Text)

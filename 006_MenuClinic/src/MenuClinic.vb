@@ -268,7 +268,7 @@ Public Class MenuClinic
 
         ' An empty field counts as company 0, which is rejected below. Keystrokes are limited to
         ' digits and MaxLength is 2, so typed values run from 0 to 99.
-        If TxtCIANro.Text = "" Then
+        If Not IsNumeric(TxtCIANro.Text) Then
             LanmedexComun.ClinDTMem.wg01.G01CIA = 0
         Else
             LanmedexComun.ClinDTMem.wg01.G01CIA = CInt(TxtCIANro.Text)
@@ -312,7 +312,7 @@ Public Class MenuClinic
             Return
         End If
 
-        If TxtAGENro.Text = "" Then
+        If Not IsNumeric(TxtAGENro.Text) Then
             ' An empty branch becomes "0" so CInt does not fail. It is then rejected as zero and
             ' the field is cleared again.
             TxtAGENro.Text = "0"

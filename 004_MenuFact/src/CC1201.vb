@@ -133,7 +133,7 @@ Public Class CC1201
         End If
         ' Reset so an empty box reads as a missing code.
         FacDTMem.wwC01.C01Cod = 0
-        If TxtCodClt.Text.Length > 0 AndAlso IsNumeric(TxtCodClt.Text) Then
+        If IsNumeric(TxtCodClt.Text) Then
             ' TxtCodClt allows at most 7 characters, so an all-digit code fits in Integer.
             FacDTMem.wwC01.C01Cod = CInt(TxtCodClt.Text)
         End If

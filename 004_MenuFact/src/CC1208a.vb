@@ -29,9 +29,9 @@ Public Class CC1208a
 
     Private Sub Buscar()
         wAge = 0
-        If TxtAge.Text.Trim.Length > 0 AndAlso IsNumeric(TxtAge.Text) Then wAge = CInt(TxtAge.Text)
+        If IsNumeric(TxtAge.Text) Then wAge = CInt(TxtAge.Text)
         wClt = 0
-        If TxtClt.Text.Trim.Length > 0 AndAlso IsNumeric(TxtClt.Text) Then wClt = CInt(TxtClt.Text)
+        If IsNumeric(TxtClt.Text) Then wClt = CInt(TxtClt.Text)
         If DtpDesde.Value.Date > DtpHasta.Value.Date Then
             TxtError = "La Fecha Desde no puede ser mayor que la Fecha Hasta"
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -44,11 +44,11 @@ Public Class CC1506a
     Private Sub Valida_Filtros()
         HayError = False
         wAge = 0
-        If TxtAge.Text.Trim.Length > 0 AndAlso IsNumeric(TxtAge.Text) Then wAge = CInt(TxtAge.Text)
+        If IsNumeric(TxtAge.Text) Then wAge = CInt(TxtAge.Text)
         wClt = 0
-        If TxtClt.Text.Trim.Length > 0 AndAlso IsNumeric(TxtClt.Text) Then wClt = CInt(TxtClt.Text)
+        If IsNumeric(TxtClt.Text) Then wClt = CInt(TxtClt.Text)
         wTrn = 0
-        If TxtTrn.Text.Trim.Length > 0 AndAlso IsNumeric(TxtTrn.Text) Then wTrn = CInt(TxtTrn.Text)
+        If IsNumeric(TxtTrn.Text) Then wTrn = CInt(TxtTrn.Text)
         If DtpDesde.Value.Date > DtpHasta.Value.Date Then
             TxtError = "La Fecha Desde no puede ser mayor que la Fecha Hasta"
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -68,7 +68,7 @@ Public Class Di0101
         wwd01.D01Nro = 0 : wwd01.D01Nam = "" : wwd01.D01St1 = "" : wwd01.D01St2 = ""
         ' The KeyPress filter and MaxLength 2 limit typed input to two digits, so this is 0 to 99;
         ' empty or "00" leaves 0 and is rejected below.
-        If TxtD01NRO.Text.Length > 0 AndAlso IsNumeric(TxtD01NRO.Text) Then wwd01.D01Nro = CInt(TxtD01NRO.Text)
+        If IsNumeric(TxtD01NRO.Text) Then wwd01.D01Nro = CInt(TxtD01NRO.Text)
         If wwd01.D01Nro = 0 Then
             TxtError = " Debe Colocar el Código de la  División "
             HayError = True

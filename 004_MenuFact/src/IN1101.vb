@@ -41,7 +41,7 @@ Public Class IN1101
     End Sub
     Private Sub Valida_Lin()
         ww11.I11Lin = 0
-        If TxtI11Lin.Text.Length > 0 AndAlso IsNumeric(TxtI11Lin.Text) Then ww11.I11Lin = CInt(TxtI11Lin.Text)
+        If IsNumeric(TxtI11Lin.Text) Then ww11.I11Lin = CInt(TxtI11Lin.Text)
         If ww11.I11Lin = 0 Then
             TxtError = " El Código de la Linea No puede ser Ceros "
             HayError = True

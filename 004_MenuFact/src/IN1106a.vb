@@ -59,7 +59,7 @@ Public Class IN1106a
         Dim I As Integer = 0
         Dim SaveNam As String = ""
         SavLin = 0
-        If TxtI11Lin.Text.Length > 0 AndAlso IsNumeric(TxtI11Lin.Text) Then
+        If IsNumeric(TxtI11Lin.Text) Then
             SavLin = CInt(TxtI11Lin.Text)
         End If
         strFiltro = ""

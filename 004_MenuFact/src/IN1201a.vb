@@ -63,7 +63,7 @@ Public Class IN1201a
             Exit Sub
         Else                        ' Vamos a validar que Exista 
             ww12s.I12Sub = 0
-            If TxtI12Sub.Text.Length > 0 AndAlso IsNumeric(TxtI12Sub.Text) Then
+            If IsNumeric(TxtI12Sub.Text) Then
                 ' Typed input is limited to digits and backspace with MaxLength 3, so the code is
                 ' 0 to 999.
                 ww12s.I12Sub = CInt(TxtI12Sub.Text)

@@ -108,7 +108,7 @@ Public Class IN2006a
 
         wIn20p.I20Cod = 0
 
-        If TxtI20Cod.Text.Length > 0 AndAlso IsNumeric(TxtI20Cod.Text) Then
+        If IsNumeric(TxtI20Cod.Text) Then
             wIn20p.I20Cod = CInt(TxtI20Cod.Text)
         End If
 

@@ -63,9 +63,9 @@ Public Class IN2206a
     Private Sub UbicaPrd()
         HayError = False
         SavTipNro = 0
-        If TxtTipNro.Text.Trim.Length > 0 AndAlso IsNumeric(TxtTipNro.Text) Then SavTipNro = CInt(TxtTipNro.Text)
+        If IsNumeric(TxtTipNro.Text) Then SavTipNro = CInt(TxtTipNro.Text)
         SavLprNro = 1
-        If TxtLprNro.Text.Trim.Length > 0 AndAlso IsNumeric(TxtLprNro.Text) Then SavLprNro = CInt(TxtLprNro.Text)
+        If IsNumeric(TxtLprNro.Text) Then SavLprNro = CInt(TxtLprNro.Text)
         If SavLprNro < 1 Then SavLprNro = 1
         TxtLprNro.Text = SavLprNro
         SavFabNro = TxtI21Fab.Text.Trim.ToUpper.Replace("'", "''")

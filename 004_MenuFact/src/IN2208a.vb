@@ -67,12 +67,12 @@ Public Class IN2208a
 
     Private Sub Valida_Tip()
         SavTip = 0
-        If TxtTip.Text.Length > 0 AndAlso IsNumeric(TxtTip.Text) Then SavTip = CInt(TxtTip.Text)
+        If IsNumeric(TxtTip.Text) Then SavTip = CInt(TxtTip.Text)
     End Sub
 
     Private Sub Valida_Fab()
         SavCod = 0
-        If TxtI21Cod.Text.Length > 0 AndAlso IsNumeric(TxtI21Cod.Text) Then SavCod = CInt(TxtI21Cod.Text)
+        If IsNumeric(TxtI21Cod.Text) Then SavCod = CInt(TxtI21Cod.Text)
         ' The internal code wins over the factory code, and the factory code wins over the
         ' description. The losing boxes are cleared so the screen matches the query that runs.
         If SavCod > 0 Then TxtI21Fab.Text = "" : TxtI21Nam.Text = "" : Exit Sub
@@ -286,7 +286,7 @@ OtroFiltro:
     Private Sub BtnLinea_Click(sender As Object, e As EventArgs) Handles BtnLinea.Click
         Me.Cursor = Cursors.WaitCursor
         Dim wLin As Integer = 0, MyLin As New IN1106a
-        If TxtI21Lin.Text.Length > 0 AndAlso IsNumeric(TxtI21Lin.Text) Then wLin = CInt(TxtI21Lin.Text)
+        If IsNumeric(TxtI21Lin.Text) Then wLin = CInt(TxtI21Lin.Text)
         MyLin.PrgIn1106a(wLin)
         Me.Cursor = Cursors.Default
         ' RetornoIN1106a is Nothing when no line was chosen. In that case the current filters and

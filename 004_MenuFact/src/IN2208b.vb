@@ -107,7 +107,7 @@ Public Class IN2208b
     Private Sub Valida_Tip()
         SavTip = 0
         ' An empty type gives 0, which adds no type filter.
-        If TxtTip.Text.Length > 0 AndAlso IsNumeric(TxtTip.Text) Then SavTip = CInt(TxtTip.Text)
+        If IsNumeric(TxtTip.Text) Then SavTip = CInt(TxtTip.Text)
     End Sub
 
     Private Sub Valida_Lin()
@@ -281,7 +281,7 @@ Public Class IN2208b
         Dim mDet = New IN1106a
         Dim IN11Lin As Integer = 0
 
-        If TxtI21Lin.Text.Length > 0 AndAlso IsNumeric(TxtI21Lin.Text) Then IN11Lin = CInt(TxtI21Lin.Text)
+        If IsNumeric(TxtI21Lin.Text) Then IN11Lin = CInt(TxtI21Lin.Text)
         mDet.PrgIn1106a(IN11Lin)
         Me.Cursor = Cursors.Default
 

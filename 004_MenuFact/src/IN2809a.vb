@@ -130,7 +130,7 @@ Public Class IN2809a
 
     Private Sub Valida_Tip()
         SavTip = 0
-        If TxtTip.Text.Length > 0 AndAlso IsNumeric(TxtTip.Text) Then SavTip = CInt(TxtTip.Text)
+        If IsNumeric(TxtTip.Text) Then SavTip = CInt(TxtTip.Text)
     End Sub
 
     Private Sub Ubica_Datos()

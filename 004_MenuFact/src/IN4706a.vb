@@ -64,31 +64,31 @@ Public Class IN4706a
         ww47a.I47Age = 0
         ' An empty box leaves 0, and 0 means no filter. The box is then cleared so a zero filter
         ' shows as empty.
-        If TxtAge.Text.Length > 0 AndAlso IsNumeric(TxtAge.Text) Then ww47a.I47Age = CInt(TxtAge.Text)
+        If IsNumeric(TxtAge.Text) Then ww47a.I47Age = CInt(TxtAge.Text)
         If ww47a.I47Age = 0 Then TxtAge.Text = ""
     End Sub
     '==============================================================================================================================
     Private Sub Valida_Div()
         ww47a.I47Div = 0
-        If TxtDiv.Text.Length > 0 AndAlso IsNumeric(TxtDiv.Text) Then ww47a.I47Div = CInt(TxtDiv.Text)
+        If IsNumeric(TxtDiv.Text) Then ww47a.I47Div = CInt(TxtDiv.Text)
         If ww47a.I47Div = 0 Then TxtDiv.Text = ""
     End Sub
     '==============================================================================================================================
     Private Sub Valida_Doc()
         ww47a.I47Doc = 0
-        If TxtDoc.Text.Length > 0 AndAlso IsNumeric(TxtDoc.Text) Then ww47a.I47Doc = CInt(TxtDoc.Text)
+        If IsNumeric(TxtDoc.Text) Then ww47a.I47Doc = CInt(TxtDoc.Text)
         If ww47a.I47Doc = 0 Then TxtDoc.Text = ""
     End Sub
     '==============================================================================================================================
     Private Sub Valida_Clt()
         ww47a.I47Clt = 0
-        If TxtClt.Text.Length > 0 AndAlso IsNumeric(TxtClt.Text) Then ww47a.I47Clt = CInt(TxtClt.Text)
+        If IsNumeric(TxtClt.Text) Then ww47a.I47Clt = CInt(TxtClt.Text)
         If ww47a.I47Clt = 0 Then TxtClt.Text = ""
     End Sub
     '==============================================================================================================================
     Private Sub Valida_Ven()
         ww47a.I47Ven = 0
-        If TxtVen.Text.Length > 0 AndAlso IsNumeric(TxtVen.Text) Then ww47a.I47Ven = CInt(TxtVen.Text)
+        If IsNumeric(TxtVen.Text) Then ww47a.I47Ven = CInt(TxtVen.Text)
         If ww47a.I47Ven = 0 Then TxtVen.Text = ""
     End Sub
     '==============================================================================================================================

@@ -39,7 +39,7 @@ Public Class In2806a
     Private Sub Buscar()
         Me.Cursor = Cursors.WaitCursor
         SavAge = 0
-        If TxtAge.Text.Trim.Length > 0 AndAlso IsNumeric(TxtAge.Text) Then SavAge = CInt(TxtAge.Text)
+        If IsNumeric(TxtAge.Text) Then SavAge = CInt(TxtAge.Text)
         ww28 = New ClInv28
         ww28.I28Age = SavAge
         ww28.I28Tip = SavTip

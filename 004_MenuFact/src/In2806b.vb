@@ -202,7 +202,7 @@ Public Class In2806b
         SavLin = 0
         SavSln = 0
         Dim wNameLin As String = " "
-        If TxtI21Lin.Text.Length > 0 AndAlso IsNumeric(TxtI21Lin.Text) Then SavLin = CInt(TxtI21Lin.Text)
+        If IsNumeric(TxtI21Lin.Text) Then SavLin = CInt(TxtI21Lin.Text)
         If SavLin = 0 Then
             LblI11nam.Text = "Todas Las Lineas"
             TxtI21Sln.Text = ""
@@ -215,7 +215,7 @@ Public Class In2806b
         SaguFact.FacDTMem.ww11a.UbicarEnDt(SavLin, SavSln, LblI11nam.Text, LblI12Nam.Text)
 
 
-        If TxtI21Sln.Text.Length > 0 AndAlso IsNumeric(TxtI21Sln.Text) Then SavSln = CInt(TxtI21Sln.Text)
+        If IsNumeric(TxtI21Sln.Text) Then SavSln = CInt(TxtI21Sln.Text)
         If SavSln = 0 Then
             TxtI21Sln.Text = ""
             LblI12Nam.Text = "Todas Las Sub Lineas"

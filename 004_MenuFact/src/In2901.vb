@@ -73,16 +73,16 @@ Public Partial Class In2901
         ww29.I29Tip = 0
         ' An empty box and any all-zero entry, such as "00", both mean no type filter, and the box
         ' is blanked.
-        If TxtTip.Text.Length > 0 AndAlso IsNumeric(TxtTip.Text) Then ww29.I29Tip = CInt(TxtTip.Text)
+        If IsNumeric(TxtTip.Text) Then ww29.I29Tip = CInt(TxtTip.Text)
         If ww29.I29Tip = 0 Then TxtTip.Text = ""
     End Sub
     Private Sub ValidaPrd()
         ' Valida Productos
         ww29.I29Cod = 0 : ww29.I29Prv = 0
-        If TxtPrd.Text.Length > 0 AndAlso IsNumeric(TxtPrd.Text) Then
+        If IsNumeric(TxtPrd.Text) Then
             ww29.I29Cod = CInt(TxtPrd.Text)
             ' The provider is ignored unless a product code is also given.
-            If TxtPrv.Text.Length > 0 AndAlso IsNumeric(TxtPrv.Text) Then ww29.I29Prv = CInt(TxtPrv.Text)
+            If IsNumeric(TxtPrv.Text) Then ww29.I29Prv = CInt(TxtPrv.Text)
         End If
         If ww29.I29Cod = 0 Then
             TxtPrd.Text = "" : TxtPrv.Text = ""
@@ -110,7 +110,7 @@ Public Partial Class In2901
     Private Sub ValidaLin()
         ' Líneas
         ww29.I21Lin = 0
-        If TxtLin.Text.Length > 0 AndAlso IsNumeric(TxtLin.Text) Then ww29.I21Lin = CInt(TxtLin.Text)
+        If IsNumeric(TxtLin.Text) Then ww29.I21Lin = CInt(TxtLin.Text)
         If ww29.I21Lin = 0 Then TxtLin.Text = ""
     End Sub
     Private Sub LeeInv29()

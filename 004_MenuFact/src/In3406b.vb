@@ -100,17 +100,17 @@ Public Class In3406b
     Private Sub ValidaAge()
         SavAge = 0
         ' An empty box or 0 means no filter, and a 0 is blanked so the box reads as empty.
-        If TxtI34Age.Text.Length > 0 AndAlso IsNumeric(TxtI34Age.Text) Then SavAge = CInt(TxtI34Age.Text)
+        If IsNumeric(TxtI34Age.Text) Then SavAge = CInt(TxtI34Age.Text)
         If SavAge = 0 Then TxtI34Age.Text = ""
     End Sub
     Private Sub ValidaDiv()
         SavDiv = 0
-        If TxtI34Div.Text.Length > 0 AndAlso IsNumeric(TxtI34Div.Text) Then SavDiv = CInt(TxtI34Div.Text)
+        If IsNumeric(TxtI34Div.Text) Then SavDiv = CInt(TxtI34Div.Text)
         If SavDiv = 0 Then TxtI34Div.Text = ""
     End Sub
     Private Sub ValidaLin()
         SavLin = 0
-        If TxtCodLin.Text.Length > 0 AndAlso IsNumeric(TxtCodLin.Text) Then SavLin = CInt(TxtCodLin.Text)
+        If IsNumeric(TxtCodLin.Text) Then SavLin = CInt(TxtCodLin.Text)
         If SavLin = 0 Then TxtCodLin.Text = ""
     End Sub
     Private Sub ValidaPrd()
@@ -126,13 +126,13 @@ Public Class In3406b
             If SavPrv > 0 Then TxtCodPrv.Text = CStr(SavPrv)
             SavPrd = 0
             SavPrv = 0
-            If TxtCodPrd.Text.Length > 0 AndAlso IsNumeric(TxtCodPrd.Text) Then SavPrd = CInt(TxtCodPrd.Text)
-            If TxtCodPrv.Text.Length > 0 AndAlso IsNumeric(TxtCodPrv.Text) Then SavPrv = CInt(TxtCodPrv.Text)
+            If IsNumeric(TxtCodPrd.Text) Then SavPrd = CInt(TxtCodPrd.Text)
+            If IsNumeric(TxtCodPrv.Text) Then SavPrv = CInt(TxtCodPrv.Text)
         End If
     End Sub
     Private Sub ValidaClt()
         SavClt = 0
-        If TxtCodClt.Text <> "" AndAlso IsNumeric(TxtCodClt.Text) Then SavClt = CInt(TxtCodClt.Text)
+        If IsNumeric(TxtCodClt.Text) Then SavClt = CInt(TxtCodClt.Text)
         If SavClt = 0 Then TxtCodClt.Text = ""
     End Sub
     Private Sub ValidaFeh()

@@ -84,13 +84,13 @@ Public Class In3407b
 
     Private Sub ValidaAge()
         SavAge = 0
-        If TxtI34Age.Text.Length > 0 AndAlso IsNumeric(TxtI34Age.Text) Then SavAge = CInt(TxtI34Age.Text)
+        If IsNumeric(TxtI34Age.Text) Then SavAge = CInt(TxtI34Age.Text)
         If SavAge = 0 Then TxtI34Age.Text = ""
     End Sub
 
     Private Sub ValidaDiv()
         SavDiv = 0
-        If Not TxtI34Div.Text = "" AndAlso IsNumeric(TxtI34Div.Text) Then SavDiv = CInt(TxtI34Div.Text)
+        If IsNumeric(TxtI34Div.Text) Then SavDiv = CInt(TxtI34Div.Text)
         If SavDiv = 0 Then TxtI34Div.Text = ""
     End Sub
 
@@ -101,7 +101,7 @@ Public Class In3407b
     Private Sub ValidaClt()
         SavClt = 0
         SavNam = ""
-        If Not TxtI34Clt.Text = "" AndAlso IsNumeric(TxtI34Clt.Text) Then SavClt = CInt(TxtI34Clt.Text)
+        If IsNumeric(TxtI34Clt.Text) Then SavClt = CInt(TxtI34Clt.Text)
         If SavClt = 0 Then
             TxtI34Clt.Text = ""
         Else
@@ -115,7 +115,7 @@ Public Class In3407b
 
     Private Sub ValidaLin()
         SavLin = 0
-        If Not TxtI34Lin.Text = "" AndAlso IsNumeric(TxtI34Lin.Text) Then SavLin = CInt(TxtI34Lin.Text)
+        If IsNumeric(TxtI34Lin.Text) Then SavLin = CInt(TxtI34Lin.Text)
         If SavLin = 0 Then TxtI34Lin.Text = ""
     End Sub
 

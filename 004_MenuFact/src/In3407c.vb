@@ -103,7 +103,7 @@ Public Class In3407c
             ww01c = New clClt01
         End If
         Dim wNro As Integer = 0
-        If TxtI34Clt.Text.Length > 0 AndAlso IsNumeric(TxtI34Clt.Text) Then
+        If IsNumeric(TxtI34Clt.Text) Then
             wNro = CInt(TxtI34Clt.Text)
         End If
         If wNro = 0 Then

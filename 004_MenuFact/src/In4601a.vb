@@ -64,9 +64,9 @@ Public Class In4601a
     Private Sub Valida_Header()
         HayError = False
         wAgeSol = 0
-        If TxtAgeSol.Text.Trim.Length > 0 AndAlso IsNumeric(TxtAgeSol.Text) Then wAgeSol = CInt(TxtAgeSol.Text)
+        If IsNumeric(TxtAgeSol.Text) Then wAgeSol = CInt(TxtAgeSol.Text)
         wAgeEnv = 0
-        If TxtAgeEnv.Text.Trim.Length > 0 AndAlso IsNumeric(TxtAgeEnv.Text) Then wAgeEnv = CInt(TxtAgeEnv.Text)
+        If IsNumeric(TxtAgeEnv.Text) Then wAgeEnv = CInt(TxtAgeEnv.Text)
         LblAgeSol.Text = NombreAge(wAgeSol)
         LblAgeEnv.Text = NombreAge(wAgeEnv)
         If wAgeSol = 0 Or LblAgeSol.Text = "*" Then
@@ -97,9 +97,9 @@ Public Class In4601a
             End If
         End If
         wDiv = 0
-        If TxtDiv.Text.Trim.Length > 0 AndAlso IsNumeric(TxtDiv.Text) Then wDiv = CInt(TxtDiv.Text)
+        If IsNumeric(TxtDiv.Text) Then wDiv = CInt(TxtDiv.Text)
         wClt = 0
-        If TxtClt.Text.Trim.Length > 0 AndAlso IsNumeric(TxtClt.Text) Then wClt = CInt(TxtClt.Text)
+        If IsNumeric(TxtClt.Text) Then wClt = CInt(TxtClt.Text)
         LblCltNam.Text = " "
         If wClt > 0 Then
             Dim ww01 As New clClt01
@@ -124,7 +124,7 @@ Public Class In4601a
         Valida_Header()
         If HayError Then Mostrar_Error() : Exit Sub
         Dim wTip As Integer = 0
-        If TxtTip.Text.Trim.Length > 0 AndAlso IsNumeric(TxtTip.Text) Then wTip = CInt(TxtTip.Text)
+        If IsNumeric(TxtTip.Text) Then wTip = CInt(TxtTip.Text)
         Dim wFab As String = TxtFab.Text.Trim.ToUpper
         If wFab = "" Then
             TxtError = " Debe colocar el Codigo de Fabrica del PRODUCTO"
@@ -134,7 +134,7 @@ Public Class In4601a
             Exit Sub
         End If
         Dim wCan As Integer = 0
-        If TxtCan.Text.Trim.Length > 0 AndAlso IsNumeric(TxtCan.Text) Then wCan = CInt(TxtCan.Text)
+        If IsNumeric(TxtCan.Text) Then wCan = CInt(TxtCan.Text)
         If wCan < 1 Then
             TxtError = "La Cantidad Solicitada NO puede ser Cero"
             HayError = True
@@ -250,7 +250,7 @@ Public Class In4601a
 
     Private Sub BtnPrd_Click(sender As Object, e As EventArgs) Handles BtnPrd.Click
         Dim wTip As Integer = 0
-        If TxtTip.Text.Trim.Length > 0 AndAlso IsNumeric(TxtTip.Text) Then wTip = CInt(TxtTip.Text)
+        If IsNumeric(TxtTip.Text) Then wTip = CInt(TxtTip.Text)
         Dim mForma As New IN2206a
         mForma.FactIN2206a(wTip, TxtFab.Text, 1, " ")
         If mForma.RetornoIn2206a Is Nothing Then Exit Sub

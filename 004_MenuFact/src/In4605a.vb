@@ -321,7 +321,7 @@ Public Class In4605a
         End If
 
         ww46p.I46Can = 0
-        If TxtI46Can.Text.Length > 0 AndAlso IsNumeric(TxtI46Can.Text) Then ww46p.I46Can = CInt(TxtI46Can.Text)
+        If IsNumeric(TxtI46Can.Text) Then ww46p.I46Can = CInt(TxtI46Can.Text)
         If ww46p.I46Can = 0 Then
             TxtError = "La Cantidad Solicitada NO puede ser Cero"
             HayError = True
@@ -335,7 +335,7 @@ Public Class In4605a
         End If
 
         ww46p.I46CanP = 0
-        If TxtI46CanP.Text.Length > 0 AndAlso IsNumeric(TxtI46CanP.Text) Then ww46p.I46CanP = CInt(TxtI46CanP.Text)
+        If IsNumeric(TxtI46CanP.Text) Then ww46p.I46CanP = CInt(TxtI46CanP.Text)
         If ww46p.I46CanP > ww46p.I46Can Then
             TxtError = "La Cantidad Por ENVIAR (o ENVIADA), NO puede ser Mayor a la Solicitada"
             HayError = True
@@ -344,7 +344,7 @@ Public Class In4605a
         End If
 
         ww46p.I46CanF = 0
-        If TxtI46CanF.Text.Length > 0 AndAlso IsNumeric(TxtI46CanF.Text) Then ww46p.I46CanF = CInt(TxtI46CanF.Text)
+        If IsNumeric(TxtI46CanF.Text) Then ww46p.I46CanF = CInt(TxtI46CanF.Text)
         If ww46p.I46CanF > ww46p.I46CanP Then
             TxtError = "La Cantidad FALTANTE, NO puede ser Mayor a la Cantidad ENVIADA"
             HayError = True

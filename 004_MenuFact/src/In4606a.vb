@@ -83,9 +83,9 @@ Public Class In4606a
 
         ww45p.I45Ag3 = 0
         ' CInt relies on the KeyPress filter, which allows only digits and backspace.
-        If TxtAgeSol.Text.Length > 0 AndAlso IsNumeric(TxtAgeSol.Text) Then ww45p.I45Ag3 = CInt(TxtAgeSol.Text)
+        If IsNumeric(TxtAgeSol.Text) Then ww45p.I45Ag3 = CInt(TxtAgeSol.Text)
         ww45p.I45Age = 0
-        If TxtAgeEnv.Text.Length > 0 AndAlso IsNumeric(TxtAgeEnv.Text) Then ww45p.I45Age = CInt(TxtAgeEnv.Text)
+        If IsNumeric(TxtAgeEnv.Text) Then ww45p.I45Age = CInt(TxtAgeEnv.Text)
 
         '*** Agencia de Salida y entrada  deben ser distintas 
         If ww45p.I45Age > 0 And ww45p.I45Age = ww45p.I45Ag3 Then
@@ -116,13 +116,13 @@ Public Class In4606a
     End Sub
     Private Sub Valida_Doc()
         ww45p.I45Doc = 0
-        If TxtDocSol.Text.Length > 0 AndAlso IsNumeric(TxtDocSol.Text) Then ww45p.I45Doc = CInt(TxtDocSol.Text)
+        If IsNumeric(TxtDocSol.Text) Then ww45p.I45Doc = CInt(TxtDocSol.Text)
         ' A typed 0 is shown as an empty box.
         If ww45p.I45Doc = 0 Then TxtDocSol.Text = ""
     End Sub
     Private Sub Valida_Clt()
         ww45p.I45Clt = 0
-        If TxtCltSol.Text.Length > 0 AndAlso IsNumeric(TxtCltSol.Text) Then ww45p.I45Clt = CInt(TxtCltSol.Text)
+        If IsNumeric(TxtCltSol.Text) Then ww45p.I45Clt = CInt(TxtCltSol.Text)
         If ww45p.I45Clt = 0 Then TxtCltSol.Text = ""
     End Sub
     Private Sub Ubicar_Pedidos()

@@ -81,7 +81,7 @@ Public Class Oc1101
         LblTipNam.Text = ""
         SavTip = 0
         ' The length check keeps CInt away from an empty box. An empty or zero type is rejected.
-        If TxtO11Tip.Text.Length > 0 AndAlso IsNumeric(TxtO11Tip.Text) Then SavTip = CInt(TxtO11Tip.Text)
+        If IsNumeric(TxtO11Tip.Text) Then SavTip = CInt(TxtO11Tip.Text)
         If SavTip = 0 Then
             TxtError = "El Código de TIPO de PRODUCTO debe ser Valido y Diferente de Ceros "
             HayError = True
@@ -104,7 +104,7 @@ Public Class Oc1101
         If SaguFact.FacDTMem.ww11a Is Nothing Then SaguFact.FacDTMem.CargarInv11()
         SavLin = 0
         SavSub = 0
-        If TxtO11Lin.Text.Length > 0 AndAlso IsNumeric(TxtO11Lin.Text) Then SavLin = CInt(TxtO11Lin.Text)
+        If IsNumeric(TxtO11Lin.Text) Then SavLin = CInt(TxtO11Lin.Text)
         If SavLin = 0 Then
             LblLinNam.Text = "Vale para TODAS las Lineas"
             TxtO11Sub.Text = ""
@@ -122,7 +122,7 @@ Public Class Oc1101
         SavSub = 0
         LblSubNam.Text = ""
         If SavLin = 0 Then Exit Sub
-        If TxtO11Sub.Text.Length > 0 AndAlso IsNumeric(TxtO11Sub.Text) Then SavSub = CInt(TxtO11Sub.Text)
+        If IsNumeric(TxtO11Sub.Text) Then SavSub = CInt(TxtO11Sub.Text)
         If SavSub = 0 Then
             LblSubNam.Text = "Vale para TODAS las Sub-Lineas"
         Else

@@ -89,7 +89,7 @@ Public Class Oc2106a
         ' An empty box counts as 0, which means all lines and adds no line condition to the
         ' filter.
         SavLin = 0
-        If TxtO21Lin.Text.Length > 0 AndAlso IsNumeric(TxtO21Lin.Text) Then
+        If IsNumeric(TxtO21Lin.Text) Then
             SavLin = CInt(TxtO21Lin.Text)
         End If
         If SavLin = 0 Then
@@ -104,7 +104,7 @@ Public Class Oc2106a
             SaguFact.FacDTMem.CargarInv11()
         End If
         SavSub = 0
-        If TxtO21Sub.Text.Length > 0 AndAlso IsNumeric(TxtO21Sub.Text) Then
+        If IsNumeric(TxtO21Sub.Text) Then
             SavSub = CInt(TxtO21Sub.Text)
         End If
         If SavSub = 0 Then

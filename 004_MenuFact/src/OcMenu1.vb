@@ -194,7 +194,7 @@ Public Class OcMenu1
         Dim ven As Integer = 0
 
         ' An empty code counts as 0.
-        If TxtVenNro.Text.Length > 0 AndAlso IsNumeric(TxtVenNro.Text) Then
+        If IsNumeric(TxtVenNro.Text) Then
             ven = CInt(TxtVenNro.Text)
         End If
 
@@ -232,7 +232,7 @@ Public Class OcMenu1
 
         Dim Trn1020 As Integer = 0
 
-        If TxtTrnNro.Text.Length > 0 AndAlso IsNumeric(TxtTrnNro.Text) Then
+        If IsNumeric(TxtTrnNro.Text) Then
             Trn1020 = CInt(TxtTrnNro.Text)
         End If
 

@@ -62,13 +62,13 @@ Public Class VE0106a
         FacDTMem.wwV01.V01CIA = FacDTMem.ww01a.I01Cia
         FacDTMem.wwV01.V01COD = 0 : FacDTMem.wwV01.V01NOM = "" : FacDTMem.wwV01.V01Sit = SavSit : FacDTMem.wwV01.V01AGE = 0
         FacDTMem.wwV01.V01Tip = SavTip : FacDTMem.wwV01.V01SUP = 0
-        If TxtCodVen.Text.Length > 0 AndAlso IsNumeric(TxtCodVen.Text) Then FacDTMem.wwV01.V01COD = CInt(TxtCodVen.Text)
+        If IsNumeric(TxtCodVen.Text) Then FacDTMem.wwV01.V01COD = CInt(TxtCodVen.Text)
         ' A nonzero code skips the branch, name and supervisor filters; type and situation still
         ' apply.
         If FacDTMem.wwV01.V01COD > 0 Then Exit Sub
-        If TxtAGE.Text.Length > 0 AndAlso IsNumeric(TxtAGE.Text) Then FacDTMem.wwV01.V01AGE = CInt(TxtAGE.Text)
+        If IsNumeric(TxtAGE.Text) Then FacDTMem.wwV01.V01AGE = CInt(TxtAGE.Text)
         If TxtNAM.Text.Length > 0 Then FacDTMem.wwV01.V01NOM = TxtNAM.Text.Trim.ToUpper
-        If TxtSup.Text.Length > 0 AndAlso IsNumeric(TxtSup.Text) Then FacDTMem.wwV01.V01SUP = CInt(TxtSup.Text)
+        If IsNumeric(TxtSup.Text) Then FacDTMem.wwV01.V01SUP = CInt(TxtSup.Text)
     End Sub
     Private Sub DgVen01_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVen01.CellClick
         If e.RowIndex < 0 Then Exit Sub

@@ -62,13 +62,10 @@ Public Class clInv10t
         ' both.
         strCampos = "a.I10CTip, a.I10Comm, Trim(a.I10CNam) as I10CNam, " _
             & "Trim(b.I10Nam) as I10Nam, 0 as I11Lin, ' ' as I11Nam"
-        ' The type filter is built again on each call. I10CTip 0
-        ' reads all types.
+        ' The type filter is built again on each call. I10CTip 0 reads all types.
         strFiltro = ""
-        If strFiltro.Length < 1 Then
-            If I10CTip > 0 Then
-                strFiltro = "I10CTip = " & I10CTip
-            End If
+        If I10CTip > 0 Then
+            strFiltro = "I10CTip = " & I10CTip
         End If
         strOrden = "Order By I10CTIP, I10Comm"
         Dt10T = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)

@@ -682,7 +682,7 @@ Public Class ClGes19App
         ' attendant rows then receive that id.
         Me.GrabaRegApp()
         If Me.HayError = True Then Exit Sub
-        If Me.HayError = False Then Me.GrabarTodoElDt()
+        Me.GrabarTodoElDt()
         wg19Att.ColocarIDEaTodos(Me.G19Ide)
         wg19Att.GrabarTodoElDt()
     End Sub
@@ -1053,7 +1053,6 @@ Public Class ClGes19App
         Dim strWOrd As String = "Order by G19Ide, G19Att, G19Cus"
         Dim i As Integer
         If pDTable.Rows.Count < 1 Then Exit Sub
-        Dim strWDup As String = "G19Ide = " & wIde & " and G19Cus = " & wCus & " and G19Att = " & wAtt
         Dr = pDTable.Select(strWFil, strWOrd)
         If Dr.Length > 1 Then
             Existe = True

@@ -31,7 +31,7 @@ Public Class Ge1001
         ' Each new ClGes11 reads its table once; later filters reuse it.
         If wg11.Dt11 Is Nothing Then wg11.LeeReg()
         Codigo = 0
-        If Me.TxtCod.Text.Length > 0 AndAlso IsNumeric(TxtCod.Text) Then Codigo = CInt(TxtCod.Text)
+        If IsNumeric(TxtCod.Text) Then Codigo = CInt(TxtCod.Text)
         If Me.TxtNam.Text.Length > 0 Then Me.TxtNam.Text = Me.TxtNam.Text.Trim
         If Me.TxtApe.Text.Length > 0 Then Me.TxtApe.Text = Me.TxtApe.Text.Trim
         wg11.CrearDataView(Codigo, Me.TxtNam.Text, Me.TxtApe.Text)

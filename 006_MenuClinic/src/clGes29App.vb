@@ -140,11 +140,8 @@ Public Class ClGes29App
     Public Sub EliminarRegCus()
         strTabla = "Ges29App"
         ' The filter is always rebuilt from the id, so a filter left from an earlier read is not used.
-        strFiltro = ""
-        If strFiltro.Length < 6 Then
-            strFiltro = "G29Ide = " & G29Ide
-            If G29Att > 0 Then strFiltro += " and G29Att = " & G29Att
-        End If
+        strFiltro = "G29Ide = " & G29Ide
+        If G29Att > 0 Then strFiltro += " and G29Att = " & G29Att
         EliminarComun()
     End Sub
 

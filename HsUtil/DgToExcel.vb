@@ -16,7 +16,6 @@ Public Class DgToExcel
         Dim varColsDg As Integer = 0
         Dim miStr1, miStr2 As String
         Dim wwT1() As String
-        Dim wwTm As String
         Dim varRowsEx As Integer = 0
         Dim varColsEx As Integer = 0
         '-----( Creo Carpeta en C:, solo si no existe )
@@ -34,9 +33,8 @@ Public Class DgToExcel
         ' For "Tablas¬A¬B" there are 3 pieces: titles go in rows 1-2, headers in row 3 and data
         ' from row 4.
         varRowsEx = wwT1.Length
-        wwTm = wwT1(0)
         '-----( Creo documento temporal )
-        miStr2 = IO.Path.Combine(miStr1, wwTm.Trim & ".xlsx")
+        miStr2 = IO.Path.Combine(miStr1, wwT1(0).Trim & ".xlsx")
 
         '-----( Abro Excel )
         appl = New Excel.Application

@@ -1,4 +1,4 @@
--- 004_MenuFact: tablas de Facturacion, Inventario, CxC y Compras (fact-tables.md).
+-- 004_MenuFact: tablas de Facturacion, Inventario, CxC y Compras.
 -- Columnas NOT NULL con valor por omision (los programas leen cada columna sin mirar DBNull).
 -- Fechas CHAR yyyy-MM-dd como texto. Claves primarias en los maestros que se siembran y en INV05TRN
 -- (el codigo de transaccion, como el codigo lo lee).

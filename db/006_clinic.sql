@@ -1,4 +1,4 @@
--- 006 MenuClinic: tables read and written by this part (inventory clinic.md §3).
+-- 006 MenuClinic: tables read and written by this part.
 -- Dates are kept as text 'yyyy-MM-dd' and times as 'HH:mm', as the programs compare them as strings.
 CREATE TABLE IF NOT EXISTS Ges00 (G00Clave VARCHAR(1) NOT NULL PRIMARY KEY, G00Hoy VARCHAR(10) NOT NULL DEFAULT '',
   G00Hora VARCHAR(10) NOT NULL DEFAULT '', G00Version VARCHAR(20) NOT NULL DEFAULT '', G00Clt INT NOT NULL DEFAULT 0,

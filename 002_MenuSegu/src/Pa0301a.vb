@@ -158,7 +158,7 @@ Public Class Pa0301a
         End If
     End Sub
 
-    Private Sub BtnContinuar_Click(sender As Object, e As EventArgs) Handles BtnAgregar.Click
+    Private Sub BtnAgregar_Click(sender As Object, e As EventArgs) Handles BtnAgregar.Click
         Valida_Todo()
         If HayError Then Exit Sub
         Prg_Add()

@@ -351,7 +351,7 @@ Public Class LanmedexSql1
 
     End Sub
 
-    Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub LanmedexSql1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         Ajustar_Zize()
     End Sub
 

@@ -264,7 +264,7 @@ Public Class Pa0101a
   Private Sub BtnAnt_Click(sender As Object, e As EventArgs) Handles BtnAnt.Click
     Me.Visible = False
     Dim wform = New Pa0201a
-    wform.SeguPa0101a()
+    wform.SeguPa0201a()
 
     Me.Visible = True
   End Sub

@@ -9,7 +9,7 @@ Public Class Pa0201a
 
     Dim WrkSys As String = ""
     Dim WrkNam As String = ""
-    Sub SeguPa0101a()
+    Sub SeguPa0201a()
 
         Me.Text = Me.Text + ",  Operador: " + SaguComun.SegSagu.Wp03a.P03aNombre.Trim +
             ", Nivel: " + SaguComun.SegSagu.Wp03a.P03aNIV.ToString
@@ -130,7 +130,7 @@ Public Class Pa0201a
     End Sub
     Private Sub Parametros_Seguridad()
         Dim wPrg As New Pa0201b
-        wPrg.SeguPa0101b(WrkSys, WrkNam)
+        wPrg.SeguPa0201b(WrkSys, WrkNam)
 
     End Sub
     Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click

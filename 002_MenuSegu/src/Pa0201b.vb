@@ -1,5 +1,5 @@
 ''' <summary>
-''' Dialog that lists and maintains the security questions of the one system passed to SeguPa0101b.
+''' Dialog that lists and maintains the security questions of the one system passed to SeguPa0201b.
 ''' </summary>
 Public Class Pa0201b
     '========[  Preguntas de Seguridad    ===============================
@@ -23,7 +23,7 @@ Public Class Pa0201b
     '===================================================================
     '[02]    Maestro Seguridad Preguntas Seguridad
     '===================================================================
-    Public Function SeguPa0101b(paSys As String, ByVal paNam As String) As String
+    Public Function SeguPa0201b(paSys As String, ByVal paNam As String) As String
         Text += ",  Operador: " + LanmedexComun.SegLanmedex.Wp03a.P03aNombre + ", Nivel: " + LanmedexComun.SegLanmedex.Wp03a.P03aNIV.ToString
         w02aSys = paSys
         w02aNam = paNam

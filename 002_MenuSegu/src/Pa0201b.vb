@@ -216,8 +216,8 @@ Public Class Pa0201b
     '=====================================================================
     Private Sub TxtbNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtbNro.KeyPress
         Dim c As Char = e.KeyChar()
-        ' ChrW(8) is Backspace, let through so digits can be erased.
-        If (c >= "0"c AndAlso c <= "9"c) Or c = ChrW(8) Then
+        ' Backspace is let through so digits can be erased.
+        If (c >= "0"c AndAlso c <= "9"c) Or c = ChrW(Keys.Back) Then
             e.Handled = False
             Return
         End If

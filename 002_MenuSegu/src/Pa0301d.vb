@@ -281,8 +281,8 @@ Public Class Pa0301d
         'Permitir teclas especiales (isla numérica NP como números, backspace, supr, etc.)
         Dim Tecla As Char = e.KeyChar
 
-        ' Only digits and backspace (Chr(8)) reach the box. Every other key is discarded.
-        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = Chr(8) Then
+        ' Only digits and backspace reach the box. Every other key is discarded.
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = Chr(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -321,32 +321,32 @@ Public Class LanmedexSql1
 
         ' UNION
         TxtSql.Text = TxtSql.Text.Replace("Union ", "UNION ")
-        TxtSql.Text = TxtSql.Text.Replace("UNION ", Chr(13) + Chr(10) + "UNION " + Chr(13) + Chr(10))
+        TxtSql.Text = TxtSql.Text.Replace("UNION ", vbCrLf + "UNION " + vbCrLf)
 
         ' With 
-        TxtSql.Text = TxtSql.Text.Replace("With ", "With " + Chr(13) + Chr(10))
+        TxtSql.Text = TxtSql.Text.Replace("With ", "With " + vbCrLf)
 
         ' Mov_table  alias
-        TxtSql.Text = TxtSql.Text.Replace(" Mov_", " " + Chr(13) + Chr(10) + "Mov_")
+        TxtSql.Text = TxtSql.Text.Replace(" Mov_", " " + vbCrLf + "Mov_")
 
         ' As Clause
         TxtSql.Text = TxtSql.Text.Replace("AS(Select ", "As(Select ")
         TxtSql.Text = TxtSql.Text.Replace("as(Select ", "As(Select ")
 
-        TxtSql.Text = TxtSql.Text.Replace("As(Select ", Chr(13) + Chr(10) + Chr(9) + "As(Select ")
+        TxtSql.Text = TxtSql.Text.Replace("As(Select ", vbCrLf + vbTab + "As(Select ")
 
-        TxtSql.Text = TxtSql.Text.Replace(" Select ", " " + Chr(13) + Chr(10) + "Select ")
+        TxtSql.Text = TxtSql.Text.Replace(" Select ", " " + vbCrLf + "Select ")
 
-        TxtSql.Text = TxtSql.Text.Replace(" From ", " " + Chr(13) + Chr(10) + Chr(9) + "From ")
-        TxtSql.Text = TxtSql.Text.Replace(" Left ", " " + Chr(13) + Chr(10) + Chr(9) + "Left ")
-        TxtSql.Text = TxtSql.Text.Replace(" Inner ", " " + Chr(13) + Chr(10) + Chr(9) + "Inner ")
+        TxtSql.Text = TxtSql.Text.Replace(" From ", " " + vbCrLf + vbTab + "From ")
+        TxtSql.Text = TxtSql.Text.Replace(" Left ", " " + vbCrLf + vbTab + "Left ")
+        TxtSql.Text = TxtSql.Text.Replace(" Inner ", " " + vbCrLf + vbTab + "Inner ")
 
 
-        TxtSql.Text = TxtSql.Text.Replace(" Group By ", " " + Chr(13) + Chr(10) + Chr(9) + "Group By ")
-        TxtSql.Text = TxtSql.Text.Replace(" ON ", " " + Chr(13) + Chr(10) + "ON ")
-        TxtSql.Text = TxtSql.Text.Replace(" Where ", " " + Chr(13) + Chr(10) + Chr(9) + "Where ")
-        TxtSql.Text = TxtSql.Text.Replace(" Order By", " " + Chr(13) + Chr(10) + Chr(9) + "Order By")
-        TxtSql.Text = TxtSql.Text.Replace("   ", " " + Chr(13) + Chr(10) + Chr(9))
+        TxtSql.Text = TxtSql.Text.Replace(" Group By ", " " + vbCrLf + vbTab + "Group By ")
+        TxtSql.Text = TxtSql.Text.Replace(" ON ", " " + vbCrLf + "ON ")
+        TxtSql.Text = TxtSql.Text.Replace(" Where ", " " + vbCrLf + vbTab + "Where ")
+        TxtSql.Text = TxtSql.Text.Replace(" Order By", " " + vbCrLf + vbTab + "Order By")
+        TxtSql.Text = TxtSql.Text.Replace("   ", " " + vbCrLf + vbTab)
 
 
     End Sub
@@ -429,8 +429,8 @@ Public Class LanmedexSql1
 
             ' Si ya existe y hay que destruir el contenido 
             If My.Computer.FileSystem.FileExists(MyArchivo) Then
-                TxtError = "El Archivo: " & Chr(13) & Chr(10) _
-                    & TxtDirectorio.Text & Path.DirectorySeparatorChar & TxtNombre.Text & Chr(13) & Chr(10) _
+                TxtError = "El Archivo: " & vbCrLf _
+                    & TxtDirectorio.Text & Path.DirectorySeparatorChar & TxtNombre.Text & vbCrLf _
                     & "YA Existe. Quiere sustituirlo ?"
 
                 Dim Resp = MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.YesNo, MessageBoxIcon.Information)
@@ -454,7 +454,7 @@ Public Class LanmedexSql1
                 documento.WriteLine("5-" & TxtUsuario.Text.Trim)
                 documento.WriteLine("6-" & TxtPassword.Text.Trim)
 
-                TxtError = "Parametros Grabados en :" & Chr(13) & Chr(10) _
+                TxtError = "Parametros Grabados en :" & vbCrLf _
                          & TxtDirectorio.Text & Path.DirectorySeparatorChar & TxtNombre.Text
                 MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
 

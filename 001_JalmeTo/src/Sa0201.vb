@@ -44,9 +44,8 @@ Public Class Sa0201
         ' Both are ignored.
         If iRow < 0 Then Exit Sub
         If iCol < 0 Then Exit Sub
-        Dim wCol As String = DGS02.Columns(iCol).Name.Trim.ToUpper
 
-        Select Case wCol
+        Select Case DGS02.Columns(iCol).Name.Trim.ToUpper
             Case "BTNVER"
                 wws2.S2Syst = DGS02.CurrentRow.Cells("S2Syst").Value
                 wws2.S2Libr = DGS02.CurrentRow.Cells("S2Libr").Value

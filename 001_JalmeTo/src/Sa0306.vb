@@ -66,9 +66,7 @@ Public Class Sa0306
         If wrow < 0 Then Exit Sub
         If wcol < 0 Then Exit Sub
 
-        Dim wcame As String = Me.DGS03.Columns(wcol).Name.Trim.ToUpper
-
-        Select Case wcame
+        Select Case Me.DGS03.Columns(wcol).Name.Trim.ToUpper
             Case "BTNVER"
                 wws3.S3Libr = DGS03.CurrentRow.Cells("S3Libr").Value
                 wws3.S3File = DGS03.CurrentRow.Cells("S3File").Value

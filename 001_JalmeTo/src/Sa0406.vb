@@ -68,15 +68,13 @@ Public Class Sa0406
     Private Sub DGS04_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGS04.CellClick
         Dim wfi As Integer
         Dim wci As Integer
-        Dim wnom As String
         If DGS04.Rows.Count < 1 Then Exit Sub
         wfi = e.RowIndex
         wci = e.ColumnIndex
         ' Clicks on the header row give index -1 and are ignored.
         If wfi < 0 Then Exit Sub
         If wci < 0 Then Exit Sub
-        wnom = DGS04.Columns(wci).Name.Trim().ToUpper()
-        If wnom = "S4DATO" Then
+        If DGS04.Columns(wci).Name.Trim().ToUpper() = "S4DATO" Then
             TxtNCol = CStr(DGS04.CurrentRow.Cells("S4Dato").Value)
             Agregar()
         End If

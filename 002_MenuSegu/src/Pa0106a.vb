@@ -99,8 +99,7 @@ Public Class Pa0106a
         If DgPar01a.RowCount < 1 OrElse e.RowIndex < 0 Then Exit Sub
         Dim colIdx = e.ColumnIndex
         If colIdx > 0 Then
-            Dim ColName As String = DgPar01a.Columns(colIdx).Name.Trim.ToUpper
-            Select Case ColName
+            Select Case DgPar01a.Columns(colIdx).Name.Trim.ToUpper
                 Case "BTNVER"
                     ' The keys go into the same wp01a the grid is bound to, and that object is
                     ' then handed to Pa0101b.

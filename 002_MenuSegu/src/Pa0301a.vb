@@ -43,8 +43,7 @@ Public Class Pa0301a
         If wSys.Length > 0 Then
             ' FindString matches the start of the displayed text and returns -1 when nothing
             ' matches, which leaves no selection, so ValSys then asks for a system.
-            Dim wI As Integer = BoxSist.FindString(wSys)
-            BoxSist.SelectedIndex = wI
+            BoxSist.SelectedIndex = BoxSist.FindString(wSys)
         End If
     End Sub
     Private Sub Ubicar_Usuarios_Por_Sistema()

@@ -48,16 +48,14 @@ Public Class Pa0306a
     Private Sub DGPar03a_CellClick(sender As Object, e As DataGridViewCellEventArgs) _
         Handles DGPar03a.CellClick
         Dim xCampo As String
-        Dim xCol As Int32
         '
         If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex < 0 Then Exit Sub
         If DGPar03a.RowCount < 1 Then Exit Sub
         '
-        xCol = e.ColumnIndex
         ' Compared with the uppercased designer column Name, so renaming P03aUser or P03aNombre
         ' turns off selecting or viewing details.
-        xCampo = DGPar03a.Columns(xCol).Name.Trim.ToUpper
+        xCampo = DGPar03a.Columns(e.ColumnIndex).Name.Trim.ToUpper
         If DGPar03a.CurrentRow.Index < 0 Then Exit Sub
         '
         If xCampo = "P03AUSER" Then

@@ -75,9 +75,8 @@ Public Class Pa0506a
             Dim columnIndex As Integer = e.ColumnIndex
             ' Index -1 is the row header and 0 the company code; neither acts.
             If columnIndex > 0 AndAlso e.RowIndex >= 0 Then
-                Dim ColName As String = DGCon01.Columns(columnIndex).Name.Trim.ToUpper
                 'Boton de Sel.
-                If ColName = "BTNSEL" Then
+                If DGCon01.Columns(columnIndex).Name.Trim.ToUpper = "BTNSEL" Then
                     SavCia = DGCon01.CurrentRow.Cells("C01Cia").Value
                     SavNom = DGCon01.CurrentRow.Cells("C01Nom").Value
                     Modificar_Fac(SavCia, SavNom)

@@ -164,8 +164,6 @@ Public Class clPar05Fac
     End Sub
 
     Sub Ubicar_Cia(pCia As Integer)
-        Dim cuantos As Integer = 0
-
         Existe = False
         TxtError = "No Tiene acceso a la Cia.: " & pCia.ToString
         If Dt05f Is Nothing Then
@@ -177,8 +175,7 @@ Public Class clPar05Fac
 
         strFiltro = "P05Cia = " & pCia
         wr = Dt05f.Select(strFiltro)
-        cuantos = wr.Count
-        If cuantos > 0 Then
+        If wr.Count > 0 Then
             Existe = True
             TxtError = ""
             CargarRegistro(wr(0))

@@ -193,7 +193,7 @@ Public Class CH1309a
         ww11s.Ubicar_Saldo(w13EJR, 0, vPdoAnterior, xDebe, xHaber)
         ' The balance is debit minus credit, for example 1500 - 400 = 1100.
         SaldoAnt = xDebe - xHaber
-        TxtSalAnter.Text = Format(CDec(SaldoAnt), "#,##0.00")
+        TxtSalAnter.Text = Format(SaldoAnt, "#,##0.00")
 
     End Sub
     Sub FormatearData()
@@ -459,8 +459,8 @@ Public Class CH1309a
 
         ' On cancel the options dialog is disposed here, because the Finally block below is not
         ' reached.
-        If DirectCast(opcionImpresion, Form).ShowDialog() = DialogResult.Cancel Then
-            DirectCast(opcionImpresion, ComponentModel.Component).Dispose()
+        If opcionImpresion.ShowDialog() = DialogResult.Cancel Then
+            opcionImpresion.Dispose()
             Exit Sub
         End If
         Cursor = Cursors.WaitCursor
@@ -533,15 +533,15 @@ Public Class CH1309a
                 Dim im As ImpresionPantalla = New ImpresionPantalla()
                 im.CRViewer.ReportSource = ww
                 im.ShowDialog()
-                DirectCast(im, ComponentModel.Component).Dispose()
+                im.Dispose()
                 im = Nothing
             End If
         Catch ex As Exception
             Throw ex
         Finally
             ' The options dialog and the report are disposed on every path, including errors.
-            DirectCast(opcionImpresion, ComponentModel.Component).Dispose()
-            DirectCast(ww, ComponentModel.Component).Dispose()
+            opcionImpresion.Dispose()
+            ww.Dispose()
 
             Cursor = Cursors.Arrow
         End Try

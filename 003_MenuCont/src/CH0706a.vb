@@ -102,7 +102,7 @@ Public Class CH0706a
     Private Sub TxtCod_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCod.KeyPress
         BtnBuscar.Visible = True
         Dim KeyAscii As Char = e.KeyChar
-        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) = True Or KeyAscii = ChrW(8) Then
+        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) = True Or KeyAscii = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -134,7 +134,7 @@ Public Class Ch0501c
 
     Private Sub ValNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC05Nv1.KeyPress, TxtC05Nv2.KeyPress, TxtC05Nv3.KeyPress, TxtC05Nv4.KeyPress
         Dim car As Char = e.KeyChar
-        e.Handled = Not ((car >= "0"c AndAlso car <= "9"c) Or car = ChrW(8))
+        e.Handled = Not ((car >= "0"c AndAlso car <= "9"c) Or car = ChrW(Keys.Back))
     End Sub
 
     Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click

@@ -99,7 +99,7 @@ Public Class Ch0601
 
     Private Sub ValNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtC06IdeH.KeyPress
         Dim car As Char = e.KeyChar
-        If (car >= "0"c AndAlso car <= "9"c) Or car = ChrW(8) Then
+        If (car >= "0"c AndAlso car <= "9"c) Or car = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

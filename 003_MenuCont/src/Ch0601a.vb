@@ -279,7 +279,7 @@ Public Class Ch0601a
 
         Dim car As Char = e.KeyChar
         ' Backspace is let through so digits can be erased.
-        If (car >= "0"c AndAlso car <= "9"c) Or car = ChrW(8) Then
+        If (car >= "0"c AndAlso car <= "9"c) Or car = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -311,7 +311,7 @@ Public Class Ch0601a
 #End Region
 
 #Region "Click en Datagrid Auxiliares"
-    Private Sub Dg06h_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG06i.CellClick
+    Private Sub DG06i_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG06i.CellClick
 
         If DG06i.RowCount < 1 Then Exit Sub
         Dim NumCol As Integer = e.ColumnIndex

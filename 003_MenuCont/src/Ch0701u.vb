@@ -146,7 +146,7 @@ Public Class Ch0701u
     End Sub
 
 
-    Private Sub DGCon07a_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgC07a.CellClick
+    Private Sub DgC07a_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgC07a.CellClick
         Dim result As DialogResult
 
         If DgC07a.RowCount > 0 Then

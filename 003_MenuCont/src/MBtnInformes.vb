@@ -245,7 +245,7 @@ Public Class MBtnInformes
         wStr = CBoxInformes.SelectedItem.substring(0, 4)
         Distribuye()
     End Sub
-    Private Sub CBoxListados_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBoxComprobantes.SelectedIndexChanged
+    Private Sub CBoxComprobantes_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBoxComprobantes.SelectedIndexChanged
         wStr = CBoxComprobantes.SelectedItem.substring(0, 4)
         Distribuye()
     End Sub

@@ -199,7 +199,7 @@ Public Class CH1309a
     Sub FormatearData()
         Dim c13Cdc As String
         Dim Cdc As String
-        Dim Ejr As String
+        Dim Eyp As String
         Dim Tip As String
         Dim Cpb As String
         Dim Nro As String
@@ -228,10 +228,10 @@ Public Class CH1309a
             End If
             Fila("C13CDCL") = Cdc
             ' The period is padded to two digits, so exercise E with period 3 shows as "E-03".
-            Ejr = Fila("C13Pdo").ToString
-            If Ejr.Length < 2 Then Ejr = "0" + Ejr
-            Ejr = Fila("C13Ejr").ToString + "-" + Ejr
-            Fila("C13EyP") = Ejr
+            Eyp = Fila("C13Pdo").ToString
+            If Eyp.Length < 2 Then Eyp = "0" + Eyp
+            Eyp = Fila("C13Ejr").ToString + "-" + Eyp
+            Fila("C13EyP") = Eyp
             ' The type is padded to 2 digits and the number to 7, so type 5 with voucher 123 gives
             ' "05-0000123".
             Tip = Fila("C13Tip").ToString

@@ -209,8 +209,7 @@ Public Class clCon01
         Valida_Cia(pCiaNro)
         If HayError Then Exit Sub
 
-        Dim XX As Integer = CInt(pCiaNro)
-        UbicarEnDt(XX)
+        UbicarEnDt(CInt(pCiaNro))
         If Existe = False Then
             TxtError = "La Compañia No Existe. Use Boton de Consulta"
         Else
@@ -224,7 +223,6 @@ Public Class clCon01
     ''' </summary>
     Public Sub Valida_Cia(ByRef pCiaNro As String)
         Dim wCia As String = pCiaNro.Trim
-        Dim XX As Integer = 0
 
         TxtError = ""
         HayError = True
@@ -247,8 +245,7 @@ Public Class clCon01
             TxtError = "El Codigo de la Compañia esta fuera de rango"
             Exit Sub
         End If
-        XX = CInt(wCia)
-        If XX = 0 Then
+        If CInt(wCia) = 0 Then
             TxtError = "El Numero de la Compañia no puede ser CERO"
         Else
             HayError = False

@@ -226,8 +226,8 @@ Public Class CC1261b
     End Sub
 
     Private Sub ValidaFeh()
-        FechaDesde = CDate(DateDesde.Value.Date)
-        FechaHasta = CDate(DateHasta.Value.Date)
+        FechaDesde = DateDesde.Value.Date
+        FechaHasta = DateHasta.Value.Date
         SavDes = String.Format("{0:yyyy-MM-dd}", Me.FechaDesde)
         SavHas = String.Format("{0:yyyy-MM-dd}", Me.FechaHasta)
         If SavDes > SavHas Then

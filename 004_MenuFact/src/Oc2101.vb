@@ -28,7 +28,7 @@ Public Class Oc2101
         CBTipoPrd.SelectedIndex = -1
         ' Only after SavTip drops below 999 can a combo selection trigger Valida_Y_Carga.
         SavTip = SaguFact.FacDTMem.ww10t.I10Tip
-        TxtO11Tip.Text = CInt(SavTip)
+        TxtO11Tip.Text = SavTip
         SaguFact.FacDTMem.BuscarEnComboBox(CBTipoPrd, QueIndex, SaguFact.FacDTMem.ww10t.I10Nam)
 
         HayError = False

@@ -509,7 +509,7 @@ Public Class clInv41
         FacDTMem.ww05a.UbicarEnDtTodas(I41Trn)
 
         If FacDTMem.ww05a.Existe = False Then
-            TxtError = "Transaccion Errada. No existe: " + I41Trn.ToString _
+            TxtError = "Transaccion Errada. No existe: " + I41Trn _
                 + vbCrLf + "Esto gereneralmente es un error de PARAMETROS, Avise a Sistemas"
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Error)
             HayError = True

@@ -166,7 +166,7 @@ Public Class clInv41Ant
         ' Only the first matching row is used. No match stops the save before any number is
         ' generated or anything is deleted.
         If DtInv05.Rows.Count < 1 Then
-            TxtError = " La Transaccion: " + I41Trn.ToString + ", NO EXISTE en la TABLA INV05Trn"
+            TxtError = " La Transaccion: " + I41Trn + ", NO EXISTE en la TABLA INV05Trn"
             TxtError += vbCrLf + " AVISE DE INMEDIATO A SISTEMAS"
             HayError = True
             Exit Sub
@@ -341,7 +341,7 @@ Public Class clInv41Ant
             TxtError = " El Documento: Cia:" & I41Cia.ToString
             TxtError += ", Age:" & I41Age.ToString
             TxtError += ", Doc:" & I41Doc.ToString
-            TxtError += ", Trn:" & I41Trn.ToString
+            TxtError += ", Trn:" & I41Trn
             TxtError += vbCrLf + " NO PUDO SER GRABADO EN LA TABLA INV41HED. AVISE DE INMEDIATO A SISTEMAS"
         End If
     End Sub
@@ -385,7 +385,7 @@ Public Class clInv41Ant
             TxtError = " El Documento: Cia:" & I41Cia.ToString
             TxtError += ", Age:" & I41Age.ToString
             TxtError += ", Doc:" & I41Doc.ToString
-            TxtError += ", Trn:" & I41Trn.ToString
+            TxtError += ", Trn:" & I41Trn
             TxtError += vbCrLf + " NO PUDO SER GRABADO EN LA TABLA INV42Mov. AVISE DE INMEDIATO A SISTEMAS"
         Else
             ' The item count and the header totals grow only for lines that were written. They

@@ -124,7 +124,7 @@ Public Class clOrc22
             TxtError += " Tip:" & O22Tip.ToString
             TxtError += " Cod:" & O22Cod.ToString
             TxtError += " Prv:" & O22Prv.ToString
-            TxtError += " Fab:" & O22Fab.ToString
+            TxtError += " Fab:" & O22Fab
             MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             Update21()

@@ -142,7 +142,7 @@ Public Class CC1406a
     End Sub
 
 
-    Private Sub DgClt11_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGClt14.CellClick
+    Private Sub DgClt14_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGClt14.CellClick
         '
         If DGClt14.RowCount > 0 Then
             '

@@ -15,7 +15,7 @@ Public Class DI0106a
         Me.ShowDialog()
     End Sub
 
-    Private Sub Dg_Div02_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG_Div01.CellClick
+    Private Sub Dg_Div01_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG_Div01.CellClick
         If e.RowIndex < 0 Then Exit Sub
         If DG_Div01.RowCount > 0 Then
             If DG_Div01.CurrentRow.Index >= 0 Then

@@ -158,7 +158,7 @@ Public Class Oc2206a
             " and I21sor=0"
     End Sub
 
-    Private Sub TxtO21Lin_DoubleClick(sender As Object, e As EventArgs) Handles TxtO22Lin.DoubleClick
+    Private Sub TxtO22Lin_DoubleClick(sender As Object, e As EventArgs) Handles TxtO22Lin.DoubleClick
         Dim FrmPrd As New IN1106a, TipInv As Integer = 0
         FrmPrd.PrgIn1106a(TipInv)
         If Not FrmPrd.RetornoIN1106a Is Nothing Then
@@ -167,7 +167,7 @@ Public Class Oc2206a
         End If
     End Sub
 
-    Private Sub TxtO21Sub_DoubleClick(sender As Object, e As EventArgs) Handles TxtO22Sub.DoubleClick
+    Private Sub TxtO22Sub_DoubleClick(sender As Object, e As EventArgs) Handles TxtO22Sub.DoubleClick
         Dim FrmPrd As New IN1106a
         FrmPrd.PrgIn1106a(TxtO22Lin.Text)
         If Not FrmPrd.RetornoIN1106a Is Nothing Then

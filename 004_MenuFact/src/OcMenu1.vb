@@ -294,7 +294,7 @@ Public Class OcMenu1
     End Sub
 
 
-    Private Sub TxtCltNro_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCltCod.KeyPress
+    Private Sub TxtCltCod_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCltCod.KeyPress
         Dim Tecla As Char = e.KeyChar
 
         If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(8) Then

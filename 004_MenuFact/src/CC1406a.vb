@@ -146,12 +146,12 @@ Public Class CC1406a
         '
         If DGClt14.RowCount > 0 Then
             '
-            Dim rIdx As Integer = e.ColumnIndex
+            Dim cIdx As Integer = e.ColumnIndex
             ' Column -1 is the row header and column 0 is the hidden C14Cia column, so neither can
             ' trigger an action.
-            If rIdx > 0 AndAlso e.RowIndex >= 0 Then
+            If cIdx > 0 AndAlso e.RowIndex >= 0 Then
                 '
-                Dim wCol As String = DGClt14.Columns(rIdx).Name.Trim.ToUpper
+                Dim wCol As String = DGClt14.Columns(cIdx).Name.Trim.ToUpper
                 If wCol = "BTNVER" Then
                     ' These values overwrite the form's filters. wCia keeps the row's value
                     ' afterwards, because Ejecuta_Buscar re-reads only the branch and customer

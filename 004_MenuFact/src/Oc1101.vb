@@ -250,9 +250,9 @@ Public Class Oc1101
         If Dg11p.RowCount > 0 Then
             ' Holds the column index, so clicks on column 0 or on any non-button column do
             ' nothing.
-            Dim RowNum As Integer = e.ColumnIndex
-            If RowNum > 0 Then
-                Dim ColNam = Dg11p.Columns(RowNum).Name.Trim.ToUpper
+            Dim ColNum As Integer = e.ColumnIndex
+            If ColNum > 0 Then
+                Dim ColNam = Dg11p.Columns(ColNum).Name.Trim.ToUpper
                 If ColNam = "BTNSEL" Then
                     SavCia = Dg11p.CurrentRow.DataBoundItem("O11Cia")
                     SavTip = Dg11p.CurrentRow.DataBoundItem("O11Tip")

@@ -161,8 +161,8 @@ Public Class CC1406b
             ' header, so none opens the detail. The button is found by its name, so renaming BtnVer
             ' stops it working.
             If columna > 0 AndAlso e.RowIndex >= 0 Then
-                Dim variable As String = DGClt11.Columns(columna).Name.Trim.ToUpper
-                If variable = "BTNVER" Then
+                Dim colName As String = DGClt11.Columns(columna).Name.Trim.ToUpper
+                If colName = "BTNVER" Then
                     wIde = DGClt11.CurrentRow.DataBoundItem("C14IdeR")
                     wSeq = DGClt11.CurrentRow.DataBoundItem("C14Seq")
                     Ver_Facturas()
@@ -180,8 +180,8 @@ Public Class CC1406b
     ''' colour, so the order of the two columns does not matter.
     ''' </summary>
     Private Sub DgClt11_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DGClt11.CellFormatting
-        Dim valor As String = DGClt11.Columns(e.ColumnIndex).Name.Trim.ToUpper
-        If valor = "C14DOCU" Then
+        Dim colName As String = DGClt11.Columns(e.ColumnIndex).Name.Trim.ToUpper
+        If colName = "C14DOCU" Then
 
             ' A null document counts as type "1", which gets no colour. Only the first character
             ' picks the colour: 2 is red, 3 is yellow, 4 is pink.
@@ -194,7 +194,7 @@ Public Class CC1406b
 
         End If
 
-        If valor = "C14TRN" Then
+        If colName = "C14TRN" Then
 
             Dim xDoc As Object = DGClt11.Rows(e.RowIndex).Cells("C14Docu").Value
             wDoc = "1"

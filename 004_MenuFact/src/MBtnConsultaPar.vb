@@ -96,9 +96,9 @@ Public Class MBtnConsultaPar
 
     Private Sub BtnIn1106_Click(sender As Object, e As EventArgs) Handles BtnIn1106.Click
         Dim PrgIn1106 As New IN1106a
-        Dim CveMoneda As Int32 = 0
+        Dim Linea As Int32 = 0
         Me.Visible = False
-        PrgIn1106.PrgIn1106a(CveMoneda)
+        PrgIn1106.PrgIn1106a(Linea)
         MenuRegreso()
     End Sub
 

@@ -224,9 +224,9 @@ Public Class Oc1101
     End Sub
     Private Sub TxtO11Lin_DoubleClick(sender As Object, e As EventArgs) Handles TxtO11Lin.DoubleClick
         Dim Prg As New IN1106a
-        Dim Qwpa As Integer = 0
+        Dim Linea As Integer = 0
 
-        Prg.PrgIn1106a(Qwpa)
+        Prg.PrgIn1106a(Linea)
         If Not Prg.RetornoIN1106a Is Nothing Then
             TxtO11Lin.Text = Prg.RetornoIN1106a.I11Lin
             LblLinNam.Text = Prg.RetornoIN1106a.I11Nam

@@ -159,8 +159,8 @@ Public Class Oc2206a
     End Sub
 
     Private Sub TxtO22Lin_DoubleClick(sender As Object, e As EventArgs) Handles TxtO22Lin.DoubleClick
-        Dim FrmPrd As New IN1106a, TipInv As Integer = 0
-        FrmPrd.PrgIn1106a(TipInv)
+        Dim FrmPrd As New IN1106a, Linea As Integer = 0
+        FrmPrd.PrgIn1106a(Linea)
         If Not FrmPrd.RetornoIN1106a Is Nothing Then
             TxtO22Lin.Text = FrmPrd.RetornoIN1106a.I11Lin
             LblO21Lin.Text = FrmPrd.RetornoIN1106a.I11Nam

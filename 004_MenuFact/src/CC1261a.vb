@@ -323,10 +323,10 @@ Public Class CC1261a
     Private Sub TxtTrnNro_DoubleClick(sender As Object, e As EventArgs) Handles TxtTrnNro.DoubleClick
 
         Cursor = Cursors.WaitCursor
-        Dim vCodInv As String = "3"
-        Dim vLinInv As String = "2"
+        Dim vRango As String = "3"
+        Dim vDocum As String = "2"
         Dim IN05 As New IN0506b()
-        IN05.PrgIN0506b(vCodInv, vLinInv)
+        IN05.PrgIN0506b(vRango, vDocum)
         If Not IN05.RetornoIN0506b Is Nothing Then
             TxtTrnNro.Text = IN05.RetornoIN0506b.I05Trn
         End If

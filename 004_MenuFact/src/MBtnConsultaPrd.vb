@@ -55,10 +55,10 @@ Public Class MBtnConsultaPrd
     ''' </summary>
     Private Sub MenuIn2006()
         Dim MenuIn2006a As New IN2006a
-        Dim wCia As Integer = 0
-        Dim wNom As String = " "
+        Dim wTip As Integer = 0
+        Dim wSit As String = " "
         Me.Visible = False
-        MenuIn2006a.FactIn2006a(wCia, wNom, 0)
+        MenuIn2006a.FactIn2006a(wTip, wSit, 0)
         MenuRegreso()
     End Sub
     Private Sub MenuIN2106()
@@ -72,12 +72,12 @@ Public Class MBtnConsultaPrd
     ''' </summary>
     Private Sub MenuIn2206()
         Dim PrgIn2206a As New IN2206a
-        Dim wNom As String = " "
-        Dim wCia As Integer = 0
+        Dim wFab As String = " "
+        Dim wLpr As Integer = 0
         Me.Visible = False
         ' wwD01.D01Nro is read at click time, so the screen gets whatever value the session holds
         ' at that moment.
-        PrgIn2206a.FactIN2206a(FacDTMem.wwD01.D01Nro, wNom, wCia, "")
+        PrgIn2206a.FactIN2206a(FacDTMem.wwD01.D01Nro, wFab, wLpr, "")
         MenuRegreso()
     End Sub
     Private Sub MenuIn2207a()

@@ -339,7 +339,7 @@ Public Class In2207a
         LblLinNam.Text = F.RetornoIN1106a.I11Nam.Trim
     End Sub
 
-    Private Sub TxtPvpNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtLinNro.KeyPress
+    Private Sub TxtLinNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtLinNro.KeyPress
         Dim wTecla As Char
         wTecla = CType(e.KeyChar, Char)
         If (wTecla >= "0"c AndAlso wTecla <= "9"c) = True Or wTecla = vbBack Then
@@ -380,13 +380,13 @@ Public Class In2207a
     ''' <summary>
     ''' The two stock filters are mutually exclusive.
     ''' </summary>
-    Private Sub CBExiCero_CheckedChanged(sender As Object, e As EventArgs) Handles CBExiSinE.CheckedChanged
+    Private Sub CBExiSinE_CheckedChanged(sender As Object, e As EventArgs) Handles CBExiSinE.CheckedChanged
         If CBExiSinE.Checked Then
             CBExiConE.Checked = False
         End If
     End Sub
 
-    Private Sub CBExiCon_CheckedChanged(sender As Object, e As EventArgs) Handles CBExiConE.CheckedChanged
+    Private Sub CBExiConE_CheckedChanged(sender As Object, e As EventArgs) Handles CBExiConE.CheckedChanged
         If CBExiConE.Checked Then
             CBExiSinE.Checked = False
         End If

@@ -314,7 +314,7 @@ Public Class IN2207b
         '
     End Sub
 
-    Private Sub TxtPvpNro_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtLinNro.KeyPress
+    Private Sub TxtLinNro_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtLinNro.KeyPress
         Dim wKey As Char = e.KeyChar
         If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ControlChars.Back Then
             e.Handled = False
@@ -344,12 +344,12 @@ Public Class IN2207b
 
     End Sub
 
-    Private Sub CBExiCero_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBExiSinE.CheckedChanged
+    Private Sub CBExiSinE_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBExiSinE.CheckedChanged
         ' The two stock checkboxes exclude each other.
         If CBExiSinE.Checked Then CBExiConE.Checked = False
     End Sub
 
-    Private Sub CBExiCon_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBExiConE.CheckedChanged
+    Private Sub CBExiConE_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBExiConE.CheckedChanged
         If CBExiConE.Checked Then CBExiSinE.Checked = False
     End Sub
 

@@ -216,7 +216,7 @@ Public Class In2807a
         End If
     End Sub
 
-    Private Sub BtnBuscar_Click(sender As Object, e As EventArgs) Handles BtnEnter.Click
+    Private Sub BtnEnter_Click(sender As Object, e As EventArgs) Handles BtnEnter.Click
         Valida_Todo()
     End Sub
 

@@ -291,7 +291,7 @@ Public Class IN2809a
     End Sub
 
 
-    Private Sub CBTasa_CheckedChanged(sender As Object, e As EventArgs) Handles CBUsd.CheckedChanged
+    Private Sub CBUsd_CheckedChanged(sender As Object, e As EventArgs) Handles CBUsd.CheckedChanged
         Mostrar_Columnas()
     End Sub
 

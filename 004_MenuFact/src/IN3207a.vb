@@ -316,7 +316,7 @@ Public Class IN3207a
 
     End Sub
 
-    Private Sub DgInv31_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGInv32.CellClick
+    Private Sub DGInv32_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGInv32.CellClick
 
         ' A click on the row header column gives a negative ColumnIndex and is ignored.
         If DGInv32.Rows.Count < 1 OrElse e.RowIndex < 0 Then Exit Sub
@@ -360,7 +360,7 @@ Public Class IN3207a
     ''' This form stays hidden while the client directory is open. Returning Nothing means no client
     ''' was chosen, so the filters are left as they were.
     ''' </summary>
-    Private Sub BtnPrd_Click(sender As Object, e As EventArgs) Handles BtnClt.Click
+    Private Sub BtnClt_Click(sender As Object, e As EventArgs) Handles BtnClt.Click
         Cursor = Cursors.WaitCursor
         Visible = False
         Dim quien As New CC0106b

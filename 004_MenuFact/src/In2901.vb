@@ -158,7 +158,7 @@ Public Partial Class In2901
         mycos.FactIN2901a(pTip, pCod, pPrv)
         Me.Visible = True
     End Sub
-    Private Sub DG21_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG29.CellClick
+    Private Sub DG29_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG29.CellClick
         ' Header clicks report -1 and carry no product.
         If e.RowIndex < 0 Then : Exit Sub : End If
         If e.ColumnIndex < 0 Then : Exit Sub : End If

@@ -68,7 +68,7 @@ Public Class IN4321G
         UltimoNumeroRojo()
 
         ' Called with Nothing to fill the labels; the handler ignores its arguments.
-        cbNumeroRojoFactura_CheckedChanged(Nothing, Nothing)
+        cbUsarNumeroRojoFactura_CheckedChanged(Nothing, Nothing)
 
         Me.ShowDialog()
         Me.Close()
@@ -296,7 +296,7 @@ Public Class IN4321G
         Opciones.Dispose()
 
         ' Refreshes the labels with the numbers this run used.
-        cbNumeroRojoFactura_CheckedChanged(Nothing, Nothing)
+        cbUsarNumeroRojoFactura_CheckedChanged(Nothing, Nothing)
     End Sub
 
 
@@ -317,7 +317,7 @@ Public Class IN4321G
         End If
     End Sub
 
-    Private Sub cbNumeroRojoFactura_CheckedChanged(sender As Object, e As EventArgs) Handles cbUsarNumeroRojoFactura.CheckedChanged
+    Private Sub cbUsarNumeroRojoFactura_CheckedChanged(sender As Object, e As EventArgs) Handles cbUsarNumeroRojoFactura.CheckedChanged
 
         lbNumeroRojoFactura.Text = NumeroRojoFactura
         lbNumeroRojoActual.Text = NumeroRojoActual

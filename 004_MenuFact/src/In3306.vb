@@ -247,7 +247,7 @@ Public Class In3306
         wExcel.HojaDeExcel(Conex.parSistema, DgInv33, wTitu)
         Me.Cursor = Cursors.Default
     End Sub
-    Private Sub TxtCltNro_DoubleClick(sender As Object, e As EventArgs) Handles TxtI33Clt.DoubleClick
+    Private Sub TxtI33Clt_DoubleClick(sender As Object, e As EventArgs) Handles TxtI33Clt.DoubleClick
         Me.Cursor = Cursors.WaitCursor
         Dim wHlp As New CC0106b
         wHlp.FactCC0106b("")

@@ -224,7 +224,7 @@ Public Class In3407a
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub TxtCltNro_DoubleClick(sender As Object, e As EventArgs) Handles TxtI33Clt.DoubleClick
+    Private Sub TxtI33Clt_DoubleClick(sender As Object, e As EventArgs) Handles TxtI33Clt.DoubleClick
         Cursor = Cursors.WaitCursor
 
         Dim wfrm As New CC0106b

@@ -201,7 +201,7 @@ Public Class In3407b
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub TxtCltNro_DoubleClick(sender As Object, e As EventArgs) Handles TxtI34Clt.DoubleClick
+    Private Sub TxtI34Clt_DoubleClick(sender As Object, e As EventArgs) Handles TxtI34Clt.DoubleClick
         Cursor = Cursors.WaitCursor
         Dim ObjCC As New CC0106b
         ObjCC.FactCC0106b("")

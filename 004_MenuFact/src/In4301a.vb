@@ -882,7 +882,7 @@ Partial Public Class In4301a
         ' price, so only one of them is ever entered.
         If TxtDc2.Text.Length > 0 Then TxtDc2.Text = ""
     End Sub
-    Private Sub TxtDct_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDc2.KeyPress
+    Private Sub TxtDc2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDc2.KeyPress
         Dim wCar As Char = e.KeyChar
         If (wCar >= "0"c AndAlso wCar <= "9"c) Or wCar = Chr(8) Or wCar = LanmedexFact.SegLanmedex.Signo_Dec_User Then
             e.Handled = False

@@ -56,7 +56,7 @@ Public Class IN0501
         End If
     End Sub
 
-    Private Sub TxtNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI05TRN.KeyPress
+    Private Sub TxtI05TRN_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI05TRN.KeyPress
         ' Only digits and Backspace are accepted from the keyboard.
         If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False

@@ -39,7 +39,7 @@ Public Class IN0101
     ' --------------------------------------------------------------------- '
     ' VALIDACION RECIBIDO DE DATOS POR TECLADO
     ' --------------------------------------------------------------------- '
-    Private Sub TxtIN01CIA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI01CIA.KeyPress
+    Private Sub TxtI01CIA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI01CIA.KeyPress
         Dim KeyAscii As Char = e.KeyChar
         ' Only the digits 0 to 9 and backspace (code 8) are let through. With MaxLength 2, a
         ' typed code ranges from 0 to 99.

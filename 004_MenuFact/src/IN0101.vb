@@ -72,7 +72,7 @@ Public Class IN0101
 
         ' An empty box becomes 0 so it fails the zero check below instead of the integer
         ' conversion.
-        If CType(TxtI01CIA.Text, String) = "" Then TxtI01CIA.Text = "0"
+        If TxtI01CIA.Text = "" Then TxtI01CIA.Text = "0"
         SavCia = CType(TxtI01CIA.Text, Integer)
         '
         If SavCia = 0 Then

@@ -341,7 +341,7 @@ Public Class In2207a
 
     Private Sub TxtLinNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtLinNro.KeyPress
         Dim wTecla As Char
-        wTecla = CType(e.KeyChar, Char)
+        wTecla = e.KeyChar
         If (wTecla >= "0"c AndAlso wTecla <= "9"c) = True Or wTecla = vbBack Then
             e.Handled = False
         Else

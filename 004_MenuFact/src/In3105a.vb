@@ -101,7 +101,7 @@ Public Class In3105a
             wDate = CDate(ww31h.I31Feh)
             StrFecha = Format(wDate, "dd-MMM-yyyy")
         Catch ex As Exception
-            StrFecha = CStr(ww31h.I31Feh)
+            StrFecha = ww31h.I31Feh
         End Try
 
         LblDoc.Text = CStr(ww31h.I31Doc)

@@ -273,7 +273,7 @@ Public Class In3407a
         If DgInv33.RowCount < 1 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
-        Dim wCol As Integer = CInt(e.ColumnIndex)
+        Dim wCol As Integer = e.ColumnIndex
         ' Clicks on the row header report a ColumnIndex of -1 and are ignored.
         If Not e.ColumnIndex >= 0 Then
             Exit Sub

@@ -371,11 +371,11 @@ Public Class In3406a
         ' The transaction code picks the viewer: codes below 200 open In3105a and the rest open
         ' IN3305a, both by I34IdeR.
         If pTrn < 200 Then
-            Dim Lin As New In3105a
-            Lin.In3105a_Doc(pIde, 0, 0, 0)
+            Dim wIn3105a As New In3105a
+            wIn3105a.In3105a_Doc(pIde, 0, 0, 0)
         Else
-            Dim Lin As New IN3305a
-            Lin.PrgIN3305_Ide(pIde)
+            Dim wIN3305a As New IN3305a
+            wIN3305a.PrgIN3305_Ide(pIde)
         End If
         Cursor = Cursors.Default
     End Sub

@@ -559,8 +559,8 @@ Public Class In3406c
   Private Sub BtnExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExcel.Click
     Me.Cursor = Cursors.WaitCursor
     Dim hoja As String = Me.Name & "-Ventas"
-    Dim DtaSql As New HsUtil.DgToExcel
-    DtaSql.HojaDeExcel(Conex.parSistema, DGInv34, hoja)
+    Dim wExcel As New HsUtil.DgToExcel
+    wExcel.HojaDeExcel(Conex.parSistema, DGInv34, hoja)
     Me.Cursor = Cursors.Default
   End Sub
   Private Sub SoloNro_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI34Div.KeyPress, TxtI34Age.KeyPress, TxtCodLin.KeyPress, TxtCodPrd.KeyPress

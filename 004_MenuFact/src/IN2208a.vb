@@ -259,10 +259,10 @@ OtroFiltro:
     End Sub
 
     Private Sub TxtI21Cod_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI21Cod.KeyPress
-        Dim Grabar As Char = e.KeyChar
+        Dim wKey As Char = e.KeyChar
         ' Only digits and backspace are accepted, so CInt in Valida_Fab gets numeric text from
         ' typing.
-        If (Grabar >= "0"c AndAlso Grabar <= "9"c) Or Grabar = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
 
         If TxtI21Fab.Text.Length > 0 Then TxtI21Fab.Text = ""
         If TxtI21Nam.Text.Length > 0 Then TxtI21Nam.Text = ""
@@ -271,16 +271,16 @@ OtroFiltro:
     End Sub
 
     Private Sub TxtI21Lin_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI21Lin.KeyPress
-        Dim Grabar As Char = e.KeyChar
-        If (Grabar >= "0"c AndAlso Grabar <= "9"c) Or Grabar = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
+        Dim wKey As Char = e.KeyChar
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
         ' Changing the line invalidates the sub-line.
         If TxtI21Sln.Text.Length > 0 Then TxtI21Sln.Text = ""
 
     End Sub
 
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI21Sln.KeyPress, TxtTip.KeyPress
-        Dim Grabar As Char = e.KeyChar
-        If (Grabar >= "0"c AndAlso Grabar <= "9"c) Or Grabar = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
+        Dim wKey As Char = e.KeyChar
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
     End Sub
 
     Private Sub BtnLinea_Click(sender As Object, e As EventArgs) Handles BtnLinea.Click

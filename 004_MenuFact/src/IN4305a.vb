@@ -320,8 +320,8 @@ Partial Public Class IN4305a
         Ver_PVP()
     End Sub
     Private Sub BtnPrin_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPrin.Click
-        Dim myInv9309a As New RpIn4309a
-        myInv9309a.PrgIn4309a(ww43)
+        Dim myRpIn4309a As New RpIn4309a
+        myRpIn4309a.PrgIn4309a(ww43)
     End Sub
     Private Sub BtnVerCxC_Click(sender As Object, e As EventArgs) Handles BtnVerCxC.Click
         Me.Cursor = Cursors.WaitCursor

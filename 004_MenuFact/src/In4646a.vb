@@ -149,8 +149,8 @@ Public Class In4646a
     End Sub
 
     Private Sub Ver_Inv22(pTip As Integer, pCod As Integer, pPrv As Integer)
-        Dim ww22 As New IN2206c
-        ww22.FactIN2206c(pTip, pCod, pPrv)
+        Dim wIN2206c As New IN2206c
+        wIN2206c.FactIN2206c(pTip, pCod, pPrv)
     End Sub
 
     Private Sub Ver_Detalle(pCia As Integer, pAge As Integer, pDoc As Integer)
@@ -158,8 +158,8 @@ Public Class In4646a
         ww45p.I45Cia = pCia
         ww45p.I45Ag3 = pAge
         ww45p.I45Doc = pDoc
-        Dim ww45 As New In4605a
-        ww45.In4605a_Doc(ww45p)
+        Dim wIn4605a As New In4605a
+        wIn4605a.In4605a_Doc(ww45p)
     End Sub
 
     Private Sub Solo_Numeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI46Tip.KeyPress

@@ -116,8 +116,7 @@ Public Class In2806b
     End Sub
     '====================================================================================================
     Private Sub Val_Pvp()
-        Dim wPrecio52 As Boolean = CbPVP.Checked
-        If wPrecio52 = False Then
+        If CbPVP.Checked = False Then
             I52PVP.Visible = False
             I52USD.Visible = False
         Else
@@ -133,8 +132,7 @@ Public Class In2806b
     End Sub
     '====================================================================================================
     Private Sub Val_Cos()
-        Dim wCosto As Boolean = CbCosPro.Checked
-        If wCosto = False Then
+        If CbCosPro.Checked = False Then
             I21COP.Visible = False
             I21CopD.Visible = False
         Else
@@ -147,8 +145,7 @@ Public Class In2806b
     End Sub
     '====================================================================================================
     Private Sub Val_Lin1()
-        Dim wLin As Boolean = CbLin1.Checked
-        If wLin = False Then
+        If CbLin1.Checked = False Then
             I21Lin.Visible = False
         Else
             I21Lin.Visible = True
@@ -156,8 +153,7 @@ Public Class In2806b
     End Sub
     '====================================================================================================
     Private Sub Val_Lin2()
-        Dim wSln As Boolean = CbLin2.Checked
-        If wSln = False Then
+        If CbLin2.Checked = False Then
             I21Sln.Visible = False
         Else
             I21Sln.Visible = True
@@ -165,8 +161,7 @@ Public Class In2806b
     End Sub
     '====================================================================================================
     Private Sub Val_CanP()
-        Dim wCanP As Boolean = CbCanP.Checked
-        If wCanP = False Then
+        If CbCanP.Checked = False Then
             I22Ordc.Visible = False
         Else
             I22Ordc.Visible = True

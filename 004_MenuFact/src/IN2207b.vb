@@ -326,9 +326,9 @@ Public Class IN2207b
     Private Sub DG22_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG22.CellClick
         If DG22.RowCount < 1 Then Exit Sub
         '
-        Dim RowNro As Integer = e.ColumnIndex
-        If RowNro < 0 Or e.RowIndex < 0 Then Exit Sub
-        Dim wcol As String = DG22.Columns(RowNro).Name.Trim.ToUpper
+        Dim ColNro As Integer = e.ColumnIndex
+        If ColNro < 0 Or e.RowIndex < 0 Then Exit Sub
+        Dim wcol As String = DG22.Columns(ColNro).Name.Trim.ToUpper
         '
         If wcol = "I21FAB" Then
             Me.Cursor = Cursors.WaitCursor

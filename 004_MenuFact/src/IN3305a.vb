@@ -250,15 +250,15 @@ Public Class IN3305a
 
     Private Sub Dg34v_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles Dg34v.CellClick
         If e.RowIndex < 0 Then Exit Sub
-        Dim wRowIde As Integer
+        Dim wCol As Integer
         Dim wTit As String
 
         ' The column index, -1 for the row header.
-        wRowIde = e.ColumnIndex
+        wCol = e.ColumnIndex
         Dim wMonto As Decimal = 0
 
-        If wRowIde >= 0 Then
-            wTit = Dg34v.Columns(wRowIde).Name.Trim.ToUpper
+        If wCol >= 0 Then
+            wTit = Dg34v.Columns(wCol).Name.Trim.ToUpper
 
             If Dg34v.RowCount > 0 Then
                 If Dg34v.CurrentRow.Index >= 0 Then

@@ -32,8 +32,8 @@ Public Class RpClt11
                 ' The report is bound to a copy of pData, not to the caller's table.
                 Dt = pData.Copy
                 rpt.SetDataSource(Dt)
-                If CBool(Opciones.OpcionesImpresion.PorImpresora) Then
-                    rpt.PrintOptions.PrinterName = CStr(Opciones.OpcionesImpresion.PrinterSetting.PrinterName)
+                If Opciones.OpcionesImpresion.PorImpresora Then
+                    rpt.PrintOptions.PrinterName = Opciones.OpcionesImpresion.PrinterSetting.PrinterName
                     ' One copy, uncollated, all pages.
                     rpt.PrintToPrinter(1, False, 0, 0)
                 Else

@@ -181,8 +181,8 @@ Public Class Ge1909e
         Dim wDateDes As Date = DTPDesde.Value
         Dim wDateHas As Date = DTPDesde.Value
         '
-        DateDes = CStr(String.Format("{0:yyyy-MM-dd}", wDateDes))
-        DateHas = CStr(String.Format("{0:yyyy-MM-dd}", wDateHas))
+        DateDes = String.Format("{0:yyyy-MM-dd}", wDateDes)
+        DateHas = String.Format("{0:yyyy-MM-dd}", wDateHas)
     End Sub
     '
     Private Sub BtnRefresh_Click(sender As Object, e As EventArgs) Handles BtnRefresh.Click

@@ -92,7 +92,7 @@ Public Class Ge1906d
         DgG19.AutoGenerateColumns = False
         DgG19.DataSource = wg19a.Dt19App
 
-        LblCanReg.Text = "Selected: " & CInt(wg19a.Dt19App.Rows.Count)
+        LblCanReg.Text = "Selected: " & wg19a.Dt19App.Rows.Count
 
     End Sub
 

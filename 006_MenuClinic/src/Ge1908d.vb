@@ -50,7 +50,7 @@ Public Class Ge1908d
 
     Private Sub ModificarCita()
         Dim wfrmg1901b As New Ge1901b
-        wfrmg1901b.PrgGe1901b(CInt(SavIde))
+        wfrmg1901b.PrgGe1901b(SavIde)
         CargarDataGrid()
     End Sub
 

@@ -181,19 +181,19 @@ Public Class Ge1003a
         TxtG10Sit.Text = CBG10Sit.SelectedItem.substring(0, 1)
     End Sub
 
-    Private Sub CbG10Que_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbG03Que.SelectedIndexChanged
+    Private Sub CbG03Que_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbG03Que.SelectedIndexChanged
         TxtG03Que.Text = CbG03Que.SelectedValue.substring(0, 2)
     End Sub
 
 
-    Private Sub CbG03Dptr_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbG03Dpt.SelectedIndexChanged
+    Private Sub CbG03Dpt_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbG03Dpt.SelectedIndexChanged
         TxtG10Dpt.Text = CbG03Dpt.SelectedValue
         ' Keeps the part before the first colon, e.g. "12 : Lab" gives "12".
         Dim wArray() As String = TxtG10Dpt.Text.Split(":")
         TxtG10Dpt.Text = wArray(0).Trim
     End Sub
 
-    Private Sub CbG08Color_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbG03Color.SelectedIndexChanged
+    Private Sub CbG03Color_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbG03Color.SelectedIndexChanged
         TxtG10Color.Text = CbG03Color.SelectedValue
 
         '/ Color con el Nombre del Color

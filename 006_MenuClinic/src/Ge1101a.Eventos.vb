@@ -112,7 +112,7 @@ Partial Public Class Ge1101a
         TxtG11Edc.Text = BoxG11Edc.SelectedItem.substring(0, 1)
     End Sub
 
-    Private Sub CbG10Que_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBG03Que.SelectedIndexChanged
+    Private Sub CBG03Que_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBG03Que.SelectedIndexChanged
         ' The guard is needed because the selection can change while wg10 is still Nothing.
         If Not wg10 Is Nothing Then
             ' The role type is the integer in the first two characters of the value. For example,
@@ -121,7 +121,7 @@ Partial Public Class Ge1101a
         End If
     End Sub
 
-    Private Sub CbG03Dptr_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CbG03Dpt.SelectedIndexChanged
+    Private Sub CbG03Dpt_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CbG03Dpt.SelectedIndexChanged
         If Not wg10 Is Nothing Then
             Dim wpos As String
             wpos = CStr(CbG03Dpt.SelectedValue)

@@ -425,7 +425,7 @@ Public Class Ge1909b
 
     End Sub
 
-    Private Sub CbG03Dptr_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles CbG03Dpt.SelectedIndexChanged
+    Private Sub CbG03Dpt_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles CbG03Dpt.SelectedIndexChanged
         SavDpt = CStr(CbG03Dpt.SelectedValue)
         ' The department value is taken as "CODE: text", and only the code before the colon is
         ' kept. "*ALL" becomes an empty filter.

@@ -191,7 +191,7 @@ Public Class Ge1909e
     Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click
         Me.Close()
     End Sub
-    Private Sub CbG03Dptr_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CbG03Dpt.SelectedIndexChanged
+    Private Sub CbG03Dpt_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CbG03Dpt.SelectedIndexChanged
         Dim Dpt() As String
         SavDpt = CbG03Dpt.SelectedValue
         ' Only the part before ":" is the department code, and "*ALL" becomes an empty filter.

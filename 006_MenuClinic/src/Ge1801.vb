@@ -297,7 +297,7 @@ Public Class Ge1801
         If SaguComun.ClinDTMem.wg18T1.Existe Then Call Armar_Vista_De_Datos()
     End Sub
 
-    Private Sub BtnAddr_Click(sender As Object, e As EventArgs) Handles BtnAdd.Click
+    Private Sub BtnAdd_Click(sender As Object, e As EventArgs) Handles BtnAdd.Click
         Call ModAddDel("A")
 
         SaguComun.ClinDTMem.CargarGes18h()

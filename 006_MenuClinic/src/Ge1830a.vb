@@ -182,7 +182,7 @@ Public Class Ge1830a
     ' Caso no se encuentren los historiales,
     ' CON CellFormatting llena las Reportings not Found
     ' *****************************************************
-    Private Sub DgGes11_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DGGes19.CellFormatting
+    Private Sub DGGes19_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DGGes19.CellFormatting
 
         If DGGes19.Columns(e.ColumnIndex).Name = "G18H4Tex" Then
             If IsDBNull(e.Value) Then

@@ -279,7 +279,7 @@ Public Class Ge1906d
 
     End Sub
 
-    Private Sub TxtCodSoc_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodAtt.KeyPress
+    Private Sub TxtCodAtt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodAtt.KeyPress
         Dim key As Char = e.KeyChar
         'CONDICION PARA NUMEROS Y MAS DE UN PUNTO
         If ((key >= "0"c AndAlso key <= "9"c) Or key = Chr(8)) Then

@@ -59,7 +59,7 @@ Public Class Ge1908d
         wfrmg1905.PrgGe1905Eli(SavIde)
         CargarDataGrid()
     End Sub
-    Private Sub DgG19a_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19.CellClick
+    Private Sub DgG19_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19.CellClick
         If DgG19.RowCount < 1 Then Exit Sub
         ' Header clicks give RowIndex -1 and are ignored.
         If e.RowIndex < 0 Then Exit Sub
@@ -118,7 +118,7 @@ Public Class Ge1908d
         Me.Close()
     End Sub
 
-    Private Sub DgG19a_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19.CellContentClick
+    Private Sub DgG19_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgG19.CellContentClick
 
     End Sub
 End Class

@@ -214,7 +214,7 @@ Public Class Ge2201a
     End Sub
 
 #Region "----- Eventos -----"
-    Private Sub BoxNamApeCus_TextChanged(sender As Object, e As EventArgs) Handles BoxNamCus.TextChanged
+    Private Sub BoxNamCus_TextChanged(sender As Object, e As EventArgs) Handles BoxNamCus.TextChanged
         If UsaAutoComplete Then
             ' Shorter text is taken as still being typed and triggers no lookup.
             If BoxNamCus.Text.Length > 10 Then

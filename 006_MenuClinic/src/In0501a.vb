@@ -89,7 +89,7 @@ Public Class In0501a
 
     End Sub
 
-    Private Sub TxtNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtTrn2.KeyPress
+    Private Sub TxtTrn2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtTrn2.KeyPress
 
         Dim wChar As Char = e.KeyChar
 

@@ -40,7 +40,7 @@ Public Class In0506a
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub CMDBuscar_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnter.Click
+    Private Sub BtnEnter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnter.Click
         LeeInv05()
     End Sub
 

@@ -235,7 +235,7 @@ Public Class In3301a
         End If
     End Sub
 
-    Private Sub TxtCltNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtG11Cod.KeyPress
+    Private Sub TxtG11Cod_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtG11Cod.KeyPress
         Dim teclas As Char = e.KeyChar
         ' Only digits and backspace are accepted.
         If (teclas >= "0"c AndAlso teclas <= "9"c) Or teclas = ControlChars.Back Then
@@ -269,7 +269,7 @@ Public Class In3301a
         Me.Close()
     End Sub
 
-    Private Sub MenuIn2206am_Click(sender As Object, e As EventArgs) Handles MenuIn2206a.Click
+    Private Sub MenuIn2206a_Click(sender As Object, e As EventArgs) Handles MenuIn2206a.Click
     End Sub
 
     Private Sub MenuIn4306a_Click(sender As Object, e As EventArgs) Handles MenuIn4306a.Click

@@ -253,7 +253,7 @@ Public Class Ge1931a
     Private Sub DTPHasta_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DTPHasta.ValueChanged
         Call ValidaTodo()
     End Sub
-    Private Sub ChkBoxAll_DockChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkBoxAll.CheckedChanged
+    Private Sub ChkBoxAll_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkBoxAll.CheckedChanged
         If NoGenereEvento = False Then
             NoGenereEvento = True
             ChkBoxRated.Checked = False
@@ -263,7 +263,7 @@ Public Class Ge1931a
         End If
         NoGenereEvento = False
     End Sub
-    Private Sub ChkBoxRated_DockChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkBoxRated.CheckedChanged
+    Private Sub ChkBoxRated_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkBoxRated.CheckedChanged
         If NoGenereEvento = False Then
             NoGenereEvento = True
             ChkBoxAll.Checked = False
@@ -273,7 +273,7 @@ Public Class Ge1931a
         End If
         NoGenereEvento = False
     End Sub
-    Private Sub ChkBoxInvoice_DockChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkBoxInvoice.CheckedChanged
+    Private Sub ChkBoxInvoice_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChkBoxInvoice.CheckedChanged
         ' Clearing the other boxes raises their CheckedChanged at once; the flag makes those
         ' nested handlers skip their reload, so only one ValidaTodo runs.
         If NoGenereEvento = False Then

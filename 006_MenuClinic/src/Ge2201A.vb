@@ -281,7 +281,7 @@ Public Class Ge2201a
         ValidaTodo()
     End Sub
 
-    Private Sub ChkBoxInvoice_DockChanged(sender As Object, e As EventArgs) Handles ChkBoxInvoice.CheckedChanged
+    Private Sub ChkBoxInvoice_CheckedChanged(sender As Object, e As EventArgs) Handles ChkBoxInvoice.CheckedChanged
         ValidaTodo()
     End Sub
 

@@ -362,7 +362,7 @@ Public Class Ge2921a
         CargarDt29()
     End Sub
 
-    Private Sub BtnRefresh_Click_1(sender As Object, e As EventArgs) Handles BtnRefresh.Click
+    Private Sub BtnRefresh_Click(sender As Object, e As EventArgs) Handles BtnRefresh.Click
         ValidaTodo()
     End Sub
 

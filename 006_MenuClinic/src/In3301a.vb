@@ -276,7 +276,7 @@ Public Class In3301a
         ConsultaFacturas()
     End Sub
 
-    Private Sub BtnIn4301p_Click_1(sender As Object, e As EventArgs) Handles BtnIn4301p.Click
+    Private Sub BtnIn4301p_Click(sender As Object, e As EventArgs) Handles BtnIn4301p.Click
         ConsultaFacturas()
         HayError = False
         ' OrElse skips reading I33IDE when no record exists. A value below 1 means no document was

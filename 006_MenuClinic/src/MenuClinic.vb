@@ -658,7 +658,7 @@ Public Class MenuClinic
     End Sub
     '-----------------------------------------------------------------------
     '-----------------------------------------------------------------------
-    Private Sub MenuInvIn3301a_Click_1(sender As Object, e As EventArgs) Handles MenuInvIn3301a.Click
+    Private Sub MenuInvIn3301a_Click(sender As Object, e As EventArgs) Handles MenuInvIn3301a.Click
         Me.Visible = False
         Dim MiPrg As In3301a = New In3301a
         MiPrg.PrgIn3301a()

@@ -75,7 +75,7 @@ Public Class In0501a
 
         Dim Mod01b As New In0501b
 
-        Mod01b.PrgIn0105b(wTrn0, wTrn1)
+        Mod01b.PrgIn0501b(wTrn0, wTrn1)
         ' Reload so the grid shows the added or changed code.
         CargarTrn()
 

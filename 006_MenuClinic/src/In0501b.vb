@@ -20,7 +20,7 @@ Public Class In0501b
 
     Private Numero As Integer
 
-    Public Sub PrgIn0105b(ByRef pWTrn As Integer, ByVal pWDoc As Integer)
+    Public Sub PrgIn0501b(ByRef pWTrn As Integer, ByVal pWDoc As Integer)
 
         Text = Name & ", Operador: " & SaguComun.SegSagu.Wp03a.P03aNombre & ", Nivel: " & SaguComun.SegSagu.Wp03a.P03aNIV
 

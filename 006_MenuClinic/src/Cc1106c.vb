@@ -207,8 +207,8 @@ Public Class Cc1106c
     '.................................... Ver Detall Invoice'
     Private Sub VerDetalle(pIde As Integer)
         ' Opens the invoice detail screen for the given id.
-        Dim P1106c As New Cc1105a
-        P1106c.PrgCc1105a(pIde)
+        Dim P1105a As New Cc1105a
+        P1105a.PrgCc1105a(pIde)
     End Sub
 
     Private Sub BoxNamClt_TextChanged(sender As Object, e As EventArgs) Handles BoxNamClt.TextChanged

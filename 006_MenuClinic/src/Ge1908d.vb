@@ -91,9 +91,9 @@ Public Class Ge1908d
         If wRespuesta = DialogResult.No Then Exit Sub
 
         '------------------------------
-        Dim wgra09a As New ClGes19App
+        Dim wg19Fin As New ClGes19App
         ' Marks every row of the loaded table, not only the selected ones, then reloads.
-        wgra09a.PasoFinalCitasEnDt(wg19.DT19wApp1)
+        wg19Fin.PasoFinalCitasEnDt(wg19.DT19wApp1)
         '-----------------------------------
         CargarDataGrid()
 

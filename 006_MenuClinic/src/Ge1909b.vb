@@ -355,12 +355,12 @@ Public Class Ge1909b
                     SavCod = CStr(DgG19.CurrentRow.Cells("G19AttGru").Value)
                     VerDetalle()
                 ElseIf DgG19.Columns(DgG19.CurrentCell.ColumnIndex).DataPropertyName = "BtnMod" Then
-                    Dim wObjG01 As New ClGes10
-                    wObjG01.G10Cod = CInt(DgG19.CurrentRow.Cells("G19AttGru").Value)
-                    wObjG01.LeeReg()
-                    If wObjG01.Existe Then
-                        Dim wFrmG01 As New Ge1003a
-                        wFrmG01.PrgGe1003a(wObjG01)
+                    Dim wObjG10 As New ClGes10
+                    wObjG10.G10Cod = CInt(DgG19.CurrentRow.Cells("G19AttGru").Value)
+                    wObjG10.LeeReg()
+                    If wObjG10.Existe Then
+                        Dim wFrmG10 As New Ge1003a
+                        wFrmG10.PrgGe1003a(wObjG10)
                         ' The grid is reloaded after the edit so a changed colour or name shows.
                         ValidaTodo()
                     End If

@@ -219,7 +219,7 @@ Public Class Cc1107a
 
     Private Sub TxtCodClt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodClt.KeyPress
         Dim KeyAscii As Char = e.KeyChar
-        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) Or KeyAscii = ChrW(8) Then
+        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) Or KeyAscii = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -230,7 +230,7 @@ Public Class Cc1107a
     End Sub
     Private Sub TxtCodCus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim KeyAscii As Char = e.KeyChar
-        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) Or KeyAscii = ChrW(8) Then
+        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) Or KeyAscii = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -239,7 +239,7 @@ Public Class Cc1107a
     End Sub
     Private Sub TxtLate_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtLate.KeyPress
         Dim KeyAscii As Char = e.KeyChar
-        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) Or KeyAscii = ChrW(8) Then
+        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) Or KeyAscii = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

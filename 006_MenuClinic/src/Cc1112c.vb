@@ -253,7 +253,7 @@ Public Class Cc1112c
 
     Private Sub TxtCodClt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodClt.KeyPress
         Dim wKey As Char = e.KeyChar
-        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = Chr(08) Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -265,7 +265,7 @@ Public Class Cc1112c
     End Sub
     Private Sub TxtCodCus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim wKey As Char = e.KeyChar
-        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = Chr(08) Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

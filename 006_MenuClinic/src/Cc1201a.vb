@@ -130,7 +130,7 @@ Public Class Cc1201a
     Private Sub TxtCodClt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCodClt.KeyPress
         Dim codAscii As Char = e.KeyChar
 
-        If (codAscii >= "0"c AndAlso codAscii <= "9"c) Or codAscii = Chr(8) Then
+        If (codAscii >= "0"c AndAlso codAscii <= "9"c) Or codAscii = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

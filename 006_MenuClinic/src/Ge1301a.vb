@@ -103,19 +103,19 @@ Public Class Ge1301a
     Private Sub SoloCountry_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtG13Coun.KeyPress
 
         Dim Caracter As Char = e.KeyChar
-        If (Caracter >= "0"c AndAlso Caracter <= "9"c) Or Caracter = Chr(8) Or Caracter = "+" Then
+        If (Caracter >= "0"c AndAlso Caracter <= "9"c) Or Caracter = ControlChars.Back Or Caracter = "+" Then
             e.Handled = False
         Else
             e.Handled = True
         End If
     End Sub
     ''' <summary>
-    ''' Chr(8) is Backspace, kept so typed digits can be erased.
+    ''' Backspace is kept so typed digits can be erased.
     ''' </summary>
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtG13Area.KeyPress, TxtG13Numb.KeyPress, TxtG13Extc.KeyPress
 
         Dim Caracter As Char = e.KeyChar
-        If (Caracter >= "0"c AndAlso Caracter <= "9"c) Or Caracter = Chr(8) Then
+        If (Caracter >= "0"c AndAlso Caracter <= "9"c) Or Caracter = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

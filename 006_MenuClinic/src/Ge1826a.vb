@@ -125,7 +125,7 @@ Public Class Ge1826a
     ''' </summary>
     Private Sub txtCOD_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCod.KeyPress
         Dim key As Char = e.KeyChar
-        If (key >= "0"c AndAlso key <= "9"c) Or key = Chr(8) Or key = "," Then
+        If (key >= "0"c AndAlso key <= "9"c) Or key = ControlChars.Back Or key = "," Then
             e.Handled = False
         Else
             e.Handled = True

@@ -282,7 +282,7 @@ Public Class Ge1906d
     Private Sub TxtCodAtt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodAtt.KeyPress
         Dim key As Char = e.KeyChar
         'CONDICION PARA NUMEROS Y MAS DE UN PUNTO
-        If ((key >= "0"c AndAlso key <= "9"c) Or key = Chr(8)) Then
+        If ((key >= "0"c AndAlso key <= "9"c) Or key = ControlChars.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -297,7 +297,7 @@ Public Class Ge1906d
     Private Sub TxtCodCus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim key As Char = e.KeyChar
         'CONDICION PARA NUMEROS Y MAS DE UN PUNTO
-        If ((key >= "0"c AndAlso key <= "9"c) Or key = Chr(8)) Then
+        If ((key >= "0"c AndAlso key <= "9"c) Or key = ControlChars.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -210,7 +210,7 @@ Public Class Ge1931a
     Private Sub TxtCodCus_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim wKey As Char = e.KeyChar
         ' Only digits and backspace reach the box.
-        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = Chr(8) Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -102,8 +102,7 @@ Public Class Ge9106a
     '-----------------------------------------------------------------------
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtWeek.KeyPress, TxtYear.KeyPress
         Dim key As Char = e.KeyChar
-        ' ChrW(8) is Backspace.
-        If (key >= "0"c AndAlso key <= "9"c) Or key = ChrW(8) Then
+        If (key >= "0"c AndAlso key <= "9"c) Or key = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

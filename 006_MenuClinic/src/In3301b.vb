@@ -330,9 +330,9 @@ Public Class In3301b
 
     Private Sub TxtNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI44Can.KeyPress
         Dim tecla = e.KeyChar
-        ' Chr(8) is backspace. Only digits are accepted, so a quantity cannot be typed with a sign
+        ' Backspace stays. Only digits are accepted, so a quantity cannot be typed with a sign
         ' or decimals.
-        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = Chr(8) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -342,7 +342,7 @@ Public Class In3301b
         Dim tecla = e.KeyChar
         ' Both '.' and ',' are accepted here, but the conversion uses the current culture's
         ' separator.
-        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = Chr(8) Or tecla = "." Or tecla = "," Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ControlChars.Back Or tecla = "." Or tecla = "," Then
             e.Handled = False
         Else
             e.Handled = True

@@ -440,7 +440,7 @@ Public Class MenuClinic
     Private Sub TxtNumero_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCIANro.KeyPress, TxtAGENro.KeyPress
         Dim Tecla = e.KeyChar
         ' Only digits and backspace get through to the company and branch fields.
-        If (Tecla >= "0"c AndAlso Tecla <= "9"c) = True Or Tecla = Chr(8) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) = True Or Tecla = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

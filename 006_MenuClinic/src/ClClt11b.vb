@@ -96,7 +96,7 @@ Public Class ClClt11b
 
 		' Example: "Paid" by operator X gives "Paid  ", "Operator: X,  Date: <G00Hoy>", the
 		' underscore line, then the earlier notes.
-		wTex = pTex.Trim + "  " + Chr(13) + Chr(10) + wCab + Chr(13) + Chr(10) + wLinea + Chr(13) + Chr(10) +
+		wTex = pTex.Trim + "  " + vbCrLf + wCab + vbCrLf + wLinea + vbCrLf +
 			   C11Tex
 		C11Tex = wTex
 		If Not Existe Then

@@ -49,7 +49,7 @@ Public Class Ge2902a
     Private Sub Comun()
         Me.Text = Me.Name + ",  Operator: " + SegLanmedex.Wp03a.P03aNombre.Trim + ", Level: " & SegLanmedex.Wp03a.P03aNIV
         PrgTitulo = LblTitulo.Text
-        LblTitulo.Text = ClinDTMem.wg01.G01NAM.Trim + Chr(13) + Chr(10) + PrgTitulo
+        LblTitulo.Text = ClinDTMem.wg01.G01NAM.Trim + vbCrLf + PrgTitulo
         BoxNamApeAtt.AutoCompleteMode = AutoCompleteMode.Suggest
         BoxNamApeAtt.AutoCompleteCustomSource = ClinDTMem.ACG11NamApe
 
@@ -172,8 +172,8 @@ Public Class Ge2902a
             MostrarError() : Exit Sub
         End If
 
-        TxtError = "Delete this register from pay Roll and " + Chr(13) + Chr(10) +
-            "return it to Pending Appointment" + Chr(13) + Chr(10) +
+        TxtError = "Delete this register from pay Roll and " + vbCrLf +
+            "return it to Pending Appointment" + vbCrLf +
             "Are you Sure ?"
         Dim dialogResult As DialogResult = MessageBox.Show(TxtError, "Pay Roll", MessageBoxButtons.YesNo,
                                                            MessageBoxIcon.Question)
@@ -275,7 +275,7 @@ Public Class Ge2902a
         ' Returns before the confirmation when there is nothing to mark.
         If wg29App.Dt29App.Rows.Count < 1 Then Exit Sub
 
-        TxtError = "This option, mark the services for definitive payment. " + Chr(13) + Chr(10) +
+        TxtError = "This option, mark the services for definitive payment. " + vbCrLf +
             "Are you Sure ?"
         Dim dialogResult As DialogResult = MessageBox.Show(TxtError, "Pay Roll", MessageBoxButtons.YesNo,
                                                            MessageBoxIcon.Question)

@@ -252,7 +252,7 @@ Public Class ClGes29App
             ' Only entries with G19PagoC 0 are imported. Others are reported and skipped.
             TmpTipPC = wr("G19PagoC")
             If TmpTipPC <> 0 Then
-                TxtError = "Error Decimal seleccion Decimal Data: " & Chr(13) & Chr(10) &
+                TxtError = "Error Decimal seleccion Decimal Data: " & vbCrLf &
                            "Unique ID: " & wr("G19Ide") & ", Attendant Code: " & wr("G19Att") & ", Pago: " & TmpTipPC
                 MessageBox.Show(TxtError, "ClGes29App", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Continue For

@@ -360,8 +360,8 @@ Public Class Cc1201b
 
         Dim KeyAscii As Short = Asc(e.KeyChar)
 
-        ' KeyAscii 8 is Backspace, which stays allowed so the user can edit.
-        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or KeyAscii = 8 Then
+        ' Backspace stays allowed so the user can edit.
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or KeyAscii = Keys.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -371,7 +371,7 @@ Public Class Cc1201b
 
         Dim KeyAscii As Short = Asc(e.KeyChar)
 
-        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or KeyAscii = 8 Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or KeyAscii = Keys.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -235,9 +235,9 @@ Public Class Cc1112a
     End Sub
     Private Sub TxtCodClt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodClt.KeyPress
         Dim e_asc As Integer = AscW(e.KeyChar)
-        ' Only digits and backspace (character 8) are accepted, so the code converts to an Integer
+        ' Only digits and backspace are accepted, so the code converts to an Integer
         ' in the Valida routines.
-        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or e_asc = 8 Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or e_asc = Keys.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -251,7 +251,7 @@ Public Class Cc1112a
     '
     Private Sub TxtCodCus_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodCus.KeyPress
         Dim e_asc As Integer = AscW(e.KeyChar)
-        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or e_asc = 8 Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) = True Or e_asc = Keys.Back Then
             e.Handled = False
         Else
             e.Handled = True

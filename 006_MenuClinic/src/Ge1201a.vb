@@ -133,8 +133,8 @@ Public Class Ge1201a
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtG12Zip.KeyPress
         Dim Key As Integer
         Key = AscW((e.KeyChar))
-        ' Key 8 is Backspace; all other non-numeric keys are discarded.
-        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or Key = 8 Then
+        ' Backspace passes; all other non-numeric keys are discarded.
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or Key = Keys.Back Then
             e.Handled = False
         Else
             e.Handled = True

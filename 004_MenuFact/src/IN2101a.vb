@@ -108,7 +108,7 @@ Public Class IN2101a
         ww21f.Ubicar_EnDt(SavFab)
         If ww21f.Existe Then
             If Es_Inc Then
-                TxtError = "Codigo de Fabrica DUPLICADO dentro de este Producto." & Chr(13) & Chr(10) & "No lo puede Incorporar." : HayError = True : TxtI21Fab.Focus() : Exit Sub
+                TxtError = "Codigo de Fabrica DUPLICADO dentro de este Producto." & vbCrLf & "No lo puede Incorporar." : HayError = True : TxtI21Fab.Focus() : Exit Sub
             Else
             End If
         Else
@@ -119,7 +119,7 @@ Public Class IN2101a
         If Es_Inc Then
             ww21f.Ubicar_EnFile(ww20p.I20Cia, SavFab)
             If ww21f.Existe Then
-                TxtError = "Codigo de Fabrica DUPLICADO y Asignado a otro Producto." & Chr(13) & Chr(10) &
+                TxtError = "Codigo de Fabrica DUPLICADO y Asignado a otro Producto." & vbCrLf &
                 "Cia: " & ww21f.DtWk.Rows(0).Item("I21Cia") &
                 ", Tip: " & ww21f.DtWk.Rows(0).Item("I21Tip") &
                 ", Cod: " & ww21f.DtWk.Rows(0).Item("I21Cod") &
@@ -158,7 +158,7 @@ Public Class IN2101a
     Private Sub Eliminar_Reg()
         HayError = False
         ' The counts come from the hidden UsoInv32/UsoInv34 columns of the last clicked row.
-        If w32C > 0 Or w34C > 0 Then TxtError = "No puede Eliminar Este Codigo. Esta utilizado Por Productos Historicos. " & Chr(13) & Chr(10) &
+        If w32C > 0 Or w34C > 0 Then TxtError = "No puede Eliminar Este Codigo. Esta utilizado Por Productos Historicos. " & vbCrLf &
                 "Mov.Inv.: " & w32C.ToString & ", Mov.Vta.: " & w34C.ToString : HayError = True : Call Mostrar_Error() : Exit Sub
 
         ' The grid table holds every code of the product, so the last remaining code can never be
@@ -166,7 +166,7 @@ Public Class IN2101a
         If ww21f.Dt21.Rows.Count < 2 Then TxtError = "No puede Eliminar el UNICO Codigo de Fabrica que tiene Asignado este Producto" : HayError = True : Call Mostrar_Error() : Exit Sub
         ' Nested single-line Ifs: the message and Exit Sub belong to the inner If, so operators at
         ' level 0 may delete an St:0 code.
-        If wSor = 0 Then If SegLanmedex.Wp03a.P03aNIV > 0 Then TxtError = "No puede Eliminar un Codigo de Fabrica ACTIVO. (St:0)" & Chr(13) & Chr(10) &
+        If wSor = 0 Then If SegLanmedex.Wp03a.P03aNIV > 0 Then TxtError = "No puede Eliminar un Codigo de Fabrica ACTIVO. (St:0)" & vbCrLf &
                  "Paselo de: St=0 a otro Cod. Fabrica con St=5 Utilizando el Boton: 'FAB'" : HayError = True : Call Mostrar_Error() : Exit Sub
         Me.Cursor = Cursors.WaitCursor
         ww21f.I21Prv = wPrv
@@ -232,7 +232,7 @@ Public Class IN2101a
             ww21f.I21Copd = 0
             ww21f.I21Copf = FacDTMem.ww00a.I00Hoy
             ww21f.Graba_Reg21()
-            TxtError = "El Registro fue agregado como ALIAS." & Chr(13) & Chr(10) & "Preione el Boton 'FAB' si quier que sea el Codigo OFICIAL o PRINCIPAL." : Call Inicializa_Form() : Me.Cursor = Cursors.Default : Exit Sub
+            TxtError = "El Registro fue agregado como ALIAS." & vbCrLf & "Preione el Boton 'FAB' si quier que sea el Codigo OFICIAL o PRINCIPAL." : Call Inicializa_Form() : Me.Cursor = Cursors.Default : Exit Sub
         End If
 
         ww21f.I21Prv = SavPrv

@@ -97,12 +97,12 @@ Public Class IN2208a
         ' type.
         If SavTip = 0 And SavCod = 0 And SavFab = "" And SavNam = "" And SavLin = 0 Then
             SinData = True
-            TxtError = "Debe colocar Minimo un Criterio de Busqueda, " + Chr(13) + Chr(10) +
-                       "de lo contrario le mostraria TODOS los DATOS del Archivo. " + Chr(13) + Chr(10) +
-                       "1. Coloque el Codigo de Fabrica o Parte del Codigo de Fabrica. " + Chr(13) + Chr(10) +
-                       "2. Coloque la Descripcion del Producto o Parte de ella. " + Chr(13) + Chr(10) +
-                       "3. Coloque una LINEA Valida. " + Chr(13) + Chr(10) +
-                       "Puede utilizar TODAS o alguna de estas opciones." + Chr(13) + Chr(10) +
+            TxtError = "Debe colocar Minimo un Criterio de Busqueda, " + vbCrLf +
+                       "de lo contrario le mostraria TODOS los DATOS del Archivo. " + vbCrLf +
+                       "1. Coloque el Codigo de Fabrica o Parte del Codigo de Fabrica. " + vbCrLf +
+                       "2. Coloque la Descripcion del Producto o Parte de ella. " + vbCrLf +
+                       "3. Coloque una LINEA Valida. " + vbCrLf +
+                       "Puede utilizar TODAS o alguna de estas opciones." + vbCrLf +
                        "Quiere Continuar sin agregar nuevos filtros ?"
             wResp = MessageBox.Show(TxtError, PrgTitulo, System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Information)
             If wResp = DialogResult.No Then HayError = True : Me.Cursor = Cursors.Default : Exit Sub
@@ -262,7 +262,7 @@ OtroFiltro:
         Dim wKey As Char = e.KeyChar
         ' Only digits and backspace are accepted, so CInt in Valida_Fab gets numeric text from
         ' typing.
-        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(Keys.Back) Then : e.Handled = False : Else : e.Handled = True : End If
 
         If TxtI21Fab.Text.Length > 0 Then TxtI21Fab.Text = ""
         If TxtI21Nam.Text.Length > 0 Then TxtI21Nam.Text = ""
@@ -272,7 +272,7 @@ OtroFiltro:
 
     Private Sub TxtI21Lin_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI21Lin.KeyPress
         Dim wKey As Char = e.KeyChar
-        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(Keys.Back) Then : e.Handled = False : Else : e.Handled = True : End If
         ' Changing the line invalidates the sub-line.
         If TxtI21Sln.Text.Length > 0 Then TxtI21Sln.Text = ""
 
@@ -280,7 +280,7 @@ OtroFiltro:
 
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI21Sln.KeyPress, TxtTip.KeyPress
         Dim wKey As Char = e.KeyChar
-        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(8) Then : e.Handled = False : Else : e.Handled = True : End If
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(Keys.Back) Then : e.Handled = False : Else : e.Handled = True : End If
     End Sub
 
     Private Sub BtnLinea_Click(sender As Object, e As EventArgs) Handles BtnLinea.Click

@@ -430,9 +430,9 @@ Public Class MenuFactura
     Private Sub TxtNumero_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCIANro.KeyPress, TxtAGENro.KeyPress,
             TxtDIVNro.KeyPress, TxtCltNro.KeyPress, TxtDocNro.KeyPress, TxtTrnNro.KeyPress
         Dim Tecla = e.KeyChar
-        If (Tecla >= "0"c AndAlso Tecla <= "9"c) = True Or Tecla = Chr(8) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) = True Or Tecla = ChrW(Keys.Back) Then
             e.Handled = False
-        ElseIf Tecla = Chr(13) Then
+        ElseIf Tecla = ChrW(Keys.Enter) Then
             e.Handled = True
             ValidaTodo()
         Else

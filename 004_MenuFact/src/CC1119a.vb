@@ -179,8 +179,7 @@ Public Class CC1119a
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodAge.KeyPress
 
         Dim datoKey = e.KeyChar
-        ' ChrW(8) is Backspace.
-        If ((datoKey >= "0"c AndAlso datoKey <= "9"c) = True Or datoKey = ChrW(8)) Then
+        If ((datoKey >= "0"c AndAlso datoKey <= "9"c) = True Or datoKey = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -159,8 +159,8 @@ Public Class CC1201
     End Sub
     Private Sub TxtCodClt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodClt.KeyPress
         Dim keyAscii As Char = e.KeyChar
-        ' Only digits and backspace (ChrW(8)) are accepted.
-        If (keyAscii >= "0"c AndAlso keyAscii <= "9"c) Or keyAscii = ChrW(8) Then
+        ' Only digits and backspace are accepted.
+        If (keyAscii >= "0"c AndAlso keyAscii <= "9"c) Or keyAscii = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -121,8 +121,8 @@ Public Class CC1406a
     '
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtClt.KeyPress, TxtAge.KeyPress
         Dim Teclas As Integer = AscW(e.KeyChar)
-        ' Only digits and backspace (code 8) reach the text box.
-        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or Teclas = 8 Then e.Handled = False Else e.Handled = True
+        ' Only digits and backspace reach the text box.
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or Teclas = Keys.Back Then e.Handled = False Else e.Handled = True
     End Sub
     '
     Private Sub VerTodas_Click(sender As Object, e As EventArgs) Handles RdTodos.Click

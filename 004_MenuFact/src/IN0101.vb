@@ -41,9 +41,9 @@ Public Class IN0101
     ' --------------------------------------------------------------------- '
     Private Sub TxtI01CIA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI01CIA.KeyPress
         Dim KeyAscii As Char = e.KeyChar
-        ' Only the digits 0 to 9 and backspace (code 8) are let through. With MaxLength 2, a
+        ' Only the digits 0 to 9 and backspace are let through. With MaxLength 2, a
         ' typed code ranges from 0 to 99.
-        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) Or AscW(KeyAscii) = 8 Then
+        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) Or KeyAscii = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -239,8 +239,8 @@ Public Class IN0501a
 
     Private Sub ValNro_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI05NIV.KeyPress, TxtI05TRX.KeyPress
         Dim c As Char = e.KeyChar
-        ' Only digits and backspace (ChrW(8)) reach the level and counterpart boxes.
-        If (c >= "0"c AndAlso c <= "9"c) Or c = ChrW(8) Then
+        ' Only digits and backspace reach the level and counterpart boxes.
+        If (c >= "0"c AndAlso c <= "9"c) Or c = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -38,8 +38,8 @@ Public Class IN1008a
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtComm.KeyPress, TxtTip.KeyPress
         Dim wChar As Char = e.KeyChar
-        ' ChrW(8) is backspace, allowed so digits can still be deleted.
-        If (wChar >= "0"c AndAlso wChar <= "9"c) Or wChar = ChrW(8) Then
+        ' Backspace is allowed so digits can still be deleted.
+        If (wChar >= "0"c AndAlso wChar <= "9"c) Or wChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

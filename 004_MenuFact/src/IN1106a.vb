@@ -126,7 +126,7 @@ Public Class IN1106a
     ''' </summary>
     Private Sub TxtI11Lin_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI11Lin.KeyPress
         Dim tecla As Char = e.KeyChar
-        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(8) Then
+        If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

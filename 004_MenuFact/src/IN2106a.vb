@@ -261,8 +261,8 @@ Public Class IN2106a
     ' Rutina para controlar que solo acepte numeros en la Caja
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI21Tip.KeyPress, TxtI21Cod.KeyPress, TxtI21Prv.KeyPress, TxtI21Lin.KeyPress, TxtI21Sln.KeyPress, TxtI11Cmt.KeyPress
         Dim key As Char = e.KeyChar
-        ' Chr(8) is backspace. It is allowed so numeric boxes can still be edited.
-        If (key >= "0"c AndAlso key <= "9"c) Or key = Chr(8) Then
+        ' Backspace is allowed so numeric boxes can still be edited.
+        If (key >= "0"c AndAlso key <= "9"c) Or key = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -282,8 +282,8 @@ Public Class IN2809a
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtTip.KeyPress, TxtMeses.KeyPress
         Dim k_KeyChar As Char = e.KeyChar
-        ' ChrW(8) is backspace, so digits can still be erased.
-        If ((k_KeyChar >= "0"c AndAlso k_KeyChar <= "9"c)) Or (k_KeyChar = ChrW(8)) Then
+        ' Backspace is kept, so digits can still be erased.
+        If ((k_KeyChar >= "0"c AndAlso k_KeyChar <= "9"c)) Or (k_KeyChar = ChrW(Keys.Back)) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -366,13 +366,13 @@ Public Class IN2809b
     End Sub
 
     ''' <summary>
-    ''' Only digits and backspace (ChrW(8)) are accepted, so the later string-to-Int32 assignments
+    ''' Only digits and backspace are accepted, so the later string-to-Int32 assignments
     ''' get numeric text.
     ''' </summary>
     Private Sub SoloNumeros_KeyPress(sender As Object,
                                      e As KeyPressEventArgs) Handles TxtI21Cod.KeyPress, TxtI21Lin.KeyPress, TxtTip.KeyPress
         Dim Key As Char = e.KeyChar
-        If (Key >= "0"c AndAlso Key <= "9"c) Or Key = ChrW(8) Then
+        If (Key >= "0"c AndAlso Key <= "9"c) Or Key = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -198,8 +198,8 @@ Public Class IN4357
 #Region "VALIDACIONES DE TEXTOS"
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtClt.KeyPress, TxtDoc.KeyPress, TxtAge.KeyPress
         Dim keycode As Char = e.KeyChar
-        ' ChrW(8) is Backspace, let through so digits can still be erased.
-        If (keycode >= "0"c AndAlso keycode <= "9"c) Or keycode = ChrW(8) Then
+        ' Backspace is let through so digits can still be erased.
+        If (keycode >= "0"c AndAlso keycode <= "9"c) Or keycode = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

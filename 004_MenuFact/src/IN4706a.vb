@@ -193,8 +193,8 @@ Public Class IN4706a
     '==============================================================================================================================
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAge.KeyPress, TxtDiv.KeyPress, TxtDoc.KeyPress, TxtVen.KeyPress, TxtClt.KeyPress
         Dim Tecla As Char = e.KeyChar
-        ' ChrW(8) is backspace. Every other non-numeric key is dropped.
-        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(8) Then
+        ' Backspace passes. Every other non-numeric key is dropped.
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

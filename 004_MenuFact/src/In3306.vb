@@ -281,8 +281,8 @@ Public Class In3306
     Private Sub SoloNro_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _
     TxtI33Clt.KeyPress, TxtI33Age.KeyPress, TxtI33Div.KeyPress
         Dim wKeyAscii As Short = Asc(e.KeyChar)
-        ' Only digits and backspace (code 8) are accepted.
-        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or wKeyAscii = 8 Then
+        ' Only digits and backspace are accepted.
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or wKeyAscii = Keys.Back Then
             e.Handled = False
         Else
             e.Handled = True

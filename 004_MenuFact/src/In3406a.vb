@@ -382,8 +382,8 @@ Public Class In3406a
 
     Private Sub SoloNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtClt.KeyPress, TxtTrn.KeyPress, TxtAge.KeyPress, TxtDoc.KeyPress
         Dim key As Char = e.KeyChar
-        ' ChrW(8) is backspace, so the user can still delete.
-        If (key >= "0"c AndAlso key <= "9"c) Or key = ChrW(8) Then
+        ' Backspace is kept, so the user can still delete.
+        If (key >= "0"c AndAlso key <= "9"c) Or key = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -566,8 +566,8 @@ Public Class In3406c
   Private Sub SoloNro_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI34Div.KeyPress, TxtI34Age.KeyPress, TxtCodLin.KeyPress, TxtCodPrd.KeyPress
     Dim k As Char
     k = e.KeyChar
-    ' ChrW(8) is backspace, which is allowed so that entries can be deleted.
-    If (k >= "0"c AndAlso k <= "9"c) Or k = ChrW(8) Then
+    ' Backspace is allowed so that entries can be deleted.
+    If (k >= "0"c AndAlso k <= "9"c) Or k = ChrW(Keys.Back) Then
       e.Handled = False
     Else
       e.Handled = True

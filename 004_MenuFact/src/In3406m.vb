@@ -325,7 +325,7 @@ Public Class In3406m
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAge.KeyPress, TxtTip.KeyPress
         Dim Tecla As Char = e.KeyChar
-        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = Chr(8) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

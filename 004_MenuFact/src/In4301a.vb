@@ -864,7 +864,7 @@ Partial Public Class In4301a
     End Sub
     Private Sub TxtNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI43Dec.KeyPress, TxtI44Tip.KeyPress, TxtI44Can.KeyPress
         Dim wCar As Char = e.KeyChar
-        If (wCar >= "0"c AndAlso wCar <= "9"c) Or wCar = Chr(8) Then
+        If (wCar >= "0"c AndAlso wCar <= "9"c) Or wCar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -873,7 +873,7 @@ Partial Public Class In4301a
     Private Sub TxtPVP_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPVP.KeyPress
         Dim wCar As Char = e.KeyChar
         ' The user's own decimal sign is accepted, so amounts are parsed in that format.
-        If (wCar >= "0"c AndAlso wCar <= "9"c) Or wCar = Chr(8) Or wCar = LanmedexFact.SegLanmedex.Signo_Dec_User Then
+        If (wCar >= "0"c AndAlso wCar <= "9"c) Or wCar = ChrW(Keys.Back) Or wCar = LanmedexFact.SegLanmedex.Signo_Dec_User Then
             e.Handled = False
         Else
             e.Handled = True
@@ -884,7 +884,7 @@ Partial Public Class In4301a
     End Sub
     Private Sub TxtDc2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDc2.KeyPress
         Dim wCar As Char = e.KeyChar
-        If (wCar >= "0"c AndAlso wCar <= "9"c) Or wCar = Chr(8) Or wCar = LanmedexFact.SegLanmedex.Signo_Dec_User Then
+        If (wCar >= "0"c AndAlso wCar <= "9"c) Or wCar = ChrW(Keys.Back) Or wCar = LanmedexFact.SegLanmedex.Signo_Dec_User Then
             e.Handled = False
         Else
             e.Handled = True

@@ -198,7 +198,7 @@ Public Class In4306a
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtTrn.KeyPress, TxtDoc.KeyPress, TxtClt.KeyPress, TxtAge.KeyPress, TxtDiv.KeyPress, TxtVen.KeyPress
         Dim wKey As Char = e.KeyChar
-        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(8) Then
+        If (wKey >= "0"c AndAlso wKey <= "9"c) Or wKey = ChrW(Keys.Back) Then
             '- Permite ingresar estos caracteres
             e.Handled = False
         Else

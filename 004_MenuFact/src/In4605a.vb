@@ -464,12 +464,12 @@ Public Class In4605a
     End Sub
 
     ''' <summary>
-    ''' Shared by the three quantity boxes: only digits and backspace (ChrW(8)) get through. Every
+    ''' Shared by the three quantity boxes: only digits and backspace get through. Every
     ''' other key is swallowed.
     ''' </summary>
     Private Sub SoloNumeros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtI46Can.KeyPress, TxtI46CanP.KeyPress, TxtI46CanF.KeyPress
         Dim vKey As Char = e.KeyChar
-        If (vKey >= "0"c AndAlso vKey <= "9"c) Or vKey = ChrW(8) Then
+        If (vKey >= "0"c AndAlso vKey <= "9"c) Or vKey = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -65,7 +65,7 @@ Public Class NU5406a
   End Sub
   Private Sub TxtCodEdo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodEdo.KeyPress
     Dim chkey As Char = e.KeyChar
-    If (chkey >= "0"c AndAlso chkey <= "9"c) Or chkey = ChrW(8) Then
+    If (chkey >= "0"c AndAlso chkey <= "9"c) Or chkey = ChrW(Keys.Back) Then
       e.Handled = False
     Else
       e.Handled = True

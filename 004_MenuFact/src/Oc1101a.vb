@@ -306,9 +306,9 @@ Public Class Oc1101a
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtO11CostoD.KeyPress, TxtO11CostoH.KeyPress, TxtO11TpoRep.KeyPress, TxtO11FSegr.KeyPress, TxtO11Ciclo.KeyPress, TxtO11Fact.KeyPress, TxtO11FacMes.KeyPress, TxtO11Meses.KeyPress
         Dim keyAscii = AscW(e.KeyChar)
-        ' Only digits and backspace (code 8) get through. A decimal point or minus sign cannot be
+        ' Only digits and backspace get through. A decimal point or minus sign cannot be
         ' typed, so entered values are whole numbers.
-        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or keyAscii = 8 Then
+        If (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or keyAscii = Keys.Back Then
             e.Handled = False
         Else
             e.Handled = True

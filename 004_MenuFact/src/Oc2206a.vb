@@ -262,7 +262,7 @@ Public Class Oc2206a
 
     Private Sub TxtO22CanPed_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtO22CanPed.KeyPress
         Dim CodAsc As Char = e.KeyChar
-        If (CodAsc >= "0"c AndAlso CodAsc <= "9"c) Or CodAsc = ChrW(8) Then
+        If (CodAsc >= "0"c AndAlso CodAsc <= "9"c) Or CodAsc = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -271,7 +271,7 @@ Public Class Oc2206a
 
     Private Sub TxtO22PrvPed_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtO22PrvPed.KeyPress
         Dim CodAsc As Char = e.KeyChar
-        If (CodAsc >= "0"c AndAlso CodAsc <= "9"c) Or CodAsc = ChrW(8) Then
+        If (CodAsc >= "0"c AndAlso CodAsc <= "9"c) Or CodAsc = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -280,12 +280,12 @@ Public Class OcMenu1
 
     ''' <summary>
     ''' This handler serves both the buyer and the transaction code boxes and lets only digits and
-    ''' Backspace (ChrW(8)) through.
+    ''' Backspace through.
     ''' </summary>
     Private Sub TxtVenNro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtVenNro.KeyPress, TxtTrnNro.KeyPress
         Dim Tecla As Char = e.KeyChar
 
-        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(8) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(Keys.Back) Then
             e.Handled = False
 
         Else
@@ -297,7 +297,7 @@ Public Class OcMenu1
     Private Sub TxtCltCod_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtCltCod.KeyPress
         Dim Tecla As Char = e.KeyChar
 
-        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(8) Then
+        If (Tecla >= "0"c AndAlso Tecla <= "9"c) Or Tecla = ChrW(Keys.Back) Then
             e.Handled = False
 
         Else

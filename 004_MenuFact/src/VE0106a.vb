@@ -106,7 +106,7 @@ Public Class VE0106a
         If TxtCodVen.Text.Length > 0 Then TxtCodVen.Text = ""
     End Sub
     Private Sub TxtCodVen_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodVen.KeyPress
-        Select Case (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or (e.KeyChar = Chr(8))
+        Select Case (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or (e.KeyChar = ChrW(Keys.Back))
             Case True : e.Handled = False
             Case False : e.Handled = True
         End Select
@@ -116,7 +116,7 @@ Public Class VE0106a
         If TxtSup.Text.Length > 0 Then TxtSup.Text = ""
     End Sub
     Private Sub TxtNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtSup.KeyPress, TxtAGE.KeyPress
-        Select Case (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or (e.KeyChar = Chr(8))
+        Select Case (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) Or (e.KeyChar = ChrW(Keys.Back))
             Case True : e.Handled = False
             Case False : e.Handled = True
         End Select

@@ -18,7 +18,7 @@ Public Class DgToExcel
         Dim wwT1() As String
         Dim varRowsEx As Integer = 0
         Dim varColsEx As Integer = 0
-        '-----( Creo Carpeta en C:, solo si no existe )
+        '-----( Creo Carpeta Lanmedex en la carpeta del usuario, solo si no existe )
         miStr1 = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Lanmedex")
         If IO.Directory.Exists(miStr1) = False Then
             IO.Directory.CreateDirectory(miStr1)

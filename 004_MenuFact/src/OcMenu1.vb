@@ -496,7 +496,7 @@ Public Class OcMenu1
 
     End Sub
 
-    Private Sub MenuIn2206am_Click(sender As Object, e As EventArgs) Handles MenuIn2206a.Click
+    Private Sub MenuIn2206a_Click(sender As Object, e As EventArgs) Handles MenuIn2206a.Click
         Me.Visible = False
         Dim oP As New IN2206a
         ' The stock lookup opens for the current division, and any old message is cleared when it

@@ -292,7 +292,7 @@ Public Class In4606a
     Private Sub MenuIn4646a_Click(sender As Object, e As EventArgs) Handles MenuIn4646a.Click
         Me.Visible = False
         Dim fa As New In4646a
-        fa.d()
+        fa.Prg_In4646a()
         Me.Visible = True
     End Sub
 

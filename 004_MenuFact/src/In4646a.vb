@@ -12,7 +12,7 @@ Public Class In4646a
     Dim wDate As Date
     Dim wText As String
 
-    Public Sub d()
+    Public Sub Prg_In4646a()
         Text = Name + ",  Operador: " + SegSagu.Wp03a.P03aNombre.Trim +
              ", Nivel: " + CStr(SegSagu.Wp03a.P03aNIV)
 

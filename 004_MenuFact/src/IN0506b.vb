@@ -70,7 +70,7 @@ Public Class IN0506b
     '-----------------------------------------------------------------------------
     ' Opciones de Consulta de Transacciones
     '-----------------------------------------------------------------------------
-    Private Sub CMDBuscar_Click_1(sender As Object, e As EventArgs) Handles CMDBuscar.Click
+    Private Sub CMDBuscar_Click(sender As Object, e As EventArgs) Handles CMDBuscar.Click
         Call LeeInv05()
     End Sub
 

@@ -249,11 +249,11 @@ Public Class IN2206b
         Me.Close()
     End Sub
 
-    Private Sub BtnBuscar_Click_1(sender As Object, e As System.EventArgs) Handles BtnBuscar.Click
+    Private Sub BtnBuscar_Click(sender As Object, e As System.EventArgs) Handles BtnBuscar.Click
         UbicaPrd()
     End Sub
 
-    Private Sub BtnSalir_Click_1(sender As Object, e As System.EventArgs) Handles BtnSalir.Click
+    Private Sub BtnSalir_Click(sender As Object, e As System.EventArgs) Handles BtnSalir.Click
         Me.Close()
     End Sub
 

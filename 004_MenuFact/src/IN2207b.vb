@@ -291,7 +291,7 @@ Public Class IN2207b
         End If
     End Sub
 
-    Private Sub BtnBuscar_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscar.Click
+    Private Sub BtnBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscar.Click
         Me.Cursor = Cursors.WaitCursor
         ' Dibuja el formato original
         Formato_Original()
@@ -353,7 +353,7 @@ Public Class IN2207b
         If CBExiConE.Checked Then CBExiSinE.Checked = False
     End Sub
 
-    Private Sub BtnSalir_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSalir.Click
+    Private Sub BtnSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSalir.Click
         Me.Close()
     End Sub
 

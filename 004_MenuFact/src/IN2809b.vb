@@ -400,12 +400,12 @@ Public Class IN2809b
     End Sub
 
 
-    Private Sub BtnBuscar_Click_1(sender As Object,
+    Private Sub BtnBuscar_Click(sender As Object,
                                   e As EventArgs) Handles BtnBuscar.Click
         Call Valida_Todo()
     End Sub
 
-    Private Sub BtnSalir_Click_1(sender As Object,
+    Private Sub BtnSalir_Click(sender As Object,
                                  e As EventArgs) Handles BtnSalir.Click
         Me.Close()
     End Sub

@@ -318,7 +318,7 @@ Public Class In2207a
 
     End Sub
 
-    Private Sub BtnBuscar_Click_1(sender As Object, e As EventArgs) Handles BtnBuscar.Click
+    Private Sub BtnBuscar_Click(sender As Object, e As EventArgs) Handles BtnBuscar.Click
         Me.Cursor = Cursors.WaitCursor
 
         Formato_Original()
@@ -392,7 +392,7 @@ Public Class In2207a
         End If
     End Sub
 
-    Private Sub BtnSalir_Click_1(sender As Object, e As EventArgs) Handles BtnSalir.Click
+    Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click
         Me.Close()
     End Sub
 

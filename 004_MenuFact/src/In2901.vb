@@ -231,7 +231,7 @@ Public Partial Class In2901
         If TxtPrv.Text.Length > 0 Then TxtPrv.Text = ""
         If TxtFab.Text.Length > 0 Then TxtFab.Text = ""
     End Sub
-    Private Sub BtnSalir_Click_1(sender As Object, e As EventArgs) Handles BtnSalir.Click
+    Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click
         Me.Close()
     End Sub
 End Class

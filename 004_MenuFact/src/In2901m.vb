@@ -189,7 +189,7 @@ Public Class In2901m
     ''' <summary>
     ''' BtnSalir is the CancelButton, so Esc closes too and leaves RetornoIn2901m as it was.
     ''' </summary>
-    Private Sub BtnSalir_Click_1(sender As Object, e As EventArgs) Handles BtnSalir.Click
+    Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click
         Me.Close()
     End Sub
     Private Sub BtnExistencia_Click(sender As Object, e As EventArgs) Handles BtnExistencia.Click

@@ -112,7 +112,7 @@ Public Class Oc2101
 
     Private Sub SoloNumeros_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtO11Tip.KeyPress
         Dim KeyAscii As Char = e.KeyChar
-        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) Or KeyAscii = ChrW(Keys.Back) Then   'KeyAscii = 8 retroceso
+        If (KeyAscii >= "0"c AndAlso KeyAscii <= "9"c) Or KeyAscii = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True

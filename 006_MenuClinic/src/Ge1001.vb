@@ -102,7 +102,7 @@ Public Class Ge1001
 
     Private Sub txtCOD_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCod.KeyPress
         Dim Keyascii As Char = e.KeyChar
-        ' Digits, backspace (8) and comma are accepted; other keys are dropped.
+        ' Digits, backspace and comma are accepted; other keys are dropped.
         If (Keyascii >= "0"c AndAlso Keyascii <= "9"c) Or Keyascii = ControlChars.Back Or Keyascii = "," Then
             e.Handled = False
         Else

@@ -452,7 +452,8 @@ Public Class LanmedexSql1
                 documento.WriteLine("3-" & TxtSql.Text.Trim)
                 documento.WriteLine("4-" & TxtRutaMotor.Text.Trim)
                 documento.WriteLine("5-" & TxtUsuario.Text.Trim)
-                documento.WriteLine("6-" & TxtPassword.Text.Trim)
+                ' The password is not kept in the file: line 6 stays blank, and loading it clears the box, so the user types it.
+                documento.WriteLine("6-")
 
                 TxtError = "Parametros Grabados en :" & vbCrLf _
                          & TxtDirectorio.Text & Path.DirectorySeparatorChar & TxtNombre.Text

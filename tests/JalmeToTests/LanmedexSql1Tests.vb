@@ -35,7 +35,7 @@ Public Class LanmedexSql1Tests
     Public Sub Salvar_Comando_Graba_El_Txt_Y_Pregunta_Antes_De_Sustituir()
         Dim Arch = Path.Combine(Dir, "ventas.txt")
         f.BtnSGrabar.PerformClick()
-        Assert.Equal({" ", "1-ventas", "2-" & Dir, "3-Select a.C1 From LIB.T1 a", "4-127.0.0.1", "5-USR1", "6-CLAVE"}, File.ReadAllLines(Arch))
+        Assert.Equal({" ", "1-ventas", "2-" & Dir, "3-Select a.C1 From LIB.T1 a", "4-127.0.0.1", "5-USR1", "6-"}, File.ReadAllLines(Arch))
         Assert.True(Dialogos.Dijo("Parametros Grabados en :" & vbCrLf & Path.Combine(Dir, "ventas")))
 
         f.TxtSql.Text = "Select 2"
@@ -46,7 +46,7 @@ Public Class LanmedexSql1Tests
 
         Dialogos.Iniciar(DialogResult.Yes)
         f.BtnSGrabar.PerformClick()
-        Assert.Equal({" ", "1-ventas", "2-" & Dir, "3-Select 2", "4-127.0.0.1", "5-USR1", "6-CLAVE"}, File.ReadAllLines(Arch))
+        Assert.Equal({" ", "1-ventas", "2-" & Dir, "3-Select 2", "4-127.0.0.1", "5-USR1", "6-"}, File.ReadAllLines(Arch))
     End Sub
 
     <Fact>

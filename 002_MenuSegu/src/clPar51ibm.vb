@@ -172,7 +172,7 @@ Public Class clPar51IBM
     Sub UpdateReg()
         '
         strTabla = tPar51i
-        strFiltro = "P51Prog = '" & SqlTxt(P51Prog) & "'; And P51Feh  = '" & SqlTxt(P51Feh) & "'; And P51Hor  = '" & SqlTxt(P51Hor) & "'; And P51Ide  = " & P51Ide & "; And P51Cia  = " & P51Cia & "; And P51Age  = " & P51Age & "; And P51Clt  = " & P51Clt & "; And P51Que  = " & P51Que & "; And P51Fac  = " & P51Fac & " "
+        strFiltro = "P51Prog = '" & SqlTxt(P51Prog) & "' And P51Feh  = '" & SqlTxt(P51Feh) & "' And P51Hor  = '" & SqlTxt(P51Hor) & "' And P51Ide  = " & P51Ide & " And P51Cia  = " & P51Cia & " And P51Age  = " & P51Age & " And P51Clt  = " & P51Clt & " And P51Que  = " & P51Que & " And P51Fac  = " & P51Fac & " "
 
         strValores = Separadores(strValores)
 

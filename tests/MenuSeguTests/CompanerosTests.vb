@@ -114,6 +114,20 @@ Public Class CompanerosTests
     End Sub
 
     <Fact>
+    Public Sub Cola_De_Programas_IBM_Cambia_La_Situacion()
+        BaseDatos.Sql("DELETE FROM Par51IBM WHERE P51Sys = 'TSD'")
+        Dim W51 As New clPar51IBM With {.P51Prog = "IN4102B", .P51Situ = " ", .P51Sys = "TSD", .P51Ide = 8}
+        W51.GrabaReg()
+        W51 = New clPar51IBM With {.P51Prog = "IN4102B", .P51Sys = "TSD"}
+        W51.LeeReg()
+        W51.P51Situ = "P"
+        W51.UpdateReg_Status()
+        Assert.False(W51.IOerror)
+        Assert.Empty(Dialogos.Mensajes)
+        Assert.Equal("P", BaseDatos.Valor("SELECT P51Situ FROM Par51IBM WHERE P51Sys = 'TSD' AND P51Ide = 8"))
+    End Sub
+
+    <Fact>
     Public Sub Estados_Y_Poblaciones_De_La_Sesion()
         BaseDatos.Sql("DELETE FROM Nu53Edo WHERE U53Edo = 91; DELETE FROM Nu54Pob WHERE U54Edo = 91")
         BaseDatos.Sql("INSERT INTO Nu53Edo VALUES (91, 'ESTADO PRUEBA', 1); INSERT INTO Nu54Pob VALUES (91, 1, 'PUEBLO UNO'), (91, 2, 'PUEBLO DOS')")

@@ -68,6 +68,9 @@ Public Class CH1606a
         ' A fresh clCon16 on every search, so filters from the previous search do not carry over.
         ww16 = New clCon16
         ww16.C16Cia = ConDTMem.wCon01c.C01Cia
+        ' The year and period the caller gave (0 for all) have no box, so each search takes them.
+        ww16.C16Ejr = SavEjr
+        ww16.C16Pdo = SavPdo
 
         HayError = False
         TxtError = ""

@@ -92,6 +92,25 @@ Public Class ComprobantesInformesTests
     End Sub
 
     <Fact>
+    Public Sub Comprobantes_Automaticos_Del_Comprobante_Buscado_Son_Los_De_Su_Ejercicio_Y_Periodo()
+        Automatico()
+        BaseDatos.Sql("INSERT INTO Con16Cpb (C16IdeCpb, C16Cia, C16Ejr, C16Pdo, C16Tip, C16Cpb, C16Feh, C16Cpt, C16Can, C16St2, C16Sys) VALUES (970002, @p0, 2026, 11, 1, 6, '2026-11-05', 'FACTURA 0', 0, 2, 'CLI')", Conta.Cia)
+        Dim Visto As String = ""
+        Conta.AlAbrir(Of Ch1610)(Sub(f)
+                                     f.TxtC16IdeCpb.Text = "970001"
+                                     f.BtnBuscar.PerformClick()
+                                     f.BtnVerCpbAut.PerformClick()
+                                     f.Close()
+                                 End Sub)
+        Conta.AlAbrir(Of CH1606a)(Sub(f)
+                                      Visto = String.Join(" ", f.DgCon16.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("C16IdeCpb").Value)))
+                                      f.Close()
+                                  End Sub)
+        Conta.Informe("2.6")
+        Assert.Equal("970001", Visto)
+    End Sub
+
+    <Fact>
     Public Sub Comprobantes_Fijos_Dice_No_Implementado()
         Conta.Informe("2.4")
         Assert.True(Dialogos.Dijo("Proceso no implementado"))

@@ -143,8 +143,9 @@ Public Class Ch0701c
         TxtError = "Esta SEGURO que desea ELIMINAR TODOS los Registros NO Utilizados ? "
         wRta = MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If wRta = System.Windows.Forms.DialogResult.Yes Then
-            ' Bulk delete uses only the current text filter; the code filter is reset to 0.
+            ' Bulk delete uses the filter of the list shown: the code box, else the text box.
             wC07.C07Cod = 0
+            If TxtCod.Text.Length > 0 Then wC07.C07Cod = CInt(TxtCod.Text)
             wC07.C07Nom = TxtNam.Text.Trim.ToUpper
             wC07.LeeReg_ParaEliminar()
             ' Reloads the list so it shows what is left after the bulk delete.

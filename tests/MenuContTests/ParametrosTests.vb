@@ -9,7 +9,7 @@ Public Class ParametrosTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        BaseDatos.Sql("DELETE FROM Con06i WHERE C06Ide = 97 OR (C06Ide = 1 AND C06Aux = 97); DELETE FROM Con06h WHERE C06IdeH = 97; DELETE FROM Con07Cpt WHERE C07Cod = 9701")
+        BaseDatos.Sql("DELETE FROM Con06i WHERE C06Ide = 97 OR (C06Ide = 1 AND C06Aux = 97); DELETE FROM Con06h WHERE C06IdeH = 97; DELETE FROM Con07Cpt WHERE C07Cod IN (9701, 9702)")
         Conta.Limpiar()
     End Sub
 
@@ -161,6 +161,25 @@ Public Class ParametrosTests
         m.Dispose()
         ' Its uses: the voucher and its posting, a header and two lines each
         Assert.Equal("Registros: 1 CONCEPTO BUSCADO 6", Visto)
+    End Sub
+
+    <Fact>
+    Public Sub Conceptos_Sin_Uso_Buscados_Por_Codigo_Elimina_Solo_El_Mostrado()
+        BaseDatos.Sql("INSERT INTO Con07Cpt (C07Cod, C07Nom, C07Feh) VALUES (9701, 'CONCEPTO SIN USO A', '2026-01-01'), (9702, 'CONCEPTO SIN USO B', '2026-01-01')")
+        Dim Visto As String = ""
+        Conta.AlAbrir(Of Ch0701c)(Sub(f)
+                                      f.RadioBCero.PerformClick()
+                                      f.TxtCod.Text = "9701"
+                                      f.BtnBuscar.PerformClick()
+                                      Visto = f.LblCanReg.Text
+                                      f.BtnEliminar.PerformClick()
+                                      f.Close()
+                                  End Sub)
+        Dim Frm As New Ch0701c
+        Frm.MantCh0701c("")
+        Assert.Equal("Registros: 1", Visto)
+        Assert.Equal(0, CInt(BaseDatos.Valor("SELECT Count(*) FROM Con07Cpt WHERE C07Cod = 9701")))
+        Assert.Equal("CONCEPTO SIN USO B", Conta.Fila("SELECT C07Nom FROM Con07Cpt WHERE C07Cod = 9702"))
     End Sub
 
     <Fact>

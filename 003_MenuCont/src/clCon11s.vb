@@ -272,7 +272,7 @@ Public Class clCon11s
                 wNiv_n = 10
                 ' For level 10 the grouping covers every key column Armar_Balance_Det joins
                 ' MonDbHab10 on.
-                Armar_Balance_SalDbHab(wNiv_n, 2000, 91, 92)
+                Armar_Balance_SalDbHab(wNiv_n, pEjr, pPdoD, pPdoH)
                 StrLibre &= StrComando & " "
             End If
         Loop

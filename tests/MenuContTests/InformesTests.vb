@@ -85,6 +85,22 @@ Public Class InformesTests
     End Sub
 
     <Fact>
+    Public Sub Diario_De_Mayor_Da_A_Cada_Linea_Los_Montos_De_Su_Cuenta_En_El_Periodo()
+        Conta.Comprobante("VENTA CONTADO", "1.1.01.01", "D", "80", "410", "H", "80")
+        Dim Visto As New List(Of String)
+        Conta.AlAbrir(Of Ch1112)(Sub(f)
+                                     f.BtnBuscar.PerformClick()
+                                     For Each r As DataRow In CType(f.DGSaldo.DataSource, DataTable).Select("TotNiv > 10", "TotNiv")
+                                         Visto.Add(String.Join(" ", {"C03CtaE", "C11SalAnt", "C11MonDeb", "C11MonHab", "C11SalAct"}.Select(Function(c) If(IsDBNull(r(c)), "(nulo)", If(TypeOf r(c) Is Decimal, Format(r(c), "0.00"), CStr(r(c)).Trim)))))
+                                     Next
+                                     f.Close()
+                                 End Sub)
+        Dim May As New Ch1112
+        May.PrgCh1112()
+        Assert.Equal({"1.1.01.01 80.00 80.00 0.00 0.00", "4.1.01 0.00 0.00 80.00 80.00"}, Visto.ToArray)
+    End Sub
+
+    <Fact>
     Public Sub Comprobantes_En_Proceso_Lista_Los_No_Actualizados_Y_Devuelve_Uno()
         Dialogos.Iniciar(DialogResult.No)
         Dim Ide = Conta.Comprobante("PENDIENTE", "1.1.01.01", "D", "10", "310", "H", "9")

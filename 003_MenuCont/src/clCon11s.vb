@@ -430,6 +430,7 @@ Public Class clCon11s
                      "Left Join MonDbHab10 x10 On x10.C11Cia=@u.C13Cia And x10.C11Ct1=@u.C13Ct1 " &
                      "And x10.C11Ct2=@u.C13Ct2 And x10.C11Ct3=@u.C13Ct3 And x10.C11Ct4=@u.C13Ct4 And x10.C11Ct5=@u.C13Ct5 " &
                      "And x10.C11Ct6=@u.C13Ct6 And x10.C11Ct7=@u.C13Ct7 And x10.C11Ide=@u.C13Ide And x10.C11Aux=@u.C13Aux " &
+                     "And x10.C11CdC=@u.C13CdC And x10.C11Nv1=@u.C13Nv1 And x10.C11Nv2=@u.C13Nv2 And x10.C11Nv3=@u.C13Nv3 And x10.C11Nv4=@u.C13Nv4 " &
                      "Where @u.C13Cia = " & wCia_n & " And @u.C13Ejr = " & pEjr & " And @u.C13Pdo >= " & pPdoD & " And @u.C13Pdo <= " & pPdoH &
                      " And @u.C13DoH = '" & Replace(pDeHa, "'", "''") & "' "
         ' @1 to @6 do not appear in this text. Only @u and @7 depend on pDeHa.

@@ -101,6 +101,26 @@ Public Class InformesTests
     End Sub
 
     <Fact>
+    Public Sub Diario_De_Mayor_Da_Una_Vez_Cada_Linea_De_Una_Cuenta_En_Dos_Centros_De_Costo()
+        BaseDatos.Sql("INSERT INTO Con13Det (C13IdeCpb, C13IdeMov, C13Cia, C13Ct1, C13Ct2, C13Ct3, C13Ct4, C13CtaL, C13CdC, C13Nv1, C13Nv2, C13CdcL, C13Ejr, C13Pdo, C13Tip, C13Cpb, C13Feh, C13DoH, C13Mon) VALUES " &
+                      "(970001, 970001, @p0, 1, 1, 1, 1, '1101010000000', 'C1', 1, 1, 'C1010100', 2026, 12, 1, 1, '2026-12-05', 'D', 10)," &
+                      "(970001, 970002, @p0, 1, 1, 1, 1, '1101010000000', 'C1', 1, 2, 'C1010200', 2026, 12, 1, 1, '2026-12-05', 'D', 20);" &
+                      "INSERT INTO Con11Sal (C11Cia, C11Ct1, C11Ct2, C11Ct3, C11Ct4, C11CtaL, C11AuxL, C11CdC, C11Nv1, C11Nv2, C11CdcL, C11Ejr, C11Pdo, C11Deb) VALUES " &
+                      "(@p0, 1, 1, 1, 1, '1101010000000', ' ', 'C1', 1, 1, 'C1010100', 2026, 12, 10), (@p0, 1, 1, 1, 1, '1101010000000', ' ', 'C1', 1, 2, 'C1010200', 2026, 12, 20)", Conta.Cia)
+        Dim Visto As New List(Of String)
+        Conta.AlAbrir(Of Ch1112)(Sub(f)
+                                     f.BtnBuscar.PerformClick()
+                                     For Each r As DataRow In CType(f.DGSaldo.DataSource, DataTable).Select("TotNiv = 11", "C11MonDeb, C11SalAnt")
+                                         Visto.Add(Format(r("C11MonDeb"), "0.00") & " " & If(IsDBNull(r("C11SalAnt")), "(nulo)", Format(r("C11SalAnt"), "0.00")))
+                                     Next
+                                     f.Close()
+                                 End Sub)
+        Dim May As New Ch1112
+        May.PrgCh1112()
+        Assert.Equal({"10.00 10.00", "20.00 20.00"}, Visto.ToArray)
+    End Sub
+
+    <Fact>
     Public Sub Comprobantes_En_Proceso_Lista_Los_No_Actualizados_Y_Devuelve_Uno()
         Dialogos.Iniciar(DialogResult.No)
         Dim Ide = Conta.Comprobante("PENDIENTE", "1.1.01.01", "D", "10", "310", "H", "9")

@@ -282,12 +282,12 @@ Public Class ClGes18Th1
 
     Public Sub Crea_Cta_AutoCompletar()
         CtaAC = New AutoCompleteStringCollection()
-        Dim strFil1 As String = "G181Top = 'M'"
+        Dim strFil1 As String = "G181Ct2 = 0"
         dr = Dt1.Select(strFil1)
         Dim wj As Integer
         For wj = 0 To dr.Count - 1
-            ' Each item reads "G181CtaE: text".
-            CtaAC.Add(dr(wj)("G181CtaE") & ": " & dr(wj)("G181Tex").trim)
+            ' Each item reads "G181Ct1: text", e.g. "97: MOTOR".
+            CtaAC.Add(dr(wj)("G181Ct1") & ": " & dr(wj)("G181Tex").trim)
         Next
     End Sub
 

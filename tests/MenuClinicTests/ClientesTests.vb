@@ -152,6 +152,25 @@ Public Class ClientesTests
         End Using
         Assert.Equal("97 1 0 Fine motor", Clinica.Fila("SELECT G18H3Ct1, G18H3Ct2, G18H3Ct3, G18H3Tex FROM Ges18Hi3 WHERE G18H3Cus = @p0", Clinica.Cus))
     End Sub
+    <Fact>
+    Public Sub Titulos_De_Terapias_Dan_La_Lista_De_Autocompletar()
+        Dialogos.AlAbrir(Of Ge1801)(Sub(f)
+                                        f.TxtCt1.Text = "97" : f.BtnRefresh.PerformClick() : f.BtnAdd.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of Ge1801a)(Sub(f)
+            f.TxtG181Tex1.Text = "Motor" : f.BtnAddMod.PerformClick()
+        End Sub)
+        Using f As New Ge1801
+            f.CliGe1801()
+        End Using
+        ' The titles as their usual reader loads them, then the list built from them
+        Dim wg18 As New ClGes18Th1
+        wg18.LeeRegxCt1()
+        wg18.Crea_Cta_AutoCompletar()
+        Assert.Contains("97: MOTOR", wg18.CtaAC.Cast(Of String))
+    End Sub
+
     ''' <summary>An invoice of pNet to the test customer through Receivables: Add New Document; returns its id.</summary>
     Private Function Documento(pNet As String) As Integer
         Dialogos.AlAbrir(Of Cc1101a)(Sub(f)

@@ -309,6 +309,7 @@ Public Class ClGes19Att
                 If Dr.Length > 0 Then
                     Dr(0).Delete()
                     Existe = True
+                    Dt19Att.AcceptChanges()
                 End If
             End If
         End If

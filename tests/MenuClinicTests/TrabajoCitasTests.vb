@@ -34,6 +34,21 @@ Public Class TrabajoCitasTests
     End Sub
 
     <Fact>
+    Public Sub Terapeutas_De_La_Cita_Quitado_Uno_De_La_Tabla_Se_Graban_Los_Demas()
+        Dim Ide = Clinica.Cita("2026-03-02")
+        ' The appointment's attendants, a second one (the seed's therapist 1) added and then removed
+        Dim wAtt As New ClGes19Att With {.G19Ide = Ide}
+        wAtt.LeeReg()
+        wAtt.G19Att = 1 : wAtt.G19AttSeq = 2 : wAtt.AgregarAlDt()
+        wAtt.EliminarDelDt()
+        ' The appointment's attendants written again from the table
+        wAtt.G19Att = 0 : wAtt.EliminarReg()
+        wAtt.GrabarTodoElDt()
+        Assert.Equal(Clinica.Att & " 1", Clinica.Fila("SELECT G19Att, G19AttSeq FROM Ges19Att WHERE G19Ide = @p0", Ide))
+        Assert.Equal(1, wAtt.CanAtt)
+    End Sub
+
+    <Fact>
     Public Sub Modificar_Cita_Cambia_Hora_Y_Minutos_Pero_No_Quita_El_Unico_Cliente()
         Dim Ide = Clinica.Cita("2026-03-02"), Msg = ""
         Dialogos.AlAbrir(Of Ge1901b)(Sub(f)

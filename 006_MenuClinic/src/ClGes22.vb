@@ -522,7 +522,10 @@ Public Class ClGes22
 
             Else
 
-                If G22Min <> wg22a.G22Min Then
+                ' Minutes still to pay equal to the pattern's take its minutes and amount; any
+                ' other count is paid by the minutes, e.g. 30 against a 60-minute pattern of 80 pay 40.
+                If wMinFacT = wg22a.G22Min Then
+                    G22Min = wg22a.G22Min
                     G22Mon = wg22a.G22Mon
 
                 Else

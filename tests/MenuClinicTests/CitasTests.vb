@@ -103,6 +103,23 @@ Public Class CitasTests
     End Sub
 
     <Fact>
+    Public Sub Rate_De_Una_Cita_Mas_Corta_Que_El_Patron_Cobra_Sus_Minutos()
+        ' The pattern: a rated 60-minute Office appointment (80 for 60 minutes); the new one lasted 30
+        Dim Antes = Clinica.Cita("2026-02-23"), Ide = Clinica.Cita("2026-03-02", pMin:="30")
+        BaseDatos.Sql("UPDATE Ges19Cus SET G19Step = 5, G19Min2 = 60, G19Min3 = 60 WHERE G19Ide = @p2; UPDATE Ges19Cus SET G19Step = 5, G19Min2 = 30, G19Min3 = 30 WHERE G19Ide = @p0;" &
+                      "UPDATE Ges19App SET G19StepG = 5, G19Tipo = 'Office' WHERE G19Ide IN (@p0, @p2);" &
+                      "INSERT INTO Ges22Mon (G22Cia, G22Cod, G22Ide, G22Pag, G22Gru, G22Trn, G22Min, G22Mon, G22Rat, G22Ide11, G22Fac) VALUES (1, @p1, @p2, @p1, 'Therapy', 'T60', 60, 80, 100, -1, -1);" &
+                      "INSERT INTO Ges21Mon (G21Cia, G21Cod, G21Ide, G21Mon) VALUES (1, @p1, @p2, 80)", Ide, Clinica.Cus, Antes)
+        Dialogos.AlAbrir(Of Ge1931a)(Sub(f)
+                                         f.ChkBoxRated.Checked = True : f.BtnRefresh.PerformClick()
+                                         f.BtnRateApp.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Using f As New Ge1931a : f.PrgCG1931aCus(Clinica.Cus) : End Using
+        Assert.Equal("30 40.00", Clinica.Fila("SELECT G22Min, G22Mon FROM Ges22Mon WHERE G22Ide = @p0", Ide))
+    End Sub
+
+    <Fact>
     Public Sub Exportar_A_Nomina_Graba_Ges29App_Y_Marca_La_Cita_Una_Sola_Vez()
         Dim Ide = Clinica.Cita("2026-03-02")
         BaseDatos.Sql("UPDATE Ges19Cus SET G19Step = 5, G19Min2 = 0, G19Min3 = 60 WHERE G19Ide = @p0; UPDATE Ges19App SET G19StepG = 5 WHERE G19Ide = @p0", Ide)

@@ -82,7 +82,7 @@ Public Class ClOrc11
 
         If O11Lin > 0 Then
             If O11Sub = 0 Then        '... Traer Toda la Linea
-                strFiltro &= " and O11Lin >= " & O11Lin
+                strFiltro &= " and O11Lin = " & O11Lin
             Else       '... Traer ese SubLinea , o bieno Grupo ó Clase. 
                 strFiltro &= " and O11Lin = " & O11Lin & " and O11Sub = " & O11Sub
             End If

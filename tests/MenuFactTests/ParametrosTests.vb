@@ -249,4 +249,43 @@ Public Class ParametrosTests
         Assert.Equal("1 0 40 N", String.Join(" ", BaseDatos.Leer("SELECT I522TIP, I522LIN, I522TASA, I522DIA FROM INV52TC2 WHERE I522NRO = 97").Rows(0).ItemArray.Select(Function(x) If(TypeOf x Is Decimal, CDec(x).ToString("0"), x.ToString))))
         Assert.Equal("40 80", String.Join(" ", BaseDatos.Leer("SELECT I52TASA, I52PVP FROM INV52LPR WHERE I52NRO = 97 AND I52COD = @p0", Cod).Rows(0).ItemArray.Select(Function(x) CDec(x).ToString("0"))))
     End Sub
+    <Fact>
+    Public Sub Parametros_De_Una_Linea_Sin_Sub_Linea_No_Traen_Los_De_Las_Lineas_Siguientes()
+        BaseDatos.Sql("INSERT INTO INV11LIN (I11LIN, I11NAM, I11CMT) VALUES (97, 'LINEA PRUEBA', 0), (98, 'LINEA SIGUIENTE', 0)")
+        SaguFact.FacDTMem.ww11a = Nothing
+        Dim Lineas As String = ""
+        Try
+            For Each Lin In {"97", "98"}
+                Dim l = Lin
+                Dialogos.AlAbrir(Of Oc1101)(Sub(f)
+                                                f.TxtO11Tip.Text = "1" : f.TxtO11Lin.Text = l : f.TxtO11Sub.Text = "0" : f.ComboRangoCosto.SelectedIndex = 0
+                                                f.BtnAgregar.PerformClick()
+                                                Facturacion.Cerrar(f)
+                                            End Sub)
+                Dialogos.AlAbrir(Of Oc1101a)(Sub(f)
+                                                 f.TxtO11TpoRep.Text = "30" : f.TxtO11FSegr.Text = "15" : f.TxtO11Ciclo.Text = "1" : f.TxtO11CostoD.Text = "0"
+                                                 f.TxtO11CostoH.Text = "100" : f.TxtO11Fact.Text = "2" : f.TxtO11FacMes.Text = "6"
+                                                 f.BtnInsertar.PerformClick()
+                                                 Facturacion.Cerrar(f)
+                                             End Sub)
+                Dim m As New MBtnParametros
+                Facturacion.Clic(m.BtnOc1101)
+                m.Close() : m.Dispose() : Facturacion.Liberar()
+            Next
+            ' Line 97 with sub-line 0 (every sub-line of the line), then Enter.
+            Dialogos.AlAbrir(Of Oc1101)(Sub(f)
+                                            f.TxtO11Tip.Text = "1" : f.TxtO11Lin.Text = "97" : f.TxtO11Sub.Text = "0" : f.ComboRangoCosto.SelectedIndex = 0
+                                            f.BtnEnter.PerformClick()
+                                            Lineas = String.Join(" ", CType(f.Dg11p.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("O11Lin").ToString))
+                                            Facturacion.Cerrar(f)
+                                        End Sub)
+            Dim c As New MBtnParametros
+            Facturacion.Clic(c.BtnOc1101)
+            c.Close() : c.Dispose() : Facturacion.Liberar()
+        Finally
+            BaseDatos.Sql("DELETE FROM ORC11 WHERE O11LIN = 98; DELETE FROM INV11LIN WHERE I11LIN = 98")
+            SaguFact.FacDTMem.ww11a = Nothing
+        End Try
+        Assert.Equal("97", Lineas)
+    End Sub
 End Class

@@ -76,6 +76,7 @@ Public Class CC1105a
             Else
                 NroFila = 0
             End If
+            wClt11.CargarRegistro(wClt11.Dt11.Rows(NroFila))
             BuscarPagos()
             LLenarForma()
         End If
@@ -137,6 +138,8 @@ Public Class CC1105a
         ' so BuscarPagos must run before LLenarForma.
         If SaguFact.SegSagu.Wp03a.P03aNIV < 2 And wClt11.C11Trn > 300 And wClt11.C11Cpb2 = 0 And wClt11.C11Rojo1 = 0 And wClt12.Dt12a.Rows.Count < 1 Then
             BtnElimina.Visible = True
+        Else
+            BtnElimina.Visible = False
         End If
     End Sub
     Private Sub BuscarNombres()
@@ -224,6 +227,8 @@ Public Class CC1105a
     Private Sub BtnProximo_Click(sender As Object, e As EventArgs) Handles BtnProximo.Click
         If NroFila < CantiFilas - 1 Then
             NroFila += 1
+            wClt11.CargarRegistro(wClt11.Dt11.Rows(NroFila))
+            BuscarPagos()
             LLenarForma()
         Else
             TxtError = " No hay mas registros en esa dirección "
@@ -234,6 +239,8 @@ Public Class CC1105a
     Private Sub BtnAnterior_Click(sender As Object, e As EventArgs) Handles BtnAnterior.Click
         If NroFila > 0 Then
             NroFila -= 1
+            wClt11.CargarRegistro(wClt11.Dt11.Rows(NroFila))
+            BuscarPagos()
             LLenarForma()
         Else
             TxtError = " No hay mas registros en esa dirección "

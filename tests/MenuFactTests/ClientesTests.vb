@@ -406,4 +406,21 @@ Public Class ClientesTests
         m.Close() : m.Dispose() : Facturacion.Liberar()
         Assert.Equal("Registros: 1 Bs.: " & Format(58D, "N2"), Vista)
     End Sub
+    <Fact>
+    Public Sub Documento_De_Varias_Cuotas_Abre_En_La_Cuota_Pedida_Y_Pasa_A_La_Anterior_Con_Sus_Cobros()
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO CLT11 (C11IDER, C11SEQ, C11CIA, C11AGE, C11CLT, C11COD, C11QUE, C11FAC, C11FEMI, C11FVCM, C11NET, C11SAL) VALUES " &
+                      "(970051, 0, 1, 1, @p0, @p0, 1, 701, @p1, @p1, 100, 100), (970051, 1, 1, 1, @p0, @p0, 1, 701, @p1, @p1, 60, 40);" &
+                      "INSERT INTO CLT12 (C12CIA, C12AGE, C12CLT, C12COD, C12IDER, C12IDER1, C12SEQ, C12QUE, C12FAC, C12FEMI, C12TRN, C12MON) VALUES (1, 1, @p0, @p0, 970051, 1, 1, 1, 701, @p1, 352, -20)", Clt, Hoy)
+        Dim Vista As New List(Of String)
+        Dialogos.AlAbrir(Of CC1105a)(Sub(f)
+                                         Vista.Add(f.TxtSeq.Text & " " & f.LblC11Net.Text & " " & f.DgClt12.RowCount)
+                                         f.BtnAnterior.PerformClick()
+                                         Vista.Add(f.TxtSeq.Text & " " & f.LblC11Net.Text & " " & f.DgClt12.RowCount)
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Call New CC1105a().PrgCC1105a(1, Clt, 1, 701, 1)
+        Facturacion.Liberar()
+        Assert.Equal("1 " & Format(60D, "N2") & " 1 | 0 " & Format(100D, "N2") & " 0", String.Join(" | ", Vista))
+    End Sub
 End Class

@@ -81,6 +81,7 @@ Public Class CC1405a
     End Sub
 
     Private Sub LLenarForma()
+        wClt14.CargarRegistro(wClt14.Dt14.Rows(NroFila))
         LblIdeR.Text = "ID Unico: " + wClt14.C14Ider.ToString
 
         ' A C14Rojo1 of 0 means the document has no control number.

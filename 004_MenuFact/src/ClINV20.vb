@@ -462,6 +462,7 @@ Public Class ClInv20t
     End Sub
     Public Sub Modificar()
         IOerror = False
+        strValores = Separadores(strValores)
         IOerror = SaguFact.Conex.UpdaDatos(strTabla, strValores, strFiltro)
     End Sub
     ''' <summary>

@@ -57,4 +57,29 @@ Public Class ProductoNuevoTests
         Assert.Equal("1 PRIMERO 97 | 2 SEGUNDO 97", String.Join(" | ", BaseDatos.Leer("SELECT I20COD, I20NAM, I20PRV FROM INV20PRD WHERE I20TIP = @p0 ORDER BY I20COD", Tip).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
         Assert.True(Dialogos.Dijo("Debe escribir la Descripcion o Nombre del Producto"), String.Join(" | ", Dialogos.Mensajes))
     End Sub
+    <Fact>
+    Public Sub Linea_De_Descripcion_De_Un_Producto_Se_Modifica()
+        Dim Vistas As New List(Of Form)
+        Dialogos.AlAbrir(Of IN2001)(Sub(f)
+                                        Vistas.Add(f)
+                                        f.TxtI20Tip.Text = Tip.ToString : f.BtnValidar.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of IN2001a)(Sub(f)
+                                         Vistas.Add(f)
+                                         f.TxtI20Nam.Text = "PRIMERO" : f.TxtI20Prv.Text = "97" : f.TxtI20Lin.Text = "1" : f.TxtI20x01.Text = "ROJO"
+                                         f.BtnInsertar.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dim m As New OcMenu1
+        Facturacion.Clic(m.BtnProducto)
+        m.Close() : m.Dispose()
+        Vistas.ForEach(Sub(v) v.Dispose())
+        Dim w As New ClInv20t With {.I20XCia = 1, .I20XTip = Tip, .I20XCod = 1}
+        w.LeeReg()
+        w.I20XNam = "AZUL"
+        w.ModificarReg()
+        Assert.False(w.IOerror, String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("AZUL", BaseDatos.Valor("SELECT Trim(I20XNAM) FROM INV20TXT WHERE I20XTIP = @p0 AND I20XCOD = 1 AND I20XSEQ = 0", Tip))
+    End Sub
 End Class

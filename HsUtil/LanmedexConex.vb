@@ -144,6 +144,30 @@ Public Class LanmedexConex
         Return Sb.ToString
     End Function
 
+    ''' <summary>
+    ''' The values of @p0, @p1... in the statement: named for engines 1 and 2; IBM i's OleDb takes them
+    ''' by position, so there each mark becomes "?" and its value is added in the order the marks stand.
+    ''' </summary>
+    Private Shared Sub Parametros(pCmd As DbCommand, pParam() As Object)
+        If pParam Is Nothing OrElse pParam.Length = 0 Then Return
+        If parCualMotor.Trim = "1" Or parCualMotor.Trim = "2" Then
+            For i As Integer = 0 To pParam.Length - 1
+                Dim p As DbParameter = pCmd.CreateParameter
+                p.ParameterName = "@p" & i
+                p.Value = If(pParam(i), DBNull.Value)
+                pCmd.Parameters.Add(p)
+            Next
+        Else
+            pCmd.CommandText = Regex.Replace(pCmd.CommandText, "@p(\d+)\b",
+                Function(m)
+                    Dim p As DbParameter = pCmd.CreateParameter
+                    p.Value = If(pParam(CInt(m.Groups(1).Value)), DBNull.Value)
+                    pCmd.Parameters.Add(p)
+                    Return "?"
+                End Function)
+        End If
+    End Sub
+
     Private Function Adaptador() As DbDataAdapter
         Select Case parCualMotor.Trim
             Case "1" : Return New SqlClient.SqlDataAdapter
@@ -159,12 +183,13 @@ Public Class LanmedexConex
     End Sub
 
     ''' <summary>Runs a statement; returns True on error. CantRegAct keeps the rows it touched.</summary>
-    Private Function Ejecutar(pSql As String) As Boolean
+    Private Function Ejecutar(pSql As String, pParam() As Object) As Boolean
         HayError = False : TxtError = ""
         Try
             Using Cnx As DbConnection = Abrir()
                 Using Cmd As DbCommand = Cnx.CreateCommand
                     Cmd.CommandText = Dialecto(pSql)
+                    Parametros(Cmd, pParam)
                     CantRegAct = Cmd.ExecuteNonQuery()
                 End Using
             End Using
@@ -176,13 +201,14 @@ Public Class LanmedexConex
     End Function
 
     ''' <summary>Runs a whole Select (or With ... Select); an empty table on error.</summary>
-    Public Function LeerLibre(pSql As String) As DataTable
+    Public Function LeerLibre(pSql As String, ParamArray pParam() As Object) As DataTable
         Dim Dt As New DataTable
         HayError = False : TxtError = ""
         Try
             Using Cnx As DbConnection = Abrir()
                 Using Cmd As DbCommand = Cnx.CreateCommand
                     Cmd.CommandText = Dialecto(pSql)
+                    Parametros(Cmd, pParam)
                     ' A plain Fill: columns keep no length, key or null limits, so callers may write into the rows they read.
                     Using Da As DbDataAdapter = Adaptador()
                         Da.SelectCommand = Cmd
@@ -197,11 +223,11 @@ Public Class LanmedexConex
     End Function
 
     ''' <summary>Select pCampos From pTabla [Where pFiltro] pOrden; a whole Select in pTabla is run as it is.</summary>
-    Public Function LeerDatos(pTabla As String, pCampos As String, pFiltro As String, pOrden As String) As DataTable
-        If pCampos.Trim.Length < 1 Then Return LeerLibre(pTabla)
+    Public Function LeerDatos(pTabla As String, pCampos As String, pFiltro As String, pOrden As String, ParamArray pParam() As Object) As DataTable
+        If pCampos.Trim.Length < 1 Then Return LeerLibre(pTabla, pParam)
         Dim wSql As String = "Select " & pCampos & " From " & pTabla
         If pFiltro.Trim.Length > 0 Then wSql &= " Where " & pFiltro
-        Return LeerLibre(wSql & " " & pOrden)
+        Return LeerLibre(wSql & " " & pOrden, pParam)
     End Function
 
     ''' <summary>First column of the first row, Nothing when there is none.</summary>
@@ -211,24 +237,24 @@ Public Class LanmedexConex
         Return Dt.Rows(0)(0)
     End Function
 
-    Public Function WritDatos(pTabla As String, pCampos As String, pValores As String) As Boolean
-        Return Ejecutar("Insert Into " & pTabla & " " & pCampos & " Values " & pValores)
+    Public Function WritDatos(pTabla As String, pCampos As String, pValores As String, ParamArray pParam() As Object) As Boolean
+        Return Ejecutar("Insert Into " & pTabla & " " & pCampos & " Values " & pValores, pParam)
     End Function
 
     ''' <summary>Update pTabla Set pValores Where pFiltro; a whole statement in pTabla is run as it is.</summary>
-    Public Function UpdaDatos(pTabla As String, pValores As String, pFiltro As String) As Boolean
-        If pValores.Trim.Length < 1 Then Return Ejecutar(pTabla)
+    Public Function UpdaDatos(pTabla As String, pValores As String, pFiltro As String, ParamArray pParam() As Object) As Boolean
+        If pValores.Trim.Length < 1 Then Return Ejecutar(pTabla, pParam)
         Dim wSql As String = "Update " & pTabla & " Set " & pValores
         If pFiltro.Trim.Length > 0 Then wSql &= " Where " & pFiltro
-        Return Ejecutar(wSql)
+        Return Ejecutar(wSql, pParam)
     End Function
 
     ''' <summary>Delete From pTabla Where pFiltro; a whole Delete in pTabla is run as it is.</summary>
-    Public Function DeltDatos(pTabla As String, pFiltro As String) As Boolean
-        If pTabla.Trim.ToUpper.StartsWith("DELETE ") Then Return Ejecutar(pTabla)
+    Public Function DeltDatos(pTabla As String, pFiltro As String, ParamArray pParam() As Object) As Boolean
+        If pTabla.Trim.ToUpper.StartsWith("DELETE ") Then Return Ejecutar(pTabla, pParam)
         Dim wSql As String = "Delete From " & pTabla
         If pFiltro.Trim.Length > 0 Then wSql &= " Where " & pFiltro
-        Return Ejecutar(wSql)
+        Return Ejecutar(wSql, pParam)
     End Function
 
     ''' <summary>

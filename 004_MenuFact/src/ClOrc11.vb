@@ -87,13 +87,13 @@ Public Class ClOrc11
                 strFiltro &= " and O11Lin = " & O11Lin & " and O11Sub = " & O11Sub
             End If
             If O11Orden.Length > 0 Then
-                strFiltro &= " and O11Orden = '" & O11Orden & "' "
+                strFiltro &= " and O11Orden = @p0 "
             End If
         End If
 
         strOrden = "Order By O11Cia, O11Tip, O11Lin, O11Sub, O11Orden "
         Existe = False
-        Dt11s = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
+        Dt11s = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden, O11Orden)
         If Dt11s.Rows.Count > 0 Then
             Existe = True
             CargarRegistro(Dt11s.Rows(0))
@@ -154,41 +154,40 @@ Public Class ClOrc11
         Pon_Auditoria()
         strTabla = tORC11
         strCampos = "(O11Cia, O11Tip, O11Lin, O11Sub, O11Orden, O11Meses, O11TpoRep, O11FSegr, O11Ciclo, O11Moneda, O11CostoD, O11CostoH, O11Fact, O11FacMes, O11User, O11Mod)"
-        strValores = "(" & O11Cia & "; " & O11Tip & "; " & O11Lin & "; " & O11Sub & "; '" &
-                           O11Orden & "'; " &
-                           O11Meses & "; " & O11TpoRep & "; " & O11FSegr & "; " & O11Ciclo & "; '" &
-                           O11Moneda & "'; " & O11CostoD & "; " & O11CostoH & "; " &
-                           O11Fact & "; " & O11FacMes & "; '" & O11User & "'; '" & O11Mod & "')"
+        strValores = "(" & O11Cia & "; " & O11Tip & "; " & O11Lin & "; " & O11Sub & "; @p0; " &
+                           O11Meses & "; " & O11TpoRep & "; " & O11FSegr & "; " & O11Ciclo & "; @p1; " &
+                           O11CostoD & "; " & O11CostoH & "; " &
+                           O11Fact & "; " & O11FacMes & "; @p2; @p3)"
 
         strValores = Separadores(strValores)
-        IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
+        IOerror = Conex.WritDatos(strTabla, strCampos, strValores, O11Orden, O11Moneda, O11User, O11Mod)
     End Sub
     Public Sub ModificarReg()
         Pon_Auditoria()
         strTabla = tORC11
-        strFiltro = "O11Cia = " & O11Cia & " and O11Tip = " & O11Tip & " and O11Lin = " & O11Lin & " and O11Sub = " & O11Sub & " and O11Orden = '" & O11Orden & "' "
+        strFiltro = "O11Cia = " & O11Cia & " and O11Tip = " & O11Tip & " and O11Lin = " & O11Lin & " and O11Sub = " & O11Sub & " and O11Orden = @p0 "
 
         strValores = "O11Meses = " & O11Meses & "; " &
                      "O11TpoRep = " & O11TpoRep & "; " &
                      "O11FSegr = " & O11FSegr & "; " &
                      "O11Ciclo = " & O11Ciclo & "; " &
-                     "O11Moneda = '" & O11Moneda & "'; " &
+                     "O11Moneda = @p1; " &
                      "O11CostoD = " & O11CostoD & "; " &
                      "O11CostoH = " & O11CostoH & "; " &
                      "O11Fact = " & O11Fact & "; " &
                      "O11FacMes = " & O11FacMes & "; " &
-                     "O11User = '" & O11User & "'; " &
-                     "O11Mod = '" & O11Mod & "' "
+                     "O11User = @p2; " &
+                     "O11Mod = @p3 "
 
 
         strValores = Separadores(strValores)
-        IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
+        IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro, O11Orden, O11Moneda, O11User, O11Mod)
     End Sub
     Public Sub EliminaReg()
         IOerror = False
         strTabla = tORC11
-        strFiltro = "O11Cia = " & O11Cia & " and O11Tip = " & O11Tip & " and O11Lin = " & O11Lin & " and O11Sub = " & O11Sub & " and O11Orden = '" & O11Orden & "' "
-        IOerror = Conex.DeltDatos(strTabla, strFiltro)
+        strFiltro = "O11Cia = " & O11Cia & " and O11Tip = " & O11Tip & " and O11Lin = " & O11Lin & " and O11Sub = " & O11Sub & " and O11Orden = @p0 "
+        IOerror = Conex.DeltDatos(strTabla, strFiltro, O11Orden)
     End Sub
     Public Sub Ubicar_En_Dt(pCia As Integer, pTip As Integer, pLin As Integer, pSub As Integer, pOrd As String)
         ' ------------------------------------------------------------------------------

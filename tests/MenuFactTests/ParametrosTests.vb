@@ -288,4 +288,37 @@ Public Class ParametrosTests
         End Try
         Assert.Equal("97", Lineas)
     End Sub
+
+    <Fact>
+    Public Sub Parametro_De_Minimos_Y_Maximos_Se_Graba_Y_Modifica_Con_Un_Usuario_Cuyo_Nombre_Lleva_Apostrofe()
+        BaseDatos.Sql("INSERT INTO INV11LIN (I11LIN, I11NAM, I11CMT) VALUES (97, 'LINEA PRUEBA', 0)")
+        SaguFact.FacDTMem.ww11a = Nothing
+        Dim Nombre = SaguFact.SegSagu.Wp03a.P03aNombre, Grabado As String = ""
+        SaguFact.SegSagu.Wp03a.P03aNombre = "D'ALESSANDRO"
+        Try
+            ' Insertar the first time, Modificar the second (the setting then exists).
+            For Each Boton In {"BtnInsertar", "BtnModificar"}
+                Dim b = Boton
+                Dialogos.AlAbrir(Of Oc1101)(Sub(f)
+                                                f.TxtO11Tip.Text = "1" : f.TxtO11Lin.Text = "97" : f.TxtO11Sub.Text = "0" : f.ComboRangoCosto.SelectedIndex = 0
+                                                f.BtnAgregar.PerformClick()
+                                                Facturacion.Cerrar(f)
+                                            End Sub)
+                Dialogos.AlAbrir(Of Oc1101a)(Sub(f)
+                                                 f.TxtO11TpoRep.Text = If(b = "BtnInsertar", "30", "45") : f.TxtO11FSegr.Text = "15" : f.TxtO11Ciclo.Text = "1" : f.TxtO11CostoD.Text = "0"
+                                                 f.TxtO11CostoH.Text = "100" : f.TxtO11Fact.Text = "2" : f.TxtO11FacMes.Text = "6"
+                                                 CType(f.Controls.Find(b, True)(0), Button).PerformClick()
+                                                 Facturacion.Cerrar(f)
+                                             End Sub)
+                Dim m As New MBtnParametros
+                Facturacion.Clic(m.BtnOc1101)
+                m.Close() : m.Dispose() : Facturacion.Liberar()
+                Grabado &= String.Join(" ", BaseDatos.Leer("SELECT O11TPOREP, O11USER FROM ORC11 WHERE O11LIN = 97").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & " " & r(1))) & "|"
+            Next
+        Finally
+            SaguFact.SegSagu.Wp03a.P03aNombre = Nombre
+        End Try
+        Assert.True(Dialogos.Mensajes.Count = 0, String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("30 D'ALESSANDRO|45 D'ALESSANDRO|", Grabado)
+    End Sub
 End Class

@@ -140,6 +140,8 @@ Public Class In3407b
         ww34m.I34Div = SavDiv
         ww34m.I34Lin = SavLin
         ww34m.C01NamL = SavNam
+        ww34m.FechaDes = SavDes
+        ww34m.FechaHas = SavHas
         ww34m.Lee_34_Sum1()
         ' Only the designer columns are shown. I34BSub binds to the I34Sub field, and CellClick
         ' reads cells by column name, not by field.

@@ -460,6 +460,23 @@ Public Class ProductosTests
         Assert.Equal("R: 1 5 " & Format(580D, "#,##0.00"), Vista)
     End Sub
     <Fact>
+    Public Sub Ventas_Del_Cliente_Por_Linea_Suman_Solo_El_Periodo_Elegido()
+        ' The screen opens on this month up to today; a sale of 2001 is outside the period.
+        Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
+        BaseDatos.Sql("INSERT INTO INV34MOV (I34IDER, I34CIA, I34AGE, I34DIV, I34TIP, I34COD, I34PRV, I34CLT, I34FEH, I34CAN, I34BRU, I34IMV, I34NET) VALUES " &
+                      "(970058, 1, 1, 1, 1, @p0, 1, @p1, @p2, -3, 300, 48, 348), (970059, 1, 1, 1, 1, @p0, 1, @p1, '2001-01-01', -2, 200, 32, 232)", Cod, Clt, Hoy)
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of In3407b)(Sub(f)
+                                         f.TxtI34Clt.Text = Clt.ToString : f.BtnBuscar.PerformClick()
+                                         Vista = f.TxtCanReg.Text & " " & f.TxtCan.Text & " " & f.TxtNet.Text
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnConsultaClt
+        m.CBoxVta.SelectedIndex = 2
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.Equal("R: 1 3 " & Format(348D, "#,##0.00"), Vista)
+    End Sub
+    <Fact>
     Public Sub Documentos_De_Movimiento_Interno_Del_Cliente_Se_Listan_Todos_Sin_Mirar_Las_Fechas()
         Dim Hoy = CStr(BaseDatos.Valor("SELECT I00HOY FROM INV00"))
         BaseDatos.Sql("INSERT INTO INV31HED (I31IDER, I31CIA, I31AGE, I31CLT, I31FEH, I31DOC, I31TRN) VALUES " &

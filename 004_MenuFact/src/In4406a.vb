@@ -48,6 +48,7 @@ Public Class In4406a
     Private Sub BuscarInv43()
         ww43.Ubicar_En_Dt43()
         If ww43.Existe Then
+            ww44 = ww43.ww44
             Mostrar43()
             Mostrar44()
         End If

@@ -145,4 +145,28 @@ Public Class FacturacionTests
         Assert.Equal(Antes + 2, SaguFact.FacDTMem.NuevoNumeroIdeRegINV())
         Assert.Equal(Antes + 2, CInt(BaseDatos.Valor("SELECT I00IDE1 FROM INV00")))
     End Sub
+
+    <Fact>
+    Public Sub Detalle_De_Un_Documento_Buscado_Muestra_Sus_Lineas()
+        Dim m = Facturacion.Menu
+        m.TxtCltNro.Text = Clt.ToString : m.TxtTrnNro.Text = "297" : m.TxtDocNro.Text = ""
+        Dialogos.AlAbrir(Of In4301a)(Sub(f)
+                                         f.TxtI44Fab.Text = Fab : f.TxtI44Can.Text = "3"
+                                         f.BtnContinuar.PerformClick()
+                                         f.BtnFacturar.PerformClick()
+                                     End Sub)
+        m.BtnIn4301a.PerformClick()
+        ' In4406a through FactIn4406a: the document is looked up by its customer.
+        Dim Doc As New clInv43 With {.I43Cia = 1, .I43Clt = Clt}
+        Doc.LeeReg()
+        Dim Vista As String = ""
+        Dialogos.AlAbrir(Of In4406a)(Sub(f)
+                                         Vista = f.LblCanReg.Text & " " & f.LblBru.Text
+                                         f.Close()
+                                     End Sub)
+        Dim d As New In4406a
+        d.FactIn4406a(Doc)
+        d.Dispose()
+        Assert.Equal("Registros: 1 " & Format(300D, "N2"), Vista)
+    End Sub
 End Class

@@ -26,8 +26,8 @@ Public Class Pd0106a
         Text = Me.Name & ",  Operador: " & SaguFact.SegSagu.Wp03a.P03aNombre.Trim & ", Nivel: " & SaguFact.SegSagu.Wp03a.P03aNIV
 
         ' Filtro para el Archivo de Interés y la Compañía de Trabajo
-        strFiltro = "P04CIA=" & SaguFact.FacDTMem.ww01a.I01Cia
-        strFiltro += " and P04AGE=" & SaguFact.FacDTMem.ww02a.I02Age
+        strFiltro = "P01CIA=" & SaguFact.FacDTMem.ww01a.I01Cia
+        strFiltro += " and P01AGE=" & SaguFact.FacDTMem.ww02a.I02Age
 
         ' Obtener los datos iniciales de la consulta.
         DTw = SaguFact.Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)

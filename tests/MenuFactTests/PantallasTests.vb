@@ -39,12 +39,15 @@ Public Class PantallasTests
 
     <Fact>
     Public Sub Papel_De_Seguridad_Muestra_Tipo_Descripcion_Y_Sistema()
-        BaseDatos.Sql("DELETE FROM PDS01 WHERE P01TIP = 97; INSERT INTO PDS01 (P04CIA, P04AGE, P01TIP, P01NAM, P01SYS) VALUES (1, 1, 97, 'FORMA PRUEBA', 'FAC')")
+        BaseDatos.Sql("DELETE FROM PDS01 WHERE P01TIP = 97; INSERT INTO PDS01 (P01CIA, P01AGE, P01TIP, P01NAM, P01SYS) VALUES (1, 1, 97, 'FORMA PRUEBA', 'FAC')")
         Dim Fila As String = ""
         Dialogos.AlAbrir(Of Pd0106a)(Sub(f)
-                                         Dim r = f.DGPds04.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("P01TIP").Value) = 97)
-                                         Fila = r.Cells("P01NAM").Value & " " & r.Cells("P01SYS").Value
-                                         f.Close()
+                                         Try
+                                             Dim r = f.DGPds04.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("P01TIP").Value) = 97)
+                                             Fila = r.Cells("P01NAM").Value & " " & r.Cells("P01SYS").Value
+                                         Finally
+                                             f.Close()
+                                         End Try
                                      End Sub)
         Facturacion.Menu.BtnPd0106a.PerformClick()
         BaseDatos.Sql("DELETE FROM PDS01 WHERE P01TIP = 97")

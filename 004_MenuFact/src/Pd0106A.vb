@@ -1,8 +1,7 @@
 Imports MenuFact.SaguFact
 Public Class Pd0106a
     ''' <summary>
-    ''' Stays Nothing until the caller assigns it, and the double-click writes into it, so set it
-    ''' before calling FactPd0406a.
+    ''' Stays Nothing unless a row is double-clicked, which fills it with the row's type.
     ''' </summary>
     Public RetornoPd0106a As RetornoPd0106A = Nothing
 
@@ -54,6 +53,7 @@ Public Class Pd0106a
         If Me.DGPds04.RowCount > 0 Then
             If Not (Me.DGPds04.CurrentRow.Index < 0) Then
 
+                RetornoPd0106a = New RetornoPd0106A
                 ' P01Tip must hold an integer value or CInt throws.
                 RetornoPd0106a.P01Tip = CInt(DGPds04.CurrentRow.Cells("P01Tip").Value.ToString)
                 ' Both text fields get "¬" appended, so readers must expect it.

@@ -54,6 +54,26 @@ Public Class PantallasTests
         Assert.Equal("FORMA PRUEBA FAC", Fila)
     End Sub
 
+    <Fact>
+    Public Sub Papel_De_Seguridad_Doble_Clic_Devuelve_El_Tipo_Elegido()
+        BaseDatos.Sql("DELETE FROM PDS01 WHERE P01TIP = 97; INSERT INTO PDS01 (P01CIA, P01AGE, P01TIP, P01NAM, P01SYS) VALUES (1, 1, 97, 'FORMA PRUEBA', 'FAC')")
+        Dim Prg As Pd0106a = Nothing
+        Dialogos.AlAbrir(Of Pd0106a)(Sub(f)
+                                         Prg = f
+                                         Try
+                                             Dim r = f.DGPds04.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("P01TIP").Value) = 97)
+                                             f.DGPds04.CurrentCell = r.Cells("P01NAM")
+                                             Facturacion.Hacer(f, Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DGPds04, {EventArgs.Empty}))
+                                         Finally
+                                             f.Close()
+                                         End Try
+                                     End Sub)
+        Facturacion.Menu.BtnPd0106a.PerformClick()
+        BaseDatos.Sql("DELETE FROM PDS01 WHERE P01TIP = 97")
+        Assert.Empty(Facturacion.Errores)
+        Assert.Equal("97 FORMA PRUEBA", Prg.RetornoPd0106a.P01Tip & " " & Prg.RetornoPd0106a.P01Nam.TrimEnd("¬"c))
+    End Sub
+
     <Theory>
     <InlineData("MBtnClientes")>
     <InlineData("MBtnConsulta")>

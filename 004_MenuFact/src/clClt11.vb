@@ -701,7 +701,7 @@ Public Class clClt11
         C11Mny = pww14.C14Mny
         C11Tasa = pww14.C14Tasa
         C11BruD = pww14.C14BruD
-        C11DctD = pww14.C14Dct
+        C11DctD = pww14.C14DctD
         C11IsrD = pww14.C14IsrD
         C11NetD = C11BruD + C11DctD + C11IsrD
         C11MovD = 0

@@ -169,4 +169,23 @@ Public Class FacturacionTests
         d.Dispose()
         Assert.Equal("Registros: 1 " & Format(300D, "N2"), Vista)
     End Sub
+
+    <Fact>
+    Public Sub Factura_Con_Descuento_Pasa_A_Cobrar_Con_Su_Descuento_En_Dolares()
+        BaseDatos.Sql("INSERT INTO INV20PRD (I20CIA, I20TIP, I20COD, I20TDA) VALUES (1, 1, @p0, 9);" &
+                      "INSERT INTO INV21FAB (I21CIA, I21TIP, I21COD, I21PRV, I21FAB, I21NAM, I21SOR) VALUES (1, 1, @p0, 1, @p1, 'SERVICIO PRUEBA', 0);" &
+                      "INSERT INTO INV52LPR (I52CIA, I52NRO, I52TIP, I52COD, I52PRV, I52PVP, I52USDF, I52DCP) VALUES (1, 1, 1, @p0, 1, 100, 2, 10)", Srv, FabS)
+        Dim m = Facturacion.Menu
+        m.TxtCltNro.Text = Clt.ToString : m.TxtTrnNro.Text = "297" : m.TxtDocNro.Text = ""
+        Dialogos.AlAbrir(Of In4301a)(Sub(f)
+                                         f.TxtI44Fab.Text = FabS : f.TxtI44Can.Text = "2" : f.TxtDc2.Text = "10"
+                                         f.BtnContinuar.PerformClick()
+                                         f.BtnFacturar.PerformClick()
+                                     End Sub)
+        m.BtnIn4301a.PerformClick()
+        Facturacion.Aprobar_E_Imprimir(Clt)
+        ' 2 units at 100 (2 dollars each) less 10 %: in dollars the gross is 4 and the discount -0.4.
+        Assert.Equal("4 -0.4 3.6", Fila("SELECT C14BRUD, C14DCTD, C14SALD FROM CLT14 WHERE C14CLT = @p0", Clt))
+        Assert.Equal("200 -20 180 180 4 -0.4 3.6 3.6", Fila("SELECT C11BRU, C11DCT, C11NET, C11SAL, C11BRUD, C11DCTD, C11NETD, C11SALD FROM CLT11 WHERE C11CLT = @p0", Clt))
+    End Sub
 End Class

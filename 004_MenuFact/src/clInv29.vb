@@ -783,7 +783,8 @@ Public Class clInv29
 
         Repara_Elim()
 
-        ' Each pass merges at most one pair and then rereads, so k duplicates take k + 1 passes.
+        ' Each pass merges one layer (with its equals) and then rereads, so k duplicates take at
+        ' most k + 1 passes.
         Repitelo = True
         While Repitelo
 
@@ -795,6 +796,7 @@ Public Class clInv29
 
     Private Sub Repara_Loop()
 
+        Dim Iguales As Boolean
         Repitelo = False
         DupAge = 0
         DupAut = 0
@@ -814,15 +816,21 @@ Public Class clInv29
 
             CargarRegistro(wrb)
 
-            ' Rows are ordered by Age, Cus and Cos, so duplicates sit next to each other. Example:
+            ' Rows are ordered by Age, Cus, Cos and Aut, so duplicates sit next to each other, and
+            ' layers equal in Aut and stock as well sit together. Example:
             ' two layers with Age 1, the same costs and stock 4 and 6: the 6 is added to the 4
             ' row, giving 10, and the 6 row is deleted.
             If DupAge = I29Age And DupCus = I29Cus And DupCos = I29Cos Then
 
-                ' Repara_Suma must run first. It clears strFiltro, so Repara_Elim builds its
-                ' filter from the current row's fields and deletes that row, not the kept one.
-                Repara_Suma()
+                ' Layers equal in every filtered field can't be told apart, so Repara_Elim deletes
+                ' the current row with all its equals (CantRegAct of them) and their whole stock
+                ' is added to the kept row. When the kept row is one of those equals, it is gone
+                ' too and one layer with that stock is written in their place.
+                Iguales = DupAut = I29Aut And DupEx2 = I29Ex2
                 Repara_Elim()
+                I29Ex2 = I29Ex2 * Conex.CantRegAct
+                If Not IOerror And Iguales Then Graba_Reg29()
+                If Not IOerror And Not Iguales Then Repara_Suma()
                 Repitelo = True
                 Exit For
 
@@ -841,7 +849,7 @@ Public Class clInv29
                    " And I29Cod = " & I29Cod & " And I29Prv = " & I29Prv
 
         If I29Age > 0 Then strLibre += " And I29Age = " & I29Age
-        strLibre += " Order By I29Age, I29Cus, I29Cos, I29Ex2 "
+        strLibre += " Order By I29Age, I29Cus, I29Cos, I29Aut, I29Ex2 "
 
         Dt29c = Conex.LeerLibre(strLibre)
 

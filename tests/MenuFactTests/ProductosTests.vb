@@ -509,4 +509,41 @@ Public Class ProductosTests
         m.Close() : m.Dispose() : Facturacion.Liberar()
         Assert.Equal("Registros: 1 2026-10-31 10 " & Format(50D, "N2"), Vista)
     End Sub
+    <Fact>
+    Public Sub Consolidar_Capas_Iguales_Deja_Una_Con_Toda_Su_Existencia()
+        ' Two equal layers (same agency, document, costs and stock), as two equal receipt lines leave them: no screen here makes them.
+        BaseDatos.Sql("INSERT INTO INV29CAP (I29CIA, I29AGE, I29TIP, I29COD, I29PRV, I29AUT, I29COS, I29CUS, I29EX1, I29EX2) VALUES " &
+                      "(1, 1, 1, @p0, 1, 5, 4, 1, 3, 3), (1, 1, 1, @p0, 1, 5, 4, 1, 3, 3)", Cod)
+        ' Without an end, the consolidation would run on forever: after 60 seconds its layers are taken away, which ends it.
+        Dim Termino As New Threading.ManualResetEvent(False), Colgado As Boolean = False
+        Dim Guardia As New Threading.Thread(Sub()
+                                                If Termino.WaitOne(60000) Then Return
+                                                Colgado = True
+                                                BaseDatos.Sql("DELETE FROM INV29CAP WHERE I29COD = @p0", Cod)
+                                            End Sub)
+        Guardia.Start()
+        Dim Vista As String = "", Vistas As New List(Of Form)
+        Dialogos.AlAbrir(Of In2901)(Sub(f)
+                                        Vistas.Add(f)
+                                        f.TxtFab.Text = Fab : f.BtnBuscar.PerformClick()
+                                        Dim r = f.DG29.Rows(0)
+                                        f.DG29.CurrentCell = r.Cells("I29Cos")
+                                        Facturacion.Celda(f.DG29, f.DG29.Columns("I29Cos").Index, r.Index)
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of IN2901a)(Sub(f)
+                                         Vistas.Add(f)
+                                         f.Btn_Consolidar.PerformClick()
+                                         Termino.Set()
+                                         Vista = f.LblCanRegis.Text & " " & f.LblExiTot.Text
+                                         f.Close()
+                                     End Sub)
+        Dim m As New MBtnConsultaPrd
+        m.MenuIn2901_m.PerformClick()
+        Termino.Set() : Guardia.Join()
+        m.Close() : m.Dispose() : Vistas.ForEach(Sub(v) v.Dispose())
+        Assert.False(Colgado, "Consolidar no termino")
+        Assert.Equal("Registros: 1 Existencia Total: 6", Vista)
+        Assert.Equal("6", String.Join(",", BaseDatos.Leer("SELECT I29EX2 FROM INV29CAP WHERE I29COD = @p0", Cod).Rows.Cast(Of DataRow).Select(Function(x) x(0).ToString)))
+    End Sub
 End Class

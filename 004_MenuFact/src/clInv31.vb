@@ -273,10 +273,19 @@ Public Class clInv31
         End If
         HayError = False
         ' The header is written first, then the detail lines. The 41 record is marked as posted
-        ' only after both steps run.
+        ' only after both steps succeed; a failed one leaves it pending.
         Arma_Datos_31h()
         Graba_Reg31()
+        If HayError Then
+            TxtError = "(ClInv31: Pasa_41a31) No se pudo Grabar Reg_31."
+            Exit Sub
+        End If
         Pasa_42a32()
+        If ww32m.IOerror Then
+            HayError = True
+            TxtError = "(ClInv31: Pasa_41a31) No se pudo Grabar Reg_32."
+            Exit Sub
+        End If
         ww41h.I41St1 = 1
         ww41h.Modificar_1()
         ' Hands the updated 41 object back through the ByRef argument.

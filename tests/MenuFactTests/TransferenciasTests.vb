@@ -167,6 +167,19 @@ Public Class TransferenciasTests
         Assert.Equal("1 True | 0 False 0", Vista)
     End Sub
 
+    <Fact>
+    Public Sub Movimiento_Cuya_Cabecera_No_Se_Graba_Queda_Pendiente()
+        ' A pending movement of agency 97 with no number yet: its history header (INV31HED) is refused (Graba_Reg31 needs the number). No screen here leaves one.
+        BaseDatos.Sql("INSERT INTO INV05TRN (I05TRN, I05NOM, I05LOK, I05NIV, I05ISG, I05TRX, I05IEX, I05IXX) VALUES (161, 'ENVIO', 'N', 9, '-', 162, 1, 2);" &
+                      "INSERT INTO INV41HED (I41IDER, I41CIA, I41AGE, I41TRN, I41FEH, I41ST1, I41ST2) VALUES (970097, 1, @p1, '161', '2026-12-01', '0', '0');" &
+                      "INSERT INTO INV42MOV (I42IDER, I42IDER1, I42CIA, I42AGE, I42TIP, I42COD, I42PRV, I42FAB, I42FEH, I42TRN, I42CAN, I42ST1, I42ST2) VALUES (970097, 1, 1, @p1, 1, @p0, 1, @p2, '2026-12-01', '161', -2, '1', '0')", Cod, Ag2, Fab)
+        Dim w31 As New clInv31
+        w31.Pasa_41a31(New clInv41 With {.I41IdeR = 970097})
+        Assert.True(w31.HayError)
+        Assert.Equal("0", Trim(BaseDatos.Valor("SELECT I41ST1 FROM INV41HED WHERE I41IDER = 970097")))
+        Assert.Equal(0L, CLng(BaseDatos.Valor("SELECT Count(*) FROM INV32MOV WHERE I32IDER = 970097")))
+    End Sub
+
     Private Function Exi() As String
         Return String.Join(" | ", BaseDatos.Leer("SELECT I22AGE, I22EX1, I22EX2 FROM INV22EXI WHERE I22COD = @p0 ORDER BY I22AGE", Cod).Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray)))
     End Function

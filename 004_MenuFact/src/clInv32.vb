@@ -387,8 +387,8 @@ Public Class clInv32
 
     Public Sub Pasa_42a32(ByRef pW42m As clInv42)
         ww42m = pW42m
-        ' Only lines with I42St1 = 1 are copied, each written on its own. IOerror reflects only
-        ' the last write, and the fields keep the values of the last copied line.
+        ' Only lines with I42St1 = 1 are copied, each written on its own. A failed write stops
+        ' the copy with IOerror set, and the fields keep the values of the last copied line.
         For Each wr In ww42m.Dt42m.Rows
             ww42m.CargarRegistro(wr)
             If ww42m.I42St1 = 1 Then
@@ -428,6 +428,7 @@ Public Class clInv32
                 I32St2 = ww42m.I42St2
 
                 Graba_Reg32()
+                If IOerror Then Exit For
             End If
         Next
 

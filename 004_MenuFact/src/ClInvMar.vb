@@ -105,10 +105,10 @@ Public Class ClInv52t1
 
         strTabla = tInv521
         strCampos = "(I521Cia, I521Nro, I521TasaC, I521TasaH, I521Dat, I521Hor, I521Usr) "
-        strValores = "(" & I521Cia & "; " & I521Nro & "; " & I521TasaC & "; " & I521TasaH & "; '" & I521Dat & "'; '" & I521Hor & "'; '" & I521Usr & "') "
+        strValores = "(" & I521Cia & "; " & I521Nro & "; " & I521TasaC & "; " & I521TasaH & "; '" & I521Dat & "'; '" & I521Hor & "'; @p0) "
         strValores = Separadores(strValores)
 
-        IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
+        IOerror = Conex.WritDatos(strTabla, strCampos, strValores, I521Usr)
 
     End Sub
 
@@ -116,16 +116,16 @@ Public Class ClInv52t1
         Pon_Auditoria()
 
         StrLibre = "Update " & tInv521 & " " &
-            "Set I521TASAC = " & I521TasaC & "; I521TASAH = " & I521TasaH & "; I521Dat =  '" & I521Dat & "'; I521Hor = '" & I521Hor & "'; I521Usr =  '" & I521Usr & "' " &
+            "Set I521TASAC = " & I521TasaC & "; I521TASAH = " & I521TasaH & "; I521Dat =  '" & I521Dat & "'; I521Hor = '" & I521Hor & "'; I521Usr =  @p0 " &
             "Where I521Cia = " & I521Cia & " And I521Nro = " & I521Nro & " And (I521TASAC <> " & I521TasaC & " Or I521TASAH <> " & I521TasaH & ") "
         Call Modifica_Libre()
 
         StrLibre = "Update " & tInv522 & " " &
-            "Set I522TASA = " & I521TasaC & "; I522Dat =  '" & I521Dat & "'; I522Hor = '" & I521Hor & "'; I522Usr =  '" & I521Usr & "' " &
+            "Set I522TASA = " & I521TasaC & "; I522Dat =  '" & I521Dat & "'; I522Hor = '" & I521Hor & "'; I522Usr =  @p0 " &
             "Where I522Cia = " & I521Cia & " And I522Nro = " & I521Nro & " And I522Dia = 'N' And I522TASA <> " & I521TasaC
         Call Modifica_Libre()
         StrLibre = "Update " & tInv522 & " " &
-            "Set I522TASA = " & I521TasaH & "; I522Dat =  '" & I521Dat & "'; I522Hor = '" & I521Hor & "'; I522Usr =  '" & I521Usr & "' " &
+            "Set I522TASA = " & I521TasaH & "; I522Dat =  '" & I521Dat & "'; I522Hor = '" & I521Hor & "'; I522Usr =  @p0 " &
             "Where I522Cia = " & I521Cia & " And I522Nro = " & I521Nro & " And I522Dia = 'S' And I522TASA <> " & I521TasaH
         Call Modifica_Libre()
 
@@ -133,20 +133,20 @@ Public Class ClInv52t1
     Sub Modifica_Libre()
         IOerror = False
         StrLibre = Separadores(StrLibre)
-        IOerror = Conex.UpdaDatos(StrLibre, "", "")
+        IOerror = Conex.UpdaDatos(StrLibre, "", "", I521Usr)
     End Sub
     Public Sub Modifica_Reg()
         Call Pon_Auditoria()
 
         strTabla = tInv521
         strFiltro = "I521Cia = " & I521Cia & " And I521Nro = " & I521Nro
-        strValores = "I521TasaC = " & I521TasaC & "; I521TasaH = " & I521TasaH & "; I521Dat = '" & I521Dat & "'; I521Hor = '" & I521Hor & "'; I521Usr = '" & I521Usr & "' "
+        strValores = "I521TasaC = " & I521TasaC & "; I521TasaH = " & I521TasaH & "; I521Dat = '" & I521Dat & "'; I521Hor = '" & I521Hor & "'; I521Usr = @p0 "
         Call Modificar()
     End Sub
     Public Sub Modificar()
         IOerror = False
         strValores = Separadores(strValores)
-        IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
+        IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro, I521Usr)
     End Sub
     Public Sub EliminaReg()
         IOerror = False
@@ -339,12 +339,12 @@ Public Class ClInv52t2
         strTabla = tInv522
         strCampos = "(I522Cia, I522Nro, I522Tip, I522Lin, I522Tasa, I522Dia, I522Dat, I522Hor, I522Usr) "
         strValores = "(" & I522Cia & "; " & I522Nro & "; " & I522Tip & "; " & I522Lin & "; " & I522Tasa & "; '" &
-            I522Dia & "'; '" & I522Dat & "'; '" & I522Hor & "'; '" & I522Usr & "') "
+            I522Dia & "'; '" & I522Dat & "'; '" & I522Hor & "'; @p0) "
 
         strValores = Separadores(strValores)
 
 
-        IOerror = Conex.WritDatos(strTabla, strCampos, strValores)
+        IOerror = Conex.WritDatos(strTabla, strCampos, strValores, I522Usr)
     End Sub
 
     Public Sub ModificaReg()
@@ -353,7 +353,7 @@ Public Class ClInv52t2
         strTabla = tInv522
         strFiltro = "I522Cia = " & I522Cia & " And I522Nro = " & I522Nro & " And I522Tip = " & I522Tip & " and I522Lin = " & I522Lin
         strValores = "I522Tasa = " & I522Tasa & "; I522Dia = '" & I522Dia & "'; " &
-            "I522Dat = '" & I522Dat & "'; I522Hor = '" & I522Hor & "'; I522Usr = '" & I522Usr & "' "
+            "I522Dat = '" & I522Dat & "'; I522Hor = '" & I522Hor & "'; I522Usr = @p0 "
 
         Call Modificar()
 
@@ -363,11 +363,11 @@ Public Class ClInv52t2
         IOerror = False
         strValores = Separadores(strValores)
 
-        IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro)
+        IOerror = Conex.UpdaDatos(strTabla, strValores, strFiltro, I522Usr)
     End Sub
     Public Sub Modifica_Libre()
         IOerror = False
-        IOerror = Conex.UpdaDatos(StrLibre, "", "")
+        IOerror = Conex.UpdaDatos(StrLibre, "", "", I52ClaN)
     End Sub
     Public Sub Modificar_Precios()
 
@@ -400,14 +400,14 @@ Public Class ClInv52t2
             "Set I52USDF = (I52PVP / " & I521TasaH & ") " &
             "Where I52Cia = " & I522Cia & " And I52Nro = " & I522Nro & " And I52Tip = " & I522Tip & " " &
             "And I52PVP > 0 and I52FehC = '" & I52FehC & "' " &
-            "And I52ClaN = '" & I52ClaN & "' And I52Hora = '" & I52Hora & "' "
+            "And I52ClaN = @p0 And I52Hora = '" & I52Hora & "' "
         Call Modifica_Libre()
 
         StrLibre = "Update " & tInv52L &
             "Set I52PVP = (I52USDF * " & I521TasaH & ") " &
             "Where I52Cia = " & I522Cia & " And I52Nro = " & I522Nro & " And I52Tip = " & I522Tip & " " &
             "And I52USDF > 0 and I52FehC = '" & I52FehC & "' " &
-            "And I52ClaN = '" & I52ClaN & "' And I52Hora = '" & I52Hora & "' "
+            "And I52ClaN = @p0 And I52Hora = '" & I52Hora & "' "
         Call Modifica_Libre()
 
     End Sub
@@ -476,7 +476,7 @@ Public Class ClInv52t2
         wDate = Now
         I52Hora = wDate.ToString("HH.mm.ss")
         strAuditoria = "I52FehC = '" & I52FehC & "', " &
-            "I52ClaN = '" & I52ClaN & "', " &
+            "I52ClaN = @p0, " &
             "I52Hora = '" & I52Hora & "' "
 
     End Sub

@@ -200,6 +200,8 @@ Public Class ParametrosTests
     Public Sub Tasa_Global_De_La_Lista_Se_Graba_Desde_La_Existencia_Nacional()
         BaseDatos.Sql("INSERT INTO INV51LPR (I51CIA, I51NRO, I51NAM) VALUES (1, 97, 'LISTA PRUEBA')")
         Dim Vistas As New List(Of Form), Tasa As String = ""
+        Dim Nombre = SaguFact.SegSagu.Wp03a.P03aNombre
+        SaguFact.SegSagu.Wp03a.P03aNombre = "D'ALESSANDRO"
         Dialogos.AlAbrir(Of IN2208a)(Sub(f)
                                          Vistas.Add(f)
                                          f.BtnPVP.PerformClick()
@@ -212,22 +214,27 @@ Public Class ParametrosTests
                                          Facturacion.Celda(f.Dg52a, f.Dg52a.Columns("BtnMod").Index, r.Index)
                                          f.TxtI521TasaC.Text = "40"
                                          f.Btn_Modificar.PerformClick()
-                                         Tasa = CStr(f.Dg52a.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I51Nro").Value) = 97).Cells("I521TasaC").Value)
+                                         Tasa = f.Dg52a.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I51Nro").Value) = 97).Cells("I521TasaC").Value.ToString
                                          f.Close()
                                      End Sub)
         Dim m As New MBtnConsultaPrd
-        m.MenuIn2208a_m.PerformClick()
+        Try
+            m.MenuIn2208a_m.PerformClick()
+        Finally
+            SaguFact.SegSagu.Wp03a.P03aNombre = Nombre
+        End Try
         m.Close() : m.Dispose()
         Vistas.ForEach(Sub(v) v.Dispose())
         Assert.Equal(40D, CDec(Tasa))
-        Assert.Equal(40D, CDec(BaseDatos.Valor("SELECT I521TASAC FROM INV52TC1 WHERE I521CIA = 1 AND I521NRO = 97")))
+        Assert.Equal("40 D'ALESSANDRO", String.Join(" ", BaseDatos.Leer("SELECT I521TASAC, I521USR FROM INV52TC1 WHERE I521CIA = 1 AND I521NRO = 97").Rows(0).ItemArray.Select(Function(x) If(TypeOf x Is Decimal, CDec(x).ToString("0"), x.ToString))))
     End Sub
     <Fact>
     Public Sub Tasa_Por_Tipo_Se_Graba_Y_Calcula_El_Precio_En_Bolivares_De_La_Lista()
         BaseDatos.Sql("INSERT INTO INV51LPR (I51CIA, I51NRO, I51NAM) VALUES (1, 97, 'LISTA PRUEBA');" &
                       "INSERT INTO INV52TC1 (I521CIA, I521NRO, I521TASAC, I521TASAH) VALUES (1, 97, 40, 20);" &
                       "INSERT INTO INV52LPR (I52CIA, I52NRO, I52TIP, I52COD, I52PRV, I52USD, I52PVP) VALUES (1, 97, 1, @p0, 1, 2, 9)", Cod)
-        Dim Vistas As New List(Of Form)
+        Dim Vistas As New List(Of Form), Nombre = SaguFact.SegSagu.Wp03a.P03aNombre
+        SaguFact.SegSagu.Wp03a.P03aNombre = "D'ALESSANDRO"
         Dialogos.AlAbrir(Of In5202a)(Sub(f)
                                          Vistas.Add(f)
                                          Dim r = f.Dg52a.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("I51Nro").Value) = 97)
@@ -244,11 +251,16 @@ Public Class ParametrosTests
                                          f.Close()
                                      End Sub)
         Dim w As New In5202a
-        w.PrgIn5202a()
+        Try
+            w.PrgIn5202a()
+        Finally
+            SaguFact.SegSagu.Wp03a.P03aNombre = Nombre
+        End Try
         Vistas.ForEach(Sub(v) v.Dispose()) : w.Dispose()
-        Assert.Equal("1 0 40 N", String.Join(" ", BaseDatos.Leer("SELECT I522TIP, I522LIN, I522TASA, I522DIA FROM INV52TC2 WHERE I522NRO = 97").Rows(0).ItemArray.Select(Function(x) If(TypeOf x Is Decimal, CDec(x).ToString("0"), x.ToString))))
-        Assert.Equal("40 80", String.Join(" ", BaseDatos.Leer("SELECT I52TASA, I52PVP FROM INV52LPR WHERE I52NRO = 97 AND I52COD = @p0", Cod).Rows(0).ItemArray.Select(Function(x) CDec(x).ToString("0"))))
+        Assert.Equal("1 0 40 N D'ALESSANDRO", String.Join(" ", BaseDatos.Leer("SELECT I522TIP, I522LIN, I522TASA, I522DIA, I522USR FROM INV52TC2 WHERE I522NRO = 97").Rows(0).ItemArray.Select(Function(x) If(TypeOf x Is Decimal, CDec(x).ToString("0"), x.ToString))))
+        Assert.Equal("40 80 D'ALESSANDRO", String.Join(" ", BaseDatos.Leer("SELECT I52TASA, I52PVP, I52CLAN FROM INV52LPR WHERE I52NRO = 97 AND I52COD = @p0", Cod).Rows(0).ItemArray.Select(Function(x) If(TypeOf x Is Decimal, CDec(x).ToString("0"), x.ToString))))
     End Sub
+
     <Fact>
     Public Sub Parametros_De_Una_Linea_Sin_Sub_Linea_No_Traen_Los_De_Las_Lineas_Siguientes()
         BaseDatos.Sql("INSERT INTO INV11LIN (I11LIN, I11NAM, I11CMT) VALUES (97, 'LINEA PRUEBA', 0), (98, 'LINEA SIGUIENTE', 0)")

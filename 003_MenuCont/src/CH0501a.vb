@@ -91,6 +91,7 @@ Public Class CH0501a
         Filtro &= " AND C05NV2=" & WC05NV2
         Filtro &= " AND C05NV3=" & WC05NV3
         Filtro &= " AND C05NV4=" & WC05NV4
+        DT = SaguComun.Conex.LeerDatos(Tabla, Campos, Filtro, "")
 
         ' No match on all four levels enables only Incorporar. Modificar and Eliminar keep their
         ' designer state.
@@ -117,6 +118,7 @@ Public Class CH0501a
         Tabla = "CON01CIA"
         Campos = "*"
         Filtro = "C01CIA=" & TxtC05CIA.Text
+        DT = SaguComun.Conex.LeerDatos(Tabla, Campos, Filtro, "")
 
         If DT.Rows.Count < 1 Then
             TxtError = " La Compañía NO Existe.. "
@@ -249,6 +251,7 @@ Public Class CH0501a
             ' ToString can produce a comma separator. Replacing it gives a dot literal, e.g. 12,5
             ' becomes 12.5. C05CAN is always stored empty.
             Valores &= "," & WC05PC1.ToString.Replace(",", ".") & ",''," & TxtC05CT1.Text & "," & TxtC05CT2.Text & ")"
+            HayError = SaguComun.Conex.WritDatos(Tabla, Campos, Valores)
             If HayError = False Then
                 MessageBox.Show(" Registro Grabado Correctamente ", PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
@@ -284,6 +287,7 @@ Public Class CH0501a
             Filtro &= " AND C05NV2=" & WC05NV2
             Filtro &= " AND C05NV3=" & WC05NV3
             Filtro &= " AND C05NV4=" & WC05NV4
+            HayError = SaguComun.Conex.UpdaDatos(Tabla, Campos, Filtro)
             If HayError = False Then
                 MessageBox.Show(" Registro Modificado Correctamente ", PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
@@ -318,6 +322,7 @@ Public Class CH0501a
         result = MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.YesNo, MessageBoxIcon.Information)
         ' Answering No leaves the form open and does nothing.
         If result = Windows.Forms.DialogResult.Yes Then
+            HayError = SaguComun.Conex.DeltDatos(Tabla, Filtro)
             If HayError = False Then
                 TxtError = " Registro Eliminado correctamente "
                 MessageBox.Show(TxtError, PrgTitulo, MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -70,6 +70,30 @@ Public Class ParametrosTests
     End Sub
 
     <Fact>
+    Public Sub Centro_De_Costo_Por_Niveles_Abre_El_De_La_Compania_Y_Lo_Modifica()
+        BaseDatos.Sql("INSERT INTO Con05TIT (C05CiaT, C05CdCT, C05NomT) VALUES (@p0, 'T9', 'GRUPO PRUEBA')", Conta.Cia)
+        Conta.AlAbrir(Of Ch0501c)(Sub(f)
+                                         f.TxtC05Nv1.Text = "3" : f.TxtC05Nom.Text = "VENTAS"
+                                         f.BtnEnter.PerformClick()
+                                         f.BtnFuncion.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Dim Frm As New Ch0501c
+        Frm.MantCh0501(New clCon05t With {.C05CdCT = "T9", .C05NomT = "GRUPO PRUEBA"})
+        Dim Visto As String = ""
+        Conta.AlAbrir(Of CH0501a)(Sub(f)
+                                         Visto = f.TxtC05NOM.Text
+                                         f.TxtC05NOM.Text = "VENTAS SUR" : f.TxtC05CT1.Text = "1" : f.TxtC05CT2.Text = "2" : f.TxtC05PC1.Text = "10"
+                                         f.BtnModificar.PerformClick()
+                                     End Sub)
+        Dim Cdc As New CH0501a
+        Cdc.Inicia(CStr(Conta.Cia), 3, 0, 0, 0)
+        Assert.Equal("VENTAS", Visto)
+        Assert.True(Dialogos.Dijo("Registro Modificado Correctamente"), String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("VENTAS SUR 10.00", Conta.Fila("SELECT C05Nom, C05PC1 FROM Con05CDC WHERE C05Cia = @p0 AND C05CdC = 'T9' AND C05Nv1 = 3", Conta.Cia))
+    End Sub
+
+    <Fact>
     Public Sub Grupos_De_Auxiliares_Incorpora_Y_Abre_Sus_Auxiliares()
         Conta.AlAbrir(Of Ch0601)(Sub(f)
                                         f.TxtC06IdeH.Text = "97" : f.TxtC06NomH.Text = "PROVEEDORES PRUEBA"

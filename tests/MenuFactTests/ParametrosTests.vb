@@ -26,20 +26,7 @@ Public Class ParametrosTests
     Public Sub Parametro_De_Minimos_Y_Maximos_Se_Graba_Para_La_Linea()
         BaseDatos.Sql("INSERT INTO INV11LIN (I11LIN, I11NAM, I11CMT) VALUES (97, 'LINEA PRUEBA', 0)")
         SaguFact.FacDTMem.ww11a = Nothing
-        Dialogos.AlAbrir(Of Oc1101)(Sub(f)
-                                        f.TxtO11Tip.Text = "1" : f.TxtO11Lin.Text = "97" : f.TxtO11Sub.Text = "0" : f.ComboRangoCosto.SelectedIndex = 0
-                                        f.BtnAgregar.PerformClick()
-                                        Facturacion.Cerrar(f)
-                                    End Sub)
-        Dialogos.AlAbrir(Of Oc1101a)(Sub(f)
-                                         f.TxtO11TpoRep.Text = "30" : f.TxtO11FSegr.Text = "15" : f.TxtO11Ciclo.Text = "1" : f.TxtO11CostoD.Text = "0"
-                                         f.TxtO11CostoH.Text = "100" : f.TxtO11Fact.Text = "2" : f.TxtO11FacMes.Text = "6"
-                                         f.BtnInsertar.PerformClick()
-                                         Facturacion.Cerrar(f)
-                                     End Sub)
-        Dim m As New MBtnParametros
-        Facturacion.Clic(m.BtnOc1101)
-        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Grabar_Minimos("97", "30", "BtnInsertar")
         Assert.True(Dialogos.Mensajes.Count = 0, String.Join(" | ", Dialogos.Mensajes))
         Assert.Equal("1 30 15 1 100 2 6", String.Join(" ", BaseDatos.Leer("SELECT O11TIP, O11TPOREP, O11FSEGR, O11CICLO, O11COSTOH, O11FACT, O11FACMES FROM ORC11 WHERE O11LIN = 97").Rows(0).ItemArray.Select(Function(x) CDec(x).ToString("0.##"))))
     End Sub
@@ -268,21 +255,7 @@ Public Class ParametrosTests
         Dim Lineas As String = ""
         Try
             For Each Lin In {"97", "98"}
-                Dim l = Lin
-                Dialogos.AlAbrir(Of Oc1101)(Sub(f)
-                                                f.TxtO11Tip.Text = "1" : f.TxtO11Lin.Text = l : f.TxtO11Sub.Text = "0" : f.ComboRangoCosto.SelectedIndex = 0
-                                                f.BtnAgregar.PerformClick()
-                                                Facturacion.Cerrar(f)
-                                            End Sub)
-                Dialogos.AlAbrir(Of Oc1101a)(Sub(f)
-                                                 f.TxtO11TpoRep.Text = "30" : f.TxtO11FSegr.Text = "15" : f.TxtO11Ciclo.Text = "1" : f.TxtO11CostoD.Text = "0"
-                                                 f.TxtO11CostoH.Text = "100" : f.TxtO11Fact.Text = "2" : f.TxtO11FacMes.Text = "6"
-                                                 f.BtnInsertar.PerformClick()
-                                                 Facturacion.Cerrar(f)
-                                             End Sub)
-                Dim m As New MBtnParametros
-                Facturacion.Clic(m.BtnOc1101)
-                m.Close() : m.Dispose() : Facturacion.Liberar()
+                Grabar_Minimos(Lin, "30", "BtnInsertar")
             Next
             ' Line 97 with sub-line 0 (every sub-line of the line), then Enter.
             Dialogos.AlAbrir(Of Oc1101)(Sub(f)
@@ -310,21 +283,7 @@ Public Class ParametrosTests
         Try
             ' Insertar the first time, Modificar the second (the setting then exists).
             For Each Boton In {"BtnInsertar", "BtnModificar"}
-                Dim b = Boton
-                Dialogos.AlAbrir(Of Oc1101)(Sub(f)
-                                                f.TxtO11Tip.Text = "1" : f.TxtO11Lin.Text = "97" : f.TxtO11Sub.Text = "0" : f.ComboRangoCosto.SelectedIndex = 0
-                                                f.BtnAgregar.PerformClick()
-                                                Facturacion.Cerrar(f)
-                                            End Sub)
-                Dialogos.AlAbrir(Of Oc1101a)(Sub(f)
-                                                 f.TxtO11TpoRep.Text = If(b = "BtnInsertar", "30", "45") : f.TxtO11FSegr.Text = "15" : f.TxtO11Ciclo.Text = "1" : f.TxtO11CostoD.Text = "0"
-                                                 f.TxtO11CostoH.Text = "100" : f.TxtO11Fact.Text = "2" : f.TxtO11FacMes.Text = "6"
-                                                 CType(f.Controls.Find(b, True)(0), Button).PerformClick()
-                                                 Facturacion.Cerrar(f)
-                                             End Sub)
-                Dim m As New MBtnParametros
-                Facturacion.Clic(m.BtnOc1101)
-                m.Close() : m.Dispose() : Facturacion.Liberar()
+                Grabar_Minimos("97", If(Boton = "BtnInsertar", "30", "45"), Boton)
                 Grabado &= String.Join(" ", BaseDatos.Leer("SELECT O11TPOREP, O11USER FROM ORC11 WHERE O11LIN = 97").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & " " & r(1))) & "|"
             Next
         Finally
@@ -332,5 +291,23 @@ Public Class ParametrosTests
         End Try
         Assert.True(Dialogos.Mensajes.Count = 0, String.Join(" | ", Dialogos.Mensajes))
         Assert.Equal("30 D'ALESSANDRO|45 D'ALESSANDRO|", Grabado)
+    End Sub
+
+    ''' <summary>Oc1101 on line pLin, sub-line 0, then Oc1101a with pTpoRep days and the button pBoton (Insertar or Modificar).</summary>
+    Private Sub Grabar_Minimos(pLin As String, pTpoRep As String, pBoton As String)
+        Dialogos.AlAbrir(Of Oc1101)(Sub(f)
+                                        f.TxtO11Tip.Text = "1" : f.TxtO11Lin.Text = pLin : f.TxtO11Sub.Text = "0" : f.ComboRangoCosto.SelectedIndex = 0
+                                        f.BtnAgregar.PerformClick()
+                                        Facturacion.Cerrar(f)
+                                    End Sub)
+        Dialogos.AlAbrir(Of Oc1101a)(Sub(f)
+                                         f.TxtO11TpoRep.Text = pTpoRep : f.TxtO11FSegr.Text = "15" : f.TxtO11Ciclo.Text = "1" : f.TxtO11CostoD.Text = "0"
+                                         f.TxtO11CostoH.Text = "100" : f.TxtO11Fact.Text = "2" : f.TxtO11FacMes.Text = "6"
+                                         CType(f.Controls.Find(pBoton, True)(0), Button).PerformClick()
+                                         Facturacion.Cerrar(f)
+                                     End Sub)
+        Dim m As New MBtnParametros
+        Facturacion.Clic(m.BtnOc1101)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
     End Sub
 End Class

@@ -121,6 +121,14 @@ Public Class Ch1403
         ' No date returned leaves the closing date unchanged.
         If MiFecha.RetornoCh0206a Is Nothing Then Exit Sub
         WrkDate = CDate(MiFecha.RetornoCh0206a.C02FehD)
+        ' A period the picker cannot hold (already closed, or not yet begun) is refused with a
+        ' message; setting it would throw.
+        If WrkDate < DtpFechaPrc.MinDate OrElse WrkDate > DtpFechaPrc.MaxDate Then
+            TxtError = If(WrkDate < DtpFechaPrc.MinDate, "Fecha Errada. Periodo Cerrado", "Fecha Errada. Superior al dia de HOY")
+            HayError = True
+            MostrarError()
+            Exit Sub
+        End If
         DtpFechaPrc.Value = WrkDate
     End Sub
 

@@ -150,6 +150,29 @@ Public Class InicioYComprobantesTests
     End Sub
 
     <Fact>
+    Public Sub Cierre_Ver_Fechas_De_Un_Periodo_Cerrado_Se_Rechaza()
+        Dim Err As String = ""
+        Dim Msg As String = ""
+        Conta.AlAbrir(Of CH0206a)(Sub(f)
+                                      Dim Fi = f.DG_Con02.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("C02Ejr").Value) = 2026 AndAlso CInt(r.Cells("C02Pdo").Value) = 11).Index
+                                      Conta.Clic(f.DG_Con02, "BtnSel", Fi)
+                                  End Sub)
+        Conta.AlAbrir(Of Ch1403)(Sub(f)
+                                        Try
+                                            f.BtnVerFechas.PerformClick()
+                                        Catch ex As Exception
+                                            Err = ex.ToString
+                                        End Try
+                                        Msg = f.LblMsg.Text & " " & f.DtpFechaPrc.Value.ToString("yyyy-MM-dd")
+                                        f.Close()
+                                    End Sub)
+        Dim Frm As New Ch1403
+        Frm.ContCh1403()
+        Assert.True(Err = "", Err)
+        Assert.Equal("Fecha Errada. Periodo Cerrado " & Today.ToString("yyyy-MM-dd"), Msg)
+    End Sub
+
+    <Fact>
     Public Sub Comprobante_Automatico_Se_Elimina_Con_Sus_Lineas()
         BaseDatos.Sql("INSERT INTO Con16Cpb (C16IdeCpb, C16Cia, C16Ejr, C16Pdo, C16Tip, C16Feh, C16Cpt, C16Can, C16Sys) VALUES (970001, @p0, 2026, 12, 1, '2026-12-05', 'FACTURA 1', 2, 'CLI');" &
                       "INSERT INTO Con17Det (C17IdeCpb, C17IdeMov, C17Cia, C17Ejr, C17Pdo, C17CtaL, C17DoH, C17Mon) VALUES (970001, 970001, @p0, 2026, 12, '1101010000000', 'D', 5), (970001, 970002, @p0, 2026, 12, '4100000000000', 'H', 5)", Conta.Cia)

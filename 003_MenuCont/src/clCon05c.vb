@@ -65,6 +65,7 @@ Public Class clCon05c
 
 
    Public Sub LeeReg_Tit(pCia As Integer)
+      Me.Existe = False
       Me.C05Cia = pCia
       strTabla = tCon05t
       strCampos = "*"

@@ -236,7 +236,7 @@ Public Class clCon07
         LeeReg_Con_Veces_Utilizado()
         If VerTodas = False Then strLibre = "Select * From (" & strLibre & ") as C07Cero where C07CanTot = 0 "
         'Vamos a leerlo con las ordenes que tiene seteado
-        If strOrden.Length > 0 Then strLibre = strLibre & strOrden
+        If strOrden.Length > 0 Then strLibre = strLibre & " " & strOrden
         Dt07 = Conex.LeerLibre(strLibre)
         If Dt07.Rows.Count > 0 Then Existe = True : CargarRegistro(Dt07.Rows(0))
     End Sub

@@ -298,7 +298,9 @@ Public Class clCon13
     End Sub
     Public Sub GrabaReg()
         ' A line without a voucher ID is accepted only with period 0, the opening balance case
-        ' named in the message. Validation failures set HayError and leave IOerror as it was.
+        ' named in the message. Validation failures set HayError, and IOerror is preset so that a
+        ' refused line is not taken for a written one.
+        IOerror = True
         If C13IdeCpb = 0 And C13Pdo > 0 Then
             TxtError = "Le falta el Nro. de I.D. del Comprobante y NO es un Saldo Inicio de Ejercicio. ERROR"
             HayError = True

@@ -114,7 +114,7 @@ Public Class clCon08a
     Public Sub GrabaReg()
         '------------------------------------------
 
-        strTabla = "Con08"
+        strTabla = tCon08
         strCampos = "(C08CIA, C08Tip, C08STS, C08Nro, C08NOM, C08LOK, C08NIV, C08IDECPB)"
         ' Same ";" and "," swap as in Con07; a comma in C08Nom or C08Lok is stored as typed.
         strValores = "(" & C08Cia & "; " & C08Tip & "; " & C08Sts & "; " & C08Nro & "; '" & SqlTxt(C08Nom) & "'; '" & SqlTxt(C08Lok) & "'; " & C08Niv & "; " & C08IdeCpb & ")"
@@ -132,7 +132,7 @@ Public Class clCon08a
         Modificar = False
         '------------------------------------------
 
-        strTabla = "Con08"
+        strTabla = tCon08
         strValores = "C08STS = " & C08Sts & "; "
         strValores = "C08NRO = " & C08Nro & "; "
         strValores = strValores & "C08Nom = '" & SqlTxt(C08Nom) & "'; "
@@ -152,7 +152,7 @@ Public Class clCon08a
     Public Sub EliminaReg()
         '------------------------------------------
 
-        strTabla = "Con08"
+        strTabla = tCon08
 
         ' With C08Sts 0 the filter keeps only company and type, so the header and all its detail
         ' rows are deleted.

@@ -71,7 +71,7 @@ Public Class ClOrc11
         strTabla = tORC11 & "a Left Join " & tI10Tip & "b On I10Tip = O11Tip Left Join " & tI11Lin & "c On I11Lin = O11Lin Left Join " & tI12Sli & "d On I12Lin = O11Lin And I12Sub = O11Sub Left join (Select O21Cia, O21Tip, O21Lin, O21Sub, O21Orden, Max(O21FCal) as O21FCal 
                         From " & tORC21 & "e
                     Group by O21Cia, O21Tip, O21Lin, O21Sub, O21Orden) as O21FCal 
-                    on O21Cia= O11Cia and O21Tip=O11Tip and O21Lin=O11Lin and O21SUB=O11Sub "
+                    on O21Cia= O11Cia and O21Tip=O11Tip and O21Lin=O11Lin and O21SUB=O11Sub and O21Orden=O11Orden "
         strCampos = "a.*, (O11TpoRep+O11FSegr+O11Ciclo) as O11TiempoTotal, 
                     Trim(I10Nam) as I10Nam , Trim(I11Nam) as I11Nam, Trim(I12Nam) as I12Nam, O21FCal "
 

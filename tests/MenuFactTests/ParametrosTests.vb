@@ -17,7 +17,7 @@ Public Class ParametrosTests
     Private Sub Limpiar()
         BaseDatos.Sql("DELETE FROM INV01CIA WHERE I01CIA = @p0; DELETE FROM INV32MOV WHERE I32COD = @p1; DELETE FROM INV52LPR WHERE I52COD = @p1;" &
                       "DELETE FROM INV21FAB WHERE I21COD = @p1; DELETE FROM INV22EXI WHERE I22COD = @p1; DELETE FROM INV20PRD WHERE I20COD = @p1;" &
-                      "DELETE FROM INV11LIN WHERE I11LIN = 97; DELETE FROM ORC11 WHERE O11LIN = 97;" &
+                      "DELETE FROM INV11LIN WHERE I11LIN = 97; DELETE FROM ORC11 WHERE O11LIN = 97; DELETE FROM ORC21 WHERE O21LIN = 97;" &
                       "DELETE FROM INV51LPR WHERE I51NRO = 97; DELETE FROM INV52TC1 WHERE I521NRO = 97; DELETE FROM INV52TC2 WHERE I522NRO = 97;" &
                       "DELETE FROM DIV01 WHERE D01NRO = 97; DELETE FROM DIV02 WHERE D02NRO = 97", Cia, Cod)
     End Sub
@@ -293,10 +293,35 @@ Public Class ParametrosTests
         Assert.Equal("30 D'ALESSANDRO|45 D'ALESSANDRO|", Grabado)
     End Sub
 
-    ''' <summary>Oc1101 on line pLin, sub-line 0, then Oc1101a with pTpoRep days and the button pBoton (Insertar or Modificar).</summary>
-    Private Sub Grabar_Minimos(pLin As String, pTpoRep As String, pBoton As String)
+    <Fact>
+    Public Sub Calculo_De_Dos_Rangos_De_Una_Linea_Muestra_Cada_Parametro_Una_Vez()
+        BaseDatos.Sql("INSERT INTO INV11LIN (I11LIN, I11NAM, I11CMT) VALUES (97, 'LINEA PRUEBA', 0);" &
+                      "INSERT INTO INV21FAB (I21CIA, I21TIP, I21COD, I21PRV, I21FAB, I21NAM, I21SOR, I21LIN) VALUES (1, 1, @p0, 1, 'TST-9702', 'PRUEBA', 0, 97)", Cod)
+        SaguFact.FacDTMem.ww11a = Nothing
+        Grabar_Minimos("97", "30", "BtnInsertar")
+        Grabar_Minimos("97", "30", "BtnInsertar", 1)
+        ' Maximos y Minimos (Oc2101): Calcular on the line's first range, then the list it reloads.
+        Dim Filas As String = ""
+        Dialogos.AlAbrir(Of Oc2101)(Sub(f)
+                                        f.TxtO11Tip.Text = "1" : f.BtnValidar.PerformClick()
+                                        Dim r = f.Dg11p.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells("O11Lin").Value) = 97)
+                                        f.Dg11p.CurrentCell = r.Cells("BtnCal")
+                                        Facturacion.Celda(f.Dg11p, f.Dg11p.Columns("BtnCal").Index, r.Index)
+                                        Filas = String.Join(" ", CType(f.Dg11p.DataSource, DataTable).Select("O11Lin = 97").Select(Function(x) x("O11Orden").ToString.Trim))
+                                        Facturacion.Cerrar(f)
+                                    End Sub)
+        Dialogos.AlAbrir(Of Oc2101a)(Sub(f) f.BtnGenerar.PerformClick())
+        Dim m As New OcMenu1
+        Facturacion.Clic(m.BtnMaxMin)
+        m.Close() : m.Dispose() : Facturacion.Liberar()
+        Assert.True(Dialogos.Dijo("Se Completo el Proceso"), String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("1D 2D", Filas)
+    End Sub
+
+    ''' <summary>Oc1101 on line pLin, sub-line 0, cost range pRango, then Oc1101a with pTpoRep days and the button pBoton (Insertar or Modificar).</summary>
+    Private Sub Grabar_Minimos(pLin As String, pTpoRep As String, pBoton As String, Optional pRango As Integer = 0)
         Dialogos.AlAbrir(Of Oc1101)(Sub(f)
-                                        f.TxtO11Tip.Text = "1" : f.TxtO11Lin.Text = pLin : f.TxtO11Sub.Text = "0" : f.ComboRangoCosto.SelectedIndex = 0
+                                        f.TxtO11Tip.Text = "1" : f.TxtO11Lin.Text = pLin : f.TxtO11Sub.Text = "0" : f.ComboRangoCosto.SelectedIndex = pRango
                                         f.BtnAgregar.PerformClick()
                                         Facturacion.Cerrar(f)
                                     End Sub)

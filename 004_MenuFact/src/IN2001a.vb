@@ -146,16 +146,18 @@ Public Class IN2001a
         ' The factory-code screen is keyed by the company, type and code of an existing product,
         ' so it is hidden for a new one.
         BtnCodFab.Visible = False
-        TxtI20Nam.Text = " "
-        TxtI20Sit.Text = "A"
+        ' The defaults go to the record, which Mostrar_Prd then shows, so a product saved before
+        ' in the same window does not lend its values.
+        ww20p.I20Nam = " "
+        ww20p.I20Sit = "A"
         CBI20Sit.Visible = False
-        TxtI20Lin.Text = "0"
-        LblI11Nam.Text = " "
-        TxtI20Sln.Text = "0"
-        LblI12Nam.Text = " "
-        TxtI20Fx1.Text = "N"
-        TxtI20Fx2.Text = "1"
-        TxtI20Pak.Text = " "
+        ww20p.I20Lin = 0
+        ww20p.I11Nam = " "
+        ww20p.I20Sln = 0
+        ww20p.I12Nam = " "
+        ww20p.I20Fx1 = "N"
+        ww20p.I20Fx2 = 1
+        ww20p.I20Pak = " "
 
     End Sub
     '

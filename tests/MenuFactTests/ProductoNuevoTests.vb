@@ -41,10 +41,12 @@ Public Class ProductoNuevoTests
                                         Next
                                         f.Close()
                                     End Sub)
+        Dim Vacio As New List(Of String)
         For Each Nombre In {"PRIMERO", "SEGUNDO", ""}
             Dim n = Nombre
             Dialogos.AlAbrir(Of IN2001a)(Sub(f)
                                              Vistas.Add(f)
+                                             Vacio.Add(f.TxtI20Nam.Text.Trim & "/" & f.TxtI20Lin.Text & "/" & f.TxtI20Sit.Text)
                                              f.TxtI20Nam.Text = n : f.TxtI20Prv.Text = "97" : f.TxtI20Lin.Text = "1"
                                              f.BtnInsertar.PerformClick()
                                              f.Close()
@@ -56,6 +58,8 @@ Public Class ProductoNuevoTests
         Vistas.ForEach(Sub(v) v.Dispose())
         Assert.Equal("1 PRIMERO 97 | 2 SEGUNDO 97", String.Join(" | ", BaseDatos.Leer("SELECT I20COD, I20NAM, I20PRV FROM INV20PRD WHERE I20TIP = @p0 ORDER BY I20COD", Tip).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
         Assert.True(Dialogos.Dijo("Debe escribir la Descripcion o Nombre del Producto"), String.Join(" | ", Dialogos.Mensajes))
+        ' Each new product opens blank (no name, line 0, active), not with the one saved before.
+        Assert.Equal("/0/A /0/A /0/A", String.Join(" ", Vacio))
     End Sub
     <Fact>
     Public Sub Linea_De_Descripcion_De_Un_Producto_Se_Modifica()

@@ -260,6 +260,8 @@ Public Class clInv48
         I48Inp = 1
         ' The new line number is one past the row count, so 3 rows give 4.
         If Dt48 IsNot Nothing Then I48Inp = Dt48.Rows.Count + 1
+        ' Before any read, the line goes into an empty table with the columns LeeReg returns.
+        If Dt48 Is Nothing Then Dt48 = Conex.LeerDatos(tInv48m + "a ", "a.*", "1 = 0", "")
 
         Dim wr As DataRow
         wr = Dt48.NewRow

@@ -44,4 +44,13 @@ Public Class CotizacionesTests
         Assert.Equal(0L, CLng(BaseDatos.Valor("SELECT Count(*) FROM INV47HED WHERE I47DOC = @p0", Doc)))
         Assert.Equal(0L, CLng(BaseDatos.Valor("SELECT Count(*) FROM INV48MOV WHERE I48DOC = @p0", Doc)))
     End Sub
+    <Fact>
+    Public Sub Linea_Agregada_Antes_De_Leer_La_Cotizacion_Se_Graba_Como_Linea_Uno()
+        Dim ww47 As New clInv47 With {.I47Age = 1, .I47Doc = Doc, .I47Div = 1}
+        Dim ww48 As New clInv48 With {.I48Tip = 1, .I48Cod = 2, .I48Prv = 1, .I48Fab = "TST-COTIZA", .I48Can = -2}
+        ww48.AgregaRegistro()
+        ww48.GrabaFromDt(ww47)
+        Assert.False(ww48.IOerror, String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal("1 TST-COTIZA 1", String.Join(" ", BaseDatos.Leer("SELECT I48INP, I48FAB, I48DIV FROM INV48MOV WHERE I48DOC = @p0 AND I48COD = 2", Doc).Rows(0).ItemArray))
+    End Sub
 End Class

@@ -104,6 +104,7 @@ Public Class clInv20
             End If
         End If
         ' Dt20 keeps every matching row, but only the first one is loaded into the fields.
+        strOrden = ""
         Dt20 = SaguFact.Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         If Dt20.Rows.Count > 0 Then
             Existe = True

@@ -546,4 +546,29 @@ Public Class ProductosTests
         Assert.Equal("Registros: 1 Existencia Total: 6", Vista)
         Assert.Equal("6", String.Join(",", BaseDatos.Leer("SELECT I29EX2 FROM INV29CAP WHERE I29COD = @p0", Cod).Rows.Cast(Of DataRow).Select(Function(x) x(0).ToString)))
     End Sub
+    <Fact>
+    Public Sub Producto_Que_No_Se_Pudo_Eliminar_Se_Vuelve_A_Abrir_En_La_Misma_Ventana()
+        BaseDatos.Sql("INSERT INTO INV34MOV (I34IDER, I34CIA, I34AGE, I34TIP, I34COD, I34PRV, I34FEH) VALUES (970060, 1, 1, 1, @p0, 1, '2026-11-10')", Cod)
+        Dim Vistas As New List(Of Form), Codigo As String = ""
+        Dialogos.AlAbrir(Of IN2001)(Sub(f)
+                                        Vistas.Add(f)
+                                        For i = 1 To 2
+                                            f.TxtI20Tip.Text = "1" : f.TxtI20Cod.Text = Cod.ToString : f.BtnValidar.PerformClick()
+                                        Next
+                                        f.Close()
+                                    End Sub)
+        Dialogos.AlAbrir(Of IN2001a)(Sub(f)
+                                         Vistas.Add(f) : f.BtnEliminar.PerformClick() : f.Close()
+                                     End Sub)
+        Dialogos.AlAbrir(Of IN2001a)(Sub(f)
+                                         Vistas.Add(f) : Codigo = f.TxtI20Cod.Text : f.Close()
+                                     End Sub)
+        Dim m As New OcMenu1
+        Facturacion.Clic(m.BtnProducto)
+        m.Close() : m.Dispose()
+        Vistas.ForEach(Sub(v) v.Dispose())
+        Assert.True(Dialogos.Dijo("Este PRODUCTO no se puede Eliminar"), String.Join(" | ", Dialogos.Mensajes))
+        Assert.Equal(Cod.ToString, Codigo)
+        Assert.Single(Dialogos.Mensajes)
+    End Sub
 End Class

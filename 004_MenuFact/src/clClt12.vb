@@ -104,8 +104,11 @@ Public Class ClClt12
                 If Dt12a.Rows.Count < 2 Then
                     CargarRegistro(Dt12a.Rows(0))
                 Else
+                    ' Of several rows only the requested installment counts as found.
+                    Me.Existe = False
                     For J As Integer = 0 To Dt12a.Rows.Count - 1
                         If Dt12a.Rows(J)("C12Seq") = C12Seq Then
+                            Me.Existe = True
                             CargarRegistro(Dt12a.Rows(J))
                             Exit For
                         End If

@@ -153,6 +153,7 @@ Partial Class MenuClinic
         Me.Panel1.Controls.Add(Me.DGMemos)
         Me.Panel1.Controls.Add(Me.TxtSistema)
         Me.Panel1.Controls.Add(Me.LinkLabelLanmedex)
+        Me.Panel1.Controls.Add(Me.BntEnter)
         Me.Panel1.Controls.Add(Me.PanelMenu)
         Me.Panel1.Controls.Add(Me.PictureLanmedex)
         Me.Panel1.Controls.Add(Me.PicLogoCia)
@@ -226,7 +227,6 @@ Partial Class MenuClinic
         Me.PanelMenu.Controls.Add(Me.Label4)
         Me.PanelMenu.Controls.Add(Me.Label5)
         Me.PanelMenu.Controls.Add(Me.BtnExit)
-        Me.PanelMenu.Controls.Add(Me.BntEnter)
         Me.PanelMenu.Controls.Add(Me.MenuCxC)
         Me.PanelMenu.Controls.Add(Me.MenuPar)
         Me.PanelMenu.Location = New System.Drawing.Point(27, 13)
@@ -631,7 +631,7 @@ Partial Class MenuClinic
         Me.BntEnter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.BntEnter.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BntEnter.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.BntEnter.Location = New System.Drawing.Point(611, 3)
+        Me.BntEnter.Location = New System.Drawing.Point(640, 18)
         Me.BntEnter.Name = "BntEnter"
         Me.BntEnter.Size = New System.Drawing.Size(100, 40)
         Me.BntEnter.TabIndex = 1

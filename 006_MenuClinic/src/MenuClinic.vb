@@ -420,11 +420,11 @@ Public Class MenuClinic
             MenuCont.SaguComun.ConDTMem = New MenuCont.LanmedexDt
             LanmedexComun.ConDtMem = MenuCont.SaguComun.ConDTMem
             LanmedexComun.ConDtMem.Carga_Basica()
-            ' Created only on first use. After a company change ConDtMem keeps the company it was
-            ' first located with.
-            Dim wCia As String = LanmedexComun.ClinDTMem.wg01.G01CIA.ToString
-            LanmedexComun.ConDtMem.wCon01c.UbicarCia(wCia, LanmedexComun.ConDtMem)
         End If
+        ' Created only on first use, but located on every call, so after a company change the
+        ' accounting data follows the current company.
+        Dim wCia As String = LanmedexComun.ClinDTMem.wg01.G01CIA.ToString
+        LanmedexComun.ConDtMem.wCon01c.UbicarCia(wCia, LanmedexComun.ConDtMem)
     End Sub
     '-----------------------------------------------------------------------
     '   SubProgramas

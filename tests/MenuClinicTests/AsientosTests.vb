@@ -60,4 +60,35 @@ Public Class AsientosTests
         Assert.Equal(0, CInt(BaseDatos.Valor("SELECT C11Cpb FROM Clt11a WHERE C11Ide = @p0", Despues)))
         Assert.Equal(0, CInt(BaseDatos.Valor("SELECT Count(*) FROM Con17Det WHERE C17Ref = @p0", Despues)))
     End Sub
+
+    <Fact>
+    Public Sub Con_Dos_Empresas_Entra_Y_Las_Asientos_Toman_La_Empresa_Elegida()
+        ' A second company, its branch and its accounting company, open in June
+        BaseDatos.Sql("INSERT INTO Ges01Cia (G01CIA, G01NAM, G01FinMes, G01Rif, G01Tip) VALUES (2, 'Clinica Dos', '2026-05-31', 'J-2', 1);" &
+                      "INSERT INTO Ges02Age (G02CIA, G02AGE, G02NAM) VALUES (2, 1, 'Sede Dos');" &
+                      "INSERT INTO Con01Cia (C01Cia, C01Nom, C01Cta, C01Can, C01Ejr, C01Pdo) VALUES (2, 'EMPRESA DOS', 2, 12, 2026, 6)")
+        Try
+            SaguComun.ConDtMem = Nothing
+            Dim Fechas As New List(Of String)
+            Dim m = Clinica.Menu()
+            Dim Entrar = Sub(pCia As String)
+                             m.TxtCIANro.Text = pCia : m.TxtAGENro.Text = "1" : m.BntEnter.PerformClick()
+                             Dialogos.AlAbrir(Of Cc8201a)(Sub(f)
+                                                              Fechas.Add(m.LblCiaNam.Text & " " & f.DtpFechaPrc.Value.ToString("yyyy-MM-dd"))
+                                                              f.Close()
+                                                          End Sub)
+                             m.MenuParCc8201a.PerformClick()
+                         End Sub
+            ' The company is typed and ENTER pressed, as the start asks when there are two
+            Entrar("1")
+            Assert.True(m.PanelMenu.Visible, m.TxtMsg.Text)
+            Entrar("2")
+            m.Close() : m.Dispose()
+            ' The cut-off offered is the last day of each company's open period
+            Assert.Equal("Clinica Demo 2026-12-31|Clinica Dos 2026-06-30", String.Join("|", Fechas))
+        Finally
+            SaguComun.ConDtMem = Nothing
+            BaseDatos.Sql("DELETE FROM Ges01Cia WHERE G01CIA = 2; DELETE FROM Ges02Age WHERE G02CIA = 2; DELETE FROM Con01Cia WHERE C01Cia = 2")
+        End Try
+    End Sub
 End Class

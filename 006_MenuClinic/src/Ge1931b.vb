@@ -53,6 +53,7 @@ Public Class Ge1931b
     End Sub
     Private Sub CargarDt19()
         wg19.G19Cia = ClinDTMem.wg01.G01CIA
+        wg19.FiltroFactura = ChkPending.Checked
         wg19.LeePagosPorCust()
         wg19.EliminarEspaciosEnDt(wg19.Dt19App)
         DgG19.AutoGenerateColumns = False

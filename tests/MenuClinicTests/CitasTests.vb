@@ -103,6 +103,26 @@ Public Class CitasTests
     End Sub
 
     <Fact>
+    Public Sub Citas_A_Facturar_Ve_Solo_Pendientes_Cuando_Se_Marca()
+        ' Two done appointments of the customer, the first one already invoiced
+        Dim Facturada = Clinica.Cita("2026-03-02"), Pendiente = Clinica.Cita("2026-03-09")
+        BaseDatos.Sql("UPDATE Ges19Cus SET G19Step = 5 WHERE G19Ide IN (@p0, @p1); UPDATE Ges19App SET G19StepG = 5 WHERE G19Ide IN (@p0, @p1); UPDATE Ges19Cus SET G19Fact = 7 WHERE G19Ide = @p0", Facturada, Pendiente)
+        Dim Vistas As New List(Of String)
+        Dialogos.AlAbrir(Of Ge1931b)(Sub(f)
+                                         Try
+                                             f.TxtCodCus.Text = Clinica.Cus : f.DTPHasta.Value = CDate("2026-03-31")
+                                             Vistas.Add(f.LblCanReg.Text)
+                                             f.ChkPending.Checked = True
+                                             Vistas.Add(f.LblCanReg.Text & " " & f.DgG19.Rows(0).Cells("G19Ide").Value.ToString)
+                                         Finally
+                                             f.Close()
+                                         End Try
+                                     End Sub)
+        Using f As New Ge1931b : f.PrgCG1931b() : End Using
+        Assert.Equal("Selected: 2|Selected: 1 " & Pendiente, String.Join("|", Vistas))
+    End Sub
+
+    <Fact>
     Public Sub Rate_De_Una_Cita_Mas_Corta_Que_El_Patron_Cobra_Sus_Minutos()
         ' The pattern: a rated 60-minute Office appointment (80 for 60 minutes); the new one lasted 30
         Dim Antes = Clinica.Cita("2026-02-23"), Ide = Clinica.Cita("2026-03-02", pMin:="30")

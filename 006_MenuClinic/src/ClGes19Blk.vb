@@ -87,10 +87,10 @@ Public Class ClGes19Blk
                      RTrim(a.G19Lugar) As G19Lugar, 
                      a.G19CanAtt, a.G19CanCus,
                      (RTrim(d.G11Nam) + ' ' + Rtrim(d.G11Ape)) as G11NamAtt, b.G19Ide as G19Clash "
-        ' A filter of six or more characters set earlier is used unchanged. Clear strFiltro
-        ' first to get the one built here from the fields.
+        ' The filter is always built here from the fields, so one left by BuscarEnDt, an update
+        ' or a delete (unqualified, so ambiguous in this join) is not used.
+        strFiltro = ""
         If strFiltro.Length < 6 Then
-            strFiltro = ""
             strFiltro = "a.G19Cia = " & G19Cia
             If G19Att > 0 Then strFiltro += " and a.G19Att = " & G19Att
             If wFehDes.Length >= 10 _
@@ -101,7 +101,7 @@ Public Class ClGes19Blk
             If wCualApp < 99 Then strFiltro += " and a.G19StepG = " & wCualApp
         End If
         Existe = False
-        ' Like strFiltro, an order set earlier is kept.
+        ' An order set earlier is kept.
         If strOrden.Length < 1 Then strOrden = "Order by a.G19Cia, a.G19Date, a.G19Tim1, G19Ide "
         Dt19Blk = Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         If Dt19Blk.Rows.Count > 0 Then
@@ -275,7 +275,7 @@ Public Class ClGes19Blk
         Existe = False
         If Dt19Blk Is Nothing Then Exit Sub
         If Dt19Blk.Rows.Count < 1 Then Exit Sub
-        ' This overwrites strFiltro, which the next Lee_Blk then uses as is.
+        ' This overwrites strFiltro; the next Lee_Blk builds its own.
         strFiltro = "G19Att = " & p19Att & " and G19Date = '" & SqlTxt(p19Date) & "' and G19Tim1 = '" & SqlTxt(p19Time) & "' "
         Dr = Dt19Blk.Select(strFiltro)
         If Dr.Length > 0 Then

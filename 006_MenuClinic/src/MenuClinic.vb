@@ -227,9 +227,9 @@ Public Class MenuClinic
         HayError = False
         If Not HayError Then ValidaCia()
         If Not HayError Then ValidaAge()
-        ' The menu panel stays hidden, as MuestraParametros left it, until both company and branch
-        ' pass.
-        If Not HayError Then PanelMenu.Visible = True
+        ' The menu panel shows only while both company and branch pass: hidden at the start, as
+        ' MuestraParametros leaves it, and again after a wrong one, until ENTER finds a right one.
+        PanelMenu.Visible = Not HayError
         If Not HayError Then ValidaFechaDeHoy()
         MostrarError()
         Cursor = Cursors.Default

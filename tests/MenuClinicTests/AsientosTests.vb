@@ -83,7 +83,11 @@ Public Class AsientosTests
             Entrar("1")
             Assert.True(m.PanelMenu.Visible, m.TxtMsg.Text)
             Entrar("2")
+            ' A company that does not exist hides the menu until a right one is entered
+            m.TxtCIANro.Text = "9" : m.BntEnter.PerformClick()
+            Dim Oculto = Not m.PanelMenu.Visible
             m.Close() : m.Dispose()
+            Assert.True(Oculto, m.TxtMsg.Text)
             ' The cut-off offered is the last day of each company's open period
             Assert.Equal("Clinica Demo 2026-12-31|Clinica Dos 2026-06-30", String.Join("|", Fechas))
         Finally

@@ -103,8 +103,8 @@ Public Class clInv20
                 If I20Sit = "A" Or I20Sit = "R" Or I20Sit = "I" Then strFiltro = strFiltro + " AND I20SIT='" + I20Sit + "'"
             End If
         End If
-        ' Dt20 keeps every matching row, but only the first one is loaded into the fields.
         strOrden = ""
+        ' Dt20 keeps every matching row, but only the first one is loaded into the fields.
         Dt20 = SaguFact.Conex.LeerDatos(strTabla, strCampos, strFiltro, strOrden)
         If Dt20.Rows.Count > 0 Then
             Existe = True

@@ -89,17 +89,14 @@ Public Class ClGes19Blk
                      (RTrim(d.G11Nam) + ' ' + Rtrim(d.G11Ape)) as G11NamAtt, b.G19Ide as G19Clash "
         ' The filter is always built here from the fields, so one left by BuscarEnDt, an update
         ' or a delete (unqualified, so ambiguous in this join) is not used.
-        strFiltro = ""
-        If strFiltro.Length < 6 Then
-            strFiltro = "a.G19Cia = " & G19Cia
-            If G19Att > 0 Then strFiltro += " and a.G19Att = " & G19Att
-            If wFehDes.Length >= 10 _
-                Then strFiltro += " and a.G19Date >= '" & SqlTxt(wFehDes) & "'"
-            If wFehHas.Length >= 10 _
-                Then strFiltro += " and a.G19Date <= '" & SqlTxt(wFehHas) & "'"
-            ' A wCualApp of 99 or more means no status filter.
-            If wCualApp < 99 Then strFiltro += " and a.G19StepG = " & wCualApp
-        End If
+        strFiltro = "a.G19Cia = " & G19Cia
+        If G19Att > 0 Then strFiltro += " and a.G19Att = " & G19Att
+        If wFehDes.Length >= 10 _
+            Then strFiltro += " and a.G19Date >= '" & SqlTxt(wFehDes) & "'"
+        If wFehHas.Length >= 10 _
+            Then strFiltro += " and a.G19Date <= '" & SqlTxt(wFehHas) & "'"
+        ' A wCualApp of 99 or more means no status filter.
+        If wCualApp < 99 Then strFiltro += " and a.G19StepG = " & wCualApp
         Existe = False
         ' An order set earlier is kept.
         If strOrden.Length < 1 Then strOrden = "Order by a.G19Cia, a.G19Date, a.G19Tim1, G19Ide "

@@ -459,6 +459,7 @@ Public Class clCon07
     Public Sub Asignar_Numero_ATexto(ByRef pCod As Integer, ByRef pNam As String)
         Verifica_Datos()
         pCod = 0
+        HayError = False
         '------------------------------------------
         LargoDeNom(pNam)
         If pNam.Length < 1 Then
@@ -480,8 +481,6 @@ Public Class clCon07
                 ' Tenemos que agregar el registro al Dt
                 '-----------------------
                 AgregaRegistroAlDt()
-
-                HayError = False
             End If
         End If
         '------------------------------------------

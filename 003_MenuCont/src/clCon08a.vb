@@ -202,7 +202,7 @@ Public Class clCon08a
     ''' </summary>
     Public Sub ValidarTipCpb(ByRef pTipNro As [Object], ByRef pTipNam As [Object])
         ' Valida que el Tipo de Comprobante Exista
-        Dim wTexto As String = CStr(pTipNro)
+        Dim wTexto As String = Convert.ToString(pTipNro)
         wTexto = wTexto.Trim
         TxtError = ""
         HayError = False

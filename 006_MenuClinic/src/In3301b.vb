@@ -147,7 +147,9 @@ Public Class In3301b
             TxtError = " Debe colocar el Número del PRODUCTO "
             HayError = True
         Else
-            strTabla = "Inv21Fab Left Join Inv20Prd ON I20CIA=I21CIA AND I20TIP=I21TIP AND I20COD=I21Cod Left Join INV22EXI ON I22CIA=I21CIA AND I22TIP=I21TIP AND I22COD=I21Cod and I22PRV=I21PRV AND I22AGE=" + CStr(ww33.I33Age) + " Left Join INV52LPR ON I52CIA=I21CIA AND I52TIP=I21TIP AND I52COD=I21Cod and I52PRV=I21PRV "
+            ' A stock row (even at zero) and a price-list row are required, as the message below
+            ' says, so a product lacking either is not found instead of read with null stock or price.
+            strTabla = "Inv21Fab Left Join Inv20Prd ON I20CIA=I21CIA AND I20TIP=I21TIP AND I20COD=I21Cod Join INV22EXI ON I22CIA=I21CIA AND I22TIP=I21TIP AND I22COD=I21Cod and I22PRV=I21PRV AND I22AGE=" + CStr(ww33.I33Age) + " Join INV52LPR ON I52CIA=I21CIA AND I52TIP=I21TIP AND I52COD=I21Cod and I52PRV=I21PRV "
             strCampos = "I21Tip, I21Cod, I21Prv, I21Nam, I20Fx2, I20Tda, I52USD, I52Tasa, I52PVP, I52Imp, " + strDcp + " as I52Dcp, " + strDcc + " as I52Dcc, I22Ex1"
             strFiltro = "I21CIA =" + CStr(ww33.I33Cia) + " and I21Cod =" + CStr(ww34.I34Prd) + " and I21Sor=0"
             DTw = SaguComun.Conex.LeerDatos(strTabla, strCampos, strFiltro, "")

@@ -4,7 +4,7 @@ Imports MenuClinic
 Public Class FacturasTests
     Implements IDisposable
 
-    Const Ape As String = "ZZFACTURA", Prd1 As Integer = 970001, Prd2 As Integer = 970002
+    Const Ape As String = "ZZFACTURA", Prd1 As Integer = 970001, Prd2 As Integer = 970002, Prd3 As Integer = 970003
 
     Public Sub New()
         Clinica.Entrar()
@@ -18,8 +18,8 @@ Public Class FacturasTests
 
     Private Sub Borrar()
         BaseDatos.Sql("DELETE i FROM INV34m i JOIN Ges11 c ON c.G11Cod = i.I34Clt WHERE c.G11Ape = @p0; DELETE i FROM INV33h i JOIN Ges11 c ON c.G11Cod = i.I33Clt WHERE c.G11Ape = @p0;" &
-                      "DELETE g FROM Ges10 g JOIN Ges11 c ON c.G11Cod = g.G10Cod WHERE c.G11Ape = @p0; DELETE FROM Ges11 WHERE G11Ape = @p0; DELETE FROM INV21FAB WHERE I21Cod IN (@p1, @p2);" &
-                      "DELETE FROM INV20PRD WHERE I20Cod IN (@p1, @p2); DELETE FROM INV22EXI WHERE I22Cod IN (@p1, @p2); DELETE FROM INV52LPR WHERE I52Cod IN (@p1, @p2)", Ape, Prd1, Prd2)
+                      "DELETE g FROM Ges10 g JOIN Ges11 c ON c.G11Cod = g.G10Cod WHERE c.G11Ape = @p0; DELETE FROM Ges11 WHERE G11Ape = @p0; DELETE FROM INV21FAB WHERE I21Cod IN (@p1, @p2, @p3);" &
+                      "DELETE FROM INV20PRD WHERE I20Cod IN (@p1, @p2); DELETE FROM INV22EXI WHERE I22Cod IN (@p1, @p2); DELETE FROM INV52LPR WHERE I52Cod IN (@p1, @p2)", Ape, Prd1, Prd2, Prd3)
     End Sub
 
     ''' <summary>The next Work with Customers (Ge1001) adds person pNam ZZFACTURA in Ge1101a.</summary>
@@ -80,11 +80,11 @@ Public Class FacturasTests
         ClienteNuevo("Luis")
         Call New Ge1001().PrgCG1001()
         Dim Clt = CInt(BaseDatos.Valor("SELECT G11Cod FROM Ges11 WHERE G11Ape = @p0", Ape))
-        ' Two MenuFact products of company 1 with stock in branch 1 and a list price (7 % tax, up to 10 % discount)
-        BaseDatos.Sql("INSERT INTO INV21FAB (I21CIA, I21TIP, I21COD, I21PRV, I21FAB, I21NAM, I21SOR) VALUES (1, 97, @p0, 1, 'ZZ1', 'ZZ CREMA', 0), (1, 97, @p1, 1, 'ZZ2', 'ZZ GEL', 0);" &
+        ' Two MenuFact products of company 1 with stock in branch 1 and a list price (7 % tax, up to 10 % discount); a third with neither
+        BaseDatos.Sql("INSERT INTO INV21FAB (I21CIA, I21TIP, I21COD, I21PRV, I21FAB, I21NAM, I21SOR) VALUES (1, 97, @p0, 1, 'ZZ1', 'ZZ CREMA', 0), (1, 97, @p1, 1, 'ZZ2', 'ZZ GEL', 0), (1, 97, @p2, 1, 'ZZ3', 'ZZ SIN LISTA', 0);" &
                       "INSERT INTO INV20PRD (I20CIA, I20TIP, I20COD, I20NAM) VALUES (1, 97, @p0, 'ZZ CREMA'), (1, 97, @p1, 'ZZ GEL');" &
                       "INSERT INTO INV22EXI (I22CIA, I22TIP, I22COD, I22PRV, I22AGE, I22EX1) VALUES (1, 97, @p0, 1, '1', 10), (1, 97, @p1, 1, '1', 5);" &
-                      "INSERT INTO INV52LPR (I52CIA, I52NRO, I52TIP, I52COD, I52PRV, I52PVP, I52USD, I52IMP, I52DCP) VALUES (1, 1, 97, @p0, 1, 20, 20, 7, 10), (1, 1, 97, @p1, 1, 15.5, 15.5, 7, 10)", Prd1, Prd2)
+                      "INSERT INTO INV52LPR (I52CIA, I52NRO, I52TIP, I52COD, I52PRV, I52PVP, I52USD, I52IMP, I52DCP) VALUES (1, 1, 97, @p0, 1, 20, 20, 7, 10), (1, 1, 97, @p1, 1, 15.5, 15.5, 7, 10)", Prd1, Prd2, Prd3)
         Dim Msg As New List(Of String)
         Dialogos.AlAbrir(Of In3301b)(Sub(f)
                                          Dim Linea = Sub(pPrd As Integer, pCan As String, pDct As String)
@@ -94,6 +94,7 @@ Public Class FacturasTests
                                          Try
                                              Linea(Prd1, "3", "")
                                              Linea(Prd2, "9", "")
+                                             Linea(Prd3, "1", "")
                                              Linea(Prd2, "2", "10")
                                              Linea(Prd2, "1", "")
                                              ' The first line deleted from the grid, then its product again
@@ -111,9 +112,9 @@ Public Class FacturasTests
         Using f As New In3301a
             f.PrgIn3301a()
         End Using
-        Assert.Equal({"", "La Cantidad Solicitada NO la tenemos en existencia en este momento." & vbCrLf & "Solo Tenemos: 5 Unidades", "",
+        Assert.Equal({"", "La Cantidad Solicitada NO la tenemos en existencia en este momento." & vbCrLf & "Solo Tenemos: 5 Unidades", "", "",
                       "Ese PRODUCTO ya esta en la Lista para ser FACTURADO", "", "2 51.25"}, Msg)
-        Assert.True(Dialogos.Dijo("Su Factura ha sido enviada a RECOLECTA"), String.Join(vbLf, Mensajes))
+        Assert.True(Dialogos.Dijo("Su Factura ha sido enviada a RECOLECTA") And Dialogos.Dijo("No hay un Producto con ese Codigo"), String.Join(vbLf, Mensajes))
         Dim Ide = CInt(BaseDatos.Valor("SELECT I33Ide FROM INV33h WHERE I33Clt = @p0", Clt))
         Assert.Equal($"1 1 201 {SaguComun.ClinDTMem.wg00.G00Hoy} 51.00 -3.10 47.90 3.35 51.25", Clinica.Fila("SELECT I33Cia, I33Age, I33Trn, I33Feh, I33Bru, I33Dct, I33Sub, I33Tax, I33Net FROM INV33h WHERE I33Ide = @p0", Ide))
         ' The due date is stored with the header: ClInv33a's own, the working date

@@ -225,7 +225,7 @@ Public Class In3301b
     Private Sub ValidaPVP()
         ww34.I34Pvp = Math.Round(ww34.I34Pvp, 2)
         If TxtI44PVP.Text <> "" Then
-            w44PvpM = TxtI44PVP.Text
+            w44PvpM = Val(Replace(TxtI44PVP.Text, ",", "."))
             ' The typed price only replaces the list price when it is higher; a lower or zero
             ' entry is ignored. Example: list 10.00 and typed 8.50 keeps 10.00, while typed 12
             ' gives 12.
@@ -248,7 +248,7 @@ Public Class In3301b
         ' As In4301a's Calcular_Dcto_2, Valida_IVA and Calcular_Neto: the discount is kept negative and
         ' its rate capped at the list's I52DCP; "B" takes the typed amount as a rate of the gross.
         ww34.I34DctP = 0
-        If TxtI44Dc2.Text <> "" Then ww34.I34DctP = TxtI44Dc2.Text
+        If TxtI44Dc2.Text <> "" Then ww34.I34DctP = Val(Replace(TxtI44Dc2.Text, ",", "."))
         If ComboDcto.SelectedIndex = 1 Then ww34.I34DctP = Math.Round(ww34.I34DctP * 100 / ww34.I34Bru, 2)
         If ww34.I34DctP > I52DCP Then ww34.I34DctP = I52DCP
         ww34.I34Dct = Math.Round(ww34.I34Bru * (ww34.I34DctP / 100) * -1, 2)
@@ -342,8 +342,8 @@ Public Class In3301b
     End Sub
     Private Sub TxtDecimales_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtI44Dc2.KeyPress, TxtI44PVP.KeyPress
         Dim tecla = e.KeyChar
-        ' Both '.' and ',' are accepted here, but the conversion uses the current culture's
-        ' separator.
+        ' Both '.' and ',' are accepted here, and ValidaPVP and CalcularDcto read either as the
+        ' decimal point.
         If (tecla >= "0"c AndAlso tecla <= "9"c) Or tecla = ControlChars.Back Or tecla = "." Or tecla = "," Then
             e.Handled = False
         Else

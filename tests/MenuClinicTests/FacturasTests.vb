@@ -95,11 +95,12 @@ Public Class FacturasTests
                                              Linea(Prd1, "3", "")
                                              Linea(Prd2, "9", "")
                                              Linea(Prd3, "1", "")
-                                             Linea(Prd2, "2", "10")
+                                             ' Prices typed with a comma (the list's own) and as a lone point, and a lone comma as discount, leave the list as it was
+                                             f.TxtI44PVP.Text = "15,5" : Linea(Prd2, "2", "10")
                                              Linea(Prd2, "1", "")
                                              ' The first line deleted from the grid, then its product again
                                              Clinica.Clic(f.DG44n, "BtnDelete", 0)
-                                             Linea(Prd1, "1", "")
+                                             f.TxtI44PVP.Text = "." : Linea(Prd1, "1", ",")
                                              Msg.Add(f.DG44n.RowCount & " " & f.TxtI43Net.Text)
                                              f.BtnFacturar.PerformClick()
                                          Finally

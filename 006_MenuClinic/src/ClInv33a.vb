@@ -61,8 +61,8 @@ Public Class ClInv33a
         strTabla = "INV33h"
         strCampos = "*"
 
-        ' A filter already set by the caller, or left by an earlier call on this instance, is used
-        ' as is; clear strFiltro to search by the key fields.
+        ' A filter left by an earlier call on this instance is cleared, so the key fields are read.
+        strFiltro = ""
         If strFiltro.Length < 1 Then
             ' A non-zero ID wins over every other key; key fields at zero are left out, so only
             ' I33Cia set matches all invoices of that company.
@@ -169,7 +169,7 @@ Public Class ClInv33a
         If Not (ww34.IOerror) Then
             IOerror = False
             strTabla = "INV33h"
-            ' This overwrites strFiltro, so a later LeeReg on this instance reuses the ID filter.
+            ' This overwrites strFiltro; a later LeeReg clears it.
             strFiltro = "I33Ide = " & I33IDE
             IOerror = Conex.DeltDatos(strTabla, strFiltro)
         End If

@@ -137,7 +137,9 @@ Public Class In3301b
         Dim strDcp As String = "I52DCP"
         Dim strDcc As String = "I52DCC"
 
-        If TxtI34Prd.Text.Trim = "" Then
+        ' The box takes any key, so text that is no number (a factory code such as ZZ1) counts as
+        ' an empty box.
+        If Not IsNumeric(TxtI34Prd.Text) Then
             ww34.I34Prd = 0
         Else
             ww34.I34Prd = TxtI34Prd.Text

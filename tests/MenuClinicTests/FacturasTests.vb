@@ -87,7 +87,7 @@ Public Class FacturasTests
                       "INSERT INTO INV52LPR (I52CIA, I52NRO, I52TIP, I52COD, I52PRV, I52PVP, I52USD, I52IMP, I52DCP) VALUES (1, 1, 97, @p0, 1, 20, 20, 7, 10), (1, 1, 97, @p1, 1, 15.5, 15.5, 7, 10)", Prd1, Prd2, Prd3)
         Dim Msg As New List(Of String)
         Dialogos.AlAbrir(Of In3301b)(Sub(f)
-                                         Dim Linea = Sub(pPrd As Integer, pCan As String, pDct As String)
+                                         Dim Linea = Sub(pPrd As String, pCan As String, pDct As String)
                                                          f.TxtI34Prd.Text = pPrd : f.TxtI44Can.Text = pCan : f.TxtI44Dc2.Text = pDct
                                                          f.BtnContinuar.PerformClick() : Msg.Add(f.TxtMsg.Text.Trim)
                                                      End Sub
@@ -95,6 +95,7 @@ Public Class FacturasTests
                                              Linea(Prd1, "3", "")
                                              Linea(Prd2, "9", "")
                                              Linea(Prd3, "1", "")
+                                             Linea("ZZ2", "1", "")
                                              ' Prices typed with a comma (the list's own) and as a lone point, and a lone comma as discount, leave the list as it was
                                              f.TxtI44PVP.Text = "15,5" : Linea(Prd2, "2", "10")
                                              Linea(Prd2, "1", "")
@@ -113,7 +114,7 @@ Public Class FacturasTests
         Using f As New In3301a
             f.PrgIn3301a()
         End Using
-        Assert.Equal({"", "La Cantidad Solicitada NO la tenemos en existencia en este momento." & vbCrLf & "Solo Tenemos: 5 Unidades", "", "",
+        Assert.Equal({"", "La Cantidad Solicitada NO la tenemos en existencia en este momento." & vbCrLf & "Solo Tenemos: 5 Unidades", "", "Debe colocar el Número del PRODUCTO", "",
                       "Ese PRODUCTO ya esta en la Lista para ser FACTURADO", "", "2 51.25"}, Msg)
         Assert.True(Dialogos.Dijo("Su Factura ha sido enviada a RECOLECTA") And Dialogos.Dijo("No hay un Producto con ese Codigo"), String.Join(vbLf, Mensajes))
         Dim Ide = CInt(BaseDatos.Valor("SELECT I33Ide FROM INV33h WHERE I33Clt = @p0", Clt))

@@ -202,9 +202,9 @@ Public Class In3301b
         End If
     End Sub
     Private Sub ValidaCan()
-        ' A blank quantity becomes "0" so the conversion below has text to read; zero is then
-        ' rejected as a missing quantity.
-        If TxtI44Can.Text = "" Then TxtI44Can.Text = "0"
+        ' A blank quantity, or pasted text that is no number, becomes "0" so the conversion below
+        ' has text to read; zero is then rejected as a missing quantity.
+        If Not IsNumeric(TxtI44Can.Text) Then TxtI44Can.Text = "0"
         ww34.I34Can = TxtI44Can.Text
         ' Negative quantities are made positive, so -3 is taken as 3.
         If ww34.I34Can < 0 Then

@@ -96,6 +96,7 @@ Public Class FacturasTests
                                              Linea(Prd2, "9", "")
                                              Linea(Prd3, "1", "")
                                              Linea("ZZ2", "1", "")
+                                             Linea(Prd2, "x", "")
                                              ' Prices typed with a comma (the list's own) and as a lone point, and a lone comma as discount, leave the list as it was
                                              f.TxtI44PVP.Text = "15,5" : Linea(Prd2, "2", "10")
                                              Linea(Prd2, "1", "")
@@ -114,7 +115,7 @@ Public Class FacturasTests
         Using f As New In3301a
             f.PrgIn3301a()
         End Using
-        Assert.Equal({"", "La Cantidad Solicitada NO la tenemos en existencia en este momento." & vbCrLf & "Solo Tenemos: 5 Unidades", "", "Debe colocar el Número del PRODUCTO", "",
+        Assert.Equal({"", "La Cantidad Solicitada NO la tenemos en existencia en este momento." & vbCrLf & "Solo Tenemos: 5 Unidades", "", "Debe colocar el Número del PRODUCTO", "Debe colocar la cantidad.", "",
                       "Ese PRODUCTO ya esta en la Lista para ser FACTURADO", "", "2 51.25"}, Msg)
         Assert.True(Dialogos.Dijo("Su Factura ha sido enviada a RECOLECTA") And Dialogos.Dijo("No hay un Producto con ese Codigo"), String.Join(vbLf, Mensajes))
         Dim Ide = CInt(BaseDatos.Valor("SELECT I33Ide FROM INV33h WHERE I33Clt = @p0", Clt))

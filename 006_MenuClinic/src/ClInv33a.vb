@@ -61,27 +61,24 @@ Public Class ClInv33a
         strTabla = "INV33h"
         strCampos = "*"
 
-        ' A filter left by an earlier call on this instance is cleared, so the key fields are read.
-        strFiltro = ""
-        If strFiltro.Length < 1 Then
-            ' A non-zero ID wins over every other key; key fields at zero are left out, so only
-            ' I33Cia set matches all invoices of that company.
-            If I33IDE > 0 Then
-                strFiltro = "I33Ide = " & I33IDE
-            Else
-                strFiltro = "I33Cia = " & I33Cia
-                If I33Clt > 0 Then
-                    strFiltro += " and I33Clt = " & I33Clt
-                End If
-                If I33Age > 0 Then
-                    strFiltro += " and I33Age = " & I33Age
-                End If
-                If I33Que > 0 Then
-                    strFiltro += " and I33Que = " & I33Que
-                End If
-                If I33Fac > 0 Then
-                    strFiltro += " and I33Fac = " & I33Fac
-                End If
+        ' The filter is always built here from the key fields, so one left by an earlier call or by
+        ' EliminaReg on this instance is not used. A non-zero ID wins over every other key; key
+        ' fields at zero are left out, so only I33Cia set matches all invoices of that company.
+        If I33IDE > 0 Then
+            strFiltro = "I33Ide = " & I33IDE
+        Else
+            strFiltro = "I33Cia = " & I33Cia
+            If I33Clt > 0 Then
+                strFiltro += " and I33Clt = " & I33Clt
+            End If
+            If I33Age > 0 Then
+                strFiltro += " and I33Age = " & I33Age
+            End If
+            If I33Que > 0 Then
+                strFiltro += " and I33Que = " & I33Que
+            End If
+            If I33Fac > 0 Then
+                strFiltro += " and I33Fac = " & I33Fac
             End If
         End If
 
@@ -169,7 +166,7 @@ Public Class ClInv33a
         If Not (ww34.IOerror) Then
             IOerror = False
             strTabla = "INV33h"
-            ' This overwrites strFiltro; a later LeeReg clears it.
+            ' This overwrites strFiltro; a later LeeReg builds its own.
             strFiltro = "I33Ide = " & I33IDE
             IOerror = Conex.DeltDatos(strTabla, strFiltro)
         End If
